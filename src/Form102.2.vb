@@ -1,0 +1,527 @@
+Partial Public Class Form102
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Repaints the week grid in layers: closed hours, then the teacher's private lessons, then the
+    ''' teacher's group lessons, then this group's own lessons. Each later pass overwrites an
+    ''' earlier color in the same cell, so this group's booked hours end up RenkNot even if they
+    ''' were marked red before. Always returns 1.
+    ''' </summary>
+    Public Function TabloDoldur()
+
+        ' With no groups there is no group code to query, so the grid is left as it was.
+        If GruplarDataGridView.Rows.Count = 0 Then Return 1
+
+        Dim Numara, Ders, SelectColumnCount, Grup As Integer
+
+        DersKapatmaTableAdapter.OgretmenKapatmalariniBul(Me.Database3DataSet.DersKapatma, Label2.Text)
+
+        ' Number of lesson hours per day. It bounds both the grid rows used here and the closure
+        ' columns read.
+        Numara = SaatlerDataGridView.Rows(0).Cells(0).Value
+
+        For SelectColumnCount = 1 To 7
+            For Ders = 1 To Numara
+                ' Clears last week's group codes, because the group pass below only writes to
+                ' cells that have a lesson.
+                DataGridView1.Rows(Ders - 1).Cells(SelectColumnCount - 1).Value = String.Empty
+                ' Each day owns a block of 20 closure columns after column 0, so hour h on day d
+                ' is column h + 20*(d-1); for example Wednesday hour 4 is column 44. Lesson hours
+                ' above 20 would read the next day's block.
+                If DersKapatmaDataGridView.Rows(0).Cells(Ders + (20 * (SelectColumnCount - 1))).Value = "k" Then
+                    DataGridView1.Rows(Ders - 1).Cells(SelectColumnCount - 1).Style.BackColor = Renk1
+                    DataGridView1.Rows(Ders - 1).Cells(SelectColumnCount - 1).ToolTipText = "Dolu"
+                Else
+                    DataGridView1.Rows(Ders - 1).Cells(SelectColumnCount - 1).Style.BackColor = Color.Empty
+                    DataGridView1.Rows(Ders - 1).Cells(SelectColumnCount - 1).ToolTipText = "Bos"
+                End If
+            Next
+        Next
+
+        Dim GenelGecen, YuvarlakSayi As Integer
+
+        ' Hour numbers above the grid's row count are skipped by every pass below. Hours are
+        ' 1-based, so row YuvarlakSayi - 1 is the cell's row.
+        GenelGecen = DataGridView1.Rows.Count
+
+        ' The date range runs from Monday (Label69) to Sunday (Label77) of the shown week.
+        DerslerTableAdapter.IkiTarihArasiVerilenDersler(Me.Database3DataSet.Dersler, Trim(Label2.Text), CDate(Format(Label69.Text, "Short date")), CDate(Format(Label77.Text, "Short date")))
+        Ders = DerslerDataGridView.Rows.Count
+        Dim degerim As Date
+
+        If Ders > 0 Then
+
+            For SelectColumnCount = 0 To Ders - 1
+                degerim = DerslerDataGridView.Rows(SelectColumnCount).Cells(0).Value
+                YuvarlakSayi = DerslerDataGridView.Rows(SelectColumnCount).Cells(8).Value
+
+
+                ' Days are matched as short-date text, so the time part of degerim is ignored.
+                ' Labels 69, 70, 72, 74, 75, 76 and 77 are Monday to Sunday and map to grid
+                ' columns 0 to 6.
+                If Format(degerim, "Short date") = Format(Label69.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label70.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label72.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label74.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label75.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label76.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label77.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).ToolTipText = "Ogretmenin 1-1 Dersi Var"
+
+                End If
+
+            Next
+        End If '     (Ders > 0 )
+
+        GrupDersOgretmenTableAdapter.IkiTarihArasiOgretmenDersleri(Me.Database3DataSet.GrupDersOgretmen, CDate(Format(Label69.Text, "Short date")), CDate(Format(Label77.Text, "Short date")), Trim(Label2.Text))
+        Ders = GrupDersOgretmenDataGridView.Rows.Count
+
+        If Ders > 0 Then
+
+            For SelectColumnCount = 0 To Ders - 1
+                degerim = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(1).Value
+                YuvarlakSayi = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(3).Value
+
+
+                If Format(degerim, "Short date") = Format(Label69.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label70.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label72.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label74.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label75.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label76.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label77.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).Style.BackColor = Kirmizi
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).ToolTipText = "Ogretmenin Baska Grup Dersi Var"
+
+                End If
+
+
+            Next
+        End If '     (Ders > 0 )
+
+        ArrayTemizleOgrenciGrup()
+
+        ' Label218 holds the selected group's code, set by SeciliGrupBilgiDoldur.
+        GrupDersOgretmenTableAdapter.IkiTarihArasiGrupDersleri(Me.Database3DataSet.GrupDersOgretmen, CDate(Format(Label69.Text, "Short date")), CDate(Format(Label77.Text, "Short date")), Trim(Label218.Text))
+        Grup = GrupDersOgretmenDataGridView.Rows.Count
+
+        If Grup > 0 Then
+
+            For SelectColumnCount = 0 To Grup - 1
+
+                YuvarlakSayi = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(3).Value
+                Dim GrupKodu As String = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(4).Value
+                Dim Kodu As String = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(0).Value
+
+                degerim = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(1).Value
+
+                Dim Ders122 As String = GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(9).Value & " " & GrupDersOgretmenDataGridView.Rows(SelectColumnCount).Cells(10).Value
+
+                If Format(degerim, "Short date") = Format(Label69.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).Value = Trim(GrupKodu)
+                    ' The tooltip keeps GrupKodu untrimmed, while the cell shows the trimmed code.
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(0).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    ' GrupDersKod is indexed by 1-based hour and 1-based day (1 to 7), unlike the
+                    ' 0-based grid columns.
+                    GrupDersKod(YuvarlakSayi, 1) = Trim(Kodu)
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label70.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(1).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 2) = Trim(Kodu)
+
+                End If
+
+                If Format(degerim, "Short date") = Format(Label72.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(2).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 3) = Trim(Kodu)
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label74.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(3).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 4) = Trim(Kodu)
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label75.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(4).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 5) = Trim(Kodu)
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label76.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(5).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 6) = Trim(Kodu)
+
+                End If
+
+
+                If Format(degerim, "Short date") = Format(Label77.Text, "Short date") And YuvarlakSayi <= GenelGecen Then
+
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).Style.BackColor = RenkNot
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).Value = Trim(GrupKodu)
+                    DataGridView1.Rows(YuvarlakSayi - 1).Cells(6).ToolTipText = GrupKodu & " - " & Trim(Ders122)
+                    GrupDersKod(YuvarlakSayi, 7) = Trim(Kodu)
+
+                End If
+
+
+            Next
+        End If '     (Grup > 0 )
+
+        ' Runs only after the grid and GrupDersKod hold the whole week.
+        Ogrenci_Dolu_Bos_Doldur()
+
+        Return 1
+
+    End Function
+
+
+    ''' <summary>
+    ''' Shows the selected group's students and fees. With TabloDolsunMu set to False, it refreshes
+    ''' the list and totals without redrawing the timetable.
+    ''' </summary>
+    Public Function SeciliGrupBilgiDoldur(ByVal TabloDolsunMu As Boolean)
+
+        ' The labels are reset first, so an empty group list still shows a count of 0 and a total
+        ' of 0,00.
+        Label214.Text = ""
+        Label221.Text = "Derse Katilacak Ogrenci Sayisi : 0"
+        Label17.Text = "Ogrencilerin Odeyecegi Toplam Ucret : 0,00 ₺"
+
+        If GruplarDataGridView.Rows.Count = 0 Then Return 1
+
+        Label214.Text = Trim(GruplarDataGridView.CurrentRow.Cells(0).Value)
+        Label218.Text = Trim(GruplarDataGridView.CurrentRow.Cells(1).Value)
+
+        DataGridView3.Rows.Clear()
+
+        GrupAtamaTableAdapter.GrupKodunaGoreBul(Me.Database3DataSet.GrupAtama, Trim(Label218.Text))
+
+        Dim ucret, ucret2 As Decimal
+        ucret = 0
+        ucret2 = 0
+
+        Dim Genelucret, SecildimGrupUcreti As Decimal
+        Genelucret = 0
+        SecildimGrupUcreti = 0
+        Dim Grup As Integer
+
+        If GrupAtamaDataGridView.Rows.Count > 0 Then
+
+            MuhOgretmenUcretleriTableAdapter.FillBy(Me.Database3DataSet.MuhOgretmenUcretleri, Trim(Label2.Text))
+
+            ' If the teacher has no fee row, ucret stays 0. Every student without a stored fee is
+            ' then charged 0.
+            If MuhOgretmenUcretleriDataGridView.Rows.Count > 0 Then
+                ' Cell 3 is the teacher's default per-student fee and cell 4 the group fee. A fee
+                ' stored for this group, teacher and ComboBox2 choice then replaces the group fee.
+                ucret = MuhOgretmenUcretleriDataGridView.Rows(0).Cells(3).Value
+                ucret2 = MuhOgretmenUcretleriDataGridView.Rows(0).Cells(4).Value
+
+                UcretHatirlaGrupOgretmenTableAdapter.EslesmeBul2(Me.Database1DataSet.UcretHatirlaGrupOgretmen, Trim(Label218.Text), Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value), Trim(ComboBox2.Text))
+
+                If UcretHatirlaGrupOgretmenDataGridView.Rows.Count > 0 Then
+                    ucret2 = UcretHatirlaGrupOgretmenDataGridView.Rows(0).Cells(2).Value
+                End If
+                TextBox1.Text = Int(ucret2)
+
+                ' Splits the fee into whole and hundredths. For example, 125.75 puts "125" in
+                ' TextBox1, gives inccc = 12575 - 12500 = 75 and selects ComboBox1 index 75. Any
+                ' digits past the second decimal are lost.
+                Dim inccc As Integer = ((ucret2 * 100) - (CDbl(TextBox1.Text) * 100))
+                ComboBox1.SelectedIndex = Int(inccc)
+            End If
+
+            For Grup = 0 To GrupAtamaDataGridView.Rows.Count - 1
+
+                ' A fee stored for this student, teacher and ComboBox2 choice wins. Otherwise the
+                ' teacher's default fee is used.
+                UcretHatirlaGrupTableAdapter.UcretBul2(Me.Database1DataSet.UcretHatirlaGrup, Trim(GrupAtamaDataGridView.Rows(Grup).Cells(0).Value), Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value), Trim(ComboBox2.Text))
+                If UcretHatirlaGrupDataGridView.Rows.Count > 0 Then
+                    SecildimGrupUcreti = UcretHatirlaGrupDataGridView.Rows(0).Cells(2).Value
+                Else
+                    SecildimGrupUcreti = ucret
+                End If
+
+                Genelucret = Genelucret + SecildimGrupUcreti
+
+                ' The row fills 11 columns. Columns 4 to 9 are left blank and the formatted fee
+                ' goes in the last column.
+                DataGridView3.Rows.Add(Trim(GrupAtamaDataGridView.Rows(Grup).Cells(0).Value), Trim(GrupAtamaDataGridView.Rows(Grup).Cells(1).Value), Trim(GrupAtamaDataGridView.Rows(Grup).Cells(2).Value), Trim(GrupAtamaDataGridView.Rows(Grup).Cells(4).Value), "", "", "", "", "", "", Format(SecildimGrupUcreti, "#,##0.00"))
+
+            Next
+
+
+        End If
+
+        ' The count is taken from the rows just added, so it matches the rows the total was summed
+        ' over.
+        Label221.Text = "Derse Katilacak Ogrenci Sayisi : " & DataGridView3.Rows.Count
+        Label17.Text = "Ogrencilerin Odeyecegi Toplam Ucret : " & Format(Genelucret, "#,##0.00") & " ₺"
+
+
+        If TabloDolsunMu = True Then
+            TabloDoldur()
+        End If
+
+
+        Return 1
+
+    End Function
+
+
+    Private Sub Form102_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Giydir()
+
+        Me.DersKapatmaOgrTableAdapter.Fill(Me.Database3DataSet.DersKapatmaOgr)
+
+        Dim ccc As Integer
+        Me.Icon = My.Resources.MLogo
+
+        Label218.Visible = False
+        BeklePanel.Visible = False
+
+        DataGridView3.Columns("Column1").Visible = False
+        DataGridView3.Columns("Column4").Visible = False
+        DataGridView3.Columns("Column8").Visible = False
+        DataGridView3.Columns("Column9").Visible = False
+        DataGridView3.Columns("Column10").Visible = False
+
+        DataGridView3.Columns("Column11").Visible = False
+        DataGridView3.Columns("Column12").Visible = False
+        DataGridView3.Columns("Column13").Visible = False
+
+        ' Acilismi stays True until the first group and timetable fill has finished.
+        Acilismi = True
+        CheckBox1.Checked = True
+        ComboDegistimi = True
+        CKontrol = True
+
+
+        DataGridView1.DefaultCellStyle.SelectionBackColor = RenkDgv1
+
+        LabelleriArrayYapOgr()
+
+        ' Saatler must be filled before SaatleriDoldur and before the hour count is read from its
+        ' first row.
+        SaatlerTableAdapter.Fill(Me.Database3DataSet.Saatler)
+        BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+
+        SaatleriDoldur()
+
+        ' Sets Label69 to the Monday of the current week. Sunday steps back 6 days, so the week
+        ' runs Monday to Sunday.
+        If Today.DayOfWeek = DayOfWeek.Monday Then
+            Label69.Text = Today.Date
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Tuesday Then
+            Label69.Text = DateAdd(DateInterval.Day, -1, Today.Date)
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Wednesday Then
+            Label69.Text = DateAdd(DateInterval.Day, -2, Today.Date)
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Thursday Then
+            Label69.Text = DateAdd(DateInterval.Day, -3, Today.Date)
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Friday Then
+            Label69.Text = DateAdd(DateInterval.Day, -4, Today.Date)
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Saturday Then
+            Label69.Text = DateAdd(DateInterval.Day, -5, Today.Date)
+        End If
+
+        If Today.DayOfWeek = DayOfWeek.Sunday Then
+            Label69.Text = DateAdd(DateInterval.Day, -6, Today.Date)
+        End If
+
+        TarihBoxDoldur()
+
+        Dim a As Integer
+        Dim Numara As Integer = SaatlerDataGridView.Rows(0).Cells(0).Value
+
+        ' Shows one start label and one end label for each lesson hour of the day.
+        For a = 0 To Numara - 1
+            HficiLabelOgr(a).Visible = True
+            HfsonuLabelOgr(a).Visible = True
+        Next
+
+        GruplarTableAdapter.Fill(Me.Database3DataSet.Gruplar)
+        OgretmenlerTableAdapter.Fill(Me.Database3DataSet.Ogretmenler)
+
+        DataGridView3.Columns("Column4").Visible = False
+
+        ' Assumes at least one group row and one teacher row. SeciliGrupBilgiDoldur reads the
+        ' current teacher row.
+        GruplarDataGridView.Rows(0).Selected = True
+        OgretmenlerDataGridView.Rows(0).Selected = True
+
+        SeciliGrupBilgiDoldur(True)
+
+        Acilismi = False
+
+
+        DataGridView1.CurrentCell.Selected = False
+
+        ' varsayılan satir renklerini değiştirmek için
+        DataGridView3.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        DataGridView3.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+        GruplarDataGridView.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        GruplarDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+
+        OgretmenlerDataGridView.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        OgretmenlerDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+
+
+
+        ' Topic names become autocomplete entries for TextBox25.
+        KonularTableAdapter.Fill(Me.Database2DataSet.Konular)
+
+        If KonularDataGridView.Rows.Count > 0 Then
+
+            For ccc = 0 To KonularDataGridView.Rows.Count - 1
+                TextBox25.AutoCompleteCustomSource.Add(Trim(KonularDataGridView.Rows(ccc).Cells(0).Value))
+            Next
+
+        End If
+
+
+        ' With the picture box as its parent, the label draws over the image, positioned from the
+        ' picture box's top-left corner.
+        Label14.Parent = PictureBox18
+        Label14.Left = 0
+        Label14.Top = 0
+
+        Label20.Parent = PictureBox22
+        Label20.Left = 0
+        Label20.Top = 0
+
+
+        Label5.Parent = PictureBox9
+        Label5.Left = 0
+        Label5.Top = 0
+    End Sub
+
+    Private Sub Form102_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1) ' Me menu bar dahil formu kapsar
+        ' The second rectangle, one pixel inside the first, makes a 2-pixel border.
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3) ' Me menu bar dahil formu kapsar
+
+    End Sub
+
+    Private Sub Label8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label8.MouseEnter
+        Label8.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+End Class

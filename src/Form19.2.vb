@@ -1,0 +1,175 @@
+Imports System.Data.SqlServerCe
+Partial Public Class Form19
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Both pickers are parsed with CDate; a start date later than the end date stops the
+        ' export before Excel is started.
+        If CDate(Me.DateTimePicker1.Text) > CDate(Me.DateTimePicker2.Text) Then
+            MsgBox("          Baslangic tarihini, bitis tarihinden daha ileri bir tarih olarak secmissiniz. Lutfen Duzeltiniz.", MsgBoxStyle.OkOnly, "Lutfen Tarih Bilgilerini Duzeltiniz.!")
+            Exit Sub
+        End If
+
+        ' An empty grid stops here, which also guarantees row 0 exists when it is read below.
+        If Me.DataGridView1.Rows.Count = 0 Then
+            MsgBox("Listede Excele Aktarilacak Hicbir Ders Yoktur.!", MsgBoxStyle.OkOnly, "Ders Bulunamadi!")
+            Exit Sub
+        End If
+        Dim SatirSayisi As Integer
+        Dim KiyasDate As Date
+        Dim Genislik, Yukseklik As Integer
+
+        Dim satir As Integer = 1
+        Dim SiraLayout As Integer
+
+
+        BeklePanel.Visible = True
+        ' Refresh paints the wait panel now, because the COM calls that follow block the UI thread
+        ' until the export ends.
+        BeklePanel.Refresh()
+
+        Dim oXL = CreateObject("Excel.Application")
+        Dim xlwb = oXL.Workbooks.Add
+        Dim xlws = xlwb.Worksheets(1)
+
+        oXL.Columns("A").columnwidth = 10
+        oXL.Columns("B").columnwidth = 21
+        oXL.Columns("C").columnwidth = 9
+        oXL.Columns("D").columnwidth = 21
+        oXL.Columns("E").columnwidth = 15
+        oXL.Columns("F").columnwidth = 20
+        oXL.Columns("G").columnwidth = 9
+
+
+        oXL.Cells(1, 1).Font.Size = 14
+
+        oXL.Cells(satir, 1).Value = Trim(BilgilerDataGridView.Rows(0).Cells(1).Value) + " " + Trim(BilgilerDataGridView.Rows(1).Cells(1).Value)
+        satir = satir + 2
+        If Me.CheckBox2.Checked = True Then
+            oXL.Cells(satir - 1, 1).Value = Form5.Label2.Text
+        End If
+        ' Row layout: title in row 1, optional Form5 text in row 2, date range in row 4, headers
+        ' in row 5, lessons from row 6.
+        oXL.Cells(satir + 1, 2).Font.Underline = True
+        oXL.Cells(satir + 1, 2).Value = Trim(CStr(CDate(DateTimePicker1.Text)) + " - " + CStr(CDate(DateTimePicker2.Text)) + " TARİHLERİ ARASI GENEL DERS LİSTESİ (OGRETMEN BAZLI)")
+
+        satir = satir + 2
+
+        oXL.Cells(satir, 1).Value = "Ders Tarihi"
+        oXL.Cells(satir, 2).Value = "Ogretmen"
+        oXL.Cells(satir, 3).Value = "Ders Saati"
+        oXL.Cells(satir, 4).Value = "Ogrenci/Grup Adi"
+        oXL.Cells(satir, 5).Value = "Dersin Adi"
+        oXL.Cells(satir, 6).Value = "Konu"
+        oXL.Cells(satir, 7).Value = "Derslik"
+
+
+        oXL.Range("A1:G5").Select
+        oXL.Selection.Font.Bold = True
+
+        satir = satir + 1
+        ' Seeding with the first row's date keeps the first block white. The shade flips each time
+        ' a row's date differs from the row before it.
+        KiyasDate = Me.DataGridView1.Rows(0).Cells(0).Value
+        SiraLayout = 1
+
+        For SatirSayisi = 0 To Me.DataGridView1.Rows.Count - 1
+
+            If KiyasDate <> CDate(Me.DataGridView1.Rows(SatirSayisi).Cells(0).Value) Then
+                If SiraLayout = 1 Then
+                    SiraLayout = 2
+                Else
+                    SiraLayout = 1
+                End If
+            End If
+
+            oXL.Cells(satir, 1).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(0).Value)
+            oXL.Cells(satir, 2).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(1).Value)
+            oXL.Cells(satir, 3).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(3).Value)
+            oXL.Cells(satir, 4).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(4).Value)
+            oXL.Cells(satir, 5).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(5).Value)
+            oXL.Cells(satir, 6).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(6).Value)
+            oXL.Cells(satir, 7).Value = Trim(Me.DataGridView1.Rows(SatirSayisi).Cells(7).Value)
+
+            oXL.Range("A" & satir & ":G" & satir).Select
+
+            ' When CheckBox3 is checked, no shading, borders or black header are applied.
+            If CheckBox3.Checked = False Then
+                If SiraLayout = 1 Then
+                    oXL.Selection.interior.Color = Color.White
+                End If
+                If SiraLayout = 2 Then
+                    oXL.Selection.interior.Color = Color.Silver
+                End If
+            End If
+
+
+            KiyasDate = CDate(Me.DataGridView1.Rows(SatirSayisi).Cells(0).Value)
+            satir = satir + 1
+
+        Next
+
+        oXL.Range("C6:C" & Trim(satir - 1)).Select
+        oXL.selection.horizontalAlignment = 2
+
+        If CheckBox3.Checked = False Then
+
+            oXL.Range("A5:G" & Trim(satir - 1)).Select
+
+            oXL.Selection.Borders.Color = 0L
+
+            oXL.Range("A5:G5").Select
+            oXL.Selection.interior.Color = Color.Black
+            oXL.Selection.Font.Color = Color.White
+        End If
+
+        ' Any error while adding the picture is ignored, so the export still finishes without an
+        ' image.
+        Try
+            If CheckBox1.Checked = True Then
+                Genislik = Val(Trim(BilgilerDataGridView.Rows(3).Cells(1).Value))
+                Yukseklik = Val(Trim(BilgilerDataGridView.Rows(4).Cells(1).Value))
+
+                ' The size is halved at most twice, e.g. width 200 becomes 100, then 50.
+                If Genislik > 65 Then
+                    Genislik = Genislik / 2
+                End If
+                If Genislik > 65 Then
+                    Genislik = Genislik / 2
+                End If
+
+                If Yukseklik > 40.5 Then
+                    Yukseklik = Yukseklik / 2
+                End If
+                If Yukseklik > 40.5 Then
+                    Yukseklik = Yukseklik / 2
+                End If
+
+
+                If Form5.GeciciMi = False Then
+
+                    ' Left = 581 - width puts the image's right edge at 581 points, 1 point from
+                    ' the top.
+                    xlws.Shapes.AddPicture(My.Computer.FileSystem.CurrentDirectory + "\Logo\logo.bmp", False, True, 581 - Genislik, 1, Genislik, Yukseklik)
+
+                End If
+                If Form5.GeciciMi = True Then
+                    xlws.Shapes.AddPicture(My.Computer.FileSystem.CurrentDirectory + "\Logo\Gecici.bmp", False, True, 581 - Genislik, 1, Genislik, Yukseklik)
+                End If
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+        BeklePanel.Visible = False
+
+
+        oXL.Visible = True
+
+        ' 2 is Excel's landscape orientation.
+        xlws.PageSetup.Orientation = 2
+        GC.Collect()
+
+    End Sub
+End Class

@@ -1,0 +1,240 @@
+Imports System.Data.SqlServerCe
+Imports System.Data.SqlClient
+Imports System.Net.Mail
+
+Partial Public Class Form23
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs)
+        Dim y As Integer
+        Dim i As Integer
+        Dim x As Integer
+        Dim ExcelSira As Integer
+        Dim ilktarih As Date
+        Dim SayacTarih As Integer
+        Dim ParMetin As String
+        Dim ParMetin2 As String
+        Dim Sayac As Integer
+        Dim SadeceIsim As String
+        Dim objExcel As Object
+        Dim objWb As Object
+        Dim objWs As Object
+
+        If DataGridView1.Rows.Count = 0 Then
+            MsgBox("          Lutfen Once Sol Taraftaki Listeden Bir Ogrenci Secin.!", MsgBoxStyle.OkOnly, "Ogrenci Secilmemis")
+            Exit Sub
+        End If
+
+        If CDate(DateTimePicker1.Text) > CDate(DateTimePicker2.Text) Then
+            MsgBox("          Baslangic tarihini, bitis tarihinden daha ileri bir tarih olarak secmissiniz. Lutfen Duzeltiniz.", MsgBoxStyle.OkOnly, "Lutfen Tarih Bilgilerini Duzeltiniz.!")
+            Exit Sub
+        End If
+        ' Rows 1 and 2 stay empty, and the first block starts on row 3.
+        ExcelSira = 3
+        BeklePanel.Visible = True
+        ' Refresh paints the wait panel before the long loop blocks the UI thread.
+        BeklePanel.Refresh()
+
+        objExcel = CreateObject("Excel.Application")
+        objWb = objExcel.Workbooks.Add
+        objWs = objWb.Worksheets(1)
+
+        objExcel.Columns("A").columnwidth = 10
+        objExcel.Columns("B").columnwidth = 6
+        objExcel.Columns("C").columnwidth = 28
+        objExcel.Columns("D").columnwidth = 14
+        objExcel.Columns("E").columnwidth = 17
+        objExcel.Columns("F").columnwidth = 8
+
+        For x = 0 To DataGridView1.Rows.Count - 1
+            SadeceIsim = Trim(DataGridView1.Rows(x).Cells(0).Value)
+            DataGridView3.Rows.Clear()
+            ' Empties the temporary table for each student so the previous student's lessons do
+            ' not carry over.
+            GrupGeciciTableAdapter.HerseyiSil()
+            ' The individual query takes the student before the dates, while the group query below
+            ' takes the dates before the student.
+            DerslerTableAdapter1.IkiTarihArasiOgrenciDersleri(Database3DataSet.Dersler, Trim(SadeceIsim), Format(DateTimePicker1.Text, "Short Date"), Format(DateTimePicker2.Text, "Short Date"))
+
+            GrupDersTableAdapter.IkiTarihArasiOgrenciDersleri(Database3DataSet.GrupDers, Format(DateTimePicker1.Text, "Short Date"), Format(DateTimePicker2.Text, "Short Date"), Trim(SadeceIsim))
+
+
+            If DerslerDataGridView.Rows.Count > 0 Then
+                For i = 0 To DerslerDataGridView.Rows.Count - 1
+                    GrupGeciciTableAdapter.Insert(DerslerDataGridView.Rows(i).Cells(0).Value, Trim(DerslerDataGridView.Rows(i).Cells(9).Value), Trim(DerslerDataGridView.Rows(i).Cells(13).Value), Trim(DerslerDataGridView.Rows(i).Cells(7).Value), Trim(DerslerDataGridView.Rows(i).Cells(5).Value), Trim(DerslerDataGridView.Rows(i).Cells(6).Value), "-", "-", " (1-1)", "-", Trim(DerslerDataGridView.Rows(i).Cells(11).Value), "-")
+                Next
+            End If
+
+            If GrupDersDataGridView.Rows.Count > 0 Then
+                For i = 0 To GrupDersDataGridView.Rows.Count - 1
+                    ParMetin2 = Trim(GrupDersDataGridView.Rows(i).Cells(8).Value)
+
+                    ' The group text is cut to its first 19 characters and put in parentheses. It
+                    ' is later appended to the lesson name, as " (1-1)" is for individual lessons.
+                    If Len(ParMetin2) >= 19 Then
+                        ParMetin = " (" & ParMetin2.Substring(0, 19) & ")"
+                    Else
+                        ParMetin = " (" & ParMetin2 & ")"
+                    End If
+
+                    GrupGeciciTableAdapter.Insert(GrupDersDataGridView.Rows(i).Cells(1).Value, Trim(GrupDersDataGridView.Rows(i).Cells(2).Value), Trim(GrupDersDataGridView.Rows(i).Cells(3).Value), Trim(GrupDersDataGridView.Rows(i).Cells(9).Value), Trim(GrupDersDataGridView.Rows(i).Cells(6).Value), Trim(GrupDersDataGridView.Rows(i).Cells(7).Value), "-", "-", Trim(ParMetin), "-", "-", "-")
+                Next
+            End If
+
+            ' The sort is set before Fill, so GrupGeciciDataGridView shows the merged lessons by
+            ' date and hour. DataGridView3 is copied from it in that order.
+            GrupGeciciBindingSource.Sort = "Tarih, DersSaati"
+            Me.GrupGeciciTableAdapter.Fill(Me.Database3DataSet.GrupGecici)
+
+            If GrupGeciciDataGridView.Rows.Count > 0 Then
+                For i = 0 To GrupGeciciDataGridView.Rows.Count - 1
+                    DataGridView3.Rows.Add(Format(GrupGeciciDataGridView.Rows(i).Cells(0).Value, "Short date"), Trim(GrupGeciciDataGridView.Rows(i).Cells(1).Value), Trim(GrupGeciciDataGridView.Rows(i).Cells(2).Value) & Trim(GrupGeciciDataGridView.Rows(i).Cells(8).Value), Trim(GrupGeciciDataGridView.Rows(i).Cells(3).Value), Trim(GrupGeciciDataGridView.Rows(i).Cells(4).Value) & " " & Trim(GrupGeciciDataGridView.Rows(i).Cells(5).Value), Trim(GrupGeciciDataGridView.Rows(i).Cells(10).Value))
+                Next
+            End If
+
+            ' A student with no lessons in the range writes nothing and leaves ExcelSira
+            ' unchanged.
+            If DataGridView3.Rows.Count > 0 Then
+                objExcel.Cells(ExcelSira, 1).Value = "Adi Soyadi"
+                objExcel.Cells(ExcelSira, 1).Font.Bold = True
+                objExcel.Cells(ExcelSira, 1).Font.Underline = True
+                objExcel.Cells(ExcelSira, 2).Font.Bold = False
+                ' Column 1 of the list is the name. The value from column 0, which is also the
+                ' query key, is written as the number.
+                objExcel.Cells(ExcelSira, 2).Value = ": " & UCase(Trim(DataGridView1.Rows(x).Cells(1).Value))
+
+                objExcel.Cells(ExcelSira + 1, 1).Value = "Numarasi"
+                objExcel.Cells(ExcelSira + 1, 1).Font.Bold = True
+                objExcel.Cells(ExcelSira + 1, 1).Font.Underline = True
+                objExcel.Cells(ExcelSira + 1, 2).Font.Bold = False
+                objExcel.Cells(ExcelSira + 1, 2).Value = ": " & SadeceIsim
+
+                objExcel.Cells(ExcelSira + 2, 1).Value = "Sinifi"
+                objExcel.Cells(ExcelSira + 2, 1).Font.Bold = True
+                objExcel.Cells(ExcelSira + 2, 1).Font.Underline = True
+                objExcel.Cells(ExcelSira + 2, 2).Font.Bold = False
+                objExcel.Cells(ExcelSira + 2, 2).Value = ": " & UCase(Trim(DataGridView1.Rows(x).Cells(2).Value))
+
+                ' Skips the three name, number and class rows. SayacTarih keeps the column header
+                ' row for the borders and the black header below.
+                ExcelSira = ExcelSira + 3
+                SayacTarih = ExcelSira
+
+                objExcel.Cells(ExcelSira, 1).Value = "Ders Tarihi"
+                objExcel.Cells(ExcelSira, 2).Value = "Saat"
+                objExcel.Cells(ExcelSira, 3).Value = "Dersin Adi"
+                objExcel.Cells(ExcelSira, 4).Value = "Konu"
+
+                ' When CheckBox1 is checked, the teacher column is dropped and the classroom moves
+                ' to column E. Every range below must switch between A:E and A:F to match.
+                If CheckBox1.Checked = False Then
+                    objExcel.Cells(ExcelSira, 5).Value = "Ogretmen"
+                    objExcel.Cells(ExcelSira, 6).Value = "Derslik"
+                Else
+                    objExcel.Cells(ExcelSira, 5).Value = "Derslik"
+                End If
+
+                ExcelSira = ExcelSira + 1
+
+                ilktarih = DataGridView3.Rows(0).Cells(0).Value
+                Sayac = 1
+
+                For i = 0 To DataGridView3.Rows.Count - 1
+
+                    ' Sayac flips between 1 and 2 whenever the date changes, so shading alternates
+                    ' by day. The first row is compared with itself, so it always starts white.
+                    ' This relies on the rows being sorted by date.
+                    If ilktarih <> CDate(DataGridView3.Rows(i).Cells(0).Value) Then
+                        If Sayac = 1 Then
+                            Sayac = 2
+                        Else
+                            Sayac = 1
+                        End If
+                    End If
+
+                    objExcel.Cells(ExcelSira, 1).Value = Trim(DataGridView3.Rows(i).Cells(0).Value)
+                    objExcel.Cells(ExcelSira, 2).Value = Trim(DataGridView3.Rows(i).Cells(1).Value)
+                    objExcel.Cells(ExcelSira, 3).Value = Trim(DataGridView3.Rows(i).Cells(2).Value)
+                    objExcel.Cells(ExcelSira, 4).Value = Trim(DataGridView3.Rows(i).Cells(3).Value)
+
+                    If CheckBox1.Checked = False Then
+                        objExcel.Cells(ExcelSira, 5).Value = Trim(DataGridView3.Rows(i).Cells(4).Value)
+                        objExcel.Cells(ExcelSira, 6).Value = Trim(DataGridView3.Rows(i).Cells(5).Value)
+                    Else
+                        objExcel.Cells(ExcelSira, 5).Value = Trim(DataGridView3.Rows(i).Cells(5).Value)
+                    End If
+
+
+                    ' When CheckBox3 is checked, day shading, borders and the black header are all
+                    ' skipped.
+                    If CheckBox3.Checked = False Then
+                        If CheckBox1.Checked = False Then
+                            objExcel.Range("A" & ExcelSira & ":F" & ExcelSira).Select()
+                        Else
+                            objExcel.Range("A" & ExcelSira & ":E" & ExcelSira).Select()
+                        End If
+
+
+                        If Sayac = 1 Then
+                            objExcel.Selection.interior.Color = System.Drawing.Color.White
+                        End If
+
+                        If Sayac = 2 Then
+                            objExcel.Selection.interior.Color = System.Drawing.Color.Silver
+                        End If
+                    End If
+
+                    ilktarih = DataGridView3.Rows(i).Cells(0).Value
+                    ExcelSira = ExcelSira + 1
+                Next
+
+                ' The footnote goes on the row after the last lesson, outside the bordered range
+                ' that ends at ExcelSira - 1.
+                objExcel.Cells(ExcelSira, 1).Font.Size = 10
+                objExcel.Cells(ExcelSira, 1).Value = "* Bu liste " & Format(DateTimePicker1.Text, "Short Date") & " - " & Format(DateTimePicker2.Text, "Short Date") & " tarihleri arasındaki dersleri gostermektedir."
+
+                ' Covers only the hour cells of the lesson rows, from the row after the header to
+                ' the last lesson.
+                objExcel.Range("B" & Trim(SayacTarih + 1) & ":B" & Trim(ExcelSira - 1)).Select()
+                objExcel.selection.horizontalAlignment = 2
+
+                If CheckBox3.Checked = False Then
+                    If CheckBox1.Checked = False Then
+                        objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(ExcelSira - 1)).Select()
+                        objExcel.Selection.Borders.Color = 0L
+                        objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(SayacTarih)).Select()
+                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
+                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                    Else
+                        objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(ExcelSira - 1)).Select()
+                        objExcel.Selection.Borders.Color = 0L
+                        objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(SayacTarih)).Select()
+                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
+                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                    End If
+
+                End If
+
+                If RadioButton2.Checked = True Then
+                    ExcelSira = ExcelSira + 2
+                Else
+                    ' Moves the next student's block to the start of the next 50-row band, so each
+                    ' block begins on row 50k+1. For example, ExcelSira 37 gives y = 1 and row 51,
+                    ' and 120 gives y = 3 and row 151.
+                    y = Int((ExcelSira / 50)) + 1
+                    ExcelSira = (y * 50) + 1
+                End If
+            End If
+
+        Next
+
+        BeklePanel.Visible = False
+
+        ' Excel is shown only after every student is written. The workbook is left unsaved.
+        objExcel.Visible = True
+        objExcel.Range("A1:A1").Select
+
+        GC.Collect()
+    End Sub
+End Class

@@ -1,0 +1,208 @@
+Partial Class Form40
+    Inherits System.Windows.Forms.Form
+
+    Dim CezaBaslangici As Date
+    Dim CezaBitisi As Date
+
+    Friend WithEvents Database3DataSet As WindowsApplication1.Database3DataSet
+    Friend WithEvents DerslerTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DerslerTableAdapter
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DerslerDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents DersKapatmaTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaTableAdapter
+    Friend WithEvents DersKapatmaDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DersKapatmaOgrTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter
+    Friend WithEvents DersKapatmaOgrDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents BeklePanel As System.Windows.Forms.Panel
+    Friend WithEvents y1 As System.Windows.Forms.Label
+    Friend WithEvents y2 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+
+    Private Sub Label37_Click(sender As Object, e As EventArgs) Handles Label37.Click
+
+
+        ' A first row already coloured red or green means the check has run, so a repeat click
+        ' does nothing and the recorded reasons are not added twice.
+        If DataGridView1.Rows(0).Cells(1).Style.BackColor = Yesil Or DataGridView1.Rows(0).Cells(1).Style.BackColor = Kirmizi Then
+            Exit Sub
+        End If
+
+        Dim Kopyalama As Boolean = False
+        Dim DerslikNumara As String
+        Dim OgrNotu As String
+        Dim j As Integer
+        Dim MHoca As String
+
+        Dim X As Boolean
+        Dim mhatirlatma As String
+        Dim mhatirlatma2 As String
+        Dim saati As Integer
+        Dim today1 As DayOfWeek
+        Dim Tarih As Date
+        Dim GunYer As Integer
+
+        BeklePanel.Visible = True
+        y1.Text = "Kontrol Ediliyor.."
+        y2.Text = "% 0"
+        BeklePanel.Refresh()
+
+
+        For i = 0 To DataGridView1.Rows.Count - 1
+            ' X collects every conflict for this lesson; 1 converts to True, and checks keep
+            ' running after the first hit so all reasons get recorded.
+            X = 0
+            Tarih = CDate(DataGridView1.Rows(i).Cells(1).Value)
+            today1 = Tarih.DayOfWeek
+            OgrNotu = Trim(DataGridView1.Rows(i).Cells(2).Value)
+            ' DataGridView2 and DataGridView3 must have a row at each index of DataGridView1,
+            ' since lesson i reads its details and writes its reasons by the same index.
+            MHoca = Trim(DataGridView3.Rows(i).Cells(0).Value)
+            mhatirlatma = Trim(DataGridView3.Rows(i).Cells(5).Value)
+            mhatirlatma2 = Trim(DataGridView3.Rows(i).Cells(6).Value)
+            saati = DataGridView1.Rows(i).Cells(4).Value
+            Dim TodayText = Trim(DataGridView3.Rows(i).Cells(1).Value)
+            DerslikNumara = Trim(DataGridView3.Rows(i).Cells(2).Value)
+            Dim DerslikAdiText As String = Trim(DataGridView3.Rows(i).Cells(3).Value)
+            Dim Aciklama As String = Trim(DataGridView3.Rows(i).Cells(4).Value)
+            Dim Deger1 As Decimal = DataGridView1.Rows(i).Cells(5).Value
+            Dim Deger2 As Decimal = DataGridView1.Rows(i).Cells(6).Value
+            TodayText = ""
+
+            ' Closure rows hold 20 hour columns per day from Monday, so the cell is GunYer +
+            ' saati; Wednesday at hour 3 reads cell 43. DayOfWeek counts Sunday as 0, which is why
+            ' Sunday takes the last block at 120.
+            If today1 = 1 Then TodayText = "Pazartesi" : GunYer = 0
+            If today1 = 2 Then TodayText = "Sali" : GunYer = 20
+            If today1 = 3 Then TodayText = "Carsamba" : GunYer = 40
+            If today1 = 4 Then TodayText = "Persembe" : GunYer = 60
+            If today1 = 5 Then TodayText = "Cuma" : GunYer = 80
+            If today1 = 6 Then TodayText = "Cumartesi" : GunYer = 100
+            If today1 = 0 Then TodayText = "Pazar" : GunYer = 120
+
+            'OGRETMEN KAPATMA SORGULUYOR...
+            DersKapatmaTableAdapter.OgretmenKapatmalariniBul(Database3DataSet.DersKapatma, MHoca)
+            If DersKapatmaDataGridView.Rows(0).Cells(GunYer + saati).Value = "k" Then
+                ' Reasons are appended with a carriage return and never cleared here, so each
+                ' lesson's cell keeps all of them.
+                DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- " & TodayText & " Gunleri " & saati & ". Saatte, " & Trim(mhatirlatma) & " " & Trim(mhatirlatma2) & " Adli Ogretmen Ders Yazmaya Kapali Oldugu Icin,"
+                ' Kopyalama is never reset inside the loop, so one conflicting lesson is enough to
+                ' show the warning message.
+                Kopyalama = True
+                X = 1
+            End If
+
+
+            'OGRENCI KAPATMA SORGULUYOR...
+            DersKapatmaOgrTableAdapter.OgrenciKapatmaBul(Database3DataSet.DersKapatmaOgr, Trim(Form1.OgrNumara.Text))
+            If DersKapatmaOgrDataGridView.Rows(0).Cells(GunYer + saati).Value = "k" Then
+                DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- Ileriki Haftalarda, " & TodayText & " Gunleri " & saati & ". Saatte, " & Trim(Form1.OgrAdi.Text) & " " & Trim(Form1.OgrSoyadi.Text) & " Adli Ogrenciniz Ders Yazmaya Kapali Oldugu Icin,"
+                Kopyalama = True
+                X = 1
+            End If
+
+
+        ' Each pass moves Tarih on seven days, so the first date checked is one week after the
+        ' lesson; with the spinner at 3, a lesson on the 1st is checked on the 8th, 15th and 22nd.
+        For j = 1 To System.Convert.ToInt32(NumericUpDown1.Value)
+                Tarih = DateAdd(DateInterval.Day, 7, Tarih)
+                ' Formatting as a short date and converting back drops the time of day before
+                ' querying.
+                DerslerTableAdapter.OgrencininDersiniBul(Database3DataSet.Dersler, CDate(Format(Tarih, "Short date")), Trim(Form1.OgrNumara.Text), saati)
+                ' Only exactly two rows counts as a student conflict here, while the teacher check
+                ' below counts two or more.
+                If DerslerDataGridView.Rows.Count = 2 Then
+                    DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- Ogrencinizin, " & Format(Tarih, "Short date") & " Tarihinde, " & saati & ". Saatte, " & Trim(DerslerDataGridView.Rows(0).Cells(5).Value) & " " & Trim(DerslerDataGridView.Rows(0).Cells(6).Value) & " Adli Ogretmen Ile Daha Onceden Yazilmis Baska Bir Dersi Oldugu Icin,"
+                    Kopyalama = True
+                    X = 1
+                End If
+
+                'OGRENCI MUSAIT GRUP SORGULUYOR...
+                Call Form1.OgrenciCakismaBulGrup(CDate(Format(Tarih, "Short date")), Trim(Form1.OgrNumara.Text), saati)
+                If Form1.GrupDersDataGridView.Rows.Count > 0 Then
+                    DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- Ogrencinizin, " & Format(Tarih, "Short date") & " Tarihinde, " & saati & ". Saatte, Daha Onceden Yazilmis Bir Grup Dersi Oldugu Icin,"
+                    Kopyalama = True
+                    X = 1
+                End If
+
+                ' A classroom of "-" means none was booked, so the classroom check is skipped even
+                ' when enabled.
+                If CheckBox1.Checked = True And Trim(DerslikAdiText) <> "-" Then
+                    If DerslerTableAdapter.DerslikCakismaKontrol(CDate(Format(Tarih, "Short date")), saati, Trim(DerslikAdiText)) > 0 Then
+                        DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- " & Trim(DerslikAdiText) & " Adli Derslikte, " & Tarih & " Tarihinde " & saati & ". Saatte Baska Bir Ders Oldugu Icin,"
+                        Kopyalama = True
+                        X = 1
+                    End If
+                End If
+
+                ' With CheckBox2 ticked the teacher's individual lessons are ignored, but the
+                ' teacher's group lessons below are always checked.
+                If CheckBox2.Checked = False Then
+                Call Form1.OgretmenCakismaBul(CDate(Format(Tarih, "Short date")), Trim(MHoca), saati)
+                If Form1.DerslerDataGridView.Rows.Count >= 2 Then
+                    DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- " & Trim(mhatirlatma) & " " & Trim(mhatirlatma2) & " Adli Ogretmeninizin, " & Tarih & " Tarihinde " & saati & ". Saatte Baska Bir Dersi Oldugu Icin,"
+                    Kopyalama = True
+                    X = 1
+                End If
+                End If
+
+                'OGRETMEN MUSAIT GRUP SORGULUYOR...
+                Call Form1.OgretmenCakismaBulGrup(CDate(Format(Tarih, "Short date")), Trim(MHoca), saati)
+                If Form1.GrupDersOgretmenDataGridView.Rows.Count > 0 Then
+                    DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- " & Trim(mhatirlatma) & " " & Trim(mhatirlatma2) & " Adli Ogretmeninizin, " & Tarih & " Tarihinde " & saati & ". Saatte Grup Dersi Oldugu Icin,"
+                    Kopyalama = True
+                    X = 1
+                End If
+
+
+                If CheckBox3.Checked = True Then
+                    ' Both ends are inclusive: a date equal to CezaBaslangici or CezaBitisi counts
+                    ' as penalised.
+                    If DateDiff(DateInterval.Day, Tarih, CezaBaslangici) <= 0 And DateDiff(DateInterval.Day, Tarih, CezaBitisi) >= 0 Then
+                        DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- Ogrenciniz, " & Format(Tarih, "Short date") & " Tarihinde, Cezali Oldugu Icin,"
+                        Kopyalama = True
+                        X = 1
+                    End If
+                End If
+
+            Next
+            If X = True Then
+                DataGridView1.Rows(i).Cells(1).Style.BackColor = Kirmizi
+                DataGridView1.Rows(i).Cells(2).Style.BackColor = Kirmizi
+                DataGridView1.Rows(i).Cells(3).Style.BackColor = Kirmizi
+                DataGridView1.Rows(i).Cells(4).Style.BackColor = Kirmizi
+                DataGridView1.Rows(i).Cells(5).Style.BackColor = Kirmizi
+                DataGridView1.Rows(i).Cells(6).Style.BackColor = Kirmizi
+            Else
+                DataGridView1.Rows(i).Cells(1).Style.BackColor = Yesil
+                DataGridView1.Rows(i).Cells(2).Style.BackColor = Yesil
+                DataGridView1.Rows(i).Cells(3).Style.BackColor = Yesil
+                DataGridView1.Rows(i).Cells(4).Style.BackColor = Yesil
+                DataGridView1.Rows(i).Cells(5).Style.BackColor = Yesil
+                DataGridView1.Rows(i).Cells(6).Style.BackColor = Yesil
+            End If
+            Dim yuzde As Integer
+            ' The percentage is truncated, so with 3 lessons it shows 33, 66, then 100.
+            yuzde = Int(((i + 1) * 100) / DataGridView1.Rows.Count)
+            y2.Text = "% " & yuzde
+            ' The loop runs on the UI thread, so the panel only repaints when refreshed
+            ' explicitly.
+            BeklePanel.Refresh()
+
+        Next
+        BeklePanel.Visible = False
+
+
+        If Kopyalama = True Then
+            MsgBox("          Yapilan Kontrol Sonucunda Bazi Ders veya Derslerin Diger Haftalara Kopyalanmasinin Uygun Olmadigi Gorulmustur ve Bu Dersler Listede 'Kirmizi' Renk Ile Gosterilmistir. Kopyalanmasi Uygun Olmayan Bu Kirmizi Renkli Derslerin, Uygun Olmama Sebeplerini Incelemek Icin, Uzerlerine Sag Tus Ile Tiklayabilirsiniz. Yesil Renkli Dersler Ise Kopyalamaya Uygundur ve Kopyalanabilir. Uygun Olmayan Kirmizi Renkli Derslerin Secimini Kaldirarak, Kalan Yesil Renkli Derslerin Kopyalanmasina Devam Edebilirsiniz.", , "Kopyalamaya Uygun Olmayan Dersler Var")
+        Else
+            MsgBox("          Tablodaki Tum Dersler Kopyalamaya Uygundur. Asagidaki 'Kopyala' Butonuna Basarak Kopyalama Islemine Devam Edebilirsiniz", , "Tum Dersler Kopyalamaya Uygundur")
+        End If
+
+
+    End Sub
+
+End Class

@@ -1,0 +1,1937 @@
+Partial Class Form48
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim Label59 As System.Windows.Forms.Label
+        Dim Label33 As System.Windows.Forms.Label
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form48))
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.MuhDersOgretmenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhDersOgretmenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Database3DataSet = New WindowsApplication1.Database3DataSet()
+        Me.MuhOgretmenOdemeDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhOgretmenOdemeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
+        Me.TableAdapterManager = New WindowsApplication1.Database3DataSetTableAdapters.TableAdapterManager()
+        Me.MuhOgretmenOdemeTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgretmenOdemeTableAdapter()
+        Me.MuhMakbuzTakipBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MuhMakbuzTakipTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhMakbuzTakipTableAdapter()
+        Me.OgretmenTextBox = New System.Windows.Forms.TextBox()
+        Me.OgrenciTextBox = New System.Windows.Forms.TextBox()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Database2DataSet = New WindowsApplication1.Database2DataSet()
+        Me.BilgilerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BilgilerTableAdapter = New WindowsApplication1.Database2DataSetTableAdapters.BilgilerTableAdapter()
+        Me.TableAdapterManager1 = New WindowsApplication1.Database2DataSetTableAdapters.TableAdapterManager()
+        Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NotuTextBox = New System.Windows.Forms.TextBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.RadioButton4 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton5 = New System.Windows.Forms.RadioButton()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.TUMDERSLER = New System.Windows.Forms.DataGridView()
+        Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GrupDersOgretmenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GrupDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgretmenTableAdapter()
+        Me.GrupDersOgretmenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Konu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Database1DataSet = New WindowsApplication1.Database1DataSet()
+        Me.IslemGecmisiOgretmenYeniBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.IslemGecmisiOgretmenYeniTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgretmenYeniTableAdapter()
+        Me.TableAdapterManager2 = New WindowsApplication1.Database1DataSetTableAdapters.TableAdapterManager()
+        Me.OGRETMENAD = New System.Windows.Forms.Label()
+        Me.OGRETMENSOYAD = New System.Windows.Forms.Label()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Soru = New System.Windows.Forms.PictureBox()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Zaman = New System.Windows.Forms.Label()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        Me.PictureBox13 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox14 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox15 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox16 = New System.Windows.Forms.PictureBox()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.PictureBox17 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox18 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox19 = New System.Windows.Forms.PictureBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.PictureBox8 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox9 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox10 = New System.Windows.Forms.PictureBox()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.BeklePanel = New System.Windows.Forms.Panel()
+        Me.BekleResmi = New System.Windows.Forms.PictureBox()
+        Label59 = New System.Windows.Forms.Label()
+        Label33 = New System.Windows.Forms.Label()
+        CType(Me.MuhDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhOgretmenOdemeDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhOgretmenOdemeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhMakbuzTakipBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        CType(Me.TUMDERSLER, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgretmenYeniBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Soru, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel3.SuspendLayout()
+        Me.Panel32.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel5.SuspendLayout()
+        Me.BeklePanel.SuspendLayout()
+        CType(Me.BekleResmi, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label59
+        '
+        Label59.AutoSize = True
+        Label59.Location = New System.Drawing.Point(1255, 587)
+        Label59.Name = "OgretmenLabel"
+        Label59.Size = New System.Drawing.Size(114, 13)
+        Label59.TabIndex = 67
+        Label59.Text = "Ogretmen Makbuz No:"
+        '
+        'Label33
+        '
+        Label33.AutoSize = True
+        Label33.Location = New System.Drawing.Point(1255, 632)
+        Label33.Name = "OgrenciLabel"
+        Label33.Size = New System.Drawing.Size(105, 13)
+        Label33.TabIndex = 68
+        Label33.Text = "Ogrenci Makbuz No:"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.BackColor = System.Drawing.Color.Transparent
+        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label13.Location = New System.Drawing.Point(21, 18)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(106, 16)
+        Me.Label13.TabIndex = 59
+        Me.Label13.Text = "Ogretmen Kod"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.BackColor = System.Drawing.Color.Transparent
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label14.Location = New System.Drawing.Point(21, 38)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(105, 16)
+        Me.Label14.TabIndex = 60
+        Me.Label14.Text = "Adi ve Soyadi"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.BackColor = System.Drawing.Color.Transparent
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label15.Location = New System.Drawing.Point(21, 58)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(52, 16)
+        Me.Label15.TabIndex = 61
+        Me.Label15.Text = "Bransi"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.BackColor = System.Drawing.Color.Transparent
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label16.Location = New System.Drawing.Point(142, 18)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(56, 16)
+        Me.Label16.TabIndex = 62
+        Me.Label16.Text = "Label16"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.Transparent
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label17.Location = New System.Drawing.Point(142, 38)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(56, 16)
+        Me.Label17.TabIndex = 63
+        Me.Label17.Text = "Label17"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.BackColor = System.Drawing.Color.Transparent
+        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label18.Location = New System.Drawing.Point(142, 58)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(56, 16)
+        Me.Label18.TabIndex = 64
+        Me.Label18.Text = "Label18"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.BackColor = System.Drawing.Color.Transparent
+        Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label19.Location = New System.Drawing.Point(129, 18)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(12, 16)
+        Me.Label19.TabIndex = 65
+        Me.Label19.Text = ":"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.Transparent
+        Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label20.Location = New System.Drawing.Point(129, 38)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(12, 16)
+        Me.Label20.TabIndex = 66
+        Me.Label20.Text = ":"
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.BackColor = System.Drawing.Color.Transparent
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label21.Location = New System.Drawing.Point(129, 58)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(12, 16)
+        Me.Label21.TabIndex = 67
+        Me.Label21.Text = ":"
+        '
+        'MuhDersOgretmenDataGridView
+        '
+        Me.MuhDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.MuhDersOgretmenDataGridView.AllowUserToResizeColumns = False
+        Me.MuhDersOgretmenDataGridView.AllowUserToResizeRows = False
+        Me.MuhDersOgretmenDataGridView.AutoGenerateColumns = False
+        Me.MuhDersOgretmenDataGridView.BackgroundColor = System.Drawing.Color.Lavender
+        Me.MuhDersOgretmenDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MuhDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MuhDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn8})
+        Me.MuhDersOgretmenDataGridView.DataSource = Me.MuhDersOgretmenBindingSource
+        Me.MuhDersOgretmenDataGridView.Location = New System.Drawing.Point(1313, 534)
+        Me.MuhDersOgretmenDataGridView.Name = "MuhDersOgretmenDataGridView"
+        Me.MuhDersOgretmenDataGridView.ReadOnly = True
+        Me.MuhDersOgretmenDataGridView.RowHeadersVisible = False
+        Me.MuhDersOgretmenDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.MuhDersOgretmenDataGridView.Size = New System.Drawing.Size(49, 26)
+        Me.MuhDersOgretmenDataGridView.TabIndex = 55
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "DersTarihi"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        Me.DataGridViewTextBoxColumn5.Width = 80
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "OgrenciAd"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Ogrenci Adi"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "OgrenciSoyad"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Ogrenci Soyad"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
+        Me.DataGridViewTextBoxColumn4.Width = 115
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "OgrenciSinifi"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Sinifi"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Konusu"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Konusu"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        Me.DataGridViewTextBoxColumn7.Width = 90
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "Yoklama"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Yoklama"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.ReadOnly = True
+        Me.DataGridViewTextBoxColumn9.Width = 75
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Alacagi"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Alacagi"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        Me.DataGridViewTextBoxColumn8.Width = 75
+        '
+        'MuhDersOgretmenBindingSource
+        '
+        Me.MuhDersOgretmenBindingSource.DataMember = "MuhDersOgretmen"
+        Me.MuhDersOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'Database3DataSet
+        '
+        Me.Database3DataSet.DataSetName = "Database3DataSet"
+        Me.Database3DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'MuhOgretmenOdemeDataGridView
+        '
+        Me.MuhOgretmenOdemeDataGridView.AllowUserToAddRows = False
+        Me.MuhOgretmenOdemeDataGridView.AllowUserToResizeColumns = False
+        Me.MuhOgretmenOdemeDataGridView.AllowUserToResizeRows = False
+        Me.MuhOgretmenOdemeDataGridView.AutoGenerateColumns = False
+        Me.MuhOgretmenOdemeDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
+        Me.MuhOgretmenOdemeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MuhOgretmenOdemeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
+        Me.MuhOgretmenOdemeDataGridView.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MuhOgretmenOdemeDataGridView.DataSource = Me.MuhOgretmenOdemeBindingSource
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle11.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        DataGridViewCellStyle11.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle11.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(140, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(236, Byte), Integer))
+        DataGridViewCellStyle11.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(119, Byte), Integer))
+        DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.MuhOgretmenOdemeDataGridView.DefaultCellStyle = DataGridViewCellStyle11
+        Me.MuhOgretmenOdemeDataGridView.GridColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.MuhOgretmenOdemeDataGridView.Location = New System.Drawing.Point(24, 143)
+        Me.MuhOgretmenOdemeDataGridView.MultiSelect = False
+        Me.MuhOgretmenOdemeDataGridView.Name = "MuhOgretmenOdemeDataGridView"
+        Me.MuhOgretmenOdemeDataGridView.ReadOnly = True
+        Me.MuhOgretmenOdemeDataGridView.RowHeadersVisible = False
+        Me.MuhOgretmenOdemeDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.MuhOgretmenOdemeDataGridView.Size = New System.Drawing.Size(321, 225)
+        Me.MuhOgretmenOdemeDataGridView.TabIndex = 67
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "OdemeTarihi"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Odeme Tarihi"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "OdemeTutari"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Tutar"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "MakbuzNo"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Makbuz No"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "OdemeyiYapan"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Odemeyi Yapan"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.ReadOnly = True
+        Me.DataGridViewTextBoxColumn12.Width = 130
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "OdemeyiAlan"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Odemeyi Alan"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.ReadOnly = True
+        Me.DataGridViewTextBoxColumn13.Width = 130
+        '
+        'MuhOgretmenOdemeBindingSource
+        '
+        Me.MuhOgretmenOdemeBindingSource.DataMember = "MuhOgretmenOdeme"
+        Me.MuhOgretmenOdemeBindingSource.DataSource = Me.Database3DataSet
+        '
+        'MuhDersOgretmenTableAdapter
+        '
+        Me.MuhDersOgretmenTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.DanismanRaporTableAdapter = Nothing
+        Me.TableAdapterManager.DersKapatmaOgrTableAdapter = Nothing
+        Me.TableAdapterManager.DersKapatmaTableAdapter = Nothing
+        Me.TableAdapterManager.DerslerTableAdapter = Nothing
+        Me.TableAdapterManager.DigerGelirlerTableAdapter = Nothing
+        Me.TableAdapterManager.DigerGiderlerTableAdapter = Nothing
+        Me.TableAdapterManager.GrupAtamaTableAdapter = Nothing
+        Me.TableAdapterManager.GrupBirebirGeciciDersTableAdapter = Nothing
+        Me.TableAdapterManager.GrupDersOgrenciTableAdapter = Nothing
+        Me.TableAdapterManager.GrupDersOgretmenTableAdapter = Nothing
+        Me.TableAdapterManager.GrupDersTableAdapter = Nothing
+        Me.TableAdapterManager.GrupGeciciTableAdapter = Nothing
+        Me.TableAdapterManager.GruplarTableAdapter = Nothing
+        Me.TableAdapterManager.IslemGecmisiOgrenciTableAdapter = Nothing
+        Me.TableAdapterManager.IslemGecmisiOgretmenTableAdapter = Nothing
+        Me.TableAdapterManager.MuhDersOgrenciTableAdapter = Nothing
+        Me.TableAdapterManager.MuhDersOgretmenTableAdapter = Me.MuhDersOgretmenTableAdapter
+        Me.TableAdapterManager.MuhMakbuzTakipTableAdapter = Nothing
+        Me.TableAdapterManager.MuhOgrenciDetayTableAdapter = Nothing
+        Me.TableAdapterManager.MuhOgrenciOdemeTableAdapter = Nothing
+        Me.TableAdapterManager.MuhOgretmenOdemeTableAdapter = Nothing
+        Me.TableAdapterManager.MuhOgretmenUcretleriTableAdapter = Nothing
+        Me.TableAdapterManager.NotlarTableAdapter = Nothing
+        Me.TableAdapterManager.OgrencilerTableAdapter = Nothing
+        Me.TableAdapterManager.OgretmenlerTableAdapter = Nothing
+        Me.TableAdapterManager.OgretmenTelTableAdapter = Nothing
+        Me.TableAdapterManager.SaatlerTableAdapter = Nothing
+        Me.TableAdapterManager.TaksitKalanBorclarTableAdapter = Nothing
+        Me.TableAdapterManager.TaksitOdemeleriTableAdapter = Nothing
+        Me.TableAdapterManager.TaksitPlanlariTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = WindowsApplication1.Database3DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'MuhOgretmenOdemeTableAdapter
+        '
+        Me.MuhOgretmenOdemeTableAdapter.ClearBeforeFill = True
+        '
+        'MuhMakbuzTakipBindingSource
+        '
+        Me.MuhMakbuzTakipBindingSource.DataMember = "MuhMakbuzTakip"
+        Me.MuhMakbuzTakipBindingSource.DataSource = Me.Database3DataSet
+        '
+        'MuhMakbuzTakipTableAdapter
+        '
+        Me.MuhMakbuzTakipTableAdapter.ClearBeforeFill = True
+        '
+        'OgretmenTextBox
+        '
+        Me.OgretmenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogretmen", True))
+        Me.OgretmenTextBox.Location = New System.Drawing.Point(1258, 603)
+        Me.OgretmenTextBox.Name = "OgretmenTextBox"
+        Me.OgretmenTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.OgretmenTextBox.TabIndex = 68
+        '
+        'OgrenciTextBox
+        '
+        Me.OgrenciTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogrenci", True))
+        Me.OgrenciTextBox.Location = New System.Drawing.Point(1258, 648)
+        Me.OgrenciTextBox.Name = "OgrenciTextBox"
+        Me.OgrenciTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.OgrenciTextBox.TabIndex = 69
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(163, 371)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(10, 13)
+        Me.Label30.TabIndex = 77
+        Me.Label30.Text = ":"
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(163, 394)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(10, 13)
+        Me.Label29.TabIndex = 76
+        Me.Label29.Text = ":"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(179, 394)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(45, 13)
+        Me.Label28.TabIndex = 75
+        Me.Label28.Text = "Label28"
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(179, 371)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(45, 13)
+        Me.Label27.TabIndex = 74
+        Me.Label27.Text = "Label27"
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label26.Location = New System.Drawing.Point(21, 395)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(136, 13)
+        Me.Label26.TabIndex = 73
+        Me.Label26.Text = "TOPLAM ODEME TUTARI"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label25.Location = New System.Drawing.Point(21, 371)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(129, 13)
+        Me.Label25.TabIndex = 72
+        Me.Label25.Text = "TOPLAM ODEME ADEDI"
+        '
+        'Database2DataSet
+        '
+        Me.Database2DataSet.DataSetName = "Database2DataSet"
+        Me.Database2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BilgilerBindingSource
+        '
+        Me.BilgilerBindingSource.DataMember = "Bilgiler"
+        Me.BilgilerBindingSource.DataSource = Me.Database2DataSet
+        '
+        'BilgilerTableAdapter
+        '
+        Me.BilgilerTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager1
+        '
+        Me.TableAdapterManager1.ArsivTableAdapter = Nothing
+        Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager1.BilgilerTableAdapter = Me.BilgilerTableAdapter
+        Me.TableAdapterManager1.BilgiSonTableAdapter = Nothing
+        Me.TableAdapterManager1.BranslarTableAdapter = Nothing
+        Me.TableAdapterManager1.DersKapatmaSinifTableAdapter = Nothing
+        Me.TableAdapterManager1.DersliklerTableAdapter = Nothing
+        Me.TableAdapterManager1.DigerGelirTurleriTableAdapter = Nothing
+        Me.TableAdapterManager1.DigerGiderTurleriTableAdapter = Nothing
+        Me.TableAdapterManager1.KonularTableAdapter = Nothing
+        Me.TableAdapterManager1.KullanicilarTableAdapter = Nothing
+        Me.TableAdapterManager1.OgrenciSiniflariTableAdapter = Nothing
+        Me.TableAdapterManager1.SozlesmelerTableAdapter = Nothing
+        Me.TableAdapterManager1.UpdateOrder = WindowsApplication1.Database2DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager1.YetkilerTableAdapter = Nothing
+        '
+        'BilgilerDataGridView
+        '
+        Me.BilgilerDataGridView.AutoGenerateColumns = False
+        Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn14})
+        Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(1314, 558)
+        Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
+        Me.BilgilerDataGridView.Size = New System.Drawing.Size(32, 21)
+        Me.BilgilerDataGridView.TabIndex = 221
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "BilgiKodu"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "BilgiKodu"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "Bilgi"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Bilgi"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        '
+        'NotuTextBox
+        '
+        Me.NotuTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhOgretmenOdemeBindingSource, "Notu", True))
+        Me.NotuTextBox.Location = New System.Drawing.Point(1258, 674)
+        Me.NotuTextBox.Name = "NotuTextBox"
+        Me.NotuTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.NotuTextBox.TabIndex = 222
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.CheckBox2.Location = New System.Drawing.Point(268, 363)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(162, 17)
+        Me.CheckBox2.TabIndex = 240
+        Me.CheckBox2.Text = "Grup Ders Borclarini Hesapla"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.CheckBox1.Location = New System.Drawing.Point(268, 340)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(154, 17)
+        Me.CheckBox1.TabIndex = 239
+        Me.CheckBox1.Text = "1-1 Ders Borclarini Hesapla"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Label56
+        '
+        Me.Label56.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label56.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label56.Location = New System.Drawing.Point(105, 92)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(79, 15)
+        Me.Label56.TabIndex = 238
+        Me.Label56.Text = "Ders Turu"
+        Me.Label56.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'RadioButton4
+        '
+        Me.RadioButton4.AutoSize = True
+        Me.RadioButton4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.RadioButton4.Location = New System.Drawing.Point(268, 268)
+        Me.RadioButton4.Name = "RadioButton4"
+        Me.RadioButton4.Size = New System.Drawing.Size(227, 30)
+        Me.RadioButton4.TabIndex = 236
+        Me.RadioButton4.TabStop = True
+        Me.RadioButton4.Text = "1-1 Derslerde, Sadece Yoklamasi ""GELDI""" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Olan Dersleri Hesapla"
+        Me.RadioButton4.UseVisualStyleBackColor = True
+        '
+        'RadioButton5
+        '
+        Me.RadioButton5.AutoSize = True
+        Me.RadioButton5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.RadioButton5.Location = New System.Drawing.Point(268, 304)
+        Me.RadioButton5.Name = "RadioButton5"
+        Me.RadioButton5.Size = New System.Drawing.Size(228, 30)
+        Me.RadioButton5.TabIndex = 237
+        Me.RadioButton5.TabStop = True
+        Me.RadioButton5.Text = "1-1 Derslerde, Yoklamasi Hem ""GELDI"" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Hem de ""GELMEDI"" Olan Dersleri Hesapla"
+        Me.RadioButton5.UseVisualStyleBackColor = True
+        '
+        'Label44
+        '
+        Me.Label44.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label44.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label44.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label44.Location = New System.Drawing.Point(666, 92)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(79, 15)
+        Me.Label44.TabIndex = 225
+        Me.Label44.Text = "Kalan (₺)"
+        Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label43
+        '
+        Me.Label43.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label43.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label43.Location = New System.Drawing.Point(585, 92)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(80, 15)
+        Me.Label43.TabIndex = 224
+        Me.Label43.Text = "Odenen (₺)"
+        Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label42
+        '
+        Me.Label42.AutoSize = True
+        Me.Label42.Location = New System.Drawing.Point(43, 277)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(135, 13)
+        Me.Label42.TabIndex = 223
+        Me.Label42.Text = ": Borcu Odenmemis Dersler"
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Location = New System.Drawing.Point(43, 298)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(181, 13)
+        Me.Label41.TabIndex = 222
+        Me.Label41.Text = ": Borcunun Bir Kismi Odenmis Dersler"
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Location = New System.Drawing.Point(43, 319)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(121, 13)
+        Me.Label40.TabIndex = 221
+        Me.Label40.Text = ": Borcu Odenmis Dersler"
+        '
+        'Label39
+        '
+        Me.Label39.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label39.Location = New System.Drawing.Point(23, 294)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(20, 20)
+        Me.Label39.TabIndex = 220
+        '
+        'Label38
+        '
+        Me.Label38.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Label38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label38.Location = New System.Drawing.Point(23, 315)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(20, 20)
+        Me.Label38.TabIndex = 219
+        '
+        'Label31
+        '
+        Me.Label31.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Label31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label31.Location = New System.Drawing.Point(23, 273)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(20, 20)
+        Me.Label31.TabIndex = 218
+        '
+        'Label37
+        '
+        Me.Label37.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label37.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label37.Location = New System.Drawing.Point(505, 92)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(79, 15)
+        Me.Label37.TabIndex = 216
+        Me.Label37.Text = "Tutar (₺)"
+        Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.White
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label2.Location = New System.Drawing.Point(396, 33)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(200, 20)
+        Me.Label2.TabIndex = 212
+        Me.Label2.Text = "Tablo Bitis Tarihi"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label36
+        '
+        Me.Label36.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label36.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label36.Location = New System.Drawing.Point(415, 92)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(89, 15)
+        Me.Label36.TabIndex = 215
+        Me.Label36.Text = "Konu"
+        Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.White
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label1.Location = New System.Drawing.Point(190, 33)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(200, 20)
+        Me.Label1.TabIndex = 211
+        Me.Label1.Text = "Tablo Baslangic Tarihi"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label35
+        '
+        Me.Label35.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label35.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label35.Location = New System.Drawing.Point(315, 92)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(99, 15)
+        Me.Label35.TabIndex = 214
+        Me.Label35.Text = "Sinifi"
+        Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label34
+        '
+        Me.Label34.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label34.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label34.Location = New System.Drawing.Point(185, 92)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(129, 15)
+        Me.Label34.TabIndex = 213
+        Me.Label34.Text = "Ogrenci / Grup Adi"
+        Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label32
+        '
+        Me.Label32.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label32.Location = New System.Drawing.Point(25, 92)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(79, 15)
+        Me.Label32.TabIndex = 212
+        Me.Label32.Text = "Ders Tarihi"
+        Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToResizeColumns = False
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(201, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(218, Byte), Integer))
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.ColumnHeadersVisible = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column16, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
+        Me.DataGridView1.Cursor = System.Windows.Forms.Cursors.Hand
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle12.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        DataGridViewCellStyle12.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle12.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(140, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(236, Byte), Integer))
+        DataGridViewCellStyle12.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(119, Byte), Integer))
+        DataGridViewCellStyle12.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridView1.DefaultCellStyle = DataGridViewCellStyle12
+        Me.DataGridView1.GridColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.DataGridView1.Location = New System.Drawing.Point(23, 110)
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(741, 157)
+        Me.DataGridView1.TabIndex = 210
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Tarih"
+        Me.Column1.Name = "Column1"
+        Me.Column1.ReadOnly = True
+        Me.Column1.Width = 80
+        '
+        'Column16
+        '
+        Me.Column16.HeaderText = "Ders Turu"
+        Me.Column16.Name = "Column16"
+        Me.Column16.ReadOnly = True
+        Me.Column16.Width = 80
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Ogretmen"
+        Me.Column2.Name = "Column2"
+        Me.Column2.ReadOnly = True
+        Me.Column2.Width = 130
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Ders"
+        Me.Column3.Name = "Column3"
+        Me.Column3.ReadOnly = True
+        '
+        'Column4
+        '
+        Me.Column4.HeaderText = "Konu"
+        Me.Column4.Name = "Column4"
+        Me.Column4.ReadOnly = True
+        Me.Column4.Width = 90
+        '
+        'Column5
+        '
+        Me.Column5.HeaderText = "Tutar"
+        Me.Column5.Name = "Column5"
+        Me.Column5.ReadOnly = True
+        Me.Column5.Width = 80
+        '
+        'Column6
+        '
+        Me.Column6.HeaderText = "Yapilan"
+        Me.Column6.Name = "Column6"
+        Me.Column6.ReadOnly = True
+        Me.Column6.Width = 81
+        '
+        'Column7
+        '
+        Me.Column7.HeaderText = "Kalan"
+        Me.Column7.Name = "Column7"
+        Me.Column7.ReadOnly = True
+        Me.Column7.Width = 80
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Location = New System.Drawing.Point(396, 54)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker2.TabIndex = 1
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Location = New System.Drawing.Point(190, 54)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
+        Me.DateTimePicker1.TabIndex = 0
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label52.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label52.Location = New System.Drawing.Point(351, 404)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(413, 23)
+        Me.Label52.TabIndex = 228
+        Me.Label52.Text = "TABLODAKI DERSLERE AIT BORC BILGILERI"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label48
+        '
+        Me.Label48.BackColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.Label48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label48.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label48.Location = New System.Drawing.Point(23, 404)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(325, 23)
+        Me.Label48.TabIndex = 227
+        Me.Label48.Text = "GENEL BORC BILGILERI"
+        Me.Label48.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label24)
+        Me.Panel1.Controls.Add(Me.Label9)
+        Me.Panel1.Controls.Add(Me.Label8)
+        Me.Panel1.Controls.Add(Me.Label7)
+        Me.Panel1.Controls.Add(Me.Label6)
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.Label3)
+        Me.Panel1.Controls.Add(Me.Label23)
+        Me.Panel1.Controls.Add(Me.Label22)
+        Me.Panel1.Controls.Add(Me.Label11)
+        Me.Panel1.Controls.Add(Me.Label10)
+        Me.Panel1.Location = New System.Drawing.Point(351, 430)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(413, 130)
+        Me.Panel1.TabIndex = 225
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.ForeColor = System.Drawing.Color.Red
+        Me.Label24.Location = New System.Drawing.Point(317, 97)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(45, 13)
+        Me.Label24.TabIndex = 11
+        Me.Label24.Text = "Label24"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(317, 71)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(39, 13)
+        Me.Label9.TabIndex = 10
+        Me.Label9.Text = "Label9"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(317, 45)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(39, 13)
+        Me.Label8.TabIndex = 9
+        Me.Label8.Text = "Label8"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(317, 19)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(39, 13)
+        Me.Label7.TabIndex = 8
+        Me.Label7.Text = "Label7"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(307, 97)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(10, 13)
+        Me.Label6.TabIndex = 7
+        Me.Label6.Text = ":"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(307, 71)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(10, 13)
+        Me.Label5.TabIndex = 6
+        Me.Label5.Text = ":"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(307, 45)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(10, 13)
+        Me.Label4.TabIndex = 5
+        Me.Label4.Text = ":"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(307, 19)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(10, 13)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = ":"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label23.Location = New System.Drawing.Point(-1, 97)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(310, 13)
+        Me.Label23.TabIndex = 3
+        Me.Label23.Text = "TABLODAKI DERSLERE AIT OGRETMENIN KALAN ALACAGI"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label22.Location = New System.Drawing.Point(18, 71)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(291, 13)
+        Me.Label22.TabIndex = 2
+        Me.Label22.Text = "TABLODAKI DERSLERE AIT YAPILMIS ODEMELER TOP."
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label11.Location = New System.Drawing.Point(87, 45)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(222, 13)
+        Me.Label11.TabIndex = 1
+        Me.Label11.Text = "TABLODAKI DERSLERIN TOPLAM TUTARI"
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label10.Location = New System.Drawing.Point(173, 19)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(136, 13)
+        Me.Label10.TabIndex = 0
+        Me.Label10.Text = "TABLODAKI DERS ADEDI"
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label55.Location = New System.Drawing.Point(7, 35)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(202, 13)
+        Me.Label55.TabIndex = 0
+        Me.Label55.Text = "YAZILMIS TUM DERSLERININ TUTARI"
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label54.Location = New System.Drawing.Point(2, 58)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(207, 13)
+        Me.Label54.TabIndex = 1
+        Me.Label54.Text = "YAPILMIS TUM ODEMELERIN TOPLAMI"
+        '
+        'Label53
+        '
+        Me.Label53.AutoSize = True
+        Me.Label53.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label53.Location = New System.Drawing.Point(72, 81)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(137, 13)
+        Me.Label53.TabIndex = 2
+        Me.Label53.Text = "KALAN TOPLAM ALACAGI"
+        '
+        'Label51
+        '
+        Me.Label51.AutoSize = True
+        Me.Label51.Location = New System.Drawing.Point(205, 35)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(10, 13)
+        Me.Label51.TabIndex = 4
+        Me.Label51.Text = ":"
+        '
+        'Label50
+        '
+        Me.Label50.AutoSize = True
+        Me.Label50.Location = New System.Drawing.Point(205, 58)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(10, 13)
+        Me.Label50.TabIndex = 5
+        Me.Label50.Text = ":"
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.Location = New System.Drawing.Point(205, 81)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(10, 13)
+        Me.Label49.TabIndex = 6
+        Me.Label49.Text = ":"
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Location = New System.Drawing.Point(211, 35)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(45, 13)
+        Me.Label47.TabIndex = 8
+        Me.Label47.Text = "Label47"
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Location = New System.Drawing.Point(211, 58)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(45, 13)
+        Me.Label46.TabIndex = 9
+        Me.Label46.Text = "Label46"
+        '
+        'Label45
+        '
+        Me.Label45.AutoSize = True
+        Me.Label45.ForeColor = System.Drawing.Color.Red
+        Me.Label45.Location = New System.Drawing.Point(211, 81)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(45, 13)
+        Me.Label45.TabIndex = 10
+        Me.Label45.Text = "Label45"
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label45)
+        Me.Panel2.Controls.Add(Me.Label46)
+        Me.Panel2.Controls.Add(Me.Label47)
+        Me.Panel2.Controls.Add(Me.Label49)
+        Me.Panel2.Controls.Add(Me.Label50)
+        Me.Panel2.Controls.Add(Me.Label51)
+        Me.Panel2.Controls.Add(Me.Label53)
+        Me.Panel2.Controls.Add(Me.Label54)
+        Me.Panel2.Controls.Add(Me.Label55)
+        Me.Panel2.Location = New System.Drawing.Point(23, 430)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(325, 130)
+        Me.Panel2.TabIndex = 226
+        '
+        'TUMDERSLER
+        '
+        Me.TUMDERSLER.AllowUserToAddRows = False
+        Me.TUMDERSLER.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TUMDERSLER.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14, Me.Column15})
+        Me.TUMDERSLER.Location = New System.Drawing.Point(1314, 495)
+        Me.TUMDERSLER.Name = "TUMDERSLER"
+        Me.TUMDERSLER.Size = New System.Drawing.Size(20, 33)
+        Me.TUMDERSLER.TabIndex = 230
+        '
+        'Column8
+        '
+        Me.Column8.HeaderText = "Tarih"
+        Me.Column8.Name = "Column8"
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "OgrenciAd"
+        Me.Column9.Name = "Column9"
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "OgrenciSoyad"
+        Me.Column10.Name = "Column10"
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "Sinifi"
+        Me.Column11.Name = "Column11"
+        '
+        'Column12
+        '
+        Me.Column12.HeaderText = "Konu"
+        Me.Column12.Name = "Column12"
+        '
+        'Column13
+        '
+        Me.Column13.HeaderText = "Yoklama"
+        Me.Column13.Name = "Column13"
+        '
+        'Column14
+        '
+        Me.Column14.HeaderText = "Borc"
+        Me.Column14.Name = "Column14"
+        '
+        'Column15
+        '
+        Me.Column15.HeaderText = "DersTuru"
+        Me.Column15.Name = "Column15"
+        '
+        'GrupDersOgretmenBindingSource
+        '
+        Me.GrupDersOgretmenBindingSource.DataMember = "GrupDersOgretmen"
+        Me.GrupDersOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupDersOgretmenTableAdapter
+        '
+        Me.GrupDersOgretmenTableAdapter.ClearBeforeFill = True
+        '
+        'GrupDersOgretmenDataGridView
+        '
+        Me.GrupDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.GrupDersOgretmenDataGridView.AutoGenerateColumns = False
+        Me.GrupDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn20, Me.Konu, Me.DataGridViewTextBoxColumn22})
+        Me.GrupDersOgretmenDataGridView.DataSource = Me.GrupDersOgretmenBindingSource
+        Me.GrupDersOgretmenDataGridView.Location = New System.Drawing.Point(1337, 504)
+        Me.GrupDersOgretmenDataGridView.Name = "GrupDersOgretmenDataGridView"
+        Me.GrupDersOgretmenDataGridView.Size = New System.Drawing.Size(25, 27)
+        Me.GrupDersOgretmenDataGridView.TabIndex = 230
+        '
+        'DataGridViewTextBoxColumn16
+        '
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "GrupAdi"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        '
+        'Konu
+        '
+        Me.Konu.DataPropertyName = "Konu"
+        Me.Konu.HeaderText = "Konu"
+        Me.Konu.Name = "Konu"
+        '
+        'DataGridViewTextBoxColumn22
+        '
+        Me.DataGridViewTextBoxColumn22.DataPropertyName = "Alacagi"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "Alacagi"
+        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
+        '
+        'Database1DataSet
+        '
+        Me.Database1DataSet.DataSetName = "Database1DataSet"
+        Me.Database1DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'IslemGecmisiOgretmenYeniBindingSource
+        '
+        Me.IslemGecmisiOgretmenYeniBindingSource.DataMember = "IslemGecmisiOgretmenYeni"
+        Me.IslemGecmisiOgretmenYeniBindingSource.DataSource = Me.Database1DataSet
+        '
+        'IslemGecmisiOgretmenYeniTableAdapter
+        '
+        Me.IslemGecmisiOgretmenYeniTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager2
+        '
+        Me.TableAdapterManager2.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager2.IslemGecmisiOgrenciYeniTableAdapter = Nothing
+        Me.TableAdapterManager2.IslemGecmisiOgretmenYeniTableAdapter = Me.IslemGecmisiOgretmenYeniTableAdapter
+        Me.TableAdapterManager2.SilinenOgrencilerTableAdapter = Nothing
+        Me.TableAdapterManager2.SilinenOgretmenlerTableAdapter = Nothing
+        Me.TableAdapterManager2.UcretHatirlaBirebirTableAdapter = Nothing
+        Me.TableAdapterManager2.UcretHatirlaGrupOgretmenTableAdapter = Nothing
+        Me.TableAdapterManager2.UcretHatirlaGrupTableAdapter = Nothing
+        Me.TableAdapterManager2.UpdateOrder = WindowsApplication1.Database1DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager2.YanBranslarTableAdapter = Nothing
+        '
+        'OGRETMENAD
+        '
+        Me.OGRETMENAD.AutoSize = True
+        Me.OGRETMENAD.Location = New System.Drawing.Point(1254, 532)
+        Me.OGRETMENAD.Name = "OGRETMENAD"
+        Me.OGRETMENAD.Size = New System.Drawing.Size(84, 13)
+        Me.OGRETMENAD.TabIndex = 231
+        Me.OGRETMENAD.Text = "OGRETMENAD"
+        '
+        'OGRETMENSOYAD
+        '
+        Me.OGRETMENSOYAD.AutoSize = True
+        Me.OGRETMENSOYAD.Location = New System.Drawing.Point(1254, 563)
+        Me.OGRETMENSOYAD.Name = "OGRETMENSOYAD"
+        Me.OGRETMENSOYAD.Size = New System.Drawing.Size(106, 13)
+        Me.OGRETMENSOYAD.TabIndex = 232
+        Me.OGRETMENSOYAD.Text = "OGRETMENSOYAD"
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.AutoSize = True
+        Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Basligimiz.Location = New System.Drawing.Point(66, 5)
+        Me.Basligimiz.Name = "Basligimiz"
+        Me.Basligimiz.Size = New System.Drawing.Size(168, 16)
+        Me.Basligimiz.TabIndex = 240
+        Me.Basligimiz.Text = "Ogretmen Odeme Islemleri"
+        Me.Basligimiz.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Soru
+        '
+        Me.Soru.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Soru.Image = My.Resources.Resources.PencereButonSoruPasif
+        Me.Soru.Location = New System.Drawing.Point(185, 20)
+        Me.Soru.Name = "Soru"
+        Me.Soru.Size = New System.Drawing.Size(14, 14)
+        Me.Soru.TabIndex = 238
+        Me.Soru.TabStop = False
+        '
+        'Kapat
+        '
+        Me.Kapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Kapat.Image = My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.Location = New System.Drawing.Point(185, 2)
+        Me.Kapat.Name = "Kapat"
+        Me.Kapat.Size = New System.Drawing.Size(14, 14)
+        Me.Kapat.TabIndex = 237
+        Me.Kapat.TabStop = False
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 3)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        Me.Baslik_Orta.Size = New System.Drawing.Size(90, 31)
+        Me.Baslik_Orta.TabIndex = 239
+        Me.Baslik_Orta.TabStop = False
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
+        Me.Baslik_Sag.Location = New System.Drawing.Point(131, 3)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
+        Me.Baslik_Sag.TabIndex = 236
+        Me.Baslik_Sag.TabStop = False
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSol
+        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 3)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
+        Me.Baslik_Sol.TabIndex = 235
+        Me.Baslik_Sol.TabStop = False
+        '
+        'Zaman
+        '
+        Me.Zaman.BackColor = System.Drawing.Color.Transparent
+        Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Zaman.Location = New System.Drawing.Point(1, 676)
+        Me.Zaman.Name = "Zaman"
+        Me.Zaman.Size = New System.Drawing.Size(198, 19)
+        Me.Zaman.TabIndex = 241
+        Me.Zaman.Text = "Label1"
+        Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
+        Me.Alt_Sol.Location = New System.Drawing.Point(-2, 674)
+        Me.Alt_Sol.Name = "Alt_Sol"
+        Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
+        Me.Alt_Sol.TabIndex = 242
+        Me.Alt_Sol.TabStop = False
+        '
+        'PictureBox13
+        '
+        Me.PictureBox13.Image = My.Resources.Resources.MenuAltSol
+        Me.PictureBox13.Location = New System.Drawing.Point(11, 662)
+        Me.PictureBox13.Name = "PictureBox13"
+        Me.PictureBox13.Size = New System.Drawing.Size(10, 10)
+        Me.PictureBox13.TabIndex = 310
+        Me.PictureBox13.TabStop = False
+        '
+        'PictureBox14
+        '
+        Me.PictureBox14.Image = My.Resources.Resources.MenuYanSol
+        Me.PictureBox14.Location = New System.Drawing.Point(11, 86)
+        Me.PictureBox14.Name = "PictureBox14"
+        Me.PictureBox14.Size = New System.Drawing.Size(7, 576)
+        Me.PictureBox14.TabIndex = 309
+        Me.PictureBox14.TabStop = False
+        '
+        'PictureBox15
+        '
+        Me.PictureBox15.Image = My.Resources.Resources.MenuAltSag
+        Me.PictureBox15.Location = New System.Drawing.Point(376, 662)
+        Me.PictureBox15.Name = "PictureBox15"
+        Me.PictureBox15.Size = New System.Drawing.Size(10, 10)
+        Me.PictureBox15.TabIndex = 308
+        Me.PictureBox15.TabStop = False
+        '
+        'PictureBox16
+        '
+        Me.PictureBox16.Image = My.Resources.Resources.MenuAltOrta
+        Me.PictureBox16.Location = New System.Drawing.Point(21, 662)
+        Me.PictureBox16.Name = "PictureBox16"
+        Me.PictureBox16.Size = New System.Drawing.Size(355, 10)
+        Me.PictureBox16.TabIndex = 307
+        Me.PictureBox16.TabStop = False
+        '
+        'Label57
+        '
+        Me.Label57.BackColor = System.Drawing.Color.Transparent
+        Me.Label57.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label57.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label57.Location = New System.Drawing.Point(57, 59)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(222, 18)
+        Me.Label57.TabIndex = 303
+        Me.Label57.Text = "Yeni Odeme Yapma ve Odeme Gecmisi"
+        Me.Label57.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox17
+        '
+        Me.PictureBox17.Image = My.Resources.Resources.MenuUstSag
+        Me.PictureBox17.Location = New System.Drawing.Point(366, 58)
+        Me.PictureBox17.Name = "PictureBox17"
+        Me.PictureBox17.Size = New System.Drawing.Size(20, 21)
+        Me.PictureBox17.TabIndex = 306
+        Me.PictureBox17.TabStop = False
+        '
+        'PictureBox18
+        '
+        Me.PictureBox18.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox18.Location = New System.Drawing.Point(52, 58)
+        Me.PictureBox18.Name = "PictureBox18"
+        Me.PictureBox18.Size = New System.Drawing.Size(314, 21)
+        Me.PictureBox18.TabIndex = 305
+        Me.PictureBox18.TabStop = False
+        '
+        'PictureBox19
+        '
+        Me.PictureBox19.Image = My.Resources.Resources.MenuUstSol
+        Me.PictureBox19.Location = New System.Drawing.Point(11, 53)
+        Me.PictureBox19.Name = "PictureBox19"
+        Me.PictureBox19.Size = New System.Drawing.Size(41, 33)
+        Me.PictureBox19.TabIndex = 304
+        Me.PictureBox19.TabStop = False
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer))
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Panel32)
+        Me.Panel3.Controls.Add(Me.Label63)
+        Me.Panel3.Controls.Add(Me.Label13)
+        Me.Panel3.Controls.Add(Me.Label18)
+        Me.Panel3.Controls.Add(Me.Label62)
+        Me.Panel3.Controls.Add(Me.Label14)
+        Me.Panel3.Controls.Add(Me.Label19)
+        Me.Panel3.Controls.Add(Me.Label30)
+        Me.Panel3.Controls.Add(Me.Label61)
+        Me.Panel3.Controls.Add(Me.Label20)
+        Me.Panel3.Controls.Add(Me.Label60)
+        Me.Panel3.Controls.Add(Me.Label29)
+        Me.Panel3.Controls.Add(Me.Label21)
+        Me.Panel3.Controls.Add(Me.Label28)
+        Me.Panel3.Controls.Add(Me.Label17)
+        Me.Panel3.Controls.Add(Me.Label27)
+        Me.Panel3.Controls.Add(Me.MuhOgretmenOdemeDataGridView)
+        Me.Panel3.Controls.Add(Me.Label15)
+        Me.Panel3.Controls.Add(Me.Label26)
+        Me.Panel3.Controls.Add(Me.Label25)
+        Me.Panel3.Controls.Add(Me.Label16)
+        Me.Panel3.Location = New System.Drawing.Point(18, 79)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(368, 586)
+        Me.Panel3.TabIndex = 302
+        '
+        'Panel32
+        '
+        Me.Panel32.BackColor = System.Drawing.Color.FromArgb(CType(CType(112, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(190, Byte), Integer))
+        Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel32.Controls.Add(Me.Label58)
+        Me.Panel32.Location = New System.Drawing.Point(65, 89)
+        Me.Panel32.Name = "Panel32"
+        Me.Panel32.Size = New System.Drawing.Size(237, 35)
+        Me.Panel32.TabIndex = 321
+        '
+        'Label58
+        '
+        Me.Label58.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label58.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label58.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label58.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label58.ForeColor = System.Drawing.Color.Black
+        Me.Label58.Image = My.Resources.Resources.ikn_para32
+        Me.Label58.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label58.Location = New System.Drawing.Point(1, 1)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(233, 31)
+        Me.Label58.TabIndex = 311
+        Me.Label58.Text = "YENI ODEME YAP"
+        Me.Label58.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label63
+        '
+        Me.Label63.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label63.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label63.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label63.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label63.ForeColor = System.Drawing.Color.Black
+        Me.Label63.Image = My.Resources.Resources.ikn_sil_dosya32
+        Me.Label63.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label63.Location = New System.Drawing.Point(190, 489)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(155, 45)
+        Me.Label63.TabIndex = 315
+        Me.Label63.Text = "          Odemeyi Sil"
+        Me.Label63.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label62
+        '
+        Me.Label62.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label62.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label62.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label62.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label62.ForeColor = System.Drawing.Color.Black
+        Me.Label62.Image = My.Resources.Resources.ikn_fatura32
+        Me.Label62.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label62.Location = New System.Drawing.Point(25, 489)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(155, 45)
+        Me.Label62.TabIndex = 314
+        Me.Label62.Text = "          Makbuz Yazdir"
+        Me.Label62.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label61
+        '
+        Me.Label61.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label61.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label61.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label61.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label61.ForeColor = System.Drawing.Color.Black
+        Me.Label61.Image = My.Resources.Resources.ikn_yazdir32
+        Me.Label61.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label61.Location = New System.Drawing.Point(190, 436)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(155, 45)
+        Me.Label61.TabIndex = 313
+        Me.Label61.Text = "          Tabloyu Yazdir"
+        Me.Label61.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label60
+        '
+        Me.Label60.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label60.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label60.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label60.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label60.ForeColor = System.Drawing.Color.Black
+        Me.Label60.Image = CType(resources.GetObject("Label60.Image"), System.Drawing.Image)
+        Me.Label60.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label60.Location = New System.Drawing.Point(25, 436)
+        Me.Label60.Name = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(155, 45)
+        Me.Label60.TabIndex = 312
+        Me.Label60.Text = "          Excel'e Aktar"
+        Me.Label60.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = My.Resources.Resources.MenuAltSol
+        Me.PictureBox1.Location = New System.Drawing.Point(392, 662)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(10, 10)
+        Me.PictureBox1.TabIndex = 319
+        Me.PictureBox1.TabStop = False
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = My.Resources.Resources.MenuYanSol
+        Me.PictureBox2.Location = New System.Drawing.Point(392, 86)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(7, 576)
+        Me.PictureBox2.TabIndex = 318
+        Me.PictureBox2.TabStop = False
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = My.Resources.Resources.MenuAltSag
+        Me.PictureBox3.Location = New System.Drawing.Point(1177, 662)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(10, 10)
+        Me.PictureBox3.TabIndex = 317
+        Me.PictureBox3.TabStop = False
+        '
+        'PictureBox7
+        '
+        Me.PictureBox7.Image = My.Resources.Resources.MenuAltOrta
+        Me.PictureBox7.Location = New System.Drawing.Point(402, 662)
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(775, 10)
+        Me.PictureBox7.TabIndex = 316
+        Me.PictureBox7.TabStop = False
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.Transparent
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Label12.Location = New System.Drawing.Point(438, 59)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(295, 18)
+        Me.Label12.TabIndex = 312
+        Me.Label12.Text = "Ogretmenin Ders Tablosu ve Alacak Bilgisi"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox8
+        '
+        Me.PictureBox8.Image = My.Resources.Resources.MenuUstSag
+        Me.PictureBox8.Location = New System.Drawing.Point(1167, 58)
+        Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Size = New System.Drawing.Size(20, 21)
+        Me.PictureBox8.TabIndex = 315
+        Me.PictureBox8.TabStop = False
+        '
+        'PictureBox9
+        '
+        Me.PictureBox9.Image = My.Resources.Resources.MenuUstOrta
+        Me.PictureBox9.Location = New System.Drawing.Point(433, 58)
+        Me.PictureBox9.Name = "PictureBox9"
+        Me.PictureBox9.Size = New System.Drawing.Size(734, 21)
+        Me.PictureBox9.TabIndex = 314
+        Me.PictureBox9.TabStop = False
+        '
+        'PictureBox10
+        '
+        Me.PictureBox10.Image = My.Resources.Resources.MenuUstSol
+        Me.PictureBox10.Location = New System.Drawing.Point(392, 53)
+        Me.PictureBox10.Name = "PictureBox10"
+        Me.PictureBox10.Size = New System.Drawing.Size(41, 33)
+        Me.PictureBox10.TabIndex = 313
+        Me.PictureBox10.TabStop = False
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer))
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label65)
+        Me.Panel5.Controls.Add(Me.Label64)
+        Me.Panel5.Controls.Add(Me.CheckBox2)
+        Me.Panel5.Controls.Add(Me.RadioButton4)
+        Me.Panel5.Controls.Add(Me.CheckBox1)
+        Me.Panel5.Controls.Add(Me.DateTimePicker1)
+        Me.Panel5.Controls.Add(Me.Label56)
+        Me.Panel5.Controls.Add(Me.DateTimePicker2)
+        Me.Panel5.Controls.Add(Me.DataGridView1)
+        Me.Panel5.Controls.Add(Me.RadioButton5)
+        Me.Panel5.Controls.Add(Me.Label32)
+        Me.Panel5.Controls.Add(Me.Label44)
+        Me.Panel5.Controls.Add(Me.Label34)
+        Me.Panel5.Controls.Add(Me.Label43)
+        Me.Panel5.Controls.Add(Me.Label35)
+        Me.Panel5.Controls.Add(Me.Label42)
+        Me.Panel5.Controls.Add(Me.Label1)
+        Me.Panel5.Controls.Add(Me.Label41)
+        Me.Panel5.Controls.Add(Me.Label36)
+        Me.Panel5.Controls.Add(Me.Label40)
+        Me.Panel5.Controls.Add(Me.Label2)
+        Me.Panel5.Controls.Add(Me.Label39)
+        Me.Panel5.Controls.Add(Me.Label38)
+        Me.Panel5.Controls.Add(Me.Label37)
+        Me.Panel5.Controls.Add(Me.Label31)
+        Me.Panel5.Controls.Add(Me.Label48)
+        Me.Panel5.Controls.Add(Me.Panel2)
+        Me.Panel5.Controls.Add(Me.Label52)
+        Me.Panel5.Controls.Add(Me.Panel1)
+        Me.Panel5.Location = New System.Drawing.Point(399, 79)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(788, 586)
+        Me.Panel5.TabIndex = 311
+        '
+        'Label65
+        '
+        Me.Label65.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label65.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label65.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label65.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label65.ForeColor = System.Drawing.Color.Black
+        Me.Label65.Image = CType(resources.GetObject("Label65.Image"), System.Drawing.Image)
+        Me.Label65.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label65.Location = New System.Drawing.Point(539, 333)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(225, 46)
+        Me.Label65.TabIndex = 317
+        Me.Label65.Text = "          Tabloyu Excel'e Aktar"
+        Me.Label65.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label64
+        '
+        Me.Label64.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label64.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label64.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label64.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label64.ForeColor = System.Drawing.Color.Black
+        Me.Label64.Image = My.Resources.Resources.ikn_kontrol32
+        Me.Label64.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label64.Location = New System.Drawing.Point(539, 275)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(225, 46)
+        Me.Label64.TabIndex = 316
+        Me.Label64.Text = "          Ogretmenin TUM DERSLERINI" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "          Tabloya Doldur"
+        Me.Label64.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'BeklePanel
+        '
+        Me.BeklePanel.BackColor = System.Drawing.Color.Transparent
+        Me.BeklePanel.Controls.Add(Me.BekleResmi)
+        Me.BeklePanel.Location = New System.Drawing.Point(518, 269)
+        Me.BeklePanel.Name = "BeklePanel"
+        Me.BeklePanel.Size = New System.Drawing.Size(162, 162)
+        Me.BeklePanel.TabIndex = 320
+        '
+        'BekleResmi
+        '
+        Me.BekleResmi.Image = My.Resources.Resources.Bekle
+        Me.BekleResmi.Location = New System.Drawing.Point(0, 0)
+        Me.BekleResmi.Name = "BekleResmi"
+        Me.BekleResmi.Size = New System.Drawing.Size(162, 162)
+        Me.BekleResmi.TabIndex = 203
+        Me.BekleResmi.TabStop = False
+        '
+        'Form48
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1198, 700)
+        Me.Controls.Add(Me.BeklePanel)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.PictureBox7)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.PictureBox8)
+        Me.Controls.Add(Me.PictureBox9)
+        Me.Controls.Add(Me.PictureBox10)
+        Me.Controls.Add(Me.Panel5)
+        Me.Controls.Add(Me.PictureBox13)
+        Me.Controls.Add(Me.PictureBox14)
+        Me.Controls.Add(Me.PictureBox15)
+        Me.Controls.Add(Me.PictureBox16)
+        Me.Controls.Add(Me.Label57)
+        Me.Controls.Add(Me.PictureBox17)
+        Me.Controls.Add(Me.PictureBox18)
+        Me.Controls.Add(Me.PictureBox19)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Soru)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Sol)
+        Me.Controls.Add(Me.OGRETMENSOYAD)
+        Me.Controls.Add(Me.OGRETMENAD)
+        Me.Controls.Add(Me.GrupDersOgretmenDataGridView)
+        Me.Controls.Add(Me.TUMDERSLER)
+        Me.Controls.Add(Me.NotuTextBox)
+        Me.Controls.Add(Me.BilgilerDataGridView)
+        Me.Controls.Add(Me.MuhDersOgretmenDataGridView)
+        Me.Controls.Add(Label33)
+        Me.Controls.Add(Me.OgrenciTextBox)
+        Me.Controls.Add(Label59)
+        Me.Controls.Add(Me.OgretmenTextBox)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Form48"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Ogretmen Odeme Islemleri"
+        CType(Me.MuhDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhOgretmenOdemeDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhOgretmenOdemeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhMakbuzTakipBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        CType(Me.TUMDERSLER, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgretmenYeniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Soru, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel32.ResumeLayout(False)
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.BeklePanel.ResumeLayout(False)
+        CType(Me.BekleResmi, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

@@ -1,0 +1,311 @@
+Partial Public Class Form6
+
+    ''' <summary>
+    ''' Saves a new teacher only after every check passes. The order of the writes is the teacher,
+    ''' fees, phone, side subjects, audit entry and then the weekly slots, and every write uses the
+    ''' trimmed code from TextBox4.
+    ''' </summary>
+    Private Sub Label227_Click(sender As Object, e As EventArgs) Handles Label227.Click
+
+        Dim asb() As String
+        Dim MuhOgretmenUcreti, SaatUcreti2, MuhOgretmenUcreti22, SaatUcreti22 As Decimal
+        ReDim asb(139)
+
+
+        If (Trim(TextBox4.Text) = "") Then
+            MsgBox("   'Ogretmen Kodu' Bilgisi Bos Birakilamaz. Lutfen Bir Ogretmen Kodu Giriniz.", , "Ogretmen Kodu Girilmemis.!")
+            TextBox4.Select()
+            Exit Sub
+        End If
+        If (Trim(TextBox5.Text) = "") Then
+            MsgBox("   'Ogretmen Adi' Bilgisi Bos Birakilamaz. Lutfen Bir Ogretmen Adi Giriniz.", , "Ogretmen Adi Girilmemis.!")
+            TextBox5.Select()
+            Exit Sub
+        End If
+        If (Trim(TextBox6.Text) = "") Then
+            MsgBox("   'Ogretmen Soyadi' Bilgisi Bos Birakilamaz. Lutfen Bir Ogretmen Soyadi Giriniz.", , "Ogretmen Soyadi Girilmemis.!")
+            TextBox6.Select()
+            Exit Sub
+        End If
+        ' The phone may be empty or at least 11 characters long, as in 05351234567. Longer input
+        ' is not rejected.
+        If (Len(Trim(TextBox9.Text)) > 0 And Len(Trim(TextBox9.Text)) < 11) Then
+            MsgBox("   'Ogretmenin Cep Telefonu' Bilgisine Eksik Numara Girdiniz. Bu Durum Ogretmeninizin Cep Telefonuna Programdan Sms Atma Isleminizin Basarisiz Olmasina Neden Olur. Bu Bilgiyi Daha Sonra Girmek Isterseniz Simdilik Tamamen Bos Birakin Yada Numarasini Biliyorsaniz 05351234567 Formatinda Cep Telefonu Numarasini Giriniz.", , "Ogretmen Cep Telefon Numarasi Eksik.")
+            TextBox9.Select()
+            Exit Sub
+        End If
+        ' BRANS ---
+
+        Dim bransLabel As Integer = 0
+        Dim br As String
+        Dim iii As Integer
+        br = ""
+
+        If (DataGridView3.Rows.Count > 0) Then
+            For iii = 0 To DataGridView3.Rows.Count - 1
+                ' Only the last ticked subject is kept in br. That is enough because the checks
+                ' below allow exactly one.
+                If (DataGridView3.Rows(iii).Cells(0).Value = True) Then
+                    bransLabel = bransLabel + 1
+                    br = Trim(DataGridView3.Rows(iii).Cells(1).Value)
+                End If
+            Next
+        End If
+
+        If (bransLabel = 0) Then
+            MsgBox("          Ogretmen Icin Hicbir Ana Brans Secmemissiniz. Lutfen Ogretmeniniz Icin Sadece 1 Adet Ana Brans Seciniz.", , "Ana Brans Secilmemis")
+            Exit Sub
+        End If
+
+        If (bransLabel > 1) Then
+            MsgBox("          Ogretmen Icin Sadece 1 Ana Brans Secebilirsiniz. Ogretmeninizin Farkli Branslari Varsa; Bu Branslardan 1 Tanesini Ana Brans Listesinden, Digerlerini Yan Brans Listesinden Isaretleyiniz.", , "1 den Fazla Ana Brans Secilmis")
+            Exit Sub
+        End If
+
+
+        ' BRANS ---
+
+        Dim bu As Integer = OgretmenlerTableAdapter1.OgretmenKoduKayitlimi(Trim(TextBox4.Text))
+
+        ' OgretmenKoduKayitlimi returns 1 when the code already belongs to an active teacher.
+        If (bu = 1) Then
+            MsgBox("       Kodu " & TextBox4.Text & " olan bir ogretmen sisteme daha once kaydedilmistir. Lutfen baska bir ogretmen kodu giriniz.", , "Ogretmen Kodu Sistemde Zaten Kayitli")
+            TextBox4.Select()
+            Exit Sub
+        End If
+
+        ' ayni kod silinmis mi
+        SilinenOgretmenlerTableAdapter.Bul(Me.Database1DataSet.SilinenOgretmenler, Trim(TextBox4.Text))
+        ' This reads the result of Bul through the grid bound to SilinenOgretmenler. Cells 1, 2
+        ' and 4 hold the deleted teacher's name, surname and deletion date.
+        If (SilinenOgretmenlerDataGridView.Rows.Count > 0) Then
+            MsgBox("          '" & Trim(TextBox4.Text) & "' Ogretmen Koduyla Daha Once Programa " & Trim(SilinenOgretmenlerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(SilinenOgretmenlerDataGridView.Rows(0).Cells(2).Value) & " Adli Ogretmen Kaydedilmis ve " & Trim(SilinenOgretmenlerDataGridView.Rows(0).Cells(4).Value) & " Tarihinde Bu Ogretmenin Kaydi Silinmistir. Bu Ogretmenin Odeme ve Ders Bilgileri ile Karisiklik Yasanmamasi Icin Lutfen Baska Bir Ogretmen Kodu Belirleyin.", , "Ogretmen Kodunu Degistirin")
+            TextBox4.Select()
+            Exit Sub
+        End If
+        ' ayni kod silinmis mi bitti
+        'ayni kodla silinen varsa hala var mı diye bakiyor
+        bu = DerslerTableAdapter1.BuKodluKacOgrtmnVar(Trim(TextBox4.Text))
+
+        ' This counts lessons still linked to the code after its teacher was deleted. Any count
+        ' above zero blocks reuse of the code.
+        If (bu > 0) Then
+            MsgBox("       Kodu " & TextBox4.Text & " olan bir ogretmen sisteme daha once kaydedilip silinmistir. Ancak bu ogretmene ait " & bu & " adet ders hala veritabaninda bulunmaktadir. Bu dersler ogrencilerin ders bilglerini etkilememek amaciyla program tarafindan silinmeden birakilmistir. Ayni kod ile yeni bir ogretmen kaydederseniz ders raporlarinda karisikliklar olusabilecegi icin bu kodun kullanimi program tarafindan engellenmistir. Lutfen baska bir kod kullaniniz. (Ogretmen kodu sadece programin isleyisi icin kullanilmaktadir, baska bir yerde size sorulmayacaktir. Bu sebeple rasgele baska bir kod verebilirsiniz.)", , "Ogretmen Kodunu Degistirin.!")
+            TextBox4.Select()
+            Exit Sub
+        End If
+
+        ' yeni kodla gercekten kayitli degilse (daha once hic yoksa ya da silinmisse) kayit yapiyor
+        If (Trim(TextBox7.Text) = "") Then
+            TextBox7.Text = "0"
+        End If
+        If (Trim(TextBox8.Text) = "") Then
+            TextBox8.Text = "0"
+        End If
+        If (Trim(TextBox27.Text) = "") Then
+            TextBox27.Text = "0"
+        End If
+        If (Trim(TextBox28.Text) = "") Then
+            TextBox28.Text = "0"
+        End If
+        ' The text box holds the whole part and the combo holds hundredths, so "45" with "50"
+        ' gives 45.50. Val returns 0 for text that is not numeric, so bad input stores 0 instead
+        ' of failing.
+        SaatUcreti22 = CDec(Val(Trim(TextBox7.Text)) + Val(ComboBox3.Text) / 100)
+        MuhOgretmenUcreti = CDec(Val(Trim(TextBox8.Text)) + Val(ComboBox4.Text) / 100)
+        SaatUcreti2 = CDec(Val(Trim(TextBox27.Text)) + Val(ComboBox5.Text) / 100)
+        MuhOgretmenUcreti22 = CDec(Val(Trim(TextBox28.Text)) + Val(ComboBox6.Text) / 100)
+
+
+        'ogretmen tablosuna ekliyor 
+        OgretmenlerTableAdapter1.Insert(Trim(TextBox4.Text), StrConv(LCase(Trim(TextBox5.Text)), VbStrConv.ProperCase), StrConv(LCase(Trim(TextBox6.Text)), VbStrConv.ProperCase), StrConv(LCase(Trim(br)), VbStrConv.ProperCase), 0)
+
+        'ogretmen ucretleri tablosuna ekliyor 
+        MuhOgretmenUcretleriTableAdapter.Insert(Trim(TextBox4.Text), Format(MuhOgretmenUcreti, "#,##0.00"), Format(SaatUcreti22, "#,##0.00"), Format(MuhOgretmenUcreti22, "#,##0.00"), Format(SaatUcreti2, "#,##0.00"))
+        ' ogretmen tel 2
+        OgretmenTelTableAdapter.Insert(Trim(TextBox4.Text), Trim(TextBox9.Text), StrConv(LCase(Trim(TextBox5.Text) & " " & Trim(TextBox6.Text)), VbStrConv.ProperCase))
+        ' ogretmen tel 2 bitti
+
+        ' yan branslari tabloya yazdirtiyor
+        If (DataGridView4.Rows.Count > 0) Then
+            For iii = 0 To DataGridView4.Rows.Count - 1
+
+                If (DataGridView4.Rows(iii).Cells(0).Value = True) Then
+                    YanBranslarTableAdapter.Insert(Trim(TextBox4.Text), StrConv(LCase(Trim(DataGridView4.Rows(iii).Cells(1).Value)), VbStrConv.ProperCase))
+                End If
+
+            Next
+        End If
+        'yan branslari tabloya yazdirtiyor bitti
+
+        ' islem gecmisine erklemyi yapiyor
+        Dim saa, min As Integer
+        Dim saa2, min2 As String
+        ' Hour and minute are zero-padded to HH:mm, so 9:05 becomes "09:05".
+        saa = Hour(Now)
+        min = Minute(Now)
+        saa2 = CStr(saa)
+        If (Len(saa2) = 1) Then
+            saa2 = "0" & saa2
+        End If
+        min2 = CStr(min)
+        If (Len(min2) = 1) Then
+            min2 = "0" & min2
+        End If
+        saa2 = saa2 & ":" & min2
+        ' Formatting the date as a short date and converting it back drops the time part.
+        IslemGecmisiOgretmenYeniTableAdapter.Insert(Trim(TextBox4.Text), Trim(TextBox5.Text), Trim(TextBox6.Text), "Guncelleme", CDate(Format(Today.Date, "Short Date")), Trim(saa2), "OGRETMEN SISTEME KAYDEDILDI.", Trim(Form5.Kullanici))
+        ' islem gecmisine erklemyi bitti
+
+
+
+
+        ' acik dersler bosaltiliyor
+        For iii = 0 To 139
+            asb(iii) = "k"
+        Next
+        ' Slot index is row + 20 * day column, so row 3 in column 2 goes to asb(43). This layout
+        ' assumes DataGridView1 has at most 20 rows. A 21st row would write into the next day's
+        ' slots, and in column 6 it would go past asb(139).
+        For iii = 0 To (DataGridView1.Rows.Count - 1)
+            ' The saved state is read from ToolTipText, not from the cell image. Any code that
+            ' changes a cell's image must also set its tooltip.
+            If (DataGridView1.Rows(iii).Cells(0).ToolTipText = "Bos") Then
+                asb(iii) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(1).ToolTipText = "Bos") Then
+                asb(iii + 20) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(2).ToolTipText = "Bos") Then
+                asb(iii + 40) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(3).ToolTipText = "Bos") Then
+                asb(iii + 60) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(4).ToolTipText = "Bos") Then
+                asb(iii + 80) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(5).ToolTipText = "Bos") Then
+                asb(iii + 100) = "a"
+            End If
+            If (DataGridView1.Rows(iii).Cells(6).ToolTipText = "Bos") Then
+                asb(iii + 120) = "a"
+            End If
+        Next
+        DersKapatmaTableAdapter1.Insert(Trim(TextBox4.Text), asb(0), asb(1), asb(2), asb(3), asb(4), asb(5), asb(6), asb(7), asb(8), asb(9), asb(10), asb(11), asb(12), asb(13), asb(14), asb(15), asb(16), asb(17), asb(18), asb(19), asb(20), asb(21), asb(22), asb(23), asb(24), asb(25), asb(26), asb(27), asb(28), asb(29), asb(30), asb(31), asb(32), asb(33), asb(34), asb(35), asb(36), asb(37), asb(38), asb(39), asb(40), asb(41), asb(42), asb(43), asb(44), asb(45), asb(46), asb(47), asb(48), asb(49), asb(50), asb(51), asb(52), asb(53), asb(54), asb(55), asb(56), asb(57), asb(58), asb(59), asb(60), asb(61), asb(62), asb(63), asb(64), asb(65), asb(66), asb(67), asb(68), asb(69), asb(70), asb(71), asb(72), asb(73), asb(74), asb(75), asb(76), asb(77), asb(78), asb(79), asb(80), asb(81), asb(82), asb(83), asb(84), asb(85), asb(86), asb(87), asb(88), asb(89), asb(90), asb(91), asb(92), asb(93), asb(94), asb(95), asb(96), asb(97), asb(98), asb(99), asb(100), asb(101), asb(102), asb(103), asb(104), asb(105), asb(106), asb(107), asb(108), asb(109), asb(110), asb(111), asb(112), asb(113), asb(114), asb(115), asb(116), asb(117), asb(118), asb(119), asb(120), asb(121), asb(122), asb(123), asb(124), asb(125), asb(126), asb(127), asb(128), asb(129), asb(130), asb(131), asb(132), asb(133), asb(134), asb(135), asb(136), asb(137), asb(138), asb(139))
+
+        ' acik dersler bosaltiliyor bitti
+
+        ' temizlik
+        TextBox6.Text = ""
+        TextBox5.Text = ""
+        TextBox4.Text = ""
+        TextBox9.Text = ""
+        BransDoldur()
+        ' temizlik bitti
+
+        MsgBox("         Ogretmeniniz sisteme basari ile kaydedildi.", , "Kayit Basarili.!")
+        TextBox4.Select()
+
+
+    End Sub
+
+    Private Sub Label228_Click(sender As Object, e As EventArgs) Handles Label228.Click
+        TextBox7.Text = "0"
+        TextBox8.Text = "0"
+        TextBox27.Text = "0"
+        TextBox28.Text = "0"
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
+        TextBox9.Text = ""
+        ' Index 0 must exist in each combo, or setting SelectedIndex throws.
+        ComboBox3.SelectedIndex = 0
+        ComboBox4.SelectedIndex = 0
+        ComboBox5.SelectedIndex = 0
+        ComboBox6.SelectedIndex = 0
+        ' yan branslar ve ana branslar zaten temizlendi bansdoldur fonk ile
+        BransDoldur()
+        TextBox4.Select()
+    End Sub
+
+    Private Sub Label229_Click(sender As Object, e As EventArgs) Handles Label229.Click
+        ' tümü dolu
+
+        For iji = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value
+            HficiLabel(iji - 1).Text = SaatlerDataGridView.Rows(0).Cells(iji).Value
+            HfsonuLabel(iji - 1).Text = SaatlerDataGridView.Rows(1).Cells(iji).Value
+            DataGridView1.Rows(iji - 1).Cells(0).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(0).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(1).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(1).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(2).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(2).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(3).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(3).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(4).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(4).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(5).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(5).ToolTipText = "Dolu"
+            DataGridView1.Rows(iji - 1).Cells(6).Value = My.Resources.Dolu20
+            DataGridView1.Rows(iji - 1).Cells(6).ToolTipText = "Dolu"
+
+        Next
+    End Sub
+
+    Private Sub Label230_Click(sender As Object, e As EventArgs) Handles Label230.Click
+        ' tümü bos
+
+        For iji = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value
+            HficiLabel(iji - 1).Text = SaatlerDataGridView.Rows(0).Cells(iji).Value
+            HfsonuLabel(iji - 1).Text = SaatlerDataGridView.Rows(1).Cells(iji).Value
+            DataGridView1.Rows(iji - 1).Cells(0).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(0).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(1).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(1).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(2).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(2).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(3).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(3).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(4).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(4).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(5).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(5).ToolTipText = "Bos"
+            DataGridView1.Rows(iji - 1).Cells(6).Value = My.Resources.Bos20
+            DataGridView1.Rows(iji - 1).Cells(6).ToolTipText = "Bos"
+
+        Next
+    End Sub
+
+    Private Sub Label231_Click(sender As Object, e As EventArgs) Handles Label231.Click
+
+        ' The panel is sized to cover the form as an overlay.
+        Panel15.Top = 1
+        Panel15.Left = 1
+        Panel15.Width = 1195
+        Panel15.Height = 640
+
+
+        Panel15.Visible = True
+        TextBox26.Text = ""
+        TextBox26.Select()
+    End Sub
+
+    Private Sub Label232_Click(sender As Object, e As EventArgs) Handles Label232.Click
+        DersKapatmaSinifTableAdapter.Fill(Database2DataSet.DersKapatmaSinif)
+        ' DataGridView5 shows the rows just filled. An empty table stops before the panel opens.
+        If (DataGridView5.Rows.Count = 0) Then
+            MsgBox("          Programa Daha Once Hicbir Plan Kaydetmemissiniz.", , "Plan Yok")
+            Exit Sub
+        End If
+
+        Panel16.Top = 1
+        Panel16.Left = 1
+        Panel16.Width = 1195
+        Panel16.Height = 640
+
+
+        Panel16.Visible = True
+    End Sub
+
+End Class

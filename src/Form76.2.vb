@@ -1,0 +1,130 @@
+Partial Public Class Form76
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Lays out the custom title bar, the buttons and the footer from the form's current Width and
+    ''' Height, so call it after the final size is set. It always returns 1.
+    ''' </summary>
+    Public Function Giydir()
+        Baslik_Sol.Left = 2
+        Baslik_Sol.Top = 2
+
+        Baslik_Orta.Left = 42
+        Baslik_Orta.Top = 2
+        ' The middle piece fills the space between the left piece at 42 and the right end. For
+        ' example, with Width 800 it is 655 wide and the right piece starts at 697.
+        Baslik_Orta.Width = Me.Width - 145
+
+        ' Starts the right piece exactly where the middle piece ends (42 + its width), so the
+        ' three pieces join without a gap.
+        Baslik_Sag.Left = Baslik_Orta.Width + 42
+        Baslik_Sag.Top = 2
+
+        Kapat.Top = 6
+        Kapat.Left = Me.Width - 40
+        Soru.Top = 6
+        ' Puts the help button 17 px to the left of the close button, with both counted from the
+        ' right edge.
+        Soru.Left = Me.Width - 57
+
+        ' Once it is parented to the footer picture, Top and Left are relative to Alt_Sol, not to
+        ' the form.
+        Zaman.Parent = Alt_Sol
+        Zaman.Top = 4
+        Zaman.Left = 1
+        ' Today's date in the long format of the current culture.
+        Zaman.Text = Today.Date.ToLongDateString
+
+        ' Top and Left become relative to the middle title piece, so the title moves with it.
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3
+        Basligimiz.Top = 3
+
+        ' Keeps the footer 25 px above the bottom edge for any form height.
+        Alt_Sol.Top = Me.Height - 25
+        Alt_Sol.Left = 2
+
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Hover swaps to the active picture; MouseLeave restores the passive one.
+    ''' </summary>
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseEnter
+        Soru.Image = My.Resources.PencereButonSoruAktif2
+    End Sub
+    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseLeave
+        Soru.Image = My.Resources.PencereButonSoruPasif
+    End Sub
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        ' Dispose closes the form and frees it, so this instance cannot be shown again.
+        Me.Dispose()
+    End Sub
+    Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
+        Dim link As String
+        link = ("https://videos.example/yardim-videolari/sms")
+        Try
+            ' Opens the help video with the system's default handler. Any failure is caught and
+            ' ignored, so the click then does nothing.
+            Process.Start(link)
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Stores the cursor's offset from the window's top-left corner in screen coordinates. All
+    ''' three title pieces share X and Y, so a press on any piece resets the offset.
+    ''' </summary>
+    Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+    Private Sub Baslik_Sol_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove
+        ' Only a left-button drag moves the window. It keeps the stored offset. For example,
+        ' window at (100,50) and press at (130,60) give offset (30,10); with the cursor at
+        ' (230,160) the window moves to (200,150).
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same drag handling as the left title piece.
+    ''' </summary>
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same drag handling as the left title piece.
+    ''' </summary>
+    Private Sub Baslik_Sag_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseDown
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+    Private Sub Baslik_Sag_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+End Class
