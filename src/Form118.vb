@@ -1,0 +1,129 @@
+Imports System.Drawing.Printing
+Public Class Form118
+    ' Set by the caller before ShowDialog: who is billed, the date, the quantity, the amount text
+    ' ("#,##0.00") and the line text.
+    Public kime, miktar, geneltoplam, ozelaciklama As String
+    Public tarih As Date
+    Public SayfaNo As Integer
+    Public SiraTut As Integer
+
+    Private Sub Form118_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.MLogo
+        Me.BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        Me.PrintPreviewControl1.Zoom = 1.0
+        SayfaNo = 1
+        SiraTut = 0
+        Me.PrintPreviewControl1.Document = Me.PrintDocument1
+    End Sub
+    ''' <summary>
+    ''' Draws the logo and the institution name from the Bilgiler rows 0, 1 (name) and 3, 4 (logo size),
+    ''' as the other printouts do, and returns the y where the body starts.
+    ''' </summary>
+    Function BaslikCiz(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Sol As Single, ByVal Ust As Single) As Single
+        Dim fnt4 As New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, 0)
+        Dim Genislik As Integer = 0
+        Dim Yukseklik1 As Integer = 0
+        If Database2DataSet.Bilgiler.Rows.Count > 4 Then
+            Genislik = Val(Trim(Database2DataSet.Bilgiler.Rows(3).Item(1))) / 4
+            Yukseklik1 = Val(Trim(Database2DataSet.Bilgiler.Rows(4).Item(1))) / 4
+            Dim LogoDosyasi As String = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")
+            If Form5.GeciciMi = True Then LogoDosyasi = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")
+            If IO.File.Exists(LogoDosyasi) And Genislik > 0 And Yukseklik1 > 0 Then
+                Dim Logo As Image = Image.FromFile(LogoDosyasi)
+                e.Graphics.DrawImage(Logo, Sol, Ust, Genislik, Yukseklik1)
+                Logo.Dispose()
+            End If
+            e.Graphics.DrawString(Trim(Database2DataSet.Bilgiler.Rows(0).Item(1)) & " " & Trim(Database2DataSet.Bilgiler.Rows(1).Item(1)), fnt4, Brushes.Black, Sol + Genislik + 1, Ust)
+        End If
+        If Yukseklik1 < 60 Then Yukseklik1 = 60
+        Return Ust + Yukseklik1 + 10
+    End Function
+
+    ''' <summary>
+    ''' One page: the header, the billed party and date, one line with quantity, unit price and amount,
+    ''' and the total. The unit price is the amount divided by the quantity.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Sol As Single = e.MarginBounds.Left
+        Dim Ust As Single = e.MarginBounds.Top
+        Dim fnt3 As New Font("Arial", 14, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Point, 0)
+        Dim fnt1 As New Font("Arial", 11, FontStyle.Regular, GraphicsUnit.Point, 0)
+        Dim fnt2 As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point, 0)
+        Dim Tutar As Decimal = CDec(geneltoplam)
+        Dim Adet As Decimal = Val(miktar)
+        If Adet = 0 Then Adet = 1
+        Ust = BaslikCiz(e, Sol, Ust)
+        e.Graphics.DrawString("FATURA", fnt3, Brushes.Black, Sol + 280, Ust)
+        Ust = Ust + 40
+        e.Graphics.DrawString("SAYIN", fnt2, Brushes.Black, Sol, Ust)
+        e.Graphics.DrawString(": " & kime, fnt1, Brushes.Black, Sol + 100, Ust)
+        e.Graphics.DrawString("TARIH", fnt2, Brushes.Black, Sol + 450, Ust)
+        e.Graphics.DrawString(": " & Format(tarih, "Short date"), fnt1, Brushes.Black, Sol + 520, Ust)
+        Ust = Ust + 40
+        ' Columns: description 330, quantity 90, unit price 120, amount 120, each 2 units apart.
+        e.Graphics.DrawRectangle(Pens.Black, Sol, Ust - 2, 330, 22)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 332, Ust - 2, 90, 22)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 424, Ust - 2, 120, 22)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 546, Ust - 2, 120, 22)
+        e.Graphics.DrawString("Aciklama", fnt2, Brushes.Black, Sol + 2, Ust)
+        e.Graphics.DrawString("Miktar", fnt2, Brushes.Black, Sol + 334, Ust)
+        e.Graphics.DrawString("Birim Fiyat (₺)", fnt2, Brushes.Black, Sol + 426, Ust)
+        e.Graphics.DrawString("Tutar (₺)", fnt2, Brushes.Black, Sol + 548, Ust)
+        Ust = Ust + 24
+        e.Graphics.DrawRectangle(Pens.Black, Sol, Ust - 2, 330, 60)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 332, Ust - 2, 90, 60)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 424, Ust - 2, 120, 60)
+        e.Graphics.DrawRectangle(Pens.Black, Sol + 546, Ust - 2, 120, 60)
+        e.Graphics.DrawString(ozelaciklama, fnt1, Brushes.Black, New RectangleF(Sol + 2, Ust, 326, 56))
+        e.Graphics.DrawString(miktar, fnt1, Brushes.Black, Sol + 334, Ust)
+        e.Graphics.DrawString(Format(Tutar / Adet, "#,##0.00"), fnt1, Brushes.Black, Sol + 426, Ust)
+        e.Graphics.DrawString(Format(Tutar, "#,##0.00"), fnt1, Brushes.Black, Sol + 548, Ust)
+        Ust = Ust + 70
+        e.Graphics.DrawString("GENEL TOPLAM : " & Format(Tutar, "#,##0.00") & " ₺", fnt2, Brushes.Black, Sol + 424, Ust)
+        Me.PrintPreviewControl1.Rows = SayfaNo
+        e.HasMorePages = False
+    End Sub
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+        ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.
+        Me.PrintPreviewControl1.Zoom = TrackBar1.Value / 100
+        Label3.Text = "Zoom : %" & TrackBar1.Value
+    End Sub
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        SayfaNo = 1
+        SiraTut = 0
+        PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
+        Me.PrintPreviewControl1.Document = Me.PrintDocument1
+    End Sub
+    Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
+        SayfaNo = 1
+        SiraTut = 0
+        PrintPreviewControl1.Document = Me.PrintDocument1
+    End Sub
+    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
+        Dim Sonuc As DialogResult = Me.PageSetupDialog1.ShowDialog
+        SayfaNo = 1
+        SiraTut = 0
+        If Sonuc = Windows.Forms.DialogResult.OK Then
+            PrintPreviewControl1.Document = Me.PrintDocument1
+        End If
+    End Sub
+    Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label22.Click
+        ' The preview leaves the counters at the end of the list, so they start again for the printer.
+        SayfaNo = 1
+        SiraTut = 0
+        PrintDialog1.AllowSomePages = True
+        Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
+        If result = Windows.Forms.DialogResult.OK Then
+            Me.PrintDocument1.Print()
+        End If
+    End Sub
+    Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
+        Me.Dispose()
+    End Sub
+    Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseEnter, Label17.MouseEnter, Label21.MouseEnter, Label22.MouseEnter
+        CType(sender, Label).BackColor = Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(227, Byte), Integer))
+    End Sub
+    Private Sub Label_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseLeave, Label17.MouseLeave, Label21.MouseLeave, Label22.MouseLeave
+        CType(sender, Label).BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+End Class
