@@ -1,6 +1,5 @@
 -- Database1.sdf: transaction histories, deleted students and teachers, SMS records, remembered fees and side
 -- branches. A fresh install holds no rows here.
--- Types as the SQL Server Compact stand-in stores them: NVARCHAR text, INT, DATETIME as "yyyy-MM-dd HH:mm:ss" text.
 
 CREATE TABLE IslemGecmisiOgrenciYeni (
     OgrenciNo NVARCHAR(15),
@@ -28,14 +27,14 @@ CREATE TABLE SilinenOgrenciler (
     OgrenciNo NVARCHAR(15),
     Adi NVARCHAR(20),
     Soyadi NVARCHAR(25),
-    Sinifi NVARCHAR(30),
+    Sinifi NVARCHAR(15),
     SilinmeTarihi DATETIME,
     DersHakki INT,
     CezaBaslangic DATETIME,
     CezaBitis DATETIME,
     AldigiDers INT,
     IleriTarihDersSiniri INT,
-    TaksitPlaniVarmi NVARCHAR(10),
+    TaksitPlaniVarmi NVARCHAR(1),
     KayitTarihi DATETIME,
     GrupHakki INT,
     SilinmeNedeni NVARCHAR(400)
@@ -45,7 +44,7 @@ CREATE TABLE SilinenOgretmenler (
     OgretmenKodu NVARCHAR(15),
     Adi NVARCHAR(20),
     Soyadi NVARCHAR(20),
-    Bransi NVARCHAR(50),
+    Bransi NVARCHAR(25),
     SilinmeTarihi DATETIME,
     VerdigiDers INT
 );
@@ -86,5 +85,5 @@ CREATE TABLE UcretHatirlaGrupOgretmen (
 
 CREATE TABLE YanBranslar (
     OgretmenNo NVARCHAR(15),
-    YanBransi NVARCHAR(50)
+    YanBransi NVARCHAR(25)
 );

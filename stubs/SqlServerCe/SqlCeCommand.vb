@@ -120,14 +120,15 @@ Namespace System.Data.SqlServerCe
             End Using
         End Function
 
-        Public Shadows Function ExecuteReader() As DbDataReader
-            Return ExecuteDbDataReader(CommandBehavior.Default)
+        Public Shadows Function ExecuteReader() As SqlCeDataReader
+            Return CType(ExecuteDbDataReader(CommandBehavior.Default), SqlCeDataReader)
         End Function
 
         ''' <summary>Reads the whole result into memory, so that the SQLite statement is done with before the
         ''' reader is handed back (the caller may close the connection at any time after).</summary>
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
             Dim result As New DataTable()
+            Dim recordsAffected As Integer
             Using cmd As SqliteCommand = ToSqlite()
                 Using reader As SqliteDataReader = cmd.ExecuteReader()
                     For i As Integer = 0 To reader.FieldCount - 1
@@ -139,10 +140,12 @@ Namespace System.Data.SqlServerCe
                         result.Rows.Add(values)
                         If (behavior And CommandBehavior.SingleRow) <> 0 Then Exit While
                     End While
+                    reader.Close()
+                    recordsAffected = reader.RecordsAffected
                 End Using
             End Using
             If (behavior And CommandBehavior.CloseConnection) <> 0 Then _connection.Close()
-            Return result.CreateDataReader()
+            Return New SqlCeDataReader(result, recordsAffected)
         End Function
 
         Private Function ToSqlite() As SqliteCommand
