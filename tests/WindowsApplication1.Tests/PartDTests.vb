@@ -178,7 +178,7 @@ Public Class PartDTests
         manager.TaksitKalanBorclarTableAdapter = kalan
         manager.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         ds.Tables("TaksitKalanBorclar").Rows.Add("101", "Ali", "Yilmaz", "9-A", "900,00", "0,00", "900,00", "Plan1")
-        manager.UpdateAll(ds)
+        Assert.Equal(1, manager.UpdateAll(ds))
         Assert.False(ds.HasChanges())
         Assert.Equal(1, kalan.OgrNoyaGoreBul((New Database3DataSet()).TaksitKalanBorclar, "101"))
     End Sub
