@@ -152,7 +152,8 @@ Namespace System.Data.SqlServerCe
             If _connection Is Nothing OrElse _connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException("ExecuteReader requires an open and available Connection.")
             End If
-            Dim cmd As New SqliteCommand(_commandText, _connection.Inner)
+            ' SQL Server Compact joins text with "+" (LIKE @Konu + '%'); SQLite joins it with "||".
+            Dim cmd As New SqliteCommand(Text.RegularExpressions.Regex.Replace(_commandText, "\+(?=\s*')", "||"), _connection.Inner)
             If _transaction IsNot Nothing Then cmd.Transaction = _transaction.Inner
             For Each p As SqlCeParameter In _parameters
                 cmd.Parameters.Add(New SqliteParameter(p.ParameterName, ToSqliteValue(p)))

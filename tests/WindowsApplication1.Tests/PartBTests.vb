@@ -28,6 +28,17 @@ Public Class PartBTests
     End Sub
 
     <Fact>
+    Public Sub TextJoinedWithPlusMatchesByPrefix()
+        TestDb.Fresh()
+        Dim ta As New WindowsApplication1.Database2DataSetTableAdapters.KonularTableAdapter()
+        ta.Insert("Kesirler", "Kes")
+        ta.Insert("Uslu Sayilar", "Us")
+        Dim ds As New WindowsApplication1.Database2DataSet()
+        ta.KonuyaGoreBul(ds.Konular, "Kes")
+        Assert.Equal("Kesirler", ds.Konular.Single().Konu)
+    End Sub
+
+    <Fact>
     Public Sub DeletedStudentIsFoundByNumberAndRemoved()
         TestDb.Fresh()
         Dim ta As New SilinenOgrencilerTableAdapter()
