@@ -28,7 +28,7 @@ Public Class Form15
         If SiraTut = 0 Then Toplam = 0
         e.Graphics.DrawString("Sayfa : " & SayfaNo, fnt1, Brushes.Black, e.MarginBounds.Left, 10)
         If SayfaNo = 1 Then
-            e.Graphics.DrawString(Trim(Form12.BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(Form12.BilgilerDataGridView.Rows(1).Cells(1).Value), fnt4, Brushes.Black, Sol, Ust)
+            e.Graphics.DrawString(Trim(Form12.Database2DataSet.Bilgiler.Rows(0).Item(1)) & " " & Trim(Form12.Database2DataSet.Bilgiler.Rows(1).Item(1)), fnt4, Brushes.Black, Sol, Ust)
             Ust = Ust + 30
             e.Graphics.DrawString(Today.Date & " Tarihi Itibariyle Verdikleri Derslere Gore Sirali Ogretmenler Listesi", fnt3, Brushes.Black, Sol, Ust)
             Ust = Ust + 30
