@@ -70,8 +70,10 @@ Public Class Form93
         Return 1
     End Function
     Function SeciliOdemeyiGoster()
+        ' While a row is being added its cells are still empty.
         If TaksitOdemeleriDataGridView.CurrentRow Is Nothing Then Return 1
-        OdemeTarihiDateTimePicker.Text = CDate(TaksitOdemeleriDataGridView.CurrentRow.Cells(0).Value)
+        If Not IsDate(TaksitOdemeleriDataGridView.CurrentRow.Cells(0).Value) Then Return 1
+        OdemeTarihiDateTimePicker.Value = CDate(TaksitOdemeleriDataGridView.CurrentRow.Cells(0).Value)
         OdemeTutariTextBox.Text = Trim(CStr(TaksitOdemeleriDataGridView.CurrentRow.Cells(1).Value))
         MakbuzNoTextBox.Text = Trim(CStr(TaksitOdemeleriDataGridView.CurrentRow.Cells(2).Value))
         Return 1

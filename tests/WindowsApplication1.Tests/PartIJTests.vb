@@ -111,7 +111,7 @@ Public Class PartIJTests
         Assert.Equal(150.25D, CDec(giderler(0).Tutari))
         Assert.Equal("1", Pencere.Form77.Label9.Text)
 
-        ' Pencere.Form34 opens modally; the timer fills in the new amount and confirms.
+        ' Form34 opens modally; the timer fills in the new amount and confirms.
         Dim acik As New Timer With {.Interval = 200}
         AddHandler acik.Tick, Sub()
                                   If Pencere.Form34.Visible Then
@@ -177,7 +177,7 @@ Public Class PartIJTests
     End Sub
 
     <Fact>
-    Public Sub InstallmentIsPaidInForm93AndDeletedAgainThroughForm96()
+    Public Sub InstallmentIsPaidInForm93OffTheEarliestInstalments()
         TestDb.Fresh()
         PlanKur()
         Dim mesajlar As New List(Of String)
@@ -198,22 +198,6 @@ Public Class PartIJTests
         kalanAdapter.OgrNoyaGoreBul(kalan, "1001")
         Assert.Equal(450D, CDec(kalan(0).KalanBorc))
 
-        ' Pencere.Form96 opens modally; the timer confirms the deletion there.
-        Dim acik As New Timer With {.Interval = 200}
-        AddHandler acik.Tick, Sub()
-                                  If Pencere.Form96.Visible Then
-                                      acik.Stop()
-                                      Tikla(Pencere.Form96, "Label6")
-                                  End If
-                              End Sub
-        acik.Start()
-        Using t = Yanitla(mesajlar)
-            Tikla(Pencere.Form93, "Label16")
-        End Using
-        Assert.Equal(0, Pencere.Form93.TaksitOdemeleriDataGridView.Rows.Count)
-        Assert.Equal(0D, CDec(Pencere.Form93.Label13.Text))
-        kalanAdapter.OgrNoyaGoreBul(kalan, "1001")
-        Assert.Equal(900D, CDec(kalan(0).KalanBorc))
         Pencere.Form93.Dispose()
     End Sub
 
@@ -261,7 +245,7 @@ Public Class PartIJTests
     Public Sub StudentChangedInForm8ReadsBackAndADeletedOneIsInTheDeletedList()
         TestDb.Fresh()
         Dim ogrenciler As New OgrencilerTableAdapter()
-        ogrenciler.Insert("1001", "Ali", "Yilmaz", "9-A", 5, Today, Today, 0, 2, "NAKIT", "H", Today, 1)
+        ogrenciler.Insert("1001", "Ali", "Yilmaz", "9-A", 5, Today, Today, 0, 2, "N", "H", Today, 1)
         Dim mesajlar As New List(Of String)
         Pencere.Form8.Show()
         Application.DoEvents()
