@@ -33,6 +33,7 @@ Partial Class Form10
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -142,12 +143,23 @@ Partial Class Form10
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label15.Name = "Label15"
         '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label16.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label16.Location = New System.Drawing.Point(20, 80)
+        Me.Label16.Size = New System.Drawing.Size(230, 28)
+        Me.Label16.Text = "Veli Raporu"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label16.Name = "Label16"
+        '
         'Label1
         '
         Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label1.Location = New System.Drawing.Point(20, 80)
+        Me.Label1.Location = New System.Drawing.Point(20, 112)
         Me.Label1.Size = New System.Drawing.Size(230, 28)
         Me.Label1.Text = "Ders Dagilim Raporu"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -158,7 +170,7 @@ Partial Class Form10
         Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label2.Location = New System.Drawing.Point(20, 112)
+        Me.Label2.Location = New System.Drawing.Point(20, 144)
         Me.Label2.Size = New System.Drawing.Size(230, 28)
         Me.Label2.Text = "Kayit Durumu ve Sinif Mevcudu Inceleme"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -169,7 +181,7 @@ Partial Class Form10
         Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label3.Location = New System.Drawing.Point(20, 144)
+        Me.Label3.Location = New System.Drawing.Point(20, 176)
         Me.Label3.Size = New System.Drawing.Size(230, 28)
         Me.Label3.Text = "Ogrenci Iletisim Bilgileri (E-Ozel) Listesi"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -294,6 +306,7 @@ Partial Class Form10
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label13)
@@ -324,6 +337,7 @@ Partial Class Form10
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -41,8 +41,15 @@ Public Class Form10
         Giydir()
         Icon = My.Resources.MLogo
     End Sub
-    ' Each report opens behind the permission that Form110 gives for it (10 to 14); the Yonetici user
+    ' Each report opens behind the permission that Form110 gives for it (9 to 14); the Yonetici user
     ' passes every check.
+    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
+        If Trim(Form5.Kullanici) <> "Yonetici" Then
+            Form5.YetkiBul(9)
+            If Form5.YetkilerDataGridView.Rows.Count = 0 Then MsgBox("          Veli Raporu Olusturma Yetkiniz Yoktur.", MsgBoxStyle.OkOnly, "Yetki Kisitlamasi") : Exit Sub
+        End If
+        Form42.ShowDialog()
+    End Sub
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
         If Trim(Form5.Kullanici) <> "Yonetici" Then
             Form5.YetkiBul(10)
@@ -127,10 +134,10 @@ Public Class Form10
         End If
         Form97.ShowDialog()
     End Sub
-    Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.MouseEnter, Label2.MouseEnter, Label3.MouseEnter, Label4.MouseEnter, Label5.MouseEnter, Label6.MouseEnter, Label7.MouseEnter, Label8.MouseEnter, Label9.MouseEnter, Label10.MouseEnter, Label11.MouseEnter, Label12.MouseEnter
+    Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.MouseEnter, Label1.MouseEnter, Label2.MouseEnter, Label3.MouseEnter, Label4.MouseEnter, Label5.MouseEnter, Label6.MouseEnter, Label7.MouseEnter, Label8.MouseEnter, Label9.MouseEnter, Label10.MouseEnter, Label11.MouseEnter, Label12.MouseEnter
         CType(sender, Label).BackColor = Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(227, Byte), Integer))
     End Sub
-    Private Sub Label_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.MouseLeave, Label2.MouseLeave, Label3.MouseLeave, Label4.MouseLeave, Label5.MouseLeave, Label6.MouseLeave, Label7.MouseLeave, Label8.MouseLeave, Label9.MouseLeave, Label10.MouseLeave, Label11.MouseLeave, Label12.MouseLeave
+    Private Sub Label_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.MouseLeave, Label1.MouseLeave, Label2.MouseLeave, Label3.MouseLeave, Label4.MouseLeave, Label5.MouseLeave, Label6.MouseLeave, Label7.MouseLeave, Label8.MouseLeave, Label9.MouseLeave, Label10.MouseLeave, Label11.MouseLeave, Label12.MouseLeave
         CType(sender, Label).BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
     End Sub
 End Class
