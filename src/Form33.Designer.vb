@@ -1,0 +1,234 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form33
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Zaman = New System.Windows.Forms.Label()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer))
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Location = New System.Drawing.Point(47, 60)
+        Me.Panel4.Size = New System.Drawing.Size(440, 260)
+        Me.Panel4.Controls.Add(Me.Label1)
+        Me.Panel4.Controls.Add(Me.Label2)
+        Me.Panel4.Controls.Add(Me.TextBox2)
+        Me.Panel4.Controls.Add(Me.Label3)
+        Me.Panel4.Controls.Add(Me.TextBox1)
+        Me.Panel4.Controls.Add(Me.Label6)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Location = New System.Drawing.Point(20, 12)
+        Me.Label1.Size = New System.Drawing.Size(400, 70)
+        Me.Label1.Text = "          Lisans kodu almak icin asagidaki talep kodunu programcinize bildiriniz ve size verilen lisans kodunu asagidaki kutuya yazarak ""Onayla"" butonuna basiniz." & Chr(13) & Chr(13) & "IRTIBAT TELEFONU: 0 500 000 00 00"
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Location = New System.Drawing.Point(30, 100)
+        Me.Label2.Size = New System.Drawing.Size(120, 16)
+        Me.Label2.Text = "Talep Kodunuz"
+        Me.Label2.Name = "Label2"
+        Me.Label2.TabIndex = 2
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(160, 97)
+        Me.TextBox2.Size = New System.Drawing.Size(240, 20)
+        Me.TextBox2.ReadOnly = True
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.TabIndex = 3
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Location = New System.Drawing.Point(30, 140)
+        Me.Label3.Size = New System.Drawing.Size(120, 16)
+        Me.Label3.Text = "Lisans Kodunuz"
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 4
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(160, 137)
+        Me.TextBox1.Size = New System.Drawing.Size(240, 20)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.TabIndex = 5
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(170, 195)
+        Me.Label6.Size = New System.Drawing.Size(92, 30)
+        Me.Label6.Text = "Onayla"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label6.Name = "Label6"
+        Me.Label6.TabIndex = 6
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.AutoSize = True
+        Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Basligimiz.Location = New System.Drawing.Point(46, 8)
+        Me.Basligimiz.Size = New System.Drawing.Size(176, 16)
+        Me.Basligimiz.Text = "Lisans Kodu Al"
+        Me.Basligimiz.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Basligimiz.Name = "Basligimiz"
+        Me.Basligimiz.TabIndex = 7
+        '
+        'Kapat
+        '
+        Me.Kapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Kapat.Image = My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.Location = New System.Drawing.Point(500, 6)
+        Me.Kapat.Size = New System.Drawing.Size(14, 14)
+        Me.Kapat.TabStop = False
+        Me.Kapat.Name = "Kapat"
+        Me.Kapat.TabIndex = 8
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
+        Me.Baslik_Orta.Size = New System.Drawing.Size(395, 31)
+        Me.Baslik_Orta.TabStop = False
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        Me.Baslik_Orta.TabIndex = 9
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
+        Me.Baslik_Sag.Location = New System.Drawing.Point(437, 2)
+        Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
+        Me.Baslik_Sag.TabStop = False
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        Me.Baslik_Sag.TabIndex = 10
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSol
+        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
+        Me.Baslik_Sol.TabStop = False
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        Me.Baslik_Sol.TabIndex = 11
+        '
+        'Zaman
+        '
+        Me.Zaman.BackColor = System.Drawing.Color.Transparent
+        Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Zaman.Location = New System.Drawing.Point(12, 347)
+        Me.Zaman.Size = New System.Drawing.Size(198, 19)
+        Me.Zaman.Text = "Label1"
+        Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Zaman.Name = "Zaman"
+        Me.Zaman.TabIndex = 12
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Image = My.Resources.Resources.PencereAltSol
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 345)
+        Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
+        Me.Alt_Sol.TabStop = False
+        Me.Alt_Sol.Name = "Alt_Sol"
+        Me.Alt_Sol.TabIndex = 13
+        '
+        'Form33
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(540, 370)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Sol)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Form33"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Lisans Kodu Al"
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Basligimiz As System.Windows.Forms.Label
+    Friend WithEvents Kapat As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sag As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Zaman As System.Windows.Forms.Label
+    Friend WithEvents Alt_Sol As System.Windows.Forms.PictureBox
+End Class
