@@ -1,0 +1,4316 @@
+Partial Class Form1
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.DataGridViewTextBoxColumn438 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn439 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn440 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn441 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn442 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn443 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn444 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn445 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn446 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn447 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn448 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn449 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn450 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn451 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn452 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn453 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn454 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn455 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn456 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn457 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn458 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhOgretmenUcretleriDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn459 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn460 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn461 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhDersOgretmenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn462 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn463 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn464 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn465 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn466 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn467 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn468 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn469 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn470 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn471 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhDersOgrenciDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn472 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn473 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn474 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn475 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn476 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn477 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn478 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn479 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn480 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn481 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NotlarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.NotlarTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.NotlarTableAdapter()
+        Me.NotlarDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn482 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn483 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn484 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OdemeTurumuz = New System.Windows.Forms.TextBox()
+        Me.IslemGecmisiOgrenciDataGridView = New System.Windows.Forms.DataGridView()
+        Me.IslemGecmisiOgretmenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.GrupDersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GrupDersTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersTableAdapter()
+        Me.GrupDersDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn501 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn502 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn503 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn504 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn505 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn506 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn507 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn508 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn509 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn510 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn511 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn512 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn513 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GrupDersOgretmenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GrupDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgretmenTableAdapter()
+        Me.GrupDersOgretmenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn514 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn515 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn516 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn517 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn518 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn519 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn520 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn521 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgretmenKodu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgretmenAd = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OgretmenSoyad = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label124 = New System.Windows.Forms.Label()
+        Me.Label132 = New System.Windows.Forms.Label()
+        Me.PictureBox22 = New System.Windows.Forms.PictureBox()
+        Me.Database1DataSet = New WindowsApplication1.Database1DataSet()
+        Me.IslemGecmisiOgrenciYeniBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.IslemGecmisiOgrenciYeniTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgrenciYeniTableAdapter()
+        Me.TableAdapterManager2 = New WindowsApplication1.Database1DataSetTableAdapters.TableAdapterManager()
+        Me.IslemGecmisiOgretmenYeniTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgretmenYeniTableAdapter()
+        Me.IslemGecmisiOgretmenYeniBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Soru = New System.Windows.Forms.PictureBox()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Zaman = New System.Windows.Forms.Label()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox8 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox9 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox14 = New System.Windows.Forms.PictureBox()
+        Me.Label131 = New System.Windows.Forms.Label()
+        Me.PictureBox15 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox16 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox17 = New System.Windows.Forms.PictureBox()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Label142 = New System.Windows.Forms.Label()
+        Me.Label141 = New System.Windows.Forms.Label()
+        Me.Label137 = New System.Windows.Forms.Label()
+        Me.Label136 = New System.Windows.Forms.Label()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox13 = New System.Windows.Forms.PictureBox()
+        Me.Label130 = New System.Windows.Forms.Label()
+        Me.PictureBox18 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox19 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox20 = New System.Windows.Forms.PictureBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Label143 = New System.Windows.Forms.Label()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox21 = New System.Windows.Forms.PictureBox()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.PictureBox23 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox24 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox25 = New System.Windows.Forms.PictureBox()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.PictureBox10 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox11 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox12 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox26 = New System.Windows.Forms.PictureBox()
+        Me.Label133 = New System.Windows.Forms.Label()
+        Me.PictureBox27 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox28 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox29 = New System.Windows.Forms.PictureBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.BilgilerTableAdapter = New WindowsApplication1.Database2DataSetTableAdapters.BilgilerTableAdapter()
+        Me.DersKapatmaOgrDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DersKapatmaOgrTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.MuhDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter()
+        Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
+        Me.OgrencilerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter()
+        Me.OgretmenlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.SaatlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.SaatlerTableAdapter()
+        Me.Database2DataSet = New WindowsApplication1.Database2DataSet()
+        Me.BilgilerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OgrtKurumaGelen = New System.Windows.Forms.TextBox()
+        Me.OgrtOgretmeneVerilecek = New System.Windows.Forms.TextBox()
+        Me.OgrAldigiDersSayisi = New System.Windows.Forms.TextBox()
+        Me.OgrIleriTarihDersSiniri = New System.Windows.Forms.TextBox()
+        Me.Label138 = New System.Windows.Forms.Label()
+        Me.Label135 = New System.Windows.Forms.Label()
+        Me.Label134 = New System.Windows.Forms.Label()
+        Me.Label139 = New System.Windows.Forms.Label()
+        Me.Label140 = New System.Windows.Forms.Label()
+        Me.Label144 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Label145 = New System.Windows.Forms.Label()
+        Me.DataGridView = New System.Windows.Forms.DataGridView()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.SaatlerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DerslerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DerslerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Database3DataSet = New WindowsApplication1.Database3DataSet()
+        Me.DerslerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.DerslerTableAdapter()
+        Me.DersKapatmaTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaTableAdapter()
+        Me.DersKapatmaDataGridView = New System.Windows.Forms.DataGridView()
+        Me.OgrtKodu = New System.Windows.Forms.TextBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.OgrNumara = New System.Windows.Forms.TextBox()
+        Me.OgrSinifi = New System.Windows.Forms.TextBox()
+        Me.OgrSoyadi = New System.Windows.Forms.TextBox()
+        Me.OgrAdi = New System.Windows.Forms.TextBox()
+        Me.OgrtSoyadi = New System.Windows.Forms.TextBox()
+        Me.OgrtAdi = New System.Windows.Forms.TextBox()
+        Me.OgrCezaBaslangic = New System.Windows.Forms.DateTimePicker()
+        Me.OgrCezaBitis = New System.Windows.Forms.DateTimePicker()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.OgrKalanDersHakki = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.BilgilerTableAdapter = New WindowsApplication1.Database2DataSetTableAdapters.BilgilerTableAdapter()
+        Me.DersKapatmaOgrDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DersKapatmaOgrTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.MuhDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter()
+        Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
+        Me.OgrencilerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter()
+        Me.OgretmenlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.SaatlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.SaatlerTableAdapter()
+        Me.Database2DataSet = New WindowsApplication1.Database2DataSet()
+        Me.BilgilerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OgrtKurumaGelen = New System.Windows.Forms.TextBox()
+        Me.OgrtOgretmeneVerilecek = New System.Windows.Forms.TextBox()
+        Me.OgrAldigiDersSayisi = New System.Windows.Forms.TextBox()
+        Me.OgrIleriTarihDersSiniri = New System.Windows.Forms.TextBox()
+        CType(Me.MuhOgretmenUcretleriDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhDersOgrenciDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NotlarBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NotlarDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgrenciDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GrupDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgrenciYeniBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgretmenYeniBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Soru, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SaatlerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DerslerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DerslerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DersKapatmaDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel4.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DataGridViewTextBoxColumn438
+        '
+        '
+        'DataGridViewTextBoxColumn439
+        '
+        '
+        'DataGridViewTextBoxColumn440
+        '
+        '
+        'DataGridViewTextBoxColumn441
+        '
+        '
+        'DataGridViewTextBoxColumn442
+        '
+        '
+        'DataGridViewTextBoxColumn443
+        '
+        '
+        'DataGridViewTextBoxColumn444
+        '
+        '
+        'DataGridViewTextBoxColumn445
+        '
+        '
+        'DataGridViewTextBoxColumn446
+        '
+        '
+        'DataGridViewTextBoxColumn447
+        '
+        '
+        'DataGridViewTextBoxColumn448
+        '
+        '
+        'DataGridViewTextBoxColumn449
+        '
+        '
+        'DataGridViewTextBoxColumn450
+        '
+        '
+        'DataGridViewTextBoxColumn451
+        '
+        '
+        'DataGridViewTextBoxColumn452
+        '
+        '
+        'DataGridViewTextBoxColumn453
+        '
+        '
+        'DataGridViewTextBoxColumn454
+        '
+        '
+        'DataGridViewTextBoxColumn455
+        '
+        '
+        'DataGridViewTextBoxColumn456
+        '
+        '
+        'DataGridViewTextBoxColumn457
+        '
+        '
+        'DataGridViewTextBoxColumn458
+        '
+        '
+        'MuhOgretmenUcretleriDataGridView
+        '
+        Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
+        Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MuhOgretmenUcretleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn459, Me.DataGridViewTextBoxColumn460, Me.DataGridViewTextBoxColumn461})
+        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 40)
+        Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
+        Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhOgretmenUcretleriDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn459
+        '
+        '
+        'DataGridViewTextBoxColumn460
+        '
+        '
+        'DataGridViewTextBoxColumn461
+        '
+        '
+        'MuhDersOgretmenDataGridView
+        '
+        Me.MuhDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.MuhDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MuhDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn462, Me.DataGridViewTextBoxColumn463, Me.DataGridViewTextBoxColumn464, Me.DataGridViewTextBoxColumn465, Me.DataGridViewTextBoxColumn466, Me.DataGridViewTextBoxColumn467, Me.DataGridViewTextBoxColumn468, Me.DataGridViewTextBoxColumn469, Me.DataGridViewTextBoxColumn470, Me.DataGridViewTextBoxColumn471})
+        Me.MuhDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 40)
+        Me.MuhDersOgretmenDataGridView.Name = "MuhDersOgretmenDataGridView"
+        Me.MuhDersOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhDersOgretmenDataGridView.TabIndex = 1
+        '
+        'DataGridViewTextBoxColumn462
+        '
+        '
+        'DataGridViewTextBoxColumn463
+        '
+        '
+        'DataGridViewTextBoxColumn464
+        '
+        '
+        'DataGridViewTextBoxColumn465
+        '
+        '
+        'DataGridViewTextBoxColumn466
+        '
+        '
+        'DataGridViewTextBoxColumn467
+        '
+        '
+        'DataGridViewTextBoxColumn468
+        '
+        '
+        'DataGridViewTextBoxColumn469
+        '
+        '
+        'DataGridViewTextBoxColumn470
+        '
+        '
+        'DataGridViewTextBoxColumn471
+        '
+        '
+        'MuhDersOgrenciDataGridView
+        '
+        Me.MuhDersOgrenciDataGridView.AllowUserToAddRows = False
+        Me.MuhDersOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MuhDersOgrenciDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn472, Me.DataGridViewTextBoxColumn473, Me.DataGridViewTextBoxColumn474, Me.DataGridViewTextBoxColumn475, Me.DataGridViewTextBoxColumn476, Me.DataGridViewTextBoxColumn477, Me.DataGridViewTextBoxColumn478, Me.DataGridViewTextBoxColumn479, Me.DataGridViewTextBoxColumn480, Me.DataGridViewTextBoxColumn481, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14, Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
+        Me.MuhDersOgrenciDataGridView.Location = New System.Drawing.Point(10, 196)
+        Me.MuhDersOgrenciDataGridView.Name = "MuhDersOgrenciDataGridView"
+        Me.MuhDersOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhDersOgrenciDataGridView.TabIndex = 2
+        '
+        'DataGridViewTextBoxColumn472
+        '
+        '
+        'DataGridViewTextBoxColumn473
+        '
+        '
+        'DataGridViewTextBoxColumn474
+        '
+        '
+        'DataGridViewTextBoxColumn475
+        '
+        '
+        'DataGridViewTextBoxColumn476
+        '
+        '
+        'DataGridViewTextBoxColumn477
+        '
+        '
+        'DataGridViewTextBoxColumn478
+        '
+        '
+        'DataGridViewTextBoxColumn479
+        '
+        '
+        'DataGridViewTextBoxColumn480
+        '
+        '
+        'DataGridViewTextBoxColumn481
+        '
+        '
+        'Column8
+        '
+        '
+        'Column9
+        '
+        '
+        'Column10
+        '
+        '
+        'Column11
+        '
+        '
+        'Column12
+        '
+        '
+        'Column13
+        '
+        '
+        'Column14
+        '
+        '
+        'Column1
+        '
+        '
+        'Column2
+        '
+        '
+        'Column3
+        '
+        '
+        'Column4
+        '
+        '
+        'Column5
+        '
+        '
+        'Column6
+        '
+        '
+        'Column7
+        '
+        '
+        'NotlarBindingSource
+        '
+        Me.NotlarBindingSource.DataMember = "Notlar"
+        Me.NotlarBindingSource.DataSource = Me.Database3DataSet
+        '
+        'NotlarTableAdapter
+        '
+        Me.NotlarTableAdapter.ClearBeforeFill = True
+        '
+        'NotlarDataGridView
+        '
+        Me.NotlarDataGridView.AllowUserToAddRows = False
+        Me.NotlarDataGridView.AutoGenerateColumns = False
+        Me.NotlarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.NotlarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn482, Me.DataGridViewTextBoxColumn483, Me.DataGridViewTextBoxColumn484})
+        Me.NotlarDataGridView.DataSource = Me.NotlarBindingSource
+        Me.NotlarDataGridView.Location = New System.Drawing.Point(436, 196)
+        Me.NotlarDataGridView.Name = "NotlarDataGridView"
+        Me.NotlarDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.NotlarDataGridView.TabIndex = 3
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        '
+        'DataGridViewTextBoxColumn482
+        '
+        '
+        'DataGridViewTextBoxColumn483
+        '
+        '
+        'DataGridViewTextBoxColumn484
+        '
+        '
+        'OdemeTurumuz
+        '
+        Me.OdemeTurumuz.Location = New System.Drawing.Point(862, 196)
+        Me.OdemeTurumuz.Name = "OdemeTurumuz"
+        Me.OdemeTurumuz.Size = New System.Drawing.Size(120, 20)
+        Me.OdemeTurumuz.TabIndex = 4
+        '
+        'IslemGecmisiOgrenciDataGridView
+        '
+        Me.IslemGecmisiOgrenciDataGridView.AllowUserToAddRows = False
+        Me.IslemGecmisiOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.IslemGecmisiOgrenciDataGridView.Location = New System.Drawing.Point(10, 352)
+        Me.IslemGecmisiOgrenciDataGridView.Name = "IslemGecmisiOgrenciDataGridView"
+        Me.IslemGecmisiOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.IslemGecmisiOgrenciDataGridView.TabIndex = 5
+        '
+        'IslemGecmisiOgretmenDataGridView
+        '
+        Me.IslemGecmisiOgretmenDataGridView.AllowUserToAddRows = False
+        Me.IslemGecmisiOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.IslemGecmisiOgretmenDataGridView.Location = New System.Drawing.Point(436, 352)
+        Me.IslemGecmisiOgretmenDataGridView.Name = "IslemGecmisiOgretmenDataGridView"
+        Me.IslemGecmisiOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.IslemGecmisiOgretmenDataGridView.TabIndex = 6
+        '
+        'GrupDersBindingSource
+        '
+        Me.GrupDersBindingSource.DataMember = "GrupDers"
+        Me.GrupDersBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupDersTableAdapter
+        '
+        Me.GrupDersTableAdapter.ClearBeforeFill = True
+        '
+        'GrupDersDataGridView
+        '
+        Me.GrupDersDataGridView.AllowUserToAddRows = False
+        Me.GrupDersDataGridView.AutoGenerateColumns = False
+        Me.GrupDersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupDersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn501, Me.DataGridViewTextBoxColumn502, Me.DataGridViewTextBoxColumn503, Me.DataGridViewTextBoxColumn504, Me.DataGridViewTextBoxColumn505, Me.DataGridViewTextBoxColumn506, Me.DataGridViewTextBoxColumn507, Me.DataGridViewTextBoxColumn508, Me.DataGridViewTextBoxColumn509, Me.DataGridViewTextBoxColumn510, Me.DataGridViewTextBoxColumn511, Me.DataGridViewTextBoxColumn512, Me.DataGridViewTextBoxColumn513})
+        Me.GrupDersDataGridView.DataSource = Me.GrupDersBindingSource
+        Me.GrupDersDataGridView.Location = New System.Drawing.Point(10, 508)
+        Me.GrupDersDataGridView.Name = "GrupDersDataGridView"
+        Me.GrupDersDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.GrupDersDataGridView.TabIndex = 7
+        '
+        'DataGridViewTextBoxColumn501
+        '
+        '
+        'DataGridViewTextBoxColumn502
+        '
+        '
+        'DataGridViewTextBoxColumn503
+        '
+        '
+        'DataGridViewTextBoxColumn504
+        '
+        '
+        'DataGridViewTextBoxColumn505
+        '
+        '
+        'DataGridViewTextBoxColumn506
+        '
+        '
+        'DataGridViewTextBoxColumn507
+        '
+        '
+        'DataGridViewTextBoxColumn508
+        '
+        '
+        'DataGridViewTextBoxColumn509
+        '
+        '
+        'DataGridViewTextBoxColumn510
+        '
+        '
+        'DataGridViewTextBoxColumn511
+        '
+        '
+        'DataGridViewTextBoxColumn512
+        '
+        '
+        'DataGridViewTextBoxColumn513
+        '
+        '
+        'GrupDersOgretmenBindingSource
+        '
+        Me.GrupDersOgretmenBindingSource.DataMember = "GrupDersOgretmen"
+        Me.GrupDersOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupDersOgretmenTableAdapter
+        '
+        Me.GrupDersOgretmenTableAdapter.ClearBeforeFill = True
+        '
+        'GrupDersOgretmenDataGridView
+        '
+        Me.GrupDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.GrupDersOgretmenDataGridView.AutoGenerateColumns = False
+        Me.GrupDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn514, Me.DataGridViewTextBoxColumn515, Me.DataGridViewTextBoxColumn516, Me.DataGridViewTextBoxColumn517, Me.DataGridViewTextBoxColumn518, Me.DataGridViewTextBoxColumn519, Me.DataGridViewTextBoxColumn520, Me.DataGridViewTextBoxColumn521, Me.OgretmenKodu, Me.OgretmenAd, Me.OgretmenSoyad})
+        Me.GrupDersOgretmenDataGridView.DataSource = Me.GrupDersOgretmenBindingSource
+        Me.GrupDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 508)
+        Me.GrupDersOgretmenDataGridView.Name = "GrupDersOgretmenDataGridView"
+        Me.GrupDersOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.GrupDersOgretmenDataGridView.TabIndex = 8
+        '
+        'DataGridViewTextBoxColumn514
+        '
+        '
+        'DataGridViewTextBoxColumn515
+        '
+        '
+        'DataGridViewTextBoxColumn516
+        '
+        '
+        'DataGridViewTextBoxColumn517
+        '
+        '
+        'DataGridViewTextBoxColumn518
+        '
+        '
+        'DataGridViewTextBoxColumn519
+        '
+        '
+        'DataGridViewTextBoxColumn520
+        '
+        '
+        'DataGridViewTextBoxColumn521
+        '
+        '
+        'OgretmenKodu
+        '
+        '
+        'OgretmenAd
+        '
+        '
+        'OgretmenSoyad
+        '
+        '
+        'Label58
+        '
+        Me.Label58.Location = New System.Drawing.Point(862, 508)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(100, 20)
+        Me.Label58.Text = "Label58"
+        Me.Label58.TabIndex = 9
+        '
+        'Label59
+        '
+        Me.Label59.Location = New System.Drawing.Point(10, 664)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(100, 20)
+        Me.Label59.Text = "Label59"
+        Me.Label59.TabIndex = 10
+        '
+        'Label60
+        '
+        Me.Label60.Location = New System.Drawing.Point(116, 664)
+        Me.Label60.Name = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(100, 20)
+        Me.Label60.Text = "Label60"
+        Me.Label60.TabIndex = 11
+        '
+        'Label61
+        '
+        Me.Label61.Location = New System.Drawing.Point(222, 664)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(100, 20)
+        Me.Label61.Text = "Label61"
+        Me.Label61.TabIndex = 12
+        '
+        'Label124
+        '
+        Me.Label124.Location = New System.Drawing.Point(328, 664)
+        Me.Label124.Name = "Label124"
+        Me.Label124.Size = New System.Drawing.Size(100, 20)
+        Me.Label124.Text = "Label124"
+        Me.Label124.TabIndex = 13
+        '
+        'Label132
+        '
+        Me.Label132.Location = New System.Drawing.Point(434, 664)
+        Me.Label132.Name = "Label132"
+        Me.Label132.Size = New System.Drawing.Size(100, 20)
+        Me.Label132.Text = "Label132"
+        Me.Label132.TabIndex = 14
+        '
+        'PictureBox22
+        '
+        Me.PictureBox22.Location = New System.Drawing.Point(540, 664)
+        Me.PictureBox22.Name = "PictureBox22"
+        Me.PictureBox22.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox22.TabIndex = 15
+        '
+        'Database1DataSet
+        '
+        Me.Database1DataSet.DataSetName = "Database1DataSet"
+        Me.Database1DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'IslemGecmisiOgrenciYeniBindingSource
+        '
+        Me.IslemGecmisiOgrenciYeniBindingSource.DataMember = "IslemGecmisiOgrenciYeni"
+        Me.IslemGecmisiOgrenciYeniBindingSource.DataSource = Me.Database1DataSet
+        '
+        'IslemGecmisiOgrenciYeniTableAdapter
+        '
+        Me.IslemGecmisiOgrenciYeniTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager2
+        '
+        '
+        'IslemGecmisiOgretmenYeniTableAdapter
+        '
+        Me.IslemGecmisiOgretmenYeniTableAdapter.ClearBeforeFill = True
+        '
+        'IslemGecmisiOgretmenYeniBindingSource
+        '
+        Me.IslemGecmisiOgretmenYeniBindingSource.DataMember = "IslemGecmisiOgretmenYeni"
+        Me.IslemGecmisiOgretmenYeniBindingSource.DataSource = Me.Database1DataSet
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.Location = New System.Drawing.Point(570, 664)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.TabIndex = 16
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
+        Me.Basligimiz.Name = "Basligimiz"
+        Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
+        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.TabIndex = 17
+        '
+        'Soru
+        '
+        Me.Soru.Location = New System.Drawing.Point(943, 6)
+        Me.Soru.Name = "Soru"
+        Me.Soru.Size = New System.Drawing.Size(17, 17)
+        Me.Soru.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonSoruPasif
+        Me.Soru.TabIndex = 18
+        '
+        'Kapat
+        '
+        Me.Kapat.Location = New System.Drawing.Point(960, 6)
+        Me.Kapat.Name = "Kapat"
+        Me.Kapat.Size = New System.Drawing.Size(17, 17)
+        Me.Kapat.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.TabIndex = 19
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        Me.Baslik_Orta.Size = New System.Drawing.Size(855, 30)
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.Baslik_Orta.TabIndex = 20
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Location = New System.Drawing.Point(897, 2)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        Me.Baslik_Sag.Size = New System.Drawing.Size(100, 30)
+        Me.Baslik_Sag.TabIndex = 21
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 30)
+        Me.Baslik_Sol.TabIndex = 22
+        '
+        'Zaman
+        '
+        Me.Zaman.Location = New System.Drawing.Point(1, 4)
+        Me.Zaman.Name = "Zaman"
+        Me.Zaman.Size = New System.Drawing.Size(250, 16)
+        Me.Zaman.Text = "Zaman"
+        Me.Zaman.TabIndex = 23
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 655)
+        Me.Alt_Sol.Name = "Alt_Sol"
+        Me.Alt_Sol.Size = New System.Drawing.Size(300, 22)
+        Me.Alt_Sol.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.Alt_Sol.TabIndex = 24
+        '
+        'PictureBox7
+        '
+        Me.PictureBox7.Location = New System.Drawing.Point(696, 664)
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox7.TabIndex = 25
+        '
+        'PictureBox8
+        '
+        Me.PictureBox8.Location = New System.Drawing.Point(726, 664)
+        Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox8.TabIndex = 26
+        '
+        'PictureBox9
+        '
+        Me.PictureBox9.Location = New System.Drawing.Point(756, 664)
+        Me.PictureBox9.Name = "PictureBox9"
+        Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox9.TabIndex = 27
+        '
+        'PictureBox14
+        '
+        Me.PictureBox14.Location = New System.Drawing.Point(786, 664)
+        Me.PictureBox14.Name = "PictureBox14"
+        Me.PictureBox14.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox14.TabIndex = 28
+        '
+        'Label131
+        '
+        Me.Label131.Location = New System.Drawing.Point(816, 664)
+        Me.Label131.Name = "Label131"
+        Me.Label131.Size = New System.Drawing.Size(100, 20)
+        Me.Label131.Text = "Label131"
+        Me.Label131.TabIndex = 29
+        '
+        'PictureBox15
+        '
+        Me.PictureBox15.Location = New System.Drawing.Point(922, 664)
+        Me.PictureBox15.Name = "PictureBox15"
+        Me.PictureBox15.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox15.TabIndex = 30
+        '
+        'PictureBox16
+        '
+        Me.PictureBox16.Location = New System.Drawing.Point(952, 664)
+        Me.PictureBox16.Name = "PictureBox16"
+        Me.PictureBox16.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox16.TabIndex = 31
+        '
+        'PictureBox17
+        '
+        Me.PictureBox17.Location = New System.Drawing.Point(10, 694)
+        Me.PictureBox17.Name = "PictureBox17"
+        Me.PictureBox17.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox17.TabIndex = 32
+        '
+        'Panel4
+        '
+        Me.Panel4.Location = New System.Drawing.Point(40, 694)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(200, 100)
+        Me.Panel4.TabIndex = 33
+        '
+        'Label142
+        '
+        Me.Label142.Location = New System.Drawing.Point(246, 694)
+        Me.Label142.Name = "Label142"
+        Me.Label142.Size = New System.Drawing.Size(100, 20)
+        Me.Label142.Text = "Label142"
+        Me.Label142.TabIndex = 34
+        '
+        'Label141
+        '
+        Me.Label141.Location = New System.Drawing.Point(352, 694)
+        Me.Label141.Name = "Label141"
+        Me.Label141.Size = New System.Drawing.Size(100, 20)
+        Me.Label141.Text = "Label141"
+        Me.Label141.TabIndex = 35
+        '
+        'Label137
+        '
+        Me.Label137.Location = New System.Drawing.Point(458, 694)
+        Me.Label137.Name = "Label137"
+        Me.Label137.Size = New System.Drawing.Size(100, 20)
+        Me.Label137.Text = "Label137"
+        Me.Label137.TabIndex = 36
+        '
+        'Label136
+        '
+        Me.Label136.Location = New System.Drawing.Point(564, 694)
+        Me.Label136.Name = "Label136"
+        Me.Label136.Size = New System.Drawing.Size(100, 20)
+        Me.Label136.Text = "Label136"
+        Me.Label136.TabIndex = 37
+        '
+        'PictureBox4
+        '
+        Me.PictureBox4.Location = New System.Drawing.Point(670, 694)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox4.TabIndex = 38
+        '
+        'PictureBox5
+        '
+        Me.PictureBox5.Location = New System.Drawing.Point(700, 694)
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox5.TabIndex = 39
+        '
+        'PictureBox6
+        '
+        Me.PictureBox6.Location = New System.Drawing.Point(730, 694)
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox6.TabIndex = 40
+        '
+        'PictureBox13
+        '
+        Me.PictureBox13.Location = New System.Drawing.Point(760, 694)
+        Me.PictureBox13.Name = "PictureBox13"
+        Me.PictureBox13.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox13.TabIndex = 41
+        '
+        'Label130
+        '
+        Me.Label130.Location = New System.Drawing.Point(790, 694)
+        Me.Label130.Name = "Label130"
+        Me.Label130.Size = New System.Drawing.Size(100, 20)
+        Me.Label130.Text = "Label130"
+        Me.Label130.TabIndex = 42
+        '
+        'PictureBox18
+        '
+        Me.PictureBox18.Location = New System.Drawing.Point(896, 694)
+        Me.PictureBox18.Name = "PictureBox18"
+        Me.PictureBox18.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox18.TabIndex = 43
+        '
+        'PictureBox19
+        '
+        Me.PictureBox19.Location = New System.Drawing.Point(926, 694)
+        Me.PictureBox19.Name = "PictureBox19"
+        Me.PictureBox19.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox19.TabIndex = 44
+        '
+        'PictureBox20
+        '
+        Me.PictureBox20.Location = New System.Drawing.Point(956, 694)
+        Me.PictureBox20.Name = "PictureBox20"
+        Me.PictureBox20.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox20.TabIndex = 45
+        '
+        'Panel6
+        '
+        Me.Panel6.Location = New System.Drawing.Point(10, 800)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(200, 100)
+        Me.Panel6.TabIndex = 46
+        '
+        'Label143
+        '
+        Me.Label143.Location = New System.Drawing.Point(216, 800)
+        Me.Label143.Name = "Label143"
+        Me.Label143.Size = New System.Drawing.Size(100, 20)
+        Me.Label143.Text = "Label143"
+        Me.Label143.TabIndex = 47
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New System.Drawing.Point(322, 800)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox1.TabIndex = 48
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Location = New System.Drawing.Point(352, 800)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox2.TabIndex = 49
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Location = New System.Drawing.Point(382, 800)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox3.TabIndex = 50
+        '
+        'PictureBox21
+        '
+        Me.PictureBox21.Location = New System.Drawing.Point(412, 800)
+        Me.PictureBox21.Name = "PictureBox21"
+        Me.PictureBox21.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox21.TabIndex = 51
+        '
+        'Label123
+        '
+        Me.Label123.Location = New System.Drawing.Point(442, 800)
+        Me.Label123.Name = "Label123"
+        Me.Label123.Size = New System.Drawing.Size(100, 20)
+        Me.Label123.Text = "Label123"
+        Me.Label123.TabIndex = 52
+        '
+        'PictureBox23
+        '
+        Me.PictureBox23.Location = New System.Drawing.Point(548, 800)
+        Me.PictureBox23.Name = "PictureBox23"
+        Me.PictureBox23.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox23.TabIndex = 53
+        '
+        'PictureBox24
+        '
+        Me.PictureBox24.Location = New System.Drawing.Point(578, 800)
+        Me.PictureBox24.Name = "PictureBox24"
+        Me.PictureBox24.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox24.TabIndex = 54
+        '
+        'PictureBox25
+        '
+        Me.PictureBox25.Location = New System.Drawing.Point(608, 800)
+        Me.PictureBox25.Name = "PictureBox25"
+        Me.PictureBox25.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox25.TabIndex = 55
+        '
+        'Panel5
+        '
+        Me.Panel5.Location = New System.Drawing.Point(638, 800)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(200, 100)
+        Me.Panel5.TabIndex = 56
+        '
+        'PictureBox10
+        '
+        Me.PictureBox10.Location = New System.Drawing.Point(844, 800)
+        Me.PictureBox10.Name = "PictureBox10"
+        Me.PictureBox10.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox10.TabIndex = 57
+        '
+        'PictureBox11
+        '
+        Me.PictureBox11.Location = New System.Drawing.Point(874, 800)
+        Me.PictureBox11.Name = "PictureBox11"
+        Me.PictureBox11.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox11.TabIndex = 58
+        '
+        'PictureBox12
+        '
+        Me.PictureBox12.Location = New System.Drawing.Point(904, 800)
+        Me.PictureBox12.Name = "PictureBox12"
+        Me.PictureBox12.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox12.TabIndex = 59
+        '
+        'PictureBox26
+        '
+        Me.PictureBox26.Location = New System.Drawing.Point(934, 800)
+        Me.PictureBox26.Name = "PictureBox26"
+        Me.PictureBox26.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox26.TabIndex = 60
+        '
+        'Label133
+        '
+        Me.Label133.Location = New System.Drawing.Point(10, 906)
+        Me.Label133.Name = "Label133"
+        Me.Label133.Size = New System.Drawing.Size(100, 20)
+        Me.Label133.Text = "Label133"
+        Me.Label133.TabIndex = 61
+        '
+        'PictureBox27
+        '
+        Me.PictureBox27.Location = New System.Drawing.Point(116, 906)
+        Me.PictureBox27.Name = "PictureBox27"
+        Me.PictureBox27.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox27.TabIndex = 62
+        '
+        'PictureBox28
+        '
+        Me.PictureBox28.Location = New System.Drawing.Point(146, 906)
+        Me.PictureBox28.Name = "PictureBox28"
+        Me.PictureBox28.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox28.TabIndex = 63
+        '
+        'PictureBox29
+        '
+        Me.PictureBox29.Location = New System.Drawing.Point(176, 906)
+        Me.PictureBox29.Name = "PictureBox29"
+        Me.PictureBox29.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox29.TabIndex = 64
+        '
+        'Panel1
+        '
+        Me.Panel1.Location = New System.Drawing.Point(206, 906)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(200, 100)
+        Me.Panel1.TabIndex = 65
+        '
+        'BilgilerDataGridView
+        '
+        Me.BilgilerDataGridView.AllowUserToAddRows = False
+        Me.BilgilerDataGridView.AutoGenerateColumns = False
+        Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(328, 2366)
+        Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
+        Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.BilgilerDataGridView.TabIndex = 66
+        '
+        'BilgilerTableAdapter
+        '
+        Me.BilgilerTableAdapter.ClearBeforeFill = True
+        '
+        'DersKapatmaOgrDataGridView
+        '
+        Me.DersKapatmaOgrDataGridView.AllowUserToAddRows = False
+        Me.DersKapatmaOgrDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(10, 2522)
+        Me.DersKapatmaOgrDataGridView.Name = "DersKapatmaOgrDataGridView"
+        Me.DersKapatmaOgrDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.DersKapatmaOgrDataGridView.TabIndex = 67
+        '
+        'DersKapatmaOgrTableAdapter
+        '
+        Me.DersKapatmaOgrTableAdapter.ClearBeforeFill = True
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(436, 2522)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(100, 20)
+        Me.Label1.Text = "Label1"
+        Me.Label1.TabIndex = 68
+        '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(542, 2522)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(100, 20)
+        Me.Label9.Text = "Label9"
+        Me.Label9.TabIndex = 69
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(648, 2522)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(100, 20)
+        Me.Label10.Text = "Label10"
+        Me.Label10.TabIndex = 70
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(754, 2522)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(100, 20)
+        Me.Label13.Text = "Label13"
+        Me.Label13.TabIndex = 71
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(860, 2522)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(100, 20)
+        Me.Label14.Text = "Label14"
+        Me.Label14.TabIndex = 72
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(10, 2678)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(100, 20)
+        Me.Label16.Text = "Label16"
+        Me.Label16.TabIndex = 73
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(116, 2678)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(100, 20)
+        Me.Label17.Text = "Label17"
+        Me.Label17.TabIndex = 74
+        '
+        'Label18
+        '
+        Me.Label18.Location = New System.Drawing.Point(222, 2678)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(100, 20)
+        Me.Label18.Text = "Label18"
+        Me.Label18.TabIndex = 75
+        '
+        'Label21
+        '
+        Me.Label21.Location = New System.Drawing.Point(328, 2678)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(100, 20)
+        Me.Label21.Text = "Label21"
+        Me.Label21.TabIndex = 76
+        '
+        'Label22
+        '
+        Me.Label22.Location = New System.Drawing.Point(434, 2678)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(100, 20)
+        Me.Label22.Text = "Label22"
+        Me.Label22.TabIndex = 77
+        '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(540, 2678)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(100, 20)
+        Me.Label23.Text = "Label23"
+        Me.Label23.TabIndex = 78
+        '
+        'Label24
+        '
+        Me.Label24.Location = New System.Drawing.Point(646, 2678)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(100, 20)
+        Me.Label24.Text = "Label24"
+        Me.Label24.TabIndex = 79
+        '
+        'Label25
+        '
+        Me.Label25.Location = New System.Drawing.Point(752, 2678)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(100, 20)
+        Me.Label25.Text = "Label25"
+        Me.Label25.TabIndex = 80
+        '
+        'Label26
+        '
+        Me.Label26.Location = New System.Drawing.Point(858, 2678)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(100, 20)
+        Me.Label26.Text = "Label26"
+        Me.Label26.TabIndex = 81
+        '
+        'Label27
+        '
+        Me.Label27.Location = New System.Drawing.Point(10, 2704)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(100, 20)
+        Me.Label27.Text = "Label27"
+        Me.Label27.TabIndex = 82
+        '
+        'Label28
+        '
+        Me.Label28.Location = New System.Drawing.Point(116, 2704)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(100, 20)
+        Me.Label28.Text = "Label28"
+        Me.Label28.TabIndex = 83
+        '
+        'Label29
+        '
+        Me.Label29.Location = New System.Drawing.Point(222, 2704)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(100, 20)
+        Me.Label29.Text = "Label29"
+        Me.Label29.TabIndex = 84
+        '
+        'Label30
+        '
+        Me.Label30.Location = New System.Drawing.Point(328, 2704)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(100, 20)
+        Me.Label30.Text = "Label30"
+        Me.Label30.TabIndex = 85
+        '
+        'Label31
+        '
+        Me.Label31.Location = New System.Drawing.Point(434, 2704)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(100, 20)
+        Me.Label31.Text = "Label31"
+        Me.Label31.TabIndex = 86
+        '
+        'Label32
+        '
+        Me.Label32.Location = New System.Drawing.Point(540, 2704)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(100, 20)
+        Me.Label32.Text = "Label32"
+        Me.Label32.TabIndex = 87
+        '
+        'Label33
+        '
+        Me.Label33.Location = New System.Drawing.Point(646, 2704)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(100, 20)
+        Me.Label33.Text = "Label33"
+        Me.Label33.TabIndex = 88
+        '
+        'Label34
+        '
+        Me.Label34.Location = New System.Drawing.Point(752, 2704)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(100, 20)
+        Me.Label34.Text = "Label34"
+        Me.Label34.TabIndex = 89
+        '
+        'Label35
+        '
+        Me.Label35.Location = New System.Drawing.Point(858, 2704)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(100, 20)
+        Me.Label35.Text = "Label35"
+        Me.Label35.TabIndex = 90
+        '
+        'Label36
+        '
+        Me.Label36.Location = New System.Drawing.Point(10, 2730)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Text = "Label36"
+        Me.Label36.TabIndex = 91
+        '
+        'Label37
+        '
+        Me.Label37.Location = New System.Drawing.Point(116, 2730)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(100, 20)
+        Me.Label37.Text = "Label37"
+        Me.Label37.TabIndex = 92
+        '
+        'Label38
+        '
+        Me.Label38.Location = New System.Drawing.Point(222, 2730)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(100, 20)
+        Me.Label38.Text = "Label38"
+        Me.Label38.TabIndex = 93
+        '
+        'Label39
+        '
+        Me.Label39.Location = New System.Drawing.Point(328, 2730)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(100, 20)
+        Me.Label39.Text = "Label39"
+        Me.Label39.TabIndex = 94
+        '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(434, 2730)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(100, 20)
+        Me.Label40.Text = "Label40"
+        Me.Label40.TabIndex = 95
+        '
+        'Label41
+        '
+        Me.Label41.Location = New System.Drawing.Point(540, 2730)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(100, 20)
+        Me.Label41.Text = "Label41"
+        Me.Label41.TabIndex = 96
+        '
+        'Label42
+        '
+        Me.Label42.Location = New System.Drawing.Point(646, 2730)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(100, 20)
+        Me.Label42.Text = "Label42"
+        Me.Label42.TabIndex = 97
+        '
+        'Label43
+        '
+        Me.Label43.Location = New System.Drawing.Point(752, 2730)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(100, 20)
+        Me.Label43.Text = "Label43"
+        Me.Label43.TabIndex = 98
+        '
+        'Label44
+        '
+        Me.Label44.Location = New System.Drawing.Point(858, 2730)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(100, 20)
+        Me.Label44.Text = "Label44"
+        Me.Label44.TabIndex = 99
+        '
+        'Label45
+        '
+        Me.Label45.Location = New System.Drawing.Point(10, 2756)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(100, 20)
+        Me.Label45.Text = "Label45"
+        Me.Label45.TabIndex = 100
+        '
+        'Label46
+        '
+        Me.Label46.Location = New System.Drawing.Point(116, 2756)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(100, 20)
+        Me.Label46.Text = "Label46"
+        Me.Label46.TabIndex = 101
+        '
+        'Label47
+        '
+        Me.Label47.Location = New System.Drawing.Point(222, 2756)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(100, 20)
+        Me.Label47.Text = "Label47"
+        Me.Label47.TabIndex = 102
+        '
+        'Label48
+        '
+        Me.Label48.Location = New System.Drawing.Point(328, 2756)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(100, 20)
+        Me.Label48.Text = "Label48"
+        Me.Label48.TabIndex = 103
+        '
+        'Label49
+        '
+        Me.Label49.Location = New System.Drawing.Point(434, 2756)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(100, 20)
+        Me.Label49.Text = "Label49"
+        Me.Label49.TabIndex = 104
+        '
+        'Label50
+        '
+        Me.Label50.Location = New System.Drawing.Point(540, 2756)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(100, 20)
+        Me.Label50.Text = "Label50"
+        Me.Label50.TabIndex = 105
+        '
+        'Label51
+        '
+        Me.Label51.Location = New System.Drawing.Point(646, 2756)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(100, 20)
+        Me.Label51.Text = "Label51"
+        Me.Label51.TabIndex = 106
+        '
+        'Label52
+        '
+        Me.Label52.Location = New System.Drawing.Point(752, 2756)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(100, 20)
+        Me.Label52.Text = "Label52"
+        Me.Label52.TabIndex = 107
+        '
+        'Label53
+        '
+        Me.Label53.Location = New System.Drawing.Point(858, 2756)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(100, 20)
+        Me.Label53.Text = "Label53"
+        Me.Label53.TabIndex = 108
+        '
+        'Label54
+        '
+        Me.Label54.Location = New System.Drawing.Point(10, 2782)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(100, 20)
+        Me.Label54.Text = "Label54"
+        Me.Label54.TabIndex = 109
+        '
+        'Label55
+        '
+        Me.Label55.Location = New System.Drawing.Point(116, 2782)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(100, 20)
+        Me.Label55.Text = "Label55"
+        Me.Label55.TabIndex = 110
+        '
+        'Label67
+        '
+        Me.Label67.Location = New System.Drawing.Point(222, 2782)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(100, 20)
+        Me.Label67.Text = "Label67"
+        Me.Label67.TabIndex = 111
+        '
+        'Label70
+        '
+        Me.Label70.Location = New System.Drawing.Point(328, 2782)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(100, 20)
+        Me.Label70.Text = "Label70"
+        Me.Label70.TabIndex = 112
+        '
+        'Label71
+        '
+        Me.Label71.Location = New System.Drawing.Point(434, 2782)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(100, 20)
+        Me.Label71.Text = "Label71"
+        Me.Label71.TabIndex = 113
+        '
+        'Label72
+        '
+        Me.Label72.Location = New System.Drawing.Point(540, 2782)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(100, 20)
+        Me.Label72.Text = "Label72"
+        Me.Label72.TabIndex = 114
+        '
+        'Label73
+        '
+        Me.Label73.Location = New System.Drawing.Point(646, 2782)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(100, 20)
+        Me.Label73.Text = "Label73"
+        Me.Label73.TabIndex = 115
+        '
+        'Label74
+        '
+        Me.Label74.Location = New System.Drawing.Point(752, 2782)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(100, 20)
+        Me.Label74.Text = "Label74"
+        Me.Label74.TabIndex = 116
+        '
+        'Label75
+        '
+        Me.Label75.Location = New System.Drawing.Point(858, 2782)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(100, 20)
+        Me.Label75.Text = "Label75"
+        Me.Label75.TabIndex = 117
+        '
+        'Label76
+        '
+        Me.Label76.Location = New System.Drawing.Point(10, 2808)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(100, 20)
+        Me.Label76.Text = "Label76"
+        Me.Label76.TabIndex = 118
+        '
+        'Label77
+        '
+        Me.Label77.Location = New System.Drawing.Point(116, 2808)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(100, 20)
+        Me.Label77.Text = "Label77"
+        Me.Label77.TabIndex = 119
+        '
+        'Label78
+        '
+        Me.Label78.Location = New System.Drawing.Point(222, 2808)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(100, 20)
+        Me.Label78.Text = "Label78"
+        Me.Label78.TabIndex = 120
+        '
+        'Label79
+        '
+        Me.Label79.Location = New System.Drawing.Point(328, 2808)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(100, 20)
+        Me.Label79.Text = "Label79"
+        Me.Label79.TabIndex = 121
+        '
+        'Label80
+        '
+        Me.Label80.Location = New System.Drawing.Point(434, 2808)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(100, 20)
+        Me.Label80.Text = "Label80"
+        Me.Label80.TabIndex = 122
+        '
+        'Label81
+        '
+        Me.Label81.Location = New System.Drawing.Point(540, 2808)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(100, 20)
+        Me.Label81.Text = "Label81"
+        Me.Label81.TabIndex = 123
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(646, 2808)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(100, 20)
+        Me.Label82.Text = "Label82"
+        Me.Label82.TabIndex = 124
+        '
+        'Label83
+        '
+        Me.Label83.Location = New System.Drawing.Point(752, 2808)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(100, 20)
+        Me.Label83.Text = "Label83"
+        Me.Label83.TabIndex = 125
+        '
+        'Label84
+        '
+        Me.Label84.Location = New System.Drawing.Point(858, 2808)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(100, 20)
+        Me.Label84.Text = "Label84"
+        Me.Label84.TabIndex = 126
+        '
+        'Label85
+        '
+        Me.Label85.Location = New System.Drawing.Point(10, 2834)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Size = New System.Drawing.Size(100, 20)
+        Me.Label85.Text = "Label85"
+        Me.Label85.TabIndex = 127
+        '
+        'Label86
+        '
+        Me.Label86.Location = New System.Drawing.Point(116, 2834)
+        Me.Label86.Name = "Label86"
+        Me.Label86.Size = New System.Drawing.Size(100, 20)
+        Me.Label86.Text = "Label86"
+        Me.Label86.TabIndex = 128
+        '
+        'Label87
+        '
+        Me.Label87.Location = New System.Drawing.Point(222, 2834)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(100, 20)
+        Me.Label87.Text = "Label87"
+        Me.Label87.TabIndex = 129
+        '
+        'Label88
+        '
+        Me.Label88.Location = New System.Drawing.Point(328, 2834)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(100, 20)
+        Me.Label88.Text = "Label88"
+        Me.Label88.TabIndex = 130
+        '
+        'Label89
+        '
+        Me.Label89.Location = New System.Drawing.Point(434, 2834)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(100, 20)
+        Me.Label89.Text = "Label89"
+        Me.Label89.TabIndex = 131
+        '
+        'Label90
+        '
+        Me.Label90.Location = New System.Drawing.Point(540, 2834)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(100, 20)
+        Me.Label90.Text = "Label90"
+        Me.Label90.TabIndex = 132
+        '
+        'Label91
+        '
+        Me.Label91.Location = New System.Drawing.Point(646, 2834)
+        Me.Label91.Name = "Label91"
+        Me.Label91.Size = New System.Drawing.Size(100, 20)
+        Me.Label91.Text = "Label91"
+        Me.Label91.TabIndex = 133
+        '
+        'Label92
+        '
+        Me.Label92.Location = New System.Drawing.Point(752, 2834)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(100, 20)
+        Me.Label92.Text = "Label92"
+        Me.Label92.TabIndex = 134
+        '
+        'Label93
+        '
+        Me.Label93.Location = New System.Drawing.Point(858, 2834)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(100, 20)
+        Me.Label93.Text = "Label93"
+        Me.Label93.TabIndex = 135
+        '
+        'Label94
+        '
+        Me.Label94.Location = New System.Drawing.Point(10, 2860)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(100, 20)
+        Me.Label94.Text = "Label94"
+        Me.Label94.TabIndex = 136
+        '
+        'Label95
+        '
+        Me.Label95.Location = New System.Drawing.Point(116, 2860)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(100, 20)
+        Me.Label95.Text = "Label95"
+        Me.Label95.TabIndex = 137
+        '
+        'Label96
+        '
+        Me.Label96.Location = New System.Drawing.Point(222, 2860)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(100, 20)
+        Me.Label96.Text = "Label96"
+        Me.Label96.TabIndex = 138
+        '
+        'Label97
+        '
+        Me.Label97.Location = New System.Drawing.Point(328, 2860)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(100, 20)
+        Me.Label97.Text = "Label97"
+        Me.Label97.TabIndex = 139
+        '
+        'Label98
+        '
+        Me.Label98.Location = New System.Drawing.Point(434, 2860)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(100, 20)
+        Me.Label98.Text = "Label98"
+        Me.Label98.TabIndex = 140
+        '
+        'Label99
+        '
+        Me.Label99.Location = New System.Drawing.Point(540, 2860)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(100, 20)
+        Me.Label99.Text = "Label99"
+        Me.Label99.TabIndex = 141
+        '
+        'Label100
+        '
+        Me.Label100.Location = New System.Drawing.Point(646, 2860)
+        Me.Label100.Name = "Label100"
+        Me.Label100.Size = New System.Drawing.Size(100, 20)
+        Me.Label100.Text = "Label100"
+        Me.Label100.TabIndex = 142
+        '
+        'Label101
+        '
+        Me.Label101.Location = New System.Drawing.Point(752, 2860)
+        Me.Label101.Name = "Label101"
+        Me.Label101.Size = New System.Drawing.Size(100, 20)
+        Me.Label101.Text = "Label101"
+        Me.Label101.TabIndex = 143
+        '
+        'Label102
+        '
+        Me.Label102.Location = New System.Drawing.Point(858, 2860)
+        Me.Label102.Name = "Label102"
+        Me.Label102.Size = New System.Drawing.Size(100, 20)
+        Me.Label102.Text = "Label102"
+        Me.Label102.TabIndex = 144
+        '
+        'Label103
+        '
+        Me.Label103.Location = New System.Drawing.Point(10, 2886)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(100, 20)
+        Me.Label103.Text = "Label103"
+        Me.Label103.TabIndex = 145
+        '
+        'Label104
+        '
+        Me.Label104.Location = New System.Drawing.Point(116, 2886)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(100, 20)
+        Me.Label104.Text = "Label104"
+        Me.Label104.TabIndex = 146
+        '
+        'Label105
+        '
+        Me.Label105.Location = New System.Drawing.Point(222, 2886)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Size = New System.Drawing.Size(100, 20)
+        Me.Label105.Text = "Label105"
+        Me.Label105.TabIndex = 147
+        '
+        'Label106
+        '
+        Me.Label106.Location = New System.Drawing.Point(328, 2886)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(100, 20)
+        Me.Label106.Text = "Label106"
+        Me.Label106.TabIndex = 148
+        '
+        'Label107
+        '
+        Me.Label107.Location = New System.Drawing.Point(434, 2886)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(100, 20)
+        Me.Label107.Text = "Label107"
+        Me.Label107.TabIndex = 149
+        '
+        'Label108
+        '
+        Me.Label108.Location = New System.Drawing.Point(540, 2886)
+        Me.Label108.Name = "Label108"
+        Me.Label108.Size = New System.Drawing.Size(100, 20)
+        Me.Label108.Text = "Label108"
+        Me.Label108.TabIndex = 150
+        '
+        'Label109
+        '
+        Me.Label109.Location = New System.Drawing.Point(646, 2886)
+        Me.Label109.Name = "Label109"
+        Me.Label109.Size = New System.Drawing.Size(100, 20)
+        Me.Label109.Text = "Label109"
+        Me.Label109.TabIndex = 151
+        '
+        'Label110
+        '
+        Me.Label110.Location = New System.Drawing.Point(752, 2886)
+        Me.Label110.Name = "Label110"
+        Me.Label110.Size = New System.Drawing.Size(100, 20)
+        Me.Label110.Text = "Label110"
+        Me.Label110.TabIndex = 152
+        '
+        'Label111
+        '
+        Me.Label111.Location = New System.Drawing.Point(858, 2886)
+        Me.Label111.Name = "Label111"
+        Me.Label111.Size = New System.Drawing.Size(100, 20)
+        Me.Label111.Text = "Label111"
+        Me.Label111.TabIndex = 153
+        '
+        'Label112
+        '
+        Me.Label112.Location = New System.Drawing.Point(10, 2912)
+        Me.Label112.Name = "Label112"
+        Me.Label112.Size = New System.Drawing.Size(100, 20)
+        Me.Label112.Text = "Label112"
+        Me.Label112.TabIndex = 154
+        '
+        'Label113
+        '
+        Me.Label113.Location = New System.Drawing.Point(116, 2912)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Size = New System.Drawing.Size(100, 20)
+        Me.Label113.Text = "Label113"
+        Me.Label113.TabIndex = 155
+        '
+        'Label114
+        '
+        Me.Label114.Location = New System.Drawing.Point(222, 2912)
+        Me.Label114.Name = "Label114"
+        Me.Label114.Size = New System.Drawing.Size(100, 20)
+        Me.Label114.Text = "Label114"
+        Me.Label114.TabIndex = 156
+        '
+        'Label115
+        '
+        Me.Label115.Location = New System.Drawing.Point(328, 2912)
+        Me.Label115.Name = "Label115"
+        Me.Label115.Size = New System.Drawing.Size(100, 20)
+        Me.Label115.Text = "Label115"
+        Me.Label115.TabIndex = 157
+        '
+        'Label116
+        '
+        Me.Label116.Location = New System.Drawing.Point(434, 2912)
+        Me.Label116.Name = "Label116"
+        Me.Label116.Size = New System.Drawing.Size(100, 20)
+        Me.Label116.Text = "Label116"
+        Me.Label116.TabIndex = 158
+        '
+        'Label117
+        '
+        Me.Label117.Location = New System.Drawing.Point(540, 2912)
+        Me.Label117.Name = "Label117"
+        Me.Label117.Size = New System.Drawing.Size(100, 20)
+        Me.Label117.Text = "Label117"
+        Me.Label117.TabIndex = 159
+        '
+        'Label118
+        '
+        Me.Label118.Location = New System.Drawing.Point(646, 2912)
+        Me.Label118.Name = "Label118"
+        Me.Label118.Size = New System.Drawing.Size(100, 20)
+        Me.Label118.Text = "Label118"
+        Me.Label118.TabIndex = 160
+        '
+        'Label119
+        '
+        Me.Label119.Location = New System.Drawing.Point(752, 2912)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(100, 20)
+        Me.Label119.Text = "Label119"
+        Me.Label119.TabIndex = 161
+        '
+        'Label120
+        '
+        Me.Label120.Location = New System.Drawing.Point(858, 2912)
+        Me.Label120.Name = "Label120"
+        Me.Label120.Size = New System.Drawing.Size(100, 20)
+        Me.Label120.Text = "Label120"
+        Me.Label120.TabIndex = 162
+        '
+        'Label121
+        '
+        Me.Label121.Location = New System.Drawing.Point(10, 2938)
+        Me.Label121.Name = "Label121"
+        Me.Label121.Size = New System.Drawing.Size(100, 20)
+        Me.Label121.Text = "Label121"
+        Me.Label121.TabIndex = 163
+        '
+        'Label122
+        '
+        Me.Label122.Location = New System.Drawing.Point(116, 2938)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(100, 20)
+        Me.Label122.Text = "Label122"
+        Me.Label122.TabIndex = 164
+        '
+        'MuhDersOgrenciTableAdapter
+        '
+        Me.MuhDersOgrenciTableAdapter.ClearBeforeFill = True
+        '
+        'MuhDersOgretmenTableAdapter
+        '
+        Me.MuhDersOgretmenTableAdapter.ClearBeforeFill = True
+        '
+        'OgrencilerTableAdapter1
+        '
+        Me.OgrencilerTableAdapter1.ClearBeforeFill = True
+        '
+        'OgretmenlerTableAdapter1
+        '
+        Me.OgretmenlerTableAdapter1.ClearBeforeFill = True
+        '
+        'Panel3
+        '
+        Me.Panel3.Location = New System.Drawing.Point(222, 2938)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(200, 100)
+        Me.Panel3.TabIndex = 165
+        '
+        'Panel8
+        '
+        Me.Panel8.Location = New System.Drawing.Point(428, 2938)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(200, 100)
+        Me.Panel8.TabIndex = 166
+        '
+        'SaatlerTableAdapter1
+        '
+        Me.SaatlerTableAdapter1.ClearBeforeFill = True
+        '
+        'Database2DataSet
+        '
+        Me.Database2DataSet.DataSetName = "Database2DataSet"
+        Me.Database2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BilgilerBindingSource
+        '
+        Me.BilgilerBindingSource.DataMember = "Bilgiler"
+        Me.BilgilerBindingSource.DataSource = Me.Database2DataSet
+        '
+        'OgrtKurumaGelen
+        '
+        Me.OgrtKurumaGelen.Location = New System.Drawing.Point(634, 2938)
+        Me.OgrtKurumaGelen.Name = "OgrtKurumaGelen"
+        Me.OgrtKurumaGelen.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtKurumaGelen.TabIndex = 167
+        '
+        'OgrtOgretmeneVerilecek
+        '
+        Me.OgrtOgretmeneVerilecek.Location = New System.Drawing.Point(760, 2938)
+        Me.OgrtOgretmeneVerilecek.Name = "OgrtOgretmeneVerilecek"
+        Me.OgrtOgretmeneVerilecek.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtOgretmeneVerilecek.TabIndex = 168
+        '
+        'OgrAldigiDersSayisi
+        '
+        Me.OgrAldigiDersSayisi.Location = New System.Drawing.Point(10, 3044)
+        Me.OgrAldigiDersSayisi.Name = "OgrAldigiDersSayisi"
+        Me.OgrAldigiDersSayisi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrAldigiDersSayisi.TabIndex = 169
+        '
+        'OgrIleriTarihDersSiniri
+        '
+        Me.OgrIleriTarihDersSiniri.Location = New System.Drawing.Point(136, 3044)
+        Me.OgrIleriTarihDersSiniri.Name = "OgrIleriTarihDersSiniri"
+        Me.OgrIleriTarihDersSiniri.Size = New System.Drawing.Size(120, 20)
+        Me.OgrIleriTarihDersSiniri.TabIndex = 170
+        '
+        'Label138
+        '
+        Me.Label138.Location = New System.Drawing.Point(262, 1584)
+        Me.Label138.Name = "Label138"
+        Me.Label138.Size = New System.Drawing.Size(100, 20)
+        Me.Label138.Text = "Label138"
+        Me.Label138.TabIndex = 171
+        '
+        'Label135
+        '
+        Me.Label135.Location = New System.Drawing.Point(368, 1584)
+        Me.Label135.Name = "Label135"
+        Me.Label135.Size = New System.Drawing.Size(100, 20)
+        Me.Label135.Text = "Label135"
+        Me.Label135.TabIndex = 172
+        '
+        'Label134
+        '
+        Me.Label134.Location = New System.Drawing.Point(474, 1584)
+        Me.Label134.Name = "Label134"
+        Me.Label134.Size = New System.Drawing.Size(100, 20)
+        Me.Label134.Text = "Label134"
+        Me.Label134.TabIndex = 173
+        '
+        'Label139
+        '
+        Me.Label139.Location = New System.Drawing.Point(580, 1584)
+        Me.Label139.Name = "Label139"
+        Me.Label139.Size = New System.Drawing.Size(100, 20)
+        Me.Label139.Text = "Label139"
+        Me.Label139.TabIndex = 174
+        '
+        'Label140
+        '
+        Me.Label140.Location = New System.Drawing.Point(686, 1584)
+        Me.Label140.Name = "Label140"
+        Me.Label140.Size = New System.Drawing.Size(100, 20)
+        Me.Label140.Text = "Label140"
+        Me.Label140.TabIndex = 175
+        '
+        'Label144
+        '
+        Me.Label144.Location = New System.Drawing.Point(792, 1584)
+        Me.Label144.Name = "Label144"
+        Me.Label144.Size = New System.Drawing.Size(100, 20)
+        Me.Label144.Text = "Label144"
+        Me.Label144.TabIndex = 176
+        '
+        'Panel2
+        '
+        Me.Panel2.Location = New System.Drawing.Point(10, 1610)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(200, 100)
+        Me.Panel2.TabIndex = 177
+        '
+        'Panel10
+        '
+        Me.Panel10.Location = New System.Drawing.Point(216, 1610)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(200, 100)
+        Me.Panel10.TabIndex = 178
+        '
+        'Label145
+        '
+        Me.Label145.Location = New System.Drawing.Point(422, 1610)
+        Me.Label145.Name = "Label145"
+        Me.Label145.Size = New System.Drawing.Size(100, 20)
+        Me.Label145.Text = "Label145"
+        Me.Label145.TabIndex = 179
+        '
+        'DataGridView
+        '
+        Me.DataGridView.AllowUserToAddRows = False
+        Me.DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView.Location = New System.Drawing.Point(528, 1610)
+        Me.DataGridView.Name = "DataGridView"
+        Me.DataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView.TabIndex = 180
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(10, 1766)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(100, 20)
+        Me.Label2.Text = "Label2"
+        Me.Label2.TabIndex = 181
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(116, 1766)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(100, 20)
+        Me.Label8.Text = "Label8"
+        Me.Label8.TabIndex = 182
+        '
+        'Label7
+        '
+        Me.Label7.Location = New System.Drawing.Point(222, 1766)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(100, 20)
+        Me.Label7.Text = "Label7"
+        Me.Label7.TabIndex = 183
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(328, 1766)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(100, 20)
+        Me.Label6.Text = "Label6"
+        Me.Label6.TabIndex = 184
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(434, 1766)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(100, 20)
+        Me.Label5.Text = "Label5"
+        Me.Label5.TabIndex = 185
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(540, 1766)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(100, 20)
+        Me.Label4.Text = "Label4"
+        Me.Label4.TabIndex = 186
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(646, 1766)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(100, 20)
+        Me.Label3.Text = "Label3"
+        Me.Label3.TabIndex = 187
+        '
+        'SaatlerDataGridView
+        '
+        Me.SaatlerDataGridView.AllowUserToAddRows = False
+        Me.SaatlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.SaatlerDataGridView.Location = New System.Drawing.Point(10, 1792)
+        Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
+        Me.SaatlerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.SaatlerDataGridView.TabIndex = 188
+        '
+        'DerslerBindingSource
+        '
+        Me.DerslerBindingSource.DataMember = "Dersler"
+        Me.DerslerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'DerslerDataGridView
+        '
+        Me.DerslerDataGridView.AllowUserToAddRows = False
+        Me.DerslerDataGridView.AutoGenerateColumns = False
+        Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
+        Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 1792)
+        Me.DerslerDataGridView.Name = "DerslerDataGridView"
+        Me.DerslerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.DerslerDataGridView.TabIndex = 189
+        '
+        'Database3DataSet
+        '
+        Me.Database3DataSet.DataSetName = "Database3DataSet"
+        Me.Database3DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DerslerTableAdapter1
+        '
+        Me.DerslerTableAdapter1.ClearBeforeFill = True
+        '
+        'DersKapatmaTableAdapter1
+        '
+        Me.DersKapatmaTableAdapter1.ClearBeforeFill = True
+        '
+        'DersKapatmaDataGridView
+        '
+        Me.DersKapatmaDataGridView.AllowUserToAddRows = False
+        Me.DersKapatmaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DersKapatmaDataGridView.Location = New System.Drawing.Point(10, 1948)
+        Me.DersKapatmaDataGridView.Name = "DersKapatmaDataGridView"
+        Me.DersKapatmaDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.DersKapatmaDataGridView.TabIndex = 190
+        '
+        'OgrtKodu
+        '
+        Me.OgrtKodu.Location = New System.Drawing.Point(436, 1948)
+        Me.OgrtKodu.Name = "OgrtKodu"
+        Me.OgrtKodu.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtKodu.TabIndex = 191
+        '
+        'Label20
+        '
+        Me.Label20.Location = New System.Drawing.Point(562, 1948)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(100, 20)
+        Me.Label20.Text = "Label20"
+        Me.Label20.TabIndex = 192
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(668, 1948)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(100, 20)
+        Me.Label19.Text = "Label19"
+        Me.Label19.TabIndex = 193
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 2104)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.TabIndex = 194
+        '
+        'OgrNumara
+        '
+        Me.OgrNumara.Location = New System.Drawing.Point(436, 2104)
+        Me.OgrNumara.Name = "OgrNumara"
+        Me.OgrNumara.Size = New System.Drawing.Size(120, 20)
+        Me.OgrNumara.TabIndex = 195
+        '
+        'OgrSinifi
+        '
+        Me.OgrSinifi.Location = New System.Drawing.Point(562, 2104)
+        Me.OgrSinifi.Name = "OgrSinifi"
+        Me.OgrSinifi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrSinifi.TabIndex = 196
+        '
+        'OgrSoyadi
+        '
+        Me.OgrSoyadi.Location = New System.Drawing.Point(688, 2104)
+        Me.OgrSoyadi.Name = "OgrSoyadi"
+        Me.OgrSoyadi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrSoyadi.TabIndex = 197
+        '
+        'OgrAdi
+        '
+        Me.OgrAdi.Location = New System.Drawing.Point(814, 2104)
+        Me.OgrAdi.Name = "OgrAdi"
+        Me.OgrAdi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrAdi.TabIndex = 198
+        '
+        'OgrtSoyadi
+        '
+        Me.OgrtSoyadi.Location = New System.Drawing.Point(10, 2260)
+        Me.OgrtSoyadi.Name = "OgrtSoyadi"
+        Me.OgrtSoyadi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtSoyadi.TabIndex = 199
+        '
+        'OgrtAdi
+        '
+        Me.OgrtAdi.Location = New System.Drawing.Point(136, 2260)
+        Me.OgrtAdi.Name = "OgrtAdi"
+        Me.OgrtAdi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtAdi.TabIndex = 200
+        '
+        'OgrCezaBaslangic
+        '
+        Me.OgrCezaBaslangic.Location = New System.Drawing.Point(262, 2260)
+        Me.OgrCezaBaslangic.Name = "OgrCezaBaslangic"
+        Me.OgrCezaBaslangic.Size = New System.Drawing.Size(130, 20)
+        Me.OgrCezaBaslangic.TabIndex = 201
+        '
+        'OgrCezaBitis
+        '
+        Me.OgrCezaBitis.Location = New System.Drawing.Point(398, 2260)
+        Me.OgrCezaBitis.Name = "OgrCezaBitis"
+        Me.OgrCezaBitis.Size = New System.Drawing.Size(130, 20)
+        Me.OgrCezaBitis.TabIndex = 202
+        '
+        'Panel9
+        '
+        Me.Panel9.Location = New System.Drawing.Point(534, 2260)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(200, 100)
+        Me.Panel9.TabIndex = 203
+        '
+        'OgrKalanDersHakki
+        '
+        Me.OgrKalanDersHakki.Location = New System.Drawing.Point(740, 2260)
+        Me.OgrKalanDersHakki.Name = "OgrKalanDersHakki"
+        Me.OgrKalanDersHakki.Size = New System.Drawing.Size(120, 20)
+        Me.OgrKalanDersHakki.TabIndex = 204
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(866, 2260)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(100, 20)
+        Me.Label15.Text = "Label15"
+        Me.Label15.TabIndex = 205
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(10, 2366)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(100, 20)
+        Me.Label12.Text = "Label12"
+        Me.Label12.TabIndex = 206
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(116, 2366)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(100, 20)
+        Me.Label11.Text = "Label11"
+        Me.Label11.TabIndex = 207
+        '
+        'Label69
+        '
+        Me.Label69.Location = New System.Drawing.Point(222, 2366)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(100, 20)
+        Me.Label69.Text = "Label69"
+        Me.Label69.TabIndex = 208
+        '
+        'BilgilerDataGridView
+        '
+        Me.BilgilerDataGridView.AllowUserToAddRows = False
+        Me.BilgilerDataGridView.AutoGenerateColumns = False
+        Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(328, 2366)
+        Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
+        Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.BilgilerDataGridView.TabIndex = 66
+        '
+        'BilgilerTableAdapter
+        '
+        Me.BilgilerTableAdapter.ClearBeforeFill = True
+        '
+        'DersKapatmaOgrDataGridView
+        '
+        Me.DersKapatmaOgrDataGridView.AllowUserToAddRows = False
+        Me.DersKapatmaOgrDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(10, 2522)
+        Me.DersKapatmaOgrDataGridView.Name = "DersKapatmaOgrDataGridView"
+        Me.DersKapatmaOgrDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.DersKapatmaOgrDataGridView.TabIndex = 67
+        '
+        'DersKapatmaOgrTableAdapter
+        '
+        Me.DersKapatmaOgrTableAdapter.ClearBeforeFill = True
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(436, 2522)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(100, 20)
+        Me.Label1.Text = "Label1"
+        Me.Label1.TabIndex = 68
+        '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(542, 2522)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(100, 20)
+        Me.Label9.Text = "Label9"
+        Me.Label9.TabIndex = 69
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(648, 2522)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(100, 20)
+        Me.Label10.Text = "Label10"
+        Me.Label10.TabIndex = 70
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(754, 2522)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(100, 20)
+        Me.Label13.Text = "Label13"
+        Me.Label13.TabIndex = 71
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(860, 2522)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(100, 20)
+        Me.Label14.Text = "Label14"
+        Me.Label14.TabIndex = 72
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(10, 2678)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(100, 20)
+        Me.Label16.Text = "Label16"
+        Me.Label16.TabIndex = 73
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(116, 2678)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(100, 20)
+        Me.Label17.Text = "Label17"
+        Me.Label17.TabIndex = 74
+        '
+        'Label18
+        '
+        Me.Label18.Location = New System.Drawing.Point(222, 2678)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(100, 20)
+        Me.Label18.Text = "Label18"
+        Me.Label18.TabIndex = 75
+        '
+        'Label21
+        '
+        Me.Label21.Location = New System.Drawing.Point(328, 2678)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(100, 20)
+        Me.Label21.Text = "Label21"
+        Me.Label21.TabIndex = 76
+        '
+        'Label22
+        '
+        Me.Label22.Location = New System.Drawing.Point(434, 2678)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(100, 20)
+        Me.Label22.Text = "Label22"
+        Me.Label22.TabIndex = 77
+        '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(540, 2678)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(100, 20)
+        Me.Label23.Text = "Label23"
+        Me.Label23.TabIndex = 78
+        '
+        'Label24
+        '
+        Me.Label24.Location = New System.Drawing.Point(646, 2678)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(100, 20)
+        Me.Label24.Text = "Label24"
+        Me.Label24.TabIndex = 79
+        '
+        'Label25
+        '
+        Me.Label25.Location = New System.Drawing.Point(752, 2678)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(100, 20)
+        Me.Label25.Text = "Label25"
+        Me.Label25.TabIndex = 80
+        '
+        'Label26
+        '
+        Me.Label26.Location = New System.Drawing.Point(858, 2678)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(100, 20)
+        Me.Label26.Text = "Label26"
+        Me.Label26.TabIndex = 81
+        '
+        'Label27
+        '
+        Me.Label27.Location = New System.Drawing.Point(10, 2704)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(100, 20)
+        Me.Label27.Text = "Label27"
+        Me.Label27.TabIndex = 82
+        '
+        'Label28
+        '
+        Me.Label28.Location = New System.Drawing.Point(116, 2704)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(100, 20)
+        Me.Label28.Text = "Label28"
+        Me.Label28.TabIndex = 83
+        '
+        'Label29
+        '
+        Me.Label29.Location = New System.Drawing.Point(222, 2704)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(100, 20)
+        Me.Label29.Text = "Label29"
+        Me.Label29.TabIndex = 84
+        '
+        'Label30
+        '
+        Me.Label30.Location = New System.Drawing.Point(328, 2704)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(100, 20)
+        Me.Label30.Text = "Label30"
+        Me.Label30.TabIndex = 85
+        '
+        'Label31
+        '
+        Me.Label31.Location = New System.Drawing.Point(434, 2704)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(100, 20)
+        Me.Label31.Text = "Label31"
+        Me.Label31.TabIndex = 86
+        '
+        'Label32
+        '
+        Me.Label32.Location = New System.Drawing.Point(540, 2704)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(100, 20)
+        Me.Label32.Text = "Label32"
+        Me.Label32.TabIndex = 87
+        '
+        'Label33
+        '
+        Me.Label33.Location = New System.Drawing.Point(646, 2704)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(100, 20)
+        Me.Label33.Text = "Label33"
+        Me.Label33.TabIndex = 88
+        '
+        'Label34
+        '
+        Me.Label34.Location = New System.Drawing.Point(752, 2704)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(100, 20)
+        Me.Label34.Text = "Label34"
+        Me.Label34.TabIndex = 89
+        '
+        'Label35
+        '
+        Me.Label35.Location = New System.Drawing.Point(858, 2704)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(100, 20)
+        Me.Label35.Text = "Label35"
+        Me.Label35.TabIndex = 90
+        '
+        'Label36
+        '
+        Me.Label36.Location = New System.Drawing.Point(10, 2730)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Text = "Label36"
+        Me.Label36.TabIndex = 91
+        '
+        'Label37
+        '
+        Me.Label37.Location = New System.Drawing.Point(116, 2730)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(100, 20)
+        Me.Label37.Text = "Label37"
+        Me.Label37.TabIndex = 92
+        '
+        'Label38
+        '
+        Me.Label38.Location = New System.Drawing.Point(222, 2730)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(100, 20)
+        Me.Label38.Text = "Label38"
+        Me.Label38.TabIndex = 93
+        '
+        'Label39
+        '
+        Me.Label39.Location = New System.Drawing.Point(328, 2730)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(100, 20)
+        Me.Label39.Text = "Label39"
+        Me.Label39.TabIndex = 94
+        '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(434, 2730)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(100, 20)
+        Me.Label40.Text = "Label40"
+        Me.Label40.TabIndex = 95
+        '
+        'Label41
+        '
+        Me.Label41.Location = New System.Drawing.Point(540, 2730)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(100, 20)
+        Me.Label41.Text = "Label41"
+        Me.Label41.TabIndex = 96
+        '
+        'Label42
+        '
+        Me.Label42.Location = New System.Drawing.Point(646, 2730)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(100, 20)
+        Me.Label42.Text = "Label42"
+        Me.Label42.TabIndex = 97
+        '
+        'Label43
+        '
+        Me.Label43.Location = New System.Drawing.Point(752, 2730)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(100, 20)
+        Me.Label43.Text = "Label43"
+        Me.Label43.TabIndex = 98
+        '
+        'Label44
+        '
+        Me.Label44.Location = New System.Drawing.Point(858, 2730)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(100, 20)
+        Me.Label44.Text = "Label44"
+        Me.Label44.TabIndex = 99
+        '
+        'Label45
+        '
+        Me.Label45.Location = New System.Drawing.Point(10, 2756)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(100, 20)
+        Me.Label45.Text = "Label45"
+        Me.Label45.TabIndex = 100
+        '
+        'Label46
+        '
+        Me.Label46.Location = New System.Drawing.Point(116, 2756)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(100, 20)
+        Me.Label46.Text = "Label46"
+        Me.Label46.TabIndex = 101
+        '
+        'Label47
+        '
+        Me.Label47.Location = New System.Drawing.Point(222, 2756)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(100, 20)
+        Me.Label47.Text = "Label47"
+        Me.Label47.TabIndex = 102
+        '
+        'Label48
+        '
+        Me.Label48.Location = New System.Drawing.Point(328, 2756)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(100, 20)
+        Me.Label48.Text = "Label48"
+        Me.Label48.TabIndex = 103
+        '
+        'Label49
+        '
+        Me.Label49.Location = New System.Drawing.Point(434, 2756)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(100, 20)
+        Me.Label49.Text = "Label49"
+        Me.Label49.TabIndex = 104
+        '
+        'Label50
+        '
+        Me.Label50.Location = New System.Drawing.Point(540, 2756)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(100, 20)
+        Me.Label50.Text = "Label50"
+        Me.Label50.TabIndex = 105
+        '
+        'Label51
+        '
+        Me.Label51.Location = New System.Drawing.Point(646, 2756)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(100, 20)
+        Me.Label51.Text = "Label51"
+        Me.Label51.TabIndex = 106
+        '
+        'Label52
+        '
+        Me.Label52.Location = New System.Drawing.Point(752, 2756)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(100, 20)
+        Me.Label52.Text = "Label52"
+        Me.Label52.TabIndex = 107
+        '
+        'Label53
+        '
+        Me.Label53.Location = New System.Drawing.Point(858, 2756)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(100, 20)
+        Me.Label53.Text = "Label53"
+        Me.Label53.TabIndex = 108
+        '
+        'Label54
+        '
+        Me.Label54.Location = New System.Drawing.Point(10, 2782)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(100, 20)
+        Me.Label54.Text = "Label54"
+        Me.Label54.TabIndex = 109
+        '
+        'Label55
+        '
+        Me.Label55.Location = New System.Drawing.Point(116, 2782)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(100, 20)
+        Me.Label55.Text = "Label55"
+        Me.Label55.TabIndex = 110
+        '
+        'Label67
+        '
+        Me.Label67.Location = New System.Drawing.Point(222, 2782)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(100, 20)
+        Me.Label67.Text = "Label67"
+        Me.Label67.TabIndex = 111
+        '
+        'Label70
+        '
+        Me.Label70.Location = New System.Drawing.Point(328, 2782)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(100, 20)
+        Me.Label70.Text = "Label70"
+        Me.Label70.TabIndex = 112
+        '
+        'Label71
+        '
+        Me.Label71.Location = New System.Drawing.Point(434, 2782)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(100, 20)
+        Me.Label71.Text = "Label71"
+        Me.Label71.TabIndex = 113
+        '
+        'Label72
+        '
+        Me.Label72.Location = New System.Drawing.Point(540, 2782)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(100, 20)
+        Me.Label72.Text = "Label72"
+        Me.Label72.TabIndex = 114
+        '
+        'Label73
+        '
+        Me.Label73.Location = New System.Drawing.Point(646, 2782)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(100, 20)
+        Me.Label73.Text = "Label73"
+        Me.Label73.TabIndex = 115
+        '
+        'Label74
+        '
+        Me.Label74.Location = New System.Drawing.Point(752, 2782)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(100, 20)
+        Me.Label74.Text = "Label74"
+        Me.Label74.TabIndex = 116
+        '
+        'Label75
+        '
+        Me.Label75.Location = New System.Drawing.Point(858, 2782)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(100, 20)
+        Me.Label75.Text = "Label75"
+        Me.Label75.TabIndex = 117
+        '
+        'Label76
+        '
+        Me.Label76.Location = New System.Drawing.Point(10, 2808)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(100, 20)
+        Me.Label76.Text = "Label76"
+        Me.Label76.TabIndex = 118
+        '
+        'Label77
+        '
+        Me.Label77.Location = New System.Drawing.Point(116, 2808)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(100, 20)
+        Me.Label77.Text = "Label77"
+        Me.Label77.TabIndex = 119
+        '
+        'Label78
+        '
+        Me.Label78.Location = New System.Drawing.Point(222, 2808)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(100, 20)
+        Me.Label78.Text = "Label78"
+        Me.Label78.TabIndex = 120
+        '
+        'Label79
+        '
+        Me.Label79.Location = New System.Drawing.Point(328, 2808)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(100, 20)
+        Me.Label79.Text = "Label79"
+        Me.Label79.TabIndex = 121
+        '
+        'Label80
+        '
+        Me.Label80.Location = New System.Drawing.Point(434, 2808)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(100, 20)
+        Me.Label80.Text = "Label80"
+        Me.Label80.TabIndex = 122
+        '
+        'Label81
+        '
+        Me.Label81.Location = New System.Drawing.Point(540, 2808)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(100, 20)
+        Me.Label81.Text = "Label81"
+        Me.Label81.TabIndex = 123
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(646, 2808)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(100, 20)
+        Me.Label82.Text = "Label82"
+        Me.Label82.TabIndex = 124
+        '
+        'Label83
+        '
+        Me.Label83.Location = New System.Drawing.Point(752, 2808)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(100, 20)
+        Me.Label83.Text = "Label83"
+        Me.Label83.TabIndex = 125
+        '
+        'Label84
+        '
+        Me.Label84.Location = New System.Drawing.Point(858, 2808)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(100, 20)
+        Me.Label84.Text = "Label84"
+        Me.Label84.TabIndex = 126
+        '
+        'Label85
+        '
+        Me.Label85.Location = New System.Drawing.Point(10, 2834)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Size = New System.Drawing.Size(100, 20)
+        Me.Label85.Text = "Label85"
+        Me.Label85.TabIndex = 127
+        '
+        'Label86
+        '
+        Me.Label86.Location = New System.Drawing.Point(116, 2834)
+        Me.Label86.Name = "Label86"
+        Me.Label86.Size = New System.Drawing.Size(100, 20)
+        Me.Label86.Text = "Label86"
+        Me.Label86.TabIndex = 128
+        '
+        'Label87
+        '
+        Me.Label87.Location = New System.Drawing.Point(222, 2834)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(100, 20)
+        Me.Label87.Text = "Label87"
+        Me.Label87.TabIndex = 129
+        '
+        'Label88
+        '
+        Me.Label88.Location = New System.Drawing.Point(328, 2834)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(100, 20)
+        Me.Label88.Text = "Label88"
+        Me.Label88.TabIndex = 130
+        '
+        'Label89
+        '
+        Me.Label89.Location = New System.Drawing.Point(434, 2834)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(100, 20)
+        Me.Label89.Text = "Label89"
+        Me.Label89.TabIndex = 131
+        '
+        'Label90
+        '
+        Me.Label90.Location = New System.Drawing.Point(540, 2834)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(100, 20)
+        Me.Label90.Text = "Label90"
+        Me.Label90.TabIndex = 132
+        '
+        'Label91
+        '
+        Me.Label91.Location = New System.Drawing.Point(646, 2834)
+        Me.Label91.Name = "Label91"
+        Me.Label91.Size = New System.Drawing.Size(100, 20)
+        Me.Label91.Text = "Label91"
+        Me.Label91.TabIndex = 133
+        '
+        'Label92
+        '
+        Me.Label92.Location = New System.Drawing.Point(752, 2834)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(100, 20)
+        Me.Label92.Text = "Label92"
+        Me.Label92.TabIndex = 134
+        '
+        'Label93
+        '
+        Me.Label93.Location = New System.Drawing.Point(858, 2834)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(100, 20)
+        Me.Label93.Text = "Label93"
+        Me.Label93.TabIndex = 135
+        '
+        'Label94
+        '
+        Me.Label94.Location = New System.Drawing.Point(10, 2860)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(100, 20)
+        Me.Label94.Text = "Label94"
+        Me.Label94.TabIndex = 136
+        '
+        'Label95
+        '
+        Me.Label95.Location = New System.Drawing.Point(116, 2860)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(100, 20)
+        Me.Label95.Text = "Label95"
+        Me.Label95.TabIndex = 137
+        '
+        'Label96
+        '
+        Me.Label96.Location = New System.Drawing.Point(222, 2860)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(100, 20)
+        Me.Label96.Text = "Label96"
+        Me.Label96.TabIndex = 138
+        '
+        'Label97
+        '
+        Me.Label97.Location = New System.Drawing.Point(328, 2860)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(100, 20)
+        Me.Label97.Text = "Label97"
+        Me.Label97.TabIndex = 139
+        '
+        'Label98
+        '
+        Me.Label98.Location = New System.Drawing.Point(434, 2860)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(100, 20)
+        Me.Label98.Text = "Label98"
+        Me.Label98.TabIndex = 140
+        '
+        'Label99
+        '
+        Me.Label99.Location = New System.Drawing.Point(540, 2860)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(100, 20)
+        Me.Label99.Text = "Label99"
+        Me.Label99.TabIndex = 141
+        '
+        'Label100
+        '
+        Me.Label100.Location = New System.Drawing.Point(646, 2860)
+        Me.Label100.Name = "Label100"
+        Me.Label100.Size = New System.Drawing.Size(100, 20)
+        Me.Label100.Text = "Label100"
+        Me.Label100.TabIndex = 142
+        '
+        'Label101
+        '
+        Me.Label101.Location = New System.Drawing.Point(752, 2860)
+        Me.Label101.Name = "Label101"
+        Me.Label101.Size = New System.Drawing.Size(100, 20)
+        Me.Label101.Text = "Label101"
+        Me.Label101.TabIndex = 143
+        '
+        'Label102
+        '
+        Me.Label102.Location = New System.Drawing.Point(858, 2860)
+        Me.Label102.Name = "Label102"
+        Me.Label102.Size = New System.Drawing.Size(100, 20)
+        Me.Label102.Text = "Label102"
+        Me.Label102.TabIndex = 144
+        '
+        'Label103
+        '
+        Me.Label103.Location = New System.Drawing.Point(10, 2886)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(100, 20)
+        Me.Label103.Text = "Label103"
+        Me.Label103.TabIndex = 145
+        '
+        'Label104
+        '
+        Me.Label104.Location = New System.Drawing.Point(116, 2886)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(100, 20)
+        Me.Label104.Text = "Label104"
+        Me.Label104.TabIndex = 146
+        '
+        'Label105
+        '
+        Me.Label105.Location = New System.Drawing.Point(222, 2886)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Size = New System.Drawing.Size(100, 20)
+        Me.Label105.Text = "Label105"
+        Me.Label105.TabIndex = 147
+        '
+        'Label106
+        '
+        Me.Label106.Location = New System.Drawing.Point(328, 2886)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(100, 20)
+        Me.Label106.Text = "Label106"
+        Me.Label106.TabIndex = 148
+        '
+        'Label107
+        '
+        Me.Label107.Location = New System.Drawing.Point(434, 2886)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(100, 20)
+        Me.Label107.Text = "Label107"
+        Me.Label107.TabIndex = 149
+        '
+        'Label108
+        '
+        Me.Label108.Location = New System.Drawing.Point(540, 2886)
+        Me.Label108.Name = "Label108"
+        Me.Label108.Size = New System.Drawing.Size(100, 20)
+        Me.Label108.Text = "Label108"
+        Me.Label108.TabIndex = 150
+        '
+        'Label109
+        '
+        Me.Label109.Location = New System.Drawing.Point(646, 2886)
+        Me.Label109.Name = "Label109"
+        Me.Label109.Size = New System.Drawing.Size(100, 20)
+        Me.Label109.Text = "Label109"
+        Me.Label109.TabIndex = 151
+        '
+        'Label110
+        '
+        Me.Label110.Location = New System.Drawing.Point(752, 2886)
+        Me.Label110.Name = "Label110"
+        Me.Label110.Size = New System.Drawing.Size(100, 20)
+        Me.Label110.Text = "Label110"
+        Me.Label110.TabIndex = 152
+        '
+        'Label111
+        '
+        Me.Label111.Location = New System.Drawing.Point(858, 2886)
+        Me.Label111.Name = "Label111"
+        Me.Label111.Size = New System.Drawing.Size(100, 20)
+        Me.Label111.Text = "Label111"
+        Me.Label111.TabIndex = 153
+        '
+        'Label112
+        '
+        Me.Label112.Location = New System.Drawing.Point(10, 2912)
+        Me.Label112.Name = "Label112"
+        Me.Label112.Size = New System.Drawing.Size(100, 20)
+        Me.Label112.Text = "Label112"
+        Me.Label112.TabIndex = 154
+        '
+        'Label113
+        '
+        Me.Label113.Location = New System.Drawing.Point(116, 2912)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Size = New System.Drawing.Size(100, 20)
+        Me.Label113.Text = "Label113"
+        Me.Label113.TabIndex = 155
+        '
+        'Label114
+        '
+        Me.Label114.Location = New System.Drawing.Point(222, 2912)
+        Me.Label114.Name = "Label114"
+        Me.Label114.Size = New System.Drawing.Size(100, 20)
+        Me.Label114.Text = "Label114"
+        Me.Label114.TabIndex = 156
+        '
+        'Label115
+        '
+        Me.Label115.Location = New System.Drawing.Point(328, 2912)
+        Me.Label115.Name = "Label115"
+        Me.Label115.Size = New System.Drawing.Size(100, 20)
+        Me.Label115.Text = "Label115"
+        Me.Label115.TabIndex = 157
+        '
+        'Label116
+        '
+        Me.Label116.Location = New System.Drawing.Point(434, 2912)
+        Me.Label116.Name = "Label116"
+        Me.Label116.Size = New System.Drawing.Size(100, 20)
+        Me.Label116.Text = "Label116"
+        Me.Label116.TabIndex = 158
+        '
+        'Label117
+        '
+        Me.Label117.Location = New System.Drawing.Point(540, 2912)
+        Me.Label117.Name = "Label117"
+        Me.Label117.Size = New System.Drawing.Size(100, 20)
+        Me.Label117.Text = "Label117"
+        Me.Label117.TabIndex = 159
+        '
+        'Label118
+        '
+        Me.Label118.Location = New System.Drawing.Point(646, 2912)
+        Me.Label118.Name = "Label118"
+        Me.Label118.Size = New System.Drawing.Size(100, 20)
+        Me.Label118.Text = "Label118"
+        Me.Label118.TabIndex = 160
+        '
+        'Label119
+        '
+        Me.Label119.Location = New System.Drawing.Point(752, 2912)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(100, 20)
+        Me.Label119.Text = "Label119"
+        Me.Label119.TabIndex = 161
+        '
+        'Label120
+        '
+        Me.Label120.Location = New System.Drawing.Point(858, 2912)
+        Me.Label120.Name = "Label120"
+        Me.Label120.Size = New System.Drawing.Size(100, 20)
+        Me.Label120.Text = "Label120"
+        Me.Label120.TabIndex = 162
+        '
+        'Label121
+        '
+        Me.Label121.Location = New System.Drawing.Point(10, 2938)
+        Me.Label121.Name = "Label121"
+        Me.Label121.Size = New System.Drawing.Size(100, 20)
+        Me.Label121.Text = "Label121"
+        Me.Label121.TabIndex = 163
+        '
+        'Label122
+        '
+        Me.Label122.Location = New System.Drawing.Point(116, 2938)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(100, 20)
+        Me.Label122.Text = "Label122"
+        Me.Label122.TabIndex = 164
+        '
+        'MuhDersOgrenciTableAdapter
+        '
+        Me.MuhDersOgrenciTableAdapter.ClearBeforeFill = True
+        '
+        'MuhDersOgretmenTableAdapter
+        '
+        Me.MuhDersOgretmenTableAdapter.ClearBeforeFill = True
+        '
+        'OgrencilerTableAdapter1
+        '
+        Me.OgrencilerTableAdapter1.ClearBeforeFill = True
+        '
+        'OgretmenlerTableAdapter1
+        '
+        Me.OgretmenlerTableAdapter1.ClearBeforeFill = True
+        '
+        'Panel3
+        '
+        Me.Panel3.Location = New System.Drawing.Point(222, 2938)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(200, 100)
+        Me.Panel3.TabIndex = 165
+        '
+        'Panel8
+        '
+        Me.Panel8.Location = New System.Drawing.Point(428, 2938)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(200, 100)
+        Me.Panel8.TabIndex = 166
+        '
+        'SaatlerTableAdapter1
+        '
+        Me.SaatlerTableAdapter1.ClearBeforeFill = True
+        '
+        'Database2DataSet
+        '
+        Me.Database2DataSet.DataSetName = "Database2DataSet"
+        Me.Database2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BilgilerBindingSource
+        '
+        Me.BilgilerBindingSource.DataMember = "Bilgiler"
+        Me.BilgilerBindingSource.DataSource = Me.Database2DataSet
+        '
+        'OgrtKurumaGelen
+        '
+        Me.OgrtKurumaGelen.Location = New System.Drawing.Point(634, 2938)
+        Me.OgrtKurumaGelen.Name = "OgrtKurumaGelen"
+        Me.OgrtKurumaGelen.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtKurumaGelen.TabIndex = 167
+        '
+        'OgrtOgretmeneVerilecek
+        '
+        Me.OgrtOgretmeneVerilecek.Location = New System.Drawing.Point(760, 2938)
+        Me.OgrtOgretmeneVerilecek.Name = "OgrtOgretmeneVerilecek"
+        Me.OgrtOgretmeneVerilecek.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtOgretmeneVerilecek.TabIndex = 168
+        '
+        'OgrAldigiDersSayisi
+        '
+        Me.OgrAldigiDersSayisi.Location = New System.Drawing.Point(10, 3044)
+        Me.OgrAldigiDersSayisi.Name = "OgrAldigiDersSayisi"
+        Me.OgrAldigiDersSayisi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrAldigiDersSayisi.TabIndex = 169
+        '
+        'OgrIleriTarihDersSiniri
+        '
+        Me.OgrIleriTarihDersSiniri.Location = New System.Drawing.Point(136, 3044)
+        Me.OgrIleriTarihDersSiniri.Name = "OgrIleriTarihDersSiniri"
+        Me.OgrIleriTarihDersSiniri.Size = New System.Drawing.Size(120, 20)
+        Me.OgrIleriTarihDersSiniri.TabIndex = 170
+        '
+        'DataGridViewTextBoxColumn459
+        '
+        Me.DataGridViewTextBoxColumn459.HeaderText = "DataGridViewTextBoxColumn459"
+        Me.DataGridViewTextBoxColumn459.Name = "DataGridViewTextBoxColumn459"
+        '
+        'DataGridViewTextBoxColumn460
+        '
+        Me.DataGridViewTextBoxColumn460.HeaderText = "DataGridViewTextBoxColumn460"
+        Me.DataGridViewTextBoxColumn460.Name = "DataGridViewTextBoxColumn460"
+        '
+        'DataGridViewTextBoxColumn461
+        '
+        Me.DataGridViewTextBoxColumn461.HeaderText = "DataGridViewTextBoxColumn461"
+        Me.DataGridViewTextBoxColumn461.Name = "DataGridViewTextBoxColumn461"
+        '
+        'DataGridViewTextBoxColumn462
+        '
+        Me.DataGridViewTextBoxColumn462.HeaderText = "DataGridViewTextBoxColumn462"
+        Me.DataGridViewTextBoxColumn462.Name = "DataGridViewTextBoxColumn462"
+        '
+        'DataGridViewTextBoxColumn463
+        '
+        Me.DataGridViewTextBoxColumn463.HeaderText = "DataGridViewTextBoxColumn463"
+        Me.DataGridViewTextBoxColumn463.Name = "DataGridViewTextBoxColumn463"
+        '
+        'DataGridViewTextBoxColumn464
+        '
+        Me.DataGridViewTextBoxColumn464.HeaderText = "DataGridViewTextBoxColumn464"
+        Me.DataGridViewTextBoxColumn464.Name = "DataGridViewTextBoxColumn464"
+        '
+        'DataGridViewTextBoxColumn465
+        '
+        Me.DataGridViewTextBoxColumn465.HeaderText = "DataGridViewTextBoxColumn465"
+        Me.DataGridViewTextBoxColumn465.Name = "DataGridViewTextBoxColumn465"
+        '
+        'DataGridViewTextBoxColumn466
+        '
+        Me.DataGridViewTextBoxColumn466.HeaderText = "DataGridViewTextBoxColumn466"
+        Me.DataGridViewTextBoxColumn466.Name = "DataGridViewTextBoxColumn466"
+        '
+        'DataGridViewTextBoxColumn467
+        '
+        Me.DataGridViewTextBoxColumn467.HeaderText = "DataGridViewTextBoxColumn467"
+        Me.DataGridViewTextBoxColumn467.Name = "DataGridViewTextBoxColumn467"
+        '
+        'DataGridViewTextBoxColumn468
+        '
+        Me.DataGridViewTextBoxColumn468.HeaderText = "DataGridViewTextBoxColumn468"
+        Me.DataGridViewTextBoxColumn468.Name = "DataGridViewTextBoxColumn468"
+        '
+        'DataGridViewTextBoxColumn469
+        '
+        Me.DataGridViewTextBoxColumn469.HeaderText = "DataGridViewTextBoxColumn469"
+        Me.DataGridViewTextBoxColumn469.Name = "DataGridViewTextBoxColumn469"
+        '
+        'DataGridViewTextBoxColumn470
+        '
+        Me.DataGridViewTextBoxColumn470.HeaderText = "DataGridViewTextBoxColumn470"
+        Me.DataGridViewTextBoxColumn470.Name = "DataGridViewTextBoxColumn470"
+        '
+        'DataGridViewTextBoxColumn471
+        '
+        Me.DataGridViewTextBoxColumn471.HeaderText = "DataGridViewTextBoxColumn471"
+        Me.DataGridViewTextBoxColumn471.Name = "DataGridViewTextBoxColumn471"
+        '
+        'DataGridViewTextBoxColumn472
+        '
+        Me.DataGridViewTextBoxColumn472.HeaderText = "DataGridViewTextBoxColumn472"
+        Me.DataGridViewTextBoxColumn472.Name = "DataGridViewTextBoxColumn472"
+        '
+        'DataGridViewTextBoxColumn473
+        '
+        Me.DataGridViewTextBoxColumn473.HeaderText = "DataGridViewTextBoxColumn473"
+        Me.DataGridViewTextBoxColumn473.Name = "DataGridViewTextBoxColumn473"
+        '
+        'DataGridViewTextBoxColumn474
+        '
+        Me.DataGridViewTextBoxColumn474.HeaderText = "DataGridViewTextBoxColumn474"
+        Me.DataGridViewTextBoxColumn474.Name = "DataGridViewTextBoxColumn474"
+        '
+        'DataGridViewTextBoxColumn475
+        '
+        Me.DataGridViewTextBoxColumn475.HeaderText = "DataGridViewTextBoxColumn475"
+        Me.DataGridViewTextBoxColumn475.Name = "DataGridViewTextBoxColumn475"
+        '
+        'DataGridViewTextBoxColumn476
+        '
+        Me.DataGridViewTextBoxColumn476.HeaderText = "DataGridViewTextBoxColumn476"
+        Me.DataGridViewTextBoxColumn476.Name = "DataGridViewTextBoxColumn476"
+        '
+        'DataGridViewTextBoxColumn477
+        '
+        Me.DataGridViewTextBoxColumn477.HeaderText = "DataGridViewTextBoxColumn477"
+        Me.DataGridViewTextBoxColumn477.Name = "DataGridViewTextBoxColumn477"
+        '
+        'DataGridViewTextBoxColumn478
+        '
+        Me.DataGridViewTextBoxColumn478.HeaderText = "DataGridViewTextBoxColumn478"
+        Me.DataGridViewTextBoxColumn478.Name = "DataGridViewTextBoxColumn478"
+        '
+        'DataGridViewTextBoxColumn479
+        '
+        Me.DataGridViewTextBoxColumn479.HeaderText = "DataGridViewTextBoxColumn479"
+        Me.DataGridViewTextBoxColumn479.Name = "DataGridViewTextBoxColumn479"
+        '
+        'DataGridViewTextBoxColumn480
+        '
+        Me.DataGridViewTextBoxColumn480.HeaderText = "DataGridViewTextBoxColumn480"
+        Me.DataGridViewTextBoxColumn480.Name = "DataGridViewTextBoxColumn480"
+        '
+        'DataGridViewTextBoxColumn481
+        '
+        Me.DataGridViewTextBoxColumn481.HeaderText = "DataGridViewTextBoxColumn481"
+        Me.DataGridViewTextBoxColumn481.Name = "DataGridViewTextBoxColumn481"
+        '
+        'Column8
+        '
+        Me.Column8.HeaderText = "Column8"
+        Me.Column8.Name = "Column8"
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "Column9"
+        Me.Column9.Name = "Column9"
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "Column10"
+        Me.Column10.Name = "Column10"
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "Column11"
+        Me.Column11.Name = "Column11"
+        '
+        'Column12
+        '
+        Me.Column12.HeaderText = "Column12"
+        Me.Column12.Name = "Column12"
+        '
+        'Column13
+        '
+        Me.Column13.HeaderText = "Column13"
+        Me.Column13.Name = "Column13"
+        '
+        'Column14
+        '
+        Me.Column14.HeaderText = "Column14"
+        Me.Column14.Name = "Column14"
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Column2"
+        Me.Column2.Name = "Column2"
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Column3"
+        Me.Column3.Name = "Column3"
+        '
+        'Column4
+        '
+        Me.Column4.HeaderText = "Column4"
+        Me.Column4.Name = "Column4"
+        '
+        'Column5
+        '
+        Me.Column5.HeaderText = "Column5"
+        Me.Column5.Name = "Column5"
+        '
+        'Column6
+        '
+        Me.Column6.HeaderText = "Column6"
+        Me.Column6.Name = "Column6"
+        '
+        'Column7
+        '
+        Me.Column7.HeaderText = "Column7"
+        Me.Column7.Name = "Column7"
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Tur"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Tur"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Numarasi"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Numarasi"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        '
+        'DataGridViewTextBoxColumn482
+        '
+        Me.DataGridViewTextBoxColumn482.DataPropertyName = "SiraNo"
+        Me.DataGridViewTextBoxColumn482.HeaderText = "SiraNo"
+        Me.DataGridViewTextBoxColumn482.Name = "DataGridViewTextBoxColumn482"
+        '
+        'DataGridViewTextBoxColumn483
+        '
+        Me.DataGridViewTextBoxColumn483.DataPropertyName = "Notu"
+        Me.DataGridViewTextBoxColumn483.HeaderText = "Notu"
+        Me.DataGridViewTextBoxColumn483.Name = "DataGridViewTextBoxColumn483"
+        '
+        'DataGridViewTextBoxColumn484
+        '
+        Me.DataGridViewTextBoxColumn484.DataPropertyName = "Ekbilgi"
+        Me.DataGridViewTextBoxColumn484.HeaderText = "Ekbilgi"
+        Me.DataGridViewTextBoxColumn484.Name = "DataGridViewTextBoxColumn484"
+        '
+        'DataGridViewTextBoxColumn501
+        '
+        Me.DataGridViewTextBoxColumn501.DataPropertyName = "DersKodu"
+        Me.DataGridViewTextBoxColumn501.HeaderText = "DersKodu"
+        Me.DataGridViewTextBoxColumn501.Name = "DataGridViewTextBoxColumn501"
+        '
+        'DataGridViewTextBoxColumn502
+        '
+        Me.DataGridViewTextBoxColumn502.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn502.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn502.Name = "DataGridViewTextBoxColumn502"
+        '
+        'DataGridViewTextBoxColumn503
+        '
+        Me.DataGridViewTextBoxColumn503.DataPropertyName = "Saat"
+        Me.DataGridViewTextBoxColumn503.HeaderText = "Saat"
+        Me.DataGridViewTextBoxColumn503.Name = "DataGridViewTextBoxColumn503"
+        '
+        'DataGridViewTextBoxColumn504
+        '
+        Me.DataGridViewTextBoxColumn504.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn504.HeaderText = "DersNo"
+        Me.DataGridViewTextBoxColumn504.Name = "DataGridViewTextBoxColumn504"
+        '
+        'DataGridViewTextBoxColumn505
+        '
+        Me.DataGridViewTextBoxColumn505.DataPropertyName = "DersAdi"
+        Me.DataGridViewTextBoxColumn505.HeaderText = "DersAdi"
+        Me.DataGridViewTextBoxColumn505.Name = "DataGridViewTextBoxColumn505"
+        '
+        'DataGridViewTextBoxColumn506
+        '
+        Me.DataGridViewTextBoxColumn506.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn506.HeaderText = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn506.Name = "DataGridViewTextBoxColumn506"
+        '
+        'DataGridViewTextBoxColumn507
+        '
+        Me.DataGridViewTextBoxColumn507.DataPropertyName = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn507.HeaderText = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn507.Name = "DataGridViewTextBoxColumn507"
+        '
+        'DataGridViewTextBoxColumn508
+        '
+        Me.DataGridViewTextBoxColumn508.DataPropertyName = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn508.HeaderText = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn508.Name = "DataGridViewTextBoxColumn508"
+        '
+        'DataGridViewTextBoxColumn509
+        '
+        Me.DataGridViewTextBoxColumn509.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn509.HeaderText = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn509.Name = "DataGridViewTextBoxColumn509"
+        '
+        'DataGridViewTextBoxColumn510
+        '
+        Me.DataGridViewTextBoxColumn510.DataPropertyName = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn510.HeaderText = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn510.Name = "DataGridViewTextBoxColumn510"
+        '
+        'DataGridViewTextBoxColumn511
+        '
+        Me.DataGridViewTextBoxColumn511.DataPropertyName = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn511.HeaderText = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn511.Name = "DataGridViewTextBoxColumn511"
+        '
+        'DataGridViewTextBoxColumn512
+        '
+        Me.DataGridViewTextBoxColumn512.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn512.HeaderText = "GrupAdi"
+        Me.DataGridViewTextBoxColumn512.Name = "DataGridViewTextBoxColumn512"
+        '
+        'DataGridViewTextBoxColumn513
+        '
+        Me.DataGridViewTextBoxColumn513.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn513.HeaderText = "GrupKodu"
+        Me.DataGridViewTextBoxColumn513.Name = "DataGridViewTextBoxColumn513"
+        '
+        'DataGridViewTextBoxColumn514
+        '
+        Me.DataGridViewTextBoxColumn514.DataPropertyName = "DersKodu"
+        Me.DataGridViewTextBoxColumn514.HeaderText = "DersKodu"
+        Me.DataGridViewTextBoxColumn514.Name = "DataGridViewTextBoxColumn514"
+        '
+        'DataGridViewTextBoxColumn515
+        '
+        Me.DataGridViewTextBoxColumn515.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn515.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn515.Name = "DataGridViewTextBoxColumn515"
+        '
+        'DataGridViewTextBoxColumn516
+        '
+        Me.DataGridViewTextBoxColumn516.DataPropertyName = "Saat"
+        Me.DataGridViewTextBoxColumn516.HeaderText = "Saat"
+        Me.DataGridViewTextBoxColumn516.Name = "DataGridViewTextBoxColumn516"
+        '
+        'DataGridViewTextBoxColumn517
+        '
+        Me.DataGridViewTextBoxColumn517.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn517.HeaderText = "DersNo"
+        Me.DataGridViewTextBoxColumn517.Name = "DataGridViewTextBoxColumn517"
+        '
+        'DataGridViewTextBoxColumn518
+        '
+        Me.DataGridViewTextBoxColumn518.DataPropertyName = "DersAdi"
+        Me.DataGridViewTextBoxColumn518.HeaderText = "DersAdi"
+        Me.DataGridViewTextBoxColumn518.Name = "DataGridViewTextBoxColumn518"
+        '
+        'DataGridViewTextBoxColumn519
+        '
+        Me.DataGridViewTextBoxColumn519.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn519.HeaderText = "GrupAdi"
+        Me.DataGridViewTextBoxColumn519.Name = "DataGridViewTextBoxColumn519"
+        '
+        'DataGridViewTextBoxColumn520
+        '
+        Me.DataGridViewTextBoxColumn520.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn520.HeaderText = "GrupKodu"
+        Me.DataGridViewTextBoxColumn520.Name = "DataGridViewTextBoxColumn520"
+        '
+        'DataGridViewTextBoxColumn521
+        '
+        Me.DataGridViewTextBoxColumn521.DataPropertyName = "Alacagi"
+        Me.DataGridViewTextBoxColumn521.HeaderText = "Alacagi"
+        Me.DataGridViewTextBoxColumn521.Name = "DataGridViewTextBoxColumn521"
+        '
+        'OgretmenKodu
+        '
+        Me.OgretmenKodu.DataPropertyName = "OgretmenKodu"
+        Me.OgretmenKodu.HeaderText = "OgretmenKodu"
+        Me.OgretmenKodu.Name = "OgretmenKodu"
+        '
+        'OgretmenAd
+        '
+        Me.OgretmenAd.DataPropertyName = "OgretmenAd"
+        Me.OgretmenAd.HeaderText = "OgretmenAd"
+        Me.OgretmenAd.Name = "OgretmenAd"
+        '
+        'OgretmenSoyad
+        '
+        Me.OgretmenSoyad.DataPropertyName = "OgretmenSoyad"
+        Me.OgretmenSoyad.HeaderText = "OgretmenSoyad"
+        Me.OgretmenSoyad.Name = "OgretmenSoyad"
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.Controls.Add(Me.OgrIleriTarihDersSiniri)
+        Me.Controls.Add(Me.OgrAldigiDersSayisi)
+        Me.Controls.Add(Me.OgrtOgretmeneVerilecek)
+        Me.Controls.Add(Me.OgrtKurumaGelen)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Label122)
+        Me.Controls.Add(Me.Label121)
+        Me.Controls.Add(Me.Label120)
+        Me.Controls.Add(Me.Label119)
+        Me.Controls.Add(Me.Label118)
+        Me.Controls.Add(Me.Label117)
+        Me.Controls.Add(Me.Label116)
+        Me.Controls.Add(Me.Label115)
+        Me.Controls.Add(Me.Label114)
+        Me.Controls.Add(Me.Label113)
+        Me.Controls.Add(Me.Label112)
+        Me.Controls.Add(Me.Label111)
+        Me.Controls.Add(Me.Label110)
+        Me.Controls.Add(Me.Label109)
+        Me.Controls.Add(Me.Label108)
+        Me.Controls.Add(Me.Label107)
+        Me.Controls.Add(Me.Label106)
+        Me.Controls.Add(Me.Label105)
+        Me.Controls.Add(Me.Label104)
+        Me.Controls.Add(Me.Label103)
+        Me.Controls.Add(Me.Label102)
+        Me.Controls.Add(Me.Label101)
+        Me.Controls.Add(Me.Label100)
+        Me.Controls.Add(Me.Label99)
+        Me.Controls.Add(Me.Label98)
+        Me.Controls.Add(Me.Label97)
+        Me.Controls.Add(Me.Label96)
+        Me.Controls.Add(Me.Label95)
+        Me.Controls.Add(Me.Label94)
+        Me.Controls.Add(Me.Label93)
+        Me.Controls.Add(Me.Label92)
+        Me.Controls.Add(Me.Label91)
+        Me.Controls.Add(Me.Label90)
+        Me.Controls.Add(Me.Label89)
+        Me.Controls.Add(Me.Label88)
+        Me.Controls.Add(Me.Label87)
+        Me.Controls.Add(Me.Label86)
+        Me.Controls.Add(Me.Label85)
+        Me.Controls.Add(Me.Label84)
+        Me.Controls.Add(Me.Label83)
+        Me.Controls.Add(Me.Label82)
+        Me.Controls.Add(Me.Label81)
+        Me.Controls.Add(Me.Label80)
+        Me.Controls.Add(Me.Label79)
+        Me.Controls.Add(Me.Label78)
+        Me.Controls.Add(Me.Label77)
+        Me.Controls.Add(Me.Label76)
+        Me.Controls.Add(Me.Label75)
+        Me.Controls.Add(Me.Label74)
+        Me.Controls.Add(Me.Label73)
+        Me.Controls.Add(Me.Label72)
+        Me.Controls.Add(Me.Label71)
+        Me.Controls.Add(Me.Label70)
+        Me.Controls.Add(Me.Label67)
+        Me.Controls.Add(Me.Label55)
+        Me.Controls.Add(Me.Label54)
+        Me.Controls.Add(Me.Label53)
+        Me.Controls.Add(Me.Label52)
+        Me.Controls.Add(Me.Label51)
+        Me.Controls.Add(Me.Label50)
+        Me.Controls.Add(Me.Label49)
+        Me.Controls.Add(Me.Label48)
+        Me.Controls.Add(Me.Label47)
+        Me.Controls.Add(Me.Label46)
+        Me.Controls.Add(Me.Label45)
+        Me.Controls.Add(Me.Label44)
+        Me.Controls.Add(Me.Label43)
+        Me.Controls.Add(Me.Label42)
+        Me.Controls.Add(Me.Label41)
+        Me.Controls.Add(Me.Label40)
+        Me.Controls.Add(Me.Label39)
+        Me.Controls.Add(Me.Label38)
+        Me.Controls.Add(Me.Label37)
+        Me.Controls.Add(Me.Label36)
+        Me.Controls.Add(Me.Label35)
+        Me.Controls.Add(Me.Label34)
+        Me.Controls.Add(Me.Label33)
+        Me.Controls.Add(Me.Label32)
+        Me.Controls.Add(Me.Label31)
+        Me.Controls.Add(Me.Label30)
+        Me.Controls.Add(Me.Label29)
+        Me.Controls.Add(Me.Label28)
+        Me.Controls.Add(Me.Label27)
+        Me.Controls.Add(Me.Label26)
+        Me.Controls.Add(Me.Label25)
+        Me.Controls.Add(Me.Label24)
+        Me.Controls.Add(Me.Label23)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.Label21)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DersKapatmaOgrDataGridView)
+        Me.Controls.Add(Me.BilgilerDataGridView)
+        Me.Controls.Add(Me.Label69)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.OgrKalanDersHakki)
+        Me.Controls.Add(Me.Panel9)
+        Me.Controls.Add(Me.OgrCezaBitis)
+        Me.Controls.Add(Me.OgrCezaBaslangic)
+        Me.Controls.Add(Me.OgrtAdi)
+        Me.Controls.Add(Me.OgrtSoyadi)
+        Me.Controls.Add(Me.OgrAdi)
+        Me.Controls.Add(Me.OgrSoyadi)
+        Me.Controls.Add(Me.OgrSinifi)
+        Me.Controls.Add(Me.OgrNumara)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.OgrtKodu)
+        Me.Controls.Add(Me.DersKapatmaDataGridView)
+        Me.Controls.Add(Me.DerslerDataGridView)
+        Me.Controls.Add(Me.SaatlerDataGridView)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DataGridView)
+        Me.Controls.Add(Me.Label145)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Label144)
+        Me.Controls.Add(Me.Label140)
+        Me.Controls.Add(Me.Label139)
+        Me.Controls.Add(Me.Label134)
+        Me.Controls.Add(Me.Label135)
+        Me.Controls.Add(Me.Label138)
+        Me.Controls.Add(Me.OgrIleriTarihDersSiniri)
+        Me.Controls.Add(Me.OgrAldigiDersSayisi)
+        Me.Controls.Add(Me.OgrtOgretmeneVerilecek)
+        Me.Controls.Add(Me.OgrtKurumaGelen)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Label122)
+        Me.Controls.Add(Me.Label121)
+        Me.Controls.Add(Me.Label120)
+        Me.Controls.Add(Me.Label119)
+        Me.Controls.Add(Me.Label118)
+        Me.Controls.Add(Me.Label117)
+        Me.Controls.Add(Me.Label116)
+        Me.Controls.Add(Me.Label115)
+        Me.Controls.Add(Me.Label114)
+        Me.Controls.Add(Me.Label113)
+        Me.Controls.Add(Me.Label112)
+        Me.Controls.Add(Me.Label111)
+        Me.Controls.Add(Me.Label110)
+        Me.Controls.Add(Me.Label109)
+        Me.Controls.Add(Me.Label108)
+        Me.Controls.Add(Me.Label107)
+        Me.Controls.Add(Me.Label106)
+        Me.Controls.Add(Me.Label105)
+        Me.Controls.Add(Me.Label104)
+        Me.Controls.Add(Me.Label103)
+        Me.Controls.Add(Me.Label102)
+        Me.Controls.Add(Me.Label101)
+        Me.Controls.Add(Me.Label100)
+        Me.Controls.Add(Me.Label99)
+        Me.Controls.Add(Me.Label98)
+        Me.Controls.Add(Me.Label97)
+        Me.Controls.Add(Me.Label96)
+        Me.Controls.Add(Me.Label95)
+        Me.Controls.Add(Me.Label94)
+        Me.Controls.Add(Me.Label93)
+        Me.Controls.Add(Me.Label92)
+        Me.Controls.Add(Me.Label91)
+        Me.Controls.Add(Me.Label90)
+        Me.Controls.Add(Me.Label89)
+        Me.Controls.Add(Me.Label88)
+        Me.Controls.Add(Me.Label87)
+        Me.Controls.Add(Me.Label86)
+        Me.Controls.Add(Me.Label85)
+        Me.Controls.Add(Me.Label84)
+        Me.Controls.Add(Me.Label83)
+        Me.Controls.Add(Me.Label82)
+        Me.Controls.Add(Me.Label81)
+        Me.Controls.Add(Me.Label80)
+        Me.Controls.Add(Me.Label79)
+        Me.Controls.Add(Me.Label78)
+        Me.Controls.Add(Me.Label77)
+        Me.Controls.Add(Me.Label76)
+        Me.Controls.Add(Me.Label75)
+        Me.Controls.Add(Me.Label74)
+        Me.Controls.Add(Me.Label73)
+        Me.Controls.Add(Me.Label72)
+        Me.Controls.Add(Me.Label71)
+        Me.Controls.Add(Me.Label70)
+        Me.Controls.Add(Me.Label67)
+        Me.Controls.Add(Me.Label55)
+        Me.Controls.Add(Me.Label54)
+        Me.Controls.Add(Me.Label53)
+        Me.Controls.Add(Me.Label52)
+        Me.Controls.Add(Me.Label51)
+        Me.Controls.Add(Me.Label50)
+        Me.Controls.Add(Me.Label49)
+        Me.Controls.Add(Me.Label48)
+        Me.Controls.Add(Me.Label47)
+        Me.Controls.Add(Me.Label46)
+        Me.Controls.Add(Me.Label45)
+        Me.Controls.Add(Me.Label44)
+        Me.Controls.Add(Me.Label43)
+        Me.Controls.Add(Me.Label42)
+        Me.Controls.Add(Me.Label41)
+        Me.Controls.Add(Me.Label40)
+        Me.Controls.Add(Me.Label39)
+        Me.Controls.Add(Me.Label38)
+        Me.Controls.Add(Me.Label37)
+        Me.Controls.Add(Me.Label36)
+        Me.Controls.Add(Me.Label35)
+        Me.Controls.Add(Me.Label34)
+        Me.Controls.Add(Me.Label33)
+        Me.Controls.Add(Me.Label32)
+        Me.Controls.Add(Me.Label31)
+        Me.Controls.Add(Me.Label30)
+        Me.Controls.Add(Me.Label29)
+        Me.Controls.Add(Me.Label28)
+        Me.Controls.Add(Me.Label27)
+        Me.Controls.Add(Me.Label26)
+        Me.Controls.Add(Me.Label25)
+        Me.Controls.Add(Me.Label24)
+        Me.Controls.Add(Me.Label23)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.Label21)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DersKapatmaOgrDataGridView)
+        Me.Controls.Add(Me.BilgilerDataGridView)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.PictureBox29)
+        Me.Controls.Add(Me.PictureBox28)
+        Me.Controls.Add(Me.PictureBox27)
+        Me.Controls.Add(Me.Label133)
+        Me.Controls.Add(Me.PictureBox26)
+        Me.Controls.Add(Me.PictureBox12)
+        Me.Controls.Add(Me.PictureBox11)
+        Me.Controls.Add(Me.PictureBox10)
+        Me.Controls.Add(Me.Panel5)
+        Me.Controls.Add(Me.PictureBox25)
+        Me.Controls.Add(Me.PictureBox24)
+        Me.Controls.Add(Me.PictureBox23)
+        Me.Controls.Add(Me.Label123)
+        Me.Controls.Add(Me.PictureBox21)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.Label143)
+        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.PictureBox20)
+        Me.Controls.Add(Me.PictureBox19)
+        Me.Controls.Add(Me.PictureBox18)
+        Me.Controls.Add(Me.Label130)
+        Me.Controls.Add(Me.PictureBox13)
+        Me.Controls.Add(Me.PictureBox6)
+        Me.Controls.Add(Me.PictureBox5)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.Label136)
+        Me.Controls.Add(Me.Label137)
+        Me.Controls.Add(Me.Label141)
+        Me.Controls.Add(Me.Label142)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.PictureBox17)
+        Me.Controls.Add(Me.PictureBox16)
+        Me.Controls.Add(Me.PictureBox15)
+        Me.Controls.Add(Me.Label131)
+        Me.Controls.Add(Me.PictureBox14)
+        Me.Controls.Add(Me.PictureBox9)
+        Me.Controls.Add(Me.PictureBox8)
+        Me.Controls.Add(Me.PictureBox7)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Baslik_Sol)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Soru)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.PictureBox22)
+        Me.Controls.Add(Me.Label132)
+        Me.Controls.Add(Me.Label124)
+        Me.Controls.Add(Me.Label61)
+        Me.Controls.Add(Me.Label60)
+        Me.Controls.Add(Me.Label59)
+        Me.Controls.Add(Me.Label58)
+        Me.Controls.Add(Me.GrupDersOgretmenDataGridView)
+        Me.Controls.Add(Me.GrupDersDataGridView)
+        Me.Controls.Add(Me.IslemGecmisiOgretmenDataGridView)
+        Me.Controls.Add(Me.IslemGecmisiOgrenciDataGridView)
+        Me.Controls.Add(Me.OdemeTurumuz)
+        Me.Controls.Add(Me.NotlarDataGridView)
+        Me.Controls.Add(Me.MuhDersOgrenciDataGridView)
+        Me.Controls.Add(Me.MuhDersOgretmenDataGridView)
+        Me.Controls.Add(Me.MuhOgretmenUcretleriDataGridView)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Form1"
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DersKapatmaDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DerslerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DerslerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SaatlerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Soru, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgretmenYeniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgrenciYeniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GrupDersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgretmenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgrenciDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NotlarDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NotlarBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhDersOgrenciDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhOgretmenUcretleriDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel10.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents BilgilerDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents BilgilerTableAdapter As WindowsApplication1.Database2DataSetTableAdapters.BilgilerTableAdapter
+    Friend WithEvents DersKapatmaOgrDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DersKapatmaOgrTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents MuhDersOgrenciTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter
+    Friend WithEvents MuhDersOgretmenTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter
+    Friend WithEvents OgrencilerTableAdapter1 As WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter
+    Friend WithEvents OgretmenlerTableAdapter1 As WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents SaatlerTableAdapter1 As WindowsApplication1.Database3DataSetTableAdapters.SaatlerTableAdapter
+    Friend WithEvents Database2DataSet As WindowsApplication1.Database2DataSet
+    Friend WithEvents BilgilerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OgrtKurumaGelen As System.Windows.Forms.TextBox
+    Friend WithEvents OgrtOgretmeneVerilecek As System.Windows.Forms.TextBox
+    Friend WithEvents OgrAldigiDersSayisi As System.Windows.Forms.TextBox
+    Friend WithEvents OgrIleriTarihDersSiniri As System.Windows.Forms.TextBox
+
+    Dim CKontrol As Boolean
+
+End Class
