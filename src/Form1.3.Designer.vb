@@ -172,120 +172,6 @@ Partial Class Form1
         Me.PictureBox28 = New System.Windows.Forms.PictureBox()
         Me.PictureBox29 = New System.Windows.Forms.PictureBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
-        Me.BilgilerTableAdapter = New WindowsApplication1.Database2DataSetTableAdapters.BilgilerTableAdapter()
-        Me.DersKapatmaOgrDataGridView = New System.Windows.Forms.DataGridView()
-        Me.DersKapatmaOgrTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label9 = New System.Windows.Forms.Label()
-        Me.Label10 = New System.Windows.Forms.Label()
-        Me.Label13 = New System.Windows.Forms.Label()
-        Me.Label14 = New System.Windows.Forms.Label()
-        Me.Label16 = New System.Windows.Forms.Label()
-        Me.Label17 = New System.Windows.Forms.Label()
-        Me.Label18 = New System.Windows.Forms.Label()
-        Me.Label21 = New System.Windows.Forms.Label()
-        Me.Label22 = New System.Windows.Forms.Label()
-        Me.Label23 = New System.Windows.Forms.Label()
-        Me.Label24 = New System.Windows.Forms.Label()
-        Me.Label25 = New System.Windows.Forms.Label()
-        Me.Label26 = New System.Windows.Forms.Label()
-        Me.Label27 = New System.Windows.Forms.Label()
-        Me.Label28 = New System.Windows.Forms.Label()
-        Me.Label29 = New System.Windows.Forms.Label()
-        Me.Label30 = New System.Windows.Forms.Label()
-        Me.Label31 = New System.Windows.Forms.Label()
-        Me.Label32 = New System.Windows.Forms.Label()
-        Me.Label33 = New System.Windows.Forms.Label()
-        Me.Label34 = New System.Windows.Forms.Label()
-        Me.Label35 = New System.Windows.Forms.Label()
-        Me.Label36 = New System.Windows.Forms.Label()
-        Me.Label37 = New System.Windows.Forms.Label()
-        Me.Label38 = New System.Windows.Forms.Label()
-        Me.Label39 = New System.Windows.Forms.Label()
-        Me.Label40 = New System.Windows.Forms.Label()
-        Me.Label41 = New System.Windows.Forms.Label()
-        Me.Label42 = New System.Windows.Forms.Label()
-        Me.Label43 = New System.Windows.Forms.Label()
-        Me.Label44 = New System.Windows.Forms.Label()
-        Me.Label45 = New System.Windows.Forms.Label()
-        Me.Label46 = New System.Windows.Forms.Label()
-        Me.Label47 = New System.Windows.Forms.Label()
-        Me.Label48 = New System.Windows.Forms.Label()
-        Me.Label49 = New System.Windows.Forms.Label()
-        Me.Label50 = New System.Windows.Forms.Label()
-        Me.Label51 = New System.Windows.Forms.Label()
-        Me.Label52 = New System.Windows.Forms.Label()
-        Me.Label53 = New System.Windows.Forms.Label()
-        Me.Label54 = New System.Windows.Forms.Label()
-        Me.Label55 = New System.Windows.Forms.Label()
-        Me.Label67 = New System.Windows.Forms.Label()
-        Me.Label70 = New System.Windows.Forms.Label()
-        Me.Label71 = New System.Windows.Forms.Label()
-        Me.Label72 = New System.Windows.Forms.Label()
-        Me.Label73 = New System.Windows.Forms.Label()
-        Me.Label74 = New System.Windows.Forms.Label()
-        Me.Label75 = New System.Windows.Forms.Label()
-        Me.Label76 = New System.Windows.Forms.Label()
-        Me.Label77 = New System.Windows.Forms.Label()
-        Me.Label78 = New System.Windows.Forms.Label()
-        Me.Label79 = New System.Windows.Forms.Label()
-        Me.Label80 = New System.Windows.Forms.Label()
-        Me.Label81 = New System.Windows.Forms.Label()
-        Me.Label82 = New System.Windows.Forms.Label()
-        Me.Label83 = New System.Windows.Forms.Label()
-        Me.Label84 = New System.Windows.Forms.Label()
-        Me.Label85 = New System.Windows.Forms.Label()
-        Me.Label86 = New System.Windows.Forms.Label()
-        Me.Label87 = New System.Windows.Forms.Label()
-        Me.Label88 = New System.Windows.Forms.Label()
-        Me.Label89 = New System.Windows.Forms.Label()
-        Me.Label90 = New System.Windows.Forms.Label()
-        Me.Label91 = New System.Windows.Forms.Label()
-        Me.Label92 = New System.Windows.Forms.Label()
-        Me.Label93 = New System.Windows.Forms.Label()
-        Me.Label94 = New System.Windows.Forms.Label()
-        Me.Label95 = New System.Windows.Forms.Label()
-        Me.Label96 = New System.Windows.Forms.Label()
-        Me.Label97 = New System.Windows.Forms.Label()
-        Me.Label98 = New System.Windows.Forms.Label()
-        Me.Label99 = New System.Windows.Forms.Label()
-        Me.Label100 = New System.Windows.Forms.Label()
-        Me.Label101 = New System.Windows.Forms.Label()
-        Me.Label102 = New System.Windows.Forms.Label()
-        Me.Label103 = New System.Windows.Forms.Label()
-        Me.Label104 = New System.Windows.Forms.Label()
-        Me.Label105 = New System.Windows.Forms.Label()
-        Me.Label106 = New System.Windows.Forms.Label()
-        Me.Label107 = New System.Windows.Forms.Label()
-        Me.Label108 = New System.Windows.Forms.Label()
-        Me.Label109 = New System.Windows.Forms.Label()
-        Me.Label110 = New System.Windows.Forms.Label()
-        Me.Label111 = New System.Windows.Forms.Label()
-        Me.Label112 = New System.Windows.Forms.Label()
-        Me.Label113 = New System.Windows.Forms.Label()
-        Me.Label114 = New System.Windows.Forms.Label()
-        Me.Label115 = New System.Windows.Forms.Label()
-        Me.Label116 = New System.Windows.Forms.Label()
-        Me.Label117 = New System.Windows.Forms.Label()
-        Me.Label118 = New System.Windows.Forms.Label()
-        Me.Label119 = New System.Windows.Forms.Label()
-        Me.Label120 = New System.Windows.Forms.Label()
-        Me.Label121 = New System.Windows.Forms.Label()
-        Me.Label122 = New System.Windows.Forms.Label()
-        Me.MuhDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter()
-        Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
-        Me.OgrencilerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter()
-        Me.OgretmenlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
-        Me.Panel3 = New System.Windows.Forms.Panel()
-        Me.Panel8 = New System.Windows.Forms.Panel()
-        Me.SaatlerTableAdapter1 = New WindowsApplication1.Database3DataSetTableAdapters.SaatlerTableAdapter()
-        Me.Database2DataSet = New WindowsApplication1.Database2DataSet()
-        Me.BilgilerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OgrtKurumaGelen = New System.Windows.Forms.TextBox()
-        Me.OgrtOgretmeneVerilecek = New System.Windows.Forms.TextBox()
-        Me.OgrAldigiDersSayisi = New System.Windows.Forms.TextBox()
-        Me.OgrIleriTarihDersSiniri = New System.Windows.Forms.TextBox()
         Me.Label138 = New System.Windows.Forms.Label()
         Me.Label135 = New System.Windows.Forms.Label()
         Me.Label134 = New System.Windows.Forms.Label()
@@ -442,6 +328,14 @@ Partial Class Form1
         Me.OgrtOgretmeneVerilecek = New System.Windows.Forms.TextBox()
         Me.OgrAldigiDersSayisi = New System.Windows.Forms.TextBox()
         Me.OgrIleriTarihDersSiniri = New System.Windows.Forms.TextBox()
+        Me.MuhOgretmenUcretleriBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MuhDersOgretmenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MuhDersOgrenciBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.IslemGecmisiOgrenciBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.IslemGecmisiOgretmenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SaatlerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DersKapatmaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DersKapatmaOgrBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.MuhOgretmenUcretleriDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhDersOgretmenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhDersOgrenciDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -491,10 +385,6 @@ Partial Class Form1
         CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SaatlerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DerslerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -506,12 +396,18 @@ Partial Class Form1
         CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhOgretmenUcretleriBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhDersOgrenciBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgrenciBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.IslemGecmisiOgretmenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SaatlerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DersKapatmaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DersKapatmaOgrBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel4.SuspendLayout()
         Me.Panel6.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel1.SuspendLayout()
-        Me.Panel3.SuspendLayout()
-        Me.Panel8.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel9.SuspendLayout()
@@ -585,8 +481,10 @@ Partial Class Form1
         'MuhOgretmenUcretleriDataGridView
         '
         Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
+        Me.MuhOgretmenUcretleriDataGridView.AutoGenerateColumns = False
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenUcretleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn459, Me.DataGridViewTextBoxColumn460, Me.DataGridViewTextBoxColumn461})
+        Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
         Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 40)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
         Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -604,8 +502,10 @@ Partial Class Form1
         'MuhDersOgretmenDataGridView
         '
         Me.MuhDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.MuhDersOgretmenDataGridView.AutoGenerateColumns = False
         Me.MuhDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn462, Me.DataGridViewTextBoxColumn463, Me.DataGridViewTextBoxColumn464, Me.DataGridViewTextBoxColumn465, Me.DataGridViewTextBoxColumn466, Me.DataGridViewTextBoxColumn467, Me.DataGridViewTextBoxColumn468, Me.DataGridViewTextBoxColumn469, Me.DataGridViewTextBoxColumn470, Me.DataGridViewTextBoxColumn471})
+        Me.MuhDersOgretmenDataGridView.DataSource = Me.MuhDersOgretmenBindingSource
         Me.MuhDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 40)
         Me.MuhDersOgretmenDataGridView.Name = "MuhDersOgretmenDataGridView"
         Me.MuhDersOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -644,8 +544,10 @@ Partial Class Form1
         'MuhDersOgrenciDataGridView
         '
         Me.MuhDersOgrenciDataGridView.AllowUserToAddRows = False
+        Me.MuhDersOgrenciDataGridView.AutoGenerateColumns = False
         Me.MuhDersOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhDersOgrenciDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn472, Me.DataGridViewTextBoxColumn473, Me.DataGridViewTextBoxColumn474, Me.DataGridViewTextBoxColumn475, Me.DataGridViewTextBoxColumn476, Me.DataGridViewTextBoxColumn477, Me.DataGridViewTextBoxColumn478, Me.DataGridViewTextBoxColumn479, Me.DataGridViewTextBoxColumn480, Me.DataGridViewTextBoxColumn481, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14, Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
+        Me.MuhDersOgrenciDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn472, Me.DataGridViewTextBoxColumn473, Me.DataGridViewTextBoxColumn474, Me.DataGridViewTextBoxColumn475, Me.DataGridViewTextBoxColumn476, Me.DataGridViewTextBoxColumn477, Me.DataGridViewTextBoxColumn478, Me.DataGridViewTextBoxColumn479, Me.DataGridViewTextBoxColumn480, Me.DataGridViewTextBoxColumn481})
+        Me.MuhDersOgrenciDataGridView.DataSource = Me.MuhDersOgrenciBindingSource
         Me.MuhDersOgrenciDataGridView.Location = New System.Drawing.Point(10, 196)
         Me.MuhDersOgrenciDataGridView.Name = "MuhDersOgrenciDataGridView"
         Me.MuhDersOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -773,6 +675,7 @@ Partial Class Form1
         '
         Me.IslemGecmisiOgrenciDataGridView.AllowUserToAddRows = False
         Me.IslemGecmisiOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.IslemGecmisiOgrenciDataGridView.DataSource = Me.IslemGecmisiOgrenciBindingSource
         Me.IslemGecmisiOgrenciDataGridView.Location = New System.Drawing.Point(10, 352)
         Me.IslemGecmisiOgrenciDataGridView.Name = "IslemGecmisiOgrenciDataGridView"
         Me.IslemGecmisiOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -782,6 +685,7 @@ Partial Class Form1
         '
         Me.IslemGecmisiOgretmenDataGridView.AllowUserToAddRows = False
         Me.IslemGecmisiOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.IslemGecmisiOgretmenDataGridView.DataSource = Me.IslemGecmisiOgretmenBindingSource
         Me.IslemGecmisiOgretmenDataGridView.Location = New System.Drawing.Point(436, 352)
         Me.IslemGecmisiOgretmenDataGridView.Name = "IslemGecmisiOgretmenDataGridView"
         Me.IslemGecmisiOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -1347,1025 +1251,153 @@ Partial Class Form1
         Me.Panel1.Size = New System.Drawing.Size(200, 100)
         Me.Panel1.TabIndex = 65
         '
-        'BilgilerDataGridView
-        '
-        Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
-        Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
-        Me.BilgilerDataGridView.Location = New System.Drawing.Point(328, 2366)
-        Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
-        Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.BilgilerDataGridView.TabIndex = 66
-        '
-        'BilgilerTableAdapter
-        '
-        Me.BilgilerTableAdapter.ClearBeforeFill = True
-        '
-        'DersKapatmaOgrDataGridView
-        '
-        Me.DersKapatmaOgrDataGridView.AllowUserToAddRows = False
-        Me.DersKapatmaOgrDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(10, 2522)
-        Me.DersKapatmaOgrDataGridView.Name = "DersKapatmaOgrDataGridView"
-        Me.DersKapatmaOgrDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DersKapatmaOgrDataGridView.TabIndex = 67
-        '
-        'DersKapatmaOgrTableAdapter
-        '
-        Me.DersKapatmaOgrTableAdapter.ClearBeforeFill = True
-        '
-        'Label1
-        '
-        Me.Label1.Location = New System.Drawing.Point(436, 2522)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
-        Me.Label1.Text = "Label1"
-        Me.Label1.TabIndex = 68
-        '
-        'Label9
-        '
-        Me.Label9.Location = New System.Drawing.Point(542, 2522)
-        Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(100, 20)
-        Me.Label9.Text = "Label9"
-        Me.Label9.TabIndex = 69
-        '
-        'Label10
-        '
-        Me.Label10.Location = New System.Drawing.Point(648, 2522)
-        Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 20)
-        Me.Label10.Text = "Label10"
-        Me.Label10.TabIndex = 70
-        '
-        'Label13
-        '
-        Me.Label13.Location = New System.Drawing.Point(754, 2522)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(100, 20)
-        Me.Label13.Text = "Label13"
-        Me.Label13.TabIndex = 71
-        '
-        'Label14
-        '
-        Me.Label14.Location = New System.Drawing.Point(860, 2522)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(100, 20)
-        Me.Label14.Text = "Label14"
-        Me.Label14.TabIndex = 72
-        '
-        'Label16
-        '
-        Me.Label16.Location = New System.Drawing.Point(10, 2678)
-        Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 20)
-        Me.Label16.Text = "Label16"
-        Me.Label16.TabIndex = 73
-        '
-        'Label17
-        '
-        Me.Label17.Location = New System.Drawing.Point(116, 2678)
-        Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(100, 20)
-        Me.Label17.Text = "Label17"
-        Me.Label17.TabIndex = 74
-        '
-        'Label18
-        '
-        Me.Label18.Location = New System.Drawing.Point(222, 2678)
-        Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(100, 20)
-        Me.Label18.Text = "Label18"
-        Me.Label18.TabIndex = 75
-        '
-        'Label21
-        '
-        Me.Label21.Location = New System.Drawing.Point(328, 2678)
-        Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(100, 20)
-        Me.Label21.Text = "Label21"
-        Me.Label21.TabIndex = 76
-        '
-        'Label22
-        '
-        Me.Label22.Location = New System.Drawing.Point(434, 2678)
-        Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(100, 20)
-        Me.Label22.Text = "Label22"
-        Me.Label22.TabIndex = 77
-        '
-        'Label23
-        '
-        Me.Label23.Location = New System.Drawing.Point(540, 2678)
-        Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(100, 20)
-        Me.Label23.Text = "Label23"
-        Me.Label23.TabIndex = 78
-        '
-        'Label24
-        '
-        Me.Label24.Location = New System.Drawing.Point(646, 2678)
-        Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(100, 20)
-        Me.Label24.Text = "Label24"
-        Me.Label24.TabIndex = 79
-        '
-        'Label25
-        '
-        Me.Label25.Location = New System.Drawing.Point(752, 2678)
-        Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(100, 20)
-        Me.Label25.Text = "Label25"
-        Me.Label25.TabIndex = 80
-        '
-        'Label26
-        '
-        Me.Label26.Location = New System.Drawing.Point(858, 2678)
-        Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(100, 20)
-        Me.Label26.Text = "Label26"
-        Me.Label26.TabIndex = 81
-        '
-        'Label27
-        '
-        Me.Label27.Location = New System.Drawing.Point(10, 2704)
-        Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(100, 20)
-        Me.Label27.Text = "Label27"
-        Me.Label27.TabIndex = 82
-        '
-        'Label28
-        '
-        Me.Label28.Location = New System.Drawing.Point(116, 2704)
-        Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(100, 20)
-        Me.Label28.Text = "Label28"
-        Me.Label28.TabIndex = 83
-        '
-        'Label29
-        '
-        Me.Label29.Location = New System.Drawing.Point(222, 2704)
-        Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(100, 20)
-        Me.Label29.Text = "Label29"
-        Me.Label29.TabIndex = 84
-        '
-        'Label30
-        '
-        Me.Label30.Location = New System.Drawing.Point(328, 2704)
-        Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(100, 20)
-        Me.Label30.Text = "Label30"
-        Me.Label30.TabIndex = 85
-        '
-        'Label31
-        '
-        Me.Label31.Location = New System.Drawing.Point(434, 2704)
-        Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(100, 20)
-        Me.Label31.Text = "Label31"
-        Me.Label31.TabIndex = 86
-        '
-        'Label32
-        '
-        Me.Label32.Location = New System.Drawing.Point(540, 2704)
-        Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(100, 20)
-        Me.Label32.Text = "Label32"
-        Me.Label32.TabIndex = 87
-        '
-        'Label33
-        '
-        Me.Label33.Location = New System.Drawing.Point(646, 2704)
-        Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(100, 20)
-        Me.Label33.Text = "Label33"
-        Me.Label33.TabIndex = 88
-        '
-        'Label34
-        '
-        Me.Label34.Location = New System.Drawing.Point(752, 2704)
-        Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(100, 20)
-        Me.Label34.Text = "Label34"
-        Me.Label34.TabIndex = 89
-        '
-        'Label35
-        '
-        Me.Label35.Location = New System.Drawing.Point(858, 2704)
-        Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(100, 20)
-        Me.Label35.Text = "Label35"
-        Me.Label35.TabIndex = 90
-        '
-        'Label36
-        '
-        Me.Label36.Location = New System.Drawing.Point(10, 2730)
-        Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(100, 20)
-        Me.Label36.Text = "Label36"
-        Me.Label36.TabIndex = 91
-        '
-        'Label37
-        '
-        Me.Label37.Location = New System.Drawing.Point(116, 2730)
-        Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(100, 20)
-        Me.Label37.Text = "Label37"
-        Me.Label37.TabIndex = 92
-        '
-        'Label38
-        '
-        Me.Label38.Location = New System.Drawing.Point(222, 2730)
-        Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(100, 20)
-        Me.Label38.Text = "Label38"
-        Me.Label38.TabIndex = 93
-        '
-        'Label39
-        '
-        Me.Label39.Location = New System.Drawing.Point(328, 2730)
-        Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(100, 20)
-        Me.Label39.Text = "Label39"
-        Me.Label39.TabIndex = 94
-        '
-        'Label40
-        '
-        Me.Label40.Location = New System.Drawing.Point(434, 2730)
-        Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(100, 20)
-        Me.Label40.Text = "Label40"
-        Me.Label40.TabIndex = 95
-        '
-        'Label41
-        '
-        Me.Label41.Location = New System.Drawing.Point(540, 2730)
-        Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(100, 20)
-        Me.Label41.Text = "Label41"
-        Me.Label41.TabIndex = 96
-        '
-        'Label42
-        '
-        Me.Label42.Location = New System.Drawing.Point(646, 2730)
-        Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(100, 20)
-        Me.Label42.Text = "Label42"
-        Me.Label42.TabIndex = 97
-        '
-        'Label43
-        '
-        Me.Label43.Location = New System.Drawing.Point(752, 2730)
-        Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(100, 20)
-        Me.Label43.Text = "Label43"
-        Me.Label43.TabIndex = 98
-        '
-        'Label44
-        '
-        Me.Label44.Location = New System.Drawing.Point(858, 2730)
-        Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(100, 20)
-        Me.Label44.Text = "Label44"
-        Me.Label44.TabIndex = 99
-        '
-        'Label45
-        '
-        Me.Label45.Location = New System.Drawing.Point(10, 2756)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(100, 20)
-        Me.Label45.Text = "Label45"
-        Me.Label45.TabIndex = 100
-        '
-        'Label46
-        '
-        Me.Label46.Location = New System.Drawing.Point(116, 2756)
-        Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(100, 20)
-        Me.Label46.Text = "Label46"
-        Me.Label46.TabIndex = 101
-        '
-        'Label47
-        '
-        Me.Label47.Location = New System.Drawing.Point(222, 2756)
-        Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(100, 20)
-        Me.Label47.Text = "Label47"
-        Me.Label47.TabIndex = 102
-        '
-        'Label48
-        '
-        Me.Label48.Location = New System.Drawing.Point(328, 2756)
-        Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(100, 20)
-        Me.Label48.Text = "Label48"
-        Me.Label48.TabIndex = 103
-        '
-        'Label49
-        '
-        Me.Label49.Location = New System.Drawing.Point(434, 2756)
-        Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(100, 20)
-        Me.Label49.Text = "Label49"
-        Me.Label49.TabIndex = 104
-        '
-        'Label50
-        '
-        Me.Label50.Location = New System.Drawing.Point(540, 2756)
-        Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(100, 20)
-        Me.Label50.Text = "Label50"
-        Me.Label50.TabIndex = 105
-        '
-        'Label51
-        '
-        Me.Label51.Location = New System.Drawing.Point(646, 2756)
-        Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(100, 20)
-        Me.Label51.Text = "Label51"
-        Me.Label51.TabIndex = 106
-        '
-        'Label52
-        '
-        Me.Label52.Location = New System.Drawing.Point(752, 2756)
-        Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(100, 20)
-        Me.Label52.Text = "Label52"
-        Me.Label52.TabIndex = 107
-        '
-        'Label53
-        '
-        Me.Label53.Location = New System.Drawing.Point(858, 2756)
-        Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(100, 20)
-        Me.Label53.Text = "Label53"
-        Me.Label53.TabIndex = 108
-        '
-        'Label54
-        '
-        Me.Label54.Location = New System.Drawing.Point(10, 2782)
-        Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(100, 20)
-        Me.Label54.Text = "Label54"
-        Me.Label54.TabIndex = 109
-        '
-        'Label55
-        '
-        Me.Label55.Location = New System.Drawing.Point(116, 2782)
-        Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(100, 20)
-        Me.Label55.Text = "Label55"
-        Me.Label55.TabIndex = 110
-        '
-        'Label67
-        '
-        Me.Label67.Location = New System.Drawing.Point(222, 2782)
-        Me.Label67.Name = "Label67"
-        Me.Label67.Size = New System.Drawing.Size(100, 20)
-        Me.Label67.Text = "Label67"
-        Me.Label67.TabIndex = 111
-        '
-        'Label70
-        '
-        Me.Label70.Location = New System.Drawing.Point(328, 2782)
-        Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(100, 20)
-        Me.Label70.Text = "Label70"
-        Me.Label70.TabIndex = 112
-        '
-        'Label71
-        '
-        Me.Label71.Location = New System.Drawing.Point(434, 2782)
-        Me.Label71.Name = "Label71"
-        Me.Label71.Size = New System.Drawing.Size(100, 20)
-        Me.Label71.Text = "Label71"
-        Me.Label71.TabIndex = 113
-        '
-        'Label72
-        '
-        Me.Label72.Location = New System.Drawing.Point(540, 2782)
-        Me.Label72.Name = "Label72"
-        Me.Label72.Size = New System.Drawing.Size(100, 20)
-        Me.Label72.Text = "Label72"
-        Me.Label72.TabIndex = 114
-        '
-        'Label73
-        '
-        Me.Label73.Location = New System.Drawing.Point(646, 2782)
-        Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(100, 20)
-        Me.Label73.Text = "Label73"
-        Me.Label73.TabIndex = 115
-        '
-        'Label74
-        '
-        Me.Label74.Location = New System.Drawing.Point(752, 2782)
-        Me.Label74.Name = "Label74"
-        Me.Label74.Size = New System.Drawing.Size(100, 20)
-        Me.Label74.Text = "Label74"
-        Me.Label74.TabIndex = 116
-        '
-        'Label75
-        '
-        Me.Label75.Location = New System.Drawing.Point(858, 2782)
-        Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(100, 20)
-        Me.Label75.Text = "Label75"
-        Me.Label75.TabIndex = 117
-        '
-        'Label76
-        '
-        Me.Label76.Location = New System.Drawing.Point(10, 2808)
-        Me.Label76.Name = "Label76"
-        Me.Label76.Size = New System.Drawing.Size(100, 20)
-        Me.Label76.Text = "Label76"
-        Me.Label76.TabIndex = 118
-        '
-        'Label77
-        '
-        Me.Label77.Location = New System.Drawing.Point(116, 2808)
-        Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(100, 20)
-        Me.Label77.Text = "Label77"
-        Me.Label77.TabIndex = 119
-        '
-        'Label78
-        '
-        Me.Label78.Location = New System.Drawing.Point(222, 2808)
-        Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(100, 20)
-        Me.Label78.Text = "Label78"
-        Me.Label78.TabIndex = 120
-        '
-        'Label79
-        '
-        Me.Label79.Location = New System.Drawing.Point(328, 2808)
-        Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(100, 20)
-        Me.Label79.Text = "Label79"
-        Me.Label79.TabIndex = 121
-        '
-        'Label80
-        '
-        Me.Label80.Location = New System.Drawing.Point(434, 2808)
-        Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(100, 20)
-        Me.Label80.Text = "Label80"
-        Me.Label80.TabIndex = 122
-        '
-        'Label81
-        '
-        Me.Label81.Location = New System.Drawing.Point(540, 2808)
-        Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(100, 20)
-        Me.Label81.Text = "Label81"
-        Me.Label81.TabIndex = 123
-        '
-        'Label82
-        '
-        Me.Label82.Location = New System.Drawing.Point(646, 2808)
-        Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(100, 20)
-        Me.Label82.Text = "Label82"
-        Me.Label82.TabIndex = 124
-        '
-        'Label83
-        '
-        Me.Label83.Location = New System.Drawing.Point(752, 2808)
-        Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(100, 20)
-        Me.Label83.Text = "Label83"
-        Me.Label83.TabIndex = 125
-        '
-        'Label84
-        '
-        Me.Label84.Location = New System.Drawing.Point(858, 2808)
-        Me.Label84.Name = "Label84"
-        Me.Label84.Size = New System.Drawing.Size(100, 20)
-        Me.Label84.Text = "Label84"
-        Me.Label84.TabIndex = 126
-        '
-        'Label85
-        '
-        Me.Label85.Location = New System.Drawing.Point(10, 2834)
-        Me.Label85.Name = "Label85"
-        Me.Label85.Size = New System.Drawing.Size(100, 20)
-        Me.Label85.Text = "Label85"
-        Me.Label85.TabIndex = 127
-        '
-        'Label86
-        '
-        Me.Label86.Location = New System.Drawing.Point(116, 2834)
-        Me.Label86.Name = "Label86"
-        Me.Label86.Size = New System.Drawing.Size(100, 20)
-        Me.Label86.Text = "Label86"
-        Me.Label86.TabIndex = 128
-        '
-        'Label87
-        '
-        Me.Label87.Location = New System.Drawing.Point(222, 2834)
-        Me.Label87.Name = "Label87"
-        Me.Label87.Size = New System.Drawing.Size(100, 20)
-        Me.Label87.Text = "Label87"
-        Me.Label87.TabIndex = 129
-        '
-        'Label88
-        '
-        Me.Label88.Location = New System.Drawing.Point(328, 2834)
-        Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(100, 20)
-        Me.Label88.Text = "Label88"
-        Me.Label88.TabIndex = 130
-        '
-        'Label89
-        '
-        Me.Label89.Location = New System.Drawing.Point(434, 2834)
-        Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(100, 20)
-        Me.Label89.Text = "Label89"
-        Me.Label89.TabIndex = 131
-        '
-        'Label90
-        '
-        Me.Label90.Location = New System.Drawing.Point(540, 2834)
-        Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(100, 20)
-        Me.Label90.Text = "Label90"
-        Me.Label90.TabIndex = 132
-        '
-        'Label91
-        '
-        Me.Label91.Location = New System.Drawing.Point(646, 2834)
-        Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(100, 20)
-        Me.Label91.Text = "Label91"
-        Me.Label91.TabIndex = 133
-        '
-        'Label92
-        '
-        Me.Label92.Location = New System.Drawing.Point(752, 2834)
-        Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(100, 20)
-        Me.Label92.Text = "Label92"
-        Me.Label92.TabIndex = 134
-        '
-        'Label93
-        '
-        Me.Label93.Location = New System.Drawing.Point(858, 2834)
-        Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(100, 20)
-        Me.Label93.Text = "Label93"
-        Me.Label93.TabIndex = 135
-        '
-        'Label94
-        '
-        Me.Label94.Location = New System.Drawing.Point(10, 2860)
-        Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(100, 20)
-        Me.Label94.Text = "Label94"
-        Me.Label94.TabIndex = 136
-        '
-        'Label95
-        '
-        Me.Label95.Location = New System.Drawing.Point(116, 2860)
-        Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(100, 20)
-        Me.Label95.Text = "Label95"
-        Me.Label95.TabIndex = 137
-        '
-        'Label96
-        '
-        Me.Label96.Location = New System.Drawing.Point(222, 2860)
-        Me.Label96.Name = "Label96"
-        Me.Label96.Size = New System.Drawing.Size(100, 20)
-        Me.Label96.Text = "Label96"
-        Me.Label96.TabIndex = 138
-        '
-        'Label97
-        '
-        Me.Label97.Location = New System.Drawing.Point(328, 2860)
-        Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(100, 20)
-        Me.Label97.Text = "Label97"
-        Me.Label97.TabIndex = 139
-        '
-        'Label98
-        '
-        Me.Label98.Location = New System.Drawing.Point(434, 2860)
-        Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(100, 20)
-        Me.Label98.Text = "Label98"
-        Me.Label98.TabIndex = 140
-        '
-        'Label99
-        '
-        Me.Label99.Location = New System.Drawing.Point(540, 2860)
-        Me.Label99.Name = "Label99"
-        Me.Label99.Size = New System.Drawing.Size(100, 20)
-        Me.Label99.Text = "Label99"
-        Me.Label99.TabIndex = 141
-        '
-        'Label100
-        '
-        Me.Label100.Location = New System.Drawing.Point(646, 2860)
-        Me.Label100.Name = "Label100"
-        Me.Label100.Size = New System.Drawing.Size(100, 20)
-        Me.Label100.Text = "Label100"
-        Me.Label100.TabIndex = 142
-        '
-        'Label101
-        '
-        Me.Label101.Location = New System.Drawing.Point(752, 2860)
-        Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(100, 20)
-        Me.Label101.Text = "Label101"
-        Me.Label101.TabIndex = 143
-        '
-        'Label102
-        '
-        Me.Label102.Location = New System.Drawing.Point(858, 2860)
-        Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(100, 20)
-        Me.Label102.Text = "Label102"
-        Me.Label102.TabIndex = 144
-        '
-        'Label103
-        '
-        Me.Label103.Location = New System.Drawing.Point(10, 2886)
-        Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(100, 20)
-        Me.Label103.Text = "Label103"
-        Me.Label103.TabIndex = 145
-        '
-        'Label104
-        '
-        Me.Label104.Location = New System.Drawing.Point(116, 2886)
-        Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(100, 20)
-        Me.Label104.Text = "Label104"
-        Me.Label104.TabIndex = 146
-        '
-        'Label105
-        '
-        Me.Label105.Location = New System.Drawing.Point(222, 2886)
-        Me.Label105.Name = "Label105"
-        Me.Label105.Size = New System.Drawing.Size(100, 20)
-        Me.Label105.Text = "Label105"
-        Me.Label105.TabIndex = 147
-        '
-        'Label106
-        '
-        Me.Label106.Location = New System.Drawing.Point(328, 2886)
-        Me.Label106.Name = "Label106"
-        Me.Label106.Size = New System.Drawing.Size(100, 20)
-        Me.Label106.Text = "Label106"
-        Me.Label106.TabIndex = 148
-        '
-        'Label107
-        '
-        Me.Label107.Location = New System.Drawing.Point(434, 2886)
-        Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(100, 20)
-        Me.Label107.Text = "Label107"
-        Me.Label107.TabIndex = 149
-        '
-        'Label108
-        '
-        Me.Label108.Location = New System.Drawing.Point(540, 2886)
-        Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(100, 20)
-        Me.Label108.Text = "Label108"
-        Me.Label108.TabIndex = 150
-        '
-        'Label109
-        '
-        Me.Label109.Location = New System.Drawing.Point(646, 2886)
-        Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(100, 20)
-        Me.Label109.Text = "Label109"
-        Me.Label109.TabIndex = 151
-        '
-        'Label110
-        '
-        Me.Label110.Location = New System.Drawing.Point(752, 2886)
-        Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(100, 20)
-        Me.Label110.Text = "Label110"
-        Me.Label110.TabIndex = 152
-        '
-        'Label111
-        '
-        Me.Label111.Location = New System.Drawing.Point(858, 2886)
-        Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(100, 20)
-        Me.Label111.Text = "Label111"
-        Me.Label111.TabIndex = 153
-        '
-        'Label112
-        '
-        Me.Label112.Location = New System.Drawing.Point(10, 2912)
-        Me.Label112.Name = "Label112"
-        Me.Label112.Size = New System.Drawing.Size(100, 20)
-        Me.Label112.Text = "Label112"
-        Me.Label112.TabIndex = 154
-        '
-        'Label113
-        '
-        Me.Label113.Location = New System.Drawing.Point(116, 2912)
-        Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(100, 20)
-        Me.Label113.Text = "Label113"
-        Me.Label113.TabIndex = 155
-        '
-        'Label114
-        '
-        Me.Label114.Location = New System.Drawing.Point(222, 2912)
-        Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(100, 20)
-        Me.Label114.Text = "Label114"
-        Me.Label114.TabIndex = 156
-        '
-        'Label115
-        '
-        Me.Label115.Location = New System.Drawing.Point(328, 2912)
-        Me.Label115.Name = "Label115"
-        Me.Label115.Size = New System.Drawing.Size(100, 20)
-        Me.Label115.Text = "Label115"
-        Me.Label115.TabIndex = 157
-        '
-        'Label116
-        '
-        Me.Label116.Location = New System.Drawing.Point(434, 2912)
-        Me.Label116.Name = "Label116"
-        Me.Label116.Size = New System.Drawing.Size(100, 20)
-        Me.Label116.Text = "Label116"
-        Me.Label116.TabIndex = 158
-        '
-        'Label117
-        '
-        Me.Label117.Location = New System.Drawing.Point(540, 2912)
-        Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(100, 20)
-        Me.Label117.Text = "Label117"
-        Me.Label117.TabIndex = 159
-        '
-        'Label118
-        '
-        Me.Label118.Location = New System.Drawing.Point(646, 2912)
-        Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(100, 20)
-        Me.Label118.Text = "Label118"
-        Me.Label118.TabIndex = 160
-        '
-        'Label119
-        '
-        Me.Label119.Location = New System.Drawing.Point(752, 2912)
-        Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(100, 20)
-        Me.Label119.Text = "Label119"
-        Me.Label119.TabIndex = 161
-        '
-        'Label120
-        '
-        Me.Label120.Location = New System.Drawing.Point(858, 2912)
-        Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(100, 20)
-        Me.Label120.Text = "Label120"
-        Me.Label120.TabIndex = 162
-        '
-        'Label121
-        '
-        Me.Label121.Location = New System.Drawing.Point(10, 2938)
-        Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(100, 20)
-        Me.Label121.Text = "Label121"
-        Me.Label121.TabIndex = 163
-        '
-        'Label122
-        '
-        Me.Label122.Location = New System.Drawing.Point(116, 2938)
-        Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(100, 20)
-        Me.Label122.Text = "Label122"
-        Me.Label122.TabIndex = 164
-        '
-        'MuhDersOgrenciTableAdapter
-        '
-        Me.MuhDersOgrenciTableAdapter.ClearBeforeFill = True
-        '
-        'MuhDersOgretmenTableAdapter
-        '
-        Me.MuhDersOgretmenTableAdapter.ClearBeforeFill = True
-        '
-        'OgrencilerTableAdapter1
-        '
-        Me.OgrencilerTableAdapter1.ClearBeforeFill = True
-        '
-        'OgretmenlerTableAdapter1
-        '
-        Me.OgretmenlerTableAdapter1.ClearBeforeFill = True
-        '
-        'Panel3
-        '
-        Me.Panel3.Location = New System.Drawing.Point(222, 2938)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(200, 100)
-        Me.Panel3.TabIndex = 165
-        '
-        'Panel8
-        '
-        Me.Panel8.Location = New System.Drawing.Point(428, 2938)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(200, 100)
-        Me.Panel8.TabIndex = 166
-        '
-        'SaatlerTableAdapter1
-        '
-        Me.SaatlerTableAdapter1.ClearBeforeFill = True
-        '
-        'Database2DataSet
-        '
-        Me.Database2DataSet.DataSetName = "Database2DataSet"
-        Me.Database2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'BilgilerBindingSource
-        '
-        Me.BilgilerBindingSource.DataMember = "Bilgiler"
-        Me.BilgilerBindingSource.DataSource = Me.Database2DataSet
-        '
-        'OgrtKurumaGelen
-        '
-        Me.OgrtKurumaGelen.Location = New System.Drawing.Point(634, 2938)
-        Me.OgrtKurumaGelen.Name = "OgrtKurumaGelen"
-        Me.OgrtKurumaGelen.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtKurumaGelen.TabIndex = 167
-        '
-        'OgrtOgretmeneVerilecek
-        '
-        Me.OgrtOgretmeneVerilecek.Location = New System.Drawing.Point(760, 2938)
-        Me.OgrtOgretmeneVerilecek.Name = "OgrtOgretmeneVerilecek"
-        Me.OgrtOgretmeneVerilecek.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtOgretmeneVerilecek.TabIndex = 168
-        '
-        'OgrAldigiDersSayisi
-        '
-        Me.OgrAldigiDersSayisi.Location = New System.Drawing.Point(10, 3044)
-        Me.OgrAldigiDersSayisi.Name = "OgrAldigiDersSayisi"
-        Me.OgrAldigiDersSayisi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrAldigiDersSayisi.TabIndex = 169
-        '
-        'OgrIleriTarihDersSiniri
-        '
-        Me.OgrIleriTarihDersSiniri.Location = New System.Drawing.Point(136, 3044)
-        Me.OgrIleriTarihDersSiniri.Name = "OgrIleriTarihDersSiniri"
-        Me.OgrIleriTarihDersSiniri.Size = New System.Drawing.Size(120, 20)
-        Me.OgrIleriTarihDersSiniri.TabIndex = 170
-        '
         'Label138
         '
-        Me.Label138.Location = New System.Drawing.Point(262, 1584)
+        Me.Label138.Location = New System.Drawing.Point(412, 906)
         Me.Label138.Name = "Label138"
         Me.Label138.Size = New System.Drawing.Size(100, 20)
         Me.Label138.Text = "Label138"
-        Me.Label138.TabIndex = 171
+        Me.Label138.TabIndex = 66
         '
         'Label135
         '
-        Me.Label135.Location = New System.Drawing.Point(368, 1584)
+        Me.Label135.Location = New System.Drawing.Point(518, 906)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(100, 20)
         Me.Label135.Text = "Label135"
-        Me.Label135.TabIndex = 172
+        Me.Label135.TabIndex = 67
         '
         'Label134
         '
-        Me.Label134.Location = New System.Drawing.Point(474, 1584)
+        Me.Label134.Location = New System.Drawing.Point(624, 906)
         Me.Label134.Name = "Label134"
         Me.Label134.Size = New System.Drawing.Size(100, 20)
         Me.Label134.Text = "Label134"
-        Me.Label134.TabIndex = 173
+        Me.Label134.TabIndex = 68
         '
         'Label139
         '
-        Me.Label139.Location = New System.Drawing.Point(580, 1584)
+        Me.Label139.Location = New System.Drawing.Point(730, 906)
         Me.Label139.Name = "Label139"
         Me.Label139.Size = New System.Drawing.Size(100, 20)
         Me.Label139.Text = "Label139"
-        Me.Label139.TabIndex = 174
+        Me.Label139.TabIndex = 69
         '
         'Label140
         '
-        Me.Label140.Location = New System.Drawing.Point(686, 1584)
+        Me.Label140.Location = New System.Drawing.Point(836, 906)
         Me.Label140.Name = "Label140"
         Me.Label140.Size = New System.Drawing.Size(100, 20)
         Me.Label140.Text = "Label140"
-        Me.Label140.TabIndex = 175
+        Me.Label140.TabIndex = 70
         '
         'Label144
         '
-        Me.Label144.Location = New System.Drawing.Point(792, 1584)
+        Me.Label144.Location = New System.Drawing.Point(10, 1012)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(100, 20)
         Me.Label144.Text = "Label144"
-        Me.Label144.TabIndex = 176
+        Me.Label144.TabIndex = 71
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(10, 1610)
+        Me.Panel2.Location = New System.Drawing.Point(116, 1012)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
-        Me.Panel2.TabIndex = 177
+        Me.Panel2.TabIndex = 72
         '
         'Panel10
         '
-        Me.Panel10.Location = New System.Drawing.Point(216, 1610)
+        Me.Panel10.Location = New System.Drawing.Point(322, 1012)
         Me.Panel10.Name = "Panel10"
         Me.Panel10.Size = New System.Drawing.Size(200, 100)
-        Me.Panel10.TabIndex = 178
+        Me.Panel10.TabIndex = 73
         '
         'Label145
         '
-        Me.Label145.Location = New System.Drawing.Point(422, 1610)
+        Me.Label145.Location = New System.Drawing.Point(528, 1012)
         Me.Label145.Name = "Label145"
         Me.Label145.Size = New System.Drawing.Size(100, 20)
         Me.Label145.Text = "Label145"
-        Me.Label145.TabIndex = 179
+        Me.Label145.TabIndex = 74
         '
         'DataGridView
         '
         Me.DataGridView.AllowUserToAddRows = False
         Me.DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView.Location = New System.Drawing.Point(528, 1610)
+        Me.DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
+        Me.DataGridView.Location = New System.Drawing.Point(10, 1118)
         Me.DataGridView.Name = "DataGridView"
         Me.DataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView.TabIndex = 180
+        Me.DataGridView.TabIndex = 75
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(10, 1766)
+        Me.Label2.Location = New System.Drawing.Point(436, 1118)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Label2"
-        Me.Label2.TabIndex = 181
+        Me.Label2.TabIndex = 76
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(116, 1766)
+        Me.Label8.Location = New System.Drawing.Point(542, 1118)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(100, 20)
         Me.Label8.Text = "Label8"
-        Me.Label8.TabIndex = 182
+        Me.Label8.TabIndex = 77
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(222, 1766)
+        Me.Label7.Location = New System.Drawing.Point(648, 1118)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(100, 20)
         Me.Label7.Text = "Label7"
-        Me.Label7.TabIndex = 183
+        Me.Label7.TabIndex = 78
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(328, 1766)
+        Me.Label6.Location = New System.Drawing.Point(754, 1118)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(100, 20)
         Me.Label6.Text = "Label6"
-        Me.Label6.TabIndex = 184
+        Me.Label6.TabIndex = 79
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(434, 1766)
+        Me.Label5.Location = New System.Drawing.Point(860, 1118)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(100, 20)
         Me.Label5.Text = "Label5"
-        Me.Label5.TabIndex = 185
+        Me.Label5.TabIndex = 80
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(540, 1766)
+        Me.Label4.Location = New System.Drawing.Point(10, 1274)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(100, 20)
         Me.Label4.Text = "Label4"
-        Me.Label4.TabIndex = 186
+        Me.Label4.TabIndex = 81
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(646, 1766)
+        Me.Label3.Location = New System.Drawing.Point(116, 1274)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(100, 20)
         Me.Label3.Text = "Label3"
-        Me.Label3.TabIndex = 187
+        Me.Label3.TabIndex = 82
         '
         'SaatlerDataGridView
         '
         Me.SaatlerDataGridView.AllowUserToAddRows = False
+        Me.SaatlerDataGridView.AutoGenerateColumns = False
         Me.SaatlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SaatlerDataGridView.Location = New System.Drawing.Point(10, 1792)
+        Me.SaatlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn438, Me.DataGridViewTextBoxColumn439, Me.DataGridViewTextBoxColumn440, Me.DataGridViewTextBoxColumn441, Me.DataGridViewTextBoxColumn442, Me.DataGridViewTextBoxColumn443, Me.DataGridViewTextBoxColumn444, Me.DataGridViewTextBoxColumn445, Me.DataGridViewTextBoxColumn446, Me.DataGridViewTextBoxColumn447, Me.DataGridViewTextBoxColumn448, Me.DataGridViewTextBoxColumn449, Me.DataGridViewTextBoxColumn450, Me.DataGridViewTextBoxColumn451, Me.DataGridViewTextBoxColumn452, Me.DataGridViewTextBoxColumn453, Me.DataGridViewTextBoxColumn454, Me.DataGridViewTextBoxColumn455, Me.DataGridViewTextBoxColumn456, Me.DataGridViewTextBoxColumn457, Me.DataGridViewTextBoxColumn458})
+        Me.SaatlerDataGridView.DataSource = Me.SaatlerBindingSource
+        Me.SaatlerDataGridView.Location = New System.Drawing.Point(222, 1274)
         Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
         Me.SaatlerDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.SaatlerDataGridView.TabIndex = 188
+        Me.SaatlerDataGridView.TabIndex = 83
         '
         'DerslerBindingSource
         '
@@ -2375,13 +1407,12 @@ Partial Class Form1
         'DerslerDataGridView
         '
         Me.DerslerDataGridView.AllowUserToAddRows = False
-        Me.DerslerDataGridView.AutoGenerateColumns = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
-        Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 1792)
+        Me.DerslerDataGridView.Location = New System.Drawing.Point(10, 1430)
         Me.DerslerDataGridView.Name = "DerslerDataGridView"
         Me.DerslerDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DerslerDataGridView.TabIndex = 189
+        Me.DerslerDataGridView.TabIndex = 84
         '
         'Database3DataSet
         '
@@ -2400,155 +1431,156 @@ Partial Class Form1
         '
         Me.DersKapatmaDataGridView.AllowUserToAddRows = False
         Me.DersKapatmaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DersKapatmaDataGridView.Location = New System.Drawing.Point(10, 1948)
+        Me.DersKapatmaDataGridView.DataSource = Me.DersKapatmaBindingSource
+        Me.DersKapatmaDataGridView.Location = New System.Drawing.Point(436, 1430)
         Me.DersKapatmaDataGridView.Name = "DersKapatmaDataGridView"
         Me.DersKapatmaDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DersKapatmaDataGridView.TabIndex = 190
+        Me.DersKapatmaDataGridView.TabIndex = 85
         '
         'OgrtKodu
         '
-        Me.OgrtKodu.Location = New System.Drawing.Point(436, 1948)
+        Me.OgrtKodu.Location = New System.Drawing.Point(862, 1430)
         Me.OgrtKodu.Name = "OgrtKodu"
         Me.OgrtKodu.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtKodu.TabIndex = 191
+        Me.OgrtKodu.TabIndex = 86
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(562, 1948)
+        Me.Label20.Location = New System.Drawing.Point(10, 1586)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(100, 20)
         Me.Label20.Text = "Label20"
-        Me.Label20.TabIndex = 192
+        Me.Label20.TabIndex = 87
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(668, 1948)
+        Me.Label19.Location = New System.Drawing.Point(116, 1586)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
         Me.Label19.Text = "Label19"
-        Me.Label19.TabIndex = 193
+        Me.Label19.TabIndex = 88
         '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 2104)
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14})
+        Me.DataGridView1.Location = New System.Drawing.Point(222, 1586)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView1.TabIndex = 194
+        Me.DataGridView1.TabIndex = 89
         '
         'OgrNumara
         '
-        Me.OgrNumara.Location = New System.Drawing.Point(436, 2104)
+        Me.OgrNumara.Location = New System.Drawing.Point(648, 1586)
         Me.OgrNumara.Name = "OgrNumara"
         Me.OgrNumara.Size = New System.Drawing.Size(120, 20)
-        Me.OgrNumara.TabIndex = 195
+        Me.OgrNumara.TabIndex = 90
         '
         'OgrSinifi
         '
-        Me.OgrSinifi.Location = New System.Drawing.Point(562, 2104)
+        Me.OgrSinifi.Location = New System.Drawing.Point(774, 1586)
         Me.OgrSinifi.Name = "OgrSinifi"
         Me.OgrSinifi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrSinifi.TabIndex = 196
+        Me.OgrSinifi.TabIndex = 91
         '
         'OgrSoyadi
         '
-        Me.OgrSoyadi.Location = New System.Drawing.Point(688, 2104)
+        Me.OgrSoyadi.Location = New System.Drawing.Point(10, 1742)
         Me.OgrSoyadi.Name = "OgrSoyadi"
         Me.OgrSoyadi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrSoyadi.TabIndex = 197
+        Me.OgrSoyadi.TabIndex = 92
         '
         'OgrAdi
         '
-        Me.OgrAdi.Location = New System.Drawing.Point(814, 2104)
+        Me.OgrAdi.Location = New System.Drawing.Point(136, 1742)
         Me.OgrAdi.Name = "OgrAdi"
         Me.OgrAdi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrAdi.TabIndex = 198
+        Me.OgrAdi.TabIndex = 93
         '
         'OgrtSoyadi
         '
-        Me.OgrtSoyadi.Location = New System.Drawing.Point(10, 2260)
+        Me.OgrtSoyadi.Location = New System.Drawing.Point(262, 1742)
         Me.OgrtSoyadi.Name = "OgrtSoyadi"
         Me.OgrtSoyadi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtSoyadi.TabIndex = 199
+        Me.OgrtSoyadi.TabIndex = 94
         '
         'OgrtAdi
         '
-        Me.OgrtAdi.Location = New System.Drawing.Point(136, 2260)
+        Me.OgrtAdi.Location = New System.Drawing.Point(388, 1742)
         Me.OgrtAdi.Name = "OgrtAdi"
         Me.OgrtAdi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtAdi.TabIndex = 200
+        Me.OgrtAdi.TabIndex = 95
         '
         'OgrCezaBaslangic
         '
-        Me.OgrCezaBaslangic.Location = New System.Drawing.Point(262, 2260)
+        Me.OgrCezaBaslangic.Location = New System.Drawing.Point(514, 1742)
         Me.OgrCezaBaslangic.Name = "OgrCezaBaslangic"
         Me.OgrCezaBaslangic.Size = New System.Drawing.Size(130, 20)
-        Me.OgrCezaBaslangic.TabIndex = 201
+        Me.OgrCezaBaslangic.TabIndex = 96
         '
         'OgrCezaBitis
         '
-        Me.OgrCezaBitis.Location = New System.Drawing.Point(398, 2260)
+        Me.OgrCezaBitis.Location = New System.Drawing.Point(650, 1742)
         Me.OgrCezaBitis.Name = "OgrCezaBitis"
         Me.OgrCezaBitis.Size = New System.Drawing.Size(130, 20)
-        Me.OgrCezaBitis.TabIndex = 202
+        Me.OgrCezaBitis.TabIndex = 97
         '
         'Panel9
         '
-        Me.Panel9.Location = New System.Drawing.Point(534, 2260)
+        Me.Panel9.Location = New System.Drawing.Point(786, 1742)
         Me.Panel9.Name = "Panel9"
         Me.Panel9.Size = New System.Drawing.Size(200, 100)
-        Me.Panel9.TabIndex = 203
+        Me.Panel9.TabIndex = 98
         '
         'OgrKalanDersHakki
         '
-        Me.OgrKalanDersHakki.Location = New System.Drawing.Point(740, 2260)
+        Me.OgrKalanDersHakki.Location = New System.Drawing.Point(10, 1848)
         Me.OgrKalanDersHakki.Name = "OgrKalanDersHakki"
         Me.OgrKalanDersHakki.Size = New System.Drawing.Size(120, 20)
-        Me.OgrKalanDersHakki.TabIndex = 204
+        Me.OgrKalanDersHakki.TabIndex = 99
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(866, 2260)
+        Me.Label15.Location = New System.Drawing.Point(136, 1848)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
         Me.Label15.Text = "Label15"
-        Me.Label15.TabIndex = 205
+        Me.Label15.TabIndex = 100
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(10, 2366)
+        Me.Label12.Location = New System.Drawing.Point(242, 1848)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(100, 20)
         Me.Label12.Text = "Label12"
-        Me.Label12.TabIndex = 206
+        Me.Label12.TabIndex = 101
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(116, 2366)
+        Me.Label11.Location = New System.Drawing.Point(348, 1848)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
         Me.Label11.Text = "Label11"
-        Me.Label11.TabIndex = 207
+        Me.Label11.TabIndex = 102
         '
         'Label69
         '
-        Me.Label69.Location = New System.Drawing.Point(222, 2366)
+        Me.Label69.Location = New System.Drawing.Point(454, 1848)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(100, 20)
         Me.Label69.Text = "Label69"
-        Me.Label69.TabIndex = 208
+        Me.Label69.TabIndex = 103
         '
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
-        Me.BilgilerDataGridView.Location = New System.Drawing.Point(328, 2366)
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(560, 1848)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.BilgilerDataGridView.TabIndex = 66
+        Me.BilgilerDataGridView.TabIndex = 104
         '
         'BilgilerTableAdapter
         '
@@ -2558,10 +1590,11 @@ Partial Class Form1
         '
         Me.DersKapatmaOgrDataGridView.AllowUserToAddRows = False
         Me.DersKapatmaOgrDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(10, 2522)
+        Me.DersKapatmaOgrDataGridView.DataSource = Me.DersKapatmaOgrBindingSource
+        Me.DersKapatmaOgrDataGridView.Location = New System.Drawing.Point(10, 2004)
         Me.DersKapatmaOgrDataGridView.Name = "DersKapatmaOgrDataGridView"
         Me.DersKapatmaOgrDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DersKapatmaOgrDataGridView.TabIndex = 67
+        Me.DersKapatmaOgrDataGridView.TabIndex = 105
         '
         'DersKapatmaOgrTableAdapter
         '
@@ -2569,779 +1602,779 @@ Partial Class Form1
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(436, 2522)
+        Me.Label1.Location = New System.Drawing.Point(436, 2004)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(100, 20)
         Me.Label1.Text = "Label1"
-        Me.Label1.TabIndex = 68
+        Me.Label1.TabIndex = 106
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(542, 2522)
+        Me.Label9.Location = New System.Drawing.Point(542, 2004)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
         Me.Label9.Text = "Label9"
-        Me.Label9.TabIndex = 69
+        Me.Label9.TabIndex = 107
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(648, 2522)
+        Me.Label10.Location = New System.Drawing.Point(648, 2004)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(100, 20)
         Me.Label10.Text = "Label10"
-        Me.Label10.TabIndex = 70
+        Me.Label10.TabIndex = 108
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(754, 2522)
+        Me.Label13.Location = New System.Drawing.Point(754, 2004)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Text = "Label13"
-        Me.Label13.TabIndex = 71
+        Me.Label13.TabIndex = 109
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(860, 2522)
+        Me.Label14.Location = New System.Drawing.Point(860, 2004)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
-        Me.Label14.TabIndex = 72
+        Me.Label14.TabIndex = 110
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(10, 2678)
+        Me.Label16.Location = New System.Drawing.Point(10, 2160)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(100, 20)
         Me.Label16.Text = "Label16"
-        Me.Label16.TabIndex = 73
+        Me.Label16.TabIndex = 111
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(116, 2678)
+        Me.Label17.Location = New System.Drawing.Point(116, 2160)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Text = "Label17"
-        Me.Label17.TabIndex = 74
+        Me.Label17.TabIndex = 112
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(222, 2678)
+        Me.Label18.Location = New System.Drawing.Point(222, 2160)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
         Me.Label18.Text = "Label18"
-        Me.Label18.TabIndex = 75
+        Me.Label18.TabIndex = 113
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(328, 2678)
+        Me.Label21.Location = New System.Drawing.Point(328, 2160)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(100, 20)
         Me.Label21.Text = "Label21"
-        Me.Label21.TabIndex = 76
+        Me.Label21.TabIndex = 114
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(434, 2678)
+        Me.Label22.Location = New System.Drawing.Point(434, 2160)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(100, 20)
         Me.Label22.Text = "Label22"
-        Me.Label22.TabIndex = 77
+        Me.Label22.TabIndex = 115
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(540, 2678)
+        Me.Label23.Location = New System.Drawing.Point(540, 2160)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(100, 20)
         Me.Label23.Text = "Label23"
-        Me.Label23.TabIndex = 78
+        Me.Label23.TabIndex = 116
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(646, 2678)
+        Me.Label24.Location = New System.Drawing.Point(646, 2160)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(100, 20)
         Me.Label24.Text = "Label24"
-        Me.Label24.TabIndex = 79
+        Me.Label24.TabIndex = 117
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(752, 2678)
+        Me.Label25.Location = New System.Drawing.Point(752, 2160)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
         Me.Label25.Text = "Label25"
-        Me.Label25.TabIndex = 80
+        Me.Label25.TabIndex = 118
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(858, 2678)
+        Me.Label26.Location = New System.Drawing.Point(858, 2160)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(100, 20)
         Me.Label26.Text = "Label26"
-        Me.Label26.TabIndex = 81
+        Me.Label26.TabIndex = 119
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(10, 2704)
+        Me.Label27.Location = New System.Drawing.Point(10, 2186)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(100, 20)
         Me.Label27.Text = "Label27"
-        Me.Label27.TabIndex = 82
+        Me.Label27.TabIndex = 120
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(116, 2704)
+        Me.Label28.Location = New System.Drawing.Point(116, 2186)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(100, 20)
         Me.Label28.Text = "Label28"
-        Me.Label28.TabIndex = 83
+        Me.Label28.TabIndex = 121
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(222, 2704)
+        Me.Label29.Location = New System.Drawing.Point(222, 2186)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(100, 20)
         Me.Label29.Text = "Label29"
-        Me.Label29.TabIndex = 84
+        Me.Label29.TabIndex = 122
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(328, 2704)
+        Me.Label30.Location = New System.Drawing.Point(328, 2186)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(100, 20)
         Me.Label30.Text = "Label30"
-        Me.Label30.TabIndex = 85
+        Me.Label30.TabIndex = 123
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(434, 2704)
+        Me.Label31.Location = New System.Drawing.Point(434, 2186)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(100, 20)
         Me.Label31.Text = "Label31"
-        Me.Label31.TabIndex = 86
+        Me.Label31.TabIndex = 124
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(540, 2704)
+        Me.Label32.Location = New System.Drawing.Point(540, 2186)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(100, 20)
         Me.Label32.Text = "Label32"
-        Me.Label32.TabIndex = 87
+        Me.Label32.TabIndex = 125
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(646, 2704)
+        Me.Label33.Location = New System.Drawing.Point(646, 2186)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(100, 20)
         Me.Label33.Text = "Label33"
-        Me.Label33.TabIndex = 88
+        Me.Label33.TabIndex = 126
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(752, 2704)
+        Me.Label34.Location = New System.Drawing.Point(752, 2186)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(100, 20)
         Me.Label34.Text = "Label34"
-        Me.Label34.TabIndex = 89
+        Me.Label34.TabIndex = 127
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(858, 2704)
+        Me.Label35.Location = New System.Drawing.Point(858, 2186)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(100, 20)
         Me.Label35.Text = "Label35"
-        Me.Label35.TabIndex = 90
+        Me.Label35.TabIndex = 128
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(10, 2730)
+        Me.Label36.Location = New System.Drawing.Point(10, 2212)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(100, 20)
         Me.Label36.Text = "Label36"
-        Me.Label36.TabIndex = 91
+        Me.Label36.TabIndex = 129
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(116, 2730)
+        Me.Label37.Location = New System.Drawing.Point(116, 2212)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(100, 20)
         Me.Label37.Text = "Label37"
-        Me.Label37.TabIndex = 92
+        Me.Label37.TabIndex = 130
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(222, 2730)
+        Me.Label38.Location = New System.Drawing.Point(222, 2212)
         Me.Label38.Name = "Label38"
         Me.Label38.Size = New System.Drawing.Size(100, 20)
         Me.Label38.Text = "Label38"
-        Me.Label38.TabIndex = 93
+        Me.Label38.TabIndex = 131
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(328, 2730)
+        Me.Label39.Location = New System.Drawing.Point(328, 2212)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(100, 20)
         Me.Label39.Text = "Label39"
-        Me.Label39.TabIndex = 94
+        Me.Label39.TabIndex = 132
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(434, 2730)
+        Me.Label40.Location = New System.Drawing.Point(434, 2212)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(100, 20)
         Me.Label40.Text = "Label40"
-        Me.Label40.TabIndex = 95
+        Me.Label40.TabIndex = 133
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(540, 2730)
+        Me.Label41.Location = New System.Drawing.Point(540, 2212)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(100, 20)
         Me.Label41.Text = "Label41"
-        Me.Label41.TabIndex = 96
+        Me.Label41.TabIndex = 134
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(646, 2730)
+        Me.Label42.Location = New System.Drawing.Point(646, 2212)
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(100, 20)
         Me.Label42.Text = "Label42"
-        Me.Label42.TabIndex = 97
+        Me.Label42.TabIndex = 135
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(752, 2730)
+        Me.Label43.Location = New System.Drawing.Point(752, 2212)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(100, 20)
         Me.Label43.Text = "Label43"
-        Me.Label43.TabIndex = 98
+        Me.Label43.TabIndex = 136
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(858, 2730)
+        Me.Label44.Location = New System.Drawing.Point(858, 2212)
         Me.Label44.Name = "Label44"
         Me.Label44.Size = New System.Drawing.Size(100, 20)
         Me.Label44.Text = "Label44"
-        Me.Label44.TabIndex = 99
+        Me.Label44.TabIndex = 137
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(10, 2756)
+        Me.Label45.Location = New System.Drawing.Point(10, 2238)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(100, 20)
         Me.Label45.Text = "Label45"
-        Me.Label45.TabIndex = 100
+        Me.Label45.TabIndex = 138
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(116, 2756)
+        Me.Label46.Location = New System.Drawing.Point(116, 2238)
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(100, 20)
         Me.Label46.Text = "Label46"
-        Me.Label46.TabIndex = 101
+        Me.Label46.TabIndex = 139
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(222, 2756)
+        Me.Label47.Location = New System.Drawing.Point(222, 2238)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(100, 20)
         Me.Label47.Text = "Label47"
-        Me.Label47.TabIndex = 102
+        Me.Label47.TabIndex = 140
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(328, 2756)
+        Me.Label48.Location = New System.Drawing.Point(328, 2238)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(100, 20)
         Me.Label48.Text = "Label48"
-        Me.Label48.TabIndex = 103
+        Me.Label48.TabIndex = 141
         '
         'Label49
         '
-        Me.Label49.Location = New System.Drawing.Point(434, 2756)
+        Me.Label49.Location = New System.Drawing.Point(434, 2238)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(100, 20)
         Me.Label49.Text = "Label49"
-        Me.Label49.TabIndex = 104
+        Me.Label49.TabIndex = 142
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(540, 2756)
+        Me.Label50.Location = New System.Drawing.Point(540, 2238)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(100, 20)
         Me.Label50.Text = "Label50"
-        Me.Label50.TabIndex = 105
+        Me.Label50.TabIndex = 143
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(646, 2756)
+        Me.Label51.Location = New System.Drawing.Point(646, 2238)
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(100, 20)
         Me.Label51.Text = "Label51"
-        Me.Label51.TabIndex = 106
+        Me.Label51.TabIndex = 144
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(752, 2756)
+        Me.Label52.Location = New System.Drawing.Point(752, 2238)
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(100, 20)
         Me.Label52.Text = "Label52"
-        Me.Label52.TabIndex = 107
+        Me.Label52.TabIndex = 145
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(858, 2756)
+        Me.Label53.Location = New System.Drawing.Point(858, 2238)
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(100, 20)
         Me.Label53.Text = "Label53"
-        Me.Label53.TabIndex = 108
+        Me.Label53.TabIndex = 146
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(10, 2782)
+        Me.Label54.Location = New System.Drawing.Point(10, 2264)
         Me.Label54.Name = "Label54"
         Me.Label54.Size = New System.Drawing.Size(100, 20)
         Me.Label54.Text = "Label54"
-        Me.Label54.TabIndex = 109
+        Me.Label54.TabIndex = 147
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(116, 2782)
+        Me.Label55.Location = New System.Drawing.Point(116, 2264)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(100, 20)
         Me.Label55.Text = "Label55"
-        Me.Label55.TabIndex = 110
+        Me.Label55.TabIndex = 148
         '
         'Label67
         '
-        Me.Label67.Location = New System.Drawing.Point(222, 2782)
+        Me.Label67.Location = New System.Drawing.Point(222, 2264)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(100, 20)
         Me.Label67.Text = "Label67"
-        Me.Label67.TabIndex = 111
+        Me.Label67.TabIndex = 149
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(328, 2782)
+        Me.Label70.Location = New System.Drawing.Point(328, 2264)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(100, 20)
         Me.Label70.Text = "Label70"
-        Me.Label70.TabIndex = 112
+        Me.Label70.TabIndex = 150
         '
         'Label71
         '
-        Me.Label71.Location = New System.Drawing.Point(434, 2782)
+        Me.Label71.Location = New System.Drawing.Point(434, 2264)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(100, 20)
         Me.Label71.Text = "Label71"
-        Me.Label71.TabIndex = 113
+        Me.Label71.TabIndex = 151
         '
         'Label72
         '
-        Me.Label72.Location = New System.Drawing.Point(540, 2782)
+        Me.Label72.Location = New System.Drawing.Point(540, 2264)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(100, 20)
         Me.Label72.Text = "Label72"
-        Me.Label72.TabIndex = 114
+        Me.Label72.TabIndex = 152
         '
         'Label73
         '
-        Me.Label73.Location = New System.Drawing.Point(646, 2782)
+        Me.Label73.Location = New System.Drawing.Point(646, 2264)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(100, 20)
         Me.Label73.Text = "Label73"
-        Me.Label73.TabIndex = 115
+        Me.Label73.TabIndex = 153
         '
         'Label74
         '
-        Me.Label74.Location = New System.Drawing.Point(752, 2782)
+        Me.Label74.Location = New System.Drawing.Point(752, 2264)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(100, 20)
         Me.Label74.Text = "Label74"
-        Me.Label74.TabIndex = 116
+        Me.Label74.TabIndex = 154
         '
         'Label75
         '
-        Me.Label75.Location = New System.Drawing.Point(858, 2782)
+        Me.Label75.Location = New System.Drawing.Point(858, 2264)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(100, 20)
         Me.Label75.Text = "Label75"
-        Me.Label75.TabIndex = 117
+        Me.Label75.TabIndex = 155
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(10, 2808)
+        Me.Label76.Location = New System.Drawing.Point(10, 2290)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(100, 20)
         Me.Label76.Text = "Label76"
-        Me.Label76.TabIndex = 118
+        Me.Label76.TabIndex = 156
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(116, 2808)
+        Me.Label77.Location = New System.Drawing.Point(116, 2290)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(100, 20)
         Me.Label77.Text = "Label77"
-        Me.Label77.TabIndex = 119
+        Me.Label77.TabIndex = 157
         '
         'Label78
         '
-        Me.Label78.Location = New System.Drawing.Point(222, 2808)
+        Me.Label78.Location = New System.Drawing.Point(222, 2290)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(100, 20)
         Me.Label78.Text = "Label78"
-        Me.Label78.TabIndex = 120
+        Me.Label78.TabIndex = 158
         '
         'Label79
         '
-        Me.Label79.Location = New System.Drawing.Point(328, 2808)
+        Me.Label79.Location = New System.Drawing.Point(328, 2290)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(100, 20)
         Me.Label79.Text = "Label79"
-        Me.Label79.TabIndex = 121
+        Me.Label79.TabIndex = 159
         '
         'Label80
         '
-        Me.Label80.Location = New System.Drawing.Point(434, 2808)
+        Me.Label80.Location = New System.Drawing.Point(434, 2290)
         Me.Label80.Name = "Label80"
         Me.Label80.Size = New System.Drawing.Size(100, 20)
         Me.Label80.Text = "Label80"
-        Me.Label80.TabIndex = 122
+        Me.Label80.TabIndex = 160
         '
         'Label81
         '
-        Me.Label81.Location = New System.Drawing.Point(540, 2808)
+        Me.Label81.Location = New System.Drawing.Point(540, 2290)
         Me.Label81.Name = "Label81"
         Me.Label81.Size = New System.Drawing.Size(100, 20)
         Me.Label81.Text = "Label81"
-        Me.Label81.TabIndex = 123
+        Me.Label81.TabIndex = 161
         '
         'Label82
         '
-        Me.Label82.Location = New System.Drawing.Point(646, 2808)
+        Me.Label82.Location = New System.Drawing.Point(646, 2290)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(100, 20)
         Me.Label82.Text = "Label82"
-        Me.Label82.TabIndex = 124
+        Me.Label82.TabIndex = 162
         '
         'Label83
         '
-        Me.Label83.Location = New System.Drawing.Point(752, 2808)
+        Me.Label83.Location = New System.Drawing.Point(752, 2290)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(100, 20)
         Me.Label83.Text = "Label83"
-        Me.Label83.TabIndex = 125
+        Me.Label83.TabIndex = 163
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(858, 2808)
+        Me.Label84.Location = New System.Drawing.Point(858, 2290)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(100, 20)
         Me.Label84.Text = "Label84"
-        Me.Label84.TabIndex = 126
+        Me.Label84.TabIndex = 164
         '
         'Label85
         '
-        Me.Label85.Location = New System.Drawing.Point(10, 2834)
+        Me.Label85.Location = New System.Drawing.Point(10, 2316)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(100, 20)
         Me.Label85.Text = "Label85"
-        Me.Label85.TabIndex = 127
+        Me.Label85.TabIndex = 165
         '
         'Label86
         '
-        Me.Label86.Location = New System.Drawing.Point(116, 2834)
+        Me.Label86.Location = New System.Drawing.Point(116, 2316)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(100, 20)
         Me.Label86.Text = "Label86"
-        Me.Label86.TabIndex = 128
+        Me.Label86.TabIndex = 166
         '
         'Label87
         '
-        Me.Label87.Location = New System.Drawing.Point(222, 2834)
+        Me.Label87.Location = New System.Drawing.Point(222, 2316)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(100, 20)
         Me.Label87.Text = "Label87"
-        Me.Label87.TabIndex = 129
+        Me.Label87.TabIndex = 167
         '
         'Label88
         '
-        Me.Label88.Location = New System.Drawing.Point(328, 2834)
+        Me.Label88.Location = New System.Drawing.Point(328, 2316)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(100, 20)
         Me.Label88.Text = "Label88"
-        Me.Label88.TabIndex = 130
+        Me.Label88.TabIndex = 168
         '
         'Label89
         '
-        Me.Label89.Location = New System.Drawing.Point(434, 2834)
+        Me.Label89.Location = New System.Drawing.Point(434, 2316)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(100, 20)
         Me.Label89.Text = "Label89"
-        Me.Label89.TabIndex = 131
+        Me.Label89.TabIndex = 169
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(540, 2834)
+        Me.Label90.Location = New System.Drawing.Point(540, 2316)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(100, 20)
         Me.Label90.Text = "Label90"
-        Me.Label90.TabIndex = 132
+        Me.Label90.TabIndex = 170
         '
         'Label91
         '
-        Me.Label91.Location = New System.Drawing.Point(646, 2834)
+        Me.Label91.Location = New System.Drawing.Point(646, 2316)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(100, 20)
         Me.Label91.Text = "Label91"
-        Me.Label91.TabIndex = 133
+        Me.Label91.TabIndex = 171
         '
         'Label92
         '
-        Me.Label92.Location = New System.Drawing.Point(752, 2834)
+        Me.Label92.Location = New System.Drawing.Point(752, 2316)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(100, 20)
         Me.Label92.Text = "Label92"
-        Me.Label92.TabIndex = 134
+        Me.Label92.TabIndex = 172
         '
         'Label93
         '
-        Me.Label93.Location = New System.Drawing.Point(858, 2834)
+        Me.Label93.Location = New System.Drawing.Point(858, 2316)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(100, 20)
         Me.Label93.Text = "Label93"
-        Me.Label93.TabIndex = 135
+        Me.Label93.TabIndex = 173
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(10, 2860)
+        Me.Label94.Location = New System.Drawing.Point(10, 2342)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(100, 20)
         Me.Label94.Text = "Label94"
-        Me.Label94.TabIndex = 136
+        Me.Label94.TabIndex = 174
         '
         'Label95
         '
-        Me.Label95.Location = New System.Drawing.Point(116, 2860)
+        Me.Label95.Location = New System.Drawing.Point(116, 2342)
         Me.Label95.Name = "Label95"
         Me.Label95.Size = New System.Drawing.Size(100, 20)
         Me.Label95.Text = "Label95"
-        Me.Label95.TabIndex = 137
+        Me.Label95.TabIndex = 175
         '
         'Label96
         '
-        Me.Label96.Location = New System.Drawing.Point(222, 2860)
+        Me.Label96.Location = New System.Drawing.Point(222, 2342)
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(100, 20)
         Me.Label96.Text = "Label96"
-        Me.Label96.TabIndex = 138
+        Me.Label96.TabIndex = 176
         '
         'Label97
         '
-        Me.Label97.Location = New System.Drawing.Point(328, 2860)
+        Me.Label97.Location = New System.Drawing.Point(328, 2342)
         Me.Label97.Name = "Label97"
         Me.Label97.Size = New System.Drawing.Size(100, 20)
         Me.Label97.Text = "Label97"
-        Me.Label97.TabIndex = 139
+        Me.Label97.TabIndex = 177
         '
         'Label98
         '
-        Me.Label98.Location = New System.Drawing.Point(434, 2860)
+        Me.Label98.Location = New System.Drawing.Point(434, 2342)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(100, 20)
         Me.Label98.Text = "Label98"
-        Me.Label98.TabIndex = 140
+        Me.Label98.TabIndex = 178
         '
         'Label99
         '
-        Me.Label99.Location = New System.Drawing.Point(540, 2860)
+        Me.Label99.Location = New System.Drawing.Point(540, 2342)
         Me.Label99.Name = "Label99"
         Me.Label99.Size = New System.Drawing.Size(100, 20)
         Me.Label99.Text = "Label99"
-        Me.Label99.TabIndex = 141
+        Me.Label99.TabIndex = 179
         '
         'Label100
         '
-        Me.Label100.Location = New System.Drawing.Point(646, 2860)
+        Me.Label100.Location = New System.Drawing.Point(646, 2342)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(100, 20)
         Me.Label100.Text = "Label100"
-        Me.Label100.TabIndex = 142
+        Me.Label100.TabIndex = 180
         '
         'Label101
         '
-        Me.Label101.Location = New System.Drawing.Point(752, 2860)
+        Me.Label101.Location = New System.Drawing.Point(752, 2342)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(100, 20)
         Me.Label101.Text = "Label101"
-        Me.Label101.TabIndex = 143
+        Me.Label101.TabIndex = 181
         '
         'Label102
         '
-        Me.Label102.Location = New System.Drawing.Point(858, 2860)
+        Me.Label102.Location = New System.Drawing.Point(858, 2342)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(100, 20)
         Me.Label102.Text = "Label102"
-        Me.Label102.TabIndex = 144
+        Me.Label102.TabIndex = 182
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(10, 2886)
+        Me.Label103.Location = New System.Drawing.Point(10, 2368)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(100, 20)
         Me.Label103.Text = "Label103"
-        Me.Label103.TabIndex = 145
+        Me.Label103.TabIndex = 183
         '
         'Label104
         '
-        Me.Label104.Location = New System.Drawing.Point(116, 2886)
+        Me.Label104.Location = New System.Drawing.Point(116, 2368)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(100, 20)
         Me.Label104.Text = "Label104"
-        Me.Label104.TabIndex = 146
+        Me.Label104.TabIndex = 184
         '
         'Label105
         '
-        Me.Label105.Location = New System.Drawing.Point(222, 2886)
+        Me.Label105.Location = New System.Drawing.Point(222, 2368)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(100, 20)
         Me.Label105.Text = "Label105"
-        Me.Label105.TabIndex = 147
+        Me.Label105.TabIndex = 185
         '
         'Label106
         '
-        Me.Label106.Location = New System.Drawing.Point(328, 2886)
+        Me.Label106.Location = New System.Drawing.Point(328, 2368)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(100, 20)
         Me.Label106.Text = "Label106"
-        Me.Label106.TabIndex = 148
+        Me.Label106.TabIndex = 186
         '
         'Label107
         '
-        Me.Label107.Location = New System.Drawing.Point(434, 2886)
+        Me.Label107.Location = New System.Drawing.Point(434, 2368)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(100, 20)
         Me.Label107.Text = "Label107"
-        Me.Label107.TabIndex = 149
+        Me.Label107.TabIndex = 187
         '
         'Label108
         '
-        Me.Label108.Location = New System.Drawing.Point(540, 2886)
+        Me.Label108.Location = New System.Drawing.Point(540, 2368)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(100, 20)
         Me.Label108.Text = "Label108"
-        Me.Label108.TabIndex = 150
+        Me.Label108.TabIndex = 188
         '
         'Label109
         '
-        Me.Label109.Location = New System.Drawing.Point(646, 2886)
+        Me.Label109.Location = New System.Drawing.Point(646, 2368)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(100, 20)
         Me.Label109.Text = "Label109"
-        Me.Label109.TabIndex = 151
+        Me.Label109.TabIndex = 189
         '
         'Label110
         '
-        Me.Label110.Location = New System.Drawing.Point(752, 2886)
+        Me.Label110.Location = New System.Drawing.Point(752, 2368)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(100, 20)
         Me.Label110.Text = "Label110"
-        Me.Label110.TabIndex = 152
+        Me.Label110.TabIndex = 190
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(858, 2886)
+        Me.Label111.Location = New System.Drawing.Point(858, 2368)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(100, 20)
         Me.Label111.Text = "Label111"
-        Me.Label111.TabIndex = 153
+        Me.Label111.TabIndex = 191
         '
         'Label112
         '
-        Me.Label112.Location = New System.Drawing.Point(10, 2912)
+        Me.Label112.Location = New System.Drawing.Point(10, 2394)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(100, 20)
         Me.Label112.Text = "Label112"
-        Me.Label112.TabIndex = 154
+        Me.Label112.TabIndex = 192
         '
         'Label113
         '
-        Me.Label113.Location = New System.Drawing.Point(116, 2912)
+        Me.Label113.Location = New System.Drawing.Point(116, 2394)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(100, 20)
         Me.Label113.Text = "Label113"
-        Me.Label113.TabIndex = 155
+        Me.Label113.TabIndex = 193
         '
         'Label114
         '
-        Me.Label114.Location = New System.Drawing.Point(222, 2912)
+        Me.Label114.Location = New System.Drawing.Point(222, 2394)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(100, 20)
         Me.Label114.Text = "Label114"
-        Me.Label114.TabIndex = 156
+        Me.Label114.TabIndex = 194
         '
         'Label115
         '
-        Me.Label115.Location = New System.Drawing.Point(328, 2912)
+        Me.Label115.Location = New System.Drawing.Point(328, 2394)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(100, 20)
         Me.Label115.Text = "Label115"
-        Me.Label115.TabIndex = 157
+        Me.Label115.TabIndex = 195
         '
         'Label116
         '
-        Me.Label116.Location = New System.Drawing.Point(434, 2912)
+        Me.Label116.Location = New System.Drawing.Point(434, 2394)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(100, 20)
         Me.Label116.Text = "Label116"
-        Me.Label116.TabIndex = 158
+        Me.Label116.TabIndex = 196
         '
         'Label117
         '
-        Me.Label117.Location = New System.Drawing.Point(540, 2912)
+        Me.Label117.Location = New System.Drawing.Point(540, 2394)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(100, 20)
         Me.Label117.Text = "Label117"
-        Me.Label117.TabIndex = 159
+        Me.Label117.TabIndex = 197
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(646, 2912)
+        Me.Label118.Location = New System.Drawing.Point(646, 2394)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(100, 20)
         Me.Label118.Text = "Label118"
-        Me.Label118.TabIndex = 160
+        Me.Label118.TabIndex = 198
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(752, 2912)
+        Me.Label119.Location = New System.Drawing.Point(752, 2394)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(100, 20)
         Me.Label119.Text = "Label119"
-        Me.Label119.TabIndex = 161
+        Me.Label119.TabIndex = 199
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(858, 2912)
+        Me.Label120.Location = New System.Drawing.Point(858, 2394)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(100, 20)
         Me.Label120.Text = "Label120"
-        Me.Label120.TabIndex = 162
+        Me.Label120.TabIndex = 200
         '
         'Label121
         '
-        Me.Label121.Location = New System.Drawing.Point(10, 2938)
+        Me.Label121.Location = New System.Drawing.Point(10, 2420)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(100, 20)
         Me.Label121.Text = "Label121"
-        Me.Label121.TabIndex = 163
+        Me.Label121.TabIndex = 201
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(116, 2938)
+        Me.Label122.Location = New System.Drawing.Point(116, 2420)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(100, 20)
         Me.Label122.Text = "Label122"
-        Me.Label122.TabIndex = 164
+        Me.Label122.TabIndex = 202
         '
         'MuhDersOgrenciTableAdapter
         '
@@ -3361,17 +2394,17 @@ Partial Class Form1
         '
         'Panel3
         '
-        Me.Panel3.Location = New System.Drawing.Point(222, 2938)
+        Me.Panel3.Location = New System.Drawing.Point(222, 2420)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(200, 100)
-        Me.Panel3.TabIndex = 165
+        Me.Panel3.TabIndex = 203
         '
         'Panel8
         '
-        Me.Panel8.Location = New System.Drawing.Point(428, 2938)
+        Me.Panel8.Location = New System.Drawing.Point(428, 2420)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.Size = New System.Drawing.Size(200, 100)
-        Me.Panel8.TabIndex = 166
+        Me.Panel8.TabIndex = 204
         '
         'SaatlerTableAdapter1
         '
@@ -3389,216 +2422,209 @@ Partial Class Form1
         '
         'OgrtKurumaGelen
         '
-        Me.OgrtKurumaGelen.Location = New System.Drawing.Point(634, 2938)
+        Me.OgrtKurumaGelen.Location = New System.Drawing.Point(634, 2420)
         Me.OgrtKurumaGelen.Name = "OgrtKurumaGelen"
         Me.OgrtKurumaGelen.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtKurumaGelen.TabIndex = 167
+        Me.OgrtKurumaGelen.TabIndex = 205
         '
         'OgrtOgretmeneVerilecek
         '
-        Me.OgrtOgretmeneVerilecek.Location = New System.Drawing.Point(760, 2938)
+        Me.OgrtOgretmeneVerilecek.Location = New System.Drawing.Point(760, 2420)
         Me.OgrtOgretmeneVerilecek.Name = "OgrtOgretmeneVerilecek"
         Me.OgrtOgretmeneVerilecek.Size = New System.Drawing.Size(120, 20)
-        Me.OgrtOgretmeneVerilecek.TabIndex = 168
+        Me.OgrtOgretmeneVerilecek.TabIndex = 206
         '
         'OgrAldigiDersSayisi
         '
-        Me.OgrAldigiDersSayisi.Location = New System.Drawing.Point(10, 3044)
+        Me.OgrAldigiDersSayisi.Location = New System.Drawing.Point(10, 2526)
         Me.OgrAldigiDersSayisi.Name = "OgrAldigiDersSayisi"
         Me.OgrAldigiDersSayisi.Size = New System.Drawing.Size(120, 20)
-        Me.OgrAldigiDersSayisi.TabIndex = 169
+        Me.OgrAldigiDersSayisi.TabIndex = 207
         '
         'OgrIleriTarihDersSiniri
         '
-        Me.OgrIleriTarihDersSiniri.Location = New System.Drawing.Point(136, 3044)
+        Me.OgrIleriTarihDersSiniri.Location = New System.Drawing.Point(136, 2526)
         Me.OgrIleriTarihDersSiniri.Name = "OgrIleriTarihDersSiniri"
         Me.OgrIleriTarihDersSiniri.Size = New System.Drawing.Size(120, 20)
-        Me.OgrIleriTarihDersSiniri.TabIndex = 170
+        Me.OgrIleriTarihDersSiniri.TabIndex = 208
+        '
+        'MuhOgretmenUcretleriBindingSource
+        '
+        Me.MuhOgretmenUcretleriBindingSource.DataMember = "MuhOgretmenUcretleri"
+        Me.MuhOgretmenUcretleriBindingSource.DataSource = Me.Database3DataSet
+        '
+        'MuhDersOgretmenBindingSource
+        '
+        Me.MuhDersOgretmenBindingSource.DataMember = "MuhDersOgretmen"
+        Me.MuhDersOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'MuhDersOgrenciBindingSource
+        '
+        Me.MuhDersOgrenciBindingSource.DataMember = "MuhDersOgrenci"
+        Me.MuhDersOgrenciBindingSource.DataSource = Me.Database3DataSet
+        '
+        'IslemGecmisiOgrenciBindingSource
+        '
+        Me.IslemGecmisiOgrenciBindingSource.DataMember = "IslemGecmisiOgrenci"
+        Me.IslemGecmisiOgrenciBindingSource.DataSource = Me.Database3DataSet
+        '
+        'IslemGecmisiOgretmenBindingSource
+        '
+        Me.IslemGecmisiOgretmenBindingSource.DataMember = "IslemGecmisiOgretmen"
+        Me.IslemGecmisiOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'SaatlerBindingSource
+        '
+        Me.SaatlerBindingSource.DataMember = "Saatler"
+        Me.SaatlerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'DersKapatmaBindingSource
+        '
+        Me.DersKapatmaBindingSource.DataMember = "DersKapatma"
+        Me.DersKapatmaBindingSource.DataSource = Me.Database3DataSet
+        '
+        'DersKapatmaOgrBindingSource
+        '
+        Me.DersKapatmaOgrBindingSource.DataMember = "DersKapatmaOgr"
+        Me.DersKapatmaOgrBindingSource.DataSource = Me.Database3DataSet
         '
         'DataGridViewTextBoxColumn459
         '
-        Me.DataGridViewTextBoxColumn459.HeaderText = "DataGridViewTextBoxColumn459"
+        Me.DataGridViewTextBoxColumn459.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn459.HeaderText = "OgretmenNo"
         Me.DataGridViewTextBoxColumn459.Name = "DataGridViewTextBoxColumn459"
         '
         'DataGridViewTextBoxColumn460
         '
-        Me.DataGridViewTextBoxColumn460.HeaderText = "DataGridViewTextBoxColumn460"
+        Me.DataGridViewTextBoxColumn460.DataPropertyName = "KurumaGelen"
+        Me.DataGridViewTextBoxColumn460.HeaderText = "KurumaGelen"
         Me.DataGridViewTextBoxColumn460.Name = "DataGridViewTextBoxColumn460"
         '
         'DataGridViewTextBoxColumn461
         '
-        Me.DataGridViewTextBoxColumn461.HeaderText = "DataGridViewTextBoxColumn461"
+        Me.DataGridViewTextBoxColumn461.DataPropertyName = "OgretmeneVerilecek"
+        Me.DataGridViewTextBoxColumn461.HeaderText = "OgretmeneVerilecek"
         Me.DataGridViewTextBoxColumn461.Name = "DataGridViewTextBoxColumn461"
         '
         'DataGridViewTextBoxColumn462
         '
-        Me.DataGridViewTextBoxColumn462.HeaderText = "DataGridViewTextBoxColumn462"
+        Me.DataGridViewTextBoxColumn462.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn462.HeaderText = "OgrenciNo"
         Me.DataGridViewTextBoxColumn462.Name = "DataGridViewTextBoxColumn462"
         '
         'DataGridViewTextBoxColumn463
         '
-        Me.DataGridViewTextBoxColumn463.HeaderText = "DataGridViewTextBoxColumn463"
+        Me.DataGridViewTextBoxColumn463.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn463.HeaderText = "OgretmenNo"
         Me.DataGridViewTextBoxColumn463.Name = "DataGridViewTextBoxColumn463"
         '
         'DataGridViewTextBoxColumn464
         '
-        Me.DataGridViewTextBoxColumn464.HeaderText = "DataGridViewTextBoxColumn464"
+        Me.DataGridViewTextBoxColumn464.DataPropertyName = "OgrenciAd"
+        Me.DataGridViewTextBoxColumn464.HeaderText = "OgrenciAd"
         Me.DataGridViewTextBoxColumn464.Name = "DataGridViewTextBoxColumn464"
         '
         'DataGridViewTextBoxColumn465
         '
-        Me.DataGridViewTextBoxColumn465.HeaderText = "DataGridViewTextBoxColumn465"
+        Me.DataGridViewTextBoxColumn465.DataPropertyName = "OgrenciSoyad"
+        Me.DataGridViewTextBoxColumn465.HeaderText = "OgrenciSoyad"
         Me.DataGridViewTextBoxColumn465.Name = "DataGridViewTextBoxColumn465"
         '
         'DataGridViewTextBoxColumn466
         '
-        Me.DataGridViewTextBoxColumn466.HeaderText = "DataGridViewTextBoxColumn466"
+        Me.DataGridViewTextBoxColumn466.DataPropertyName = "DersTarihi"
+        Me.DataGridViewTextBoxColumn466.HeaderText = "DersTarihi"
         Me.DataGridViewTextBoxColumn466.Name = "DataGridViewTextBoxColumn466"
         '
         'DataGridViewTextBoxColumn467
         '
-        Me.DataGridViewTextBoxColumn467.HeaderText = "DataGridViewTextBoxColumn467"
+        Me.DataGridViewTextBoxColumn467.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn467.HeaderText = "DersNo"
         Me.DataGridViewTextBoxColumn467.Name = "DataGridViewTextBoxColumn467"
         '
         'DataGridViewTextBoxColumn468
         '
-        Me.DataGridViewTextBoxColumn468.HeaderText = "DataGridViewTextBoxColumn468"
+        Me.DataGridViewTextBoxColumn468.DataPropertyName = "Konusu"
+        Me.DataGridViewTextBoxColumn468.HeaderText = "Konusu"
         Me.DataGridViewTextBoxColumn468.Name = "DataGridViewTextBoxColumn468"
         '
         'DataGridViewTextBoxColumn469
         '
-        Me.DataGridViewTextBoxColumn469.HeaderText = "DataGridViewTextBoxColumn469"
+        Me.DataGridViewTextBoxColumn469.DataPropertyName = "Alacagi"
+        Me.DataGridViewTextBoxColumn469.HeaderText = "Alacagi"
         Me.DataGridViewTextBoxColumn469.Name = "DataGridViewTextBoxColumn469"
         '
         'DataGridViewTextBoxColumn470
         '
-        Me.DataGridViewTextBoxColumn470.HeaderText = "DataGridViewTextBoxColumn470"
+        Me.DataGridViewTextBoxColumn470.DataPropertyName = "Yoklama"
+        Me.DataGridViewTextBoxColumn470.HeaderText = "Yoklama"
         Me.DataGridViewTextBoxColumn470.Name = "DataGridViewTextBoxColumn470"
         '
         'DataGridViewTextBoxColumn471
         '
-        Me.DataGridViewTextBoxColumn471.HeaderText = "DataGridViewTextBoxColumn471"
+        Me.DataGridViewTextBoxColumn471.DataPropertyName = "OgrenciSinifi"
+        Me.DataGridViewTextBoxColumn471.HeaderText = "OgrenciSinifi"
         Me.DataGridViewTextBoxColumn471.Name = "DataGridViewTextBoxColumn471"
         '
         'DataGridViewTextBoxColumn472
         '
-        Me.DataGridViewTextBoxColumn472.HeaderText = "DataGridViewTextBoxColumn472"
+        Me.DataGridViewTextBoxColumn472.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn472.HeaderText = "OgrenciNo"
         Me.DataGridViewTextBoxColumn472.Name = "DataGridViewTextBoxColumn472"
         '
         'DataGridViewTextBoxColumn473
         '
-        Me.DataGridViewTextBoxColumn473.HeaderText = "DataGridViewTextBoxColumn473"
+        Me.DataGridViewTextBoxColumn473.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn473.HeaderText = "OgretmenNo"
         Me.DataGridViewTextBoxColumn473.Name = "DataGridViewTextBoxColumn473"
         '
         'DataGridViewTextBoxColumn474
         '
-        Me.DataGridViewTextBoxColumn474.HeaderText = "DataGridViewTextBoxColumn474"
+        Me.DataGridViewTextBoxColumn474.DataPropertyName = "OgretmenAd"
+        Me.DataGridViewTextBoxColumn474.HeaderText = "OgretmenAd"
         Me.DataGridViewTextBoxColumn474.Name = "DataGridViewTextBoxColumn474"
         '
         'DataGridViewTextBoxColumn475
         '
-        Me.DataGridViewTextBoxColumn475.HeaderText = "DataGridViewTextBoxColumn475"
+        Me.DataGridViewTextBoxColumn475.DataPropertyName = "OgretmenSoyad"
+        Me.DataGridViewTextBoxColumn475.HeaderText = "OgretmenSoyad"
         Me.DataGridViewTextBoxColumn475.Name = "DataGridViewTextBoxColumn475"
         '
         'DataGridViewTextBoxColumn476
         '
-        Me.DataGridViewTextBoxColumn476.HeaderText = "DataGridViewTextBoxColumn476"
+        Me.DataGridViewTextBoxColumn476.DataPropertyName = "DersTarihi"
+        Me.DataGridViewTextBoxColumn476.HeaderText = "DersTarihi"
         Me.DataGridViewTextBoxColumn476.Name = "DataGridViewTextBoxColumn476"
         '
         'DataGridViewTextBoxColumn477
         '
-        Me.DataGridViewTextBoxColumn477.HeaderText = "DataGridViewTextBoxColumn477"
+        Me.DataGridViewTextBoxColumn477.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn477.HeaderText = "DersNo"
         Me.DataGridViewTextBoxColumn477.Name = "DataGridViewTextBoxColumn477"
         '
         'DataGridViewTextBoxColumn478
         '
-        Me.DataGridViewTextBoxColumn478.HeaderText = "DataGridViewTextBoxColumn478"
+        Me.DataGridViewTextBoxColumn478.DataPropertyName = "Konusu"
+        Me.DataGridViewTextBoxColumn478.HeaderText = "Konusu"
         Me.DataGridViewTextBoxColumn478.Name = "DataGridViewTextBoxColumn478"
         '
         'DataGridViewTextBoxColumn479
         '
-        Me.DataGridViewTextBoxColumn479.HeaderText = "DataGridViewTextBoxColumn479"
+        Me.DataGridViewTextBoxColumn479.DataPropertyName = "Borcu"
+        Me.DataGridViewTextBoxColumn479.HeaderText = "Borcu"
         Me.DataGridViewTextBoxColumn479.Name = "DataGridViewTextBoxColumn479"
         '
         'DataGridViewTextBoxColumn480
         '
-        Me.DataGridViewTextBoxColumn480.HeaderText = "DataGridViewTextBoxColumn480"
+        Me.DataGridViewTextBoxColumn480.DataPropertyName = "Yoklama"
+        Me.DataGridViewTextBoxColumn480.HeaderText = "Yoklama"
         Me.DataGridViewTextBoxColumn480.Name = "DataGridViewTextBoxColumn480"
         '
         'DataGridViewTextBoxColumn481
         '
-        Me.DataGridViewTextBoxColumn481.HeaderText = "DataGridViewTextBoxColumn481"
+        Me.DataGridViewTextBoxColumn481.DataPropertyName = "DersinAdi"
+        Me.DataGridViewTextBoxColumn481.HeaderText = "DersinAdi"
         Me.DataGridViewTextBoxColumn481.Name = "DataGridViewTextBoxColumn481"
-        '
-        'Column8
-        '
-        Me.Column8.HeaderText = "Column8"
-        Me.Column8.Name = "Column8"
-        '
-        'Column9
-        '
-        Me.Column9.HeaderText = "Column9"
-        Me.Column9.Name = "Column9"
-        '
-        'Column10
-        '
-        Me.Column10.HeaderText = "Column10"
-        Me.Column10.Name = "Column10"
-        '
-        'Column11
-        '
-        Me.Column11.HeaderText = "Column11"
-        Me.Column11.Name = "Column11"
-        '
-        'Column12
-        '
-        Me.Column12.HeaderText = "Column12"
-        Me.Column12.Name = "Column12"
-        '
-        'Column13
-        '
-        Me.Column13.HeaderText = "Column13"
-        Me.Column13.Name = "Column13"
-        '
-        'Column14
-        '
-        Me.Column14.HeaderText = "Column14"
-        Me.Column14.Name = "Column14"
-        '
-        'Column1
-        '
-        Me.Column1.HeaderText = "Column1"
-        Me.Column1.Name = "Column1"
-        '
-        'Column2
-        '
-        Me.Column2.HeaderText = "Column2"
-        Me.Column2.Name = "Column2"
-        '
-        'Column3
-        '
-        Me.Column3.HeaderText = "Column3"
-        Me.Column3.Name = "Column3"
-        '
-        'Column4
-        '
-        Me.Column4.HeaderText = "Column4"
-        Me.Column4.Name = "Column4"
-        '
-        'Column5
-        '
-        Me.Column5.HeaderText = "Column5"
-        Me.Column5.Name = "Column5"
-        '
-        'Column6
-        '
-        Me.Column6.HeaderText = "Column6"
-        Me.Column6.Name = "Column6"
-        '
-        'Column7
-        '
-        Me.Column7.HeaderText = "Column7"
-        Me.Column7.Name = "Column7"
         '
         'DataGridViewTextBoxColumn2
         '
@@ -3780,6 +2806,202 @@ Partial Class Form1
         Me.OgretmenSoyad.HeaderText = "OgretmenSoyad"
         Me.OgretmenSoyad.Name = "OgretmenSoyad"
         '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Column2"
+        Me.Column2.Name = "Column2"
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Column3"
+        Me.Column3.Name = "Column3"
+        '
+        'Column4
+        '
+        Me.Column4.HeaderText = "Column4"
+        Me.Column4.Name = "Column4"
+        '
+        'Column5
+        '
+        Me.Column5.HeaderText = "Column5"
+        Me.Column5.Name = "Column5"
+        '
+        'Column6
+        '
+        Me.Column6.HeaderText = "Column6"
+        Me.Column6.Name = "Column6"
+        '
+        'Column7
+        '
+        Me.Column7.HeaderText = "Column7"
+        Me.Column7.Name = "Column7"
+        '
+        'DataGridViewTextBoxColumn438
+        '
+        Me.DataGridViewTextBoxColumn438.DataPropertyName = "DersSayisi"
+        Me.DataGridViewTextBoxColumn438.HeaderText = "DersSayisi"
+        Me.DataGridViewTextBoxColumn438.Name = "DataGridViewTextBoxColumn438"
+        '
+        'DataGridViewTextBoxColumn439
+        '
+        Me.DataGridViewTextBoxColumn439.DataPropertyName = "Ders1"
+        Me.DataGridViewTextBoxColumn439.HeaderText = "Ders1"
+        Me.DataGridViewTextBoxColumn439.Name = "DataGridViewTextBoxColumn439"
+        '
+        'DataGridViewTextBoxColumn440
+        '
+        Me.DataGridViewTextBoxColumn440.DataPropertyName = "Ders2"
+        Me.DataGridViewTextBoxColumn440.HeaderText = "Ders2"
+        Me.DataGridViewTextBoxColumn440.Name = "DataGridViewTextBoxColumn440"
+        '
+        'DataGridViewTextBoxColumn441
+        '
+        Me.DataGridViewTextBoxColumn441.DataPropertyName = "Ders3"
+        Me.DataGridViewTextBoxColumn441.HeaderText = "Ders3"
+        Me.DataGridViewTextBoxColumn441.Name = "DataGridViewTextBoxColumn441"
+        '
+        'DataGridViewTextBoxColumn442
+        '
+        Me.DataGridViewTextBoxColumn442.DataPropertyName = "Ders4"
+        Me.DataGridViewTextBoxColumn442.HeaderText = "Ders4"
+        Me.DataGridViewTextBoxColumn442.Name = "DataGridViewTextBoxColumn442"
+        '
+        'DataGridViewTextBoxColumn443
+        '
+        Me.DataGridViewTextBoxColumn443.DataPropertyName = "Ders5"
+        Me.DataGridViewTextBoxColumn443.HeaderText = "Ders5"
+        Me.DataGridViewTextBoxColumn443.Name = "DataGridViewTextBoxColumn443"
+        '
+        'DataGridViewTextBoxColumn444
+        '
+        Me.DataGridViewTextBoxColumn444.DataPropertyName = "Ders6"
+        Me.DataGridViewTextBoxColumn444.HeaderText = "Ders6"
+        Me.DataGridViewTextBoxColumn444.Name = "DataGridViewTextBoxColumn444"
+        '
+        'DataGridViewTextBoxColumn445
+        '
+        Me.DataGridViewTextBoxColumn445.DataPropertyName = "Ders7"
+        Me.DataGridViewTextBoxColumn445.HeaderText = "Ders7"
+        Me.DataGridViewTextBoxColumn445.Name = "DataGridViewTextBoxColumn445"
+        '
+        'DataGridViewTextBoxColumn446
+        '
+        Me.DataGridViewTextBoxColumn446.DataPropertyName = "Ders8"
+        Me.DataGridViewTextBoxColumn446.HeaderText = "Ders8"
+        Me.DataGridViewTextBoxColumn446.Name = "DataGridViewTextBoxColumn446"
+        '
+        'DataGridViewTextBoxColumn447
+        '
+        Me.DataGridViewTextBoxColumn447.DataPropertyName = "Ders9"
+        Me.DataGridViewTextBoxColumn447.HeaderText = "Ders9"
+        Me.DataGridViewTextBoxColumn447.Name = "DataGridViewTextBoxColumn447"
+        '
+        'DataGridViewTextBoxColumn448
+        '
+        Me.DataGridViewTextBoxColumn448.DataPropertyName = "Ders10"
+        Me.DataGridViewTextBoxColumn448.HeaderText = "Ders10"
+        Me.DataGridViewTextBoxColumn448.Name = "DataGridViewTextBoxColumn448"
+        '
+        'DataGridViewTextBoxColumn449
+        '
+        Me.DataGridViewTextBoxColumn449.DataPropertyName = "Ders11"
+        Me.DataGridViewTextBoxColumn449.HeaderText = "Ders11"
+        Me.DataGridViewTextBoxColumn449.Name = "DataGridViewTextBoxColumn449"
+        '
+        'DataGridViewTextBoxColumn450
+        '
+        Me.DataGridViewTextBoxColumn450.DataPropertyName = "Ders12"
+        Me.DataGridViewTextBoxColumn450.HeaderText = "Ders12"
+        Me.DataGridViewTextBoxColumn450.Name = "DataGridViewTextBoxColumn450"
+        '
+        'DataGridViewTextBoxColumn451
+        '
+        Me.DataGridViewTextBoxColumn451.DataPropertyName = "Ders13"
+        Me.DataGridViewTextBoxColumn451.HeaderText = "Ders13"
+        Me.DataGridViewTextBoxColumn451.Name = "DataGridViewTextBoxColumn451"
+        '
+        'DataGridViewTextBoxColumn452
+        '
+        Me.DataGridViewTextBoxColumn452.DataPropertyName = "Ders14"
+        Me.DataGridViewTextBoxColumn452.HeaderText = "Ders14"
+        Me.DataGridViewTextBoxColumn452.Name = "DataGridViewTextBoxColumn452"
+        '
+        'DataGridViewTextBoxColumn453
+        '
+        Me.DataGridViewTextBoxColumn453.DataPropertyName = "Ders15"
+        Me.DataGridViewTextBoxColumn453.HeaderText = "Ders15"
+        Me.DataGridViewTextBoxColumn453.Name = "DataGridViewTextBoxColumn453"
+        '
+        'DataGridViewTextBoxColumn454
+        '
+        Me.DataGridViewTextBoxColumn454.DataPropertyName = "Ders16"
+        Me.DataGridViewTextBoxColumn454.HeaderText = "Ders16"
+        Me.DataGridViewTextBoxColumn454.Name = "DataGridViewTextBoxColumn454"
+        '
+        'DataGridViewTextBoxColumn455
+        '
+        Me.DataGridViewTextBoxColumn455.DataPropertyName = "Ders17"
+        Me.DataGridViewTextBoxColumn455.HeaderText = "Ders17"
+        Me.DataGridViewTextBoxColumn455.Name = "DataGridViewTextBoxColumn455"
+        '
+        'DataGridViewTextBoxColumn456
+        '
+        Me.DataGridViewTextBoxColumn456.DataPropertyName = "Ders18"
+        Me.DataGridViewTextBoxColumn456.HeaderText = "Ders18"
+        Me.DataGridViewTextBoxColumn456.Name = "DataGridViewTextBoxColumn456"
+        '
+        'DataGridViewTextBoxColumn457
+        '
+        Me.DataGridViewTextBoxColumn457.DataPropertyName = "Ders19"
+        Me.DataGridViewTextBoxColumn457.HeaderText = "Ders19"
+        Me.DataGridViewTextBoxColumn457.Name = "DataGridViewTextBoxColumn457"
+        '
+        'DataGridViewTextBoxColumn458
+        '
+        Me.DataGridViewTextBoxColumn458.DataPropertyName = "Ders20"
+        Me.DataGridViewTextBoxColumn458.HeaderText = "Ders20"
+        Me.DataGridViewTextBoxColumn458.Name = "DataGridViewTextBoxColumn458"
+        '
+        'Column8
+        '
+        Me.Column8.HeaderText = "Column8"
+        Me.Column8.Name = "Column8"
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "Column9"
+        Me.Column9.Name = "Column9"
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "Column10"
+        Me.Column10.Name = "Column10"
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "Column11"
+        Me.Column11.Name = "Column11"
+        '
+        'Column12
+        '
+        Me.Column12.HeaderText = "Column12"
+        Me.Column12.Name = "Column12"
+        '
+        'Column13
+        '
+        Me.Column13.HeaderText = "Column13"
+        Me.Column13.Name = "Column13"
+        '
+        'Column14
+        '
+        Me.Column14.HeaderText = "Column14"
+        Me.Column14.Name = "Column14"
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -3930,111 +3152,6 @@ Partial Class Form1
         Me.Controls.Add(Me.Label134)
         Me.Controls.Add(Me.Label135)
         Me.Controls.Add(Me.Label138)
-        Me.Controls.Add(Me.OgrIleriTarihDersSiniri)
-        Me.Controls.Add(Me.OgrAldigiDersSayisi)
-        Me.Controls.Add(Me.OgrtOgretmeneVerilecek)
-        Me.Controls.Add(Me.OgrtKurumaGelen)
-        Me.Controls.Add(Me.Panel8)
-        Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Label122)
-        Me.Controls.Add(Me.Label121)
-        Me.Controls.Add(Me.Label120)
-        Me.Controls.Add(Me.Label119)
-        Me.Controls.Add(Me.Label118)
-        Me.Controls.Add(Me.Label117)
-        Me.Controls.Add(Me.Label116)
-        Me.Controls.Add(Me.Label115)
-        Me.Controls.Add(Me.Label114)
-        Me.Controls.Add(Me.Label113)
-        Me.Controls.Add(Me.Label112)
-        Me.Controls.Add(Me.Label111)
-        Me.Controls.Add(Me.Label110)
-        Me.Controls.Add(Me.Label109)
-        Me.Controls.Add(Me.Label108)
-        Me.Controls.Add(Me.Label107)
-        Me.Controls.Add(Me.Label106)
-        Me.Controls.Add(Me.Label105)
-        Me.Controls.Add(Me.Label104)
-        Me.Controls.Add(Me.Label103)
-        Me.Controls.Add(Me.Label102)
-        Me.Controls.Add(Me.Label101)
-        Me.Controls.Add(Me.Label100)
-        Me.Controls.Add(Me.Label99)
-        Me.Controls.Add(Me.Label98)
-        Me.Controls.Add(Me.Label97)
-        Me.Controls.Add(Me.Label96)
-        Me.Controls.Add(Me.Label95)
-        Me.Controls.Add(Me.Label94)
-        Me.Controls.Add(Me.Label93)
-        Me.Controls.Add(Me.Label92)
-        Me.Controls.Add(Me.Label91)
-        Me.Controls.Add(Me.Label90)
-        Me.Controls.Add(Me.Label89)
-        Me.Controls.Add(Me.Label88)
-        Me.Controls.Add(Me.Label87)
-        Me.Controls.Add(Me.Label86)
-        Me.Controls.Add(Me.Label85)
-        Me.Controls.Add(Me.Label84)
-        Me.Controls.Add(Me.Label83)
-        Me.Controls.Add(Me.Label82)
-        Me.Controls.Add(Me.Label81)
-        Me.Controls.Add(Me.Label80)
-        Me.Controls.Add(Me.Label79)
-        Me.Controls.Add(Me.Label78)
-        Me.Controls.Add(Me.Label77)
-        Me.Controls.Add(Me.Label76)
-        Me.Controls.Add(Me.Label75)
-        Me.Controls.Add(Me.Label74)
-        Me.Controls.Add(Me.Label73)
-        Me.Controls.Add(Me.Label72)
-        Me.Controls.Add(Me.Label71)
-        Me.Controls.Add(Me.Label70)
-        Me.Controls.Add(Me.Label67)
-        Me.Controls.Add(Me.Label55)
-        Me.Controls.Add(Me.Label54)
-        Me.Controls.Add(Me.Label53)
-        Me.Controls.Add(Me.Label52)
-        Me.Controls.Add(Me.Label51)
-        Me.Controls.Add(Me.Label50)
-        Me.Controls.Add(Me.Label49)
-        Me.Controls.Add(Me.Label48)
-        Me.Controls.Add(Me.Label47)
-        Me.Controls.Add(Me.Label46)
-        Me.Controls.Add(Me.Label45)
-        Me.Controls.Add(Me.Label44)
-        Me.Controls.Add(Me.Label43)
-        Me.Controls.Add(Me.Label42)
-        Me.Controls.Add(Me.Label41)
-        Me.Controls.Add(Me.Label40)
-        Me.Controls.Add(Me.Label39)
-        Me.Controls.Add(Me.Label38)
-        Me.Controls.Add(Me.Label37)
-        Me.Controls.Add(Me.Label36)
-        Me.Controls.Add(Me.Label35)
-        Me.Controls.Add(Me.Label34)
-        Me.Controls.Add(Me.Label33)
-        Me.Controls.Add(Me.Label32)
-        Me.Controls.Add(Me.Label31)
-        Me.Controls.Add(Me.Label30)
-        Me.Controls.Add(Me.Label29)
-        Me.Controls.Add(Me.Label28)
-        Me.Controls.Add(Me.Label27)
-        Me.Controls.Add(Me.Label26)
-        Me.Controls.Add(Me.Label25)
-        Me.Controls.Add(Me.Label24)
-        Me.Controls.Add(Me.Label23)
-        Me.Controls.Add(Me.Label22)
-        Me.Controls.Add(Me.Label21)
-        Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.Label17)
-        Me.Controls.Add(Me.Label16)
-        Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.DersKapatmaOgrDataGridView)
-        Me.Controls.Add(Me.BilgilerDataGridView)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.PictureBox29)
         Me.Controls.Add(Me.PictureBox28)
@@ -4105,6 +3222,14 @@ Partial Class Form1
         Me.Name = "Form1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form1"
+        CType(Me.DersKapatmaOgrBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DersKapatmaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SaatlerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgretmenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.IslemGecmisiOgrenciBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhDersOgrenciBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhDersOgretmenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhOgretmenUcretleriBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -4116,10 +3241,6 @@ Partial Class Form1
         CType(Me.DerslerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SaatlerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DersKapatmaOgrDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).EndInit()
@@ -4179,10 +3300,6 @@ Partial Class Form1
         Me.Panel10.PerformLayout()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
-        Me.Panel8.ResumeLayout(False)
-        Me.Panel8.PerformLayout()
-        Me.Panel3.ResumeLayout(False)
-        Me.Panel3.PerformLayout()
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel5.ResumeLayout(False)
@@ -4310,6 +3427,14 @@ Partial Class Form1
     Friend WithEvents OgrtOgretmeneVerilecek As System.Windows.Forms.TextBox
     Friend WithEvents OgrAldigiDersSayisi As System.Windows.Forms.TextBox
     Friend WithEvents OgrIleriTarihDersSiniri As System.Windows.Forms.TextBox
+    Friend WithEvents MuhOgretmenUcretleriBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MuhDersOgretmenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MuhDersOgrenciBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents IslemGecmisiOgrenciBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents IslemGecmisiOgretmenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SaatlerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DersKapatmaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DersKapatmaOgrBindingSource As System.Windows.Forms.BindingSource
 
     Dim CKontrol As Boolean
 

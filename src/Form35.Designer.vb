@@ -47,388 +47,259 @@ Partial Class Form35
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
         Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.BeklePanel = New System.Windows.Forms.Panel()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox4 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox5 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox6 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox7 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox8 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox9 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox10 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox11 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox12 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox13 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox14 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox15 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox16 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox17 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox18 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox22 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox23 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox24 = New System.Windows.Forms.ComboBox()
-        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
-        Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label36 = New System.Windows.Forms.Label()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.BeklePanel.SuspendLayout()
         Me.BeklePanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(434, 200)
+        Me.BeklePanel.Location = New System.Drawing.Point(10, 40)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
         Me.BeklePanel.TabIndex = 0
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(640, 200)
+        Me.ComboBox1.Location = New System.Drawing.Point(216, 40)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox1.SelectedIndex = 0
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.TabIndex = 1
         '
         'ComboBox2
         '
-        Me.ComboBox2.Location = New System.Drawing.Point(766, 200)
+        Me.ComboBox2.Location = New System.Drawing.Point(342, 40)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox2.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox2.SelectedIndex = 0
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.TabIndex = 2
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(10, 306)
+        Me.ComboBox3.Location = New System.Drawing.Point(468, 40)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox3.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox3.SelectedIndex = 0
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox3.TabIndex = 3
         '
         'ComboBox4
         '
-        Me.ComboBox4.Location = New System.Drawing.Point(136, 306)
+        Me.ComboBox4.Location = New System.Drawing.Point(594, 40)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox4.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox4.SelectedIndex = 0
+        Me.ComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox4.TabIndex = 4
         '
         'ComboBox5
         '
-        Me.ComboBox5.Location = New System.Drawing.Point(262, 306)
+        Me.ComboBox5.Location = New System.Drawing.Point(720, 40)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox5.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox5.SelectedIndex = 0
+        Me.ComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox5.TabIndex = 5
         '
         'ComboBox6
         '
-        Me.ComboBox6.Location = New System.Drawing.Point(388, 306)
+        Me.ComboBox6.Location = New System.Drawing.Point(846, 40)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox6.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox6.SelectedIndex = 0
+        Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox6.TabIndex = 6
         '
         'ComboBox7
         '
-        Me.ComboBox7.Location = New System.Drawing.Point(514, 306)
+        Me.ComboBox7.Location = New System.Drawing.Point(10, 146)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox7.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox7.SelectedIndex = 0
+        Me.ComboBox7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox7.TabIndex = 7
         '
         'ComboBox8
         '
-        Me.ComboBox8.Location = New System.Drawing.Point(640, 306)
+        Me.ComboBox8.Location = New System.Drawing.Point(136, 146)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox8.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox8.SelectedIndex = 0
+        Me.ComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox8.TabIndex = 8
         '
         'ComboBox9
         '
-        Me.ComboBox9.Location = New System.Drawing.Point(766, 306)
+        Me.ComboBox9.Location = New System.Drawing.Point(262, 146)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox9.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox9.SelectedIndex = 0
+        Me.ComboBox9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox9.TabIndex = 9
         '
         'ComboBox10
         '
-        Me.ComboBox10.Location = New System.Drawing.Point(10, 333)
+        Me.ComboBox10.Location = New System.Drawing.Point(388, 146)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox10.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox10.SelectedIndex = 0
+        Me.ComboBox10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox10.TabIndex = 10
         '
         'ComboBox11
         '
-        Me.ComboBox11.Location = New System.Drawing.Point(136, 333)
+        Me.ComboBox11.Location = New System.Drawing.Point(514, 146)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox11.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox11.SelectedIndex = 0
+        Me.ComboBox11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox11.TabIndex = 11
         '
         'ComboBox12
         '
-        Me.ComboBox12.Location = New System.Drawing.Point(262, 333)
+        Me.ComboBox12.Location = New System.Drawing.Point(640, 146)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox12.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox12.SelectedIndex = 0
+        Me.ComboBox12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox12.TabIndex = 12
         '
         'ComboBox13
         '
-        Me.ComboBox13.Location = New System.Drawing.Point(388, 333)
+        Me.ComboBox13.Location = New System.Drawing.Point(766, 146)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox13.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox13.SelectedIndex = 0
+        Me.ComboBox13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox13.TabIndex = 13
         '
         'ComboBox14
         '
-        Me.ComboBox14.Location = New System.Drawing.Point(514, 333)
+        Me.ComboBox14.Location = New System.Drawing.Point(10, 173)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox14.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox14.SelectedIndex = 0
+        Me.ComboBox14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox14.TabIndex = 14
         '
         'ComboBox15
         '
-        Me.ComboBox15.Location = New System.Drawing.Point(640, 333)
+        Me.ComboBox15.Location = New System.Drawing.Point(136, 173)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox15.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox15.SelectedIndex = 0
+        Me.ComboBox15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox15.TabIndex = 15
         '
         'ComboBox16
         '
-        Me.ComboBox16.Location = New System.Drawing.Point(766, 333)
+        Me.ComboBox16.Location = New System.Drawing.Point(262, 173)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox16.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox16.SelectedIndex = 0
+        Me.ComboBox16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox16.TabIndex = 16
         '
         'ComboBox17
         '
-        Me.ComboBox17.Location = New System.Drawing.Point(10, 360)
+        Me.ComboBox17.Location = New System.Drawing.Point(388, 173)
         Me.ComboBox17.Name = "ComboBox17"
         Me.ComboBox17.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox17.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox17.SelectedIndex = 0
+        Me.ComboBox17.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox17.TabIndex = 17
         '
         'ComboBox18
         '
-        Me.ComboBox18.Location = New System.Drawing.Point(136, 360)
+        Me.ComboBox18.Location = New System.Drawing.Point(514, 173)
         Me.ComboBox18.Name = "ComboBox18"
         Me.ComboBox18.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox18.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox18.SelectedIndex = 0
+        Me.ComboBox18.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox18.TabIndex = 18
         '
         'ComboBox22
         '
-        Me.ComboBox22.Location = New System.Drawing.Point(262, 360)
+        Me.ComboBox22.Location = New System.Drawing.Point(640, 173)
         Me.ComboBox22.Name = "ComboBox22"
         Me.ComboBox22.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox22.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox22.SelectedIndex = 0
+        Me.ComboBox22.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox22.TabIndex = 19
         '
         'ComboBox23
         '
-        Me.ComboBox23.Location = New System.Drawing.Point(388, 360)
+        Me.ComboBox23.Location = New System.Drawing.Point(766, 173)
         Me.ComboBox23.Name = "ComboBox23"
         Me.ComboBox23.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox23.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox23.SelectedIndex = 0
+        Me.ComboBox23.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox23.TabIndex = 20
         '
         'ComboBox24
         '
-        Me.ComboBox24.Location = New System.Drawing.Point(514, 360)
+        Me.ComboBox24.Location = New System.Drawing.Point(10, 200)
         Me.ComboBox24.Name = "ComboBox24"
         Me.ComboBox24.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox24.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ComboBox24.SelectedIndex = 0
+        Me.ComboBox24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox24.TabIndex = 21
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(640, 360)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(136, 200)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.NumericUpDown1.TabIndex = 22
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(726, 360)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(222, 200)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.NumericUpDown2.TabIndex = 23
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(812, 360)
+        Me.TextBox1.Location = New System.Drawing.Point(308, 200)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
         Me.TextBox1.TabIndex = 24
         '
-        'BeklePanel
+        'Label36
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(434, 200)
-        Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
-        Me.BeklePanel.TabIndex = 0
-        '
-        'ComboBox1
-        '
-        Me.ComboBox1.Location = New System.Drawing.Point(640, 200)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox1.TabIndex = 1
-        '
-        'ComboBox2
-        '
-        Me.ComboBox2.Location = New System.Drawing.Point(766, 200)
-        Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox2.TabIndex = 2
-        '
-        'ComboBox3
-        '
-        Me.ComboBox3.Location = New System.Drawing.Point(10, 306)
-        Me.ComboBox3.Name = "ComboBox3"
-        Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox3.TabIndex = 3
-        '
-        'ComboBox4
-        '
-        Me.ComboBox4.Location = New System.Drawing.Point(136, 306)
-        Me.ComboBox4.Name = "ComboBox4"
-        Me.ComboBox4.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox4.TabIndex = 4
-        '
-        'ComboBox5
-        '
-        Me.ComboBox5.Location = New System.Drawing.Point(262, 306)
-        Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox5.TabIndex = 5
-        '
-        'ComboBox6
-        '
-        Me.ComboBox6.Location = New System.Drawing.Point(388, 306)
-        Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox6.TabIndex = 6
-        '
-        'ComboBox7
-        '
-        Me.ComboBox7.Location = New System.Drawing.Point(514, 306)
-        Me.ComboBox7.Name = "ComboBox7"
-        Me.ComboBox7.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox7.TabIndex = 7
-        '
-        'ComboBox8
-        '
-        Me.ComboBox8.Location = New System.Drawing.Point(640, 306)
-        Me.ComboBox8.Name = "ComboBox8"
-        Me.ComboBox8.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox8.TabIndex = 8
-        '
-        'ComboBox9
-        '
-        Me.ComboBox9.Location = New System.Drawing.Point(766, 306)
-        Me.ComboBox9.Name = "ComboBox9"
-        Me.ComboBox9.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox9.TabIndex = 9
-        '
-        'ComboBox10
-        '
-        Me.ComboBox10.Location = New System.Drawing.Point(10, 333)
-        Me.ComboBox10.Name = "ComboBox10"
-        Me.ComboBox10.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox10.TabIndex = 10
-        '
-        'ComboBox11
-        '
-        Me.ComboBox11.Location = New System.Drawing.Point(136, 333)
-        Me.ComboBox11.Name = "ComboBox11"
-        Me.ComboBox11.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox11.TabIndex = 11
-        '
-        'ComboBox12
-        '
-        Me.ComboBox12.Location = New System.Drawing.Point(262, 333)
-        Me.ComboBox12.Name = "ComboBox12"
-        Me.ComboBox12.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox12.TabIndex = 12
-        '
-        'ComboBox13
-        '
-        Me.ComboBox13.Location = New System.Drawing.Point(388, 333)
-        Me.ComboBox13.Name = "ComboBox13"
-        Me.ComboBox13.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox13.TabIndex = 13
-        '
-        'ComboBox14
-        '
-        Me.ComboBox14.Location = New System.Drawing.Point(514, 333)
-        Me.ComboBox14.Name = "ComboBox14"
-        Me.ComboBox14.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox14.TabIndex = 14
-        '
-        'ComboBox15
-        '
-        Me.ComboBox15.Location = New System.Drawing.Point(640, 333)
-        Me.ComboBox15.Name = "ComboBox15"
-        Me.ComboBox15.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox15.TabIndex = 15
-        '
-        'ComboBox16
-        '
-        Me.ComboBox16.Location = New System.Drawing.Point(766, 333)
-        Me.ComboBox16.Name = "ComboBox16"
-        Me.ComboBox16.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox16.TabIndex = 16
-        '
-        'ComboBox17
-        '
-        Me.ComboBox17.Location = New System.Drawing.Point(10, 360)
-        Me.ComboBox17.Name = "ComboBox17"
-        Me.ComboBox17.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox17.TabIndex = 17
-        '
-        'ComboBox18
-        '
-        Me.ComboBox18.Location = New System.Drawing.Point(136, 360)
-        Me.ComboBox18.Name = "ComboBox18"
-        Me.ComboBox18.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox18.TabIndex = 18
-        '
-        'ComboBox22
-        '
-        Me.ComboBox22.Location = New System.Drawing.Point(262, 360)
-        Me.ComboBox22.Name = "ComboBox22"
-        Me.ComboBox22.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox22.TabIndex = 19
-        '
-        'ComboBox23
-        '
-        Me.ComboBox23.Location = New System.Drawing.Point(388, 360)
-        Me.ComboBox23.Name = "ComboBox23"
-        Me.ComboBox23.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox23.TabIndex = 20
-        '
-        'ComboBox24
-        '
-        Me.ComboBox24.Location = New System.Drawing.Point(514, 360)
-        Me.ComboBox24.Name = "ComboBox24"
-        Me.ComboBox24.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox24.TabIndex = 21
-        '
-        'NumericUpDown1
-        '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(640, 360)
-        Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown1.TabIndex = 22
-        '
-        'NumericUpDown2
-        '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(726, 360)
-        Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown2.TabIndex = 23
-        '
-        'TextBox1
-        '
-        Me.TextBox1.Location = New System.Drawing.Point(812, 360)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox1.TabIndex = 24
+        Me.Label36.Location = New System.Drawing.Point(434, 200)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Text = "Label36"
+        Me.Label36.TabIndex = 25
         '
         'Form35
         '
@@ -437,31 +308,7 @@ Partial Class Form35
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.NumericUpDown2)
-        Me.Controls.Add(Me.NumericUpDown1)
-        Me.Controls.Add(Me.ComboBox24)
-        Me.Controls.Add(Me.ComboBox23)
-        Me.Controls.Add(Me.ComboBox22)
-        Me.Controls.Add(Me.ComboBox18)
-        Me.Controls.Add(Me.ComboBox17)
-        Me.Controls.Add(Me.ComboBox16)
-        Me.Controls.Add(Me.ComboBox15)
-        Me.Controls.Add(Me.ComboBox14)
-        Me.Controls.Add(Me.ComboBox13)
-        Me.Controls.Add(Me.ComboBox12)
-        Me.Controls.Add(Me.ComboBox11)
-        Me.Controls.Add(Me.ComboBox10)
-        Me.Controls.Add(Me.ComboBox9)
-        Me.Controls.Add(Me.ComboBox8)
-        Me.Controls.Add(Me.ComboBox7)
-        Me.Controls.Add(Me.ComboBox6)
-        Me.Controls.Add(Me.ComboBox5)
-        Me.Controls.Add(Me.ComboBox4)
-        Me.Controls.Add(Me.ComboBox3)
-        Me.Controls.Add(Me.ComboBox2)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.BeklePanel)
+        Me.Controls.Add(Me.Label36)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.NumericUpDown2)
         Me.Controls.Add(Me.NumericUpDown1)
@@ -493,10 +340,6 @@ Partial Class Form35
         Me.Text = "Form35"
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.BeklePanel.ResumeLayout(False)
-        Me.BeklePanel.PerformLayout()
         Me.BeklePanel.ResumeLayout(False)
         Me.BeklePanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -529,5 +372,6 @@ Partial Class Form35
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
 
 End Class

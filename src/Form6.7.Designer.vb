@@ -506,78 +506,6 @@ Partial Class Form6
         Me.SilinenOgretmenlerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SilinenOgretmenlerTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.SilinenOgretmenlerTableAdapter()
         Me.SilinenOgretmenlerDataGridView = New System.Windows.Forms.DataGridView()
-        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
-        Me.Basligimiz = New System.Windows.Forms.Label()
-        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
-        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
-        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
-        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
-        Me.DataGridView4 = New System.Windows.Forms.DataGridView()
-        Me.IslemGecmisiOgretmenYeniTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgretmenYeniTableAdapter()
-        Me.Kapat = New System.Windows.Forms.PictureBox()
-        Me.Label9 = New System.Windows.Forms.Label()
-        Me.Label10 = New System.Windows.Forms.Label()
-        Me.Label11 = New System.Windows.Forms.Label()
-        Me.Label12 = New System.Windows.Forms.Label()
-        Me.Label13 = New System.Windows.Forms.Label()
-        Me.Label14 = New System.Windows.Forms.Label()
-        Me.Label15 = New System.Windows.Forms.Label()
-        Me.Label155 = New System.Windows.Forms.Label()
-        Me.Label156 = New System.Windows.Forms.Label()
-        Me.Label157 = New System.Windows.Forms.Label()
-        Me.Label158 = New System.Windows.Forms.Label()
-        Me.Label159 = New System.Windows.Forms.Label()
-        Me.Label160 = New System.Windows.Forms.Label()
-        Me.Label161 = New System.Windows.Forms.Label()
-        Me.Label163 = New System.Windows.Forms.Label()
-        Me.Label164 = New System.Windows.Forms.Label()
-        Me.Label165 = New System.Windows.Forms.Label()
-        Me.Label166 = New System.Windows.Forms.Label()
-        Me.Label167 = New System.Windows.Forms.Label()
-        Me.Label168 = New System.Windows.Forms.Label()
-        Me.Label169 = New System.Windows.Forms.Label()
-        Me.Label170 = New System.Windows.Forms.Label()
-        Me.Label171 = New System.Windows.Forms.Label()
-        Me.Label172 = New System.Windows.Forms.Label()
-        Me.Label173 = New System.Windows.Forms.Label()
-        Me.Label174 = New System.Windows.Forms.Label()
-        Me.Label175 = New System.Windows.Forms.Label()
-        Me.Label176 = New System.Windows.Forms.Label()
-        Me.Label177 = New System.Windows.Forms.Label()
-        Me.Label178 = New System.Windows.Forms.Label()
-        Me.Label179 = New System.Windows.Forms.Label()
-        Me.Label180 = New System.Windows.Forms.Label()
-        Me.Label181 = New System.Windows.Forms.Label()
-        Me.Label182 = New System.Windows.Forms.Label()
-        Me.Label184 = New System.Windows.Forms.Label()
-        Me.Label185 = New System.Windows.Forms.Label()
-        Me.Label186 = New System.Windows.Forms.Label()
-        Me.Label187 = New System.Windows.Forms.Label()
-        Me.Label188 = New System.Windows.Forms.Label()
-        Me.Label189 = New System.Windows.Forms.Label()
-        Me.Label190 = New System.Windows.Forms.Label()
-        Me.Label191 = New System.Windows.Forms.Label()
-        Me.Label192 = New System.Windows.Forms.Label()
-        Me.Label193 = New System.Windows.Forms.Label()
-        Me.Label194 = New System.Windows.Forms.Label()
-        Me.Label195 = New System.Windows.Forms.Label()
-        Me.Label196 = New System.Windows.Forms.Label()
-        Me.Label197 = New System.Windows.Forms.Label()
-        Me.Label198 = New System.Windows.Forms.Label()
-        Me.Label199 = New System.Windows.Forms.Label()
-        Me.Label200 = New System.Windows.Forms.Label()
-        Me.Label201 = New System.Windows.Forms.Label()
-        Me.Label202 = New System.Windows.Forms.Label()
-        Me.Label203 = New System.Windows.Forms.Label()
-        Me.Label227 = New System.Windows.Forms.Label()
-        Me.Label228 = New System.Windows.Forms.Label()
-        Me.Label229 = New System.Windows.Forms.Label()
-        Me.Label230 = New System.Windows.Forms.Label()
-        Me.Label231 = New System.Windows.Forms.Label()
-        Me.Label232 = New System.Windows.Forms.Label()
-        Me.Soru = New System.Windows.Forms.PictureBox()
-        Me.YanBranslarTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.YanBranslarTableAdapter()
-        Me.Zaman = New System.Windows.Forms.Label()
         Me.Label247 = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.PictureBox73 = New System.Windows.Forms.PictureBox()
@@ -700,6 +628,10 @@ Partial Class Form6
         Me.Soru = New System.Windows.Forms.PictureBox()
         Me.YanBranslarTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.YanBranslarTableAdapter()
         Me.Zaman = New System.Windows.Forms.Label()
+        Me.DataGridView3Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridView3Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridView4Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.OgrencilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -727,14 +659,6 @@ Partial Class Form6
         CType(Me.SilinenOgrencilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SilinenOgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SilinenOgretmenlerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Soru, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox73, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox74, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox75, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1512,7 +1436,6 @@ Partial Class Form6
         'MuhOgrenciDetayDataGridView
         '
         Me.MuhOgrenciDetayDataGridView.AllowUserToAddRows = False
-        Me.MuhOgrenciDetayDataGridView.AutoGenerateColumns = False
         Me.MuhOgrenciDetayDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciDetayDataGridView.DataSource = Me.MuhOgrenciDetayBindingSource
         Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(434, 1401)
@@ -2407,8 +2330,10 @@ Partial Class Form6
         'DataGridView5
         '
         Me.DataGridView5.AllowUserToAddRows = False
+        Me.DataGridView5.AutoGenerateColumns = False
         Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView5.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn704, Me.DataGridViewTextBoxColumn705, Me.DataGridViewTextBoxColumn706, Me.DataGridViewTextBoxColumn707, Me.DataGridViewTextBoxColumn708, Me.DataGridViewTextBoxColumn709, Me.DataGridViewTextBoxColumn710, Me.DataGridViewTextBoxColumn711, Me.DataGridViewTextBoxColumn712, Me.DataGridViewTextBoxColumn713, Me.DataGridViewTextBoxColumn714, Me.DataGridViewTextBoxColumn715, Me.DataGridViewTextBoxColumn716, Me.DataGridViewTextBoxColumn717, Me.DataGridViewTextBoxColumn718, Me.DataGridViewTextBoxColumn719, Me.DataGridViewTextBoxColumn720, Me.DataGridViewTextBoxColumn721, Me.DataGridViewTextBoxColumn722, Me.DataGridViewTextBoxColumn723, Me.DataGridViewTextBoxColumn724, Me.DataGridViewTextBoxColumn725, Me.DataGridViewTextBoxColumn726, Me.DataGridViewTextBoxColumn727, Me.DataGridViewTextBoxColumn728, Me.DataGridViewTextBoxColumn729, Me.DataGridViewTextBoxColumn730, Me.DataGridViewTextBoxColumn731, Me.DataGridViewTextBoxColumn732, Me.DataGridViewTextBoxColumn733, Me.DataGridViewTextBoxColumn734, Me.DataGridViewTextBoxColumn735, Me.DataGridViewTextBoxColumn736, Me.DataGridViewTextBoxColumn737, Me.DataGridViewTextBoxColumn738, Me.DataGridViewTextBoxColumn739, Me.DataGridViewTextBoxColumn740, Me.DataGridViewTextBoxColumn741, Me.DataGridViewTextBoxColumn742, Me.DataGridViewTextBoxColumn743, Me.DataGridViewTextBoxColumn744, Me.DataGridViewTextBoxColumn745, Me.DataGridViewTextBoxColumn746, Me.DataGridViewTextBoxColumn747, Me.DataGridViewTextBoxColumn748, Me.DataGridViewTextBoxColumn749, Me.DataGridViewTextBoxColumn750, Me.DataGridViewTextBoxColumn751, Me.DataGridViewTextBoxColumn752, Me.DataGridViewTextBoxColumn753, Me.DataGridViewTextBoxColumn754, Me.DataGridViewTextBoxColumn755, Me.DataGridViewTextBoxColumn756, Me.DataGridViewTextBoxColumn757, Me.DataGridViewTextBoxColumn758, Me.DataGridViewTextBoxColumn759, Me.DataGridViewTextBoxColumn760, Me.DataGridViewTextBoxColumn761, Me.DataGridViewTextBoxColumn762, Me.DataGridViewTextBoxColumn763, Me.DataGridViewTextBoxColumn764, Me.DataGridViewTextBoxColumn765, Me.DataGridViewTextBoxColumn766, Me.DataGridViewTextBoxColumn767, Me.DataGridViewTextBoxColumn768, Me.DataGridViewTextBoxColumn769, Me.DataGridViewTextBoxColumn770, Me.DataGridViewTextBoxColumn771, Me.DataGridViewTextBoxColumn772, Me.DataGridViewTextBoxColumn773, Me.DataGridViewTextBoxColumn774, Me.DataGridViewTextBoxColumn775, Me.DataGridViewTextBoxColumn776, Me.DataGridViewTextBoxColumn777, Me.DataGridViewTextBoxColumn778, Me.DataGridViewTextBoxColumn779, Me.DataGridViewTextBoxColumn780, Me.DataGridViewTextBoxColumn781, Me.DataGridViewTextBoxColumn782, Me.DataGridViewTextBoxColumn783, Me.DataGridViewTextBoxColumn784, Me.DataGridViewTextBoxColumn785, Me.DataGridViewTextBoxColumn786, Me.DataGridViewTextBoxColumn787, Me.DataGridViewTextBoxColumn788, Me.DataGridViewTextBoxColumn789, Me.DataGridViewTextBoxColumn790, Me.DataGridViewTextBoxColumn791, Me.DataGridViewTextBoxColumn792, Me.DataGridViewTextBoxColumn793, Me.DataGridViewTextBoxColumn794, Me.DataGridViewTextBoxColumn795, Me.DataGridViewTextBoxColumn796, Me.DataGridViewTextBoxColumn797, Me.DataGridViewTextBoxColumn798, Me.DataGridViewTextBoxColumn799, Me.DataGridViewTextBoxColumn800, Me.DataGridViewTextBoxColumn801, Me.DataGridViewTextBoxColumn802, Me.DataGridViewTextBoxColumn803, Me.DataGridViewTextBoxColumn804, Me.DataGridViewTextBoxColumn805, Me.DataGridViewTextBoxColumn806, Me.DataGridViewTextBoxColumn807, Me.DataGridViewTextBoxColumn808, Me.DataGridViewTextBoxColumn809, Me.DataGridViewTextBoxColumn810, Me.DataGridViewTextBoxColumn811, Me.DataGridViewTextBoxColumn812, Me.DataGridViewTextBoxColumn813, Me.DataGridViewTextBoxColumn814, Me.DataGridViewTextBoxColumn815, Me.DataGridViewTextBoxColumn816, Me.DataGridViewTextBoxColumn817, Me.DataGridViewTextBoxColumn818, Me.DataGridViewTextBoxColumn819, Me.DataGridViewTextBoxColumn820, Me.DataGridViewTextBoxColumn821, Me.DataGridViewTextBoxColumn822, Me.DataGridViewTextBoxColumn823, Me.DataGridViewTextBoxColumn824, Me.DataGridViewTextBoxColumn825, Me.DataGridViewTextBoxColumn826, Me.DataGridViewTextBoxColumn827, Me.DataGridViewTextBoxColumn828, Me.DataGridViewTextBoxColumn829, Me.DataGridViewTextBoxColumn830, Me.DataGridViewTextBoxColumn831, Me.DataGridViewTextBoxColumn832, Me.DataGridViewTextBoxColumn833, Me.DataGridViewTextBoxColumn834, Me.DataGridViewTextBoxColumn835, Me.DataGridViewTextBoxColumn836, Me.DataGridViewTextBoxColumn837, Me.DataGridViewTextBoxColumn838, Me.DataGridViewTextBoxColumn839, Me.DataGridViewTextBoxColumn840, Me.DataGridViewTextBoxColumn841, Me.DataGridViewTextBoxColumn842, Me.DataGridViewTextBoxColumn843, Me.DataGridViewTextBoxColumn844})
+        Me.DataGridView5.DataSource = Me.DersKapatmaSinifBindingSource
         Me.DataGridView5.Location = New System.Drawing.Point(428, 2001)
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.Size = New System.Drawing.Size(420, 150)
@@ -3029,7 +2954,6 @@ Partial Class Form6
         'SilinenOgretmenlerDataGridView
         '
         Me.SilinenOgretmenlerDataGridView.AllowUserToAddRows = False
-        Me.SilinenOgretmenlerDataGridView.AutoGenerateColumns = False
         Me.SilinenOgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SilinenOgretmenlerDataGridView.DataSource = Me.SilinenOgretmenlerBindingSource
         Me.SilinenOgretmenlerDataGridView.Location = New System.Drawing.Point(436, 2396)
@@ -3037,937 +2961,369 @@ Partial Class Form6
         Me.SilinenOgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.SilinenOgretmenlerDataGridView.TabIndex = 145
         '
-        'Alt_Sol
-        '
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 655)
-        Me.Alt_Sol.Name = "Alt_Sol"
-        Me.Alt_Sol.Size = New System.Drawing.Size(300, 22)
-        Me.Alt_Sol.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Alt_Sol.TabIndex = 146
-        '
-        'Basligimiz
-        '
-        Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
-        Me.Basligimiz.Name = "Basligimiz"
-        Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
-        Me.Basligimiz.TabIndex = 147
-        '
-        'Baslik_Orta
-        '
-        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
-        Me.Baslik_Orta.Name = "Baslik_Orta"
-        Me.Baslik_Orta.Size = New System.Drawing.Size(855, 30)
-        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Baslik_Orta.TabIndex = 148
-        '
-        'Baslik_Sag
-        '
-        Me.Baslik_Sag.Location = New System.Drawing.Point(897, 2)
-        Me.Baslik_Sag.Name = "Baslik_Sag"
-        Me.Baslik_Sag.Size = New System.Drawing.Size(100, 30)
-        Me.Baslik_Sag.TabIndex = 149
-        '
-        'Baslik_Sol
-        '
-        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
-        Me.Baslik_Sol.Name = "Baslik_Sol"
-        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 30)
-        Me.Baslik_Sol.TabIndex = 150
-        '
-        'DataGridView3
-        '
-        Me.DataGridView3.AllowUserToAddRows = False
-        Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3.Location = New System.Drawing.Point(10, 3104)
-        Me.DataGridView3.Name = "DataGridView3"
-        Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView3.TabIndex = 151
-        '
-        'DataGridView4
-        '
-        Me.DataGridView4.AllowUserToAddRows = False
-        Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView4.Location = New System.Drawing.Point(436, 3104)
-        Me.DataGridView4.Name = "DataGridView4"
-        Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView4.TabIndex = 152
-        '
-        'IslemGecmisiOgretmenYeniTableAdapter
-        '
-        Me.IslemGecmisiOgretmenYeniTableAdapter.ClearBeforeFill = True
-        '
-        'Kapat
-        '
-        Me.Kapat.Location = New System.Drawing.Point(960, 6)
-        Me.Kapat.Name = "Kapat"
-        Me.Kapat.Size = New System.Drawing.Size(17, 17)
-        Me.Kapat.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonKapatPasif
-        Me.Kapat.TabIndex = 153
-        '
-        'Label9
-        '
-        Me.Label9.Location = New System.Drawing.Point(862, 3104)
-        Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(100, 20)
-        Me.Label9.Text = "Label9"
-        Me.Label9.TabIndex = 154
-        '
-        'Label10
-        '
-        Me.Label10.Location = New System.Drawing.Point(10, 3260)
-        Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 20)
-        Me.Label10.Text = "Label10"
-        Me.Label10.TabIndex = 155
-        '
-        'Label11
-        '
-        Me.Label11.Location = New System.Drawing.Point(116, 3260)
-        Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
-        Me.Label11.TabIndex = 156
-        '
-        'Label12
-        '
-        Me.Label12.Location = New System.Drawing.Point(222, 3260)
-        Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(100, 20)
-        Me.Label12.Text = "Label12"
-        Me.Label12.TabIndex = 157
-        '
-        'Label13
-        '
-        Me.Label13.Location = New System.Drawing.Point(328, 3260)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(100, 20)
-        Me.Label13.Text = "Label13"
-        Me.Label13.TabIndex = 158
-        '
-        'Label14
-        '
-        Me.Label14.Location = New System.Drawing.Point(434, 3260)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(100, 20)
-        Me.Label14.Text = "Label14"
-        Me.Label14.TabIndex = 159
-        '
-        'Label15
-        '
-        Me.Label15.Location = New System.Drawing.Point(540, 3260)
-        Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(100, 20)
-        Me.Label15.Text = "Label15"
-        Me.Label15.TabIndex = 160
-        '
-        'Label155
-        '
-        Me.Label155.Location = New System.Drawing.Point(646, 3260)
-        Me.Label155.Name = "Label155"
-        Me.Label155.Size = New System.Drawing.Size(100, 20)
-        Me.Label155.Text = "Label155"
-        Me.Label155.TabIndex = 161
-        '
-        'Label156
-        '
-        Me.Label156.Location = New System.Drawing.Point(752, 3260)
-        Me.Label156.Name = "Label156"
-        Me.Label156.Size = New System.Drawing.Size(100, 20)
-        Me.Label156.Text = "Label156"
-        Me.Label156.TabIndex = 162
-        '
-        'Label157
-        '
-        Me.Label157.Location = New System.Drawing.Point(858, 3260)
-        Me.Label157.Name = "Label157"
-        Me.Label157.Size = New System.Drawing.Size(100, 20)
-        Me.Label157.Text = "Label157"
-        Me.Label157.TabIndex = 163
-        '
-        'Label158
-        '
-        Me.Label158.Location = New System.Drawing.Point(10, 3286)
-        Me.Label158.Name = "Label158"
-        Me.Label158.Size = New System.Drawing.Size(100, 20)
-        Me.Label158.Text = "Label158"
-        Me.Label158.TabIndex = 164
-        '
-        'Label159
-        '
-        Me.Label159.Location = New System.Drawing.Point(116, 3286)
-        Me.Label159.Name = "Label159"
-        Me.Label159.Size = New System.Drawing.Size(100, 20)
-        Me.Label159.Text = "Label159"
-        Me.Label159.TabIndex = 165
-        '
-        'Label160
-        '
-        Me.Label160.Location = New System.Drawing.Point(222, 3286)
-        Me.Label160.Name = "Label160"
-        Me.Label160.Size = New System.Drawing.Size(100, 20)
-        Me.Label160.Text = "Label160"
-        Me.Label160.TabIndex = 166
-        '
-        'Label161
-        '
-        Me.Label161.Location = New System.Drawing.Point(328, 3286)
-        Me.Label161.Name = "Label161"
-        Me.Label161.Size = New System.Drawing.Size(100, 20)
-        Me.Label161.Text = "Label161"
-        Me.Label161.TabIndex = 167
-        '
-        'Label163
-        '
-        Me.Label163.Location = New System.Drawing.Point(434, 3286)
-        Me.Label163.Name = "Label163"
-        Me.Label163.Size = New System.Drawing.Size(100, 20)
-        Me.Label163.Text = "Label163"
-        Me.Label163.TabIndex = 168
-        '
-        'Label164
-        '
-        Me.Label164.Location = New System.Drawing.Point(540, 3286)
-        Me.Label164.Name = "Label164"
-        Me.Label164.Size = New System.Drawing.Size(100, 20)
-        Me.Label164.Text = "Label164"
-        Me.Label164.TabIndex = 169
-        '
-        'Label165
-        '
-        Me.Label165.Location = New System.Drawing.Point(646, 3286)
-        Me.Label165.Name = "Label165"
-        Me.Label165.Size = New System.Drawing.Size(100, 20)
-        Me.Label165.Text = "Label165"
-        Me.Label165.TabIndex = 170
-        '
-        'Label166
-        '
-        Me.Label166.Location = New System.Drawing.Point(752, 3286)
-        Me.Label166.Name = "Label166"
-        Me.Label166.Size = New System.Drawing.Size(100, 20)
-        Me.Label166.Text = "Label166"
-        Me.Label166.TabIndex = 171
-        '
-        'Label167
-        '
-        Me.Label167.Location = New System.Drawing.Point(858, 3286)
-        Me.Label167.Name = "Label167"
-        Me.Label167.Size = New System.Drawing.Size(100, 20)
-        Me.Label167.Text = "Label167"
-        Me.Label167.TabIndex = 172
-        '
-        'Label168
-        '
-        Me.Label168.Location = New System.Drawing.Point(10, 3312)
-        Me.Label168.Name = "Label168"
-        Me.Label168.Size = New System.Drawing.Size(100, 20)
-        Me.Label168.Text = "Label168"
-        Me.Label168.TabIndex = 173
-        '
-        'Label169
-        '
-        Me.Label169.Location = New System.Drawing.Point(116, 3312)
-        Me.Label169.Name = "Label169"
-        Me.Label169.Size = New System.Drawing.Size(100, 20)
-        Me.Label169.Text = "Label169"
-        Me.Label169.TabIndex = 174
-        '
-        'Label170
-        '
-        Me.Label170.Location = New System.Drawing.Point(222, 3312)
-        Me.Label170.Name = "Label170"
-        Me.Label170.Size = New System.Drawing.Size(100, 20)
-        Me.Label170.Text = "Label170"
-        Me.Label170.TabIndex = 175
-        '
-        'Label171
-        '
-        Me.Label171.Location = New System.Drawing.Point(328, 3312)
-        Me.Label171.Name = "Label171"
-        Me.Label171.Size = New System.Drawing.Size(100, 20)
-        Me.Label171.Text = "Label171"
-        Me.Label171.TabIndex = 176
-        '
-        'Label172
-        '
-        Me.Label172.Location = New System.Drawing.Point(434, 3312)
-        Me.Label172.Name = "Label172"
-        Me.Label172.Size = New System.Drawing.Size(100, 20)
-        Me.Label172.Text = "Label172"
-        Me.Label172.TabIndex = 177
-        '
-        'Label173
-        '
-        Me.Label173.Location = New System.Drawing.Point(540, 3312)
-        Me.Label173.Name = "Label173"
-        Me.Label173.Size = New System.Drawing.Size(100, 20)
-        Me.Label173.Text = "Label173"
-        Me.Label173.TabIndex = 178
-        '
-        'Label174
-        '
-        Me.Label174.Location = New System.Drawing.Point(646, 3312)
-        Me.Label174.Name = "Label174"
-        Me.Label174.Size = New System.Drawing.Size(100, 20)
-        Me.Label174.Text = "Label174"
-        Me.Label174.TabIndex = 179
-        '
-        'Label175
-        '
-        Me.Label175.Location = New System.Drawing.Point(752, 3312)
-        Me.Label175.Name = "Label175"
-        Me.Label175.Size = New System.Drawing.Size(100, 20)
-        Me.Label175.Text = "Label175"
-        Me.Label175.TabIndex = 180
-        '
-        'Label176
-        '
-        Me.Label176.Location = New System.Drawing.Point(858, 3312)
-        Me.Label176.Name = "Label176"
-        Me.Label176.Size = New System.Drawing.Size(100, 20)
-        Me.Label176.Text = "Label176"
-        Me.Label176.TabIndex = 181
-        '
-        'Label177
-        '
-        Me.Label177.Location = New System.Drawing.Point(10, 3338)
-        Me.Label177.Name = "Label177"
-        Me.Label177.Size = New System.Drawing.Size(100, 20)
-        Me.Label177.Text = "Label177"
-        Me.Label177.TabIndex = 182
-        '
-        'Label178
-        '
-        Me.Label178.Location = New System.Drawing.Point(116, 3338)
-        Me.Label178.Name = "Label178"
-        Me.Label178.Size = New System.Drawing.Size(100, 20)
-        Me.Label178.Text = "Label178"
-        Me.Label178.TabIndex = 183
-        '
-        'Label179
-        '
-        Me.Label179.Location = New System.Drawing.Point(222, 3338)
-        Me.Label179.Name = "Label179"
-        Me.Label179.Size = New System.Drawing.Size(100, 20)
-        Me.Label179.Text = "Label179"
-        Me.Label179.TabIndex = 184
-        '
-        'Label180
-        '
-        Me.Label180.Location = New System.Drawing.Point(328, 3338)
-        Me.Label180.Name = "Label180"
-        Me.Label180.Size = New System.Drawing.Size(100, 20)
-        Me.Label180.Text = "Label180"
-        Me.Label180.TabIndex = 185
-        '
-        'Label181
-        '
-        Me.Label181.Location = New System.Drawing.Point(434, 3338)
-        Me.Label181.Name = "Label181"
-        Me.Label181.Size = New System.Drawing.Size(100, 20)
-        Me.Label181.Text = "Label181"
-        Me.Label181.TabIndex = 186
-        '
-        'Label182
-        '
-        Me.Label182.Location = New System.Drawing.Point(540, 3338)
-        Me.Label182.Name = "Label182"
-        Me.Label182.Size = New System.Drawing.Size(100, 20)
-        Me.Label182.Text = "Label182"
-        Me.Label182.TabIndex = 187
-        '
-        'Label184
-        '
-        Me.Label184.Location = New System.Drawing.Point(646, 3338)
-        Me.Label184.Name = "Label184"
-        Me.Label184.Size = New System.Drawing.Size(100, 20)
-        Me.Label184.Text = "Label184"
-        Me.Label184.TabIndex = 188
-        '
-        'Label185
-        '
-        Me.Label185.Location = New System.Drawing.Point(752, 3338)
-        Me.Label185.Name = "Label185"
-        Me.Label185.Size = New System.Drawing.Size(100, 20)
-        Me.Label185.Text = "Label185"
-        Me.Label185.TabIndex = 189
-        '
-        'Label186
-        '
-        Me.Label186.Location = New System.Drawing.Point(858, 3338)
-        Me.Label186.Name = "Label186"
-        Me.Label186.Size = New System.Drawing.Size(100, 20)
-        Me.Label186.Text = "Label186"
-        Me.Label186.TabIndex = 190
-        '
-        'Label187
-        '
-        Me.Label187.Location = New System.Drawing.Point(10, 3364)
-        Me.Label187.Name = "Label187"
-        Me.Label187.Size = New System.Drawing.Size(100, 20)
-        Me.Label187.Text = "Label187"
-        Me.Label187.TabIndex = 191
-        '
-        'Label188
-        '
-        Me.Label188.Location = New System.Drawing.Point(116, 3364)
-        Me.Label188.Name = "Label188"
-        Me.Label188.Size = New System.Drawing.Size(100, 20)
-        Me.Label188.Text = "Label188"
-        Me.Label188.TabIndex = 192
-        '
-        'Label189
-        '
-        Me.Label189.Location = New System.Drawing.Point(222, 3364)
-        Me.Label189.Name = "Label189"
-        Me.Label189.Size = New System.Drawing.Size(100, 20)
-        Me.Label189.Text = "Label189"
-        Me.Label189.TabIndex = 193
-        '
-        'Label190
-        '
-        Me.Label190.Location = New System.Drawing.Point(328, 3364)
-        Me.Label190.Name = "Label190"
-        Me.Label190.Size = New System.Drawing.Size(100, 20)
-        Me.Label190.Text = "Label190"
-        Me.Label190.TabIndex = 194
-        '
-        'Label191
-        '
-        Me.Label191.Location = New System.Drawing.Point(434, 3364)
-        Me.Label191.Name = "Label191"
-        Me.Label191.Size = New System.Drawing.Size(100, 20)
-        Me.Label191.Text = "Label191"
-        Me.Label191.TabIndex = 195
-        '
-        'Label192
-        '
-        Me.Label192.Location = New System.Drawing.Point(540, 3364)
-        Me.Label192.Name = "Label192"
-        Me.Label192.Size = New System.Drawing.Size(100, 20)
-        Me.Label192.Text = "Label192"
-        Me.Label192.TabIndex = 196
-        '
-        'Label193
-        '
-        Me.Label193.Location = New System.Drawing.Point(646, 3364)
-        Me.Label193.Name = "Label193"
-        Me.Label193.Size = New System.Drawing.Size(100, 20)
-        Me.Label193.Text = "Label193"
-        Me.Label193.TabIndex = 197
-        '
-        'Label194
-        '
-        Me.Label194.Location = New System.Drawing.Point(752, 3364)
-        Me.Label194.Name = "Label194"
-        Me.Label194.Size = New System.Drawing.Size(100, 20)
-        Me.Label194.Text = "Label194"
-        Me.Label194.TabIndex = 198
-        '
-        'Label195
-        '
-        Me.Label195.Location = New System.Drawing.Point(858, 3364)
-        Me.Label195.Name = "Label195"
-        Me.Label195.Size = New System.Drawing.Size(100, 20)
-        Me.Label195.Text = "Label195"
-        Me.Label195.TabIndex = 199
-        '
-        'Label196
-        '
-        Me.Label196.Location = New System.Drawing.Point(10, 3390)
-        Me.Label196.Name = "Label196"
-        Me.Label196.Size = New System.Drawing.Size(100, 20)
-        Me.Label196.Text = "Label196"
-        Me.Label196.TabIndex = 200
-        '
-        'Label197
-        '
-        Me.Label197.Location = New System.Drawing.Point(116, 3390)
-        Me.Label197.Name = "Label197"
-        Me.Label197.Size = New System.Drawing.Size(100, 20)
-        Me.Label197.Text = "Label197"
-        Me.Label197.TabIndex = 201
-        '
-        'Label198
-        '
-        Me.Label198.Location = New System.Drawing.Point(222, 3390)
-        Me.Label198.Name = "Label198"
-        Me.Label198.Size = New System.Drawing.Size(100, 20)
-        Me.Label198.Text = "Label198"
-        Me.Label198.TabIndex = 202
-        '
-        'Label199
-        '
-        Me.Label199.Location = New System.Drawing.Point(328, 3390)
-        Me.Label199.Name = "Label199"
-        Me.Label199.Size = New System.Drawing.Size(100, 20)
-        Me.Label199.Text = "Label199"
-        Me.Label199.TabIndex = 203
-        '
-        'Label200
-        '
-        Me.Label200.Location = New System.Drawing.Point(434, 3390)
-        Me.Label200.Name = "Label200"
-        Me.Label200.Size = New System.Drawing.Size(100, 20)
-        Me.Label200.Text = "Label200"
-        Me.Label200.TabIndex = 204
-        '
-        'Label201
-        '
-        Me.Label201.Location = New System.Drawing.Point(540, 3390)
-        Me.Label201.Name = "Label201"
-        Me.Label201.Size = New System.Drawing.Size(100, 20)
-        Me.Label201.Text = "Label201"
-        Me.Label201.TabIndex = 205
-        '
-        'Label202
-        '
-        Me.Label202.Location = New System.Drawing.Point(646, 3390)
-        Me.Label202.Name = "Label202"
-        Me.Label202.Size = New System.Drawing.Size(100, 20)
-        Me.Label202.Text = "Label202"
-        Me.Label202.TabIndex = 206
-        '
-        'Label203
-        '
-        Me.Label203.Location = New System.Drawing.Point(752, 3390)
-        Me.Label203.Name = "Label203"
-        Me.Label203.Size = New System.Drawing.Size(100, 20)
-        Me.Label203.Text = "Label203"
-        Me.Label203.TabIndex = 207
-        '
-        'Label227
-        '
-        Me.Label227.Location = New System.Drawing.Point(858, 3390)
-        Me.Label227.Name = "Label227"
-        Me.Label227.Size = New System.Drawing.Size(100, 20)
-        Me.Label227.Text = "Label227"
-        Me.Label227.TabIndex = 208
-        '
-        'Label228
-        '
-        Me.Label228.Location = New System.Drawing.Point(10, 3416)
-        Me.Label228.Name = "Label228"
-        Me.Label228.Size = New System.Drawing.Size(100, 20)
-        Me.Label228.Text = "Label228"
-        Me.Label228.TabIndex = 209
-        '
-        'Label229
-        '
-        Me.Label229.Location = New System.Drawing.Point(116, 3416)
-        Me.Label229.Name = "Label229"
-        Me.Label229.Size = New System.Drawing.Size(100, 20)
-        Me.Label229.Text = "Label229"
-        Me.Label229.TabIndex = 210
-        '
-        'Label230
-        '
-        Me.Label230.Location = New System.Drawing.Point(222, 3416)
-        Me.Label230.Name = "Label230"
-        Me.Label230.Size = New System.Drawing.Size(100, 20)
-        Me.Label230.Text = "Label230"
-        Me.Label230.TabIndex = 211
-        '
-        'Label231
-        '
-        Me.Label231.Location = New System.Drawing.Point(328, 3416)
-        Me.Label231.Name = "Label231"
-        Me.Label231.Size = New System.Drawing.Size(100, 20)
-        Me.Label231.Text = "Label231"
-        Me.Label231.TabIndex = 212
-        '
-        'Label232
-        '
-        Me.Label232.Location = New System.Drawing.Point(434, 3416)
-        Me.Label232.Name = "Label232"
-        Me.Label232.Size = New System.Drawing.Size(100, 20)
-        Me.Label232.Text = "Label232"
-        Me.Label232.TabIndex = 213
-        '
-        'Soru
-        '
-        Me.Soru.Location = New System.Drawing.Point(943, 6)
-        Me.Soru.Name = "Soru"
-        Me.Soru.Size = New System.Drawing.Size(17, 17)
-        Me.Soru.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonSoruPasif
-        Me.Soru.TabIndex = 214
-        '
-        'YanBranslarTableAdapter
-        '
-        Me.YanBranslarTableAdapter.ClearBeforeFill = True
-        '
-        'Zaman
-        '
-        Me.Zaman.Location = New System.Drawing.Point(1, 4)
-        Me.Zaman.Name = "Zaman"
-        Me.Zaman.Size = New System.Drawing.Size(250, 16)
-        Me.Zaman.Text = "Zaman"
-        Me.Zaman.TabIndex = 215
-        '
         'Label247
         '
-        Me.Label247.Location = New System.Drawing.Point(540, 2864)
+        Me.Label247.Location = New System.Drawing.Point(862, 2396)
         Me.Label247.Name = "Label247"
         Me.Label247.Size = New System.Drawing.Size(100, 20)
         Me.Label247.Text = "Label247"
-        Me.Label247.TabIndex = 216
+        Me.Label247.TabIndex = 146
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(646, 2864)
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 2552)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox1.Text = "CheckBox1"
-        Me.CheckBox1.TabIndex = 217
+        Me.CheckBox1.TabIndex = 147
         '
         'PictureBox73
         '
-        Me.PictureBox73.Location = New System.Drawing.Point(762, 2864)
+        Me.PictureBox73.Location = New System.Drawing.Point(126, 2552)
         Me.PictureBox73.Name = "PictureBox73"
         Me.PictureBox73.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox73.TabIndex = 218
+        Me.PictureBox73.TabIndex = 148
         '
         'PictureBox74
         '
-        Me.PictureBox74.Location = New System.Drawing.Point(792, 2864)
+        Me.PictureBox74.Location = New System.Drawing.Point(156, 2552)
         Me.PictureBox74.Name = "PictureBox74"
         Me.PictureBox74.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox74.TabIndex = 219
+        Me.PictureBox74.TabIndex = 149
         '
         'PictureBox75
         '
-        Me.PictureBox75.Location = New System.Drawing.Point(822, 2864)
+        Me.PictureBox75.Location = New System.Drawing.Point(186, 2552)
         Me.PictureBox75.Name = "PictureBox75"
         Me.PictureBox75.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox75.TabIndex = 220
+        Me.PictureBox75.TabIndex = 150
         '
         'PictureBox76
         '
-        Me.PictureBox76.Location = New System.Drawing.Point(852, 2864)
+        Me.PictureBox76.Location = New System.Drawing.Point(216, 2552)
         Me.PictureBox76.Name = "PictureBox76"
         Me.PictureBox76.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox76.TabIndex = 221
+        Me.PictureBox76.TabIndex = 151
         '
         'Label210
         '
-        Me.Label210.Location = New System.Drawing.Point(882, 2864)
+        Me.Label210.Location = New System.Drawing.Point(246, 2552)
         Me.Label210.Name = "Label210"
         Me.Label210.Size = New System.Drawing.Size(100, 20)
         Me.Label210.Text = "Label210"
-        Me.Label210.TabIndex = 222
+        Me.Label210.TabIndex = 152
         '
         'PictureBox77
         '
-        Me.PictureBox77.Location = New System.Drawing.Point(10, 2894)
+        Me.PictureBox77.Location = New System.Drawing.Point(352, 2552)
         Me.PictureBox77.Name = "PictureBox77"
         Me.PictureBox77.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox77.TabIndex = 223
+        Me.PictureBox77.TabIndex = 153
         '
         'PictureBox78
         '
-        Me.PictureBox78.Location = New System.Drawing.Point(40, 2894)
+        Me.PictureBox78.Location = New System.Drawing.Point(382, 2552)
         Me.PictureBox78.Name = "PictureBox78"
         Me.PictureBox78.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox78.TabIndex = 224
+        Me.PictureBox78.TabIndex = 154
         '
         'PictureBox79
         '
-        Me.PictureBox79.Location = New System.Drawing.Point(70, 2894)
+        Me.PictureBox79.Location = New System.Drawing.Point(412, 2552)
         Me.PictureBox79.Name = "PictureBox79"
         Me.PictureBox79.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox79.TabIndex = 225
+        Me.PictureBox79.TabIndex = 155
         '
         'Panel22
         '
-        Me.Panel22.Location = New System.Drawing.Point(100, 2894)
+        Me.Panel22.Location = New System.Drawing.Point(442, 2552)
         Me.Panel22.Name = "Panel22"
         Me.Panel22.Size = New System.Drawing.Size(200, 100)
-        Me.Panel22.TabIndex = 226
+        Me.Panel22.TabIndex = 156
         '
         'Label248
         '
-        Me.Label248.Location = New System.Drawing.Point(306, 2894)
+        Me.Label248.Location = New System.Drawing.Point(648, 2552)
         Me.Label248.Name = "Label248"
         Me.Label248.Size = New System.Drawing.Size(100, 20)
         Me.Label248.Text = "Label248"
-        Me.Label248.TabIndex = 227
+        Me.Label248.TabIndex = 157
         '
         'Label267
         '
-        Me.Label267.Location = New System.Drawing.Point(412, 2894)
+        Me.Label267.Location = New System.Drawing.Point(754, 2552)
         Me.Label267.Name = "Label267"
         Me.Label267.Size = New System.Drawing.Size(100, 20)
         Me.Label267.Text = "Label267"
-        Me.Label267.TabIndex = 228
+        Me.Label267.TabIndex = 158
         '
         'Label268
         '
-        Me.Label268.Location = New System.Drawing.Point(518, 2894)
+        Me.Label268.Location = New System.Drawing.Point(860, 2552)
         Me.Label268.Name = "Label268"
         Me.Label268.Size = New System.Drawing.Size(100, 20)
         Me.Label268.Text = "Label268"
-        Me.Label268.TabIndex = 229
+        Me.Label268.TabIndex = 159
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(624, 2894)
+        Me.TextBox41.Location = New System.Drawing.Point(10, 2658)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox41.TabIndex = 230
+        Me.TextBox41.TabIndex = 160
         '
         'Label274
         '
-        Me.Label274.Location = New System.Drawing.Point(750, 2894)
+        Me.Label274.Location = New System.Drawing.Point(136, 2658)
         Me.Label274.Name = "Label274"
         Me.Label274.Size = New System.Drawing.Size(100, 20)
         Me.Label274.Text = "Label274"
-        Me.Label274.TabIndex = 231
+        Me.Label274.TabIndex = 161
         '
         'Label280
         '
-        Me.Label280.Location = New System.Drawing.Point(856, 2894)
+        Me.Label280.Location = New System.Drawing.Point(242, 2658)
         Me.Label280.Name = "Label280"
         Me.Label280.Size = New System.Drawing.Size(100, 20)
         Me.Label280.Text = "Label280"
-        Me.Label280.TabIndex = 232
+        Me.Label280.TabIndex = 162
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(10, 3000)
+        Me.TextBox42.Location = New System.Drawing.Point(348, 2658)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox42.TabIndex = 233
+        Me.TextBox42.TabIndex = 163
         '
         'TextBox43
         '
-        Me.TextBox43.Location = New System.Drawing.Point(136, 3000)
+        Me.TextBox43.Location = New System.Drawing.Point(474, 2658)
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox43.TabIndex = 234
+        Me.TextBox43.TabIndex = 164
         '
         'Label281
         '
-        Me.Label281.Location = New System.Drawing.Point(262, 3000)
+        Me.Label281.Location = New System.Drawing.Point(600, 2658)
         Me.Label281.Name = "Label281"
         Me.Label281.Size = New System.Drawing.Size(100, 20)
         Me.Label281.Text = "Label281"
-        Me.Label281.TabIndex = 235
+        Me.Label281.TabIndex = 165
         '
         'Label282
         '
-        Me.Label282.Location = New System.Drawing.Point(368, 3000)
+        Me.Label282.Location = New System.Drawing.Point(706, 2658)
         Me.Label282.Name = "Label282"
         Me.Label282.Size = New System.Drawing.Size(100, 20)
         Me.Label282.Text = "Label282"
-        Me.Label282.TabIndex = 236
+        Me.Label282.TabIndex = 166
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(474, 3000)
+        Me.TextBox32.Location = New System.Drawing.Point(812, 2658)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox32.TabIndex = 237
+        Me.TextBox32.TabIndex = 167
         '
         'Label249
         '
-        Me.Label249.Location = New System.Drawing.Point(600, 3000)
+        Me.Label249.Location = New System.Drawing.Point(10, 2684)
         Me.Label249.Name = "Label249"
         Me.Label249.Size = New System.Drawing.Size(100, 20)
         Me.Label249.Text = "Label249"
-        Me.Label249.TabIndex = 238
+        Me.Label249.TabIndex = 168
         '
         'Label250
         '
-        Me.Label250.Location = New System.Drawing.Point(706, 3000)
+        Me.Label250.Location = New System.Drawing.Point(116, 2684)
         Me.Label250.Name = "Label250"
         Me.Label250.Size = New System.Drawing.Size(100, 20)
         Me.Label250.Text = "Label250"
-        Me.Label250.TabIndex = 239
+        Me.Label250.TabIndex = 169
         '
         'Label251
         '
-        Me.Label251.Location = New System.Drawing.Point(812, 3000)
+        Me.Label251.Location = New System.Drawing.Point(222, 2684)
         Me.Label251.Name = "Label251"
         Me.Label251.Size = New System.Drawing.Size(100, 20)
         Me.Label251.Text = "Label251"
-        Me.Label251.TabIndex = 240
+        Me.Label251.TabIndex = 170
         '
         'Label252
         '
-        Me.Label252.Location = New System.Drawing.Point(10, 3026)
+        Me.Label252.Location = New System.Drawing.Point(328, 2684)
         Me.Label252.Name = "Label252"
         Me.Label252.Size = New System.Drawing.Size(100, 20)
         Me.Label252.Text = "Label252"
-        Me.Label252.TabIndex = 241
+        Me.Label252.TabIndex = 171
         '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(116, 3026)
+        Me.TextBox33.Location = New System.Drawing.Point(434, 2684)
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox33.TabIndex = 242
+        Me.TextBox33.TabIndex = 172
         '
         'TextBox34
         '
-        Me.TextBox34.Location = New System.Drawing.Point(242, 3026)
+        Me.TextBox34.Location = New System.Drawing.Point(560, 2684)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox34.TabIndex = 243
+        Me.TextBox34.TabIndex = 173
         '
         'Label253
         '
-        Me.Label253.Location = New System.Drawing.Point(368, 3026)
+        Me.Label253.Location = New System.Drawing.Point(686, 2684)
         Me.Label253.Name = "Label253"
         Me.Label253.Size = New System.Drawing.Size(100, 20)
         Me.Label253.Text = "Label253"
-        Me.Label253.TabIndex = 244
+        Me.Label253.TabIndex = 174
         '
         'Label254
         '
-        Me.Label254.Location = New System.Drawing.Point(474, 3026)
+        Me.Label254.Location = New System.Drawing.Point(792, 2684)
         Me.Label254.Name = "Label254"
         Me.Label254.Size = New System.Drawing.Size(100, 20)
         Me.Label254.Text = "Label254"
-        Me.Label254.TabIndex = 245
+        Me.Label254.TabIndex = 175
         '
         'Label255
         '
-        Me.Label255.Location = New System.Drawing.Point(580, 3026)
+        Me.Label255.Location = New System.Drawing.Point(10, 2710)
         Me.Label255.Name = "Label255"
         Me.Label255.Size = New System.Drawing.Size(100, 20)
         Me.Label255.Text = "Label255"
-        Me.Label255.TabIndex = 246
+        Me.Label255.TabIndex = 176
         '
         'Label256
         '
-        Me.Label256.Location = New System.Drawing.Point(686, 3026)
+        Me.Label256.Location = New System.Drawing.Point(116, 2710)
         Me.Label256.Name = "Label256"
         Me.Label256.Size = New System.Drawing.Size(100, 20)
         Me.Label256.Text = "Label256"
-        Me.Label256.TabIndex = 247
+        Me.Label256.TabIndex = 177
         '
         'Label257
         '
-        Me.Label257.Location = New System.Drawing.Point(792, 3026)
+        Me.Label257.Location = New System.Drawing.Point(222, 2710)
         Me.Label257.Name = "Label257"
         Me.Label257.Size = New System.Drawing.Size(100, 20)
         Me.Label257.Text = "Label257"
-        Me.Label257.TabIndex = 248
+        Me.Label257.TabIndex = 178
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(10, 3052)
+        Me.TextBox35.Location = New System.Drawing.Point(328, 2710)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox35.TabIndex = 249
+        Me.TextBox35.TabIndex = 179
         '
         'Label258
         '
-        Me.Label258.Location = New System.Drawing.Point(136, 3052)
+        Me.Label258.Location = New System.Drawing.Point(454, 2710)
         Me.Label258.Name = "Label258"
         Me.Label258.Size = New System.Drawing.Size(100, 20)
         Me.Label258.Text = "Label258"
-        Me.Label258.TabIndex = 250
+        Me.Label258.TabIndex = 180
         '
         'TextBox36
         '
-        Me.TextBox36.Location = New System.Drawing.Point(242, 3052)
+        Me.TextBox36.Location = New System.Drawing.Point(560, 2710)
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox36.TabIndex = 251
+        Me.TextBox36.TabIndex = 181
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(368, 3052)
+        Me.TextBox37.Location = New System.Drawing.Point(686, 2710)
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox37.TabIndex = 252
+        Me.TextBox37.TabIndex = 182
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(494, 3052)
+        Me.TextBox38.Location = New System.Drawing.Point(812, 2710)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox38.TabIndex = 253
+        Me.TextBox38.TabIndex = 183
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(620, 3052)
+        Me.TextBox39.Location = New System.Drawing.Point(10, 2736)
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox39.TabIndex = 254
+        Me.TextBox39.TabIndex = 184
         '
         'Label259
         '
-        Me.Label259.Location = New System.Drawing.Point(746, 3052)
+        Me.Label259.Location = New System.Drawing.Point(136, 2736)
         Me.Label259.Name = "Label259"
         Me.Label259.Size = New System.Drawing.Size(100, 20)
         Me.Label259.Text = "Label259"
-        Me.Label259.TabIndex = 255
+        Me.Label259.TabIndex = 185
         '
         'TextBox40
         '
-        Me.TextBox40.Location = New System.Drawing.Point(852, 3052)
+        Me.TextBox40.Location = New System.Drawing.Point(242, 2736)
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox40.TabIndex = 256
+        Me.TextBox40.TabIndex = 186
         '
         'Label260
         '
-        Me.Label260.Location = New System.Drawing.Point(10, 3078)
+        Me.Label260.Location = New System.Drawing.Point(368, 2736)
         Me.Label260.Name = "Label260"
         Me.Label260.Size = New System.Drawing.Size(100, 20)
         Me.Label260.Text = "Label260"
-        Me.Label260.TabIndex = 257
+        Me.Label260.TabIndex = 187
         '
         'Label261
         '
-        Me.Label261.Location = New System.Drawing.Point(116, 3078)
+        Me.Label261.Location = New System.Drawing.Point(474, 2736)
         Me.Label261.Name = "Label261"
         Me.Label261.Size = New System.Drawing.Size(100, 20)
         Me.Label261.Text = "Label261"
-        Me.Label261.TabIndex = 258
+        Me.Label261.TabIndex = 188
         '
         'Label262
         '
-        Me.Label262.Location = New System.Drawing.Point(222, 3078)
+        Me.Label262.Location = New System.Drawing.Point(580, 2736)
         Me.Label262.Name = "Label262"
         Me.Label262.Size = New System.Drawing.Size(100, 20)
         Me.Label262.Text = "Label262"
-        Me.Label262.TabIndex = 259
+        Me.Label262.TabIndex = 189
         '
         'Label263
         '
-        Me.Label263.Location = New System.Drawing.Point(328, 3078)
+        Me.Label263.Location = New System.Drawing.Point(686, 2736)
         Me.Label263.Name = "Label263"
         Me.Label263.Size = New System.Drawing.Size(100, 20)
         Me.Label263.Text = "Label263"
-        Me.Label263.TabIndex = 260
+        Me.Label263.TabIndex = 190
         '
         'Label264
         '
-        Me.Label264.Location = New System.Drawing.Point(434, 3078)
+        Me.Label264.Location = New System.Drawing.Point(792, 2736)
         Me.Label264.Name = "Label264"
         Me.Label264.Size = New System.Drawing.Size(100, 20)
         Me.Label264.Text = "Label264"
-        Me.Label264.TabIndex = 261
+        Me.Label264.TabIndex = 191
         '
         'Label265
         '
-        Me.Label265.Location = New System.Drawing.Point(540, 3078)
+        Me.Label265.Location = New System.Drawing.Point(10, 2762)
         Me.Label265.Name = "Label265"
         Me.Label265.Size = New System.Drawing.Size(100, 20)
         Me.Label265.Text = "Label265"
-        Me.Label265.TabIndex = 262
+        Me.Label265.TabIndex = 192
         '
         'Label266
         '
-        Me.Label266.Location = New System.Drawing.Point(646, 3078)
+        Me.Label266.Location = New System.Drawing.Point(116, 2762)
         Me.Label266.Name = "Label266"
         Me.Label266.Size = New System.Drawing.Size(100, 20)
         Me.Label266.Text = "Label266"
-        Me.Label266.TabIndex = 263
+        Me.Label266.TabIndex = 193
         '
         'EOzelBindingSource
         '
@@ -3984,7 +3340,7 @@ Partial Class Form6
         Me.Alt_Sol.Name = "Alt_Sol"
         Me.Alt_Sol.Size = New System.Drawing.Size(300, 22)
         Me.Alt_Sol.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Alt_Sol.TabIndex = 146
+        Me.Alt_Sol.TabIndex = 194
         '
         'Basligimiz
         '
@@ -3992,7 +3348,7 @@ Partial Class Form6
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
         Me.Basligimiz.Text = "Basligimiz"
-        Me.Basligimiz.TabIndex = 147
+        Me.Basligimiz.TabIndex = 195
         '
         'Baslik_Orta
         '
@@ -4000,39 +3356,41 @@ Partial Class Form6
         Me.Baslik_Orta.Name = "Baslik_Orta"
         Me.Baslik_Orta.Size = New System.Drawing.Size(855, 30)
         Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Baslik_Orta.TabIndex = 148
+        Me.Baslik_Orta.TabIndex = 196
         '
         'Baslik_Sag
         '
         Me.Baslik_Sag.Location = New System.Drawing.Point(897, 2)
         Me.Baslik_Sag.Name = "Baslik_Sag"
         Me.Baslik_Sag.Size = New System.Drawing.Size(100, 30)
-        Me.Baslik_Sag.TabIndex = 149
+        Me.Baslik_Sag.TabIndex = 197
         '
         'Baslik_Sol
         '
         Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
         Me.Baslik_Sol.Name = "Baslik_Sol"
         Me.Baslik_Sol.Size = New System.Drawing.Size(40, 30)
-        Me.Baslik_Sol.TabIndex = 150
+        Me.Baslik_Sol.TabIndex = 198
         '
         'DataGridView3
         '
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3.Location = New System.Drawing.Point(10, 3104)
+        Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView3Column1, Me.DataGridView3Column2})
+        Me.DataGridView3.Location = New System.Drawing.Point(222, 2762)
         Me.DataGridView3.Name = "DataGridView3"
         Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView3.TabIndex = 151
+        Me.DataGridView3.TabIndex = 199
         '
         'DataGridView4
         '
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView4.Location = New System.Drawing.Point(436, 3104)
+        Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView4Column1, Me.DataGridView4Column2})
+        Me.DataGridView4.Location = New System.Drawing.Point(10, 2918)
         Me.DataGridView4.Name = "DataGridView4"
         Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView4.TabIndex = 152
+        Me.DataGridView4.TabIndex = 200
         '
         'IslemGecmisiOgretmenYeniTableAdapter
         '
@@ -4044,487 +3402,487 @@ Partial Class Form6
         Me.Kapat.Name = "Kapat"
         Me.Kapat.Size = New System.Drawing.Size(17, 17)
         Me.Kapat.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonKapatPasif
-        Me.Kapat.TabIndex = 153
+        Me.Kapat.TabIndex = 201
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(862, 3104)
+        Me.Label9.Location = New System.Drawing.Point(436, 2918)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
         Me.Label9.Text = "Label9"
-        Me.Label9.TabIndex = 154
+        Me.Label9.TabIndex = 202
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(10, 3260)
+        Me.Label10.Location = New System.Drawing.Point(542, 2918)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(100, 20)
         Me.Label10.Text = "Label10"
-        Me.Label10.TabIndex = 155
+        Me.Label10.TabIndex = 203
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(116, 3260)
+        Me.Label11.Location = New System.Drawing.Point(648, 2918)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
         Me.Label11.Text = "Label11"
-        Me.Label11.TabIndex = 156
+        Me.Label11.TabIndex = 204
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(222, 3260)
+        Me.Label12.Location = New System.Drawing.Point(754, 2918)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(100, 20)
         Me.Label12.Text = "Label12"
-        Me.Label12.TabIndex = 157
+        Me.Label12.TabIndex = 205
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(328, 3260)
+        Me.Label13.Location = New System.Drawing.Point(860, 2918)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Text = "Label13"
-        Me.Label13.TabIndex = 158
+        Me.Label13.TabIndex = 206
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(434, 3260)
+        Me.Label14.Location = New System.Drawing.Point(10, 3074)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
-        Me.Label14.TabIndex = 159
+        Me.Label14.TabIndex = 207
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(540, 3260)
+        Me.Label15.Location = New System.Drawing.Point(116, 3074)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
         Me.Label15.Text = "Label15"
-        Me.Label15.TabIndex = 160
+        Me.Label15.TabIndex = 208
         '
         'Label155
         '
-        Me.Label155.Location = New System.Drawing.Point(646, 3260)
+        Me.Label155.Location = New System.Drawing.Point(222, 3074)
         Me.Label155.Name = "Label155"
         Me.Label155.Size = New System.Drawing.Size(100, 20)
         Me.Label155.Text = "Label155"
-        Me.Label155.TabIndex = 161
+        Me.Label155.TabIndex = 209
         '
         'Label156
         '
-        Me.Label156.Location = New System.Drawing.Point(752, 3260)
+        Me.Label156.Location = New System.Drawing.Point(328, 3074)
         Me.Label156.Name = "Label156"
         Me.Label156.Size = New System.Drawing.Size(100, 20)
         Me.Label156.Text = "Label156"
-        Me.Label156.TabIndex = 162
+        Me.Label156.TabIndex = 210
         '
         'Label157
         '
-        Me.Label157.Location = New System.Drawing.Point(858, 3260)
+        Me.Label157.Location = New System.Drawing.Point(434, 3074)
         Me.Label157.Name = "Label157"
         Me.Label157.Size = New System.Drawing.Size(100, 20)
         Me.Label157.Text = "Label157"
-        Me.Label157.TabIndex = 163
+        Me.Label157.TabIndex = 211
         '
         'Label158
         '
-        Me.Label158.Location = New System.Drawing.Point(10, 3286)
+        Me.Label158.Location = New System.Drawing.Point(540, 3074)
         Me.Label158.Name = "Label158"
         Me.Label158.Size = New System.Drawing.Size(100, 20)
         Me.Label158.Text = "Label158"
-        Me.Label158.TabIndex = 164
+        Me.Label158.TabIndex = 212
         '
         'Label159
         '
-        Me.Label159.Location = New System.Drawing.Point(116, 3286)
+        Me.Label159.Location = New System.Drawing.Point(646, 3074)
         Me.Label159.Name = "Label159"
         Me.Label159.Size = New System.Drawing.Size(100, 20)
         Me.Label159.Text = "Label159"
-        Me.Label159.TabIndex = 165
+        Me.Label159.TabIndex = 213
         '
         'Label160
         '
-        Me.Label160.Location = New System.Drawing.Point(222, 3286)
+        Me.Label160.Location = New System.Drawing.Point(752, 3074)
         Me.Label160.Name = "Label160"
         Me.Label160.Size = New System.Drawing.Size(100, 20)
         Me.Label160.Text = "Label160"
-        Me.Label160.TabIndex = 166
+        Me.Label160.TabIndex = 214
         '
         'Label161
         '
-        Me.Label161.Location = New System.Drawing.Point(328, 3286)
+        Me.Label161.Location = New System.Drawing.Point(858, 3074)
         Me.Label161.Name = "Label161"
         Me.Label161.Size = New System.Drawing.Size(100, 20)
         Me.Label161.Text = "Label161"
-        Me.Label161.TabIndex = 167
+        Me.Label161.TabIndex = 215
         '
         'Label163
         '
-        Me.Label163.Location = New System.Drawing.Point(434, 3286)
+        Me.Label163.Location = New System.Drawing.Point(10, 3100)
         Me.Label163.Name = "Label163"
         Me.Label163.Size = New System.Drawing.Size(100, 20)
         Me.Label163.Text = "Label163"
-        Me.Label163.TabIndex = 168
+        Me.Label163.TabIndex = 216
         '
         'Label164
         '
-        Me.Label164.Location = New System.Drawing.Point(540, 3286)
+        Me.Label164.Location = New System.Drawing.Point(116, 3100)
         Me.Label164.Name = "Label164"
         Me.Label164.Size = New System.Drawing.Size(100, 20)
         Me.Label164.Text = "Label164"
-        Me.Label164.TabIndex = 169
+        Me.Label164.TabIndex = 217
         '
         'Label165
         '
-        Me.Label165.Location = New System.Drawing.Point(646, 3286)
+        Me.Label165.Location = New System.Drawing.Point(222, 3100)
         Me.Label165.Name = "Label165"
         Me.Label165.Size = New System.Drawing.Size(100, 20)
         Me.Label165.Text = "Label165"
-        Me.Label165.TabIndex = 170
+        Me.Label165.TabIndex = 218
         '
         'Label166
         '
-        Me.Label166.Location = New System.Drawing.Point(752, 3286)
+        Me.Label166.Location = New System.Drawing.Point(328, 3100)
         Me.Label166.Name = "Label166"
         Me.Label166.Size = New System.Drawing.Size(100, 20)
         Me.Label166.Text = "Label166"
-        Me.Label166.TabIndex = 171
+        Me.Label166.TabIndex = 219
         '
         'Label167
         '
-        Me.Label167.Location = New System.Drawing.Point(858, 3286)
+        Me.Label167.Location = New System.Drawing.Point(434, 3100)
         Me.Label167.Name = "Label167"
         Me.Label167.Size = New System.Drawing.Size(100, 20)
         Me.Label167.Text = "Label167"
-        Me.Label167.TabIndex = 172
+        Me.Label167.TabIndex = 220
         '
         'Label168
         '
-        Me.Label168.Location = New System.Drawing.Point(10, 3312)
+        Me.Label168.Location = New System.Drawing.Point(540, 3100)
         Me.Label168.Name = "Label168"
         Me.Label168.Size = New System.Drawing.Size(100, 20)
         Me.Label168.Text = "Label168"
-        Me.Label168.TabIndex = 173
+        Me.Label168.TabIndex = 221
         '
         'Label169
         '
-        Me.Label169.Location = New System.Drawing.Point(116, 3312)
+        Me.Label169.Location = New System.Drawing.Point(646, 3100)
         Me.Label169.Name = "Label169"
         Me.Label169.Size = New System.Drawing.Size(100, 20)
         Me.Label169.Text = "Label169"
-        Me.Label169.TabIndex = 174
+        Me.Label169.TabIndex = 222
         '
         'Label170
         '
-        Me.Label170.Location = New System.Drawing.Point(222, 3312)
+        Me.Label170.Location = New System.Drawing.Point(752, 3100)
         Me.Label170.Name = "Label170"
         Me.Label170.Size = New System.Drawing.Size(100, 20)
         Me.Label170.Text = "Label170"
-        Me.Label170.TabIndex = 175
+        Me.Label170.TabIndex = 223
         '
         'Label171
         '
-        Me.Label171.Location = New System.Drawing.Point(328, 3312)
+        Me.Label171.Location = New System.Drawing.Point(858, 3100)
         Me.Label171.Name = "Label171"
         Me.Label171.Size = New System.Drawing.Size(100, 20)
         Me.Label171.Text = "Label171"
-        Me.Label171.TabIndex = 176
+        Me.Label171.TabIndex = 224
         '
         'Label172
         '
-        Me.Label172.Location = New System.Drawing.Point(434, 3312)
+        Me.Label172.Location = New System.Drawing.Point(10, 3126)
         Me.Label172.Name = "Label172"
         Me.Label172.Size = New System.Drawing.Size(100, 20)
         Me.Label172.Text = "Label172"
-        Me.Label172.TabIndex = 177
+        Me.Label172.TabIndex = 225
         '
         'Label173
         '
-        Me.Label173.Location = New System.Drawing.Point(540, 3312)
+        Me.Label173.Location = New System.Drawing.Point(116, 3126)
         Me.Label173.Name = "Label173"
         Me.Label173.Size = New System.Drawing.Size(100, 20)
         Me.Label173.Text = "Label173"
-        Me.Label173.TabIndex = 178
+        Me.Label173.TabIndex = 226
         '
         'Label174
         '
-        Me.Label174.Location = New System.Drawing.Point(646, 3312)
+        Me.Label174.Location = New System.Drawing.Point(222, 3126)
         Me.Label174.Name = "Label174"
         Me.Label174.Size = New System.Drawing.Size(100, 20)
         Me.Label174.Text = "Label174"
-        Me.Label174.TabIndex = 179
+        Me.Label174.TabIndex = 227
         '
         'Label175
         '
-        Me.Label175.Location = New System.Drawing.Point(752, 3312)
+        Me.Label175.Location = New System.Drawing.Point(328, 3126)
         Me.Label175.Name = "Label175"
         Me.Label175.Size = New System.Drawing.Size(100, 20)
         Me.Label175.Text = "Label175"
-        Me.Label175.TabIndex = 180
+        Me.Label175.TabIndex = 228
         '
         'Label176
         '
-        Me.Label176.Location = New System.Drawing.Point(858, 3312)
+        Me.Label176.Location = New System.Drawing.Point(434, 3126)
         Me.Label176.Name = "Label176"
         Me.Label176.Size = New System.Drawing.Size(100, 20)
         Me.Label176.Text = "Label176"
-        Me.Label176.TabIndex = 181
+        Me.Label176.TabIndex = 229
         '
         'Label177
         '
-        Me.Label177.Location = New System.Drawing.Point(10, 3338)
+        Me.Label177.Location = New System.Drawing.Point(540, 3126)
         Me.Label177.Name = "Label177"
         Me.Label177.Size = New System.Drawing.Size(100, 20)
         Me.Label177.Text = "Label177"
-        Me.Label177.TabIndex = 182
+        Me.Label177.TabIndex = 230
         '
         'Label178
         '
-        Me.Label178.Location = New System.Drawing.Point(116, 3338)
+        Me.Label178.Location = New System.Drawing.Point(646, 3126)
         Me.Label178.Name = "Label178"
         Me.Label178.Size = New System.Drawing.Size(100, 20)
         Me.Label178.Text = "Label178"
-        Me.Label178.TabIndex = 183
+        Me.Label178.TabIndex = 231
         '
         'Label179
         '
-        Me.Label179.Location = New System.Drawing.Point(222, 3338)
+        Me.Label179.Location = New System.Drawing.Point(752, 3126)
         Me.Label179.Name = "Label179"
         Me.Label179.Size = New System.Drawing.Size(100, 20)
         Me.Label179.Text = "Label179"
-        Me.Label179.TabIndex = 184
+        Me.Label179.TabIndex = 232
         '
         'Label180
         '
-        Me.Label180.Location = New System.Drawing.Point(328, 3338)
+        Me.Label180.Location = New System.Drawing.Point(858, 3126)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(100, 20)
         Me.Label180.Text = "Label180"
-        Me.Label180.TabIndex = 185
+        Me.Label180.TabIndex = 233
         '
         'Label181
         '
-        Me.Label181.Location = New System.Drawing.Point(434, 3338)
+        Me.Label181.Location = New System.Drawing.Point(10, 3152)
         Me.Label181.Name = "Label181"
         Me.Label181.Size = New System.Drawing.Size(100, 20)
         Me.Label181.Text = "Label181"
-        Me.Label181.TabIndex = 186
+        Me.Label181.TabIndex = 234
         '
         'Label182
         '
-        Me.Label182.Location = New System.Drawing.Point(540, 3338)
+        Me.Label182.Location = New System.Drawing.Point(116, 3152)
         Me.Label182.Name = "Label182"
         Me.Label182.Size = New System.Drawing.Size(100, 20)
         Me.Label182.Text = "Label182"
-        Me.Label182.TabIndex = 187
+        Me.Label182.TabIndex = 235
         '
         'Label184
         '
-        Me.Label184.Location = New System.Drawing.Point(646, 3338)
+        Me.Label184.Location = New System.Drawing.Point(222, 3152)
         Me.Label184.Name = "Label184"
         Me.Label184.Size = New System.Drawing.Size(100, 20)
         Me.Label184.Text = "Label184"
-        Me.Label184.TabIndex = 188
+        Me.Label184.TabIndex = 236
         '
         'Label185
         '
-        Me.Label185.Location = New System.Drawing.Point(752, 3338)
+        Me.Label185.Location = New System.Drawing.Point(328, 3152)
         Me.Label185.Name = "Label185"
         Me.Label185.Size = New System.Drawing.Size(100, 20)
         Me.Label185.Text = "Label185"
-        Me.Label185.TabIndex = 189
+        Me.Label185.TabIndex = 237
         '
         'Label186
         '
-        Me.Label186.Location = New System.Drawing.Point(858, 3338)
+        Me.Label186.Location = New System.Drawing.Point(434, 3152)
         Me.Label186.Name = "Label186"
         Me.Label186.Size = New System.Drawing.Size(100, 20)
         Me.Label186.Text = "Label186"
-        Me.Label186.TabIndex = 190
+        Me.Label186.TabIndex = 238
         '
         'Label187
         '
-        Me.Label187.Location = New System.Drawing.Point(10, 3364)
+        Me.Label187.Location = New System.Drawing.Point(540, 3152)
         Me.Label187.Name = "Label187"
         Me.Label187.Size = New System.Drawing.Size(100, 20)
         Me.Label187.Text = "Label187"
-        Me.Label187.TabIndex = 191
+        Me.Label187.TabIndex = 239
         '
         'Label188
         '
-        Me.Label188.Location = New System.Drawing.Point(116, 3364)
+        Me.Label188.Location = New System.Drawing.Point(646, 3152)
         Me.Label188.Name = "Label188"
         Me.Label188.Size = New System.Drawing.Size(100, 20)
         Me.Label188.Text = "Label188"
-        Me.Label188.TabIndex = 192
+        Me.Label188.TabIndex = 240
         '
         'Label189
         '
-        Me.Label189.Location = New System.Drawing.Point(222, 3364)
+        Me.Label189.Location = New System.Drawing.Point(752, 3152)
         Me.Label189.Name = "Label189"
         Me.Label189.Size = New System.Drawing.Size(100, 20)
         Me.Label189.Text = "Label189"
-        Me.Label189.TabIndex = 193
+        Me.Label189.TabIndex = 241
         '
         'Label190
         '
-        Me.Label190.Location = New System.Drawing.Point(328, 3364)
+        Me.Label190.Location = New System.Drawing.Point(858, 3152)
         Me.Label190.Name = "Label190"
         Me.Label190.Size = New System.Drawing.Size(100, 20)
         Me.Label190.Text = "Label190"
-        Me.Label190.TabIndex = 194
+        Me.Label190.TabIndex = 242
         '
         'Label191
         '
-        Me.Label191.Location = New System.Drawing.Point(434, 3364)
+        Me.Label191.Location = New System.Drawing.Point(10, 3178)
         Me.Label191.Name = "Label191"
         Me.Label191.Size = New System.Drawing.Size(100, 20)
         Me.Label191.Text = "Label191"
-        Me.Label191.TabIndex = 195
+        Me.Label191.TabIndex = 243
         '
         'Label192
         '
-        Me.Label192.Location = New System.Drawing.Point(540, 3364)
+        Me.Label192.Location = New System.Drawing.Point(116, 3178)
         Me.Label192.Name = "Label192"
         Me.Label192.Size = New System.Drawing.Size(100, 20)
         Me.Label192.Text = "Label192"
-        Me.Label192.TabIndex = 196
+        Me.Label192.TabIndex = 244
         '
         'Label193
         '
-        Me.Label193.Location = New System.Drawing.Point(646, 3364)
+        Me.Label193.Location = New System.Drawing.Point(222, 3178)
         Me.Label193.Name = "Label193"
         Me.Label193.Size = New System.Drawing.Size(100, 20)
         Me.Label193.Text = "Label193"
-        Me.Label193.TabIndex = 197
+        Me.Label193.TabIndex = 245
         '
         'Label194
         '
-        Me.Label194.Location = New System.Drawing.Point(752, 3364)
+        Me.Label194.Location = New System.Drawing.Point(328, 3178)
         Me.Label194.Name = "Label194"
         Me.Label194.Size = New System.Drawing.Size(100, 20)
         Me.Label194.Text = "Label194"
-        Me.Label194.TabIndex = 198
+        Me.Label194.TabIndex = 246
         '
         'Label195
         '
-        Me.Label195.Location = New System.Drawing.Point(858, 3364)
+        Me.Label195.Location = New System.Drawing.Point(434, 3178)
         Me.Label195.Name = "Label195"
         Me.Label195.Size = New System.Drawing.Size(100, 20)
         Me.Label195.Text = "Label195"
-        Me.Label195.TabIndex = 199
+        Me.Label195.TabIndex = 247
         '
         'Label196
         '
-        Me.Label196.Location = New System.Drawing.Point(10, 3390)
+        Me.Label196.Location = New System.Drawing.Point(540, 3178)
         Me.Label196.Name = "Label196"
         Me.Label196.Size = New System.Drawing.Size(100, 20)
         Me.Label196.Text = "Label196"
-        Me.Label196.TabIndex = 200
+        Me.Label196.TabIndex = 248
         '
         'Label197
         '
-        Me.Label197.Location = New System.Drawing.Point(116, 3390)
+        Me.Label197.Location = New System.Drawing.Point(646, 3178)
         Me.Label197.Name = "Label197"
         Me.Label197.Size = New System.Drawing.Size(100, 20)
         Me.Label197.Text = "Label197"
-        Me.Label197.TabIndex = 201
+        Me.Label197.TabIndex = 249
         '
         'Label198
         '
-        Me.Label198.Location = New System.Drawing.Point(222, 3390)
+        Me.Label198.Location = New System.Drawing.Point(752, 3178)
         Me.Label198.Name = "Label198"
         Me.Label198.Size = New System.Drawing.Size(100, 20)
         Me.Label198.Text = "Label198"
-        Me.Label198.TabIndex = 202
+        Me.Label198.TabIndex = 250
         '
         'Label199
         '
-        Me.Label199.Location = New System.Drawing.Point(328, 3390)
+        Me.Label199.Location = New System.Drawing.Point(858, 3178)
         Me.Label199.Name = "Label199"
         Me.Label199.Size = New System.Drawing.Size(100, 20)
         Me.Label199.Text = "Label199"
-        Me.Label199.TabIndex = 203
+        Me.Label199.TabIndex = 251
         '
         'Label200
         '
-        Me.Label200.Location = New System.Drawing.Point(434, 3390)
+        Me.Label200.Location = New System.Drawing.Point(10, 3204)
         Me.Label200.Name = "Label200"
         Me.Label200.Size = New System.Drawing.Size(100, 20)
         Me.Label200.Text = "Label200"
-        Me.Label200.TabIndex = 204
+        Me.Label200.TabIndex = 252
         '
         'Label201
         '
-        Me.Label201.Location = New System.Drawing.Point(540, 3390)
+        Me.Label201.Location = New System.Drawing.Point(116, 3204)
         Me.Label201.Name = "Label201"
         Me.Label201.Size = New System.Drawing.Size(100, 20)
         Me.Label201.Text = "Label201"
-        Me.Label201.TabIndex = 205
+        Me.Label201.TabIndex = 253
         '
         'Label202
         '
-        Me.Label202.Location = New System.Drawing.Point(646, 3390)
+        Me.Label202.Location = New System.Drawing.Point(222, 3204)
         Me.Label202.Name = "Label202"
         Me.Label202.Size = New System.Drawing.Size(100, 20)
         Me.Label202.Text = "Label202"
-        Me.Label202.TabIndex = 206
+        Me.Label202.TabIndex = 254
         '
         'Label203
         '
-        Me.Label203.Location = New System.Drawing.Point(752, 3390)
+        Me.Label203.Location = New System.Drawing.Point(328, 3204)
         Me.Label203.Name = "Label203"
         Me.Label203.Size = New System.Drawing.Size(100, 20)
         Me.Label203.Text = "Label203"
-        Me.Label203.TabIndex = 207
+        Me.Label203.TabIndex = 255
         '
         'Label227
         '
-        Me.Label227.Location = New System.Drawing.Point(858, 3390)
+        Me.Label227.Location = New System.Drawing.Point(434, 3204)
         Me.Label227.Name = "Label227"
         Me.Label227.Size = New System.Drawing.Size(100, 20)
         Me.Label227.Text = "Label227"
-        Me.Label227.TabIndex = 208
+        Me.Label227.TabIndex = 256
         '
         'Label228
         '
-        Me.Label228.Location = New System.Drawing.Point(10, 3416)
+        Me.Label228.Location = New System.Drawing.Point(540, 3204)
         Me.Label228.Name = "Label228"
         Me.Label228.Size = New System.Drawing.Size(100, 20)
         Me.Label228.Text = "Label228"
-        Me.Label228.TabIndex = 209
+        Me.Label228.TabIndex = 257
         '
         'Label229
         '
-        Me.Label229.Location = New System.Drawing.Point(116, 3416)
+        Me.Label229.Location = New System.Drawing.Point(646, 3204)
         Me.Label229.Name = "Label229"
         Me.Label229.Size = New System.Drawing.Size(100, 20)
         Me.Label229.Text = "Label229"
-        Me.Label229.TabIndex = 210
+        Me.Label229.TabIndex = 258
         '
         'Label230
         '
-        Me.Label230.Location = New System.Drawing.Point(222, 3416)
+        Me.Label230.Location = New System.Drawing.Point(752, 3204)
         Me.Label230.Name = "Label230"
         Me.Label230.Size = New System.Drawing.Size(100, 20)
         Me.Label230.Text = "Label230"
-        Me.Label230.TabIndex = 211
+        Me.Label230.TabIndex = 259
         '
         'Label231
         '
-        Me.Label231.Location = New System.Drawing.Point(328, 3416)
+        Me.Label231.Location = New System.Drawing.Point(858, 3204)
         Me.Label231.Name = "Label231"
         Me.Label231.Size = New System.Drawing.Size(100, 20)
         Me.Label231.Text = "Label231"
-        Me.Label231.TabIndex = 212
+        Me.Label231.TabIndex = 260
         '
         'Label232
         '
-        Me.Label232.Location = New System.Drawing.Point(434, 3416)
+        Me.Label232.Location = New System.Drawing.Point(10, 3230)
         Me.Label232.Name = "Label232"
         Me.Label232.Size = New System.Drawing.Size(100, 20)
         Me.Label232.Text = "Label232"
-        Me.Label232.TabIndex = 213
+        Me.Label232.TabIndex = 261
         '
         'Soru
         '
@@ -4532,7 +3890,7 @@ Partial Class Form6
         Me.Soru.Name = "Soru"
         Me.Soru.Size = New System.Drawing.Size(17, 17)
         Me.Soru.Image = Global.WindowsApplication1.My.Resources.Resources.PencereButonSoruPasif
-        Me.Soru.TabIndex = 214
+        Me.Soru.TabIndex = 262
         '
         'YanBranslarTableAdapter
         '
@@ -4544,7 +3902,19 @@ Partial Class Form6
         Me.Zaman.Name = "Zaman"
         Me.Zaman.Size = New System.Drawing.Size(250, 16)
         Me.Zaman.Text = "Zaman"
-        Me.Zaman.TabIndex = 215
+        Me.Zaman.TabIndex = 263
+        '
+        'DataGridView3Column1
+        '
+        '
+        'DataGridView3Column2
+        '
+        '
+        'DataGridView4Column1
+        '
+        '
+        'DataGridView4Column2
+        '
         '
         'DataGridViewTextBoxColumn11
         '
@@ -5474,707 +4844,848 @@ Partial Class Form6
         '
         'DataGridViewTextBoxColumn704
         '
-        Me.DataGridViewTextBoxColumn704.HeaderText = "DataGridViewTextBoxColumn704"
+        Me.DataGridViewTextBoxColumn704.DataPropertyName = "PlanAdi"
+        Me.DataGridViewTextBoxColumn704.HeaderText = "PlanAdi"
         Me.DataGridViewTextBoxColumn704.Name = "DataGridViewTextBoxColumn704"
         '
         'DataGridViewTextBoxColumn705
         '
-        Me.DataGridViewTextBoxColumn705.HeaderText = "DataGridViewTextBoxColumn705"
+        Me.DataGridViewTextBoxColumn705.DataPropertyName = "s1s"
+        Me.DataGridViewTextBoxColumn705.HeaderText = "s1s"
         Me.DataGridViewTextBoxColumn705.Name = "DataGridViewTextBoxColumn705"
         '
         'DataGridViewTextBoxColumn706
         '
-        Me.DataGridViewTextBoxColumn706.HeaderText = "DataGridViewTextBoxColumn706"
+        Me.DataGridViewTextBoxColumn706.DataPropertyName = "s2s"
+        Me.DataGridViewTextBoxColumn706.HeaderText = "s2s"
         Me.DataGridViewTextBoxColumn706.Name = "DataGridViewTextBoxColumn706"
         '
         'DataGridViewTextBoxColumn707
         '
-        Me.DataGridViewTextBoxColumn707.HeaderText = "DataGridViewTextBoxColumn707"
+        Me.DataGridViewTextBoxColumn707.DataPropertyName = "s3s"
+        Me.DataGridViewTextBoxColumn707.HeaderText = "s3s"
         Me.DataGridViewTextBoxColumn707.Name = "DataGridViewTextBoxColumn707"
         '
         'DataGridViewTextBoxColumn708
         '
-        Me.DataGridViewTextBoxColumn708.HeaderText = "DataGridViewTextBoxColumn708"
+        Me.DataGridViewTextBoxColumn708.DataPropertyName = "s4s"
+        Me.DataGridViewTextBoxColumn708.HeaderText = "s4s"
         Me.DataGridViewTextBoxColumn708.Name = "DataGridViewTextBoxColumn708"
         '
         'DataGridViewTextBoxColumn709
         '
-        Me.DataGridViewTextBoxColumn709.HeaderText = "DataGridViewTextBoxColumn709"
+        Me.DataGridViewTextBoxColumn709.DataPropertyName = "s5s"
+        Me.DataGridViewTextBoxColumn709.HeaderText = "s5s"
         Me.DataGridViewTextBoxColumn709.Name = "DataGridViewTextBoxColumn709"
         '
         'DataGridViewTextBoxColumn710
         '
-        Me.DataGridViewTextBoxColumn710.HeaderText = "DataGridViewTextBoxColumn710"
+        Me.DataGridViewTextBoxColumn710.DataPropertyName = "s6s"
+        Me.DataGridViewTextBoxColumn710.HeaderText = "s6s"
         Me.DataGridViewTextBoxColumn710.Name = "DataGridViewTextBoxColumn710"
         '
         'DataGridViewTextBoxColumn711
         '
-        Me.DataGridViewTextBoxColumn711.HeaderText = "DataGridViewTextBoxColumn711"
+        Me.DataGridViewTextBoxColumn711.DataPropertyName = "s7s"
+        Me.DataGridViewTextBoxColumn711.HeaderText = "s7s"
         Me.DataGridViewTextBoxColumn711.Name = "DataGridViewTextBoxColumn711"
         '
         'DataGridViewTextBoxColumn712
         '
-        Me.DataGridViewTextBoxColumn712.HeaderText = "DataGridViewTextBoxColumn712"
+        Me.DataGridViewTextBoxColumn712.DataPropertyName = "s8s"
+        Me.DataGridViewTextBoxColumn712.HeaderText = "s8s"
         Me.DataGridViewTextBoxColumn712.Name = "DataGridViewTextBoxColumn712"
         '
         'DataGridViewTextBoxColumn713
         '
-        Me.DataGridViewTextBoxColumn713.HeaderText = "DataGridViewTextBoxColumn713"
+        Me.DataGridViewTextBoxColumn713.DataPropertyName = "s9s"
+        Me.DataGridViewTextBoxColumn713.HeaderText = "s9s"
         Me.DataGridViewTextBoxColumn713.Name = "DataGridViewTextBoxColumn713"
         '
         'DataGridViewTextBoxColumn714
         '
-        Me.DataGridViewTextBoxColumn714.HeaderText = "DataGridViewTextBoxColumn714"
+        Me.DataGridViewTextBoxColumn714.DataPropertyName = "s10s"
+        Me.DataGridViewTextBoxColumn714.HeaderText = "s10s"
         Me.DataGridViewTextBoxColumn714.Name = "DataGridViewTextBoxColumn714"
         '
         'DataGridViewTextBoxColumn715
         '
-        Me.DataGridViewTextBoxColumn715.HeaderText = "DataGridViewTextBoxColumn715"
+        Me.DataGridViewTextBoxColumn715.DataPropertyName = "s11s"
+        Me.DataGridViewTextBoxColumn715.HeaderText = "s11s"
         Me.DataGridViewTextBoxColumn715.Name = "DataGridViewTextBoxColumn715"
         '
         'DataGridViewTextBoxColumn716
         '
-        Me.DataGridViewTextBoxColumn716.HeaderText = "DataGridViewTextBoxColumn716"
+        Me.DataGridViewTextBoxColumn716.DataPropertyName = "s12s"
+        Me.DataGridViewTextBoxColumn716.HeaderText = "s12s"
         Me.DataGridViewTextBoxColumn716.Name = "DataGridViewTextBoxColumn716"
         '
         'DataGridViewTextBoxColumn717
         '
-        Me.DataGridViewTextBoxColumn717.HeaderText = "DataGridViewTextBoxColumn717"
+        Me.DataGridViewTextBoxColumn717.DataPropertyName = "s13s"
+        Me.DataGridViewTextBoxColumn717.HeaderText = "s13s"
         Me.DataGridViewTextBoxColumn717.Name = "DataGridViewTextBoxColumn717"
         '
         'DataGridViewTextBoxColumn718
         '
-        Me.DataGridViewTextBoxColumn718.HeaderText = "DataGridViewTextBoxColumn718"
+        Me.DataGridViewTextBoxColumn718.DataPropertyName = "s14s"
+        Me.DataGridViewTextBoxColumn718.HeaderText = "s14s"
         Me.DataGridViewTextBoxColumn718.Name = "DataGridViewTextBoxColumn718"
         '
         'DataGridViewTextBoxColumn719
         '
-        Me.DataGridViewTextBoxColumn719.HeaderText = "DataGridViewTextBoxColumn719"
+        Me.DataGridViewTextBoxColumn719.DataPropertyName = "s15s"
+        Me.DataGridViewTextBoxColumn719.HeaderText = "s15s"
         Me.DataGridViewTextBoxColumn719.Name = "DataGridViewTextBoxColumn719"
         '
         'DataGridViewTextBoxColumn720
         '
-        Me.DataGridViewTextBoxColumn720.HeaderText = "DataGridViewTextBoxColumn720"
+        Me.DataGridViewTextBoxColumn720.DataPropertyName = "s16s"
+        Me.DataGridViewTextBoxColumn720.HeaderText = "s16s"
         Me.DataGridViewTextBoxColumn720.Name = "DataGridViewTextBoxColumn720"
         '
         'DataGridViewTextBoxColumn721
         '
-        Me.DataGridViewTextBoxColumn721.HeaderText = "DataGridViewTextBoxColumn721"
+        Me.DataGridViewTextBoxColumn721.DataPropertyName = "s17s"
+        Me.DataGridViewTextBoxColumn721.HeaderText = "s17s"
         Me.DataGridViewTextBoxColumn721.Name = "DataGridViewTextBoxColumn721"
         '
         'DataGridViewTextBoxColumn722
         '
-        Me.DataGridViewTextBoxColumn722.HeaderText = "DataGridViewTextBoxColumn722"
+        Me.DataGridViewTextBoxColumn722.DataPropertyName = "s18s"
+        Me.DataGridViewTextBoxColumn722.HeaderText = "s18s"
         Me.DataGridViewTextBoxColumn722.Name = "DataGridViewTextBoxColumn722"
         '
         'DataGridViewTextBoxColumn723
         '
-        Me.DataGridViewTextBoxColumn723.HeaderText = "DataGridViewTextBoxColumn723"
+        Me.DataGridViewTextBoxColumn723.DataPropertyName = "s19s"
+        Me.DataGridViewTextBoxColumn723.HeaderText = "s19s"
         Me.DataGridViewTextBoxColumn723.Name = "DataGridViewTextBoxColumn723"
         '
         'DataGridViewTextBoxColumn724
         '
-        Me.DataGridViewTextBoxColumn724.HeaderText = "DataGridViewTextBoxColumn724"
+        Me.DataGridViewTextBoxColumn724.DataPropertyName = "s20s"
+        Me.DataGridViewTextBoxColumn724.HeaderText = "s20s"
         Me.DataGridViewTextBoxColumn724.Name = "DataGridViewTextBoxColumn724"
         '
         'DataGridViewTextBoxColumn725
         '
-        Me.DataGridViewTextBoxColumn725.HeaderText = "DataGridViewTextBoxColumn725"
+        Me.DataGridViewTextBoxColumn725.DataPropertyName = "s21s"
+        Me.DataGridViewTextBoxColumn725.HeaderText = "s21s"
         Me.DataGridViewTextBoxColumn725.Name = "DataGridViewTextBoxColumn725"
         '
         'DataGridViewTextBoxColumn726
         '
-        Me.DataGridViewTextBoxColumn726.HeaderText = "DataGridViewTextBoxColumn726"
+        Me.DataGridViewTextBoxColumn726.DataPropertyName = "s22s"
+        Me.DataGridViewTextBoxColumn726.HeaderText = "s22s"
         Me.DataGridViewTextBoxColumn726.Name = "DataGridViewTextBoxColumn726"
         '
         'DataGridViewTextBoxColumn727
         '
-        Me.DataGridViewTextBoxColumn727.HeaderText = "DataGridViewTextBoxColumn727"
+        Me.DataGridViewTextBoxColumn727.DataPropertyName = "s23s"
+        Me.DataGridViewTextBoxColumn727.HeaderText = "s23s"
         Me.DataGridViewTextBoxColumn727.Name = "DataGridViewTextBoxColumn727"
         '
         'DataGridViewTextBoxColumn728
         '
-        Me.DataGridViewTextBoxColumn728.HeaderText = "DataGridViewTextBoxColumn728"
+        Me.DataGridViewTextBoxColumn728.DataPropertyName = "s24s"
+        Me.DataGridViewTextBoxColumn728.HeaderText = "s24s"
         Me.DataGridViewTextBoxColumn728.Name = "DataGridViewTextBoxColumn728"
         '
         'DataGridViewTextBoxColumn729
         '
-        Me.DataGridViewTextBoxColumn729.HeaderText = "DataGridViewTextBoxColumn729"
+        Me.DataGridViewTextBoxColumn729.DataPropertyName = "s25s"
+        Me.DataGridViewTextBoxColumn729.HeaderText = "s25s"
         Me.DataGridViewTextBoxColumn729.Name = "DataGridViewTextBoxColumn729"
         '
         'DataGridViewTextBoxColumn730
         '
-        Me.DataGridViewTextBoxColumn730.HeaderText = "DataGridViewTextBoxColumn730"
+        Me.DataGridViewTextBoxColumn730.DataPropertyName = "s26s"
+        Me.DataGridViewTextBoxColumn730.HeaderText = "s26s"
         Me.DataGridViewTextBoxColumn730.Name = "DataGridViewTextBoxColumn730"
         '
         'DataGridViewTextBoxColumn731
         '
-        Me.DataGridViewTextBoxColumn731.HeaderText = "DataGridViewTextBoxColumn731"
+        Me.DataGridViewTextBoxColumn731.DataPropertyName = "s27s"
+        Me.DataGridViewTextBoxColumn731.HeaderText = "s27s"
         Me.DataGridViewTextBoxColumn731.Name = "DataGridViewTextBoxColumn731"
         '
         'DataGridViewTextBoxColumn732
         '
-        Me.DataGridViewTextBoxColumn732.HeaderText = "DataGridViewTextBoxColumn732"
+        Me.DataGridViewTextBoxColumn732.DataPropertyName = "s28s"
+        Me.DataGridViewTextBoxColumn732.HeaderText = "s28s"
         Me.DataGridViewTextBoxColumn732.Name = "DataGridViewTextBoxColumn732"
         '
         'DataGridViewTextBoxColumn733
         '
-        Me.DataGridViewTextBoxColumn733.HeaderText = "DataGridViewTextBoxColumn733"
+        Me.DataGridViewTextBoxColumn733.DataPropertyName = "s29s"
+        Me.DataGridViewTextBoxColumn733.HeaderText = "s29s"
         Me.DataGridViewTextBoxColumn733.Name = "DataGridViewTextBoxColumn733"
         '
         'DataGridViewTextBoxColumn734
         '
-        Me.DataGridViewTextBoxColumn734.HeaderText = "DataGridViewTextBoxColumn734"
+        Me.DataGridViewTextBoxColumn734.DataPropertyName = "s30s"
+        Me.DataGridViewTextBoxColumn734.HeaderText = "s30s"
         Me.DataGridViewTextBoxColumn734.Name = "DataGridViewTextBoxColumn734"
         '
         'DataGridViewTextBoxColumn735
         '
-        Me.DataGridViewTextBoxColumn735.HeaderText = "DataGridViewTextBoxColumn735"
+        Me.DataGridViewTextBoxColumn735.DataPropertyName = "s31s"
+        Me.DataGridViewTextBoxColumn735.HeaderText = "s31s"
         Me.DataGridViewTextBoxColumn735.Name = "DataGridViewTextBoxColumn735"
         '
         'DataGridViewTextBoxColumn736
         '
-        Me.DataGridViewTextBoxColumn736.HeaderText = "DataGridViewTextBoxColumn736"
+        Me.DataGridViewTextBoxColumn736.DataPropertyName = "s32s"
+        Me.DataGridViewTextBoxColumn736.HeaderText = "s32s"
         Me.DataGridViewTextBoxColumn736.Name = "DataGridViewTextBoxColumn736"
         '
         'DataGridViewTextBoxColumn737
         '
-        Me.DataGridViewTextBoxColumn737.HeaderText = "DataGridViewTextBoxColumn737"
+        Me.DataGridViewTextBoxColumn737.DataPropertyName = "s33s"
+        Me.DataGridViewTextBoxColumn737.HeaderText = "s33s"
         Me.DataGridViewTextBoxColumn737.Name = "DataGridViewTextBoxColumn737"
         '
         'DataGridViewTextBoxColumn738
         '
-        Me.DataGridViewTextBoxColumn738.HeaderText = "DataGridViewTextBoxColumn738"
+        Me.DataGridViewTextBoxColumn738.DataPropertyName = "s34s"
+        Me.DataGridViewTextBoxColumn738.HeaderText = "s34s"
         Me.DataGridViewTextBoxColumn738.Name = "DataGridViewTextBoxColumn738"
         '
         'DataGridViewTextBoxColumn739
         '
-        Me.DataGridViewTextBoxColumn739.HeaderText = "DataGridViewTextBoxColumn739"
+        Me.DataGridViewTextBoxColumn739.DataPropertyName = "s35s"
+        Me.DataGridViewTextBoxColumn739.HeaderText = "s35s"
         Me.DataGridViewTextBoxColumn739.Name = "DataGridViewTextBoxColumn739"
         '
         'DataGridViewTextBoxColumn740
         '
-        Me.DataGridViewTextBoxColumn740.HeaderText = "DataGridViewTextBoxColumn740"
+        Me.DataGridViewTextBoxColumn740.DataPropertyName = "s36s"
+        Me.DataGridViewTextBoxColumn740.HeaderText = "s36s"
         Me.DataGridViewTextBoxColumn740.Name = "DataGridViewTextBoxColumn740"
         '
         'DataGridViewTextBoxColumn741
         '
-        Me.DataGridViewTextBoxColumn741.HeaderText = "DataGridViewTextBoxColumn741"
+        Me.DataGridViewTextBoxColumn741.DataPropertyName = "s37s"
+        Me.DataGridViewTextBoxColumn741.HeaderText = "s37s"
         Me.DataGridViewTextBoxColumn741.Name = "DataGridViewTextBoxColumn741"
         '
         'DataGridViewTextBoxColumn742
         '
-        Me.DataGridViewTextBoxColumn742.HeaderText = "DataGridViewTextBoxColumn742"
+        Me.DataGridViewTextBoxColumn742.DataPropertyName = "s38s"
+        Me.DataGridViewTextBoxColumn742.HeaderText = "s38s"
         Me.DataGridViewTextBoxColumn742.Name = "DataGridViewTextBoxColumn742"
         '
         'DataGridViewTextBoxColumn743
         '
-        Me.DataGridViewTextBoxColumn743.HeaderText = "DataGridViewTextBoxColumn743"
+        Me.DataGridViewTextBoxColumn743.DataPropertyName = "s39s"
+        Me.DataGridViewTextBoxColumn743.HeaderText = "s39s"
         Me.DataGridViewTextBoxColumn743.Name = "DataGridViewTextBoxColumn743"
         '
         'DataGridViewTextBoxColumn744
         '
-        Me.DataGridViewTextBoxColumn744.HeaderText = "DataGridViewTextBoxColumn744"
+        Me.DataGridViewTextBoxColumn744.DataPropertyName = "s40s"
+        Me.DataGridViewTextBoxColumn744.HeaderText = "s40s"
         Me.DataGridViewTextBoxColumn744.Name = "DataGridViewTextBoxColumn744"
         '
         'DataGridViewTextBoxColumn745
         '
-        Me.DataGridViewTextBoxColumn745.HeaderText = "DataGridViewTextBoxColumn745"
+        Me.DataGridViewTextBoxColumn745.DataPropertyName = "s41s"
+        Me.DataGridViewTextBoxColumn745.HeaderText = "s41s"
         Me.DataGridViewTextBoxColumn745.Name = "DataGridViewTextBoxColumn745"
         '
         'DataGridViewTextBoxColumn746
         '
-        Me.DataGridViewTextBoxColumn746.HeaderText = "DataGridViewTextBoxColumn746"
+        Me.DataGridViewTextBoxColumn746.DataPropertyName = "s42s"
+        Me.DataGridViewTextBoxColumn746.HeaderText = "s42s"
         Me.DataGridViewTextBoxColumn746.Name = "DataGridViewTextBoxColumn746"
         '
         'DataGridViewTextBoxColumn747
         '
-        Me.DataGridViewTextBoxColumn747.HeaderText = "DataGridViewTextBoxColumn747"
+        Me.DataGridViewTextBoxColumn747.DataPropertyName = "s43s"
+        Me.DataGridViewTextBoxColumn747.HeaderText = "s43s"
         Me.DataGridViewTextBoxColumn747.Name = "DataGridViewTextBoxColumn747"
         '
         'DataGridViewTextBoxColumn748
         '
-        Me.DataGridViewTextBoxColumn748.HeaderText = "DataGridViewTextBoxColumn748"
+        Me.DataGridViewTextBoxColumn748.DataPropertyName = "s44s"
+        Me.DataGridViewTextBoxColumn748.HeaderText = "s44s"
         Me.DataGridViewTextBoxColumn748.Name = "DataGridViewTextBoxColumn748"
         '
         'DataGridViewTextBoxColumn749
         '
-        Me.DataGridViewTextBoxColumn749.HeaderText = "DataGridViewTextBoxColumn749"
+        Me.DataGridViewTextBoxColumn749.DataPropertyName = "s45s"
+        Me.DataGridViewTextBoxColumn749.HeaderText = "s45s"
         Me.DataGridViewTextBoxColumn749.Name = "DataGridViewTextBoxColumn749"
         '
         'DataGridViewTextBoxColumn750
         '
-        Me.DataGridViewTextBoxColumn750.HeaderText = "DataGridViewTextBoxColumn750"
+        Me.DataGridViewTextBoxColumn750.DataPropertyName = "s46s"
+        Me.DataGridViewTextBoxColumn750.HeaderText = "s46s"
         Me.DataGridViewTextBoxColumn750.Name = "DataGridViewTextBoxColumn750"
         '
         'DataGridViewTextBoxColumn751
         '
-        Me.DataGridViewTextBoxColumn751.HeaderText = "DataGridViewTextBoxColumn751"
+        Me.DataGridViewTextBoxColumn751.DataPropertyName = "s47s"
+        Me.DataGridViewTextBoxColumn751.HeaderText = "s47s"
         Me.DataGridViewTextBoxColumn751.Name = "DataGridViewTextBoxColumn751"
         '
         'DataGridViewTextBoxColumn752
         '
-        Me.DataGridViewTextBoxColumn752.HeaderText = "DataGridViewTextBoxColumn752"
+        Me.DataGridViewTextBoxColumn752.DataPropertyName = "s48s"
+        Me.DataGridViewTextBoxColumn752.HeaderText = "s48s"
         Me.DataGridViewTextBoxColumn752.Name = "DataGridViewTextBoxColumn752"
         '
         'DataGridViewTextBoxColumn753
         '
-        Me.DataGridViewTextBoxColumn753.HeaderText = "DataGridViewTextBoxColumn753"
+        Me.DataGridViewTextBoxColumn753.DataPropertyName = "s49s"
+        Me.DataGridViewTextBoxColumn753.HeaderText = "s49s"
         Me.DataGridViewTextBoxColumn753.Name = "DataGridViewTextBoxColumn753"
         '
         'DataGridViewTextBoxColumn754
         '
-        Me.DataGridViewTextBoxColumn754.HeaderText = "DataGridViewTextBoxColumn754"
+        Me.DataGridViewTextBoxColumn754.DataPropertyName = "s50s"
+        Me.DataGridViewTextBoxColumn754.HeaderText = "s50s"
         Me.DataGridViewTextBoxColumn754.Name = "DataGridViewTextBoxColumn754"
         '
         'DataGridViewTextBoxColumn755
         '
-        Me.DataGridViewTextBoxColumn755.HeaderText = "DataGridViewTextBoxColumn755"
+        Me.DataGridViewTextBoxColumn755.DataPropertyName = "s51s"
+        Me.DataGridViewTextBoxColumn755.HeaderText = "s51s"
         Me.DataGridViewTextBoxColumn755.Name = "DataGridViewTextBoxColumn755"
         '
         'DataGridViewTextBoxColumn756
         '
-        Me.DataGridViewTextBoxColumn756.HeaderText = "DataGridViewTextBoxColumn756"
+        Me.DataGridViewTextBoxColumn756.DataPropertyName = "s52s"
+        Me.DataGridViewTextBoxColumn756.HeaderText = "s52s"
         Me.DataGridViewTextBoxColumn756.Name = "DataGridViewTextBoxColumn756"
         '
         'DataGridViewTextBoxColumn757
         '
-        Me.DataGridViewTextBoxColumn757.HeaderText = "DataGridViewTextBoxColumn757"
+        Me.DataGridViewTextBoxColumn757.DataPropertyName = "s53s"
+        Me.DataGridViewTextBoxColumn757.HeaderText = "s53s"
         Me.DataGridViewTextBoxColumn757.Name = "DataGridViewTextBoxColumn757"
         '
         'DataGridViewTextBoxColumn758
         '
-        Me.DataGridViewTextBoxColumn758.HeaderText = "DataGridViewTextBoxColumn758"
+        Me.DataGridViewTextBoxColumn758.DataPropertyName = "s54s"
+        Me.DataGridViewTextBoxColumn758.HeaderText = "s54s"
         Me.DataGridViewTextBoxColumn758.Name = "DataGridViewTextBoxColumn758"
         '
         'DataGridViewTextBoxColumn759
         '
-        Me.DataGridViewTextBoxColumn759.HeaderText = "DataGridViewTextBoxColumn759"
+        Me.DataGridViewTextBoxColumn759.DataPropertyName = "s55s"
+        Me.DataGridViewTextBoxColumn759.HeaderText = "s55s"
         Me.DataGridViewTextBoxColumn759.Name = "DataGridViewTextBoxColumn759"
         '
         'DataGridViewTextBoxColumn760
         '
-        Me.DataGridViewTextBoxColumn760.HeaderText = "DataGridViewTextBoxColumn760"
+        Me.DataGridViewTextBoxColumn760.DataPropertyName = "s56s"
+        Me.DataGridViewTextBoxColumn760.HeaderText = "s56s"
         Me.DataGridViewTextBoxColumn760.Name = "DataGridViewTextBoxColumn760"
         '
         'DataGridViewTextBoxColumn761
         '
-        Me.DataGridViewTextBoxColumn761.HeaderText = "DataGridViewTextBoxColumn761"
+        Me.DataGridViewTextBoxColumn761.DataPropertyName = "s57s"
+        Me.DataGridViewTextBoxColumn761.HeaderText = "s57s"
         Me.DataGridViewTextBoxColumn761.Name = "DataGridViewTextBoxColumn761"
         '
         'DataGridViewTextBoxColumn762
         '
-        Me.DataGridViewTextBoxColumn762.HeaderText = "DataGridViewTextBoxColumn762"
+        Me.DataGridViewTextBoxColumn762.DataPropertyName = "s58s"
+        Me.DataGridViewTextBoxColumn762.HeaderText = "s58s"
         Me.DataGridViewTextBoxColumn762.Name = "DataGridViewTextBoxColumn762"
         '
         'DataGridViewTextBoxColumn763
         '
-        Me.DataGridViewTextBoxColumn763.HeaderText = "DataGridViewTextBoxColumn763"
+        Me.DataGridViewTextBoxColumn763.DataPropertyName = "s59s"
+        Me.DataGridViewTextBoxColumn763.HeaderText = "s59s"
         Me.DataGridViewTextBoxColumn763.Name = "DataGridViewTextBoxColumn763"
         '
         'DataGridViewTextBoxColumn764
         '
-        Me.DataGridViewTextBoxColumn764.HeaderText = "DataGridViewTextBoxColumn764"
+        Me.DataGridViewTextBoxColumn764.DataPropertyName = "s60s"
+        Me.DataGridViewTextBoxColumn764.HeaderText = "s60s"
         Me.DataGridViewTextBoxColumn764.Name = "DataGridViewTextBoxColumn764"
         '
         'DataGridViewTextBoxColumn765
         '
-        Me.DataGridViewTextBoxColumn765.HeaderText = "DataGridViewTextBoxColumn765"
+        Me.DataGridViewTextBoxColumn765.DataPropertyName = "s61s"
+        Me.DataGridViewTextBoxColumn765.HeaderText = "s61s"
         Me.DataGridViewTextBoxColumn765.Name = "DataGridViewTextBoxColumn765"
         '
         'DataGridViewTextBoxColumn766
         '
-        Me.DataGridViewTextBoxColumn766.HeaderText = "DataGridViewTextBoxColumn766"
+        Me.DataGridViewTextBoxColumn766.DataPropertyName = "s62s"
+        Me.DataGridViewTextBoxColumn766.HeaderText = "s62s"
         Me.DataGridViewTextBoxColumn766.Name = "DataGridViewTextBoxColumn766"
         '
         'DataGridViewTextBoxColumn767
         '
-        Me.DataGridViewTextBoxColumn767.HeaderText = "DataGridViewTextBoxColumn767"
+        Me.DataGridViewTextBoxColumn767.DataPropertyName = "s63s"
+        Me.DataGridViewTextBoxColumn767.HeaderText = "s63s"
         Me.DataGridViewTextBoxColumn767.Name = "DataGridViewTextBoxColumn767"
         '
         'DataGridViewTextBoxColumn768
         '
-        Me.DataGridViewTextBoxColumn768.HeaderText = "DataGridViewTextBoxColumn768"
+        Me.DataGridViewTextBoxColumn768.DataPropertyName = "s64s"
+        Me.DataGridViewTextBoxColumn768.HeaderText = "s64s"
         Me.DataGridViewTextBoxColumn768.Name = "DataGridViewTextBoxColumn768"
         '
         'DataGridViewTextBoxColumn769
         '
-        Me.DataGridViewTextBoxColumn769.HeaderText = "DataGridViewTextBoxColumn769"
+        Me.DataGridViewTextBoxColumn769.DataPropertyName = "s65s"
+        Me.DataGridViewTextBoxColumn769.HeaderText = "s65s"
         Me.DataGridViewTextBoxColumn769.Name = "DataGridViewTextBoxColumn769"
         '
         'DataGridViewTextBoxColumn770
         '
-        Me.DataGridViewTextBoxColumn770.HeaderText = "DataGridViewTextBoxColumn770"
+        Me.DataGridViewTextBoxColumn770.DataPropertyName = "s66s"
+        Me.DataGridViewTextBoxColumn770.HeaderText = "s66s"
         Me.DataGridViewTextBoxColumn770.Name = "DataGridViewTextBoxColumn770"
         '
         'DataGridViewTextBoxColumn771
         '
-        Me.DataGridViewTextBoxColumn771.HeaderText = "DataGridViewTextBoxColumn771"
+        Me.DataGridViewTextBoxColumn771.DataPropertyName = "s67s"
+        Me.DataGridViewTextBoxColumn771.HeaderText = "s67s"
         Me.DataGridViewTextBoxColumn771.Name = "DataGridViewTextBoxColumn771"
         '
         'DataGridViewTextBoxColumn772
         '
-        Me.DataGridViewTextBoxColumn772.HeaderText = "DataGridViewTextBoxColumn772"
+        Me.DataGridViewTextBoxColumn772.DataPropertyName = "s68s"
+        Me.DataGridViewTextBoxColumn772.HeaderText = "s68s"
         Me.DataGridViewTextBoxColumn772.Name = "DataGridViewTextBoxColumn772"
         '
         'DataGridViewTextBoxColumn773
         '
-        Me.DataGridViewTextBoxColumn773.HeaderText = "DataGridViewTextBoxColumn773"
+        Me.DataGridViewTextBoxColumn773.DataPropertyName = "s69s"
+        Me.DataGridViewTextBoxColumn773.HeaderText = "s69s"
         Me.DataGridViewTextBoxColumn773.Name = "DataGridViewTextBoxColumn773"
         '
         'DataGridViewTextBoxColumn774
         '
-        Me.DataGridViewTextBoxColumn774.HeaderText = "DataGridViewTextBoxColumn774"
+        Me.DataGridViewTextBoxColumn774.DataPropertyName = "s70s"
+        Me.DataGridViewTextBoxColumn774.HeaderText = "s70s"
         Me.DataGridViewTextBoxColumn774.Name = "DataGridViewTextBoxColumn774"
         '
         'DataGridViewTextBoxColumn775
         '
-        Me.DataGridViewTextBoxColumn775.HeaderText = "DataGridViewTextBoxColumn775"
+        Me.DataGridViewTextBoxColumn775.DataPropertyName = "s71s"
+        Me.DataGridViewTextBoxColumn775.HeaderText = "s71s"
         Me.DataGridViewTextBoxColumn775.Name = "DataGridViewTextBoxColumn775"
         '
         'DataGridViewTextBoxColumn776
         '
-        Me.DataGridViewTextBoxColumn776.HeaderText = "DataGridViewTextBoxColumn776"
+        Me.DataGridViewTextBoxColumn776.DataPropertyName = "s72s"
+        Me.DataGridViewTextBoxColumn776.HeaderText = "s72s"
         Me.DataGridViewTextBoxColumn776.Name = "DataGridViewTextBoxColumn776"
         '
         'DataGridViewTextBoxColumn777
         '
-        Me.DataGridViewTextBoxColumn777.HeaderText = "DataGridViewTextBoxColumn777"
+        Me.DataGridViewTextBoxColumn777.DataPropertyName = "s73s"
+        Me.DataGridViewTextBoxColumn777.HeaderText = "s73s"
         Me.DataGridViewTextBoxColumn777.Name = "DataGridViewTextBoxColumn777"
         '
         'DataGridViewTextBoxColumn778
         '
-        Me.DataGridViewTextBoxColumn778.HeaderText = "DataGridViewTextBoxColumn778"
+        Me.DataGridViewTextBoxColumn778.DataPropertyName = "s74s"
+        Me.DataGridViewTextBoxColumn778.HeaderText = "s74s"
         Me.DataGridViewTextBoxColumn778.Name = "DataGridViewTextBoxColumn778"
         '
         'DataGridViewTextBoxColumn779
         '
-        Me.DataGridViewTextBoxColumn779.HeaderText = "DataGridViewTextBoxColumn779"
+        Me.DataGridViewTextBoxColumn779.DataPropertyName = "s75s"
+        Me.DataGridViewTextBoxColumn779.HeaderText = "s75s"
         Me.DataGridViewTextBoxColumn779.Name = "DataGridViewTextBoxColumn779"
         '
         'DataGridViewTextBoxColumn780
         '
-        Me.DataGridViewTextBoxColumn780.HeaderText = "DataGridViewTextBoxColumn780"
+        Me.DataGridViewTextBoxColumn780.DataPropertyName = "s76s"
+        Me.DataGridViewTextBoxColumn780.HeaderText = "s76s"
         Me.DataGridViewTextBoxColumn780.Name = "DataGridViewTextBoxColumn780"
         '
         'DataGridViewTextBoxColumn781
         '
-        Me.DataGridViewTextBoxColumn781.HeaderText = "DataGridViewTextBoxColumn781"
+        Me.DataGridViewTextBoxColumn781.DataPropertyName = "s77s"
+        Me.DataGridViewTextBoxColumn781.HeaderText = "s77s"
         Me.DataGridViewTextBoxColumn781.Name = "DataGridViewTextBoxColumn781"
         '
         'DataGridViewTextBoxColumn782
         '
-        Me.DataGridViewTextBoxColumn782.HeaderText = "DataGridViewTextBoxColumn782"
+        Me.DataGridViewTextBoxColumn782.DataPropertyName = "s78s"
+        Me.DataGridViewTextBoxColumn782.HeaderText = "s78s"
         Me.DataGridViewTextBoxColumn782.Name = "DataGridViewTextBoxColumn782"
         '
         'DataGridViewTextBoxColumn783
         '
-        Me.DataGridViewTextBoxColumn783.HeaderText = "DataGridViewTextBoxColumn783"
+        Me.DataGridViewTextBoxColumn783.DataPropertyName = "s79s"
+        Me.DataGridViewTextBoxColumn783.HeaderText = "s79s"
         Me.DataGridViewTextBoxColumn783.Name = "DataGridViewTextBoxColumn783"
         '
         'DataGridViewTextBoxColumn784
         '
-        Me.DataGridViewTextBoxColumn784.HeaderText = "DataGridViewTextBoxColumn784"
+        Me.DataGridViewTextBoxColumn784.DataPropertyName = "s80s"
+        Me.DataGridViewTextBoxColumn784.HeaderText = "s80s"
         Me.DataGridViewTextBoxColumn784.Name = "DataGridViewTextBoxColumn784"
         '
         'DataGridViewTextBoxColumn785
         '
-        Me.DataGridViewTextBoxColumn785.HeaderText = "DataGridViewTextBoxColumn785"
+        Me.DataGridViewTextBoxColumn785.DataPropertyName = "s81s"
+        Me.DataGridViewTextBoxColumn785.HeaderText = "s81s"
         Me.DataGridViewTextBoxColumn785.Name = "DataGridViewTextBoxColumn785"
         '
         'DataGridViewTextBoxColumn786
         '
-        Me.DataGridViewTextBoxColumn786.HeaderText = "DataGridViewTextBoxColumn786"
+        Me.DataGridViewTextBoxColumn786.DataPropertyName = "s82s"
+        Me.DataGridViewTextBoxColumn786.HeaderText = "s82s"
         Me.DataGridViewTextBoxColumn786.Name = "DataGridViewTextBoxColumn786"
         '
         'DataGridViewTextBoxColumn787
         '
-        Me.DataGridViewTextBoxColumn787.HeaderText = "DataGridViewTextBoxColumn787"
+        Me.DataGridViewTextBoxColumn787.DataPropertyName = "s83s"
+        Me.DataGridViewTextBoxColumn787.HeaderText = "s83s"
         Me.DataGridViewTextBoxColumn787.Name = "DataGridViewTextBoxColumn787"
         '
         'DataGridViewTextBoxColumn788
         '
-        Me.DataGridViewTextBoxColumn788.HeaderText = "DataGridViewTextBoxColumn788"
+        Me.DataGridViewTextBoxColumn788.DataPropertyName = "s84s"
+        Me.DataGridViewTextBoxColumn788.HeaderText = "s84s"
         Me.DataGridViewTextBoxColumn788.Name = "DataGridViewTextBoxColumn788"
         '
         'DataGridViewTextBoxColumn789
         '
-        Me.DataGridViewTextBoxColumn789.HeaderText = "DataGridViewTextBoxColumn789"
+        Me.DataGridViewTextBoxColumn789.DataPropertyName = "s85s"
+        Me.DataGridViewTextBoxColumn789.HeaderText = "s85s"
         Me.DataGridViewTextBoxColumn789.Name = "DataGridViewTextBoxColumn789"
         '
         'DataGridViewTextBoxColumn790
         '
-        Me.DataGridViewTextBoxColumn790.HeaderText = "DataGridViewTextBoxColumn790"
+        Me.DataGridViewTextBoxColumn790.DataPropertyName = "s86s"
+        Me.DataGridViewTextBoxColumn790.HeaderText = "s86s"
         Me.DataGridViewTextBoxColumn790.Name = "DataGridViewTextBoxColumn790"
         '
         'DataGridViewTextBoxColumn791
         '
-        Me.DataGridViewTextBoxColumn791.HeaderText = "DataGridViewTextBoxColumn791"
+        Me.DataGridViewTextBoxColumn791.DataPropertyName = "s87s"
+        Me.DataGridViewTextBoxColumn791.HeaderText = "s87s"
         Me.DataGridViewTextBoxColumn791.Name = "DataGridViewTextBoxColumn791"
         '
         'DataGridViewTextBoxColumn792
         '
-        Me.DataGridViewTextBoxColumn792.HeaderText = "DataGridViewTextBoxColumn792"
+        Me.DataGridViewTextBoxColumn792.DataPropertyName = "s88s"
+        Me.DataGridViewTextBoxColumn792.HeaderText = "s88s"
         Me.DataGridViewTextBoxColumn792.Name = "DataGridViewTextBoxColumn792"
         '
         'DataGridViewTextBoxColumn793
         '
-        Me.DataGridViewTextBoxColumn793.HeaderText = "DataGridViewTextBoxColumn793"
+        Me.DataGridViewTextBoxColumn793.DataPropertyName = "s89s"
+        Me.DataGridViewTextBoxColumn793.HeaderText = "s89s"
         Me.DataGridViewTextBoxColumn793.Name = "DataGridViewTextBoxColumn793"
         '
         'DataGridViewTextBoxColumn794
         '
-        Me.DataGridViewTextBoxColumn794.HeaderText = "DataGridViewTextBoxColumn794"
+        Me.DataGridViewTextBoxColumn794.DataPropertyName = "s90s"
+        Me.DataGridViewTextBoxColumn794.HeaderText = "s90s"
         Me.DataGridViewTextBoxColumn794.Name = "DataGridViewTextBoxColumn794"
         '
         'DataGridViewTextBoxColumn795
         '
-        Me.DataGridViewTextBoxColumn795.HeaderText = "DataGridViewTextBoxColumn795"
+        Me.DataGridViewTextBoxColumn795.DataPropertyName = "s91s"
+        Me.DataGridViewTextBoxColumn795.HeaderText = "s91s"
         Me.DataGridViewTextBoxColumn795.Name = "DataGridViewTextBoxColumn795"
         '
         'DataGridViewTextBoxColumn796
         '
-        Me.DataGridViewTextBoxColumn796.HeaderText = "DataGridViewTextBoxColumn796"
+        Me.DataGridViewTextBoxColumn796.DataPropertyName = "s92s"
+        Me.DataGridViewTextBoxColumn796.HeaderText = "s92s"
         Me.DataGridViewTextBoxColumn796.Name = "DataGridViewTextBoxColumn796"
         '
         'DataGridViewTextBoxColumn797
         '
-        Me.DataGridViewTextBoxColumn797.HeaderText = "DataGridViewTextBoxColumn797"
+        Me.DataGridViewTextBoxColumn797.DataPropertyName = "s93s"
+        Me.DataGridViewTextBoxColumn797.HeaderText = "s93s"
         Me.DataGridViewTextBoxColumn797.Name = "DataGridViewTextBoxColumn797"
         '
         'DataGridViewTextBoxColumn798
         '
-        Me.DataGridViewTextBoxColumn798.HeaderText = "DataGridViewTextBoxColumn798"
+        Me.DataGridViewTextBoxColumn798.DataPropertyName = "s94s"
+        Me.DataGridViewTextBoxColumn798.HeaderText = "s94s"
         Me.DataGridViewTextBoxColumn798.Name = "DataGridViewTextBoxColumn798"
         '
         'DataGridViewTextBoxColumn799
         '
-        Me.DataGridViewTextBoxColumn799.HeaderText = "DataGridViewTextBoxColumn799"
+        Me.DataGridViewTextBoxColumn799.DataPropertyName = "s95s"
+        Me.DataGridViewTextBoxColumn799.HeaderText = "s95s"
         Me.DataGridViewTextBoxColumn799.Name = "DataGridViewTextBoxColumn799"
         '
         'DataGridViewTextBoxColumn800
         '
-        Me.DataGridViewTextBoxColumn800.HeaderText = "DataGridViewTextBoxColumn800"
+        Me.DataGridViewTextBoxColumn800.DataPropertyName = "s96s"
+        Me.DataGridViewTextBoxColumn800.HeaderText = "s96s"
         Me.DataGridViewTextBoxColumn800.Name = "DataGridViewTextBoxColumn800"
         '
         'DataGridViewTextBoxColumn801
         '
-        Me.DataGridViewTextBoxColumn801.HeaderText = "DataGridViewTextBoxColumn801"
+        Me.DataGridViewTextBoxColumn801.DataPropertyName = "s97s"
+        Me.DataGridViewTextBoxColumn801.HeaderText = "s97s"
         Me.DataGridViewTextBoxColumn801.Name = "DataGridViewTextBoxColumn801"
         '
         'DataGridViewTextBoxColumn802
         '
-        Me.DataGridViewTextBoxColumn802.HeaderText = "DataGridViewTextBoxColumn802"
+        Me.DataGridViewTextBoxColumn802.DataPropertyName = "s98s"
+        Me.DataGridViewTextBoxColumn802.HeaderText = "s98s"
         Me.DataGridViewTextBoxColumn802.Name = "DataGridViewTextBoxColumn802"
         '
         'DataGridViewTextBoxColumn803
         '
-        Me.DataGridViewTextBoxColumn803.HeaderText = "DataGridViewTextBoxColumn803"
+        Me.DataGridViewTextBoxColumn803.DataPropertyName = "s99s"
+        Me.DataGridViewTextBoxColumn803.HeaderText = "s99s"
         Me.DataGridViewTextBoxColumn803.Name = "DataGridViewTextBoxColumn803"
         '
         'DataGridViewTextBoxColumn804
         '
-        Me.DataGridViewTextBoxColumn804.HeaderText = "DataGridViewTextBoxColumn804"
+        Me.DataGridViewTextBoxColumn804.DataPropertyName = "s100s"
+        Me.DataGridViewTextBoxColumn804.HeaderText = "s100s"
         Me.DataGridViewTextBoxColumn804.Name = "DataGridViewTextBoxColumn804"
         '
         'DataGridViewTextBoxColumn805
         '
-        Me.DataGridViewTextBoxColumn805.HeaderText = "DataGridViewTextBoxColumn805"
+        Me.DataGridViewTextBoxColumn805.DataPropertyName = "s101s"
+        Me.DataGridViewTextBoxColumn805.HeaderText = "s101s"
         Me.DataGridViewTextBoxColumn805.Name = "DataGridViewTextBoxColumn805"
         '
         'DataGridViewTextBoxColumn806
         '
-        Me.DataGridViewTextBoxColumn806.HeaderText = "DataGridViewTextBoxColumn806"
+        Me.DataGridViewTextBoxColumn806.DataPropertyName = "s102s"
+        Me.DataGridViewTextBoxColumn806.HeaderText = "s102s"
         Me.DataGridViewTextBoxColumn806.Name = "DataGridViewTextBoxColumn806"
         '
         'DataGridViewTextBoxColumn807
         '
-        Me.DataGridViewTextBoxColumn807.HeaderText = "DataGridViewTextBoxColumn807"
+        Me.DataGridViewTextBoxColumn807.DataPropertyName = "s103s"
+        Me.DataGridViewTextBoxColumn807.HeaderText = "s103s"
         Me.DataGridViewTextBoxColumn807.Name = "DataGridViewTextBoxColumn807"
         '
         'DataGridViewTextBoxColumn808
         '
-        Me.DataGridViewTextBoxColumn808.HeaderText = "DataGridViewTextBoxColumn808"
+        Me.DataGridViewTextBoxColumn808.DataPropertyName = "s104s"
+        Me.DataGridViewTextBoxColumn808.HeaderText = "s104s"
         Me.DataGridViewTextBoxColumn808.Name = "DataGridViewTextBoxColumn808"
         '
         'DataGridViewTextBoxColumn809
         '
-        Me.DataGridViewTextBoxColumn809.HeaderText = "DataGridViewTextBoxColumn809"
+        Me.DataGridViewTextBoxColumn809.DataPropertyName = "s105s"
+        Me.DataGridViewTextBoxColumn809.HeaderText = "s105s"
         Me.DataGridViewTextBoxColumn809.Name = "DataGridViewTextBoxColumn809"
         '
         'DataGridViewTextBoxColumn810
         '
-        Me.DataGridViewTextBoxColumn810.HeaderText = "DataGridViewTextBoxColumn810"
+        Me.DataGridViewTextBoxColumn810.DataPropertyName = "s106s"
+        Me.DataGridViewTextBoxColumn810.HeaderText = "s106s"
         Me.DataGridViewTextBoxColumn810.Name = "DataGridViewTextBoxColumn810"
         '
         'DataGridViewTextBoxColumn811
         '
-        Me.DataGridViewTextBoxColumn811.HeaderText = "DataGridViewTextBoxColumn811"
+        Me.DataGridViewTextBoxColumn811.DataPropertyName = "s107s"
+        Me.DataGridViewTextBoxColumn811.HeaderText = "s107s"
         Me.DataGridViewTextBoxColumn811.Name = "DataGridViewTextBoxColumn811"
         '
         'DataGridViewTextBoxColumn812
         '
-        Me.DataGridViewTextBoxColumn812.HeaderText = "DataGridViewTextBoxColumn812"
+        Me.DataGridViewTextBoxColumn812.DataPropertyName = "s108s"
+        Me.DataGridViewTextBoxColumn812.HeaderText = "s108s"
         Me.DataGridViewTextBoxColumn812.Name = "DataGridViewTextBoxColumn812"
         '
         'DataGridViewTextBoxColumn813
         '
-        Me.DataGridViewTextBoxColumn813.HeaderText = "DataGridViewTextBoxColumn813"
+        Me.DataGridViewTextBoxColumn813.DataPropertyName = "s109s"
+        Me.DataGridViewTextBoxColumn813.HeaderText = "s109s"
         Me.DataGridViewTextBoxColumn813.Name = "DataGridViewTextBoxColumn813"
         '
         'DataGridViewTextBoxColumn814
         '
-        Me.DataGridViewTextBoxColumn814.HeaderText = "DataGridViewTextBoxColumn814"
+        Me.DataGridViewTextBoxColumn814.DataPropertyName = "s110s"
+        Me.DataGridViewTextBoxColumn814.HeaderText = "s110s"
         Me.DataGridViewTextBoxColumn814.Name = "DataGridViewTextBoxColumn814"
         '
         'DataGridViewTextBoxColumn815
         '
-        Me.DataGridViewTextBoxColumn815.HeaderText = "DataGridViewTextBoxColumn815"
+        Me.DataGridViewTextBoxColumn815.DataPropertyName = "s111s"
+        Me.DataGridViewTextBoxColumn815.HeaderText = "s111s"
         Me.DataGridViewTextBoxColumn815.Name = "DataGridViewTextBoxColumn815"
         '
         'DataGridViewTextBoxColumn816
         '
-        Me.DataGridViewTextBoxColumn816.HeaderText = "DataGridViewTextBoxColumn816"
+        Me.DataGridViewTextBoxColumn816.DataPropertyName = "s112s"
+        Me.DataGridViewTextBoxColumn816.HeaderText = "s112s"
         Me.DataGridViewTextBoxColumn816.Name = "DataGridViewTextBoxColumn816"
         '
         'DataGridViewTextBoxColumn817
         '
-        Me.DataGridViewTextBoxColumn817.HeaderText = "DataGridViewTextBoxColumn817"
+        Me.DataGridViewTextBoxColumn817.DataPropertyName = "s113s"
+        Me.DataGridViewTextBoxColumn817.HeaderText = "s113s"
         Me.DataGridViewTextBoxColumn817.Name = "DataGridViewTextBoxColumn817"
         '
         'DataGridViewTextBoxColumn818
         '
-        Me.DataGridViewTextBoxColumn818.HeaderText = "DataGridViewTextBoxColumn818"
+        Me.DataGridViewTextBoxColumn818.DataPropertyName = "s114s"
+        Me.DataGridViewTextBoxColumn818.HeaderText = "s114s"
         Me.DataGridViewTextBoxColumn818.Name = "DataGridViewTextBoxColumn818"
         '
         'DataGridViewTextBoxColumn819
         '
-        Me.DataGridViewTextBoxColumn819.HeaderText = "DataGridViewTextBoxColumn819"
+        Me.DataGridViewTextBoxColumn819.DataPropertyName = "s115s"
+        Me.DataGridViewTextBoxColumn819.HeaderText = "s115s"
         Me.DataGridViewTextBoxColumn819.Name = "DataGridViewTextBoxColumn819"
         '
         'DataGridViewTextBoxColumn820
         '
-        Me.DataGridViewTextBoxColumn820.HeaderText = "DataGridViewTextBoxColumn820"
+        Me.DataGridViewTextBoxColumn820.DataPropertyName = "s116s"
+        Me.DataGridViewTextBoxColumn820.HeaderText = "s116s"
         Me.DataGridViewTextBoxColumn820.Name = "DataGridViewTextBoxColumn820"
         '
         'DataGridViewTextBoxColumn821
         '
-        Me.DataGridViewTextBoxColumn821.HeaderText = "DataGridViewTextBoxColumn821"
+        Me.DataGridViewTextBoxColumn821.DataPropertyName = "s117s"
+        Me.DataGridViewTextBoxColumn821.HeaderText = "s117s"
         Me.DataGridViewTextBoxColumn821.Name = "DataGridViewTextBoxColumn821"
         '
         'DataGridViewTextBoxColumn822
         '
-        Me.DataGridViewTextBoxColumn822.HeaderText = "DataGridViewTextBoxColumn822"
+        Me.DataGridViewTextBoxColumn822.DataPropertyName = "s118s"
+        Me.DataGridViewTextBoxColumn822.HeaderText = "s118s"
         Me.DataGridViewTextBoxColumn822.Name = "DataGridViewTextBoxColumn822"
         '
         'DataGridViewTextBoxColumn823
         '
-        Me.DataGridViewTextBoxColumn823.HeaderText = "DataGridViewTextBoxColumn823"
+        Me.DataGridViewTextBoxColumn823.DataPropertyName = "s119s"
+        Me.DataGridViewTextBoxColumn823.HeaderText = "s119s"
         Me.DataGridViewTextBoxColumn823.Name = "DataGridViewTextBoxColumn823"
         '
         'DataGridViewTextBoxColumn824
         '
-        Me.DataGridViewTextBoxColumn824.HeaderText = "DataGridViewTextBoxColumn824"
+        Me.DataGridViewTextBoxColumn824.DataPropertyName = "s120s"
+        Me.DataGridViewTextBoxColumn824.HeaderText = "s120s"
         Me.DataGridViewTextBoxColumn824.Name = "DataGridViewTextBoxColumn824"
         '
         'DataGridViewTextBoxColumn825
         '
-        Me.DataGridViewTextBoxColumn825.HeaderText = "DataGridViewTextBoxColumn825"
+        Me.DataGridViewTextBoxColumn825.DataPropertyName = "s121s"
+        Me.DataGridViewTextBoxColumn825.HeaderText = "s121s"
         Me.DataGridViewTextBoxColumn825.Name = "DataGridViewTextBoxColumn825"
         '
         'DataGridViewTextBoxColumn826
         '
-        Me.DataGridViewTextBoxColumn826.HeaderText = "DataGridViewTextBoxColumn826"
+        Me.DataGridViewTextBoxColumn826.DataPropertyName = "s122s"
+        Me.DataGridViewTextBoxColumn826.HeaderText = "s122s"
         Me.DataGridViewTextBoxColumn826.Name = "DataGridViewTextBoxColumn826"
         '
         'DataGridViewTextBoxColumn827
         '
-        Me.DataGridViewTextBoxColumn827.HeaderText = "DataGridViewTextBoxColumn827"
+        Me.DataGridViewTextBoxColumn827.DataPropertyName = "s123s"
+        Me.DataGridViewTextBoxColumn827.HeaderText = "s123s"
         Me.DataGridViewTextBoxColumn827.Name = "DataGridViewTextBoxColumn827"
         '
         'DataGridViewTextBoxColumn828
         '
-        Me.DataGridViewTextBoxColumn828.HeaderText = "DataGridViewTextBoxColumn828"
+        Me.DataGridViewTextBoxColumn828.DataPropertyName = "s124s"
+        Me.DataGridViewTextBoxColumn828.HeaderText = "s124s"
         Me.DataGridViewTextBoxColumn828.Name = "DataGridViewTextBoxColumn828"
         '
         'DataGridViewTextBoxColumn829
         '
-        Me.DataGridViewTextBoxColumn829.HeaderText = "DataGridViewTextBoxColumn829"
+        Me.DataGridViewTextBoxColumn829.DataPropertyName = "s125s"
+        Me.DataGridViewTextBoxColumn829.HeaderText = "s125s"
         Me.DataGridViewTextBoxColumn829.Name = "DataGridViewTextBoxColumn829"
         '
         'DataGridViewTextBoxColumn830
         '
-        Me.DataGridViewTextBoxColumn830.HeaderText = "DataGridViewTextBoxColumn830"
+        Me.DataGridViewTextBoxColumn830.DataPropertyName = "s126s"
+        Me.DataGridViewTextBoxColumn830.HeaderText = "s126s"
         Me.DataGridViewTextBoxColumn830.Name = "DataGridViewTextBoxColumn830"
         '
         'DataGridViewTextBoxColumn831
         '
-        Me.DataGridViewTextBoxColumn831.HeaderText = "DataGridViewTextBoxColumn831"
+        Me.DataGridViewTextBoxColumn831.DataPropertyName = "s127s"
+        Me.DataGridViewTextBoxColumn831.HeaderText = "s127s"
         Me.DataGridViewTextBoxColumn831.Name = "DataGridViewTextBoxColumn831"
         '
         'DataGridViewTextBoxColumn832
         '
-        Me.DataGridViewTextBoxColumn832.HeaderText = "DataGridViewTextBoxColumn832"
+        Me.DataGridViewTextBoxColumn832.DataPropertyName = "s128s"
+        Me.DataGridViewTextBoxColumn832.HeaderText = "s128s"
         Me.DataGridViewTextBoxColumn832.Name = "DataGridViewTextBoxColumn832"
         '
         'DataGridViewTextBoxColumn833
         '
-        Me.DataGridViewTextBoxColumn833.HeaderText = "DataGridViewTextBoxColumn833"
+        Me.DataGridViewTextBoxColumn833.DataPropertyName = "s129s"
+        Me.DataGridViewTextBoxColumn833.HeaderText = "s129s"
         Me.DataGridViewTextBoxColumn833.Name = "DataGridViewTextBoxColumn833"
         '
         'DataGridViewTextBoxColumn834
         '
-        Me.DataGridViewTextBoxColumn834.HeaderText = "DataGridViewTextBoxColumn834"
+        Me.DataGridViewTextBoxColumn834.DataPropertyName = "s130s"
+        Me.DataGridViewTextBoxColumn834.HeaderText = "s130s"
         Me.DataGridViewTextBoxColumn834.Name = "DataGridViewTextBoxColumn834"
         '
         'DataGridViewTextBoxColumn835
         '
-        Me.DataGridViewTextBoxColumn835.HeaderText = "DataGridViewTextBoxColumn835"
+        Me.DataGridViewTextBoxColumn835.DataPropertyName = "s131s"
+        Me.DataGridViewTextBoxColumn835.HeaderText = "s131s"
         Me.DataGridViewTextBoxColumn835.Name = "DataGridViewTextBoxColumn835"
         '
         'DataGridViewTextBoxColumn836
         '
-        Me.DataGridViewTextBoxColumn836.HeaderText = "DataGridViewTextBoxColumn836"
+        Me.DataGridViewTextBoxColumn836.DataPropertyName = "s132s"
+        Me.DataGridViewTextBoxColumn836.HeaderText = "s132s"
         Me.DataGridViewTextBoxColumn836.Name = "DataGridViewTextBoxColumn836"
         '
         'DataGridViewTextBoxColumn837
         '
-        Me.DataGridViewTextBoxColumn837.HeaderText = "DataGridViewTextBoxColumn837"
+        Me.DataGridViewTextBoxColumn837.DataPropertyName = "s133s"
+        Me.DataGridViewTextBoxColumn837.HeaderText = "s133s"
         Me.DataGridViewTextBoxColumn837.Name = "DataGridViewTextBoxColumn837"
         '
         'DataGridViewTextBoxColumn838
         '
-        Me.DataGridViewTextBoxColumn838.HeaderText = "DataGridViewTextBoxColumn838"
+        Me.DataGridViewTextBoxColumn838.DataPropertyName = "s134s"
+        Me.DataGridViewTextBoxColumn838.HeaderText = "s134s"
         Me.DataGridViewTextBoxColumn838.Name = "DataGridViewTextBoxColumn838"
         '
         'DataGridViewTextBoxColumn839
         '
-        Me.DataGridViewTextBoxColumn839.HeaderText = "DataGridViewTextBoxColumn839"
+        Me.DataGridViewTextBoxColumn839.DataPropertyName = "s135s"
+        Me.DataGridViewTextBoxColumn839.HeaderText = "s135s"
         Me.DataGridViewTextBoxColumn839.Name = "DataGridViewTextBoxColumn839"
         '
         'DataGridViewTextBoxColumn840
         '
-        Me.DataGridViewTextBoxColumn840.HeaderText = "DataGridViewTextBoxColumn840"
+        Me.DataGridViewTextBoxColumn840.DataPropertyName = "s136s"
+        Me.DataGridViewTextBoxColumn840.HeaderText = "s136s"
         Me.DataGridViewTextBoxColumn840.Name = "DataGridViewTextBoxColumn840"
         '
         'DataGridViewTextBoxColumn841
         '
-        Me.DataGridViewTextBoxColumn841.HeaderText = "DataGridViewTextBoxColumn841"
+        Me.DataGridViewTextBoxColumn841.DataPropertyName = "s137s"
+        Me.DataGridViewTextBoxColumn841.HeaderText = "s137s"
         Me.DataGridViewTextBoxColumn841.Name = "DataGridViewTextBoxColumn841"
         '
         'DataGridViewTextBoxColumn842
         '
-        Me.DataGridViewTextBoxColumn842.HeaderText = "DataGridViewTextBoxColumn842"
+        Me.DataGridViewTextBoxColumn842.DataPropertyName = "s138s"
+        Me.DataGridViewTextBoxColumn842.HeaderText = "s138s"
         Me.DataGridViewTextBoxColumn842.Name = "DataGridViewTextBoxColumn842"
         '
         'DataGridViewTextBoxColumn843
         '
-        Me.DataGridViewTextBoxColumn843.HeaderText = "DataGridViewTextBoxColumn843"
+        Me.DataGridViewTextBoxColumn843.DataPropertyName = "s139s"
+        Me.DataGridViewTextBoxColumn843.HeaderText = "s139s"
         Me.DataGridViewTextBoxColumn843.Name = "DataGridViewTextBoxColumn843"
         '
         'DataGridViewTextBoxColumn844
         '
-        Me.DataGridViewTextBoxColumn844.HeaderText = "DataGridViewTextBoxColumn844"
+        Me.DataGridViewTextBoxColumn844.DataPropertyName = "s140s"
+        Me.DataGridViewTextBoxColumn844.HeaderText = "s140s"
         Me.DataGridViewTextBoxColumn844.Name = "DataGridViewTextBoxColumn844"
         '
         'DataGridViewTextBoxColumn3
@@ -6206,6 +5717,26 @@ Partial Class Form6
         Me.DataGridViewTextBoxColumn195.DataPropertyName = "SilinmeTarihi"
         Me.DataGridViewTextBoxColumn195.HeaderText = "SilinmeTarihi"
         Me.DataGridViewTextBoxColumn195.Name = "DataGridViewTextBoxColumn195"
+        '
+        'DataGridView3Column1
+        '
+        Me.DataGridView3Column1.HeaderText = "DataGridView3Column1"
+        Me.DataGridView3Column1.Name = "DataGridView3Column1"
+        '
+        'DataGridView3Column2
+        '
+        Me.DataGridView3Column2.HeaderText = "DataGridView3Column2"
+        Me.DataGridView3Column2.Name = "DataGridView3Column2"
+        '
+        'DataGridView4Column1
+        '
+        Me.DataGridView4Column1.HeaderText = "DataGridView4Column1"
+        Me.DataGridView4Column1.Name = "DataGridView4Column1"
+        '
+        'DataGridView4Column2
+        '
+        Me.DataGridView4Column2.HeaderText = "DataGridView4Column2"
+        Me.DataGridView4Column2.Name = "DataGridView4Column2"
         '
         'Form6
         '
@@ -6332,76 +5863,6 @@ Partial Class Form6
         Me.Controls.Add(Me.PictureBox73)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.Label247)
-        Me.Controls.Add(Me.Zaman)
-        Me.Controls.Add(Me.Soru)
-        Me.Controls.Add(Me.Label232)
-        Me.Controls.Add(Me.Label231)
-        Me.Controls.Add(Me.Label230)
-        Me.Controls.Add(Me.Label229)
-        Me.Controls.Add(Me.Label228)
-        Me.Controls.Add(Me.Label227)
-        Me.Controls.Add(Me.Label203)
-        Me.Controls.Add(Me.Label202)
-        Me.Controls.Add(Me.Label201)
-        Me.Controls.Add(Me.Label200)
-        Me.Controls.Add(Me.Label199)
-        Me.Controls.Add(Me.Label198)
-        Me.Controls.Add(Me.Label197)
-        Me.Controls.Add(Me.Label196)
-        Me.Controls.Add(Me.Label195)
-        Me.Controls.Add(Me.Label194)
-        Me.Controls.Add(Me.Label193)
-        Me.Controls.Add(Me.Label192)
-        Me.Controls.Add(Me.Label191)
-        Me.Controls.Add(Me.Label190)
-        Me.Controls.Add(Me.Label189)
-        Me.Controls.Add(Me.Label188)
-        Me.Controls.Add(Me.Label187)
-        Me.Controls.Add(Me.Label186)
-        Me.Controls.Add(Me.Label185)
-        Me.Controls.Add(Me.Label184)
-        Me.Controls.Add(Me.Label182)
-        Me.Controls.Add(Me.Label181)
-        Me.Controls.Add(Me.Label180)
-        Me.Controls.Add(Me.Label179)
-        Me.Controls.Add(Me.Label178)
-        Me.Controls.Add(Me.Label177)
-        Me.Controls.Add(Me.Label176)
-        Me.Controls.Add(Me.Label175)
-        Me.Controls.Add(Me.Label174)
-        Me.Controls.Add(Me.Label173)
-        Me.Controls.Add(Me.Label172)
-        Me.Controls.Add(Me.Label171)
-        Me.Controls.Add(Me.Label170)
-        Me.Controls.Add(Me.Label169)
-        Me.Controls.Add(Me.Label168)
-        Me.Controls.Add(Me.Label167)
-        Me.Controls.Add(Me.Label166)
-        Me.Controls.Add(Me.Label165)
-        Me.Controls.Add(Me.Label164)
-        Me.Controls.Add(Me.Label163)
-        Me.Controls.Add(Me.Label161)
-        Me.Controls.Add(Me.Label160)
-        Me.Controls.Add(Me.Label159)
-        Me.Controls.Add(Me.Label158)
-        Me.Controls.Add(Me.Label157)
-        Me.Controls.Add(Me.Label156)
-        Me.Controls.Add(Me.Label155)
-        Me.Controls.Add(Me.Label15)
-        Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.Label12)
-        Me.Controls.Add(Me.Label11)
-        Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.Kapat)
-        Me.Controls.Add(Me.DataGridView4)
-        Me.Controls.Add(Me.DataGridView3)
-        Me.Controls.Add(Me.Baslik_Sol)
-        Me.Controls.Add(Me.Baslik_Sag)
-        Me.Controls.Add(Me.Baslik_Orta)
-        Me.Controls.Add(Me.Basligimiz)
-        Me.Controls.Add(Me.Alt_Sol)
         Me.Controls.Add(Me.SilinenOgretmenlerDataGridView)
         Me.Controls.Add(Me.SilinenOgrencilerDataGridView)
         Me.Controls.Add(Me.Label209)
@@ -6568,14 +6029,6 @@ Partial Class Form6
         CType(Me.PictureBox75, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox74, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox73, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Soru, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Kapat, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SilinenOgretmenlerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SilinenOgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SilinenOgrencilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -6699,6 +6152,10 @@ Partial Class Form6
     Friend WithEvents Soru As System.Windows.Forms.PictureBox
     Friend WithEvents YanBranslarTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.YanBranslarTableAdapter
     Friend WithEvents Zaman As System.Windows.Forms.Label
+    Friend WithEvents DataGridView3Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridView3Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridView4Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     Dim X As Integer
     Dim Y As Integer

@@ -163,6 +163,8 @@ Partial Class Form65
         Me.BeklePanel = New System.Windows.Forms.Panel()
         Me.BekleResmi = New System.Windows.Forms.PictureBox()
         Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhOgrenciOdemeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhOgretmenOdemeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -493,6 +495,7 @@ Partial Class Form65
         '
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2})
         Me.DataGridView2.Location = New System.Drawing.Point(10, 378)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
@@ -667,7 +670,6 @@ Partial Class Form65
         'MuhOgretmenOdemeDataGridView
         '
         Me.MuhOgretmenOdemeDataGridView.AllowUserToAddRows = False
-        Me.MuhOgretmenOdemeDataGridView.AutoGenerateColumns = False
         Me.MuhOgretmenOdemeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenOdemeDataGridView.DataSource = Me.MuhOgretmenOdemeBindingSource
         Me.MuhOgretmenOdemeDataGridView.Location = New System.Drawing.Point(542, 716)
@@ -1095,6 +1097,12 @@ Partial Class Form65
         Me.Panel32.Size = New System.Drawing.Size(200, 100)
         Me.Panel32.TabIndex = 75
         '
+        'DataGridView2Column1
+        '
+        '
+        'DataGridView2Column2
+        '
+        '
         'DataGridViewTextBoxColumn39
         '
         Me.DataGridViewTextBoxColumn39.HeaderText = "DataGridViewTextBoxColumn39"
@@ -1224,6 +1232,16 @@ Partial Class Form65
         '
         Me.DataGridViewTextBoxColumn30.HeaderText = "DataGridViewTextBoxColumn30"
         Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        '
+        'DataGridView2Column1
+        '
+        Me.DataGridView2Column1.HeaderText = "DataGridView2Column1"
+        Me.DataGridView2Column1.Name = "DataGridView2Column1"
+        '
+        'DataGridView2Column2
+        '
+        Me.DataGridView2Column2.HeaderText = "DataGridView2Column2"
+        Me.DataGridView2Column2.Name = "DataGridView2Column2"
         '
         'DataGridViewTextBoxColumn34
         '
@@ -1566,5 +1584,8 @@ Partial Class Form65
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

@@ -384,7 +384,6 @@ Partial Class Form70
         'OgretmenlerDataGridView
         '
         Me.OgretmenlerDataGridView.AllowUserToAddRows = False
-        Me.OgretmenlerDataGridView.AutoGenerateColumns = False
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
         Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 508)

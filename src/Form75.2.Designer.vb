@@ -118,6 +118,47 @@ Partial Class Form75
         Me.RadioButton4 = New System.Windows.Forms.RadioButton()
         Me.BeklePanel = New System.Windows.Forms.Panel()
         Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView5Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView4Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DerslerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhOgrenciDetayBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -524,6 +565,7 @@ Partial Class Form75
         '
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3, Me.DataGridView2Column4, Me.DataGridView2Column5})
         Me.DataGridView2.Location = New System.Drawing.Point(542, 302)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
@@ -533,6 +575,7 @@ Partial Class Form75
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8})
         Me.DataGridView1.Location = New System.Drawing.Point(10, 458)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
@@ -629,6 +672,7 @@ Partial Class Form75
         '
         Me.DataGridView5.AllowUserToAddRows = False
         Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView5.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView5Column1, Me.DataGridView5Column2, Me.DataGridView5Column3, Me.DataGridView5Column4, Me.DataGridView5Column5, Me.DataGridView5Column6, Me.DataGridView5Column7, Me.DataGridView5Column8, Me.DataGridView5Column9, Me.DataGridView5Column10, Me.DataGridView5Column11, Me.DataGridView5Column12, Me.DataGridView5Column13, Me.DataGridView5Column14})
         Me.DataGridView5.Location = New System.Drawing.Point(10, 640)
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.Size = New System.Drawing.Size(420, 150)
@@ -682,7 +726,6 @@ Partial Class Form75
         'GrupDersDataGridView
         '
         Me.GrupDersDataGridView.AllowUserToAddRows = False
-        Me.GrupDersDataGridView.AutoGenerateColumns = False
         Me.GrupDersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GrupDersDataGridView.DataSource = Me.GrupDersBindingSource
         Me.GrupDersDataGridView.Location = New System.Drawing.Point(10, 796)
@@ -693,7 +736,6 @@ Partial Class Form75
         'DerslerDataGridView
         '
         Me.DerslerDataGridView.AllowUserToAddRows = False
-        Me.DerslerDataGridView.AutoGenerateColumns = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 796)
@@ -712,6 +754,7 @@ Partial Class Form75
         '
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView4Column1, Me.DataGridView4Column2, Me.DataGridView4Column3, Me.DataGridView4Column4, Me.DataGridView4Column5, Me.DataGridView4Column6, Me.DataGridView4Column7, Me.DataGridView4Column8, Me.DataGridView4Column9, Me.DataGridView4Column10, Me.DataGridView4Column11, Me.DataGridView4Column12, Me.DataGridView4Column13, Me.DataGridView4Column14})
         Me.DataGridView4.Location = New System.Drawing.Point(216, 952)
         Me.DataGridView4.Name = "DataGridView4"
         Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
@@ -749,13 +792,135 @@ Partial Class Form75
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(332, 1108)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BilgilerDataGridView.TabIndex = 47
+        '
+        'DataGridView2Column1
+        '
+        '
+        'DataGridView2Column2
+        '
+        '
+        'DataGridView2Column3
+        '
+        '
+        'DataGridView2Column4
+        '
+        '
+        'DataGridView2Column5
+        '
+        '
+        'DataGridView1Column1
+        '
+        '
+        'DataGridView1Column2
+        '
+        '
+        'DataGridView1Column3
+        '
+        '
+        'DataGridView1Column4
+        '
+        '
+        'DataGridView1Column5
+        '
+        '
+        'DataGridView1Column6
+        '
+        '
+        'DataGridView1Column7
+        '
+        '
+        'DataGridView1Column8
+        '
+        '
+        'DataGridView5Column1
+        '
+        '
+        'DataGridView5Column2
+        '
+        '
+        'DataGridView5Column3
+        '
+        '
+        'DataGridView5Column4
+        '
+        '
+        'DataGridView5Column5
+        '
+        '
+        'DataGridView5Column6
+        '
+        '
+        'DataGridView5Column7
+        '
+        '
+        'DataGridView5Column8
+        '
+        '
+        'DataGridView5Column9
+        '
+        '
+        'DataGridView5Column10
+        '
+        '
+        'DataGridView5Column11
+        '
+        '
+        'DataGridView5Column12
+        '
+        '
+        'DataGridView5Column13
+        '
+        '
+        'DataGridView5Column14
+        '
+        '
+        'DataGridView4Column1
+        '
+        '
+        'DataGridView4Column2
+        '
+        '
+        'DataGridView4Column3
+        '
+        '
+        'DataGridView4Column4
+        '
+        '
+        'DataGridView4Column5
+        '
+        '
+        'DataGridView4Column6
+        '
+        '
+        'DataGridView4Column7
+        '
+        '
+        'DataGridView4Column8
+        '
+        '
+        'DataGridView4Column9
+        '
+        '
+        'DataGridView4Column10
+        '
+        '
+        'DataGridView4Column11
+        '
+        '
+        'DataGridView4Column12
+        '
+        '
+        'DataGridView4Column13
+        '
+        '
+        'DataGridView4Column14
+        '
         '
         'DataGridViewTextBoxColumn60
         '
@@ -841,6 +1006,211 @@ Partial Class Form75
         '
         Me.Telno.HeaderText = "Telno"
         Me.Telno.Name = "Telno"
+        '
+        'DataGridView2Column1
+        '
+        Me.DataGridView2Column1.HeaderText = "DataGridView2Column1"
+        Me.DataGridView2Column1.Name = "DataGridView2Column1"
+        '
+        'DataGridView2Column2
+        '
+        Me.DataGridView2Column2.HeaderText = "DataGridView2Column2"
+        Me.DataGridView2Column2.Name = "DataGridView2Column2"
+        '
+        'DataGridView2Column3
+        '
+        Me.DataGridView2Column3.HeaderText = "DataGridView2Column3"
+        Me.DataGridView2Column3.Name = "DataGridView2Column3"
+        '
+        'DataGridView2Column4
+        '
+        Me.DataGridView2Column4.HeaderText = "DataGridView2Column4"
+        Me.DataGridView2Column4.Name = "DataGridView2Column4"
+        '
+        'DataGridView2Column5
+        '
+        Me.DataGridView2Column5.HeaderText = "DataGridView2Column5"
+        Me.DataGridView2Column5.Name = "DataGridView2Column5"
+        '
+        'DataGridView1Column1
+        '
+        Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
+        Me.DataGridView1Column1.Name = "DataGridView1Column1"
+        '
+        'DataGridView1Column2
+        '
+        Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
+        Me.DataGridView1Column2.Name = "DataGridView1Column2"
+        '
+        'DataGridView1Column3
+        '
+        Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
+        Me.DataGridView1Column3.Name = "DataGridView1Column3"
+        '
+        'DataGridView1Column4
+        '
+        Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
+        Me.DataGridView1Column4.Name = "DataGridView1Column4"
+        '
+        'DataGridView1Column5
+        '
+        Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
+        Me.DataGridView1Column5.Name = "DataGridView1Column5"
+        '
+        'DataGridView1Column6
+        '
+        Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
+        Me.DataGridView1Column6.Name = "DataGridView1Column6"
+        '
+        'DataGridView1Column7
+        '
+        Me.DataGridView1Column7.HeaderText = "DataGridView1Column7"
+        Me.DataGridView1Column7.Name = "DataGridView1Column7"
+        '
+        'DataGridView1Column8
+        '
+        Me.DataGridView1Column8.HeaderText = "DataGridView1Column8"
+        Me.DataGridView1Column8.Name = "DataGridView1Column8"
+        '
+        'DataGridView5Column1
+        '
+        Me.DataGridView5Column1.HeaderText = "DataGridView5Column1"
+        Me.DataGridView5Column1.Name = "DataGridView5Column1"
+        '
+        'DataGridView5Column2
+        '
+        Me.DataGridView5Column2.HeaderText = "DataGridView5Column2"
+        Me.DataGridView5Column2.Name = "DataGridView5Column2"
+        '
+        'DataGridView5Column3
+        '
+        Me.DataGridView5Column3.HeaderText = "DataGridView5Column3"
+        Me.DataGridView5Column3.Name = "DataGridView5Column3"
+        '
+        'DataGridView5Column4
+        '
+        Me.DataGridView5Column4.HeaderText = "DataGridView5Column4"
+        Me.DataGridView5Column4.Name = "DataGridView5Column4"
+        '
+        'DataGridView5Column5
+        '
+        Me.DataGridView5Column5.HeaderText = "DataGridView5Column5"
+        Me.DataGridView5Column5.Name = "DataGridView5Column5"
+        '
+        'DataGridView5Column6
+        '
+        Me.DataGridView5Column6.HeaderText = "DataGridView5Column6"
+        Me.DataGridView5Column6.Name = "DataGridView5Column6"
+        '
+        'DataGridView5Column7
+        '
+        Me.DataGridView5Column7.HeaderText = "DataGridView5Column7"
+        Me.DataGridView5Column7.Name = "DataGridView5Column7"
+        '
+        'DataGridView5Column8
+        '
+        Me.DataGridView5Column8.HeaderText = "DataGridView5Column8"
+        Me.DataGridView5Column8.Name = "DataGridView5Column8"
+        '
+        'DataGridView5Column9
+        '
+        Me.DataGridView5Column9.HeaderText = "DataGridView5Column9"
+        Me.DataGridView5Column9.Name = "DataGridView5Column9"
+        '
+        'DataGridView5Column10
+        '
+        Me.DataGridView5Column10.HeaderText = "DataGridView5Column10"
+        Me.DataGridView5Column10.Name = "DataGridView5Column10"
+        '
+        'DataGridView5Column11
+        '
+        Me.DataGridView5Column11.HeaderText = "DataGridView5Column11"
+        Me.DataGridView5Column11.Name = "DataGridView5Column11"
+        '
+        'DataGridView5Column12
+        '
+        Me.DataGridView5Column12.HeaderText = "DataGridView5Column12"
+        Me.DataGridView5Column12.Name = "DataGridView5Column12"
+        '
+        'DataGridView5Column13
+        '
+        Me.DataGridView5Column13.HeaderText = "DataGridView5Column13"
+        Me.DataGridView5Column13.Name = "DataGridView5Column13"
+        '
+        'DataGridView5Column14
+        '
+        Me.DataGridView5Column14.HeaderText = "DataGridView5Column14"
+        Me.DataGridView5Column14.Name = "DataGridView5Column14"
+        '
+        'DataGridView4Column1
+        '
+        Me.DataGridView4Column1.HeaderText = "DataGridView4Column1"
+        Me.DataGridView4Column1.Name = "DataGridView4Column1"
+        '
+        'DataGridView4Column2
+        '
+        Me.DataGridView4Column2.HeaderText = "DataGridView4Column2"
+        Me.DataGridView4Column2.Name = "DataGridView4Column2"
+        '
+        'DataGridView4Column3
+        '
+        Me.DataGridView4Column3.HeaderText = "DataGridView4Column3"
+        Me.DataGridView4Column3.Name = "DataGridView4Column3"
+        '
+        'DataGridView4Column4
+        '
+        Me.DataGridView4Column4.HeaderText = "DataGridView4Column4"
+        Me.DataGridView4Column4.Name = "DataGridView4Column4"
+        '
+        'DataGridView4Column5
+        '
+        Me.DataGridView4Column5.HeaderText = "DataGridView4Column5"
+        Me.DataGridView4Column5.Name = "DataGridView4Column5"
+        '
+        'DataGridView4Column6
+        '
+        Me.DataGridView4Column6.HeaderText = "DataGridView4Column6"
+        Me.DataGridView4Column6.Name = "DataGridView4Column6"
+        '
+        'DataGridView4Column7
+        '
+        Me.DataGridView4Column7.HeaderText = "DataGridView4Column7"
+        Me.DataGridView4Column7.Name = "DataGridView4Column7"
+        '
+        'DataGridView4Column8
+        '
+        Me.DataGridView4Column8.HeaderText = "DataGridView4Column8"
+        Me.DataGridView4Column8.Name = "DataGridView4Column8"
+        '
+        'DataGridView4Column9
+        '
+        Me.DataGridView4Column9.HeaderText = "DataGridView4Column9"
+        Me.DataGridView4Column9.Name = "DataGridView4Column9"
+        '
+        'DataGridView4Column10
+        '
+        Me.DataGridView4Column10.HeaderText = "DataGridView4Column10"
+        Me.DataGridView4Column10.Name = "DataGridView4Column10"
+        '
+        'DataGridView4Column11
+        '
+        Me.DataGridView4Column11.HeaderText = "DataGridView4Column11"
+        Me.DataGridView4Column11.Name = "DataGridView4Column11"
+        '
+        'DataGridView4Column12
+        '
+        Me.DataGridView4Column12.HeaderText = "DataGridView4Column12"
+        Me.DataGridView4Column12.Name = "DataGridView4Column12"
+        '
+        'DataGridView4Column13
+        '
+        Me.DataGridView4Column13.HeaderText = "DataGridView4Column13"
+        Me.DataGridView4Column13.Name = "DataGridView4Column13"
+        '
+        'DataGridView4Column14
+        '
+        Me.DataGridView4Column14.HeaderText = "DataGridView4Column14"
+        Me.DataGridView4Column14.Name = "DataGridView4Column14"
         '
         'Form75
         '
@@ -944,5 +1314,47 @@ Partial Class Form75
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView5Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView4Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

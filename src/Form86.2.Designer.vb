@@ -127,6 +127,16 @@ Partial Class Form86
         Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label62 = New System.Windows.Forms.Label()
+        Me.DataGridView1Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhOgretmenOdemeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DigerGelirlerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -480,6 +490,7 @@ Partial Class Form86
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8, Me.DataGridView1Column9, Me.DataGridView1Column10})
         Me.DataGridView1.Location = New System.Drawing.Point(10, 641)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
@@ -853,6 +864,36 @@ Partial Class Form86
         Me.Label62.Text = "Label62"
         Me.Label62.TabIndex = 72
         '
+        'DataGridView1Column1
+        '
+        '
+        'DataGridView1Column2
+        '
+        '
+        'DataGridView1Column3
+        '
+        '
+        'DataGridView1Column4
+        '
+        '
+        'DataGridView1Column5
+        '
+        '
+        'DataGridView1Column6
+        '
+        '
+        'DataGridView1Column7
+        '
+        '
+        'DataGridView1Column8
+        '
+        '
+        'DataGridView1Column9
+        '
+        '
+        'DataGridView1Column10
+        '
+        '
         'DataGridViewTextBoxColumn6
         '
         Me.DataGridViewTextBoxColumn6.DataPropertyName = "DigerGelir"
@@ -906,6 +947,56 @@ Partial Class Form86
         Me.DataGridViewTextBoxColumn5.DataPropertyName = "Bilgi"
         Me.DataGridViewTextBoxColumn5.HeaderText = "Bilgi"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        '
+        'DataGridView1Column1
+        '
+        Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
+        Me.DataGridView1Column1.Name = "DataGridView1Column1"
+        '
+        'DataGridView1Column2
+        '
+        Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
+        Me.DataGridView1Column2.Name = "DataGridView1Column2"
+        '
+        'DataGridView1Column3
+        '
+        Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
+        Me.DataGridView1Column3.Name = "DataGridView1Column3"
+        '
+        'DataGridView1Column4
+        '
+        Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
+        Me.DataGridView1Column4.Name = "DataGridView1Column4"
+        '
+        'DataGridView1Column5
+        '
+        Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
+        Me.DataGridView1Column5.Name = "DataGridView1Column5"
+        '
+        'DataGridView1Column6
+        '
+        Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
+        Me.DataGridView1Column6.Name = "DataGridView1Column6"
+        '
+        'DataGridView1Column7
+        '
+        Me.DataGridView1Column7.HeaderText = "DataGridView1Column7"
+        Me.DataGridView1Column7.Name = "DataGridView1Column7"
+        '
+        'DataGridView1Column8
+        '
+        Me.DataGridView1Column8.HeaderText = "DataGridView1Column8"
+        Me.DataGridView1Column8.Name = "DataGridView1Column8"
+        '
+        'DataGridView1Column9
+        '
+        Me.DataGridView1Column9.HeaderText = "DataGridView1Column9"
+        Me.DataGridView1Column9.Name = "DataGridView1Column9"
+        '
+        'DataGridView1Column10
+        '
+        Me.DataGridView1Column10.HeaderText = "DataGridView1Column10"
+        Me.DataGridView1Column10.Name = "DataGridView1Column10"
         '
         'DataGridViewTextBoxColumn7
         '
@@ -1088,5 +1179,16 @@ Partial Class Form86
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents DataGridView1Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

@@ -96,6 +96,19 @@ Partial Class Form88
         Me.PictureBox9 = New System.Windows.Forms.PictureBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuhOgrenciDetayBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BilgilerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OgretmenlerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OgretmenTelBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.Soru, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox20, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox21, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -116,6 +129,10 @@ Partial Class Form88
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MuhOgrenciDetayBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OgretmenTelBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel4.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.SuspendLayout()
@@ -199,8 +216,10 @@ Partial Class Form88
         'MuhOgrenciDetayDataGridView
         '
         Me.MuhOgrenciDetayDataGridView.AllowUserToAddRows = False
+        Me.MuhOgrenciDetayDataGridView.AutoGenerateColumns = False
         Me.MuhOgrenciDetayDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciDetayDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.VeliAdi})
+        Me.MuhOgrenciDetayDataGridView.DataSource = Me.MuhOgrenciDetayBindingSource
         Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(10, 146)
         Me.MuhOgrenciDetayDataGridView.Name = "MuhOgrenciDetayDataGridView"
         Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -354,8 +373,10 @@ Partial Class Form88
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
+        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn15})
+        Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(444, 302)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -385,8 +406,10 @@ Partial Class Form88
         'OgretmenlerDataGridView
         '
         Me.OgretmenlerDataGridView.AllowUserToAddRows = False
+        Me.OgretmenlerDataGridView.AutoGenerateColumns = False
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn14})
+        Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
         Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 458)
         Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
         Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -401,8 +424,10 @@ Partial Class Form88
         'OgretmenTelDataGridView
         '
         Me.OgretmenTelDataGridView.AllowUserToAddRows = False
+        Me.OgretmenTelDataGridView.AutoGenerateColumns = False
         Me.OgretmenTelDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenTelDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13})
+        Me.OgretmenTelDataGridView.DataSource = Me.OgretmenTelBindingSource
         Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(436, 458)
         Me.OgretmenTelDataGridView.Name = "OgretmenTelDataGridView"
         Me.OgretmenTelDataGridView.Size = New System.Drawing.Size(420, 150)
@@ -512,6 +537,7 @@ Partial Class Form88
         '
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3})
         Me.DataGridView2.Location = New System.Drawing.Point(10, 644)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
@@ -583,64 +609,123 @@ Partial Class Form88
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6})
         Me.DataGridView1.Location = New System.Drawing.Point(368, 800)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView1.TabIndex = 46
         '
+        'DataGridView2Column1
+        '
+        '
+        'DataGridView2Column2
+        '
+        '
+        'DataGridView2Column3
+        '
+        '
+        'DataGridView1Column1
+        '
+        '
+        'DataGridView1Column2
+        '
+        '
+        'DataGridView1Column3
+        '
+        '
+        'DataGridView1Column4
+        '
+        '
+        'DataGridView1Column5
+        '
+        '
+        'DataGridView1Column6
+        '
+        '
+        'MuhOgrenciDetayBindingSource
+        '
+        Me.MuhOgrenciDetayBindingSource.DataMember = "MuhOgrenciDetay"
+        Me.MuhOgrenciDetayBindingSource.DataSource = Me.Database3DataSet
+        '
+        'BilgilerBindingSource
+        '
+        Me.BilgilerBindingSource.DataMember = "Bilgiler"
+        Me.BilgilerBindingSource.DataSource = Me.Database2DataSet
+        '
+        'OgretmenlerBindingSource
+        '
+        Me.OgretmenlerBindingSource.DataMember = "Ogretmenler"
+        Me.OgretmenlerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'OgretmenTelBindingSource
+        '
+        Me.OgretmenTelBindingSource.DataMember = "OgretmenTel"
+        Me.OgretmenTelBindingSource.DataSource = Me.Database3DataSet
+        '
         'Column1
         '
-        Me.Column1.HeaderText = "Column1"
+        Me.Column1.DataPropertyName = "OgrenciNo"
+        Me.Column1.HeaderText = "OgrenciNo"
         Me.Column1.Name = "Column1"
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.HeaderText = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Adi"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Adi"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         '
         'DataGridViewTextBoxColumn2
         '
-        Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Soyadi"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Soyadi"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
         'DataGridViewTextBoxColumn3
         '
-        Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Sinifi"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Sinifi"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "DogumTarihi"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "DogumTarihi"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "AnneAdi"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "AnneAdi"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "BabaAdi"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "BabaAdi"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.HeaderText = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "EvTelefonu"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "EvTelefonu"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         '
         'VeliAdi
         '
-        Me.VeliAdi.HeaderText = "VeliAdi"
+        Me.VeliAdi.DataPropertyName = "OgrenciCep"
+        Me.VeliAdi.HeaderText = "OgrenciCep"
         Me.VeliAdi.Name = "VeliAdi"
         '
         'DataGridViewTextBoxColumn19
         '
-        Me.DataGridViewTextBoxColumn19.HeaderText = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "BilgiKodu"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "BilgiKodu"
         Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
         '
         'DataGridViewTextBoxColumn20
         '
-        Me.DataGridViewTextBoxColumn20.HeaderText = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Bilgi"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Bilgi"
         Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
         '
         'DataGridViewTextBoxColumn12
@@ -670,18 +755,66 @@ Partial Class Form88
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "OgretmenKodu"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "OgretmenKodu"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "Adi"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Adi"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "Kod"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Kod"
         Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        '
+        'DataGridView2Column1
+        '
+        Me.DataGridView2Column1.HeaderText = "DataGridView2Column1"
+        Me.DataGridView2Column1.Name = "DataGridView2Column1"
+        '
+        'DataGridView2Column2
+        '
+        Me.DataGridView2Column2.HeaderText = "DataGridView2Column2"
+        Me.DataGridView2Column2.Name = "DataGridView2Column2"
+        '
+        'DataGridView2Column3
+        '
+        Me.DataGridView2Column3.HeaderText = "DataGridView2Column3"
+        Me.DataGridView2Column3.Name = "DataGridView2Column3"
+        '
+        'DataGridView1Column1
+        '
+        Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
+        Me.DataGridView1Column1.Name = "DataGridView1Column1"
+        '
+        'DataGridView1Column2
+        '
+        Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
+        Me.DataGridView1Column2.Name = "DataGridView1Column2"
+        '
+        'DataGridView1Column3
+        '
+        Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
+        Me.DataGridView1Column3.Name = "DataGridView1Column3"
+        '
+        'DataGridView1Column4
+        '
+        Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
+        Me.DataGridView1Column4.Name = "DataGridView1Column4"
+        '
+        'DataGridView1Column5
+        '
+        Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
+        Me.DataGridView1Column5.Name = "DataGridView1Column5"
+        '
+        'DataGridView1Column6
+        '
+        Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
+        Me.DataGridView1Column6.Name = "DataGridView1Column6"
         '
         'Form88
         '
@@ -741,6 +874,10 @@ Partial Class Form88
         Me.Name = "Form88"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form88"
+        CType(Me.OgretmenTelBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OgretmenlerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BilgilerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MuhOgrenciDetayBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -769,6 +906,20 @@ Partial Class Form88
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MuhOgrenciDetayBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BilgilerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OgretmenlerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OgretmenTelBindingSource As System.Windows.Forms.BindingSource
 
     Public Numaralar(9999) As String
     Public Mesajlar(9999) As String

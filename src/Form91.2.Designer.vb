@@ -109,8 +109,6 @@ Partial Class Form91
         Me.PictureBox28 = New System.Windows.Forms.PictureBox()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.BeklePanel = New System.Windows.Forms.Panel()
-        Me.Label33 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
@@ -143,6 +141,7 @@ Partial Class Form91
         Me.RadioButton8 = New System.Windows.Forms.RadioButton()
         Me.BeklePanel = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
+        Me.Database3DataSet = New WindowsApplication1.Database3DataSet()
         CType(Me.TaksitPlanlariBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TaksitPlanlariDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MuhMakbuzTakipBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -186,12 +185,12 @@ Partial Class Form91
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.Panel3.SuspendLayout()
-        Me.BeklePanel.SuspendLayout()
         Me.BeklePanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -206,6 +205,8 @@ Partial Class Form91
         '
         'TaksitPlanlariBindingSource
         '
+        Me.TaksitPlanlariBindingSource.DataMember = "TaksitPlanlari"
+        Me.TaksitPlanlariBindingSource.DataSource = Me.Database3DataSet
         '
         'TaksitPlanlariDataGridView
         '
@@ -264,6 +265,8 @@ Partial Class Form91
         '
         'MuhMakbuzTakipBindingSource
         '
+        Me.MuhMakbuzTakipBindingSource.DataMember = "MuhMakbuzTakip"
+        Me.MuhMakbuzTakipBindingSource.DataSource = Me.Database3DataSet
         '
         'MuhMakbuzTakipTableAdapter
         '
@@ -730,187 +733,173 @@ Partial Class Form91
         Me.Label4.Text = "Label4"
         Me.Label4.TabIndex = 56
         '
-        'BeklePanel
-        '
-        Me.BeklePanel.Location = New System.Drawing.Point(10, 981)
-        Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
-        Me.BeklePanel.TabIndex = 57
-        '
-        'Label33
-        '
-        Me.Label33.Location = New System.Drawing.Point(216, 981)
-        Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(100, 20)
-        Me.Label33.Text = "Label33"
-        Me.Label33.TabIndex = 58
-        '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(10, 746)
+        Me.ComboBox1.Location = New System.Drawing.Point(608, 640)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox1.TabIndex = 59
+        Me.ComboBox1.TabIndex = 57
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(136, 746)
+        Me.TextBox1.Location = New System.Drawing.Point(734, 640)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox1.TabIndex = 60
+        Me.TextBox1.TabIndex = 58
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(262, 746)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(860, 640)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
-        Me.DateTimePicker1.TabIndex = 61
+        Me.DateTimePicker1.TabIndex = 59
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(398, 746)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(10, 746)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown1.TabIndex = 62
+        Me.NumericUpDown1.TabIndex = 60
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(484, 746)
+        Me.ComboBox3.Location = New System.Drawing.Point(96, 746)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
-        Me.ComboBox3.TabIndex = 63
+        Me.ComboBox3.TabIndex = 61
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(610, 746)
+        Me.TextBox7.Location = New System.Drawing.Point(222, 746)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox7.TabIndex = 64
+        Me.TextBox7.TabIndex = 62
         '
         'RadioButton3
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(736, 746)
+        Me.RadioButton3.Location = New System.Drawing.Point(348, 746)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton3.Text = "RadioButton3"
-        Me.RadioButton3.TabIndex = 65
+        Me.RadioButton3.TabIndex = 63
         '
         'RadioButton2
         '
-        Me.RadioButton2.Location = New System.Drawing.Point(852, 746)
+        Me.RadioButton2.Location = New System.Drawing.Point(464, 746)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton2.Text = "RadioButton2"
-        Me.RadioButton2.TabIndex = 66
+        Me.RadioButton2.TabIndex = 64
         '
         'RadioButton1
         '
-        Me.RadioButton1.Location = New System.Drawing.Point(10, 773)
+        Me.RadioButton1.Location = New System.Drawing.Point(580, 746)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton1.Text = "RadioButton1"
-        Me.RadioButton1.TabIndex = 67
+        Me.RadioButton1.TabIndex = 65
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(126, 773)
+        Me.TextBox4.Location = New System.Drawing.Point(696, 746)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox4.TabIndex = 68
+        Me.TextBox4.TabIndex = 66
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(252, 773)
+        Me.TextBox3.Location = New System.Drawing.Point(822, 746)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox3.TabIndex = 69
+        Me.TextBox3.TabIndex = 67
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(378, 773)
+        Me.TextBox2.Location = New System.Drawing.Point(10, 773)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox2.TabIndex = 70
+        Me.TextBox2.TabIndex = 68
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(504, 773)
+        Me.CheckBox1.Location = New System.Drawing.Point(136, 773)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox1.Text = "CheckBox1"
-        Me.CheckBox1.TabIndex = 71
+        Me.CheckBox1.TabIndex = 69
         '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 799)
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
+        Me.DataGridView1.Location = New System.Drawing.Point(252, 773)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView1.TabIndex = 72
+        Me.DataGridView1.TabIndex = 70
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(436, 799)
+        Me.Label20.Location = New System.Drawing.Point(678, 773)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(100, 20)
         Me.Label20.Text = "Label20"
-        Me.Label20.TabIndex = 73
+        Me.Label20.TabIndex = 71
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(542, 799)
+        Me.Label19.Location = New System.Drawing.Point(784, 773)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
         Me.Label19.Text = "Label19"
-        Me.Label19.TabIndex = 74
+        Me.Label19.TabIndex = 72
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(648, 799)
+        Me.Label18.Location = New System.Drawing.Point(890, 773)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
         Me.Label18.Text = "Label18"
-        Me.Label18.TabIndex = 75
+        Me.Label18.TabIndex = 73
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(754, 799)
+        Me.Label17.Location = New System.Drawing.Point(10, 929)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Text = "Label17"
-        Me.Label17.TabIndex = 76
+        Me.Label17.TabIndex = 74
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(860, 799)
+        Me.Label16.Location = New System.Drawing.Point(116, 929)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(100, 20)
         Me.Label16.Text = "Label16"
-        Me.Label16.TabIndex = 77
+        Me.Label16.TabIndex = 75
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(10, 955)
+        Me.Label15.Location = New System.Drawing.Point(222, 929)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
         Me.Label15.Text = "Label15"
-        Me.Label15.TabIndex = 78
+        Me.Label15.TabIndex = 76
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(116, 955)
+        Me.Label36.Location = New System.Drawing.Point(328, 929)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(100, 20)
         Me.Label36.Text = "Label36"
-        Me.Label36.TabIndex = 79
+        Me.Label36.TabIndex = 77
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(222, 955)
+        Me.TextBox5.Location = New System.Drawing.Point(434, 929)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(120, 20)
-        Me.TextBox5.TabIndex = 80
+        Me.TextBox5.TabIndex = 78
         '
         'TaksitKalanBorclarTableAdapter
         '
@@ -926,57 +915,62 @@ Partial Class Form91
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(348, 955)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(560, 929)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown2.TabIndex = 81
+        Me.NumericUpDown2.TabIndex = 79
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(434, 955)
+        Me.Label51.Location = New System.Drawing.Point(646, 929)
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(100, 20)
         Me.Label51.Text = "Label51"
-        Me.Label51.TabIndex = 82
+        Me.Label51.TabIndex = 80
         '
         'RadioButton6
         '
-        Me.RadioButton6.Location = New System.Drawing.Point(540, 955)
+        Me.RadioButton6.Location = New System.Drawing.Point(752, 929)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton6.Text = "RadioButton6"
-        Me.RadioButton6.TabIndex = 83
+        Me.RadioButton6.TabIndex = 81
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(656, 955)
+        Me.CheckBox2.Location = New System.Drawing.Point(868, 929)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox2.Text = "CheckBox2"
-        Me.CheckBox2.TabIndex = 84
+        Me.CheckBox2.TabIndex = 82
         '
         'RadioButton8
         '
-        Me.RadioButton8.Location = New System.Drawing.Point(772, 955)
+        Me.RadioButton8.Location = New System.Drawing.Point(10, 955)
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton8.Text = "RadioButton8"
-        Me.RadioButton8.TabIndex = 85
+        Me.RadioButton8.TabIndex = 83
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(10, 981)
+        Me.BeklePanel.Location = New System.Drawing.Point(126, 955)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
-        Me.BeklePanel.TabIndex = 57
+        Me.BeklePanel.TabIndex = 84
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(216, 981)
+        Me.Label33.Location = New System.Drawing.Point(332, 955)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(100, 20)
         Me.Label33.Text = "Label33"
-        Me.Label33.TabIndex = 58
+        Me.Label33.TabIndex = 85
+        '
+        'Database3DataSet
+        '
+        Me.Database3DataSet.DataSetName = "Database3DataSet"
+        Me.Database3DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'DataGridViewTextBoxColumn20
         '
@@ -1071,6 +1065,21 @@ Partial Class Form91
         Me.DataGridViewTextBoxColumn32.HeaderText = "Bilgi"
         Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
         '
+        'DataGridViewTextBoxColumn17
+        '
+        Me.DataGridViewTextBoxColumn17.HeaderText = "DataGridViewTextBoxColumn17"
+        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
+        '
+        'DataGridViewTextBoxColumn18
+        '
+        Me.DataGridViewTextBoxColumn18.HeaderText = "DataGridViewTextBoxColumn18"
+        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        '
+        'DataGridViewTextBoxColumn19
+        '
+        Me.DataGridViewTextBoxColumn19.HeaderText = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
+        '
         'Form91
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -1107,8 +1116,6 @@ Partial Class Form91
         Me.Controls.Add(Me.DateTimePicker1)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.Label33)
-        Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.PictureBox28)
@@ -1170,6 +1177,7 @@ Partial Class Form91
         Me.Name = "Form91"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form91"
+        CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1215,8 +1223,6 @@ Partial Class Form91
         CType(Me.TaksitPlanlariBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BeklePanel.ResumeLayout(False)
         Me.BeklePanel.PerformLayout()
-        Me.BeklePanel.ResumeLayout(False)
-        Me.BeklePanel.PerformLayout()
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
         Me.Panel2.ResumeLayout(False)
@@ -1234,5 +1240,6 @@ Partial Class Form91
 
     Friend WithEvents BeklePanel As System.Windows.Forms.Panel
     Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Database3DataSet As WindowsApplication1.Database3DataSet
 
 End Class
