@@ -58,6 +58,7 @@ Partial Class Form35
         Me.BeklePanel.Location = New System.Drawing.Point(10, 40)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Visible = False
         Me.BeklePanel.TabIndex = 0
         '
         'ComboBox1

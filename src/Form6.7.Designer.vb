@@ -689,23 +689,239 @@ Partial Class Form6
         '
         'TabControl1
         '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Location = New System.Drawing.Point(10, 40)
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.Size = New System.Drawing.Size(980, 600)
+        Me.TabControl1.Size = New System.Drawing.Size(980, 430)
         Me.TabControl1.TabIndex = 0
         '
         'TabPage1
         '
+        Me.TabPage1.Controls.Add(Me.TextBox3)
+        Me.TabPage1.Controls.Add(Me.TextBox2)
+        Me.TabPage1.Controls.Add(Me.TextBox1)
+        Me.TabPage1.Controls.Add(Me.ComboBox1)
+        Me.TabPage1.Controls.Add(Me.NumericUpDown1)
+        Me.TabPage1.Controls.Add(Me.NumericUpDown2)
+        Me.TabPage1.Controls.Add(Me.Label1)
+        Me.TabPage1.Controls.Add(Me.DateTimePicker1)
+        Me.TabPage1.Controls.Add(Me.TextBox19)
+        Me.TabPage1.Controls.Add(Me.TextBox20)
+        Me.TabPage1.Controls.Add(Me.TextBox16)
+        Me.TabPage1.Controls.Add(Me.Label247)
+        Me.TabPage1.Controls.Add(Me.CheckBox1)
+        Me.TabPage1.Controls.Add(Me.Label248)
+        Me.TabPage1.Controls.Add(Me.Label267)
+        Me.TabPage1.Controls.Add(Me.TextBox41)
+        Me.TabPage1.Controls.Add(Me.Label274)
+        Me.TabPage1.Controls.Add(Me.Label280)
+        Me.TabPage1.Controls.Add(Me.TextBox42)
+        Me.TabPage1.Controls.Add(Me.TextBox43)
+        Me.TabPage1.Controls.Add(Me.Label281)
+        Me.TabPage1.Controls.Add(Me.Label282)
+        Me.TabPage1.Controls.Add(Me.TextBox32)
+        Me.TabPage1.Controls.Add(Me.Label249)
+        Me.TabPage1.Controls.Add(Me.Label250)
+        Me.TabPage1.Controls.Add(Me.Label251)
+        Me.TabPage1.Controls.Add(Me.Label252)
+        Me.TabPage1.Controls.Add(Me.TextBox33)
+        Me.TabPage1.Controls.Add(Me.TextBox34)
+        Me.TabPage1.Controls.Add(Me.Label253)
+        Me.TabPage1.Controls.Add(Me.Label254)
+        Me.TabPage1.Controls.Add(Me.Label255)
+        Me.TabPage1.Controls.Add(Me.Label256)
+        Me.TabPage1.Controls.Add(Me.Label257)
+        Me.TabPage1.Controls.Add(Me.TextBox35)
+        Me.TabPage1.Controls.Add(Me.Label258)
+        Me.TabPage1.Controls.Add(Me.TextBox36)
+        Me.TabPage1.Controls.Add(Me.TextBox37)
+        Me.TabPage1.Controls.Add(Me.TextBox38)
+        Me.TabPage1.Controls.Add(Me.TextBox39)
+        Me.TabPage1.Controls.Add(Me.Label259)
+        Me.TabPage1.Controls.Add(Me.TextBox40)
+        Me.TabPage1.Controls.Add(Me.Label260)
+        Me.TabPage1.Controls.Add(Me.Label261)
+        Me.TabPage1.Controls.Add(Me.Label262)
+        Me.TabPage1.Controls.Add(Me.Label263)
+        Me.TabPage1.Controls.Add(Me.Label264)
+        Me.TabPage1.Controls.Add(Me.Label265)
+        Me.TabPage1.Controls.Add(Me.Label266)
+        Me.TabPage1.Controls.Add(Me.Label155)
+        Me.TabPage1.Controls.Add(Me.Label156)
+        Me.TabPage1.Controls.Add(Me.Label157)
+        Me.TabPage1.Controls.Add(Me.Label158)
+        Me.TabPage1.Controls.Add(Me.Label159)
+        Me.TabPage1.Controls.Add(Me.Label160)
+        Me.TabPage1.Controls.Add(Me.Label161)
+        Me.TabPage1.Controls.Add(Me.Label163)
+        Me.TabPage1.Controls.Add(Me.Label164)
+        Me.TabPage1.Controls.Add(Me.Label165)
+        Me.TabPage1.Controls.Add(Me.Label166)
+        Me.TabPage1.Controls.Add(Me.Label167)
+        Me.TabPage1.Controls.Add(Me.Label168)
+        Me.TabPage1.Controls.Add(Me.Label169)
+        Me.TabPage1.Controls.Add(Me.Label170)
+        Me.TabPage1.Controls.Add(Me.Label171)
+        Me.TabPage1.Controls.Add(Me.Label172)
+        Me.TabPage1.Controls.Add(Me.Label173)
+        Me.TabPage1.Controls.Add(Me.Label174)
+        Me.TabPage1.Controls.Add(Me.Label175)
+        Me.TabPage1.Controls.Add(Me.Label176)
+        Me.TabPage1.Controls.Add(Me.Label177)
+        Me.TabPage1.Controls.Add(Me.Label178)
+        Me.TabPage1.Controls.Add(Me.Label179)
+        Me.TabPage1.Controls.Add(Me.Label180)
+        Me.TabPage1.Controls.Add(Me.Label181)
+        Me.TabPage1.Controls.Add(Me.Label182)
+        Me.TabPage1.Controls.Add(Me.Label184)
+        Me.TabPage1.Controls.Add(Me.Label185)
+        Me.TabPage1.Controls.Add(Me.Label186)
+        Me.TabPage1.Controls.Add(Me.Label187)
+        Me.TabPage1.Controls.Add(Me.Label188)
+        Me.TabPage1.Controls.Add(Me.Label189)
+        Me.TabPage1.Controls.Add(Me.Label190)
+        Me.TabPage1.Controls.Add(Me.Label191)
+        Me.TabPage1.Controls.Add(Me.Label192)
+        Me.TabPage1.Controls.Add(Me.Label193)
+        Me.TabPage1.Controls.Add(Me.Label194)
+        Me.TabPage1.Controls.Add(Me.Label195)
+        Me.TabPage1.Controls.Add(Me.Label196)
+        Me.TabPage1.Controls.Add(Me.Label197)
+        Me.TabPage1.Controls.Add(Me.Label198)
+        Me.TabPage1.Controls.Add(Me.Label199)
+        Me.TabPage1.Controls.Add(Me.Label200)
+        Me.TabPage1.Controls.Add(Me.Label201)
+        Me.TabPage1.Controls.Add(Me.Label202)
+        Me.TabPage1.Controls.Add(Me.Label203)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(972, 574)
-        Me.TabPage1.Text = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(972, 404)
+        Me.TabPage1.Text = "Ogrenci"
+        Me.TabPage1.AutoScroll = True
         Me.TabPage1.TabIndex = 1
         '
         'TabPage2
         '
+        Me.TabPage2.Controls.Add(Me.OgretmenlerDataGridView)
+        Me.TabPage2.Controls.Add(Me.Label2)
+        Me.TabPage2.Controls.Add(Me.TextBox6)
+        Me.TabPage2.Controls.Add(Me.TextBox5)
+        Me.TabPage2.Controls.Add(Me.TextBox4)
+        Me.TabPage2.Controls.Add(Me.DataGridView1)
+        Me.TabPage2.Controls.Add(Me.Label56)
+        Me.TabPage2.Controls.Add(Me.Label35)
+        Me.TabPage2.Controls.Add(Me.Label34)
+        Me.TabPage2.Controls.Add(Me.Label33)
+        Me.TabPage2.Controls.Add(Me.Label32)
+        Me.TabPage2.Controls.Add(Me.Label31)
+        Me.TabPage2.Controls.Add(Me.Label30)
+        Me.TabPage2.Controls.Add(Me.Label29)
+        Me.TabPage2.Controls.Add(Me.Label28)
+        Me.TabPage2.Controls.Add(Me.Label27)
+        Me.TabPage2.Controls.Add(Me.Label26)
+        Me.TabPage2.Controls.Add(Me.Label25)
+        Me.TabPage2.Controls.Add(Me.Label24)
+        Me.TabPage2.Controls.Add(Me.Label23)
+        Me.TabPage2.Controls.Add(Me.Label22)
+        Me.TabPage2.Controls.Add(Me.Label21)
+        Me.TabPage2.Controls.Add(Me.Label20)
+        Me.TabPage2.Controls.Add(Me.Label19)
+        Me.TabPage2.Controls.Add(Me.Label18)
+        Me.TabPage2.Controls.Add(Me.Label17)
+        Me.TabPage2.Controls.Add(Me.Label16)
+        Me.TabPage2.Controls.Add(Me.Label57)
+        Me.TabPage2.Controls.Add(Me.Label36)
+        Me.TabPage2.Controls.Add(Me.Label37)
+        Me.TabPage2.Controls.Add(Me.Label38)
+        Me.TabPage2.Controls.Add(Me.Label39)
+        Me.TabPage2.Controls.Add(Me.Label40)
+        Me.TabPage2.Controls.Add(Me.Label41)
+        Me.TabPage2.Controls.Add(Me.Label42)
+        Me.TabPage2.Controls.Add(Me.Label43)
+        Me.TabPage2.Controls.Add(Me.Label44)
+        Me.TabPage2.Controls.Add(Me.Label45)
+        Me.TabPage2.Controls.Add(Me.Label46)
+        Me.TabPage2.Controls.Add(Me.Label47)
+        Me.TabPage2.Controls.Add(Me.Label48)
+        Me.TabPage2.Controls.Add(Me.Label49)
+        Me.TabPage2.Controls.Add(Me.Label50)
+        Me.TabPage2.Controls.Add(Me.Label51)
+        Me.TabPage2.Controls.Add(Me.Label52)
+        Me.TabPage2.Controls.Add(Me.Label53)
+        Me.TabPage2.Controls.Add(Me.Label54)
+        Me.TabPage2.Controls.Add(Me.Label55)
+        Me.TabPage2.Controls.Add(Me.Label61)
+        Me.TabPage2.Controls.Add(Me.Label60)
+        Me.TabPage2.Controls.Add(Me.Label59)
+        Me.TabPage2.Controls.Add(Me.Label58)
+        Me.TabPage2.Controls.Add(Me.Label8)
+        Me.TabPage2.Controls.Add(Me.Label7)
+        Me.TabPage2.Controls.Add(Me.Label62)
+        Me.TabPage2.Controls.Add(Me.Label4)
+        Me.TabPage2.Controls.Add(Me.Label3)
+        Me.TabPage2.Controls.Add(Me.TextBox8)
+        Me.TabPage2.Controls.Add(Me.TextBox7)
+        Me.TabPage2.Controls.Add(Me.Label65)
+        Me.TabPage2.Controls.Add(Me.Label72)
+        Me.TabPage2.Controls.Add(Me.Label73)
+        Me.TabPage2.Controls.Add(Me.Label70)
+        Me.TabPage2.Controls.Add(Me.Label71)
+        Me.TabPage2.Controls.Add(Me.Label68)
+        Me.TabPage2.Controls.Add(Me.Label69)
+        Me.TabPage2.Controls.Add(Me.Label78)
+        Me.TabPage2.Controls.Add(Me.Label79)
+        Me.TabPage2.Controls.Add(Me.Label76)
+        Me.TabPage2.Controls.Add(Me.Label77)
+        Me.TabPage2.Controls.Add(Me.Label74)
+        Me.TabPage2.Controls.Add(Me.Label75)
+        Me.TabPage2.Controls.Add(Me.Label88)
+        Me.TabPage2.Controls.Add(Me.Label89)
+        Me.TabPage2.Controls.Add(Me.Label84)
+        Me.TabPage2.Controls.Add(Me.Label85)
+        Me.TabPage2.Controls.Add(Me.Label67)
+        Me.TabPage2.Controls.Add(Me.Label93)
+        Me.TabPage2.Controls.Add(Me.ComboBox3)
+        Me.TabPage2.Controls.Add(Me.ComboBox4)
+        Me.TabPage2.Controls.Add(Me.Label96)
+        Me.TabPage2.Controls.Add(Me.Label94)
+        Me.TabPage2.Controls.Add(Me.Label95)
+        Me.TabPage2.Controls.Add(Me.Label64)
+        Me.TabPage2.Controls.Add(Me.Label97)
+        Me.TabPage2.Controls.Add(Me.Label98)
+        Me.TabPage2.Controls.Add(Me.TextBox9)
+        Me.TabPage2.Controls.Add(Me.Label105)
+        Me.TabPage2.Controls.Add(Me.Label99)
+        Me.TabPage2.Controls.Add(Me.Label100)
+        Me.TabPage2.Controls.Add(Me.Label101)
+        Me.TabPage2.Controls.Add(Me.Label102)
+        Me.TabPage2.Controls.Add(Me.Label103)
+        Me.TabPage2.Controls.Add(Me.Label104)
+        Me.TabPage2.Controls.Add(Me.TextBox27)
+        Me.TabPage2.Controls.Add(Me.Label80)
+        Me.TabPage2.Controls.Add(Me.ComboBox5)
+        Me.TabPage2.Controls.Add(Me.Label81)
+        Me.TabPage2.Controls.Add(Me.Label82)
+        Me.TabPage2.Controls.Add(Me.ComboBox6)
+        Me.TabPage2.Controls.Add(Me.TextBox28)
+        Me.TabPage2.Controls.Add(Me.Label83)
+        Me.TabPage2.Controls.Add(Me.Label92)
+        Me.TabPage2.Controls.Add(Me.DataGridView3)
+        Me.TabPage2.Controls.Add(Me.DataGridView4)
+        Me.TabPage2.Controls.Add(Me.Label9)
+        Me.TabPage2.Controls.Add(Me.Label10)
+        Me.TabPage2.Controls.Add(Me.Label11)
+        Me.TabPage2.Controls.Add(Me.Label12)
+        Me.TabPage2.Controls.Add(Me.Label13)
+        Me.TabPage2.Controls.Add(Me.Label14)
+        Me.TabPage2.Controls.Add(Me.Label15)
+        Me.TabPage2.Controls.Add(Me.Label227)
+        Me.TabPage2.Controls.Add(Me.Label228)
+        Me.TabPage2.Controls.Add(Me.Label229)
+        Me.TabPage2.Controls.Add(Me.Label230)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(972, 574)
-        Me.TabPage2.Text = "TabPage2"
+        Me.TabPage2.Size = New System.Drawing.Size(972, 404)
+        Me.TabPage2.Text = "Ogretmen"
+        Me.TabPage2.AutoScroll = True
         Me.TabPage2.TabIndex = 2
         '
         'OgrencilerBindingSource
@@ -715,49 +931,49 @@ Partial Class Form6
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(10, 646)
+        Me.TextBox3.Location = New System.Drawing.Point(10, 6)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(120, 20)
         Me.TextBox3.TabIndex = 3
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(136, 646)
+        Me.TextBox2.Location = New System.Drawing.Point(136, 6)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(120, 20)
         Me.TextBox2.TabIndex = 4
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(262, 646)
+        Me.TextBox1.Location = New System.Drawing.Point(262, 6)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
         Me.TextBox1.TabIndex = 5
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(388, 646)
+        Me.ComboBox1.Location = New System.Drawing.Point(388, 6)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox1.TabIndex = 6
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(514, 646)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(514, 6)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown1.TabIndex = 7
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(600, 646)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(600, 6)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown2.TabIndex = 8
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(686, 646)
+        Me.Label1.Location = New System.Drawing.Point(686, 6)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(100, 20)
         Me.Label1.Text = "Label1"
@@ -775,7 +991,7 @@ Partial Class Form6
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
-        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 673)
+        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 6)
         Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
         Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.OgretmenlerDataGridView.TabIndex = 10
@@ -797,7 +1013,7 @@ Partial Class Form6
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(436, 673)
+        Me.Label2.Location = New System.Drawing.Point(436, 6)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Label2"
@@ -805,21 +1021,21 @@ Partial Class Form6
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(542, 673)
+        Me.TextBox6.Location = New System.Drawing.Point(542, 6)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(120, 20)
         Me.TextBox6.TabIndex = 12
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(668, 673)
+        Me.TextBox5.Location = New System.Drawing.Point(668, 6)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(120, 20)
         Me.TextBox5.TabIndex = 13
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(794, 673)
+        Me.TextBox4.Location = New System.Drawing.Point(794, 6)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(120, 20)
         Me.TextBox4.TabIndex = 14
@@ -829,7 +1045,7 @@ Partial Class Form6
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Pazartesi, Me.Sali, Me.Carsamba, Me.Persembe, Me.Cuma, Me.Cumartesi, Me.Pazar})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 829)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 162)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView1.TabIndex = 15
@@ -857,7 +1073,7 @@ Partial Class Form6
         '
         'Label56
         '
-        Me.Label56.Location = New System.Drawing.Point(436, 829)
+        Me.Label56.Location = New System.Drawing.Point(436, 162)
         Me.Label56.Name = "Label56"
         Me.Label56.Size = New System.Drawing.Size(100, 20)
         Me.Label56.Text = "Label56"
@@ -865,7 +1081,7 @@ Partial Class Form6
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(542, 829)
+        Me.Label35.Location = New System.Drawing.Point(542, 162)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(100, 20)
         Me.Label35.Text = "Label35"
@@ -873,7 +1089,7 @@ Partial Class Form6
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(648, 829)
+        Me.Label34.Location = New System.Drawing.Point(648, 162)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(100, 20)
         Me.Label34.Text = "Label34"
@@ -881,7 +1097,7 @@ Partial Class Form6
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(754, 829)
+        Me.Label33.Location = New System.Drawing.Point(754, 162)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(100, 20)
         Me.Label33.Text = "Label33"
@@ -889,7 +1105,7 @@ Partial Class Form6
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(860, 829)
+        Me.Label32.Location = New System.Drawing.Point(860, 162)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(100, 20)
         Me.Label32.Text = "Label32"
@@ -897,7 +1113,7 @@ Partial Class Form6
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(10, 985)
+        Me.Label31.Location = New System.Drawing.Point(10, 318)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(100, 20)
         Me.Label31.Text = "Label31"
@@ -905,7 +1121,7 @@ Partial Class Form6
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(116, 985)
+        Me.Label30.Location = New System.Drawing.Point(116, 318)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(100, 20)
         Me.Label30.Text = "Label30"
@@ -913,7 +1129,7 @@ Partial Class Form6
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(222, 985)
+        Me.Label29.Location = New System.Drawing.Point(222, 318)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(100, 20)
         Me.Label29.Text = "Label29"
@@ -921,7 +1137,7 @@ Partial Class Form6
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(328, 985)
+        Me.Label28.Location = New System.Drawing.Point(328, 318)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(100, 20)
         Me.Label28.Text = "Label28"
@@ -929,7 +1145,7 @@ Partial Class Form6
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(434, 985)
+        Me.Label27.Location = New System.Drawing.Point(434, 318)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(100, 20)
         Me.Label27.Text = "Label27"
@@ -937,7 +1153,7 @@ Partial Class Form6
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(540, 985)
+        Me.Label26.Location = New System.Drawing.Point(540, 318)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(100, 20)
         Me.Label26.Text = "Label26"
@@ -945,7 +1161,7 @@ Partial Class Form6
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(646, 985)
+        Me.Label25.Location = New System.Drawing.Point(646, 318)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
         Me.Label25.Text = "Label25"
@@ -953,7 +1169,7 @@ Partial Class Form6
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(752, 985)
+        Me.Label24.Location = New System.Drawing.Point(752, 318)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(100, 20)
         Me.Label24.Text = "Label24"
@@ -961,7 +1177,7 @@ Partial Class Form6
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(858, 985)
+        Me.Label23.Location = New System.Drawing.Point(858, 318)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(100, 20)
         Me.Label23.Text = "Label23"
@@ -969,7 +1185,7 @@ Partial Class Form6
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(10, 1011)
+        Me.Label22.Location = New System.Drawing.Point(10, 344)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(100, 20)
         Me.Label22.Text = "Label22"
@@ -977,7 +1193,7 @@ Partial Class Form6
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(116, 1011)
+        Me.Label21.Location = New System.Drawing.Point(116, 344)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(100, 20)
         Me.Label21.Text = "Label21"
@@ -985,7 +1201,7 @@ Partial Class Form6
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(222, 1011)
+        Me.Label20.Location = New System.Drawing.Point(222, 344)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(100, 20)
         Me.Label20.Text = "Label20"
@@ -993,7 +1209,7 @@ Partial Class Form6
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(328, 1011)
+        Me.Label19.Location = New System.Drawing.Point(328, 344)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
         Me.Label19.Text = "Label19"
@@ -1001,7 +1217,7 @@ Partial Class Form6
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(434, 1011)
+        Me.Label18.Location = New System.Drawing.Point(434, 344)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
         Me.Label18.Text = "Label18"
@@ -1009,7 +1225,7 @@ Partial Class Form6
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(540, 1011)
+        Me.Label17.Location = New System.Drawing.Point(540, 344)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Text = "Label17"
@@ -1017,7 +1233,7 @@ Partial Class Form6
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(646, 1011)
+        Me.Label16.Location = New System.Drawing.Point(646, 344)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(100, 20)
         Me.Label16.Text = "Label16"
@@ -1025,7 +1241,7 @@ Partial Class Form6
         '
         'Label57
         '
-        Me.Label57.Location = New System.Drawing.Point(752, 1011)
+        Me.Label57.Location = New System.Drawing.Point(752, 344)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(100, 20)
         Me.Label57.Text = "Label57"
@@ -1033,7 +1249,7 @@ Partial Class Form6
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(858, 1011)
+        Me.Label36.Location = New System.Drawing.Point(858, 344)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(100, 20)
         Me.Label36.Text = "Label36"
@@ -1041,7 +1257,7 @@ Partial Class Form6
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(10, 1037)
+        Me.Label37.Location = New System.Drawing.Point(10, 370)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(100, 20)
         Me.Label37.Text = "Label37"
@@ -1049,7 +1265,7 @@ Partial Class Form6
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(116, 1037)
+        Me.Label38.Location = New System.Drawing.Point(116, 370)
         Me.Label38.Name = "Label38"
         Me.Label38.Size = New System.Drawing.Size(100, 20)
         Me.Label38.Text = "Label38"
@@ -1057,7 +1273,7 @@ Partial Class Form6
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(222, 1037)
+        Me.Label39.Location = New System.Drawing.Point(222, 370)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(100, 20)
         Me.Label39.Text = "Label39"
@@ -1065,7 +1281,7 @@ Partial Class Form6
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(328, 1037)
+        Me.Label40.Location = New System.Drawing.Point(328, 370)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(100, 20)
         Me.Label40.Text = "Label40"
@@ -1073,7 +1289,7 @@ Partial Class Form6
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(434, 1037)
+        Me.Label41.Location = New System.Drawing.Point(434, 370)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(100, 20)
         Me.Label41.Text = "Label41"
@@ -1081,7 +1297,7 @@ Partial Class Form6
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(540, 1037)
+        Me.Label42.Location = New System.Drawing.Point(540, 370)
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(100, 20)
         Me.Label42.Text = "Label42"
@@ -1089,7 +1305,7 @@ Partial Class Form6
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(646, 1037)
+        Me.Label43.Location = New System.Drawing.Point(646, 370)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(100, 20)
         Me.Label43.Text = "Label43"
@@ -1097,7 +1313,7 @@ Partial Class Form6
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(752, 1037)
+        Me.Label44.Location = New System.Drawing.Point(752, 370)
         Me.Label44.Name = "Label44"
         Me.Label44.Size = New System.Drawing.Size(100, 20)
         Me.Label44.Text = "Label44"
@@ -1105,7 +1321,7 @@ Partial Class Form6
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(858, 1037)
+        Me.Label45.Location = New System.Drawing.Point(858, 370)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(100, 20)
         Me.Label45.Text = "Label45"
@@ -1113,7 +1329,7 @@ Partial Class Form6
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(10, 1063)
+        Me.Label46.Location = New System.Drawing.Point(10, 396)
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(100, 20)
         Me.Label46.Text = "Label46"
@@ -1121,7 +1337,7 @@ Partial Class Form6
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(116, 1063)
+        Me.Label47.Location = New System.Drawing.Point(116, 396)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(100, 20)
         Me.Label47.Text = "Label47"
@@ -1129,7 +1345,7 @@ Partial Class Form6
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(222, 1063)
+        Me.Label48.Location = New System.Drawing.Point(222, 396)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(100, 20)
         Me.Label48.Text = "Label48"
@@ -1137,7 +1353,7 @@ Partial Class Form6
         '
         'Label49
         '
-        Me.Label49.Location = New System.Drawing.Point(328, 1063)
+        Me.Label49.Location = New System.Drawing.Point(328, 396)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(100, 20)
         Me.Label49.Text = "Label49"
@@ -1145,7 +1361,7 @@ Partial Class Form6
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(434, 1063)
+        Me.Label50.Location = New System.Drawing.Point(434, 396)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(100, 20)
         Me.Label50.Text = "Label50"
@@ -1153,7 +1369,7 @@ Partial Class Form6
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(540, 1063)
+        Me.Label51.Location = New System.Drawing.Point(540, 396)
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(100, 20)
         Me.Label51.Text = "Label51"
@@ -1161,7 +1377,7 @@ Partial Class Form6
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(646, 1063)
+        Me.Label52.Location = New System.Drawing.Point(646, 396)
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(100, 20)
         Me.Label52.Text = "Label52"
@@ -1169,7 +1385,7 @@ Partial Class Form6
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(752, 1063)
+        Me.Label53.Location = New System.Drawing.Point(752, 396)
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(100, 20)
         Me.Label53.Text = "Label53"
@@ -1177,7 +1393,7 @@ Partial Class Form6
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(858, 1063)
+        Me.Label54.Location = New System.Drawing.Point(858, 396)
         Me.Label54.Name = "Label54"
         Me.Label54.Size = New System.Drawing.Size(100, 20)
         Me.Label54.Text = "Label54"
@@ -1185,7 +1401,7 @@ Partial Class Form6
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(10, 1089)
+        Me.Label55.Location = New System.Drawing.Point(10, 422)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(100, 20)
         Me.Label55.Text = "Label55"
@@ -1203,7 +1419,7 @@ Partial Class Form6
         Me.SaatlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SaatlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn187, Me.DataGridViewTextBoxColumn188, Me.DataGridViewTextBoxColumn189, Me.DataGridViewTextBoxColumn190, Me.DataGridViewTextBoxColumn191, Me.DataGridViewTextBoxColumn192, Me.DataGridViewTextBoxColumn193})
         Me.SaatlerDataGridView.DataSource = Me.SaatlerBindingSource
-        Me.SaatlerDataGridView.Location = New System.Drawing.Point(116, 1089)
+        Me.SaatlerDataGridView.Location = New System.Drawing.Point(10, 476)
         Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
         Me.SaatlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.SaatlerDataGridView.TabIndex = 58
@@ -1283,7 +1499,7 @@ Partial Class Form6
         Me.OgrenciSiniflariDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgrenciSiniflariDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10})
         Me.OgrenciSiniflariDataGridView.DataSource = Me.OgrenciSiniflariBindingSource
-        Me.OgrenciSiniflariDataGridView.Location = New System.Drawing.Point(542, 1089)
+        Me.OgrenciSiniflariDataGridView.Location = New System.Drawing.Point(436, 476)
         Me.OgrenciSiniflariDataGridView.Name = "OgrenciSiniflariDataGridView"
         Me.OgrenciSiniflariDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.OgrenciSiniflariDataGridView.TabIndex = 59
@@ -1303,7 +1519,7 @@ Partial Class Form6
         Me.BranslarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BranslarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16})
         Me.BranslarDataGridView.DataSource = Me.BranslarBindingSource
-        Me.BranslarDataGridView.Location = New System.Drawing.Point(10, 1245)
+        Me.BranslarDataGridView.Location = New System.Drawing.Point(10, 632)
         Me.BranslarDataGridView.Name = "BranslarDataGridView"
         Me.BranslarDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BranslarDataGridView.TabIndex = 60
@@ -1313,7 +1529,7 @@ Partial Class Form6
         '
         'Label61
         '
-        Me.Label61.Location = New System.Drawing.Point(436, 1245)
+        Me.Label61.Location = New System.Drawing.Point(116, 422)
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(100, 20)
         Me.Label61.Text = "Label61"
@@ -1321,7 +1537,7 @@ Partial Class Form6
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(542, 1245)
+        Me.Label60.Location = New System.Drawing.Point(222, 422)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(100, 20)
         Me.Label60.Text = "Label60"
@@ -1329,7 +1545,7 @@ Partial Class Form6
         '
         'Label59
         '
-        Me.Label59.Location = New System.Drawing.Point(648, 1245)
+        Me.Label59.Location = New System.Drawing.Point(328, 422)
         Me.Label59.Name = "Label59"
         Me.Label59.Size = New System.Drawing.Size(100, 20)
         Me.Label59.Text = "Label59"
@@ -1337,7 +1553,7 @@ Partial Class Form6
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(754, 1245)
+        Me.Label58.Location = New System.Drawing.Point(434, 422)
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(100, 20)
         Me.Label58.Text = "Label58"
@@ -1345,7 +1561,7 @@ Partial Class Form6
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(860, 1245)
+        Me.Label8.Location = New System.Drawing.Point(540, 422)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(100, 20)
         Me.Label8.Text = "Label8"
@@ -1353,7 +1569,7 @@ Partial Class Form6
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(10, 1401)
+        Me.Label7.Location = New System.Drawing.Point(646, 422)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(100, 20)
         Me.Label7.Text = "Label7"
@@ -1361,7 +1577,7 @@ Partial Class Form6
         '
         'Label62
         '
-        Me.Label62.Location = New System.Drawing.Point(116, 1401)
+        Me.Label62.Location = New System.Drawing.Point(752, 422)
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(100, 20)
         Me.Label62.Text = "Label62"
@@ -1369,7 +1585,7 @@ Partial Class Form6
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(222, 1401)
+        Me.Label4.Location = New System.Drawing.Point(858, 422)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(100, 20)
         Me.Label4.Text = "Label4"
@@ -1377,7 +1593,7 @@ Partial Class Form6
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(328, 1401)
+        Me.Label3.Location = New System.Drawing.Point(10, 448)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(100, 20)
         Me.Label3.Text = "Label3"
@@ -1438,7 +1654,7 @@ Partial Class Form6
         Me.MuhOgrenciDetayDataGridView.AllowUserToAddRows = False
         Me.MuhOgrenciDetayDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciDetayDataGridView.DataSource = Me.MuhOgrenciDetayBindingSource
-        Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(434, 1401)
+        Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(436, 632)
         Me.MuhOgrenciDetayDataGridView.Name = "MuhOgrenciDetayDataGridView"
         Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhOgrenciDetayDataGridView.TabIndex = 70
@@ -1459,7 +1675,7 @@ Partial Class Form6
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenUcretleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn351, Me.DataGridViewTextBoxColumn352, Me.DataGridViewTextBoxColumn353})
         Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
-        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 1557)
+        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 788)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
         Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhOgretmenUcretleriDataGridView.TabIndex = 71
@@ -1475,21 +1691,21 @@ Partial Class Form6
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(436, 1557)
+        Me.TextBox8.Location = New System.Drawing.Point(116, 448)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(120, 20)
         Me.TextBox8.TabIndex = 72
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(562, 1557)
+        Me.TextBox7.Location = New System.Drawing.Point(242, 448)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(120, 20)
         Me.TextBox7.TabIndex = 73
         '
         'Label65
         '
-        Me.Label65.Location = New System.Drawing.Point(688, 1557)
+        Me.Label65.Location = New System.Drawing.Point(368, 448)
         Me.Label65.Name = "Label65"
         Me.Label65.Size = New System.Drawing.Size(100, 20)
         Me.Label65.Text = "Label65"
@@ -1497,7 +1713,7 @@ Partial Class Form6
         '
         'Label72
         '
-        Me.Label72.Location = New System.Drawing.Point(794, 1557)
+        Me.Label72.Location = New System.Drawing.Point(474, 448)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(100, 20)
         Me.Label72.Text = "Label72"
@@ -1505,7 +1721,7 @@ Partial Class Form6
         '
         'Label73
         '
-        Me.Label73.Location = New System.Drawing.Point(10, 1713)
+        Me.Label73.Location = New System.Drawing.Point(580, 448)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(100, 20)
         Me.Label73.Text = "Label73"
@@ -1513,7 +1729,7 @@ Partial Class Form6
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(116, 1713)
+        Me.Label70.Location = New System.Drawing.Point(686, 448)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(100, 20)
         Me.Label70.Text = "Label70"
@@ -1521,7 +1737,7 @@ Partial Class Form6
         '
         'Label71
         '
-        Me.Label71.Location = New System.Drawing.Point(222, 1713)
+        Me.Label71.Location = New System.Drawing.Point(792, 448)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(100, 20)
         Me.Label71.Text = "Label71"
@@ -1529,7 +1745,7 @@ Partial Class Form6
         '
         'Label68
         '
-        Me.Label68.Location = New System.Drawing.Point(328, 1713)
+        Me.Label68.Location = New System.Drawing.Point(10, 474)
         Me.Label68.Name = "Label68"
         Me.Label68.Size = New System.Drawing.Size(100, 20)
         Me.Label68.Text = "Label68"
@@ -1537,7 +1753,7 @@ Partial Class Form6
         '
         'Label69
         '
-        Me.Label69.Location = New System.Drawing.Point(434, 1713)
+        Me.Label69.Location = New System.Drawing.Point(116, 474)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(100, 20)
         Me.Label69.Text = "Label69"
@@ -1545,7 +1761,7 @@ Partial Class Form6
         '
         'Label78
         '
-        Me.Label78.Location = New System.Drawing.Point(540, 1713)
+        Me.Label78.Location = New System.Drawing.Point(222, 474)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(100, 20)
         Me.Label78.Text = "Label78"
@@ -1553,7 +1769,7 @@ Partial Class Form6
         '
         'Label79
         '
-        Me.Label79.Location = New System.Drawing.Point(646, 1713)
+        Me.Label79.Location = New System.Drawing.Point(328, 474)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(100, 20)
         Me.Label79.Text = "Label79"
@@ -1561,7 +1777,7 @@ Partial Class Form6
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(752, 1713)
+        Me.Label76.Location = New System.Drawing.Point(434, 474)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(100, 20)
         Me.Label76.Text = "Label76"
@@ -1569,7 +1785,7 @@ Partial Class Form6
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(858, 1713)
+        Me.Label77.Location = New System.Drawing.Point(540, 474)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(100, 20)
         Me.Label77.Text = "Label77"
@@ -1577,7 +1793,7 @@ Partial Class Form6
         '
         'Label74
         '
-        Me.Label74.Location = New System.Drawing.Point(10, 1739)
+        Me.Label74.Location = New System.Drawing.Point(646, 474)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(100, 20)
         Me.Label74.Text = "Label74"
@@ -1585,7 +1801,7 @@ Partial Class Form6
         '
         'Label75
         '
-        Me.Label75.Location = New System.Drawing.Point(116, 1739)
+        Me.Label75.Location = New System.Drawing.Point(752, 474)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(100, 20)
         Me.Label75.Text = "Label75"
@@ -1593,7 +1809,7 @@ Partial Class Form6
         '
         'Label88
         '
-        Me.Label88.Location = New System.Drawing.Point(222, 1739)
+        Me.Label88.Location = New System.Drawing.Point(858, 474)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(100, 20)
         Me.Label88.Text = "Label88"
@@ -1601,7 +1817,7 @@ Partial Class Form6
         '
         'Label89
         '
-        Me.Label89.Location = New System.Drawing.Point(328, 1739)
+        Me.Label89.Location = New System.Drawing.Point(10, 500)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(100, 20)
         Me.Label89.Text = "Label89"
@@ -1609,7 +1825,7 @@ Partial Class Form6
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(434, 1739)
+        Me.Label84.Location = New System.Drawing.Point(116, 500)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(100, 20)
         Me.Label84.Text = "Label84"
@@ -1617,7 +1833,7 @@ Partial Class Form6
         '
         'Label85
         '
-        Me.Label85.Location = New System.Drawing.Point(540, 1739)
+        Me.Label85.Location = New System.Drawing.Point(222, 500)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(100, 20)
         Me.Label85.Text = "Label85"
@@ -1625,7 +1841,7 @@ Partial Class Form6
         '
         'Label67
         '
-        Me.Label67.Location = New System.Drawing.Point(646, 1739)
+        Me.Label67.Location = New System.Drawing.Point(328, 500)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(100, 20)
         Me.Label67.Text = "Label67"
@@ -1633,7 +1849,7 @@ Partial Class Form6
         '
         'Label93
         '
-        Me.Label93.Location = New System.Drawing.Point(752, 1739)
+        Me.Label93.Location = New System.Drawing.Point(434, 500)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(100, 20)
         Me.Label93.Text = "Label93"
@@ -1641,21 +1857,21 @@ Partial Class Form6
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(858, 1739)
+        Me.ComboBox3.Location = New System.Drawing.Point(540, 500)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox3.TabIndex = 93
         '
         'ComboBox4
         '
-        Me.ComboBox4.Location = New System.Drawing.Point(10, 1766)
+        Me.ComboBox4.Location = New System.Drawing.Point(666, 500)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox4.TabIndex = 94
         '
         'Label96
         '
-        Me.Label96.Location = New System.Drawing.Point(136, 1766)
+        Me.Label96.Location = New System.Drawing.Point(792, 500)
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(100, 20)
         Me.Label96.Text = "Label96"
@@ -1663,7 +1879,7 @@ Partial Class Form6
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(242, 1766)
+        Me.Label94.Location = New System.Drawing.Point(10, 527)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(100, 20)
         Me.Label94.Text = "Label94"
@@ -1671,7 +1887,7 @@ Partial Class Form6
         '
         'Label95
         '
-        Me.Label95.Location = New System.Drawing.Point(348, 1766)
+        Me.Label95.Location = New System.Drawing.Point(116, 527)
         Me.Label95.Name = "Label95"
         Me.Label95.Size = New System.Drawing.Size(100, 20)
         Me.Label95.Text = "Label95"
@@ -1679,7 +1895,7 @@ Partial Class Form6
         '
         'Label64
         '
-        Me.Label64.Location = New System.Drawing.Point(454, 1766)
+        Me.Label64.Location = New System.Drawing.Point(222, 527)
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(100, 20)
         Me.Label64.Text = "Label64"
@@ -1687,7 +1903,7 @@ Partial Class Form6
         '
         'Label97
         '
-        Me.Label97.Location = New System.Drawing.Point(560, 1766)
+        Me.Label97.Location = New System.Drawing.Point(328, 527)
         Me.Label97.Name = "Label97"
         Me.Label97.Size = New System.Drawing.Size(100, 20)
         Me.Label97.Text = "Label97"
@@ -1695,7 +1911,7 @@ Partial Class Form6
         '
         'Label98
         '
-        Me.Label98.Location = New System.Drawing.Point(666, 1766)
+        Me.Label98.Location = New System.Drawing.Point(434, 527)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(100, 20)
         Me.Label98.Text = "Label98"
@@ -1703,7 +1919,7 @@ Partial Class Form6
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(772, 1766)
+        Me.TextBox9.Location = New System.Drawing.Point(540, 527)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(120, 20)
         Me.TextBox9.TabIndex = 101
@@ -1719,14 +1935,14 @@ Partial Class Form6
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(10, 1793)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(792, 6)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 102
         '
         'Label105
         '
-        Me.Label105.Location = New System.Drawing.Point(146, 1793)
+        Me.Label105.Location = New System.Drawing.Point(666, 527)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(100, 20)
         Me.Label105.Text = "Label105"
@@ -1734,7 +1950,7 @@ Partial Class Form6
         '
         'Label99
         '
-        Me.Label99.Location = New System.Drawing.Point(252, 1793)
+        Me.Label99.Location = New System.Drawing.Point(772, 527)
         Me.Label99.Name = "Label99"
         Me.Label99.Size = New System.Drawing.Size(100, 20)
         Me.Label99.Text = "Label99"
@@ -1742,7 +1958,7 @@ Partial Class Form6
         '
         'Label100
         '
-        Me.Label100.Location = New System.Drawing.Point(358, 1793)
+        Me.Label100.Location = New System.Drawing.Point(10, 553)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(100, 20)
         Me.Label100.Text = "Label100"
@@ -1750,7 +1966,7 @@ Partial Class Form6
         '
         'Label101
         '
-        Me.Label101.Location = New System.Drawing.Point(464, 1793)
+        Me.Label101.Location = New System.Drawing.Point(116, 553)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(100, 20)
         Me.Label101.Text = "Label101"
@@ -1758,7 +1974,7 @@ Partial Class Form6
         '
         'Label102
         '
-        Me.Label102.Location = New System.Drawing.Point(570, 1793)
+        Me.Label102.Location = New System.Drawing.Point(222, 553)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(100, 20)
         Me.Label102.Text = "Label102"
@@ -1766,7 +1982,7 @@ Partial Class Form6
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(676, 1793)
+        Me.Label103.Location = New System.Drawing.Point(328, 553)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(100, 20)
         Me.Label103.Text = "Label103"
@@ -1774,7 +1990,7 @@ Partial Class Form6
         '
         'Label104
         '
-        Me.Label104.Location = New System.Drawing.Point(782, 1793)
+        Me.Label104.Location = New System.Drawing.Point(434, 553)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(100, 20)
         Me.Label104.Text = "Label104"
@@ -1782,28 +1998,28 @@ Partial Class Form6
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(10, 1819)
+        Me.TextBox19.Location = New System.Drawing.Point(10, 33)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(120, 20)
         Me.TextBox19.TabIndex = 110
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(136, 1819)
+        Me.TextBox20.Location = New System.Drawing.Point(136, 33)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(120, 20)
         Me.TextBox20.TabIndex = 111
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(262, 1819)
+        Me.TextBox16.Location = New System.Drawing.Point(262, 33)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(120, 20)
         Me.TextBox16.TabIndex = 112
         '
         'Label275
         '
-        Me.Label275.Location = New System.Drawing.Point(388, 1819)
+        Me.Label275.Location = New System.Drawing.Point(436, 788)
         Me.Label275.Name = "Label275"
         Me.Label275.Size = New System.Drawing.Size(100, 20)
         Me.Label275.Text = "Label275"
@@ -1811,7 +2027,7 @@ Partial Class Form6
         '
         'Label276
         '
-        Me.Label276.Location = New System.Drawing.Point(494, 1819)
+        Me.Label276.Location = New System.Drawing.Point(542, 788)
         Me.Label276.Name = "Label276"
         Me.Label276.Size = New System.Drawing.Size(100, 20)
         Me.Label276.Text = "Label276"
@@ -1819,7 +2035,7 @@ Partial Class Form6
         '
         'TextBox25
         '
-        Me.TextBox25.Location = New System.Drawing.Point(600, 1819)
+        Me.TextBox25.Location = New System.Drawing.Point(648, 788)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(120, 20)
         Me.TextBox25.TabIndex = 115
@@ -1835,7 +2051,7 @@ Partial Class Form6
         '
         'Label278
         '
-        Me.Label278.Location = New System.Drawing.Point(726, 1819)
+        Me.Label278.Location = New System.Drawing.Point(774, 788)
         Me.Label278.Name = "Label278"
         Me.Label278.Size = New System.Drawing.Size(100, 20)
         Me.Label278.Text = "Label278"
@@ -1846,7 +2062,7 @@ Partial Class Form6
         Me.DataGridView6.AllowUserToAddRows = False
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn845, Me.DataGridViewTextBoxColumn846, Me.DataGridViewTextBoxColumn847, Me.DataGridViewTextBoxColumn848, Me.DataGridViewTextBoxColumn849, Me.DataGridViewTextBoxColumn850, Me.DataGridViewTextBoxColumn851, Me.DataGridViewTextBoxColumn852, Me.DataGridViewTextBoxColumn853, Me.DataGridViewTextBoxColumn854, Me.DataGridViewTextBoxColumn855, Me.DataGridViewTextBoxColumn856, Me.DataGridViewTextBoxColumn857, Me.DataGridViewTextBoxColumn858, Me.DataGridViewTextBoxColumn859, Me.DataGridViewTextBoxColumn860, Me.DataGridViewTextBoxColumn861, Me.DataGridViewTextBoxColumn862, Me.DataGridViewTextBoxColumn863, Me.DataGridViewTextBoxColumn864, Me.DataGridViewTextBoxColumn865, Me.DataGridViewTextBoxColumn866, Me.DataGridViewTextBoxColumn867, Me.DataGridViewTextBoxColumn868, Me.DataGridViewTextBoxColumn869, Me.DataGridViewTextBoxColumn870, Me.DataGridViewTextBoxColumn871, Me.DataGridViewTextBoxColumn872, Me.DataGridViewTextBoxColumn873, Me.DataGridViewTextBoxColumn874, Me.DataGridViewTextBoxColumn875, Me.DataGridViewTextBoxColumn876, Me.DataGridViewTextBoxColumn877, Me.DataGridViewTextBoxColumn878, Me.DataGridViewTextBoxColumn879, Me.DataGridViewTextBoxColumn880, Me.DataGridViewTextBoxColumn881, Me.DataGridViewTextBoxColumn882, Me.DataGridViewTextBoxColumn883, Me.DataGridViewTextBoxColumn884, Me.DataGridViewTextBoxColumn885, Me.DataGridViewTextBoxColumn886, Me.DataGridViewTextBoxColumn887, Me.DataGridViewTextBoxColumn888, Me.DataGridViewTextBoxColumn889, Me.DataGridViewTextBoxColumn890, Me.DataGridViewTextBoxColumn891, Me.DataGridViewTextBoxColumn892, Me.DataGridViewTextBoxColumn893, Me.DataGridViewTextBoxColumn894, Me.DataGridViewTextBoxColumn895, Me.DataGridViewTextBoxColumn896, Me.DataGridViewTextBoxColumn897, Me.DataGridViewTextBoxColumn898, Me.DataGridViewTextBoxColumn899, Me.DataGridViewTextBoxColumn900, Me.DataGridViewTextBoxColumn901, Me.DataGridViewTextBoxColumn902, Me.DataGridViewTextBoxColumn903, Me.DataGridViewTextBoxColumn904, Me.DataGridViewTextBoxColumn905, Me.DataGridViewTextBoxColumn906, Me.DataGridViewTextBoxColumn907, Me.DataGridViewTextBoxColumn908, Me.DataGridViewTextBoxColumn909, Me.DataGridViewTextBoxColumn910, Me.DataGridViewTextBoxColumn911, Me.DataGridViewTextBoxColumn912, Me.DataGridViewTextBoxColumn913, Me.DataGridViewTextBoxColumn914, Me.DataGridViewTextBoxColumn915, Me.DataGridViewTextBoxColumn916, Me.DataGridViewTextBoxColumn917, Me.DataGridViewTextBoxColumn918, Me.DataGridViewTextBoxColumn919, Me.DataGridViewTextBoxColumn920, Me.DataGridViewTextBoxColumn921, Me.DataGridViewTextBoxColumn922, Me.DataGridViewTextBoxColumn923, Me.DataGridViewTextBoxColumn924, Me.DataGridViewTextBoxColumn925, Me.DataGridViewTextBoxColumn926, Me.DataGridViewTextBoxColumn927, Me.DataGridViewTextBoxColumn928, Me.DataGridViewTextBoxColumn929, Me.DataGridViewTextBoxColumn930, Me.DataGridViewTextBoxColumn931, Me.DataGridViewTextBoxColumn932, Me.DataGridViewTextBoxColumn933, Me.DataGridViewTextBoxColumn934, Me.DataGridViewTextBoxColumn935, Me.DataGridViewTextBoxColumn936, Me.DataGridViewTextBoxColumn937, Me.DataGridViewTextBoxColumn938, Me.DataGridViewTextBoxColumn939, Me.DataGridViewTextBoxColumn940, Me.DataGridViewTextBoxColumn941, Me.DataGridViewTextBoxColumn942, Me.DataGridViewTextBoxColumn943, Me.DataGridViewTextBoxColumn944, Me.DataGridViewTextBoxColumn945, Me.DataGridViewTextBoxColumn946, Me.DataGridViewTextBoxColumn947, Me.DataGridViewTextBoxColumn948, Me.DataGridViewTextBoxColumn949, Me.DataGridViewTextBoxColumn950, Me.DataGridViewTextBoxColumn951, Me.DataGridViewTextBoxColumn952, Me.DataGridViewTextBoxColumn953, Me.DataGridViewTextBoxColumn954, Me.DataGridViewTextBoxColumn955, Me.DataGridViewTextBoxColumn956, Me.DataGridViewTextBoxColumn957, Me.DataGridViewTextBoxColumn958, Me.DataGridViewTextBoxColumn959, Me.DataGridViewTextBoxColumn960, Me.DataGridViewTextBoxColumn961, Me.DataGridViewTextBoxColumn962, Me.DataGridViewTextBoxColumn963, Me.DataGridViewTextBoxColumn964, Me.DataGridViewTextBoxColumn965, Me.DataGridViewTextBoxColumn966, Me.DataGridViewTextBoxColumn967, Me.DataGridViewTextBoxColumn968, Me.DataGridViewTextBoxColumn969, Me.DataGridViewTextBoxColumn970, Me.DataGridViewTextBoxColumn971, Me.DataGridViewTextBoxColumn972, Me.DataGridViewTextBoxColumn973, Me.DataGridViewTextBoxColumn974, Me.DataGridViewTextBoxColumn975, Me.DataGridViewTextBoxColumn976, Me.DataGridViewTextBoxColumn977, Me.DataGridViewTextBoxColumn978, Me.DataGridViewTextBoxColumn979, Me.DataGridViewTextBoxColumn980, Me.DataGridViewTextBoxColumn981, Me.DataGridViewTextBoxColumn982, Me.DataGridViewTextBoxColumn983, Me.DataGridViewTextBoxColumn984, Me.DataGridViewTextBoxColumn985})
-        Me.DataGridView6.Location = New System.Drawing.Point(10, 1845)
+        Me.DataGridView6.Location = New System.Drawing.Point(10, 944)
         Me.DataGridView6.Name = "DataGridView6"
         Me.DataGridView6.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView6.TabIndex = 117
@@ -2276,14 +2492,18 @@ Partial Class Form6
         '
         'Panel15
         '
-        Me.Panel15.Location = New System.Drawing.Point(436, 1845)
+        Me.Panel15.Controls.Add(Me.Label269)
+        Me.Panel15.Controls.Add(Me.Label270)
+        Me.Panel15.Controls.Add(Me.TextBox26)
+        Me.Panel15.Location = New System.Drawing.Point(436, 944)
         Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(200, 100)
+        Me.Panel15.Size = New System.Drawing.Size(440, 60)
+        Me.Panel15.Visible = False
         Me.Panel15.TabIndex = 118
         '
         'Label269
         '
-        Me.Label269.Location = New System.Drawing.Point(642, 1845)
+        Me.Label269.Location = New System.Drawing.Point(10, 6)
         Me.Label269.Name = "Label269"
         Me.Label269.Size = New System.Drawing.Size(100, 20)
         Me.Label269.Text = "Label269"
@@ -2291,7 +2511,7 @@ Partial Class Form6
         '
         'Label270
         '
-        Me.Label270.Location = New System.Drawing.Point(748, 1845)
+        Me.Label270.Location = New System.Drawing.Point(10, 32)
         Me.Label270.Name = "Label270"
         Me.Label270.Size = New System.Drawing.Size(100, 20)
         Me.Label270.Text = "Label270"
@@ -2299,21 +2519,25 @@ Partial Class Form6
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(854, 1845)
+        Me.TextBox26.Location = New System.Drawing.Point(10, 58)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(120, 20)
         Me.TextBox26.TabIndex = 121
         '
         'Panel16
         '
-        Me.Panel16.Location = New System.Drawing.Point(10, 2001)
+        Me.Panel16.Controls.Add(Me.Label272)
+        Me.Panel16.Controls.Add(Me.Label273)
+        Me.Panel16.Controls.Add(Me.DataGridView5)
+        Me.Panel16.Location = New System.Drawing.Point(10, 1100)
         Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(200, 100)
+        Me.Panel16.Size = New System.Drawing.Size(440, 248)
+        Me.Panel16.Visible = False
         Me.Panel16.TabIndex = 122
         '
         'Label272
         '
-        Me.Label272.Location = New System.Drawing.Point(216, 2001)
+        Me.Label272.Location = New System.Drawing.Point(10, 6)
         Me.Label272.Name = "Label272"
         Me.Label272.Size = New System.Drawing.Size(100, 20)
         Me.Label272.Text = "Label272"
@@ -2321,7 +2545,7 @@ Partial Class Form6
         '
         'Label273
         '
-        Me.Label273.Location = New System.Drawing.Point(322, 2001)
+        Me.Label273.Location = New System.Drawing.Point(10, 32)
         Me.Label273.Name = "Label273"
         Me.Label273.Size = New System.Drawing.Size(100, 20)
         Me.Label273.Text = "Label273"
@@ -2334,7 +2558,7 @@ Partial Class Form6
         Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView5.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn704, Me.DataGridViewTextBoxColumn705, Me.DataGridViewTextBoxColumn706, Me.DataGridViewTextBoxColumn707, Me.DataGridViewTextBoxColumn708, Me.DataGridViewTextBoxColumn709, Me.DataGridViewTextBoxColumn710, Me.DataGridViewTextBoxColumn711, Me.DataGridViewTextBoxColumn712, Me.DataGridViewTextBoxColumn713, Me.DataGridViewTextBoxColumn714, Me.DataGridViewTextBoxColumn715, Me.DataGridViewTextBoxColumn716, Me.DataGridViewTextBoxColumn717, Me.DataGridViewTextBoxColumn718, Me.DataGridViewTextBoxColumn719, Me.DataGridViewTextBoxColumn720, Me.DataGridViewTextBoxColumn721, Me.DataGridViewTextBoxColumn722, Me.DataGridViewTextBoxColumn723, Me.DataGridViewTextBoxColumn724, Me.DataGridViewTextBoxColumn725, Me.DataGridViewTextBoxColumn726, Me.DataGridViewTextBoxColumn727, Me.DataGridViewTextBoxColumn728, Me.DataGridViewTextBoxColumn729, Me.DataGridViewTextBoxColumn730, Me.DataGridViewTextBoxColumn731, Me.DataGridViewTextBoxColumn732, Me.DataGridViewTextBoxColumn733, Me.DataGridViewTextBoxColumn734, Me.DataGridViewTextBoxColumn735, Me.DataGridViewTextBoxColumn736, Me.DataGridViewTextBoxColumn737, Me.DataGridViewTextBoxColumn738, Me.DataGridViewTextBoxColumn739, Me.DataGridViewTextBoxColumn740, Me.DataGridViewTextBoxColumn741, Me.DataGridViewTextBoxColumn742, Me.DataGridViewTextBoxColumn743, Me.DataGridViewTextBoxColumn744, Me.DataGridViewTextBoxColumn745, Me.DataGridViewTextBoxColumn746, Me.DataGridViewTextBoxColumn747, Me.DataGridViewTextBoxColumn748, Me.DataGridViewTextBoxColumn749, Me.DataGridViewTextBoxColumn750, Me.DataGridViewTextBoxColumn751, Me.DataGridViewTextBoxColumn752, Me.DataGridViewTextBoxColumn753, Me.DataGridViewTextBoxColumn754, Me.DataGridViewTextBoxColumn755, Me.DataGridViewTextBoxColumn756, Me.DataGridViewTextBoxColumn757, Me.DataGridViewTextBoxColumn758, Me.DataGridViewTextBoxColumn759, Me.DataGridViewTextBoxColumn760, Me.DataGridViewTextBoxColumn761, Me.DataGridViewTextBoxColumn762, Me.DataGridViewTextBoxColumn763, Me.DataGridViewTextBoxColumn764, Me.DataGridViewTextBoxColumn765, Me.DataGridViewTextBoxColumn766, Me.DataGridViewTextBoxColumn767, Me.DataGridViewTextBoxColumn768, Me.DataGridViewTextBoxColumn769, Me.DataGridViewTextBoxColumn770, Me.DataGridViewTextBoxColumn771, Me.DataGridViewTextBoxColumn772, Me.DataGridViewTextBoxColumn773, Me.DataGridViewTextBoxColumn774, Me.DataGridViewTextBoxColumn775, Me.DataGridViewTextBoxColumn776, Me.DataGridViewTextBoxColumn777, Me.DataGridViewTextBoxColumn778, Me.DataGridViewTextBoxColumn779, Me.DataGridViewTextBoxColumn780, Me.DataGridViewTextBoxColumn781, Me.DataGridViewTextBoxColumn782, Me.DataGridViewTextBoxColumn783, Me.DataGridViewTextBoxColumn784, Me.DataGridViewTextBoxColumn785, Me.DataGridViewTextBoxColumn786, Me.DataGridViewTextBoxColumn787, Me.DataGridViewTextBoxColumn788, Me.DataGridViewTextBoxColumn789, Me.DataGridViewTextBoxColumn790, Me.DataGridViewTextBoxColumn791, Me.DataGridViewTextBoxColumn792, Me.DataGridViewTextBoxColumn793, Me.DataGridViewTextBoxColumn794, Me.DataGridViewTextBoxColumn795, Me.DataGridViewTextBoxColumn796, Me.DataGridViewTextBoxColumn797, Me.DataGridViewTextBoxColumn798, Me.DataGridViewTextBoxColumn799, Me.DataGridViewTextBoxColumn800, Me.DataGridViewTextBoxColumn801, Me.DataGridViewTextBoxColumn802, Me.DataGridViewTextBoxColumn803, Me.DataGridViewTextBoxColumn804, Me.DataGridViewTextBoxColumn805, Me.DataGridViewTextBoxColumn806, Me.DataGridViewTextBoxColumn807, Me.DataGridViewTextBoxColumn808, Me.DataGridViewTextBoxColumn809, Me.DataGridViewTextBoxColumn810, Me.DataGridViewTextBoxColumn811, Me.DataGridViewTextBoxColumn812, Me.DataGridViewTextBoxColumn813, Me.DataGridViewTextBoxColumn814, Me.DataGridViewTextBoxColumn815, Me.DataGridViewTextBoxColumn816, Me.DataGridViewTextBoxColumn817, Me.DataGridViewTextBoxColumn818, Me.DataGridViewTextBoxColumn819, Me.DataGridViewTextBoxColumn820, Me.DataGridViewTextBoxColumn821, Me.DataGridViewTextBoxColumn822, Me.DataGridViewTextBoxColumn823, Me.DataGridViewTextBoxColumn824, Me.DataGridViewTextBoxColumn825, Me.DataGridViewTextBoxColumn826, Me.DataGridViewTextBoxColumn827, Me.DataGridViewTextBoxColumn828, Me.DataGridViewTextBoxColumn829, Me.DataGridViewTextBoxColumn830, Me.DataGridViewTextBoxColumn831, Me.DataGridViewTextBoxColumn832, Me.DataGridViewTextBoxColumn833, Me.DataGridViewTextBoxColumn834, Me.DataGridViewTextBoxColumn835, Me.DataGridViewTextBoxColumn836, Me.DataGridViewTextBoxColumn837, Me.DataGridViewTextBoxColumn838, Me.DataGridViewTextBoxColumn839, Me.DataGridViewTextBoxColumn840, Me.DataGridViewTextBoxColumn841, Me.DataGridViewTextBoxColumn842, Me.DataGridViewTextBoxColumn843, Me.DataGridViewTextBoxColumn844})
         Me.DataGridView5.DataSource = Me.DersKapatmaSinifBindingSource
-        Me.DataGridView5.Location = New System.Drawing.Point(428, 2001)
+        Me.DataGridView5.Location = New System.Drawing.Point(10, 58)
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView5.TabIndex = 125
@@ -2764,21 +2988,21 @@ Partial Class Form6
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(10, 2157)
+        Me.Panel2.Location = New System.Drawing.Point(456, 1100)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
         Me.Panel2.TabIndex = 126
         '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(216, 2157)
+        Me.TextBox27.Location = New System.Drawing.Point(540, 553)
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(120, 20)
         Me.TextBox27.TabIndex = 127
         '
         'Label80
         '
-        Me.Label80.Location = New System.Drawing.Point(342, 2157)
+        Me.Label80.Location = New System.Drawing.Point(666, 553)
         Me.Label80.Name = "Label80"
         Me.Label80.Size = New System.Drawing.Size(100, 20)
         Me.Label80.Text = "Label80"
@@ -2786,14 +3010,14 @@ Partial Class Form6
         '
         'ComboBox5
         '
-        Me.ComboBox5.Location = New System.Drawing.Point(448, 2157)
+        Me.ComboBox5.Location = New System.Drawing.Point(772, 553)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox5.TabIndex = 129
         '
         'Label81
         '
-        Me.Label81.Location = New System.Drawing.Point(574, 2157)
+        Me.Label81.Location = New System.Drawing.Point(10, 580)
         Me.Label81.Name = "Label81"
         Me.Label81.Size = New System.Drawing.Size(100, 20)
         Me.Label81.Text = "Label81"
@@ -2801,7 +3025,7 @@ Partial Class Form6
         '
         'Label82
         '
-        Me.Label82.Location = New System.Drawing.Point(680, 2157)
+        Me.Label82.Location = New System.Drawing.Point(116, 580)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(100, 20)
         Me.Label82.Text = "Label82"
@@ -2809,28 +3033,28 @@ Partial Class Form6
         '
         'Panel13
         '
-        Me.Panel13.Location = New System.Drawing.Point(786, 2157)
+        Me.Panel13.Location = New System.Drawing.Point(662, 1100)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.Size = New System.Drawing.Size(200, 100)
         Me.Panel13.TabIndex = 132
         '
         'ComboBox6
         '
-        Me.ComboBox6.Location = New System.Drawing.Point(10, 2263)
+        Me.ComboBox6.Location = New System.Drawing.Point(222, 580)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox6.TabIndex = 133
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(136, 2263)
+        Me.TextBox28.Location = New System.Drawing.Point(348, 580)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(120, 20)
         Me.TextBox28.TabIndex = 134
         '
         'Label83
         '
-        Me.Label83.Location = New System.Drawing.Point(262, 2263)
+        Me.Label83.Location = New System.Drawing.Point(474, 580)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(100, 20)
         Me.Label83.Text = "Label83"
@@ -2838,7 +3062,7 @@ Partial Class Form6
         '
         'Label92
         '
-        Me.Label92.Location = New System.Drawing.Point(368, 2263)
+        Me.Label92.Location = New System.Drawing.Point(580, 580)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(100, 20)
         Me.Label92.Text = "Label92"
@@ -2846,7 +3070,7 @@ Partial Class Form6
         '
         'Label212
         '
-        Me.Label212.Location = New System.Drawing.Point(474, 2263)
+        Me.Label212.Location = New System.Drawing.Point(868, 1100)
         Me.Label212.Name = "Label212"
         Me.Label212.Size = New System.Drawing.Size(100, 20)
         Me.Label212.Text = "Label212"
@@ -2854,7 +3078,7 @@ Partial Class Form6
         '
         'Label213
         '
-        Me.Label213.Location = New System.Drawing.Point(580, 2263)
+        Me.Label213.Location = New System.Drawing.Point(10, 1354)
         Me.Label213.Name = "Label213"
         Me.Label213.Size = New System.Drawing.Size(100, 20)
         Me.Label213.Text = "Label213"
@@ -2862,7 +3086,7 @@ Partial Class Form6
         '
         'Label214
         '
-        Me.Label214.Location = New System.Drawing.Point(686, 2263)
+        Me.Label214.Location = New System.Drawing.Point(116, 1354)
         Me.Label214.Name = "Label214"
         Me.Label214.Size = New System.Drawing.Size(100, 20)
         Me.Label214.Text = "Label214"
@@ -2870,21 +3094,21 @@ Partial Class Form6
         '
         'Panel12
         '
-        Me.Panel12.Location = New System.Drawing.Point(10, 2290)
+        Me.Panel12.Location = New System.Drawing.Point(222, 1354)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(200, 100)
         Me.Panel12.TabIndex = 140
         '
         'Panel11
         '
-        Me.Panel11.Location = New System.Drawing.Point(216, 2290)
+        Me.Panel11.Location = New System.Drawing.Point(428, 1354)
         Me.Panel11.Name = "Panel11"
         Me.Panel11.Size = New System.Drawing.Size(200, 100)
         Me.Panel11.TabIndex = 141
         '
         'Label211
         '
-        Me.Label211.Location = New System.Drawing.Point(422, 2290)
+        Me.Label211.Location = New System.Drawing.Point(634, 1354)
         Me.Label211.Name = "Label211"
         Me.Label211.Size = New System.Drawing.Size(100, 20)
         Me.Label211.Text = "Label211"
@@ -2892,7 +3116,7 @@ Partial Class Form6
         '
         'Label209
         '
-        Me.Label209.Location = New System.Drawing.Point(528, 2290)
+        Me.Label209.Location = New System.Drawing.Point(740, 1354)
         Me.Label209.Name = "Label209"
         Me.Label209.Size = New System.Drawing.Size(100, 20)
         Me.Label209.Text = "Label209"
@@ -2922,7 +3146,7 @@ Partial Class Form6
         Me.SilinenOgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SilinenOgrencilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn194, Me.DataGridViewTextBoxColumn195})
         Me.SilinenOgrencilerDataGridView.DataSource = Me.SilinenOgrencilerBindingSource
-        Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(10, 2396)
+        Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(10, 1460)
         Me.SilinenOgrencilerDataGridView.Name = "SilinenOgrencilerDataGridView"
         Me.SilinenOgrencilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.SilinenOgrencilerDataGridView.TabIndex = 144
@@ -2956,14 +3180,14 @@ Partial Class Form6
         Me.SilinenOgretmenlerDataGridView.AllowUserToAddRows = False
         Me.SilinenOgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SilinenOgretmenlerDataGridView.DataSource = Me.SilinenOgretmenlerBindingSource
-        Me.SilinenOgretmenlerDataGridView.Location = New System.Drawing.Point(436, 2396)
+        Me.SilinenOgretmenlerDataGridView.Location = New System.Drawing.Point(436, 1460)
         Me.SilinenOgretmenlerDataGridView.Name = "SilinenOgretmenlerDataGridView"
         Me.SilinenOgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.SilinenOgretmenlerDataGridView.TabIndex = 145
         '
         'Label247
         '
-        Me.Label247.Location = New System.Drawing.Point(862, 2396)
+        Me.Label247.Location = New System.Drawing.Point(388, 33)
         Me.Label247.Name = "Label247"
         Me.Label247.Size = New System.Drawing.Size(100, 20)
         Me.Label247.Text = "Label247"
@@ -2971,7 +3195,7 @@ Partial Class Form6
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(10, 2552)
+        Me.CheckBox1.Location = New System.Drawing.Point(494, 33)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox1.Text = "CheckBox1"
@@ -2979,35 +3203,35 @@ Partial Class Form6
         '
         'PictureBox73
         '
-        Me.PictureBox73.Location = New System.Drawing.Point(126, 2552)
+        Me.PictureBox73.Location = New System.Drawing.Point(862, 1460)
         Me.PictureBox73.Name = "PictureBox73"
         Me.PictureBox73.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox73.TabIndex = 148
         '
         'PictureBox74
         '
-        Me.PictureBox74.Location = New System.Drawing.Point(156, 2552)
+        Me.PictureBox74.Location = New System.Drawing.Point(892, 1460)
         Me.PictureBox74.Name = "PictureBox74"
         Me.PictureBox74.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox74.TabIndex = 149
         '
         'PictureBox75
         '
-        Me.PictureBox75.Location = New System.Drawing.Point(186, 2552)
+        Me.PictureBox75.Location = New System.Drawing.Point(922, 1460)
         Me.PictureBox75.Name = "PictureBox75"
         Me.PictureBox75.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox75.TabIndex = 150
         '
         'PictureBox76
         '
-        Me.PictureBox76.Location = New System.Drawing.Point(216, 2552)
+        Me.PictureBox76.Location = New System.Drawing.Point(952, 1460)
         Me.PictureBox76.Name = "PictureBox76"
         Me.PictureBox76.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox76.TabIndex = 151
         '
         'Label210
         '
-        Me.Label210.Location = New System.Drawing.Point(246, 2552)
+        Me.Label210.Location = New System.Drawing.Point(10, 1616)
         Me.Label210.Name = "Label210"
         Me.Label210.Size = New System.Drawing.Size(100, 20)
         Me.Label210.Text = "Label210"
@@ -3015,35 +3239,35 @@ Partial Class Form6
         '
         'PictureBox77
         '
-        Me.PictureBox77.Location = New System.Drawing.Point(352, 2552)
+        Me.PictureBox77.Location = New System.Drawing.Point(116, 1616)
         Me.PictureBox77.Name = "PictureBox77"
         Me.PictureBox77.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox77.TabIndex = 153
         '
         'PictureBox78
         '
-        Me.PictureBox78.Location = New System.Drawing.Point(382, 2552)
+        Me.PictureBox78.Location = New System.Drawing.Point(146, 1616)
         Me.PictureBox78.Name = "PictureBox78"
         Me.PictureBox78.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox78.TabIndex = 154
         '
         'PictureBox79
         '
-        Me.PictureBox79.Location = New System.Drawing.Point(412, 2552)
+        Me.PictureBox79.Location = New System.Drawing.Point(176, 1616)
         Me.PictureBox79.Name = "PictureBox79"
         Me.PictureBox79.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox79.TabIndex = 155
         '
         'Panel22
         '
-        Me.Panel22.Location = New System.Drawing.Point(442, 2552)
+        Me.Panel22.Location = New System.Drawing.Point(206, 1616)
         Me.Panel22.Name = "Panel22"
         Me.Panel22.Size = New System.Drawing.Size(200, 100)
         Me.Panel22.TabIndex = 156
         '
         'Label248
         '
-        Me.Label248.Location = New System.Drawing.Point(648, 2552)
+        Me.Label248.Location = New System.Drawing.Point(610, 33)
         Me.Label248.Name = "Label248"
         Me.Label248.Size = New System.Drawing.Size(100, 20)
         Me.Label248.Text = "Label248"
@@ -3051,7 +3275,7 @@ Partial Class Form6
         '
         'Label267
         '
-        Me.Label267.Location = New System.Drawing.Point(754, 2552)
+        Me.Label267.Location = New System.Drawing.Point(716, 33)
         Me.Label267.Name = "Label267"
         Me.Label267.Size = New System.Drawing.Size(100, 20)
         Me.Label267.Text = "Label267"
@@ -3059,7 +3283,7 @@ Partial Class Form6
         '
         'Label268
         '
-        Me.Label268.Location = New System.Drawing.Point(860, 2552)
+        Me.Label268.Location = New System.Drawing.Point(412, 1616)
         Me.Label268.Name = "Label268"
         Me.Label268.Size = New System.Drawing.Size(100, 20)
         Me.Label268.Text = "Label268"
@@ -3067,14 +3291,14 @@ Partial Class Form6
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(10, 2658)
+        Me.TextBox41.Location = New System.Drawing.Point(822, 33)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(120, 20)
         Me.TextBox41.TabIndex = 160
         '
         'Label274
         '
-        Me.Label274.Location = New System.Drawing.Point(136, 2658)
+        Me.Label274.Location = New System.Drawing.Point(10, 59)
         Me.Label274.Name = "Label274"
         Me.Label274.Size = New System.Drawing.Size(100, 20)
         Me.Label274.Text = "Label274"
@@ -3082,7 +3306,7 @@ Partial Class Form6
         '
         'Label280
         '
-        Me.Label280.Location = New System.Drawing.Point(242, 2658)
+        Me.Label280.Location = New System.Drawing.Point(116, 59)
         Me.Label280.Name = "Label280"
         Me.Label280.Size = New System.Drawing.Size(100, 20)
         Me.Label280.Text = "Label280"
@@ -3090,21 +3314,21 @@ Partial Class Form6
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(348, 2658)
+        Me.TextBox42.Location = New System.Drawing.Point(222, 59)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(120, 20)
         Me.TextBox42.TabIndex = 163
         '
         'TextBox43
         '
-        Me.TextBox43.Location = New System.Drawing.Point(474, 2658)
+        Me.TextBox43.Location = New System.Drawing.Point(348, 59)
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(120, 20)
         Me.TextBox43.TabIndex = 164
         '
         'Label281
         '
-        Me.Label281.Location = New System.Drawing.Point(600, 2658)
+        Me.Label281.Location = New System.Drawing.Point(474, 59)
         Me.Label281.Name = "Label281"
         Me.Label281.Size = New System.Drawing.Size(100, 20)
         Me.Label281.Text = "Label281"
@@ -3112,7 +3336,7 @@ Partial Class Form6
         '
         'Label282
         '
-        Me.Label282.Location = New System.Drawing.Point(706, 2658)
+        Me.Label282.Location = New System.Drawing.Point(580, 59)
         Me.Label282.Name = "Label282"
         Me.Label282.Size = New System.Drawing.Size(100, 20)
         Me.Label282.Text = "Label282"
@@ -3120,14 +3344,14 @@ Partial Class Form6
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(812, 2658)
+        Me.TextBox32.Location = New System.Drawing.Point(686, 59)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(120, 20)
         Me.TextBox32.TabIndex = 167
         '
         'Label249
         '
-        Me.Label249.Location = New System.Drawing.Point(10, 2684)
+        Me.Label249.Location = New System.Drawing.Point(812, 59)
         Me.Label249.Name = "Label249"
         Me.Label249.Size = New System.Drawing.Size(100, 20)
         Me.Label249.Text = "Label249"
@@ -3135,7 +3359,7 @@ Partial Class Form6
         '
         'Label250
         '
-        Me.Label250.Location = New System.Drawing.Point(116, 2684)
+        Me.Label250.Location = New System.Drawing.Point(10, 85)
         Me.Label250.Name = "Label250"
         Me.Label250.Size = New System.Drawing.Size(100, 20)
         Me.Label250.Text = "Label250"
@@ -3143,7 +3367,7 @@ Partial Class Form6
         '
         'Label251
         '
-        Me.Label251.Location = New System.Drawing.Point(222, 2684)
+        Me.Label251.Location = New System.Drawing.Point(116, 85)
         Me.Label251.Name = "Label251"
         Me.Label251.Size = New System.Drawing.Size(100, 20)
         Me.Label251.Text = "Label251"
@@ -3151,7 +3375,7 @@ Partial Class Form6
         '
         'Label252
         '
-        Me.Label252.Location = New System.Drawing.Point(328, 2684)
+        Me.Label252.Location = New System.Drawing.Point(222, 85)
         Me.Label252.Name = "Label252"
         Me.Label252.Size = New System.Drawing.Size(100, 20)
         Me.Label252.Text = "Label252"
@@ -3159,21 +3383,21 @@ Partial Class Form6
         '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(434, 2684)
+        Me.TextBox33.Location = New System.Drawing.Point(328, 85)
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New System.Drawing.Size(120, 20)
         Me.TextBox33.TabIndex = 172
         '
         'TextBox34
         '
-        Me.TextBox34.Location = New System.Drawing.Point(560, 2684)
+        Me.TextBox34.Location = New System.Drawing.Point(454, 85)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New System.Drawing.Size(120, 20)
         Me.TextBox34.TabIndex = 173
         '
         'Label253
         '
-        Me.Label253.Location = New System.Drawing.Point(686, 2684)
+        Me.Label253.Location = New System.Drawing.Point(580, 85)
         Me.Label253.Name = "Label253"
         Me.Label253.Size = New System.Drawing.Size(100, 20)
         Me.Label253.Text = "Label253"
@@ -3181,7 +3405,7 @@ Partial Class Form6
         '
         'Label254
         '
-        Me.Label254.Location = New System.Drawing.Point(792, 2684)
+        Me.Label254.Location = New System.Drawing.Point(686, 85)
         Me.Label254.Name = "Label254"
         Me.Label254.Size = New System.Drawing.Size(100, 20)
         Me.Label254.Text = "Label254"
@@ -3189,7 +3413,7 @@ Partial Class Form6
         '
         'Label255
         '
-        Me.Label255.Location = New System.Drawing.Point(10, 2710)
+        Me.Label255.Location = New System.Drawing.Point(792, 85)
         Me.Label255.Name = "Label255"
         Me.Label255.Size = New System.Drawing.Size(100, 20)
         Me.Label255.Text = "Label255"
@@ -3197,7 +3421,7 @@ Partial Class Form6
         '
         'Label256
         '
-        Me.Label256.Location = New System.Drawing.Point(116, 2710)
+        Me.Label256.Location = New System.Drawing.Point(10, 111)
         Me.Label256.Name = "Label256"
         Me.Label256.Size = New System.Drawing.Size(100, 20)
         Me.Label256.Text = "Label256"
@@ -3205,7 +3429,7 @@ Partial Class Form6
         '
         'Label257
         '
-        Me.Label257.Location = New System.Drawing.Point(222, 2710)
+        Me.Label257.Location = New System.Drawing.Point(116, 111)
         Me.Label257.Name = "Label257"
         Me.Label257.Size = New System.Drawing.Size(100, 20)
         Me.Label257.Text = "Label257"
@@ -3213,14 +3437,14 @@ Partial Class Form6
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(328, 2710)
+        Me.TextBox35.Location = New System.Drawing.Point(222, 111)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(120, 20)
         Me.TextBox35.TabIndex = 179
         '
         'Label258
         '
-        Me.Label258.Location = New System.Drawing.Point(454, 2710)
+        Me.Label258.Location = New System.Drawing.Point(348, 111)
         Me.Label258.Name = "Label258"
         Me.Label258.Size = New System.Drawing.Size(100, 20)
         Me.Label258.Text = "Label258"
@@ -3228,35 +3452,35 @@ Partial Class Form6
         '
         'TextBox36
         '
-        Me.TextBox36.Location = New System.Drawing.Point(560, 2710)
+        Me.TextBox36.Location = New System.Drawing.Point(454, 111)
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New System.Drawing.Size(120, 20)
         Me.TextBox36.TabIndex = 181
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(686, 2710)
+        Me.TextBox37.Location = New System.Drawing.Point(580, 111)
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New System.Drawing.Size(120, 20)
         Me.TextBox37.TabIndex = 182
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(812, 2710)
+        Me.TextBox38.Location = New System.Drawing.Point(706, 111)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(120, 20)
         Me.TextBox38.TabIndex = 183
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(10, 2736)
+        Me.TextBox39.Location = New System.Drawing.Point(832, 111)
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(120, 20)
         Me.TextBox39.TabIndex = 184
         '
         'Label259
         '
-        Me.Label259.Location = New System.Drawing.Point(136, 2736)
+        Me.Label259.Location = New System.Drawing.Point(10, 137)
         Me.Label259.Name = "Label259"
         Me.Label259.Size = New System.Drawing.Size(100, 20)
         Me.Label259.Text = "Label259"
@@ -3264,14 +3488,14 @@ Partial Class Form6
         '
         'TextBox40
         '
-        Me.TextBox40.Location = New System.Drawing.Point(242, 2736)
+        Me.TextBox40.Location = New System.Drawing.Point(116, 137)
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.Size = New System.Drawing.Size(120, 20)
         Me.TextBox40.TabIndex = 186
         '
         'Label260
         '
-        Me.Label260.Location = New System.Drawing.Point(368, 2736)
+        Me.Label260.Location = New System.Drawing.Point(242, 137)
         Me.Label260.Name = "Label260"
         Me.Label260.Size = New System.Drawing.Size(100, 20)
         Me.Label260.Text = "Label260"
@@ -3279,7 +3503,7 @@ Partial Class Form6
         '
         'Label261
         '
-        Me.Label261.Location = New System.Drawing.Point(474, 2736)
+        Me.Label261.Location = New System.Drawing.Point(348, 137)
         Me.Label261.Name = "Label261"
         Me.Label261.Size = New System.Drawing.Size(100, 20)
         Me.Label261.Text = "Label261"
@@ -3287,7 +3511,7 @@ Partial Class Form6
         '
         'Label262
         '
-        Me.Label262.Location = New System.Drawing.Point(580, 2736)
+        Me.Label262.Location = New System.Drawing.Point(454, 137)
         Me.Label262.Name = "Label262"
         Me.Label262.Size = New System.Drawing.Size(100, 20)
         Me.Label262.Text = "Label262"
@@ -3295,7 +3519,7 @@ Partial Class Form6
         '
         'Label263
         '
-        Me.Label263.Location = New System.Drawing.Point(686, 2736)
+        Me.Label263.Location = New System.Drawing.Point(560, 137)
         Me.Label263.Name = "Label263"
         Me.Label263.Size = New System.Drawing.Size(100, 20)
         Me.Label263.Text = "Label263"
@@ -3303,7 +3527,7 @@ Partial Class Form6
         '
         'Label264
         '
-        Me.Label264.Location = New System.Drawing.Point(792, 2736)
+        Me.Label264.Location = New System.Drawing.Point(666, 137)
         Me.Label264.Name = "Label264"
         Me.Label264.Size = New System.Drawing.Size(100, 20)
         Me.Label264.Text = "Label264"
@@ -3311,7 +3535,7 @@ Partial Class Form6
         '
         'Label265
         '
-        Me.Label265.Location = New System.Drawing.Point(10, 2762)
+        Me.Label265.Location = New System.Drawing.Point(772, 137)
         Me.Label265.Name = "Label265"
         Me.Label265.Size = New System.Drawing.Size(100, 20)
         Me.Label265.Text = "Label265"
@@ -3319,7 +3543,7 @@ Partial Class Form6
         '
         'Label266
         '
-        Me.Label266.Location = New System.Drawing.Point(116, 2762)
+        Me.Label266.Location = New System.Drawing.Point(10, 163)
         Me.Label266.Name = "Label266"
         Me.Label266.Size = New System.Drawing.Size(100, 20)
         Me.Label266.Text = "Label266"
@@ -3377,7 +3601,7 @@ Partial Class Form6
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView3Column1, Me.DataGridView3Column2})
-        Me.DataGridView3.Location = New System.Drawing.Point(222, 2762)
+        Me.DataGridView3.Location = New System.Drawing.Point(10, 607)
         Me.DataGridView3.Name = "DataGridView3"
         Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView3.TabIndex = 199
@@ -3387,7 +3611,7 @@ Partial Class Form6
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView4Column1, Me.DataGridView4Column2})
-        Me.DataGridView4.Location = New System.Drawing.Point(10, 2918)
+        Me.DataGridView4.Location = New System.Drawing.Point(436, 607)
         Me.DataGridView4.Name = "DataGridView4"
         Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView4.TabIndex = 200
@@ -3406,7 +3630,7 @@ Partial Class Form6
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(436, 2918)
+        Me.Label9.Location = New System.Drawing.Point(862, 607)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
         Me.Label9.Text = "Label9"
@@ -3414,7 +3638,7 @@ Partial Class Form6
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(542, 2918)
+        Me.Label10.Location = New System.Drawing.Point(10, 763)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(100, 20)
         Me.Label10.Text = "Label10"
@@ -3422,7 +3646,7 @@ Partial Class Form6
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(648, 2918)
+        Me.Label11.Location = New System.Drawing.Point(116, 763)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
         Me.Label11.Text = "Label11"
@@ -3430,7 +3654,7 @@ Partial Class Form6
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(754, 2918)
+        Me.Label12.Location = New System.Drawing.Point(222, 763)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(100, 20)
         Me.Label12.Text = "Label12"
@@ -3438,7 +3662,7 @@ Partial Class Form6
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(860, 2918)
+        Me.Label13.Location = New System.Drawing.Point(328, 763)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Text = "Label13"
@@ -3446,7 +3670,7 @@ Partial Class Form6
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(10, 3074)
+        Me.Label14.Location = New System.Drawing.Point(434, 763)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
@@ -3454,7 +3678,7 @@ Partial Class Form6
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(116, 3074)
+        Me.Label15.Location = New System.Drawing.Point(540, 763)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
         Me.Label15.Text = "Label15"
@@ -3462,7 +3686,7 @@ Partial Class Form6
         '
         'Label155
         '
-        Me.Label155.Location = New System.Drawing.Point(222, 3074)
+        Me.Label155.Location = New System.Drawing.Point(116, 163)
         Me.Label155.Name = "Label155"
         Me.Label155.Size = New System.Drawing.Size(100, 20)
         Me.Label155.Text = "Label155"
@@ -3470,7 +3694,7 @@ Partial Class Form6
         '
         'Label156
         '
-        Me.Label156.Location = New System.Drawing.Point(328, 3074)
+        Me.Label156.Location = New System.Drawing.Point(222, 163)
         Me.Label156.Name = "Label156"
         Me.Label156.Size = New System.Drawing.Size(100, 20)
         Me.Label156.Text = "Label156"
@@ -3478,7 +3702,7 @@ Partial Class Form6
         '
         'Label157
         '
-        Me.Label157.Location = New System.Drawing.Point(434, 3074)
+        Me.Label157.Location = New System.Drawing.Point(328, 163)
         Me.Label157.Name = "Label157"
         Me.Label157.Size = New System.Drawing.Size(100, 20)
         Me.Label157.Text = "Label157"
@@ -3486,7 +3710,7 @@ Partial Class Form6
         '
         'Label158
         '
-        Me.Label158.Location = New System.Drawing.Point(540, 3074)
+        Me.Label158.Location = New System.Drawing.Point(434, 163)
         Me.Label158.Name = "Label158"
         Me.Label158.Size = New System.Drawing.Size(100, 20)
         Me.Label158.Text = "Label158"
@@ -3494,7 +3718,7 @@ Partial Class Form6
         '
         'Label159
         '
-        Me.Label159.Location = New System.Drawing.Point(646, 3074)
+        Me.Label159.Location = New System.Drawing.Point(540, 163)
         Me.Label159.Name = "Label159"
         Me.Label159.Size = New System.Drawing.Size(100, 20)
         Me.Label159.Text = "Label159"
@@ -3502,7 +3726,7 @@ Partial Class Form6
         '
         'Label160
         '
-        Me.Label160.Location = New System.Drawing.Point(752, 3074)
+        Me.Label160.Location = New System.Drawing.Point(646, 163)
         Me.Label160.Name = "Label160"
         Me.Label160.Size = New System.Drawing.Size(100, 20)
         Me.Label160.Text = "Label160"
@@ -3510,7 +3734,7 @@ Partial Class Form6
         '
         'Label161
         '
-        Me.Label161.Location = New System.Drawing.Point(858, 3074)
+        Me.Label161.Location = New System.Drawing.Point(752, 163)
         Me.Label161.Name = "Label161"
         Me.Label161.Size = New System.Drawing.Size(100, 20)
         Me.Label161.Text = "Label161"
@@ -3518,7 +3742,7 @@ Partial Class Form6
         '
         'Label163
         '
-        Me.Label163.Location = New System.Drawing.Point(10, 3100)
+        Me.Label163.Location = New System.Drawing.Point(858, 163)
         Me.Label163.Name = "Label163"
         Me.Label163.Size = New System.Drawing.Size(100, 20)
         Me.Label163.Text = "Label163"
@@ -3526,7 +3750,7 @@ Partial Class Form6
         '
         'Label164
         '
-        Me.Label164.Location = New System.Drawing.Point(116, 3100)
+        Me.Label164.Location = New System.Drawing.Point(10, 189)
         Me.Label164.Name = "Label164"
         Me.Label164.Size = New System.Drawing.Size(100, 20)
         Me.Label164.Text = "Label164"
@@ -3534,7 +3758,7 @@ Partial Class Form6
         '
         'Label165
         '
-        Me.Label165.Location = New System.Drawing.Point(222, 3100)
+        Me.Label165.Location = New System.Drawing.Point(116, 189)
         Me.Label165.Name = "Label165"
         Me.Label165.Size = New System.Drawing.Size(100, 20)
         Me.Label165.Text = "Label165"
@@ -3542,7 +3766,7 @@ Partial Class Form6
         '
         'Label166
         '
-        Me.Label166.Location = New System.Drawing.Point(328, 3100)
+        Me.Label166.Location = New System.Drawing.Point(222, 189)
         Me.Label166.Name = "Label166"
         Me.Label166.Size = New System.Drawing.Size(100, 20)
         Me.Label166.Text = "Label166"
@@ -3550,7 +3774,7 @@ Partial Class Form6
         '
         'Label167
         '
-        Me.Label167.Location = New System.Drawing.Point(434, 3100)
+        Me.Label167.Location = New System.Drawing.Point(328, 189)
         Me.Label167.Name = "Label167"
         Me.Label167.Size = New System.Drawing.Size(100, 20)
         Me.Label167.Text = "Label167"
@@ -3558,7 +3782,7 @@ Partial Class Form6
         '
         'Label168
         '
-        Me.Label168.Location = New System.Drawing.Point(540, 3100)
+        Me.Label168.Location = New System.Drawing.Point(434, 189)
         Me.Label168.Name = "Label168"
         Me.Label168.Size = New System.Drawing.Size(100, 20)
         Me.Label168.Text = "Label168"
@@ -3566,7 +3790,7 @@ Partial Class Form6
         '
         'Label169
         '
-        Me.Label169.Location = New System.Drawing.Point(646, 3100)
+        Me.Label169.Location = New System.Drawing.Point(540, 189)
         Me.Label169.Name = "Label169"
         Me.Label169.Size = New System.Drawing.Size(100, 20)
         Me.Label169.Text = "Label169"
@@ -3574,7 +3798,7 @@ Partial Class Form6
         '
         'Label170
         '
-        Me.Label170.Location = New System.Drawing.Point(752, 3100)
+        Me.Label170.Location = New System.Drawing.Point(646, 189)
         Me.Label170.Name = "Label170"
         Me.Label170.Size = New System.Drawing.Size(100, 20)
         Me.Label170.Text = "Label170"
@@ -3582,7 +3806,7 @@ Partial Class Form6
         '
         'Label171
         '
-        Me.Label171.Location = New System.Drawing.Point(858, 3100)
+        Me.Label171.Location = New System.Drawing.Point(752, 189)
         Me.Label171.Name = "Label171"
         Me.Label171.Size = New System.Drawing.Size(100, 20)
         Me.Label171.Text = "Label171"
@@ -3590,7 +3814,7 @@ Partial Class Form6
         '
         'Label172
         '
-        Me.Label172.Location = New System.Drawing.Point(10, 3126)
+        Me.Label172.Location = New System.Drawing.Point(858, 189)
         Me.Label172.Name = "Label172"
         Me.Label172.Size = New System.Drawing.Size(100, 20)
         Me.Label172.Text = "Label172"
@@ -3598,7 +3822,7 @@ Partial Class Form6
         '
         'Label173
         '
-        Me.Label173.Location = New System.Drawing.Point(116, 3126)
+        Me.Label173.Location = New System.Drawing.Point(10, 215)
         Me.Label173.Name = "Label173"
         Me.Label173.Size = New System.Drawing.Size(100, 20)
         Me.Label173.Text = "Label173"
@@ -3606,7 +3830,7 @@ Partial Class Form6
         '
         'Label174
         '
-        Me.Label174.Location = New System.Drawing.Point(222, 3126)
+        Me.Label174.Location = New System.Drawing.Point(116, 215)
         Me.Label174.Name = "Label174"
         Me.Label174.Size = New System.Drawing.Size(100, 20)
         Me.Label174.Text = "Label174"
@@ -3614,7 +3838,7 @@ Partial Class Form6
         '
         'Label175
         '
-        Me.Label175.Location = New System.Drawing.Point(328, 3126)
+        Me.Label175.Location = New System.Drawing.Point(222, 215)
         Me.Label175.Name = "Label175"
         Me.Label175.Size = New System.Drawing.Size(100, 20)
         Me.Label175.Text = "Label175"
@@ -3622,7 +3846,7 @@ Partial Class Form6
         '
         'Label176
         '
-        Me.Label176.Location = New System.Drawing.Point(434, 3126)
+        Me.Label176.Location = New System.Drawing.Point(328, 215)
         Me.Label176.Name = "Label176"
         Me.Label176.Size = New System.Drawing.Size(100, 20)
         Me.Label176.Text = "Label176"
@@ -3630,7 +3854,7 @@ Partial Class Form6
         '
         'Label177
         '
-        Me.Label177.Location = New System.Drawing.Point(540, 3126)
+        Me.Label177.Location = New System.Drawing.Point(434, 215)
         Me.Label177.Name = "Label177"
         Me.Label177.Size = New System.Drawing.Size(100, 20)
         Me.Label177.Text = "Label177"
@@ -3638,7 +3862,7 @@ Partial Class Form6
         '
         'Label178
         '
-        Me.Label178.Location = New System.Drawing.Point(646, 3126)
+        Me.Label178.Location = New System.Drawing.Point(540, 215)
         Me.Label178.Name = "Label178"
         Me.Label178.Size = New System.Drawing.Size(100, 20)
         Me.Label178.Text = "Label178"
@@ -3646,7 +3870,7 @@ Partial Class Form6
         '
         'Label179
         '
-        Me.Label179.Location = New System.Drawing.Point(752, 3126)
+        Me.Label179.Location = New System.Drawing.Point(646, 215)
         Me.Label179.Name = "Label179"
         Me.Label179.Size = New System.Drawing.Size(100, 20)
         Me.Label179.Text = "Label179"
@@ -3654,7 +3878,7 @@ Partial Class Form6
         '
         'Label180
         '
-        Me.Label180.Location = New System.Drawing.Point(858, 3126)
+        Me.Label180.Location = New System.Drawing.Point(752, 215)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(100, 20)
         Me.Label180.Text = "Label180"
@@ -3662,7 +3886,7 @@ Partial Class Form6
         '
         'Label181
         '
-        Me.Label181.Location = New System.Drawing.Point(10, 3152)
+        Me.Label181.Location = New System.Drawing.Point(858, 215)
         Me.Label181.Name = "Label181"
         Me.Label181.Size = New System.Drawing.Size(100, 20)
         Me.Label181.Text = "Label181"
@@ -3670,7 +3894,7 @@ Partial Class Form6
         '
         'Label182
         '
-        Me.Label182.Location = New System.Drawing.Point(116, 3152)
+        Me.Label182.Location = New System.Drawing.Point(10, 241)
         Me.Label182.Name = "Label182"
         Me.Label182.Size = New System.Drawing.Size(100, 20)
         Me.Label182.Text = "Label182"
@@ -3678,7 +3902,7 @@ Partial Class Form6
         '
         'Label184
         '
-        Me.Label184.Location = New System.Drawing.Point(222, 3152)
+        Me.Label184.Location = New System.Drawing.Point(116, 241)
         Me.Label184.Name = "Label184"
         Me.Label184.Size = New System.Drawing.Size(100, 20)
         Me.Label184.Text = "Label184"
@@ -3686,7 +3910,7 @@ Partial Class Form6
         '
         'Label185
         '
-        Me.Label185.Location = New System.Drawing.Point(328, 3152)
+        Me.Label185.Location = New System.Drawing.Point(222, 241)
         Me.Label185.Name = "Label185"
         Me.Label185.Size = New System.Drawing.Size(100, 20)
         Me.Label185.Text = "Label185"
@@ -3694,7 +3918,7 @@ Partial Class Form6
         '
         'Label186
         '
-        Me.Label186.Location = New System.Drawing.Point(434, 3152)
+        Me.Label186.Location = New System.Drawing.Point(328, 241)
         Me.Label186.Name = "Label186"
         Me.Label186.Size = New System.Drawing.Size(100, 20)
         Me.Label186.Text = "Label186"
@@ -3702,7 +3926,7 @@ Partial Class Form6
         '
         'Label187
         '
-        Me.Label187.Location = New System.Drawing.Point(540, 3152)
+        Me.Label187.Location = New System.Drawing.Point(434, 241)
         Me.Label187.Name = "Label187"
         Me.Label187.Size = New System.Drawing.Size(100, 20)
         Me.Label187.Text = "Label187"
@@ -3710,7 +3934,7 @@ Partial Class Form6
         '
         'Label188
         '
-        Me.Label188.Location = New System.Drawing.Point(646, 3152)
+        Me.Label188.Location = New System.Drawing.Point(540, 241)
         Me.Label188.Name = "Label188"
         Me.Label188.Size = New System.Drawing.Size(100, 20)
         Me.Label188.Text = "Label188"
@@ -3718,7 +3942,7 @@ Partial Class Form6
         '
         'Label189
         '
-        Me.Label189.Location = New System.Drawing.Point(752, 3152)
+        Me.Label189.Location = New System.Drawing.Point(646, 241)
         Me.Label189.Name = "Label189"
         Me.Label189.Size = New System.Drawing.Size(100, 20)
         Me.Label189.Text = "Label189"
@@ -3726,7 +3950,7 @@ Partial Class Form6
         '
         'Label190
         '
-        Me.Label190.Location = New System.Drawing.Point(858, 3152)
+        Me.Label190.Location = New System.Drawing.Point(752, 241)
         Me.Label190.Name = "Label190"
         Me.Label190.Size = New System.Drawing.Size(100, 20)
         Me.Label190.Text = "Label190"
@@ -3734,7 +3958,7 @@ Partial Class Form6
         '
         'Label191
         '
-        Me.Label191.Location = New System.Drawing.Point(10, 3178)
+        Me.Label191.Location = New System.Drawing.Point(858, 241)
         Me.Label191.Name = "Label191"
         Me.Label191.Size = New System.Drawing.Size(100, 20)
         Me.Label191.Text = "Label191"
@@ -3742,7 +3966,7 @@ Partial Class Form6
         '
         'Label192
         '
-        Me.Label192.Location = New System.Drawing.Point(116, 3178)
+        Me.Label192.Location = New System.Drawing.Point(10, 267)
         Me.Label192.Name = "Label192"
         Me.Label192.Size = New System.Drawing.Size(100, 20)
         Me.Label192.Text = "Label192"
@@ -3750,7 +3974,7 @@ Partial Class Form6
         '
         'Label193
         '
-        Me.Label193.Location = New System.Drawing.Point(222, 3178)
+        Me.Label193.Location = New System.Drawing.Point(116, 267)
         Me.Label193.Name = "Label193"
         Me.Label193.Size = New System.Drawing.Size(100, 20)
         Me.Label193.Text = "Label193"
@@ -3758,7 +3982,7 @@ Partial Class Form6
         '
         'Label194
         '
-        Me.Label194.Location = New System.Drawing.Point(328, 3178)
+        Me.Label194.Location = New System.Drawing.Point(222, 267)
         Me.Label194.Name = "Label194"
         Me.Label194.Size = New System.Drawing.Size(100, 20)
         Me.Label194.Text = "Label194"
@@ -3766,7 +3990,7 @@ Partial Class Form6
         '
         'Label195
         '
-        Me.Label195.Location = New System.Drawing.Point(434, 3178)
+        Me.Label195.Location = New System.Drawing.Point(328, 267)
         Me.Label195.Name = "Label195"
         Me.Label195.Size = New System.Drawing.Size(100, 20)
         Me.Label195.Text = "Label195"
@@ -3774,7 +3998,7 @@ Partial Class Form6
         '
         'Label196
         '
-        Me.Label196.Location = New System.Drawing.Point(540, 3178)
+        Me.Label196.Location = New System.Drawing.Point(434, 267)
         Me.Label196.Name = "Label196"
         Me.Label196.Size = New System.Drawing.Size(100, 20)
         Me.Label196.Text = "Label196"
@@ -3782,7 +4006,7 @@ Partial Class Form6
         '
         'Label197
         '
-        Me.Label197.Location = New System.Drawing.Point(646, 3178)
+        Me.Label197.Location = New System.Drawing.Point(540, 267)
         Me.Label197.Name = "Label197"
         Me.Label197.Size = New System.Drawing.Size(100, 20)
         Me.Label197.Text = "Label197"
@@ -3790,7 +4014,7 @@ Partial Class Form6
         '
         'Label198
         '
-        Me.Label198.Location = New System.Drawing.Point(752, 3178)
+        Me.Label198.Location = New System.Drawing.Point(646, 267)
         Me.Label198.Name = "Label198"
         Me.Label198.Size = New System.Drawing.Size(100, 20)
         Me.Label198.Text = "Label198"
@@ -3798,7 +4022,7 @@ Partial Class Form6
         '
         'Label199
         '
-        Me.Label199.Location = New System.Drawing.Point(858, 3178)
+        Me.Label199.Location = New System.Drawing.Point(752, 267)
         Me.Label199.Name = "Label199"
         Me.Label199.Size = New System.Drawing.Size(100, 20)
         Me.Label199.Text = "Label199"
@@ -3806,7 +4030,7 @@ Partial Class Form6
         '
         'Label200
         '
-        Me.Label200.Location = New System.Drawing.Point(10, 3204)
+        Me.Label200.Location = New System.Drawing.Point(858, 267)
         Me.Label200.Name = "Label200"
         Me.Label200.Size = New System.Drawing.Size(100, 20)
         Me.Label200.Text = "Label200"
@@ -3814,7 +4038,7 @@ Partial Class Form6
         '
         'Label201
         '
-        Me.Label201.Location = New System.Drawing.Point(116, 3204)
+        Me.Label201.Location = New System.Drawing.Point(10, 293)
         Me.Label201.Name = "Label201"
         Me.Label201.Size = New System.Drawing.Size(100, 20)
         Me.Label201.Text = "Label201"
@@ -3822,7 +4046,7 @@ Partial Class Form6
         '
         'Label202
         '
-        Me.Label202.Location = New System.Drawing.Point(222, 3204)
+        Me.Label202.Location = New System.Drawing.Point(116, 293)
         Me.Label202.Name = "Label202"
         Me.Label202.Size = New System.Drawing.Size(100, 20)
         Me.Label202.Text = "Label202"
@@ -3830,7 +4054,7 @@ Partial Class Form6
         '
         'Label203
         '
-        Me.Label203.Location = New System.Drawing.Point(328, 3204)
+        Me.Label203.Location = New System.Drawing.Point(222, 293)
         Me.Label203.Name = "Label203"
         Me.Label203.Size = New System.Drawing.Size(100, 20)
         Me.Label203.Text = "Label203"
@@ -3838,7 +4062,7 @@ Partial Class Form6
         '
         'Label227
         '
-        Me.Label227.Location = New System.Drawing.Point(434, 3204)
+        Me.Label227.Location = New System.Drawing.Point(646, 763)
         Me.Label227.Name = "Label227"
         Me.Label227.Size = New System.Drawing.Size(100, 20)
         Me.Label227.Text = "Label227"
@@ -3846,7 +4070,7 @@ Partial Class Form6
         '
         'Label228
         '
-        Me.Label228.Location = New System.Drawing.Point(540, 3204)
+        Me.Label228.Location = New System.Drawing.Point(752, 763)
         Me.Label228.Name = "Label228"
         Me.Label228.Size = New System.Drawing.Size(100, 20)
         Me.Label228.Text = "Label228"
@@ -3854,7 +4078,7 @@ Partial Class Form6
         '
         'Label229
         '
-        Me.Label229.Location = New System.Drawing.Point(646, 3204)
+        Me.Label229.Location = New System.Drawing.Point(858, 763)
         Me.Label229.Name = "Label229"
         Me.Label229.Size = New System.Drawing.Size(100, 20)
         Me.Label229.Text = "Label229"
@@ -3862,7 +4086,7 @@ Partial Class Form6
         '
         'Label230
         '
-        Me.Label230.Location = New System.Drawing.Point(752, 3204)
+        Me.Label230.Location = New System.Drawing.Point(10, 789)
         Me.Label230.Name = "Label230"
         Me.Label230.Size = New System.Drawing.Size(100, 20)
         Me.Label230.Text = "Label230"
@@ -3870,7 +4094,7 @@ Partial Class Form6
         '
         'Label231
         '
-        Me.Label231.Location = New System.Drawing.Point(858, 3204)
+        Me.Label231.Location = New System.Drawing.Point(518, 1616)
         Me.Label231.Name = "Label231"
         Me.Label231.Size = New System.Drawing.Size(100, 20)
         Me.Label231.Text = "Label231"
@@ -3878,7 +4102,7 @@ Partial Class Form6
         '
         'Label232
         '
-        Me.Label232.Location = New System.Drawing.Point(10, 3230)
+        Me.Label232.Location = New System.Drawing.Point(624, 1616)
         Me.Label232.Name = "Label232"
         Me.Label232.Size = New System.Drawing.Size(100, 20)
         Me.Label232.Text = "Label232"
@@ -5749,109 +5973,13 @@ Partial Class Form6
         Me.Controls.Add(Me.Soru)
         Me.Controls.Add(Me.Label232)
         Me.Controls.Add(Me.Label231)
-        Me.Controls.Add(Me.Label230)
-        Me.Controls.Add(Me.Label229)
-        Me.Controls.Add(Me.Label228)
-        Me.Controls.Add(Me.Label227)
-        Me.Controls.Add(Me.Label203)
-        Me.Controls.Add(Me.Label202)
-        Me.Controls.Add(Me.Label201)
-        Me.Controls.Add(Me.Label200)
-        Me.Controls.Add(Me.Label199)
-        Me.Controls.Add(Me.Label198)
-        Me.Controls.Add(Me.Label197)
-        Me.Controls.Add(Me.Label196)
-        Me.Controls.Add(Me.Label195)
-        Me.Controls.Add(Me.Label194)
-        Me.Controls.Add(Me.Label193)
-        Me.Controls.Add(Me.Label192)
-        Me.Controls.Add(Me.Label191)
-        Me.Controls.Add(Me.Label190)
-        Me.Controls.Add(Me.Label189)
-        Me.Controls.Add(Me.Label188)
-        Me.Controls.Add(Me.Label187)
-        Me.Controls.Add(Me.Label186)
-        Me.Controls.Add(Me.Label185)
-        Me.Controls.Add(Me.Label184)
-        Me.Controls.Add(Me.Label182)
-        Me.Controls.Add(Me.Label181)
-        Me.Controls.Add(Me.Label180)
-        Me.Controls.Add(Me.Label179)
-        Me.Controls.Add(Me.Label178)
-        Me.Controls.Add(Me.Label177)
-        Me.Controls.Add(Me.Label176)
-        Me.Controls.Add(Me.Label175)
-        Me.Controls.Add(Me.Label174)
-        Me.Controls.Add(Me.Label173)
-        Me.Controls.Add(Me.Label172)
-        Me.Controls.Add(Me.Label171)
-        Me.Controls.Add(Me.Label170)
-        Me.Controls.Add(Me.Label169)
-        Me.Controls.Add(Me.Label168)
-        Me.Controls.Add(Me.Label167)
-        Me.Controls.Add(Me.Label166)
-        Me.Controls.Add(Me.Label165)
-        Me.Controls.Add(Me.Label164)
-        Me.Controls.Add(Me.Label163)
-        Me.Controls.Add(Me.Label161)
-        Me.Controls.Add(Me.Label160)
-        Me.Controls.Add(Me.Label159)
-        Me.Controls.Add(Me.Label158)
-        Me.Controls.Add(Me.Label157)
-        Me.Controls.Add(Me.Label156)
-        Me.Controls.Add(Me.Label155)
-        Me.Controls.Add(Me.Label15)
-        Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.Label12)
-        Me.Controls.Add(Me.Label11)
-        Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Kapat)
-        Me.Controls.Add(Me.DataGridView4)
-        Me.Controls.Add(Me.DataGridView3)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Sag)
         Me.Controls.Add(Me.Baslik_Orta)
         Me.Controls.Add(Me.Basligimiz)
         Me.Controls.Add(Me.Alt_Sol)
-        Me.Controls.Add(Me.Label266)
-        Me.Controls.Add(Me.Label265)
-        Me.Controls.Add(Me.Label264)
-        Me.Controls.Add(Me.Label263)
-        Me.Controls.Add(Me.Label262)
-        Me.Controls.Add(Me.Label261)
-        Me.Controls.Add(Me.Label260)
-        Me.Controls.Add(Me.TextBox40)
-        Me.Controls.Add(Me.Label259)
-        Me.Controls.Add(Me.TextBox39)
-        Me.Controls.Add(Me.TextBox38)
-        Me.Controls.Add(Me.TextBox37)
-        Me.Controls.Add(Me.TextBox36)
-        Me.Controls.Add(Me.Label258)
-        Me.Controls.Add(Me.TextBox35)
-        Me.Controls.Add(Me.Label257)
-        Me.Controls.Add(Me.Label256)
-        Me.Controls.Add(Me.Label255)
-        Me.Controls.Add(Me.Label254)
-        Me.Controls.Add(Me.Label253)
-        Me.Controls.Add(Me.TextBox34)
-        Me.Controls.Add(Me.TextBox33)
-        Me.Controls.Add(Me.Label252)
-        Me.Controls.Add(Me.Label251)
-        Me.Controls.Add(Me.Label250)
-        Me.Controls.Add(Me.Label249)
-        Me.Controls.Add(Me.TextBox32)
-        Me.Controls.Add(Me.Label282)
-        Me.Controls.Add(Me.Label281)
-        Me.Controls.Add(Me.TextBox43)
-        Me.Controls.Add(Me.TextBox42)
-        Me.Controls.Add(Me.Label280)
-        Me.Controls.Add(Me.Label274)
-        Me.Controls.Add(Me.TextBox41)
         Me.Controls.Add(Me.Label268)
-        Me.Controls.Add(Me.Label267)
-        Me.Controls.Add(Me.Label248)
         Me.Controls.Add(Me.Panel22)
         Me.Controls.Add(Me.PictureBox79)
         Me.Controls.Add(Me.PictureBox78)
@@ -5861,8 +5989,6 @@ Partial Class Form6
         Me.Controls.Add(Me.PictureBox75)
         Me.Controls.Add(Me.PictureBox74)
         Me.Controls.Add(Me.PictureBox73)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.Label247)
         Me.Controls.Add(Me.SilinenOgretmenlerDataGridView)
         Me.Controls.Add(Me.SilinenOgrencilerDataGridView)
         Me.Controls.Add(Me.Label209)
@@ -5872,142 +5998,20 @@ Partial Class Form6
         Me.Controls.Add(Me.Label214)
         Me.Controls.Add(Me.Label213)
         Me.Controls.Add(Me.Label212)
-        Me.Controls.Add(Me.Label92)
-        Me.Controls.Add(Me.Label83)
-        Me.Controls.Add(Me.TextBox28)
-        Me.Controls.Add(Me.ComboBox6)
         Me.Controls.Add(Me.Panel13)
-        Me.Controls.Add(Me.Label82)
-        Me.Controls.Add(Me.Label81)
-        Me.Controls.Add(Me.ComboBox5)
-        Me.Controls.Add(Me.Label80)
-        Me.Controls.Add(Me.TextBox27)
         Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.DataGridView5)
-        Me.Controls.Add(Me.Label273)
-        Me.Controls.Add(Me.Label272)
         Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.TextBox26)
-        Me.Controls.Add(Me.Label270)
-        Me.Controls.Add(Me.Label269)
         Me.Controls.Add(Me.Panel15)
         Me.Controls.Add(Me.DataGridView6)
         Me.Controls.Add(Me.Label278)
         Me.Controls.Add(Me.TextBox25)
         Me.Controls.Add(Me.Label276)
         Me.Controls.Add(Me.Label275)
-        Me.Controls.Add(Me.TextBox16)
-        Me.Controls.Add(Me.TextBox20)
-        Me.Controls.Add(Me.TextBox19)
-        Me.Controls.Add(Me.Label104)
-        Me.Controls.Add(Me.Label103)
-        Me.Controls.Add(Me.Label102)
-        Me.Controls.Add(Me.Label101)
-        Me.Controls.Add(Me.Label100)
-        Me.Controls.Add(Me.Label99)
-        Me.Controls.Add(Me.Label105)
-        Me.Controls.Add(Me.DateTimePicker1)
-        Me.Controls.Add(Me.TextBox9)
-        Me.Controls.Add(Me.Label98)
-        Me.Controls.Add(Me.Label97)
-        Me.Controls.Add(Me.Label64)
-        Me.Controls.Add(Me.Label95)
-        Me.Controls.Add(Me.Label94)
-        Me.Controls.Add(Me.Label96)
-        Me.Controls.Add(Me.ComboBox4)
-        Me.Controls.Add(Me.ComboBox3)
-        Me.Controls.Add(Me.Label93)
-        Me.Controls.Add(Me.Label67)
-        Me.Controls.Add(Me.Label85)
-        Me.Controls.Add(Me.Label84)
-        Me.Controls.Add(Me.Label89)
-        Me.Controls.Add(Me.Label88)
-        Me.Controls.Add(Me.Label75)
-        Me.Controls.Add(Me.Label74)
-        Me.Controls.Add(Me.Label77)
-        Me.Controls.Add(Me.Label76)
-        Me.Controls.Add(Me.Label79)
-        Me.Controls.Add(Me.Label78)
-        Me.Controls.Add(Me.Label69)
-        Me.Controls.Add(Me.Label68)
-        Me.Controls.Add(Me.Label71)
-        Me.Controls.Add(Me.Label70)
-        Me.Controls.Add(Me.Label73)
-        Me.Controls.Add(Me.Label72)
-        Me.Controls.Add(Me.Label65)
-        Me.Controls.Add(Me.TextBox7)
-        Me.Controls.Add(Me.TextBox8)
         Me.Controls.Add(Me.MuhOgretmenUcretleriDataGridView)
         Me.Controls.Add(Me.MuhOgrenciDetayDataGridView)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label62)
-        Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.Label58)
-        Me.Controls.Add(Me.Label59)
-        Me.Controls.Add(Me.Label60)
-        Me.Controls.Add(Me.Label61)
         Me.Controls.Add(Me.BranslarDataGridView)
         Me.Controls.Add(Me.OgrenciSiniflariDataGridView)
         Me.Controls.Add(Me.SaatlerDataGridView)
-        Me.Controls.Add(Me.Label55)
-        Me.Controls.Add(Me.Label54)
-        Me.Controls.Add(Me.Label53)
-        Me.Controls.Add(Me.Label52)
-        Me.Controls.Add(Me.Label51)
-        Me.Controls.Add(Me.Label50)
-        Me.Controls.Add(Me.Label49)
-        Me.Controls.Add(Me.Label48)
-        Me.Controls.Add(Me.Label47)
-        Me.Controls.Add(Me.Label46)
-        Me.Controls.Add(Me.Label45)
-        Me.Controls.Add(Me.Label44)
-        Me.Controls.Add(Me.Label43)
-        Me.Controls.Add(Me.Label42)
-        Me.Controls.Add(Me.Label41)
-        Me.Controls.Add(Me.Label40)
-        Me.Controls.Add(Me.Label39)
-        Me.Controls.Add(Me.Label38)
-        Me.Controls.Add(Me.Label37)
-        Me.Controls.Add(Me.Label36)
-        Me.Controls.Add(Me.Label57)
-        Me.Controls.Add(Me.Label16)
-        Me.Controls.Add(Me.Label17)
-        Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.Label19)
-        Me.Controls.Add(Me.Label20)
-        Me.Controls.Add(Me.Label21)
-        Me.Controls.Add(Me.Label22)
-        Me.Controls.Add(Me.Label23)
-        Me.Controls.Add(Me.Label24)
-        Me.Controls.Add(Me.Label25)
-        Me.Controls.Add(Me.Label26)
-        Me.Controls.Add(Me.Label27)
-        Me.Controls.Add(Me.Label28)
-        Me.Controls.Add(Me.Label29)
-        Me.Controls.Add(Me.Label30)
-        Me.Controls.Add(Me.Label31)
-        Me.Controls.Add(Me.Label32)
-        Me.Controls.Add(Me.Label33)
-        Me.Controls.Add(Me.Label34)
-        Me.Controls.Add(Me.Label35)
-        Me.Controls.Add(Me.Label56)
-        Me.Controls.Add(Me.DataGridView1)
-        Me.Controls.Add(Me.TextBox4)
-        Me.Controls.Add(Me.TextBox5)
-        Me.Controls.Add(Me.TextBox6)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.OgretmenlerDataGridView)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.NumericUpDown2)
-        Me.Controls.Add(Me.NumericUpDown1)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.TextBox2)
-        Me.Controls.Add(Me.TextBox3)
-        Me.Controls.Add(Me.TabPage2)
-        Me.Controls.Add(Me.TabPage1)
         Me.Controls.Add(Me.TabControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form6"

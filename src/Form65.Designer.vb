@@ -1078,21 +1078,23 @@ Partial Class Form65
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(754, 1290)
+        Me.BeklePanel.Controls.Add(Me.BekleResmi)
+        Me.BeklePanel.Location = New System.Drawing.Point(10, 1396)
         Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
+        Me.BeklePanel.Visible = False
         Me.BeklePanel.TabIndex = 73
         '
         'BekleResmi
         '
-        Me.BekleResmi.Location = New System.Drawing.Point(960, 1290)
+        Me.BekleResmi.Location = New System.Drawing.Point(10, 6)
         Me.BekleResmi.Name = "BekleResmi"
         Me.BekleResmi.Size = New System.Drawing.Size(24, 24)
         Me.BekleResmi.TabIndex = 74
         '
         'Panel32
         '
-        Me.Panel32.Location = New System.Drawing.Point(10, 1396)
+        Me.Panel32.Location = New System.Drawing.Point(456, 1396)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.Size = New System.Drawing.Size(200, 100)
         Me.Panel32.TabIndex = 75
@@ -1442,7 +1444,6 @@ Partial Class Form65
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
         Me.Controls.Add(Me.Panel32)
-        Me.Controls.Add(Me.BekleResmi)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Panel3)

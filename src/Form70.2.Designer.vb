@@ -611,14 +611,17 @@ Partial Class Form70
         '
         'BeklePanel
         '
+        Me.BeklePanel.Controls.Add(Me.y1)
+        Me.BeklePanel.Controls.Add(Me.BekleResmi)
         Me.BeklePanel.Location = New System.Drawing.Point(10, 770)
         Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
+        Me.BeklePanel.Visible = False
         Me.BeklePanel.TabIndex = 29
         '
         'y1
         '
-        Me.y1.Location = New System.Drawing.Point(216, 770)
+        Me.y1.Location = New System.Drawing.Point(10, 6)
         Me.y1.Name = "y1"
         Me.y1.Size = New System.Drawing.Size(100, 20)
         Me.y1.Text = "y1"
@@ -626,7 +629,7 @@ Partial Class Form70
         '
         'BekleResmi
         '
-        Me.BekleResmi.Location = New System.Drawing.Point(322, 770)
+        Me.BekleResmi.Location = New System.Drawing.Point(116, 6)
         Me.BekleResmi.Name = "BekleResmi"
         Me.BekleResmi.Size = New System.Drawing.Size(24, 24)
         Me.BekleResmi.TabIndex = 31
@@ -931,8 +934,6 @@ Partial Class Form70
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
-        Me.Controls.Add(Me.BekleResmi)
-        Me.Controls.Add(Me.y1)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label13)

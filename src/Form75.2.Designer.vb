@@ -748,6 +748,7 @@ Partial Class Form75
         Me.Panel5.Location = New System.Drawing.Point(10, 952)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(200, 100)
+        Me.Panel5.Visible = False
         Me.Panel5.TabIndex = 41
         '
         'DataGridView4

@@ -1029,14 +1029,15 @@ Partial Class Form76
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(642, 982)
+        Me.BeklePanel.Controls.Add(Me.BekleResmi)
+        Me.BeklePanel.Location = New System.Drawing.Point(10, 1138)
         Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
         Me.BeklePanel.TabIndex = 72
         '
         'BekleResmi
         '
-        Me.BekleResmi.Location = New System.Drawing.Point(848, 982)
+        Me.BekleResmi.Location = New System.Drawing.Point(10, 6)
         Me.BekleResmi.Name = "BekleResmi"
         Me.BekleResmi.Size = New System.Drawing.Size(24, 24)
         Me.BekleResmi.TabIndex = 73
@@ -1048,7 +1049,7 @@ Partial Class Form76
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrtKod, Me.OgrtmnAdi})
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
-        Me.BilgilerDataGridView.Location = New System.Drawing.Point(10, 1138)
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(456, 1138)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BilgilerDataGridView.TabIndex = 74
@@ -1064,7 +1065,7 @@ Partial Class Form76
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Tarih, Me.Brans, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn1})
-        Me.DataGridView4.Location = New System.Drawing.Point(436, 1138)
+        Me.DataGridView4.Location = New System.Drawing.Point(10, 1294)
         Me.DataGridView4.Name = "DataGridView4"
         Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView4.TabIndex = 75
@@ -1077,7 +1078,7 @@ Partial Class Form76
         '
         'TelnoTextBox
         '
-        Me.TelnoTextBox.Location = New System.Drawing.Point(862, 1138)
+        Me.TelnoTextBox.Location = New System.Drawing.Point(436, 1294)
         Me.TelnoTextBox.Name = "TelnoTextBox"
         Me.TelnoTextBox.Size = New System.Drawing.Size(120, 20)
         Me.TelnoTextBox.TabIndex = 76
@@ -1459,7 +1460,6 @@ Partial Class Form76
         Me.Controls.Add(Me.TelnoTextBox)
         Me.Controls.Add(Me.DataGridView4)
         Me.Controls.Add(Me.BilgilerDataGridView)
-        Me.Controls.Add(Me.BekleResmi)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.OgretmenTelDataGridView)

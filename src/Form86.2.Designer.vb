@@ -344,6 +344,7 @@ Partial Class Form86
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(200, 100)
         Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Visible = False
         Me.GroupBox1.TabIndex = 13
         '
         'DigerGelirlerDataGridView
@@ -750,14 +751,17 @@ Partial Class Form86
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(640, 903)
+        Me.BeklePanel.Controls.Add(Me.y1)
+        Me.BeklePanel.Controls.Add(Me.BekleResmi)
+        Me.BeklePanel.Location = New System.Drawing.Point(10, 1009)
         Me.BeklePanel.Name = "BeklePanel"
-        Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
+        Me.BeklePanel.Visible = False
         Me.BeklePanel.TabIndex = 63
         '
         'y1
         '
-        Me.y1.Location = New System.Drawing.Point(846, 903)
+        Me.y1.Location = New System.Drawing.Point(10, 6)
         Me.y1.Name = "y1"
         Me.y1.Size = New System.Drawing.Size(100, 20)
         Me.y1.Text = "y1"
@@ -765,28 +769,29 @@ Partial Class Form86
         '
         'BekleResmi
         '
-        Me.BekleResmi.Location = New System.Drawing.Point(952, 903)
+        Me.BekleResmi.Location = New System.Drawing.Point(116, 6)
         Me.BekleResmi.Name = "BekleResmi"
         Me.BekleResmi.Size = New System.Drawing.Size(24, 24)
         Me.BekleResmi.TabIndex = 65
         '
         'Panel32
         '
-        Me.Panel32.Location = New System.Drawing.Point(10, 1009)
+        Me.Panel32.Location = New System.Drawing.Point(456, 1009)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.Size = New System.Drawing.Size(200, 100)
         Me.Panel32.TabIndex = 66
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(216, 1009)
+        Me.Panel2.Location = New System.Drawing.Point(662, 1009)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
+        Me.Panel2.Visible = False
         Me.Panel2.TabIndex = 67
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(422, 1009)
+        Me.Label14.Location = New System.Drawing.Point(868, 1009)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
@@ -794,7 +799,7 @@ Partial Class Form86
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(528, 1009)
+        Me.CheckBox2.Location = New System.Drawing.Point(10, 1115)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox2.Text = "CheckBox2"
@@ -802,7 +807,7 @@ Partial Class Form86
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(644, 1009)
+        Me.Label19.Location = New System.Drawing.Point(126, 1115)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
         Me.Label19.Text = "Label19"
@@ -824,7 +829,7 @@ Partial Class Form86
         Me.MuhMakbuzTakipDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhMakbuzTakipDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
         Me.MuhMakbuzTakipDataGridView.DataSource = Me.MuhMakbuzTakipBindingSource
-        Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(10, 1115)
+        Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(232, 1115)
         Me.MuhMakbuzTakipDataGridView.Name = "MuhMakbuzTakipDataGridView"
         Me.MuhMakbuzTakipDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhMakbuzTakipDataGridView.TabIndex = 71
@@ -858,7 +863,7 @@ Partial Class Form86
         '
         'Label62
         '
-        Me.Label62.Location = New System.Drawing.Point(436, 1115)
+        Me.Label62.Location = New System.Drawing.Point(658, 1115)
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(100, 20)
         Me.Label62.Text = "Label62"
@@ -1059,8 +1064,6 @@ Partial Class Form86
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel32)
-        Me.Controls.Add(Me.BekleResmi)
-        Me.Controls.Add(Me.y1)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label18)

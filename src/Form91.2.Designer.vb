@@ -957,6 +957,7 @@ Partial Class Form91
         Me.BeklePanel.Location = New System.Drawing.Point(126, 955)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
+        Me.BeklePanel.Visible = False
         Me.BeklePanel.TabIndex = 84
         '
         'Label33
