@@ -481,9 +481,7 @@ Partial Class Form1
         'MuhOgretmenUcretleriDataGridView
         '
         Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
-        Me.MuhOgretmenUcretleriDataGridView.AutoGenerateColumns = False
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhOgretmenUcretleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn459, Me.DataGridViewTextBoxColumn460, Me.DataGridViewTextBoxColumn461})
         Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
         Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 40)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
@@ -501,7 +499,6 @@ Partial Class Form1
         '
         'MuhDersOgretmenDataGridView
         '
-        Me.MuhDersOgretmenDataGridView.AllowUserToAddRows = False
         Me.MuhDersOgretmenDataGridView.AutoGenerateColumns = False
         Me.MuhDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn462, Me.DataGridViewTextBoxColumn463, Me.DataGridViewTextBoxColumn464, Me.DataGridViewTextBoxColumn465, Me.DataGridViewTextBoxColumn466, Me.DataGridViewTextBoxColumn467, Me.DataGridViewTextBoxColumn468, Me.DataGridViewTextBoxColumn469, Me.DataGridViewTextBoxColumn470, Me.DataGridViewTextBoxColumn471})
@@ -543,10 +540,7 @@ Partial Class Form1
         '
         'MuhDersOgrenciDataGridView
         '
-        Me.MuhDersOgrenciDataGridView.AllowUserToAddRows = False
-        Me.MuhDersOgrenciDataGridView.AutoGenerateColumns = False
         Me.MuhDersOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhDersOgrenciDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn472, Me.DataGridViewTextBoxColumn473, Me.DataGridViewTextBoxColumn474, Me.DataGridViewTextBoxColumn475, Me.DataGridViewTextBoxColumn476, Me.DataGridViewTextBoxColumn477, Me.DataGridViewTextBoxColumn478, Me.DataGridViewTextBoxColumn479, Me.DataGridViewTextBoxColumn480, Me.DataGridViewTextBoxColumn481})
         Me.MuhDersOgrenciDataGridView.DataSource = Me.MuhDersOgrenciBindingSource
         Me.MuhDersOgrenciDataGridView.Location = New System.Drawing.Point(10, 196)
         Me.MuhDersOgrenciDataGridView.Name = "MuhDersOgrenciDataGridView"
@@ -703,9 +697,7 @@ Partial Class Form1
         'GrupDersDataGridView
         '
         Me.GrupDersDataGridView.AllowUserToAddRows = False
-        Me.GrupDersDataGridView.AutoGenerateColumns = False
         Me.GrupDersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GrupDersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn501, Me.DataGridViewTextBoxColumn502, Me.DataGridViewTextBoxColumn503, Me.DataGridViewTextBoxColumn504, Me.DataGridViewTextBoxColumn505, Me.DataGridViewTextBoxColumn506, Me.DataGridViewTextBoxColumn507, Me.DataGridViewTextBoxColumn508, Me.DataGridViewTextBoxColumn509, Me.DataGridViewTextBoxColumn510, Me.DataGridViewTextBoxColumn511, Me.DataGridViewTextBoxColumn512, Me.DataGridViewTextBoxColumn513})
         Me.GrupDersDataGridView.DataSource = Me.GrupDersBindingSource
         Me.GrupDersDataGridView.Location = New System.Drawing.Point(10, 508)
         Me.GrupDersDataGridView.Name = "GrupDersDataGridView"
@@ -763,9 +755,7 @@ Partial Class Form1
         'GrupDersOgretmenDataGridView
         '
         Me.GrupDersOgretmenDataGridView.AllowUserToAddRows = False
-        Me.GrupDersOgretmenDataGridView.AutoGenerateColumns = False
         Me.GrupDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GrupDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn514, Me.DataGridViewTextBoxColumn515, Me.DataGridViewTextBoxColumn516, Me.DataGridViewTextBoxColumn517, Me.DataGridViewTextBoxColumn518, Me.DataGridViewTextBoxColumn519, Me.DataGridViewTextBoxColumn520, Me.DataGridViewTextBoxColumn521, Me.OgretmenKodu, Me.OgretmenAd, Me.OgretmenSoyad})
         Me.GrupDersOgretmenDataGridView.DataSource = Me.GrupDersOgretmenBindingSource
         Me.GrupDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 508)
         Me.GrupDersOgretmenDataGridView.Name = "GrupDersOgretmenDataGridView"
@@ -2488,24 +2478,6 @@ Partial Class Form1
         Me.DersKapatmaOgrBindingSource.DataMember = "DersKapatmaOgr"
         Me.DersKapatmaOgrBindingSource.DataSource = Me.Database3DataSet
         '
-        'DataGridViewTextBoxColumn459
-        '
-        Me.DataGridViewTextBoxColumn459.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn459.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn459.Name = "DataGridViewTextBoxColumn459"
-        '
-        'DataGridViewTextBoxColumn460
-        '
-        Me.DataGridViewTextBoxColumn460.DataPropertyName = "KurumaGelen"
-        Me.DataGridViewTextBoxColumn460.HeaderText = "KurumaGelen"
-        Me.DataGridViewTextBoxColumn460.Name = "DataGridViewTextBoxColumn460"
-        '
-        'DataGridViewTextBoxColumn461
-        '
-        Me.DataGridViewTextBoxColumn461.DataPropertyName = "OgretmeneVerilecek"
-        Me.DataGridViewTextBoxColumn461.HeaderText = "OgretmeneVerilecek"
-        Me.DataGridViewTextBoxColumn461.Name = "DataGridViewTextBoxColumn461"
-        '
         'DataGridViewTextBoxColumn462
         '
         Me.DataGridViewTextBoxColumn462.DataPropertyName = "OgrenciNo"
@@ -2566,66 +2538,6 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn471.HeaderText = "OgrenciSinifi"
         Me.DataGridViewTextBoxColumn471.Name = "DataGridViewTextBoxColumn471"
         '
-        'DataGridViewTextBoxColumn472
-        '
-        Me.DataGridViewTextBoxColumn472.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn472.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn472.Name = "DataGridViewTextBoxColumn472"
-        '
-        'DataGridViewTextBoxColumn473
-        '
-        Me.DataGridViewTextBoxColumn473.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn473.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn473.Name = "DataGridViewTextBoxColumn473"
-        '
-        'DataGridViewTextBoxColumn474
-        '
-        Me.DataGridViewTextBoxColumn474.DataPropertyName = "OgretmenAd"
-        Me.DataGridViewTextBoxColumn474.HeaderText = "OgretmenAd"
-        Me.DataGridViewTextBoxColumn474.Name = "DataGridViewTextBoxColumn474"
-        '
-        'DataGridViewTextBoxColumn475
-        '
-        Me.DataGridViewTextBoxColumn475.DataPropertyName = "OgretmenSoyad"
-        Me.DataGridViewTextBoxColumn475.HeaderText = "OgretmenSoyad"
-        Me.DataGridViewTextBoxColumn475.Name = "DataGridViewTextBoxColumn475"
-        '
-        'DataGridViewTextBoxColumn476
-        '
-        Me.DataGridViewTextBoxColumn476.DataPropertyName = "DersTarihi"
-        Me.DataGridViewTextBoxColumn476.HeaderText = "DersTarihi"
-        Me.DataGridViewTextBoxColumn476.Name = "DataGridViewTextBoxColumn476"
-        '
-        'DataGridViewTextBoxColumn477
-        '
-        Me.DataGridViewTextBoxColumn477.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn477.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn477.Name = "DataGridViewTextBoxColumn477"
-        '
-        'DataGridViewTextBoxColumn478
-        '
-        Me.DataGridViewTextBoxColumn478.DataPropertyName = "Konusu"
-        Me.DataGridViewTextBoxColumn478.HeaderText = "Konusu"
-        Me.DataGridViewTextBoxColumn478.Name = "DataGridViewTextBoxColumn478"
-        '
-        'DataGridViewTextBoxColumn479
-        '
-        Me.DataGridViewTextBoxColumn479.DataPropertyName = "Borcu"
-        Me.DataGridViewTextBoxColumn479.HeaderText = "Borcu"
-        Me.DataGridViewTextBoxColumn479.Name = "DataGridViewTextBoxColumn479"
-        '
-        'DataGridViewTextBoxColumn480
-        '
-        Me.DataGridViewTextBoxColumn480.DataPropertyName = "Yoklama"
-        Me.DataGridViewTextBoxColumn480.HeaderText = "Yoklama"
-        Me.DataGridViewTextBoxColumn480.Name = "DataGridViewTextBoxColumn480"
-        '
-        'DataGridViewTextBoxColumn481
-        '
-        Me.DataGridViewTextBoxColumn481.DataPropertyName = "DersinAdi"
-        Me.DataGridViewTextBoxColumn481.HeaderText = "DersinAdi"
-        Me.DataGridViewTextBoxColumn481.Name = "DataGridViewTextBoxColumn481"
-        '
         'DataGridViewTextBoxColumn2
         '
         Me.DataGridViewTextBoxColumn2.DataPropertyName = "Tur"
@@ -2661,150 +2573,6 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn484.DataPropertyName = "Ekbilgi"
         Me.DataGridViewTextBoxColumn484.HeaderText = "Ekbilgi"
         Me.DataGridViewTextBoxColumn484.Name = "DataGridViewTextBoxColumn484"
-        '
-        'DataGridViewTextBoxColumn501
-        '
-        Me.DataGridViewTextBoxColumn501.DataPropertyName = "DersKodu"
-        Me.DataGridViewTextBoxColumn501.HeaderText = "DersKodu"
-        Me.DataGridViewTextBoxColumn501.Name = "DataGridViewTextBoxColumn501"
-        '
-        'DataGridViewTextBoxColumn502
-        '
-        Me.DataGridViewTextBoxColumn502.DataPropertyName = "Tarih"
-        Me.DataGridViewTextBoxColumn502.HeaderText = "Tarih"
-        Me.DataGridViewTextBoxColumn502.Name = "DataGridViewTextBoxColumn502"
-        '
-        'DataGridViewTextBoxColumn503
-        '
-        Me.DataGridViewTextBoxColumn503.DataPropertyName = "Saat"
-        Me.DataGridViewTextBoxColumn503.HeaderText = "Saat"
-        Me.DataGridViewTextBoxColumn503.Name = "DataGridViewTextBoxColumn503"
-        '
-        'DataGridViewTextBoxColumn504
-        '
-        Me.DataGridViewTextBoxColumn504.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn504.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn504.Name = "DataGridViewTextBoxColumn504"
-        '
-        'DataGridViewTextBoxColumn505
-        '
-        Me.DataGridViewTextBoxColumn505.DataPropertyName = "DersAdi"
-        Me.DataGridViewTextBoxColumn505.HeaderText = "DersAdi"
-        Me.DataGridViewTextBoxColumn505.Name = "DataGridViewTextBoxColumn505"
-        '
-        'DataGridViewTextBoxColumn506
-        '
-        Me.DataGridViewTextBoxColumn506.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn506.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn506.Name = "DataGridViewTextBoxColumn506"
-        '
-        'DataGridViewTextBoxColumn507
-        '
-        Me.DataGridViewTextBoxColumn507.DataPropertyName = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn507.HeaderText = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn507.Name = "DataGridViewTextBoxColumn507"
-        '
-        'DataGridViewTextBoxColumn508
-        '
-        Me.DataGridViewTextBoxColumn508.DataPropertyName = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn508.HeaderText = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn508.Name = "DataGridViewTextBoxColumn508"
-        '
-        'DataGridViewTextBoxColumn509
-        '
-        Me.DataGridViewTextBoxColumn509.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn509.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn509.Name = "DataGridViewTextBoxColumn509"
-        '
-        'DataGridViewTextBoxColumn510
-        '
-        Me.DataGridViewTextBoxColumn510.DataPropertyName = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn510.HeaderText = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn510.Name = "DataGridViewTextBoxColumn510"
-        '
-        'DataGridViewTextBoxColumn511
-        '
-        Me.DataGridViewTextBoxColumn511.DataPropertyName = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn511.HeaderText = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn511.Name = "DataGridViewTextBoxColumn511"
-        '
-        'DataGridViewTextBoxColumn512
-        '
-        Me.DataGridViewTextBoxColumn512.DataPropertyName = "GrupAdi"
-        Me.DataGridViewTextBoxColumn512.HeaderText = "GrupAdi"
-        Me.DataGridViewTextBoxColumn512.Name = "DataGridViewTextBoxColumn512"
-        '
-        'DataGridViewTextBoxColumn513
-        '
-        Me.DataGridViewTextBoxColumn513.DataPropertyName = "GrupKodu"
-        Me.DataGridViewTextBoxColumn513.HeaderText = "GrupKodu"
-        Me.DataGridViewTextBoxColumn513.Name = "DataGridViewTextBoxColumn513"
-        '
-        'DataGridViewTextBoxColumn514
-        '
-        Me.DataGridViewTextBoxColumn514.DataPropertyName = "DersKodu"
-        Me.DataGridViewTextBoxColumn514.HeaderText = "DersKodu"
-        Me.DataGridViewTextBoxColumn514.Name = "DataGridViewTextBoxColumn514"
-        '
-        'DataGridViewTextBoxColumn515
-        '
-        Me.DataGridViewTextBoxColumn515.DataPropertyName = "Tarih"
-        Me.DataGridViewTextBoxColumn515.HeaderText = "Tarih"
-        Me.DataGridViewTextBoxColumn515.Name = "DataGridViewTextBoxColumn515"
-        '
-        'DataGridViewTextBoxColumn516
-        '
-        Me.DataGridViewTextBoxColumn516.DataPropertyName = "Saat"
-        Me.DataGridViewTextBoxColumn516.HeaderText = "Saat"
-        Me.DataGridViewTextBoxColumn516.Name = "DataGridViewTextBoxColumn516"
-        '
-        'DataGridViewTextBoxColumn517
-        '
-        Me.DataGridViewTextBoxColumn517.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn517.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn517.Name = "DataGridViewTextBoxColumn517"
-        '
-        'DataGridViewTextBoxColumn518
-        '
-        Me.DataGridViewTextBoxColumn518.DataPropertyName = "DersAdi"
-        Me.DataGridViewTextBoxColumn518.HeaderText = "DersAdi"
-        Me.DataGridViewTextBoxColumn518.Name = "DataGridViewTextBoxColumn518"
-        '
-        'DataGridViewTextBoxColumn519
-        '
-        Me.DataGridViewTextBoxColumn519.DataPropertyName = "GrupAdi"
-        Me.DataGridViewTextBoxColumn519.HeaderText = "GrupAdi"
-        Me.DataGridViewTextBoxColumn519.Name = "DataGridViewTextBoxColumn519"
-        '
-        'DataGridViewTextBoxColumn520
-        '
-        Me.DataGridViewTextBoxColumn520.DataPropertyName = "GrupKodu"
-        Me.DataGridViewTextBoxColumn520.HeaderText = "GrupKodu"
-        Me.DataGridViewTextBoxColumn520.Name = "DataGridViewTextBoxColumn520"
-        '
-        'DataGridViewTextBoxColumn521
-        '
-        Me.DataGridViewTextBoxColumn521.DataPropertyName = "Alacagi"
-        Me.DataGridViewTextBoxColumn521.HeaderText = "Alacagi"
-        Me.DataGridViewTextBoxColumn521.Name = "DataGridViewTextBoxColumn521"
-        '
-        'OgretmenKodu
-        '
-        Me.OgretmenKodu.DataPropertyName = "OgretmenKodu"
-        Me.OgretmenKodu.HeaderText = "OgretmenKodu"
-        Me.OgretmenKodu.Name = "OgretmenKodu"
-        '
-        'OgretmenAd
-        '
-        Me.OgretmenAd.DataPropertyName = "OgretmenAd"
-        Me.OgretmenAd.HeaderText = "OgretmenAd"
-        Me.OgretmenAd.Name = "OgretmenAd"
-        '
-        'OgretmenSoyad
-        '
-        Me.OgretmenSoyad.DataPropertyName = "OgretmenSoyad"
-        Me.OgretmenSoyad.HeaderText = "OgretmenSoyad"
-        Me.OgretmenSoyad.Name = "OgretmenSoyad"
         '
         'Column1
         '

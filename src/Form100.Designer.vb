@@ -274,9 +274,7 @@ Partial Class Form100
         'GrupDersDataGridView
         '
         Me.GrupDersDataGridView.AllowUserToAddRows = False
-        Me.GrupDersDataGridView.AutoGenerateColumns = False
         Me.GrupDersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GrupDersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
         Me.GrupDersDataGridView.DataSource = Me.GrupDersBindingSource
         Me.GrupDersDataGridView.Location = New System.Drawing.Point(10, 40)
         Me.GrupDersDataGridView.Name = "GrupDersDataGridView"
@@ -948,9 +946,7 @@ Partial Class Form100
         'UcretHatirlaGrupOgretmenDataGridView
         '
         Me.UcretHatirlaGrupOgretmenDataGridView.AllowUserToAddRows = False
-        Me.UcretHatirlaGrupOgretmenDataGridView.AutoGenerateColumns = False
         Me.UcretHatirlaGrupOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.UcretHatirlaGrupOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn82, Me.DataGridViewTextBoxColumn83, Me.DataGridViewTextBoxColumn84})
         Me.UcretHatirlaGrupOgretmenDataGridView.DataSource = Me.UcretHatirlaGrupOgretmenBindingSource
         Me.UcretHatirlaGrupOgretmenDataGridView.Location = New System.Drawing.Point(436, 873)
         Me.UcretHatirlaGrupOgretmenDataGridView.Name = "UcretHatirlaGrupOgretmenDataGridView"
@@ -1211,90 +1207,6 @@ Partial Class Form100
         Me.SUT.Size = New System.Drawing.Size(100, 20)
         Me.SUT.Text = "SUT"
         Me.SUT.TabIndex = 70
-        '
-        'DataGridViewTextBoxColumn1
-        '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "DersKodu"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "DersKodu"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        '
-        'DataGridViewTextBoxColumn2
-        '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Tarih"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Tarih"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Saat"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Saat"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        '
-        'DataGridViewTextBoxColumn4
-        '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
-        '
-        'DataGridViewTextBoxColumn5
-        '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "DersAdi"
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DersAdi"
-        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
-        '
-        'DataGridViewTextBoxColumn6
-        '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn6.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        '
-        'DataGridViewTextBoxColumn7
-        '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn7.HeaderText = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        '
-        'DataGridViewTextBoxColumn8
-        '
-        Me.DataGridViewTextBoxColumn8.DataPropertyName = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn8.HeaderText = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        '
-        'DataGridViewTextBoxColumn9
-        '
-        Me.DataGridViewTextBoxColumn9.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn9.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
-        '
-        'DataGridViewTextBoxColumn10
-        '
-        Me.DataGridViewTextBoxColumn10.DataPropertyName = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn10.HeaderText = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
-        '
-        'DataGridViewTextBoxColumn11
-        '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn11.HeaderText = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
-        '
-        'DataGridViewTextBoxColumn12
-        '
-        Me.DataGridViewTextBoxColumn12.DataPropertyName = "GrupAdi"
-        Me.DataGridViewTextBoxColumn12.HeaderText = "GrupAdi"
-        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "GrupKodu"
-        Me.DataGridViewTextBoxColumn13.HeaderText = "GrupKodu"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "Konu"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "Konu"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn15
         '
@@ -1722,24 +1634,6 @@ Partial Class Form100
         Me.DataGridViewTextBoxColumn81.DataPropertyName = "KisaForm"
         Me.DataGridViewTextBoxColumn81.HeaderText = "KisaForm"
         Me.DataGridViewTextBoxColumn81.Name = "DataGridViewTextBoxColumn81"
-        '
-        'DataGridViewTextBoxColumn82
-        '
-        Me.DataGridViewTextBoxColumn82.DataPropertyName = "GrupKodu"
-        Me.DataGridViewTextBoxColumn82.HeaderText = "GrupKodu"
-        Me.DataGridViewTextBoxColumn82.Name = "DataGridViewTextBoxColumn82"
-        '
-        'DataGridViewTextBoxColumn83
-        '
-        Me.DataGridViewTextBoxColumn83.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn83.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn83.Name = "DataGridViewTextBoxColumn83"
-        '
-        'DataGridViewTextBoxColumn84
-        '
-        Me.DataGridViewTextBoxColumn84.DataPropertyName = "Ucret"
-        Me.DataGridViewTextBoxColumn84.HeaderText = "Ucret"
-        Me.DataGridViewTextBoxColumn84.Name = "DataGridViewTextBoxColumn84"
         '
         'Form100
         '

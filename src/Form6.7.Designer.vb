@@ -1415,9 +1415,7 @@ Partial Class Form6
         'SaatlerDataGridView
         '
         Me.SaatlerDataGridView.AllowUserToAddRows = False
-        Me.SaatlerDataGridView.AutoGenerateColumns = False
         Me.SaatlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SaatlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn187, Me.DataGridViewTextBoxColumn188, Me.DataGridViewTextBoxColumn189, Me.DataGridViewTextBoxColumn190, Me.DataGridViewTextBoxColumn191, Me.DataGridViewTextBoxColumn192, Me.DataGridViewTextBoxColumn193})
         Me.SaatlerDataGridView.DataSource = Me.SaatlerBindingSource
         Me.SaatlerDataGridView.Location = New System.Drawing.Point(10, 476)
         Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
@@ -1514,7 +1512,6 @@ Partial Class Form6
         '
         'BranslarDataGridView
         '
-        Me.BranslarDataGridView.AllowUserToAddRows = False
         Me.BranslarDataGridView.AutoGenerateColumns = False
         Me.BranslarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BranslarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16})
@@ -1671,9 +1668,7 @@ Partial Class Form6
         'MuhOgretmenUcretleriDataGridView
         '
         Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
-        Me.MuhOgretmenUcretleriDataGridView.AutoGenerateColumns = False
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhOgretmenUcretleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn351, Me.DataGridViewTextBoxColumn352, Me.DataGridViewTextBoxColumn353})
         Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
         Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 788)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
@@ -3142,9 +3137,7 @@ Partial Class Form6
         'SilinenOgrencilerDataGridView
         '
         Me.SilinenOgrencilerDataGridView.AllowUserToAddRows = False
-        Me.SilinenOgrencilerDataGridView.AutoGenerateColumns = False
         Me.SilinenOgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SilinenOgrencilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn194, Me.DataGridViewTextBoxColumn195})
         Me.SilinenOgrencilerDataGridView.DataSource = Me.SilinenOgrencilerBindingSource
         Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(10, 1460)
         Me.SilinenOgrencilerDataGridView.Name = "SilinenOgrencilerDataGridView"
@@ -4205,132 +4198,6 @@ Partial Class Form6
         Me.Pazar.HeaderText = "Pazar"
         Me.Pazar.Name = "Pazar"
         '
-        'DataGridViewTextBoxColumn17
-        '
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "DersSayisi"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "DersSayisi"
-        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
-        '
-        'DataGridViewTextBoxColumn18
-        '
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Ders1"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "Ders1"
-        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        '
-        'DataGridViewTextBoxColumn19
-        '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "Ders2"
-        Me.DataGridViewTextBoxColumn19.HeaderText = "Ders2"
-        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Ders3"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "Ders3"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "Ders4"
-        Me.DataGridViewTextBoxColumn21.HeaderText = "Ders4"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        '
-        'DataGridViewTextBoxColumn22
-        '
-        Me.DataGridViewTextBoxColumn22.DataPropertyName = "Ders5"
-        Me.DataGridViewTextBoxColumn22.HeaderText = "Ders5"
-        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
-        '
-        'DataGridViewTextBoxColumn23
-        '
-        Me.DataGridViewTextBoxColumn23.DataPropertyName = "Ders6"
-        Me.DataGridViewTextBoxColumn23.HeaderText = "Ders6"
-        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
-        '
-        'DataGridViewTextBoxColumn24
-        '
-        Me.DataGridViewTextBoxColumn24.DataPropertyName = "Ders7"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "Ders7"
-        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
-        '
-        'DataGridViewTextBoxColumn25
-        '
-        Me.DataGridViewTextBoxColumn25.DataPropertyName = "Ders8"
-        Me.DataGridViewTextBoxColumn25.HeaderText = "Ders8"
-        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
-        '
-        'DataGridViewTextBoxColumn26
-        '
-        Me.DataGridViewTextBoxColumn26.DataPropertyName = "Ders9"
-        Me.DataGridViewTextBoxColumn26.HeaderText = "Ders9"
-        Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
-        '
-        'DataGridViewTextBoxColumn27
-        '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "Ders10"
-        Me.DataGridViewTextBoxColumn27.HeaderText = "Ders10"
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        '
-        'DataGridViewTextBoxColumn28
-        '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Ders11"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "Ders11"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        '
-        'DataGridViewTextBoxColumn29
-        '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "Ders12"
-        Me.DataGridViewTextBoxColumn29.HeaderText = "Ders12"
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        '
-        'DataGridViewTextBoxColumn30
-        '
-        Me.DataGridViewTextBoxColumn30.DataPropertyName = "Ders13"
-        Me.DataGridViewTextBoxColumn30.HeaderText = "Ders13"
-        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
-        '
-        'DataGridViewTextBoxColumn187
-        '
-        Me.DataGridViewTextBoxColumn187.DataPropertyName = "Ders14"
-        Me.DataGridViewTextBoxColumn187.HeaderText = "Ders14"
-        Me.DataGridViewTextBoxColumn187.Name = "DataGridViewTextBoxColumn187"
-        '
-        'DataGridViewTextBoxColumn188
-        '
-        Me.DataGridViewTextBoxColumn188.DataPropertyName = "Ders15"
-        Me.DataGridViewTextBoxColumn188.HeaderText = "Ders15"
-        Me.DataGridViewTextBoxColumn188.Name = "DataGridViewTextBoxColumn188"
-        '
-        'DataGridViewTextBoxColumn189
-        '
-        Me.DataGridViewTextBoxColumn189.DataPropertyName = "Ders16"
-        Me.DataGridViewTextBoxColumn189.HeaderText = "Ders16"
-        Me.DataGridViewTextBoxColumn189.Name = "DataGridViewTextBoxColumn189"
-        '
-        'DataGridViewTextBoxColumn190
-        '
-        Me.DataGridViewTextBoxColumn190.DataPropertyName = "Ders17"
-        Me.DataGridViewTextBoxColumn190.HeaderText = "Ders17"
-        Me.DataGridViewTextBoxColumn190.Name = "DataGridViewTextBoxColumn190"
-        '
-        'DataGridViewTextBoxColumn191
-        '
-        Me.DataGridViewTextBoxColumn191.DataPropertyName = "Ders18"
-        Me.DataGridViewTextBoxColumn191.HeaderText = "Ders18"
-        Me.DataGridViewTextBoxColumn191.Name = "DataGridViewTextBoxColumn191"
-        '
-        'DataGridViewTextBoxColumn192
-        '
-        Me.DataGridViewTextBoxColumn192.DataPropertyName = "Ders19"
-        Me.DataGridViewTextBoxColumn192.HeaderText = "Ders19"
-        Me.DataGridViewTextBoxColumn192.Name = "DataGridViewTextBoxColumn192"
-        '
-        'DataGridViewTextBoxColumn193
-        '
-        Me.DataGridViewTextBoxColumn193.DataPropertyName = "Ders20"
-        Me.DataGridViewTextBoxColumn193.HeaderText = "Ders20"
-        Me.DataGridViewTextBoxColumn193.Name = "DataGridViewTextBoxColumn193"
-        '
         'DataGridViewTextBoxColumn10
         '
         Me.DataGridViewTextBoxColumn10.DataPropertyName = "OgrenciSinif"
@@ -4342,24 +4209,6 @@ Partial Class Form6
         Me.DataGridViewTextBoxColumn16.DataPropertyName = "BransAdi"
         Me.DataGridViewTextBoxColumn16.HeaderText = "BransAdi"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
-        '
-        'DataGridViewTextBoxColumn351
-        '
-        Me.DataGridViewTextBoxColumn351.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn351.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn351.Name = "DataGridViewTextBoxColumn351"
-        '
-        'DataGridViewTextBoxColumn352
-        '
-        Me.DataGridViewTextBoxColumn352.DataPropertyName = "KurumaGelen"
-        Me.DataGridViewTextBoxColumn352.HeaderText = "KurumaGelen"
-        Me.DataGridViewTextBoxColumn352.Name = "DataGridViewTextBoxColumn352"
-        '
-        'DataGridViewTextBoxColumn353
-        '
-        Me.DataGridViewTextBoxColumn353.DataPropertyName = "OgretmeneVerilecek"
-        Me.DataGridViewTextBoxColumn353.HeaderText = "OgretmeneVerilecek"
-        Me.DataGridViewTextBoxColumn353.Name = "DataGridViewTextBoxColumn353"
         '
         'DataGridViewTextBoxColumn845
         '
@@ -5911,36 +5760,6 @@ Partial Class Form6
         Me.DataGridViewTextBoxColumn844.DataPropertyName = "s140s"
         Me.DataGridViewTextBoxColumn844.HeaderText = "s140s"
         Me.DataGridViewTextBoxColumn844.Name = "DataGridViewTextBoxColumn844"
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        '
-        'DataGridViewTextBoxColumn4
-        '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn4.HeaderText = "Adi"
-        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
-        '
-        'DataGridViewTextBoxColumn39
-        '
-        Me.DataGridViewTextBoxColumn39.DataPropertyName = "Soyadi"
-        Me.DataGridViewTextBoxColumn39.HeaderText = "Soyadi"
-        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
-        '
-        'DataGridViewTextBoxColumn194
-        '
-        Me.DataGridViewTextBoxColumn194.DataPropertyName = "Sinifi"
-        Me.DataGridViewTextBoxColumn194.HeaderText = "Sinifi"
-        Me.DataGridViewTextBoxColumn194.Name = "DataGridViewTextBoxColumn194"
-        '
-        'DataGridViewTextBoxColumn195
-        '
-        Me.DataGridViewTextBoxColumn195.DataPropertyName = "SilinmeTarihi"
-        Me.DataGridViewTextBoxColumn195.HeaderText = "SilinmeTarihi"
-        Me.DataGridViewTextBoxColumn195.Name = "DataGridViewTextBoxColumn195"
         '
         'DataGridView3Column1
         '

@@ -503,7 +503,6 @@ Partial Class Form65
         '
         'DigerGiderlerDataGridView
         '
-        Me.DigerGiderlerDataGridView.AllowUserToAddRows = False
         Me.DigerGiderlerDataGridView.AutoGenerateColumns = False
         Me.DigerGiderlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGiderlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38})
@@ -530,10 +529,7 @@ Partial Class Form65
         '
         'DigerGelirlerDataGridView
         '
-        Me.DigerGelirlerDataGridView.AllowUserToAddRows = False
-        Me.DigerGelirlerDataGridView.AutoGenerateColumns = False
         Me.DigerGelirlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DigerGelirlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn22})
         Me.DigerGelirlerDataGridView.DataSource = Me.DigerGelirlerBindingSource
         Me.DigerGelirlerDataGridView.Location = New System.Drawing.Point(10, 534)
         Me.DigerGelirlerDataGridView.Name = "DigerGelirlerDataGridView"
@@ -546,9 +542,7 @@ Partial Class Form65
         'MuhOgrenciOdemeDataGridView
         '
         Me.MuhOgrenciOdemeDataGridView.AllowUserToAddRows = False
-        Me.MuhOgrenciOdemeDataGridView.AutoGenerateColumns = False
         Me.MuhOgrenciOdemeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhOgrenciOdemeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn14})
         Me.MuhOgrenciOdemeDataGridView.DataSource = Me.MuhOgrenciOdemeBindingSource
         Me.MuhOgrenciOdemeDataGridView.Location = New System.Drawing.Point(436, 534)
         Me.MuhOgrenciOdemeDataGridView.Name = "MuhOgrenciOdemeDataGridView"
@@ -680,9 +674,7 @@ Partial Class Form65
         'TaksitOdemeleriDataGridView
         '
         Me.TaksitOdemeleriDataGridView.AllowUserToAddRows = False
-        Me.TaksitOdemeleriDataGridView.AutoGenerateColumns = False
         Me.TaksitOdemeleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.TaksitOdemeleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn15})
         Me.TaksitOdemeleriDataGridView.DataSource = Me.TaksitOdemeleriBindingSource
         Me.TaksitOdemeleriDataGridView.Location = New System.Drawing.Point(10, 872)
         Me.TaksitOdemeleriDataGridView.Name = "TaksitOdemeleriDataGridView"
@@ -752,9 +744,7 @@ Partial Class Form65
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.PesinKart, Me.Adi, Me.Soyadi, Me.Sinifi, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn33, Me.Column1, Me.Column2})
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(262, 1028)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
@@ -1275,24 +1265,6 @@ Partial Class Form65
         Me.DataGridViewTextBoxColumn38.HeaderText = "Tutari"
         Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
         '
-        'DataGridViewTextBoxColumn22
-        '
-        Me.DataGridViewTextBoxColumn22.DataPropertyName = "GelirTarihi"
-        Me.DataGridViewTextBoxColumn22.HeaderText = "GelirTarihi"
-        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn21.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "OdemeTarihi"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "OdemeTarihi"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        '
         'DataGridViewTextBoxColumn13
         '
         Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
@@ -1322,119 +1294,6 @@ Partial Class Form65
         '
         Me.DataGridViewTextBoxColumn8.HeaderText = "DataGridViewTextBoxColumn8"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        '
-        'DataGridViewTextBoxColumn17
-        '
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
-        '
-        'DataGridViewTextBoxColumn18
-        '
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "Adi"
-        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        '
-        'DataGridViewTextBoxColumn19
-        '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "Soyadi"
-        Me.DataGridViewTextBoxColumn19.HeaderText = "Soyadi"
-        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Sinifi"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "Sinifi"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        '
-        'DataGridViewTextBoxColumn16
-        '
-        Me.DataGridViewTextBoxColumn16.DataPropertyName = "OdemeTarihi"
-        Me.DataGridViewTextBoxColumn16.HeaderText = "OdemeTarihi"
-        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
-        '
-        'DataGridViewTextBoxColumn15
-        '
-        Me.DataGridViewTextBoxColumn15.DataPropertyName = "OdemeTutari"
-        Me.DataGridViewTextBoxColumn15.HeaderText = "OdemeTutari"
-        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        '
-        'DataGridViewTextBoxColumn1
-        '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        '
-        'DataGridViewTextBoxColumn2
-        '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Bilgi"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Bilgi"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        '
-        'DataGridViewTextBoxColumn4
-        '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
-        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
-        '
-        'DataGridViewTextBoxColumn5
-        '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
-        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
-        '
-        'DataGridViewTextBoxColumn6
-        '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        '
-        'DataGridViewTextBoxColumn7
-        '
-        Me.DataGridViewTextBoxColumn7.HeaderText = "DataGridViewTextBoxColumn7"
-        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        '
-        'PesinKart
-        '
-        Me.PesinKart.HeaderText = "PesinKart"
-        Me.PesinKart.Name = "PesinKart"
-        '
-        'Adi
-        '
-        Me.Adi.HeaderText = "Adi"
-        Me.Adi.Name = "Adi"
-        '
-        'Soyadi
-        '
-        Me.Soyadi.HeaderText = "Soyadi"
-        Me.Soyadi.Name = "Soyadi"
-        '
-        'Sinifi
-        '
-        Me.Sinifi.HeaderText = "Sinifi"
-        Me.Sinifi.Name = "Sinifi"
-        '
-        'DataGridViewCheckBoxColumn1
-        '
-        Me.DataGridViewCheckBoxColumn1.HeaderText = "DataGridViewCheckBoxColumn1"
-        Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
-        '
-        'DataGridViewTextBoxColumn33
-        '
-        Me.DataGridViewTextBoxColumn33.HeaderText = "DataGridViewTextBoxColumn33"
-        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
-        '
-        'Column1
-        '
-        Me.Column1.HeaderText = "Column1"
-        Me.Column1.Name = "Column1"
-        '
-        'Column2
-        '
-        Me.Column2.HeaderText = "Column2"
-        Me.Column2.Name = "Column2"
         '
         'Form65
         '

@@ -162,9 +162,7 @@ Partial Class Form70
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn14})
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(10, 40)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
@@ -208,9 +206,7 @@ Partial Class Form70
         'DerslerDataGridView
         '
         Me.DerslerDataGridView.AllowUserToAddRows = False
-        Me.DerslerDataGridView.AutoGenerateColumns = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DerslerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn9})
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 40)
         Me.DerslerDataGridView.Name = "DerslerDataGridView"
@@ -360,9 +356,7 @@ Partial Class Form70
         'OgrencilerDataGridView
         '
         Me.OgrencilerDataGridView.AllowUserToAddRows = False
-        Me.OgrencilerDataGridView.AutoGenerateColumns = False
         Me.OgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.OgrencilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn1})
         Me.OgrencilerDataGridView.DataSource = Me.OgrencilerBindingSource
         Me.OgrencilerDataGridView.Location = New System.Drawing.Point(436, 352)
         Me.OgrencilerDataGridView.Name = "OgrencilerDataGridView"
@@ -411,9 +405,7 @@ Partial Class Form70
         'SilinenOgrencilerDataGridView
         '
         Me.SilinenOgrencilerDataGridView.AllowUserToAddRows = False
-        Me.SilinenOgrencilerDataGridView.AutoGenerateColumns = False
         Me.SilinenOgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SilinenOgrencilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46})
         Me.SilinenOgrencilerDataGridView.DataSource = Me.SilinenOgrencilerBindingSource
         Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(436, 508)
         Me.SilinenOgrencilerDataGridView.Name = "SilinenOgrencilerDataGridView"
@@ -634,142 +626,6 @@ Partial Class Form70
         Me.BekleResmi.Size = New System.Drawing.Size(24, 24)
         Me.BekleResmi.TabIndex = 31
         '
-        'DataGridViewTextBoxColumn18
-        '
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        '
-        'DataGridViewTextBoxColumn11
-        '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "Bilgi"
-        Me.DataGridViewTextBoxColumn11.HeaderText = "Bilgi"
-        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
-        '
-        'DataGridViewTextBoxColumn17
-        '
-        Me.DataGridViewTextBoxColumn17.HeaderText = "DataGridViewTextBoxColumn17"
-        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
-        '
-        'DataGridViewTextBoxColumn12
-        '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
-        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
-        '
-        'DataGridViewTextBoxColumn10
-        '
-        Me.DataGridViewTextBoxColumn10.HeaderText = "DataGridViewTextBoxColumn10"
-        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        '
-        'DataGridViewTextBoxColumn16
-        '
-        Me.DataGridViewTextBoxColumn16.HeaderText = "DataGridViewTextBoxColumn16"
-        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "DersTarihi"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "DersTarihi"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn21.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        '
-        'DataGridViewTextBoxColumn22
-        '
-        Me.DataGridViewTextBoxColumn22.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn22.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
-        '
-        'DataGridViewTextBoxColumn23
-        '
-        Me.DataGridViewTextBoxColumn23.DataPropertyName = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn23.HeaderText = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
-        '
-        'DataGridViewTextBoxColumn24
-        '
-        Me.DataGridViewTextBoxColumn24.DataPropertyName = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
-        '
-        'DataGridViewTextBoxColumn25
-        '
-        Me.DataGridViewTextBoxColumn25.DataPropertyName = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn25.HeaderText = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
-        '
-        'DataGridViewTextBoxColumn26
-        '
-        Me.DataGridViewTextBoxColumn26.DataPropertyName = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn26.HeaderText = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
-        '
-        'DataGridViewTextBoxColumn27
-        '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "Konu"
-        Me.DataGridViewTextBoxColumn27.HeaderText = "Konu"
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        '
-        'DataGridViewTextBoxColumn28
-        '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        '
-        'DataGridViewTextBoxColumn29
-        '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "DersSaati"
-        Me.DataGridViewTextBoxColumn29.HeaderText = "DersSaati"
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        '
-        'DataGridViewTextBoxColumn30
-        '
-        Me.DataGridViewTextBoxColumn30.DataPropertyName = "OgrencininSinifi"
-        Me.DataGridViewTextBoxColumn30.HeaderText = "OgrencininSinifi"
-        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
-        '
-        'DataGridViewTextBoxColumn31
-        '
-        Me.DataGridViewTextBoxColumn31.DataPropertyName = "DersinSinifi"
-        Me.DataGridViewTextBoxColumn31.HeaderText = "DersinSinifi"
-        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
-        '
-        'DataGridViewTextBoxColumn32
-        '
-        Me.DataGridViewTextBoxColumn32.DataPropertyName = "Yoklama"
-        Me.DataGridViewTextBoxColumn32.HeaderText = "Yoklama"
-        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
-        '
-        'DataGridViewTextBoxColumn33
-        '
-        Me.DataGridViewTextBoxColumn33.DataPropertyName = "DersinAdi"
-        Me.DataGridViewTextBoxColumn33.HeaderText = "DersinAdi"
-        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
-        '
-        'DataGridViewTextBoxColumn15
-        '
-        Me.DataGridViewTextBoxColumn15.HeaderText = "DataGridViewTextBoxColumn15"
-        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        '
-        'DataGridViewTextBoxColumn9
-        '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
-        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
-        '
         'Column6
         '
         Me.Column6.HeaderText = "Column6"
@@ -824,108 +680,6 @@ Partial Class Form70
         '
         Me.DataGridViewTextBoxColumn7.HeaderText = "DataGridViewTextBoxColumn7"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        '
-        'DataGridViewTextBoxColumn6
-        '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn6.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Adi"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        '
-        'DataGridViewTextBoxColumn2
-        '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Soyadi"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Soyadi"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        '
-        'DataGridViewTextBoxColumn1
-        '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Sinifi"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "Sinifi"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        '
-        'DataGridViewTextBoxColumn34
-        '
-        Me.DataGridViewTextBoxColumn34.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn34.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
-        '
-        'DataGridViewTextBoxColumn35
-        '
-        Me.DataGridViewTextBoxColumn35.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn35.HeaderText = "Adi"
-        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
-        '
-        'DataGridViewTextBoxColumn36
-        '
-        Me.DataGridViewTextBoxColumn36.DataPropertyName = "Soyadi"
-        Me.DataGridViewTextBoxColumn36.HeaderText = "Soyadi"
-        Me.DataGridViewTextBoxColumn36.Name = "DataGridViewTextBoxColumn36"
-        '
-        'DataGridViewTextBoxColumn37
-        '
-        Me.DataGridViewTextBoxColumn37.DataPropertyName = "Sinifi"
-        Me.DataGridViewTextBoxColumn37.HeaderText = "Sinifi"
-        Me.DataGridViewTextBoxColumn37.Name = "DataGridViewTextBoxColumn37"
-        '
-        'DataGridViewTextBoxColumn38
-        '
-        Me.DataGridViewTextBoxColumn38.DataPropertyName = "SilinmeTarihi"
-        Me.DataGridViewTextBoxColumn38.HeaderText = "SilinmeTarihi"
-        Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
-        '
-        'DataGridViewTextBoxColumn39
-        '
-        Me.DataGridViewTextBoxColumn39.DataPropertyName = "DersHakki"
-        Me.DataGridViewTextBoxColumn39.HeaderText = "DersHakki"
-        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
-        '
-        'DataGridViewTextBoxColumn40
-        '
-        Me.DataGridViewTextBoxColumn40.DataPropertyName = "CezaBaslangic"
-        Me.DataGridViewTextBoxColumn40.HeaderText = "CezaBaslangic"
-        Me.DataGridViewTextBoxColumn40.Name = "DataGridViewTextBoxColumn40"
-        '
-        'DataGridViewTextBoxColumn41
-        '
-        Me.DataGridViewTextBoxColumn41.DataPropertyName = "CezaBitis"
-        Me.DataGridViewTextBoxColumn41.HeaderText = "CezaBitis"
-        Me.DataGridViewTextBoxColumn41.Name = "DataGridViewTextBoxColumn41"
-        '
-        'DataGridViewTextBoxColumn42
-        '
-        Me.DataGridViewTextBoxColumn42.DataPropertyName = "AldigiDers"
-        Me.DataGridViewTextBoxColumn42.HeaderText = "AldigiDers"
-        Me.DataGridViewTextBoxColumn42.Name = "DataGridViewTextBoxColumn42"
-        '
-        'DataGridViewTextBoxColumn43
-        '
-        Me.DataGridViewTextBoxColumn43.DataPropertyName = "IleriTarihDersSiniri"
-        Me.DataGridViewTextBoxColumn43.HeaderText = "IleriTarihDersSiniri"
-        Me.DataGridViewTextBoxColumn43.Name = "DataGridViewTextBoxColumn43"
-        '
-        'DataGridViewTextBoxColumn44
-        '
-        Me.DataGridViewTextBoxColumn44.DataPropertyName = "TaksitPlaniVarmi"
-        Me.DataGridViewTextBoxColumn44.HeaderText = "TaksitPlaniVarmi"
-        Me.DataGridViewTextBoxColumn44.Name = "DataGridViewTextBoxColumn44"
-        '
-        'DataGridViewTextBoxColumn45
-        '
-        Me.DataGridViewTextBoxColumn45.DataPropertyName = "KayitTarihi"
-        Me.DataGridViewTextBoxColumn45.HeaderText = "KayitTarihi"
-        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
-        '
-        'DataGridViewTextBoxColumn46
-        '
-        Me.DataGridViewTextBoxColumn46.DataPropertyName = "GrupHakki"
-        Me.DataGridViewTextBoxColumn46.HeaderText = "GrupHakki"
-        Me.DataGridViewTextBoxColumn46.Name = "DataGridViewTextBoxColumn46"
         '
         'Form70
         '

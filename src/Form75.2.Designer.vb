@@ -366,7 +366,6 @@ Partial Class Form75
         '
         'DataGridView6
         '
-        Me.DataGridView6.AllowUserToAddRows = False
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66, Me.DataGridViewTextBoxColumn67, Me.DataGridViewTextBoxColumn68, Me.DataGridViewTextBoxColumn69, Me.DataGridViewTextBoxColumn70, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73})
         Me.DataGridView6.Location = New System.Drawing.Point(10, 40)
@@ -544,7 +543,6 @@ Partial Class Form75
         '
         'DataGridView3
         '
-        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrSinifi, Me.AdSoyad, Me.Telno})
         Me.DataGridView3.Location = New System.Drawing.Point(116, 302)
@@ -563,7 +561,6 @@ Partial Class Form75
         '
         'DataGridView2
         '
-        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3, Me.DataGridView2Column4, Me.DataGridView2Column5})
         Me.DataGridView2.Location = New System.Drawing.Point(542, 302)
@@ -573,7 +570,6 @@ Partial Class Form75
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8})
         Me.DataGridView1.Location = New System.Drawing.Point(10, 458)
@@ -735,7 +731,6 @@ Partial Class Form75
         '
         'DerslerDataGridView
         '
-        Me.DerslerDataGridView.AllowUserToAddRows = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 796)

@@ -918,9 +918,7 @@ Partial Class Form76
         'GrupDersOgretmenDataGridView
         '
         Me.GrupDersOgretmenDataGridView.AllowUserToAddRows = False
-        Me.GrupDersOgretmenDataGridView.AutoGenerateColumns = False
         Me.GrupDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GrupDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrenciAdi, Me.Saat})
         Me.GrupDersOgretmenDataGridView.DataSource = Me.GrupDersOgretmenBindingSource
         Me.GrupDersOgretmenDataGridView.Location = New System.Drawing.Point(10, 826)
         Me.GrupDersOgretmenDataGridView.Name = "GrupDersOgretmenDataGridView"
@@ -936,9 +934,7 @@ Partial Class Form76
         'DerslerDataGridView
         '
         Me.DerslerDataGridView.AllowUserToAddRows = False
-        Me.DerslerDataGridView.AutoGenerateColumns = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DerslerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn25})
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(436, 826)
         Me.DerslerDataGridView.Name = "DerslerDataGridView"
@@ -996,9 +992,7 @@ Partial Class Form76
         'OgretmenTelDataGridView
         '
         Me.OgretmenTelDataGridView.AllowUserToAddRows = False
-        Me.OgretmenTelDataGridView.AutoGenerateColumns = False
         Me.OgretmenTelDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.OgretmenTelDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn8})
         Me.OgretmenTelDataGridView.DataSource = Me.OgretmenTelBindingSource
         Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(10, 982)
         Me.OgretmenTelDataGridView.Name = "OgretmenTelDataGridView"
@@ -1258,140 +1252,6 @@ Partial Class Form76
         '
         Me.DataGridViewTextBoxColumn40.HeaderText = "DataGridViewTextBoxColumn40"
         Me.DataGridViewTextBoxColumn40.Name = "DataGridViewTextBoxColumn40"
-        '
-        'OgrenciAdi
-        '
-        Me.OgrenciAdi.DataPropertyName = "Tarih"
-        Me.OgrenciAdi.HeaderText = "Tarih"
-        Me.OgrenciAdi.Name = "OgrenciAdi"
-        '
-        'Saat
-        '
-        Me.Saat.DataPropertyName = "Alacagi"
-        Me.Saat.HeaderText = "Alacagi"
-        Me.Saat.Name = "Saat"
-        '
-        'DataGridViewTextBoxColumn11
-        '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "DersTarihi"
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DersTarihi"
-        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
-        '
-        'DataGridViewTextBoxColumn12
-        '
-        Me.DataGridViewTextBoxColumn12.DataPropertyName = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn12.HeaderText = "OgrenciNo"
-        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn13.HeaderText = "OgretmenNo"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "OgrenciAdi"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        '
-        'DataGridViewTextBoxColumn15
-        '
-        Me.DataGridViewTextBoxColumn15.DataPropertyName = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn15.HeaderText = "OgrenciSoyadi"
-        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        '
-        'DataGridViewTextBoxColumn16
-        '
-        Me.DataGridViewTextBoxColumn16.DataPropertyName = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn16.HeaderText = "OgretmenAdi"
-        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
-        '
-        'DataGridViewTextBoxColumn17
-        '
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "OgretmenSoyadi"
-        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
-        '
-        'DataGridViewTextBoxColumn18
-        '
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Konu"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "Konu"
-        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        '
-        'DataGridViewTextBoxColumn19
-        '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "DersNo"
-        Me.DataGridViewTextBoxColumn19.HeaderText = "DersNo"
-        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "DersSaati"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "DersSaati"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "OgrencininSinifi"
-        Me.DataGridViewTextBoxColumn21.HeaderText = "OgrencininSinifi"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        '
-        'DataGridViewTextBoxColumn22
-        '
-        Me.DataGridViewTextBoxColumn22.DataPropertyName = "DersinSinifi"
-        Me.DataGridViewTextBoxColumn22.HeaderText = "DersinSinifi"
-        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
-        '
-        'DataGridViewTextBoxColumn23
-        '
-        Me.DataGridViewTextBoxColumn23.DataPropertyName = "Yoklama"
-        Me.DataGridViewTextBoxColumn23.HeaderText = "Yoklama"
-        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
-        '
-        'DataGridViewTextBoxColumn24
-        '
-        Me.DataGridViewTextBoxColumn24.DataPropertyName = "DersinAdi"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "DersinAdi"
-        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
-        '
-        'DataGridViewTextBoxColumn26
-        '
-        Me.DataGridViewTextBoxColumn26.HeaderText = "DataGridViewTextBoxColumn26"
-        Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
-        '
-        'DataGridViewTextBoxColumn25
-        '
-        Me.DataGridViewTextBoxColumn25.HeaderText = "DataGridViewTextBoxColumn25"
-        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
-        '
-        'DataGridViewTextBoxColumn28
-        '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Kod"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "Kod"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        '
-        'DataGridViewTextBoxColumn27
-        '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "Telno"
-        Me.DataGridViewTextBoxColumn27.HeaderText = "Telno"
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        '
-        'DataGridViewTextBoxColumn10
-        '
-        Me.DataGridViewTextBoxColumn10.DataPropertyName = "AdiSoyadi"
-        Me.DataGridViewTextBoxColumn10.HeaderText = "AdiSoyadi"
-        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
-        '
-        'DataGridViewTextBoxColumn9
-        '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
-        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
-        '
-        'DataGridViewTextBoxColumn8
-        '
-        Me.DataGridViewTextBoxColumn8.HeaderText = "DataGridViewTextBoxColumn8"
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         '
         'OgrtKod
         '

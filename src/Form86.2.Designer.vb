@@ -825,9 +825,7 @@ Partial Class Form86
         'MuhMakbuzTakipDataGridView
         '
         Me.MuhMakbuzTakipDataGridView.AllowUserToAddRows = False
-        Me.MuhMakbuzTakipDataGridView.AutoGenerateColumns = False
         Me.MuhMakbuzTakipDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhMakbuzTakipDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
         Me.MuhMakbuzTakipDataGridView.DataSource = Me.MuhMakbuzTakipBindingSource
         Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(232, 1115)
         Me.MuhMakbuzTakipDataGridView.Name = "MuhMakbuzTakipDataGridView"
@@ -1002,53 +1000,6 @@ Partial Class Form86
         '
         Me.DataGridView1Column10.HeaderText = "DataGridView1Column10"
         Me.DataGridView1Column10.Name = "DataGridView1Column10"
-        '
-        'DataGridViewTextBoxColumn7
-        '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Ogretmen"
-        Me.DataGridViewTextBoxColumn7.HeaderText = "Ogretmen"
-        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        '
-        'DataGridViewTextBoxColumn8
-        '
-        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Ogrenci"
-        Me.DataGridViewTextBoxColumn8.HeaderText = "Ogrenci"
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        '
-        'Column1
-        '
-        Me.Column1.HeaderText = "Column1"
-        Me.Column1.Name = "Column1"
-        '
-        'Column2
-        '
-        Me.Column2.HeaderText = "Column2"
-        Me.Column2.Name = "Column2"
-        '
-        'Column3
-        '
-        Me.Column3.HeaderText = "Column3"
-        Me.Column3.Name = "Column3"
-        '
-        'Column4
-        '
-        Me.Column4.HeaderText = "Column4"
-        Me.Column4.Name = "Column4"
-        '
-        'Column5
-        '
-        Me.Column5.HeaderText = "Column5"
-        Me.Column5.Name = "Column5"
-        '
-        'Column6
-        '
-        Me.Column6.HeaderText = "Column6"
-        Me.Column6.Name = "Column6"
-        '
-        'Column7
-        '
-        Me.Column7.HeaderText = "Column7"
-        Me.Column7.Name = "Column7"
         '
         'Form86
         '

@@ -215,7 +215,6 @@ Partial Class Form88
         '
         'MuhOgrenciDetayDataGridView
         '
-        Me.MuhOgrenciDetayDataGridView.AllowUserToAddRows = False
         Me.MuhOgrenciDetayDataGridView.AutoGenerateColumns = False
         Me.MuhOgrenciDetayDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciDetayDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.VeliAdi})
@@ -373,9 +372,7 @@ Partial Class Form88
         'BilgilerDataGridView
         '
         Me.BilgilerDataGridView.AllowUserToAddRows = False
-        Me.BilgilerDataGridView.AutoGenerateColumns = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn15})
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(444, 302)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
@@ -406,9 +403,7 @@ Partial Class Form88
         'OgretmenlerDataGridView
         '
         Me.OgretmenlerDataGridView.AllowUserToAddRows = False
-        Me.OgretmenlerDataGridView.AutoGenerateColumns = False
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.OgretmenlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn14})
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
         Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 458)
         Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
@@ -424,9 +419,7 @@ Partial Class Form88
         'OgretmenTelDataGridView
         '
         Me.OgretmenTelDataGridView.AllowUserToAddRows = False
-        Me.OgretmenTelDataGridView.AutoGenerateColumns = False
         Me.OgretmenTelDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.OgretmenTelDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13})
         Me.OgretmenTelDataGridView.DataSource = Me.OgretmenTelBindingSource
         Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(436, 458)
         Me.OgretmenTelDataGridView.Name = "OgretmenTelDataGridView"
@@ -535,7 +528,6 @@ Partial Class Form88
         '
         'DataGridView2
         '
-        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3})
         Me.DataGridView2.Location = New System.Drawing.Point(10, 644)
@@ -607,7 +599,6 @@ Partial Class Form88
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6})
         Me.DataGridView1.Location = New System.Drawing.Point(368, 800)
@@ -664,112 +655,56 @@ Partial Class Form88
         '
         'Column1
         '
-        Me.Column1.DataPropertyName = "OgrenciNo"
-        Me.Column1.HeaderText = "OgrenciNo"
+        Me.Column1.HeaderText = "Column1"
         Me.Column1.Name = "Column1"
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "Adi"
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "OgrenciNo"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         '
         'DataGridViewTextBoxColumn2
         '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Soyadi"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Soyadi"
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Adi"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Adi"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
         'DataGridViewTextBoxColumn3
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Sinifi"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Sinifi"
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Soyadi"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Soyadi"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "DogumTarihi"
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DogumTarihi"
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Sinifi"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Sinifi"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "AnneAdi"
-        Me.DataGridViewTextBoxColumn5.HeaderText = "AnneAdi"
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "EvTelefonu"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "EvTelefonu"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.DataPropertyName = "BabaAdi"
-        Me.DataGridViewTextBoxColumn9.HeaderText = "BabaAdi"
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "OgrenciCep"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "OgrenciCep"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.DataPropertyName = "EvTelefonu"
-        Me.DataGridViewTextBoxColumn10.HeaderText = "EvTelefonu"
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "VeliCep"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "VeliCep"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         '
         'VeliAdi
         '
-        Me.VeliAdi.DataPropertyName = "OgrenciCep"
-        Me.VeliAdi.HeaderText = "OgrenciCep"
+        Me.VeliAdi.DataPropertyName = "VeliAdi"
+        Me.VeliAdi.HeaderText = "VeliAdi"
         Me.VeliAdi.Name = "VeliAdi"
-        '
-        'DataGridViewTextBoxColumn19
-        '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn19.HeaderText = "BilgiKodu"
-        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Bilgi"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "Bilgi"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        '
-        'DataGridViewTextBoxColumn12
-        '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
-        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
-        '
-        'DataGridViewTextBoxColumn11
-        '
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DataGridViewTextBoxColumn11"
-        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
-        '
-        'DataGridViewTextBoxColumn8
-        '
-        Me.DataGridViewTextBoxColumn8.HeaderText = "DataGridViewTextBoxColumn8"
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        '
-        'DataGridViewTextBoxColumn7
-        '
-        Me.DataGridViewTextBoxColumn7.HeaderText = "DataGridViewTextBoxColumn7"
-        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        '
-        'DataGridViewTextBoxColumn15
-        '
-        Me.DataGridViewTextBoxColumn15.HeaderText = "DataGridViewTextBoxColumn15"
-        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        '
-        'DataGridViewTextBoxColumn6
-        '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "OgretmenKodu"
-        Me.DataGridViewTextBoxColumn6.HeaderText = "OgretmenKodu"
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "Adi"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "Adi"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "Kod"
-        Me.DataGridViewTextBoxColumn13.HeaderText = "Kod"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
         '
         'DataGridView2Column1
         '

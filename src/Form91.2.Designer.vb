@@ -275,9 +275,7 @@ Partial Class Form91
         'MuhMakbuzTakipDataGridView
         '
         Me.MuhMakbuzTakipDataGridView.AllowUserToAddRows = False
-        Me.MuhMakbuzTakipDataGridView.AutoGenerateColumns = False
         Me.MuhMakbuzTakipDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.MuhMakbuzTakipDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.Column1, Me.Column2, Me.Column3})
         Me.MuhMakbuzTakipDataGridView.DataSource = Me.MuhMakbuzTakipBindingSource
         Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(10, 196)
         Me.MuhMakbuzTakipDataGridView.Name = "MuhMakbuzTakipDataGridView"
@@ -1026,33 +1024,6 @@ Partial Class Form91
         Me.DataGridViewTextBoxColumn28.DataPropertyName = "PlanAdi"
         Me.DataGridViewTextBoxColumn28.HeaderText = "PlanAdi"
         Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        '
-        'DataGridViewTextBoxColumn29
-        '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "Ogretmen"
-        Me.DataGridViewTextBoxColumn29.HeaderText = "Ogretmen"
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        '
-        'DataGridViewTextBoxColumn30
-        '
-        Me.DataGridViewTextBoxColumn30.DataPropertyName = "Ogrenci"
-        Me.DataGridViewTextBoxColumn30.HeaderText = "Ogrenci"
-        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
-        '
-        'Column1
-        '
-        Me.Column1.HeaderText = "Column1"
-        Me.Column1.Name = "Column1"
-        '
-        'Column2
-        '
-        Me.Column2.HeaderText = "Column2"
-        Me.Column2.Name = "Column2"
-        '
-        'Column3
-        '
-        Me.Column3.HeaderText = "Column3"
-        Me.Column3.Name = "Column3"
         '
         'DataGridViewTextBoxColumn31
         '
