@@ -118,6 +118,12 @@ Partial Class Form75
         Me.RadioButton4 = New System.Windows.Forms.RadioButton()
         Me.BeklePanel = New System.Windows.Forms.Panel()
         Me.BilgilerDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Alt_Sol = New System.Windows.Forms.PictureBox()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Zaman = New System.Windows.Forms.Label()
         Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -190,6 +196,10 @@ Partial Class Form75
         CType(Me.DerslerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel2.SuspendLayout()
         Me.Panel32.SuspendLayout()
         Me.Panel5.SuspendLayout()
@@ -795,6 +805,52 @@ Partial Class Form75
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BilgilerDataGridView.TabIndex = 47
         '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Location = New System.Drawing.Point(2, 2)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 30)
+        Me.Baslik_Sol.TabIndex = 48
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Location = New System.Drawing.Point(42, 2)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        Me.Baslik_Orta.Size = New System.Drawing.Size(855, 30)
+        Me.Baslik_Orta.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.Baslik_Orta.TabIndex = 49
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Location = New System.Drawing.Point(897, 2)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        Me.Baslik_Sag.Size = New System.Drawing.Size(100, 30)
+        Me.Baslik_Sag.TabIndex = 50
+        '
+        'Alt_Sol
+        '
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 655)
+        Me.Alt_Sol.Name = "Alt_Sol"
+        Me.Alt_Sol.Size = New System.Drawing.Size(300, 22)
+        Me.Alt_Sol.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.Alt_Sol.TabIndex = 51
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
+        Me.Basligimiz.Name = "Basligimiz"
+        Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
+        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.TabIndex = 52
+        '
+        'Zaman
+        '
+        Me.Zaman.Location = New System.Drawing.Point(1, 4)
+        Me.Zaman.Name = "Zaman"
+        Me.Zaman.Size = New System.Drawing.Size(250, 16)
+        Me.Zaman.Text = "Zaman"
+        Me.Zaman.TabIndex = 53
+        '
         'DataGridView2Column1
         '
         '
@@ -1215,6 +1271,12 @@ Partial Class Form75
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.Controls.Add(Me.Zaman)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Alt_Sol)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.BilgilerDataGridView)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.RadioButton4)
@@ -1267,6 +1329,10 @@ Partial Class Form75
         Me.Name = "Form75"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form75"
+        CType(Me.Alt_Sol, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BilgilerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DerslerDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1311,6 +1377,12 @@ Partial Class Form75
 
     End Sub
 
+    Friend WithEvents Baslik_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sag As System.Windows.Forms.PictureBox
+    Friend WithEvents Alt_Sol As System.Windows.Forms.PictureBox
+    Friend WithEvents Basligimiz As System.Windows.Forms.Label
+    Friend WithEvents Zaman As System.Windows.Forms.Label
     Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
