@@ -39,6 +39,23 @@ Public Class PartBTests
     End Sub
 
     <Fact>
+    Public Sub BoundGridShowsFilledRowsThenItsNewRow()
+        TestDb.Fresh()
+        Using f As New WindowsApplication1.Form31()
+            f.Show()
+            Application.DoEvents()
+            ' Form31's Load fills Bilgiler into its grid, which started out empty; a second fill refills it.
+            f.BilgilerTableAdapter1.Fill(f.Database2DataSet.Bilgiler)
+            Dim g As DataGridView = f.BilgilerDataGridView
+            Assert.Equal(11, g.Rows.Count)
+            Assert.Equal("Girilmemistirilkyukleme", g.Rows(5).Cells(1).Value)
+            Assert.True(g.Rows(10).IsNewRow)
+            Assert.Equal(10, f.BilgilerBindingSource.Count)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeletedStudentIsFoundByNumberAndRemoved()
         TestDb.Fresh()
         Dim ta As New SilinenOgrencilerTableAdapter()
