@@ -8,7 +8,7 @@ Partial Public Class Form25
         Dim Basi, i, ID_Yeri As Integer
         Dim TumNumaralar As String
         Dim Http = CreateObject("MSXML2.ServerXMLHTTP")
-        Http.Open("POST", "https://api.vatansms.net/api/v1/NtoN", False)
+        Http.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
         Http.setRequestHeader("Content-Type", "application/json")
         '---------------------------------------------------------------------------------------------------
         ' Mesaj Gonderme URL Si Bir Kez Olusturuluyor. Her Bir Numara Icin Olusturulan Body Kısımları

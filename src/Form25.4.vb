@@ -80,7 +80,7 @@ Partial Public Class Form25
         ' The False passed to Open makes each request synchronous, so the form is blocked until
         ' the server replies.
         xmlHTTP = CreateObject("MSXML2.ServerXMLHTTP")
-        xmlHTTP.Open("POST", "https://api.vatansms.net/api/v1/user/information", False)
+        xmlHTTP.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/user/information", False)
         xmlHTTP.setRequestHeader("Content-Type", "application/json")
         xmlHTTP.send("{""api_id"":""" & Kullanici_Adi & """,""api_key"":""" & Sifresi & """}")
         result = xmlHTTP.ResponseText

@@ -347,7 +347,7 @@ Public Class Form73
         ' The third argument False makes the request synchronous, so the window is frozen until
         ' the provider answers.
         MyHTTP = CreateObject("MSXML2.ServerXMLHTTP")
-        MyHTTP.Open("POST", "https://api.vatansms.net/api/v1/user/information", False)
+        MyHTTP.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/user/information", False)
         MyHTTP.setRequestHeader("Content-Type", "application/json")
         MyHTTP.send("{""api_id"":""" & kadi & """,""api_key"":""" & sifre & """}")
         Dim gelencevab As String, con As String

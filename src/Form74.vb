@@ -346,7 +346,7 @@ Public Class Form74
 
         Dim WinHTTPReq As Object = CreateObject("MSXML2.ServerXMLHTTP")
 
-        WinHTTPReq.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetSenders", False)
+        WinHTTPReq.Open("POST", My.Settings.SmsGonderenAdiSaglayiciAdresi & "/json/syncreply/GetSenders", False)
         WinHTTPReq.setRequestHeader("Content-Type", "application/json")
         WinHTTPReq.send("{""Credential"":{""Username"":""" + JsonMetni(Trim(TextBox1.Text)) + """,""Password"":""" + JsonMetni(Trim(TextBox2.Text)) + """,""ResellerID"":2}}")
 

@@ -99,7 +99,7 @@ Partial Public Class Form75
     ''' </summary>
     Public Function Mesaj_Gonder()
         Dim webRequest As Object = CreateObject("MSXML2.ServerXMLHTTP")
-        webRequest.Open("POST", "https://api.vatansms.net/api/v1/NtoN", False)
+        webRequest.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
         webRequest.setRequestHeader("Content-Type", "application/json")
 
         Dim POSTDataString As String

@@ -61,7 +61,7 @@ Partial Public Class Form75
         xmlHttp = CreateObject("MSXML2.ServerXMLHTTP")
         ' The third argument False makes the request synchronous, so ResponseText is complete on
         ' the next line.
-        xmlHttp.Open("POST", "https://api.vatansms.net/api/v1/user/information", False)
+        xmlHttp.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/user/information", False)
         xmlHttp.setRequestHeader("Content-Type", "application/json")
         xmlHttp.send("{""api_id"":""" + Kullanici_Adi + """,""api_key"":""" + Sifresi + """}")
         partyResponse = xmlHttp.ResponseText

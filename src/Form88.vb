@@ -329,7 +329,7 @@ Partial Public Class Form88
         ' The third argument False makes the request synchronous, so send below blocks until the
         ' service answers and ResponseText is ready to read.
         Dim objMesaj = CreateObject("MSXML2.ServerXMLHTTP")
-        objMesaj.Open("POST", "https://api.vatansms.net/api/v1/NtoN", False)
+        objMesaj.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
         objMesaj.setRequestHeader("Content-Type", "application/json")
         Dim Kod As String
         Dim Durum, Deger As String

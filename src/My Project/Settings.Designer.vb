@@ -52,6 +52,30 @@ Namespace My
                 Return CType(Me("Database3ConnectionString"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8090")> _
+        Public Property SmsSaglayiciAdresi() As String
+            Get
+                Return CType(Me("SmsSaglayiciAdresi"), String)
+            End Get
+            Set
+                Me("SmsSaglayiciAdresi") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8090")> _
+        Public Property SmsGonderenAdiSaglayiciAdresi() As String
+            Get
+                Return CType(Me("SmsGonderenAdiSaglayiciAdresi"), String)
+            End Get
+            Set
+                Me("SmsGonderenAdiSaglayiciAdresi") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
