@@ -544,7 +544,6 @@ Public Class Form18
             ' Example: one notch toward the user is -120, which gives a negative value and pages
             ' down.
             Dim wParam As Integer = m.WParam.ToInt32() >> 16
-            Try
             If (wParam < 0) Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_PAGEDOWN, IntPtr), IntPtr.Zero)
             Else
@@ -552,10 +551,6 @@ Public Class Form18
             End If
             ' Sends the end-of-scroll notification that a real scroll bar sends after moving.
             SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_ENDSCROLL, IntPtr), IntPtr.Zero)
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(wParam < 0, 1, -1))
-            End Try
         End If
         ' The wheel message still goes to the base handler after the preview has been scrolled.
         MyBase.WndProc(m)

@@ -471,7 +471,6 @@ Partial Public Class Form43
             ' The high word of wParam is the signed wheel delta; a negative value means the wheel
             ' turned toward the user.
             WheelEtkin = WheelEtkin >> 16
-            Try
             If WheelEtkin < 0 Then
                 ' WM_VSCROLL code 3 pages the preview down and 2 pages it up.
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, 3, IntPtr.Zero)
@@ -480,10 +479,6 @@ Partial Public Class Form43
             End If
             ' Code 8 ends the scroll so the control settles on its new position.
             SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, 8, IntPtr.Zero)
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(WheelEtkin < 0, 1, -1))
-            End Try
         End If
         ' Always passed on, so the wheel message is still handled normally after the preview is
         ' scrolled.

@@ -164,7 +164,6 @@ Public Class Form56
             ' A negative delta means the wheel turned toward the user, so each notch moves the
             ' preview one page down.
             Dim delta As Integer = m.WParam.ToInt32() >> 16
-            Try
             If delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else
@@ -172,10 +171,6 @@ Public Class Form56
             End If
             ' This closes the scroll sequence so the preview settles at its new position.
             SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_ENDSCROLL, IntPtr.Zero)
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(delta < 0, 1, -1))
-            End Try
         End If
         MyBase.WndProc(m)
     End Sub

@@ -218,7 +218,6 @@ Public Class Form57
             ' turned toward the user, so the preview pages down.
             Dim delta As Int32 = m.WParam.ToInt32 >> 16
 
-            Try
             If delta < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)
             Else
@@ -227,10 +226,6 @@ Public Class Form57
 
             ' Ends the scroll sequence. The message still goes on to MyBase.WndProc.
             SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_ENDSCROLL), IntPtr.Zero)
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(delta < 0, 1, -1))
-            End Try
         End If
 
         MyBase.WndProc(m)

@@ -229,7 +229,6 @@ Public Class Form58
             ' turned toward the user, which pages down.
             Dim delta As Integer = m.WParam.ToInt32() >> 16
 
-            Try
             If delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)
             Else
@@ -237,10 +236,6 @@ Public Class Form58
             End If
 
             ' SB_ENDSCROLL closes the page scroll. The wheel message still goes on to the base
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(delta < 0, 1, -1))
-            End Try
             ' WndProc.
             SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_ENDSCROLL), IntPtr.Zero)
         End If

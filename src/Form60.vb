@@ -283,7 +283,6 @@ Public Class Form60
             ' sign, and a negative value means the wheel was turned toward the user.
             Dim amount As Integer = m.WParam.ToInt32() >> 16
 
-            Try
             If amount < 0 Then
                 SendMessage(PrintPreviewControl1.Handle,
                     WM_VSCROLL, CType(SB_PAGEDOWN, IntPtr), IntPtr.Zero)
@@ -295,10 +294,6 @@ Public Class Form60
             ' This ends the scroll so the preview control completes the page step.
             SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_ENDSCROLL,
                 IntPtr), IntPtr.Zero)
-            Catch ex As DllNotFoundException
-                ' Without user32 (not on Windows) the wheel turns the preview's pages instead.
-                PrintPreviewControl1.StartPage = Math.Max(0, PrintPreviewControl1.StartPage + If(amount < 0, 1, -1))
-            End Try
         End If
 
         ' The wheel message is still passed to the base form after the preview has been scrolled.
