@@ -524,4 +524,311 @@ Partial Public Class Form102
         Label8.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
 
+    Dim CKontrol As Boolean
+
+    ''' <summary>
+    ''' Lays out the custom title bar and bottom bar from the form's current Width and Height.
+    ''' </summary>
+    Public Function Giydir()
+        Baslik_Sol.Left = 2
+        Baslik_Sol.Top = 2
+        Baslik_Orta.Left = 42
+        Baslik_Orta.Top = 2
+        Baslik_Orta.Width = Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42
+        Baslik_Sag.Top = 2
+
+        Kapat.Top = 6
+        Kapat.Left = Width - 40
+        Soru.Top = 6
+        Soru.Left = Width - 57
+        Zaman.Parent = Alt_Sol
+        Zaman.Top = 4
+        Zaman.Left = 1
+        Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3
+        Basligimiz.Top = 3
+        Alt_Sol.Top = Height - 25
+        Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    Public Function LabelleriArrayYapOgr()
+        'labelleri arraye doldurup fonksiyon ile dolduracağımız için.
+        HficiLabelOgr(0) = Label91
+        HficiLabelOgr(1) = Label93
+        HficiLabelOgr(2) = Label95
+        HficiLabelOgr(3) = Label97
+        HficiLabelOgr(4) = Label99
+        HficiLabelOgr(5) = Label101
+        HficiLabelOgr(6) = Label103
+        HficiLabelOgr(7) = Label105
+        HficiLabelOgr(8) = Label107
+        HficiLabelOgr(9) = Label109
+        HficiLabelOgr(10) = Label111
+        HficiLabelOgr(11) = Label113
+        HficiLabelOgr(12) = Label115
+        HficiLabelOgr(13) = Label117
+        HficiLabelOgr(14) = Label119
+        HficiLabelOgr(15) = Label121
+        HficiLabelOgr(16) = Label122
+        HficiLabelOgr(17) = Label120
+        HficiLabelOgr(18) = Label118
+        HficiLabelOgr(19) = Label116
+        'H sonuLabel* fonksiyon ile doldurduğumuz için
+        HfsonuLabelOgr(0) = Label114
+        HfsonuLabelOgr(1) = Label112
+        HfsonuLabelOgr(2) = Label110
+        HfsonuLabelOgr(3) = Label108
+        HfsonuLabelOgr(4) = Label106
+        HfsonuLabelOgr(5) = Label104
+        HfsonuLabelOgr(6) = Label102
+        HfsonuLabelOgr(7) = Label100
+        HfsonuLabelOgr(8) = Label98
+        HfsonuLabelOgr(9) = Label96
+        HfsonuLabelOgr(10) = Label94
+        HfsonuLabelOgr(11) = Label92
+        HfsonuLabelOgr(12) = Label90
+        HfsonuLabelOgr(13) = Label88
+        HfsonuLabelOgr(14) = Label86
+        HfsonuLabelOgr(15) = Label84
+        HfsonuLabelOgr(16) = Label82
+        HfsonuLabelOgr(17) = Label80
+        HfsonuLabelOgr(18) = Label73
+        HfsonuLabelOgr(19) = Label71
+        'tarihlabeli arraye doldur
+        TarihLabelOgr(0) = Label69
+        TarihLabelOgr(1) = Label70
+        TarihLabelOgr(2) = Label72
+        TarihLabelOgr(3) = Label74
+        TarihLabelOgr(4) = Label75
+        TarihLabelOgr(5) = Label76
+        TarihLabelOgr(6) = Label77
+        'gunlabeli arraye doldur
+        GunLabelOgr(0) = Label78
+        GunLabelOgr(1) = Label79
+        GunLabelOgr(2) = Label81
+        GunLabelOgr(3) = Label83
+        GunLabelOgr(4) = Label85
+        GunLabelOgr(5) = Label87
+        GunLabelOgr(6) = Label89
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Label69 holds the Monday of the shown week; the other six day labels follow it. The
+    ''' "Bugun" marker (Label1) is shown over the column whose date is today, at Left 41 + 64*k.
+    ''' </summary>
+    Public Function TarihBoxDoldur()
+        Label1.Visible = False
+        Label70.Text = DateAdd(DateInterval.Day, 1, CDate(Label69.Text))
+        Label72.Text = DateAdd(DateInterval.Day, 2, CDate(Label69.Text))
+        Label74.Text = DateAdd(DateInterval.Day, 3, CDate(Label69.Text))
+        Label75.Text = DateAdd(DateInterval.Day, 4, CDate(Label69.Text))
+        Label76.Text = DateAdd(DateInterval.Day, 5, CDate(Label69.Text))
+        Label77.Text = DateAdd(DateInterval.Day, 6, CDate(Label69.Text))
+        Dim k As Integer
+        For k = 0 To 6
+            If CDate(TarihLabelOgr(k).Text) = Today.Date Then
+                Label1.Visible = True
+                Label1.Left = 41 + 64 * k
+            End If
+        Next
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Row 0, cell 0 of Saatler holds the period count; cells 1 to that count hold the start
+    ''' times (row 0) and end times (row 1) shown beside the week grid.
+    ''' </summary>
+    Public Function SaatleriDoldur()
+        Dim Sat As Integer
+        Sat = SaatlerDataGridView.Rows(0).Cells(0).Value
+        DataGridView1.Rows.Add(Sat - 1)
+
+        Dim i As Integer
+        For i = 1 To Sat
+            HficiLabelOgr(i - 1).Text = SaatlerDataGridView.Rows(0).Cells(i).Value
+            HfsonuLabelOgr(i - 1).Text = SaatlerDataGridView.Rows(1).Cells(i).Value
+            DataGridView1.Rows(i - 1).Height = 14
+        Next
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' GrupDersKod is indexed from 1 by period (1 to 20) and day (1 to 7); an empty string marks
+    ''' a slot without this group's lesson.
+    ''' </summary>
+    Public Function ArrayTemizleOgrenciGrup()
+        Dim i As Integer
+        Dim j As Integer
+        For j = 1 To 20
+            For i = 1 To 7
+                GrupDersKod(j, i) = ""
+            Next
+        Next
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Paints the hours in which a student of the lesson list (DataGridView3) is closed to
+    ''' lessons: yellow where only students are closed, turquoise where the teacher is closed too.
+    ''' The closures come from DersKapatmaOgr, filled when the form loads.
+    ''' </summary>
+    Public Function Ogrenci_Dolu_Bos_Doldur()
+        If DataGridView3.Rows.Count = 0 Or SaatlerDataGridView.Rows.Count = 0 Then Return 1
+        Dim Numara As Integer = SaatlerDataGridView.Rows(0).Cells(0).Value
+        Dim Ogr, Kapatma, Gun, Saat As Integer
+        For Ogr = 0 To DataGridView3.Rows.Count - 1
+            For Kapatma = 0 To DersKapatmaOgrDataGridView.Rows.Count - 1
+                If Trim(DersKapatmaOgrDataGridView.Rows(Kapatma).Cells(0).Value) = Trim(DataGridView3.Rows(Ogr).Cells(0).Value) Then
+                    For Gun = 1 To 7
+                        For Saat = 1 To Numara
+                            If Saat <= DataGridView1.Rows.Count And DersKapatmaOgrDataGridView.Rows(Kapatma).Cells(Saat + (20 * (Gun - 1))).Value = "k" Then
+                                If DataGridView1.Rows(Saat - 1).Cells(Gun - 1).ToolTipText = "Bos" Then
+                                    DataGridView1.Rows(Saat - 1).Cells(Gun - 1).Style.BackColor = Sari
+                                    DataGridView1.Rows(Saat - 1).Cells(Gun - 1).ToolTipText = "Dolu"
+                                ElseIf DataGridView1.Rows(Saat - 1).Cells(Gun - 1).Style.BackColor = Renk1 Then
+                                    DataGridView1.Rows(Saat - 1).Cells(Gun - 1).Style.BackColor = Turkuaz
+                                End If
+                            End If
+                        Next
+                    Next
+                End If
+            Next
+        Next
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Shortens a topic name to about 30 characters: each word gets an equal share, and a longer
+    ''' word keeps share - 1 letters plus a period.
+    ''' </summary>
+    Public Function Kisaltmaca(ByVal Metin As String) As String
+        Dim b As String
+        Dim c() As String
+        Dim d As Integer
+        Dim e As Integer = -1
+        b = Metin.Replace("-", " ")
+        b = b.Replace("\", " ")
+        b = b.Replace("/", " ")
+        b = b.Replace(")", " ) ")
+        b = b.Replace("(", " ( ")
+        b = b.Replace("&", " & ")
+        c = Split(b, " ")
+        Dim f, g As Integer
+        For f = 0 To c.Length - 1
+            If c(f) <> "" And c(f) <> "," And c(f) <> "." And c(f) <> ";" Then
+                e = e + 1
+                c(e) = c(f)
+            End If
+        Next
+        ReDim Preserve c(e)
+        If c.Length = 0 Then
+            d = 30
+        Else
+            d = Int(30 / c.Length)
+        End If
+        If d > 0 And d < 4 Then
+            d = 4
+        End If
+        Dim Kisa As String = ""
+        For g = 0 To c.Length - 1
+            If Len(c(g)) > d Then
+                c(g) = Mid(c(g), 1, d - 1)
+                c(g) = c(g) & ". "
+            End If
+            Kisa = Trim(Kisa & " " & c(g))
+        Next
+        Return Kisa
+    End Function
+
+    ''' <summary>
+    ''' Current time as zero-padded "HH:mm" for the history records.
+    ''' </summary>
+    Private Function SaatMetni() As String
+        Return Format(Now, "HH:mm")
+    End Function
+
+    ''' <summary>
+    ''' Removes the student from an earlier group lesson (by its lesson code), gives the student's
+    ''' group lesson credit back and records it in the student's history.
+    ''' </summary>
+    Public Function GrupDersiSil(ByVal OgrenciNo As String, ByVal DersKodu As String, ByVal Adi As String, ByVal Soyadi As String) As Boolean
+        Dim Silinen As Integer
+        Dim Baglanti As System.Data.SqlServerCe.SqlCeConnection = GrupDersTableAdapter.Connection
+        If Baglanti.State <> ConnectionState.Open Then Baglanti.Open()
+        Try
+            Dim Komut As New System.Data.SqlServerCe.SqlCeCommand("DELETE FROM GrupDers WHERE DersKodu = @DersKodu AND OgrenciNo = @OgrenciNo", Baglanti)
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@DersKodu", Trim(DersKodu)))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@OgrenciNo", Trim(OgrenciNo)))
+            Silinen = Komut.ExecuteNonQuery()
+            Komut = New System.Data.SqlServerCe.SqlCeCommand("DELETE FROM GrupDersOgrenci WHERE DersKodu = @DersKodu AND OgrenciNo = @OgrenciNo", Baglanti)
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@DersKodu", Trim(DersKodu)))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@OgrenciNo", Trim(OgrenciNo)))
+            Komut.ExecuteNonQuery()
+        Finally
+            Baglanti.Close()
+        End Try
+        If Silinen = 0 Then Return False
+        Me.OgrencilerTableAdapter.GrupDersVersSil(1, Trim(OgrenciNo))
+        Me.IslemGecmisiOgrenciYeniTableAdapter.Insert(Trim(OgrenciNo), Trim(Adi), Trim(Soyadi), "Ders Silme", Format(Today.Date, "Short Date"), SaatMetni(), "GRUP DERSTEN CIKARILDI. (Ders Kodu: " & Trim(DersKodu) & ")", Trim(Form5.Kullanici))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Deletes one 1-1 lesson, identified by date, student, teacher and time slot, moves the
+    ''' teacher's receivable onto the lessons still left in that slot (as Form54 does) and records
+    ''' the deletion in the student's history.
+    ''' </summary>
+    Public Function BireBirDersSil(ByVal Tarih As Date, ByVal OgrenciNo As String, ByVal OgretmenNo As String, ByVal SaatNo As Integer, ByVal Adi As String, ByVal Soyadi As String) As Boolean
+        Dim DegisenAlacak As Decimal
+        Dim SaatAlacak As Decimal
+        Dim J As Integer
+
+        BilgilerTableAdapter.Fill(Database2DataSet.Bilgiler)
+
+        Dgv.Rows.Clear()
+        MuhDersOgretmenTableAdapter.OgretmeninDersleriniBul(Database3DataSet.MuhDersOgretmen, Trim(OgretmenNo), Format(Tarih, "Short date"), SaatNo)
+        DegisenAlacak = 0
+        If MuhDersOgretmenBindingSource.Count > 0 Then
+            For J = 0 To MuhDersOgretmenBindingSource.Count - 1
+                SaatAlacak = MuhDersOgretmenDataGridView.Rows(J).Cells(7).Value
+                If SaatAlacak > 0 Then
+                    DegisenAlacak = SaatAlacak
+                End If
+            Next
+        End If
+
+        DerslerTableAdapter.DerslerTablosundanDersiTemizle(Format(Tarih, "Short date"), Trim(OgrenciNo), Trim(OgretmenNo), SaatNo)
+        MuhDersOgrenciTableAdapter.DersSilme(Format(Tarih, "Short date"), Trim(OgrenciNo), Trim(OgretmenNo), SaatNo)
+        MuhDersOgretmenTableAdapter.DersSilme(Format(Tarih, "Short date"), Trim(OgrenciNo), Trim(OgretmenNo), SaatNo)
+
+        OgretmenlerTableAdapter.QueryOgretmendenDersSil(Trim(OgretmenNo))
+        OgrencilerTableAdapter.QueryOgrenciyiDerstenSil(Trim(OgrenciNo))
+
+        Me.IslemGecmisiOgrenciYeniTableAdapter.Insert(Trim(OgrenciNo), Trim(Adi), Trim(Soyadi), "Ders Silme", Format(Today.Date, "Short Date"), SaatMetni(), "1-1 DERS SILINDI. (Tarih: " & Format(Tarih, "Short date") & ", Saat No: " & SaatNo & ")", Trim(Form5.Kullanici))
+
+        MuhDersOgretmenTableAdapter.OgretmeninDersleriniBul(Database3DataSet.MuhDersOgretmen, Trim(OgretmenNo), Format(Tarih, "Short date"), SaatNo)
+        If MuhDersOgretmenDataGridView.Rows.Count > 0 Then
+            For J = 0 To MuhDersOgretmenDataGridView.Rows.Count - 1
+                Dgv.Rows.Add(MuhDersOgretmenDataGridView.Rows(J).Cells(0).Value, MuhDersOgretmenDataGridView.Rows(J).Cells(7).Value)
+            Next
+        Else
+            Return True
+        End If
+
+        If Trim(BilgilerDataGridView.Rows(7).Cells(1).Value) = "Muh2" Then
+            For J = 0 To Dgv.Rows.Count - 1
+                If J = 0 Then
+                    MuhDersOgretmenTableAdapter.Muh2AlacakGuncelleme(Format(DegisenAlacak, "#,##0.00"), Format(Tarih, "Short date"), Trim(Dgv.Rows(J).Cells(0).Value), Trim(OgretmenNo), SaatNo)
+                Else
+                    MuhDersOgretmenTableAdapter.Muh2AlacakGuncelleme(Format(0, "#,##0.00"), Format(Tarih, "Short date"), Trim(Dgv.Rows(J).Cells(0).Value), Trim(OgretmenNo), SaatNo)
+                End If
+            Next
+        End If
+        Return True
+    End Function
+
 End Class

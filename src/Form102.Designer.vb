@@ -726,4 +726,1076 @@ Partial Class Form102
         InitializeComponentPart6()
     End Sub
 
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'OgrencilerDataGridView
+        '
+        Me.OgrencilerDataGridView.AllowUserToAddRows = False
+        Me.OgrencilerDataGridView.AllowUserToDeleteRows = False
+        Me.OgrencilerDataGridView.AutoGenerateColumns = False
+        Me.OgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.OgrencilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
+        Me.OgrencilerDataGridView.DataSource = Me.OgrencilerBindingSource
+        Me.OgrencilerDataGridView.Location = New System.Drawing.Point(1300, 20)
+        Me.OgrencilerDataGridView.Name = "OgrencilerDataGridView"
+        Me.OgrencilerDataGridView.Size = New System.Drawing.Size(22, 23)
+        Me.OgrencilerDataGridView.TabIndex = 601
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Adi"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Adi"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Soyadi"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Soyadi"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Sinifi"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Sinifi"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "DersHakki"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "DersHakki"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "CezaBaslangic"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "CezaBaslangic"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "CezaBitis"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "CezaBitis"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "AldigiDers"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "AldigiDers"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "IleriTarihDersSiniri"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "IleriTarihDersSiniri"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "OdemeTuru"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "OdemeTuru"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "TaksitPlaniVarmi"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "TaksitPlaniVarmi"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "KayitTarihi"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "KayitTarihi"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "GrupHakki"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "GrupHakki"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.ReadOnly = True
+        '
+        'OgrencilerBindingSource
+        '
+        Me.OgrencilerBindingSource.DataMember = "Ogrenciler"
+        Me.OgrencilerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'OgretmenlerDataGridView
+        '
+        Me.OgretmenlerDataGridView.AllowUserToAddRows = False
+        Me.OgretmenlerDataGridView.AllowUserToDeleteRows = False
+        Me.OgretmenlerDataGridView.AutoGenerateColumns = False
+        Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.OgretmenlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17})
+        Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
+        Me.OgretmenlerDataGridView.MultiSelect = False
+        Me.OgretmenlerDataGridView.ReadOnly = True
+        Me.OgretmenlerDataGridView.RowHeadersVisible = False
+        Me.OgretmenlerDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(18, 180)
+        Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
+        Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(290, 240)
+        Me.OgretmenlerDataGridView.TabIndex = 602
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "OgretmenKodu"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Kodu"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn15
+        '
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "Adi"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "Adi"
+        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
+        Me.DataGridViewTextBoxColumn15.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn16
+        '
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "Soyadi"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "Soyadi"
+        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
+        Me.DataGridViewTextBoxColumn16.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn17
+        '
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "Bransi"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "Bransi"
+        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
+        Me.DataGridViewTextBoxColumn17.ReadOnly = True
+        '
+        'OgretmenlerBindingSource
+        '
+        Me.OgretmenlerBindingSource.DataMember = "Ogretmenler"
+        Me.OgretmenlerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupDersOgretmenDataGridView
+        '
+        Me.GrupDersOgretmenDataGridView.AllowUserToAddRows = False
+        Me.GrupDersOgretmenDataGridView.AllowUserToDeleteRows = False
+        Me.GrupDersOgretmenDataGridView.AutoGenerateColumns = False
+        Me.GrupDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
+        Me.GrupDersOgretmenDataGridView.DataSource = Me.GrupDersOgretmenBindingSource
+        Me.GrupDersOgretmenDataGridView.Location = New System.Drawing.Point(1300, 50)
+        Me.GrupDersOgretmenDataGridView.Name = "GrupDersOgretmenDataGridView"
+        Me.GrupDersOgretmenDataGridView.Size = New System.Drawing.Size(22, 23)
+        Me.GrupDersOgretmenDataGridView.TabIndex = 603
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "DersKodu"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "DersKodu"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        Me.DataGridViewTextBoxColumn21.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn22
+        '
+        Me.DataGridViewTextBoxColumn22.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
+        Me.DataGridViewTextBoxColumn22.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn23
+        '
+        Me.DataGridViewTextBoxColumn23.DataPropertyName = "Saat"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "Saat"
+        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
+        Me.DataGridViewTextBoxColumn23.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn24
+        '
+        Me.DataGridViewTextBoxColumn24.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "DersNo"
+        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
+        Me.DataGridViewTextBoxColumn24.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn25
+        '
+        Me.DataGridViewTextBoxColumn25.DataPropertyName = "DersAdi"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "DersAdi"
+        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
+        Me.DataGridViewTextBoxColumn25.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn26
+        '
+        Me.DataGridViewTextBoxColumn26.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn26.HeaderText = "Grup Adi"
+        Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
+        Me.DataGridViewTextBoxColumn26.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn27
+        '
+        Me.DataGridViewTextBoxColumn27.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "Grup Kodu"
+        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
+        Me.DataGridViewTextBoxColumn27.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Alacagi"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "Alacagi"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        Me.DataGridViewTextBoxColumn28.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "OgretmenKodu"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "Kodu"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        Me.DataGridViewTextBoxColumn29.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn30
+        '
+        Me.DataGridViewTextBoxColumn30.DataPropertyName = "OgretmenAd"
+        Me.DataGridViewTextBoxColumn30.HeaderText = "OgretmenAd"
+        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        Me.DataGridViewTextBoxColumn30.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn31
+        '
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "OgretmenSoyad"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "OgretmenSoyad"
+        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
+        Me.DataGridViewTextBoxColumn31.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn32
+        '
+        Me.DataGridViewTextBoxColumn32.DataPropertyName = "Konu"
+        Me.DataGridViewTextBoxColumn32.HeaderText = "Konu"
+        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
+        Me.DataGridViewTextBoxColumn32.ReadOnly = True
+        '
+        'GrupDersOgretmenBindingSource
+        '
+        Me.GrupDersOgretmenBindingSource.DataMember = "GrupDersOgretmen"
+        Me.GrupDersOgretmenBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupDersDataGridView
+        '
+        Me.GrupDersDataGridView.AllowUserToAddRows = False
+        Me.GrupDersDataGridView.AllowUserToDeleteRows = False
+        Me.GrupDersDataGridView.AutoGenerateColumns = False
+        Me.GrupDersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupDersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47})
+        Me.GrupDersDataGridView.DataSource = Me.GrupDersBindingSource
+        Me.GrupDersDataGridView.Location = New System.Drawing.Point(1300, 80)
+        Me.GrupDersDataGridView.Name = "GrupDersDataGridView"
+        Me.GrupDersDataGridView.Size = New System.Drawing.Size(22, 23)
+        Me.GrupDersDataGridView.TabIndex = 604
+        '
+        'DataGridViewTextBoxColumn33
+        '
+        Me.DataGridViewTextBoxColumn33.DataPropertyName = "DersKodu"
+        Me.DataGridViewTextBoxColumn33.HeaderText = "DersKodu"
+        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
+        Me.DataGridViewTextBoxColumn33.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn34
+        '
+        Me.DataGridViewTextBoxColumn34.DataPropertyName = "Tarih"
+        Me.DataGridViewTextBoxColumn34.HeaderText = "Tarih"
+        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
+        Me.DataGridViewTextBoxColumn34.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn35
+        '
+        Me.DataGridViewTextBoxColumn35.DataPropertyName = "Saat"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "Saat"
+        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
+        Me.DataGridViewTextBoxColumn35.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn36
+        '
+        Me.DataGridViewTextBoxColumn36.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn36.HeaderText = "DersNo"
+        Me.DataGridViewTextBoxColumn36.Name = "DataGridViewTextBoxColumn36"
+        Me.DataGridViewTextBoxColumn36.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn37
+        '
+        Me.DataGridViewTextBoxColumn37.DataPropertyName = "DersAdi"
+        Me.DataGridViewTextBoxColumn37.HeaderText = "DersAdi"
+        Me.DataGridViewTextBoxColumn37.Name = "DataGridViewTextBoxColumn37"
+        Me.DataGridViewTextBoxColumn37.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn38
+        '
+        Me.DataGridViewTextBoxColumn38.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn38.HeaderText = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
+        Me.DataGridViewTextBoxColumn38.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn39
+        '
+        Me.DataGridViewTextBoxColumn39.DataPropertyName = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn39.HeaderText = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
+        Me.DataGridViewTextBoxColumn39.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn40
+        '
+        Me.DataGridViewTextBoxColumn40.DataPropertyName = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn40.HeaderText = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn40.Name = "DataGridViewTextBoxColumn40"
+        Me.DataGridViewTextBoxColumn40.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn41
+        '
+        Me.DataGridViewTextBoxColumn41.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn41.HeaderText = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn41.Name = "DataGridViewTextBoxColumn41"
+        Me.DataGridViewTextBoxColumn41.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn42
+        '
+        Me.DataGridViewTextBoxColumn42.DataPropertyName = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn42.HeaderText = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn42.Name = "DataGridViewTextBoxColumn42"
+        Me.DataGridViewTextBoxColumn42.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn43
+        '
+        Me.DataGridViewTextBoxColumn43.DataPropertyName = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn43.HeaderText = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn43.Name = "DataGridViewTextBoxColumn43"
+        Me.DataGridViewTextBoxColumn43.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn44
+        '
+        Me.DataGridViewTextBoxColumn44.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn44.HeaderText = "Grup Adi"
+        Me.DataGridViewTextBoxColumn44.Name = "DataGridViewTextBoxColumn44"
+        Me.DataGridViewTextBoxColumn44.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "Grup Kodu"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        Me.DataGridViewTextBoxColumn45.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn46
+        '
+        Me.DataGridViewTextBoxColumn46.DataPropertyName = "Konu"
+        Me.DataGridViewTextBoxColumn46.HeaderText = "Konu"
+        Me.DataGridViewTextBoxColumn46.Name = "DataGridViewTextBoxColumn46"
+        Me.DataGridViewTextBoxColumn46.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn47
+        '
+        Me.DataGridViewTextBoxColumn47.DataPropertyName = "Yoklama"
+        Me.DataGridViewTextBoxColumn47.HeaderText = "Yoklama"
+        Me.DataGridViewTextBoxColumn47.Name = "DataGridViewTextBoxColumn47"
+        Me.DataGridViewTextBoxColumn47.ReadOnly = True
+        '
+        'GrupDersBindingSource
+        '
+        Me.GrupDersBindingSource.DataMember = "GrupDers"
+        Me.GrupDersBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GrupAtamaDataGridView
+        '
+        Me.GrupAtamaDataGridView.AllowUserToAddRows = False
+        Me.GrupAtamaDataGridView.AllowUserToDeleteRows = False
+        Me.GrupAtamaDataGridView.AutoGenerateColumns = False
+        Me.GrupAtamaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GrupAtamaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52})
+        Me.GrupAtamaDataGridView.DataSource = Me.GrupAtamaBindingSource
+        Me.GrupAtamaDataGridView.Location = New System.Drawing.Point(1300, 110)
+        Me.GrupAtamaDataGridView.Name = "GrupAtamaDataGridView"
+        Me.GrupAtamaDataGridView.Size = New System.Drawing.Size(22, 23)
+        Me.GrupAtamaDataGridView.TabIndex = 605
+        '
+        'DataGridViewTextBoxColumn48
+        '
+        Me.DataGridViewTextBoxColumn48.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn48.HeaderText = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn48.Name = "DataGridViewTextBoxColumn48"
+        Me.DataGridViewTextBoxColumn48.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn49
+        '
+        Me.DataGridViewTextBoxColumn49.DataPropertyName = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn49.HeaderText = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn49.Name = "DataGridViewTextBoxColumn49"
+        Me.DataGridViewTextBoxColumn49.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn50
+        '
+        Me.DataGridViewTextBoxColumn50.DataPropertyName = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn50.HeaderText = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn50.Name = "DataGridViewTextBoxColumn50"
+        Me.DataGridViewTextBoxColumn50.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn51
+        '
+        Me.DataGridViewTextBoxColumn51.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn51.HeaderText = "Grup Adi"
+        Me.DataGridViewTextBoxColumn51.Name = "DataGridViewTextBoxColumn51"
+        Me.DataGridViewTextBoxColumn51.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn52
+        '
+        Me.DataGridViewTextBoxColumn52.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn52.HeaderText = "Grup Kodu"
+        Me.DataGridViewTextBoxColumn52.Name = "DataGridViewTextBoxColumn52"
+        Me.DataGridViewTextBoxColumn52.ReadOnly = True
+        '
+        'GrupAtamaBindingSource
+        '
+        Me.GrupAtamaBindingSource.DataMember = "GrupAtama"
+        Me.GrupAtamaBindingSource.DataSource = Me.Database3DataSet
+        '
+        'DerslerDataGridView
+        '
+        Me.DerslerDataGridView.AllowUserToAddRows = False
+        Me.DerslerDataGridView.AllowUserToDeleteRows = False
+        Me.DerslerDataGridView.AutoGenerateColumns = False
+        Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DerslerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66})
+        Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
+        Me.DerslerDataGridView.Location = New System.Drawing.Point(1300, 140)
+        Me.DerslerDataGridView.Name = "DerslerDataGridView"
+        Me.DerslerDataGridView.Size = New System.Drawing.Size(22, 23)
+        Me.DerslerDataGridView.TabIndex = 606
+        '
+        'DataGridViewTextBoxColumn53
+        '
+        Me.DataGridViewTextBoxColumn53.DataPropertyName = "DersTarihi"
+        Me.DataGridViewTextBoxColumn53.HeaderText = "DersTarihi"
+        Me.DataGridViewTextBoxColumn53.Name = "DataGridViewTextBoxColumn53"
+        Me.DataGridViewTextBoxColumn53.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn54
+        '
+        Me.DataGridViewTextBoxColumn54.DataPropertyName = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn54.HeaderText = "OgrenciNo"
+        Me.DataGridViewTextBoxColumn54.Name = "DataGridViewTextBoxColumn54"
+        Me.DataGridViewTextBoxColumn54.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn55
+        '
+        Me.DataGridViewTextBoxColumn55.DataPropertyName = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn55.HeaderText = "OgretmenNo"
+        Me.DataGridViewTextBoxColumn55.Name = "DataGridViewTextBoxColumn55"
+        Me.DataGridViewTextBoxColumn55.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn56
+        '
+        Me.DataGridViewTextBoxColumn56.DataPropertyName = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn56.HeaderText = "OgrenciAdi"
+        Me.DataGridViewTextBoxColumn56.Name = "DataGridViewTextBoxColumn56"
+        Me.DataGridViewTextBoxColumn56.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn57
+        '
+        Me.DataGridViewTextBoxColumn57.DataPropertyName = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn57.HeaderText = "OgrenciSoyadi"
+        Me.DataGridViewTextBoxColumn57.Name = "DataGridViewTextBoxColumn57"
+        Me.DataGridViewTextBoxColumn57.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn58
+        '
+        Me.DataGridViewTextBoxColumn58.DataPropertyName = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn58.HeaderText = "OgretmenAdi"
+        Me.DataGridViewTextBoxColumn58.Name = "DataGridViewTextBoxColumn58"
+        Me.DataGridViewTextBoxColumn58.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn59
+        '
+        Me.DataGridViewTextBoxColumn59.DataPropertyName = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn59.HeaderText = "OgretmenSoyadi"
+        Me.DataGridViewTextBoxColumn59.Name = "DataGridViewTextBoxColumn59"
+        Me.DataGridViewTextBoxColumn59.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn60
+        '
+        Me.DataGridViewTextBoxColumn60.DataPropertyName = "Konu"
+        Me.DataGridViewTextBoxColumn60.HeaderText = "Konu"
+        Me.DataGridViewTextBoxColumn60.Name = "DataGridViewTextBoxColumn60"
+        Me.DataGridViewTextBoxColumn60.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn61
+        '
+        Me.DataGridViewTextBoxColumn61.DataPropertyName = "DersNo"
+        Me.DataGridViewTextBoxColumn61.HeaderText = "DersNo"
+        Me.DataGridViewTextBoxColumn61.Name = "DataGridViewTextBoxColumn61"
+        Me.DataGridViewTextBoxColumn61.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn62
+        '
+        Me.DataGridViewTextBoxColumn62.DataPropertyName = "DersSaati"
+        Me.DataGridViewTextBoxColumn62.HeaderText = "DersSaati"
+        Me.DataGridViewTextBoxColumn62.Name = "DataGridViewTextBoxColumn62"
+        Me.DataGridViewTextBoxColumn62.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn63
+        '
+        Me.DataGridViewTextBoxColumn63.DataPropertyName = "OgrencininSinifi"
+        Me.DataGridViewTextBoxColumn63.HeaderText = "OgrencininSinifi"
+        Me.DataGridViewTextBoxColumn63.Name = "DataGridViewTextBoxColumn63"
+        Me.DataGridViewTextBoxColumn63.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn64
+        '
+        Me.DataGridViewTextBoxColumn64.DataPropertyName = "DersinSinifi"
+        Me.DataGridViewTextBoxColumn64.HeaderText = "DersinSinifi"
+        Me.DataGridViewTextBoxColumn64.Name = "DataGridViewTextBoxColumn64"
+        Me.DataGridViewTextBoxColumn64.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn65
+        '
+        Me.DataGridViewTextBoxColumn65.DataPropertyName = "Yoklama"
+        Me.DataGridViewTextBoxColumn65.HeaderText = "Yoklama"
+        Me.DataGridViewTextBoxColumn65.Name = "DataGridViewTextBoxColumn65"
+        Me.DataGridViewTextBoxColumn65.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn66
+        '
+        Me.DataGridViewTextBoxColumn66.DataPropertyName = "DersinAdi"
+        Me.DataGridViewTextBoxColumn66.HeaderText = "DersinAdi"
+        Me.DataGridViewTextBoxColumn66.Name = "DataGridViewTextBoxColumn66"
+        Me.DataGridViewTextBoxColumn66.ReadOnly = True
+        '
+        'DerslerBindingSource
+        '
+        Me.DerslerBindingSource.DataMember = "Dersler"
+        Me.DerslerBindingSource.DataSource = Me.Database3DataSet
+        '
+        'GruplarDataGridView
+        '
+        Me.GruplarDataGridView.AllowUserToAddRows = False
+        Me.GruplarDataGridView.AllowUserToDeleteRows = False
+        Me.GruplarDataGridView.AutoGenerateColumns = False
+        Me.GruplarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GruplarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20})
+        Me.GruplarDataGridView.DataSource = Me.GruplarBindingSource
+        Me.GruplarDataGridView.MultiSelect = False
+        Me.GruplarDataGridView.ReadOnly = True
+        Me.GruplarDataGridView.RowHeadersVisible = False
+        Me.GruplarDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.GruplarDataGridView.Location = New System.Drawing.Point(6, 28)
+        Me.GruplarDataGridView.Name = "GruplarDataGridView"
+        Me.GruplarDataGridView.Size = New System.Drawing.Size(314, 210)
+        Me.GruplarDataGridView.TabIndex = 607
+        '
+        'DataGridViewTextBoxColumn19
+        '
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "GrupAdi"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "Grup Adi"
+        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "GrupKodu"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Grup Kodu"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.ReadOnly = True
+        '
+        'GruplarBindingSource
+        '
+        Me.GruplarBindingSource.DataMember = "Gruplar"
+        Me.GruplarBindingSource.DataSource = Me.Database3DataSet
+        '
+        'DataGridView3
+        '
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.AllowUserToDeleteRows = False
+        Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14})
+        Me.DataGridView3.MultiSelect = False
+        Me.DataGridView3.ReadOnly = True
+        Me.DataGridView3.RowHeadersVisible = False
+        Me.DataGridView3.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView3.Location = New System.Drawing.Point(6, 270)
+        Me.DataGridView3.Name = "DataGridView3"
+        Me.DataGridView3.Size = New System.Drawing.Size(314, 270)
+        Me.DataGridView3.TabIndex = 608
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Ogrenci No"
+        Me.Column1.Name = "Column1"
+        Me.Column1.ReadOnly = True
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Adi"
+        Me.Column2.Name = "Column2"
+        Me.Column2.ReadOnly = True
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Soyadi"
+        Me.Column3.Name = "Column3"
+        Me.Column3.ReadOnly = True
+        '
+        'Column4
+        '
+        Me.Column4.HeaderText = "Grup Kodu"
+        Me.Column4.Name = "Column4"
+        Me.Column4.ReadOnly = True
+        '
+        'Column8
+        '
+        Me.Column8.HeaderText = "Column8"
+        Me.Column8.Name = "Column8"
+        Me.Column8.ReadOnly = True
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "Column9"
+        Me.Column9.Name = "Column9"
+        Me.Column9.ReadOnly = True
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "Column10"
+        Me.Column10.Name = "Column10"
+        Me.Column10.ReadOnly = True
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "Column11"
+        Me.Column11.Name = "Column11"
+        Me.Column11.ReadOnly = True
+        '
+        'Column12
+        '
+        Me.Column12.HeaderText = "Column12"
+        Me.Column12.Name = "Column12"
+        Me.Column12.ReadOnly = True
+        '
+        'Column13
+        '
+        Me.Column13.HeaderText = "Column13"
+        Me.Column13.Name = "Column13"
+        Me.Column13.ReadOnly = True
+        '
+        'Column14
+        '
+        Me.Column14.HeaderText = "Ucret"
+        Me.Column14.Name = "Column14"
+        Me.Column14.ReadOnly = True
+        '
+        'Database3DataSet
+        '
+        Me.Database3DataSet.DataSetName = "Database3DataSet"
+        Me.Database3DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label3.Location = New System.Drawing.Point(6, 8)
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 701
+        Me.Label3.Text = "Gruplar"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.Transparent
+        Me.Label17.Location = New System.Drawing.Point(6, 570)
+        Me.Label17.Name = "Label17"
+        Me.Label17.TabIndex = 702
+        Me.Label17.Text = "Ogrencilerin Odeyecegi Toplam Ucret : 0,00"
+        '
+        'Label221
+        '
+        Me.Label221.AutoSize = True
+        Me.Label221.BackColor = System.Drawing.Color.Transparent
+        Me.Label221.Location = New System.Drawing.Point(6, 550)
+        Me.Label221.Name = "Label221"
+        Me.Label221.TabIndex = 703
+        Me.Label221.Text = "Derse Katilacak Ogrenci Sayisi : 0"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Location = New System.Drawing.Point(1300, 300)
+        Me.Label2.Name = "Label2"
+        Me.Label2.TabIndex = 704
+        Me.Label2.Text = ""
+        Me.Label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OgretmenlerBindingSource, "OgretmenKodu", True))
+        '
+        'Label218
+        '
+        Me.Label218.AutoSize = True
+        Me.Label218.BackColor = System.Drawing.Color.Transparent
+        Me.Label218.Location = New System.Drawing.Point(1300, 340)
+        Me.Label218.Name = "Label218"
+        Me.Label218.TabIndex = 705
+        Me.Label218.Text = ""
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.BackColor = System.Drawing.Color.Transparent
+        Me.Label25.Location = New System.Drawing.Point(6, 8)
+        Me.Label25.Name = "Label25"
+        Me.Label25.TabIndex = 706
+        Me.Label25.Text = "Ogretmen Kodu :"
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.BackColor = System.Drawing.Color.Transparent
+        Me.Label26.Location = New System.Drawing.Point(6, 30)
+        Me.Label26.Name = "Label26"
+        Me.Label26.TabIndex = 707
+        Me.Label26.Text = "Ogretmen :"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Location = New System.Drawing.Point(1300, 320)
+        Me.Label4.Name = "Label4"
+        Me.Label4.TabIndex = 708
+        Me.Label4.Text = ""
+        Me.Label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OgretmenlerBindingSource, "Soyadi", True))
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.BackColor = System.Drawing.Color.Transparent
+        Me.Label13.Location = New System.Drawing.Point(6, 56)
+        Me.Label13.Name = "Label13"
+        Me.Label13.TabIndex = 709
+        Me.Label13.Text = "Ogretmene Odenecek Tutar"
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.BackColor = System.Drawing.Color.Transparent
+        Me.Label11.Location = New System.Drawing.Point(6, 84)
+        Me.Label11.Name = "Label11"
+        Me.Label11.TabIndex = 710
+        Me.Label11.Text = "TL"
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.BackColor = System.Drawing.Color.Transparent
+        Me.Label34.Location = New System.Drawing.Point(130, 84)
+        Me.Label34.Name = "Label34"
+        Me.Label34.TabIndex = 711
+        Me.Label34.Text = ","
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.BackColor = System.Drawing.Color.Transparent
+        Me.Label12.Location = New System.Drawing.Point(210, 84)
+        Me.Label12.Name = "Label12"
+        Me.Label12.TabIndex = 712
+        Me.Label12.Text = "Kr"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
+        Me.ComboBox1.Location = New System.Drawing.Point(145, 80)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(60, 21)
+        Me.ComboBox1.TabIndex = 713
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(30, 80)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(95, 20)
+        Me.TextBox1.TabIndex = 714
+        Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.BackColor = System.Drawing.Color.Transparent
+        Me.Label10.Location = New System.Drawing.Point(6, 8)
+        Me.Label10.Name = "Label10"
+        Me.Label10.TabIndex = 715
+        Me.Label10.Text = "Dersin Konusu :"
+        '
+        'TextBox25
+        '
+        Me.TextBox25.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.TextBox25.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.TextBox25.Location = New System.Drawing.Point(6, 30)
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Size = New System.Drawing.Size(275, 20)
+        Me.TextBox25.TabIndex = 716
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.Controls.Add(Me.Label213)
+        Me.Panel5.Controls.Add(Me.Label214)
+        Me.Panel5.Controls.Add(Me.Label15)
+        Me.Panel5.Controls.Add(Me.Label7)
+        Me.Panel5.Controls.Add(Me.Label6)
+        Me.Panel5.Controls.Add(Me.CheckBox1)
+        Me.Panel5.Controls.Add(Me.Label30)
+        Me.Panel5.Controls.Add(Me.Label24)
+        Me.Panel5.Controls.Add(Me.Label27)
+        Me.Panel5.Controls.Add(Me.Label29)
+        Me.Panel5.Controls.Add(Me.ComboBox2)
+        Me.Panel5.Controls.Add(Me.Label28)
+        Me.Panel5.Controls.Add(Me.Label59)
+        Me.Panel5.Controls.Add(Me.Label9)
+        Me.Panel5.Controls.Add(Me.Label61)
+        Me.Panel5.Controls.Add(Me.Label16)
+        Me.Panel5.Controls.Add(Me.Label132)
+        Me.Panel5.Controls.Add(Me.Label58)
+        Me.Panel5.Controls.Add(Me.Label60)
+        Me.Panel5.Controls.Add(Me.Label124)
+        Me.Panel5.Location = New System.Drawing.Point(6, 6)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(534, 72)
+        Me.Panel5.TabIndex = 717
+        '
+        'Label213
+        '
+        Me.Label213.AutoSize = True
+        Me.Label213.BackColor = System.Drawing.Color.Transparent
+        Me.Label213.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label213.Location = New System.Drawing.Point(6, 6)
+        Me.Label213.Name = "Label213"
+        Me.Label213.TabIndex = 718
+        Me.Label213.Text = "Secilen Grup :"
+        '
+        'Label214
+        '
+        Me.Label214.AutoSize = True
+        Me.Label214.BackColor = System.Drawing.Color.Transparent
+        Me.Label214.Location = New System.Drawing.Point(100, 6)
+        Me.Label214.Name = "Label214"
+        Me.Label214.TabIndex = 719
+        Me.Label214.Text = ""
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.BackColor = System.Drawing.Color.Transparent
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label6.Location = New System.Drawing.Point(6, 26)
+        Me.Label6.Name = "Label6"
+        Me.Label6.TabIndex = 720
+        Me.Label6.Text = "Ogretmen :"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.BackColor = System.Drawing.Color.Transparent
+        Me.Label15.Location = New System.Drawing.Point(100, 26)
+        Me.Label15.Name = "Label15"
+        Me.Label15.TabIndex = 721
+        Me.Label15.Text = ""
+        Me.Label15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OgretmenlerBindingSource, "Adi", True))
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.BackColor = System.Drawing.Color.Transparent
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label7.Location = New System.Drawing.Point(6, 48)
+        Me.Label7.Name = "Label7"
+        Me.Label7.TabIndex = 722
+        Me.Label7.Text = "Ders :"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Location = New System.Drawing.Point(100, 45)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(180, 21)
+        Me.ComboBox2.TabIndex = 723
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Location = New System.Drawing.Point(300, 47)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(120, 17)
+        Me.CheckBox1.TabIndex = 724
+        Me.CheckBox1.Text = "Dersleri Goster"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.BackColor = System.Drawing.Color.Transparent
+        Me.Label30.Location = New System.Drawing.Point(300, 6)
+        Me.Label30.Name = "Label30"
+        Me.Label30.TabIndex = 725
+        Me.Label30.Text = ""
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.BackColor = System.Drawing.Color.Transparent
+        Me.Label24.Location = New System.Drawing.Point(318, 6)
+        Me.Label24.Name = "Label24"
+        Me.Label24.TabIndex = 726
+        Me.Label24.Text = "Dolu"
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.BackColor = System.Drawing.Color.Transparent
+        Me.Label27.Location = New System.Drawing.Point(370, 6)
+        Me.Label27.Name = "Label27"
+        Me.Label27.TabIndex = 727
+        Me.Label27.Text = ""
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.BackColor = System.Drawing.Color.Transparent
+        Me.Label29.Location = New System.Drawing.Point(388, 6)
+        Me.Label29.Name = "Label29"
+        Me.Label29.TabIndex = 728
+        Me.Label29.Text = "1-1 Ders"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.BackColor = System.Drawing.Color.Transparent
+        Me.Label28.Location = New System.Drawing.Point(450, 6)
+        Me.Label28.Name = "Label28"
+        Me.Label28.TabIndex = 729
+        Me.Label28.Text = ""
+        '
+        'Label59
+        '
+        Me.Label59.AutoSize = True
+        Me.Label59.BackColor = System.Drawing.Color.Transparent
+        Me.Label59.Location = New System.Drawing.Point(468, 6)
+        Me.Label59.Name = "Label59"
+        Me.Label59.TabIndex = 730
+        Me.Label59.Text = "Grup Ders"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.Transparent
+        Me.Label9.Location = New System.Drawing.Point(300, 26)
+        Me.Label9.Name = "Label9"
+        Me.Label9.TabIndex = 731
+        Me.Label9.Text = ""
+        '
+        'Label61
+        '
+        Me.Label61.AutoSize = True
+        Me.Label61.BackColor = System.Drawing.Color.Transparent
+        Me.Label61.Location = New System.Drawing.Point(318, 26)
+        Me.Label61.Name = "Label61"
+        Me.Label61.TabIndex = 732
+        Me.Label61.Text = "Ogrenci Dolu"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.BackColor = System.Drawing.Color.Transparent
+        Me.Label16.Location = New System.Drawing.Point(400, 26)
+        Me.Label16.Name = "Label16"
+        Me.Label16.TabIndex = 733
+        Me.Label16.Text = ""
+        '
+        'Label132
+        '
+        Me.Label132.AutoSize = True
+        Me.Label132.BackColor = System.Drawing.Color.Transparent
+        Me.Label132.Location = New System.Drawing.Point(418, 26)
+        Me.Label132.Name = "Label132"
+        Me.Label132.TabIndex = 734
+        Me.Label132.Text = "Ikisi de Dolu"
+        '
+        'Label58
+        '
+        Me.Label58.AutoSize = True
+        Me.Label58.BackColor = System.Drawing.Color.Transparent
+        Me.Label58.Location = New System.Drawing.Point(450, 48)
+        Me.Label58.Name = "Label58"
+        Me.Label58.TabIndex = 735
+        Me.Label58.Text = ""
+        '
+        'Label60
+        '
+        Me.Label60.AutoSize = True
+        Me.Label60.BackColor = System.Drawing.Color.Transparent
+        Me.Label60.Location = New System.Drawing.Point(468, 48)
+        Me.Label60.Name = "Label60"
+        Me.Label60.TabIndex = 736
+        Me.Label60.Text = ""
+        '
+        'Label124
+        '
+        Me.Label124.AutoSize = True
+        Me.Label124.BackColor = System.Drawing.Color.Transparent
+        Me.Label124.Location = New System.Drawing.Point(500, 48)
+        Me.Label124.Name = "Label124"
+        Me.Label124.TabIndex = 737
+        Me.Label124.Text = ""
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.Label1)
+        Me.Panel3.Controls.Add(Me.DataGridView1)
+        Me.Panel3.Controls.Add(Me.Label66)
+        Me.Panel3.Controls.Add(Me.Label122)
+        Me.Panel3.Controls.Add(Me.Label68)
+        Me.Panel3.Controls.Add(Me.Label121)
+        Me.Panel3.Controls.Add(Me.Label69)
+        Me.Panel3.Controls.Add(Me.Label120)
+        Me.Panel3.Controls.Add(Me.Label70)
+        Me.Panel3.Controls.Add(Me.Label119)
+        Me.Panel3.Controls.Add(Me.Label71)
+        Me.Panel3.Controls.Add(Me.Label118)
+        Me.Panel3.Controls.Add(Me.Label72)
+        Me.Panel3.Controls.Add(Me.Label117)
+        Me.Panel3.Controls.Add(Me.Label73)
+        Me.Panel3.Controls.Add(Me.Label116)
+        Me.Panel3.Controls.Add(Me.Label74)
+        Me.Panel3.Controls.Add(Me.Label115)
+        Me.Panel3.Controls.Add(Me.Label75)
+        Me.Panel3.Controls.Add(Me.Label114)
+        Me.Panel3.Controls.Add(Me.Label76)
+        Me.Panel3.Controls.Add(Me.Label113)
+        Me.Panel3.Controls.Add(Me.Label77)
+        Me.Panel3.Controls.Add(Me.Label112)
+        Me.Panel3.Controls.Add(Me.Label78)
+        Me.Panel3.Controls.Add(Me.Label111)
+        Me.Panel3.Controls.Add(Me.Label79)
+        Me.Panel3.Controls.Add(Me.Label110)
+        Me.Panel3.Controls.Add(Me.Label80)
+        Me.Panel3.Controls.Add(Me.Label109)
+    End Sub
+
 End Class

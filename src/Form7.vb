@@ -669,4 +669,132 @@ Partial Public Class Form7
         Label87.Visible = False
         Label88.Visible = False
     End Sub
+    ''' <summary>
+    ''' Lays out the custom title bar and bottom bar from the form's current Width and Height.
+    ''' </summary>
+    Public Function Giydir()
+        Baslik_Sol.Left = 2
+        Baslik_Sol.Top = 2
+        Baslik_Orta.Left = 42
+        Baslik_Orta.Top = 2
+        Baslik_Orta.Width = Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42
+        Baslik_Sag.Top = 2
+
+        Kapat.Top = 6
+        Kapat.Left = Width - 40
+        Soru.Top = 6
+        Soru.Left = Width - 57
+        Zaman.Parent = Alt_Sol
+        Zaman.Top = 4
+        Zaman.Left = 1
+        Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3
+        Basligimiz.Top = 3
+        Alt_Sol.Top = Height - 25
+        Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Sizes a list grid to its rows, as the other list screens do: 23 for the header plus 22 per
+    ''' row up to seven rows; from eight rows the grid keeps its full height and widens by 17 for
+    ''' the scroll bar. With zero rows the size is left unchanged.
+    ''' </summary>
+    Public Function BransDgvBoyutlandir()
+        If BranslarDataGridView.Rows.Count > 0 And BranslarDataGridView.Rows.Count < 8 Then
+            BranslarDataGridView.Width = 135
+            BranslarDataGridView.Height = 23 + 22 * BranslarDataGridView.Rows.Count
+        End If
+        If BranslarDataGridView.Rows.Count > 7 Then
+            BranslarDataGridView.Width = 152
+            BranslarDataGridView.Height = 187
+        End If
+        Return 1
+    End Function
+
+    Public Function DerslikDgvBoyutlandir()
+        If DersliklerDataGridView.Rows.Count > 0 And DersliklerDataGridView.Rows.Count < 8 Then
+            DersliklerDataGridView.Width = 141
+            DersliklerDataGridView.Height = 23 + 22 * DersliklerDataGridView.Rows.Count
+        End If
+        If DersliklerDataGridView.Rows.Count > 7 Then
+            DersliklerDataGridView.Width = 158
+            DersliklerDataGridView.Height = 177
+        End If
+        Return 1
+    End Function
+
+    Public Function SinifDgvBoyutlandir()
+        If OgrenciSiniflariDataGridView.Rows.Count > 0 And OgrenciSiniflariDataGridView.Rows.Count < 8 Then
+            OgrenciSiniflariDataGridView.Width = 135
+            OgrenciSiniflariDataGridView.Height = 23 + 22 * OgrenciSiniflariDataGridView.Rows.Count
+        End If
+        If OgrenciSiniflariDataGridView.Rows.Count > 7 Then
+            OgrenciSiniflariDataGridView.Width = 152
+            OgrenciSiniflariDataGridView.Height = 187
+        End If
+        Return 1
+    End Function
+
+    Public Function KonuDgvBoyutlandir()
+        If KonularDataGridView.Rows.Count > 0 And KonularDataGridView.Rows.Count < 8 Then
+            KonularDataGridView.Width = 520
+            KonularDataGridView.Height = 23 + 22 * KonularDataGridView.Rows.Count
+        End If
+        If KonularDataGridView.Rows.Count > 7 Then
+            KonularDataGridView.Width = 537
+            KonularDataGridView.Height = 187
+        End If
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Sizes both the income and the expense item grids of the last tab.
+    ''' </summary>
+    Public Function DigerGelirGiderBoyutlandir()
+        If DigerGelirTurleriDataGridView.Rows.Count > 0 And DigerGelirTurleriDataGridView.Rows.Count < 8 Then
+            DigerGelirTurleriDataGridView.Width = 140
+            DigerGelirTurleriDataGridView.Height = 23 + 22 * DigerGelirTurleriDataGridView.Rows.Count
+        End If
+        If DigerGelirTurleriDataGridView.Rows.Count > 7 Then
+            DigerGelirTurleriDataGridView.Width = 157
+            DigerGelirTurleriDataGridView.Height = 187
+        End If
+        If DigerGiderTurleriDataGridView.Rows.Count > 0 And DigerGiderTurleriDataGridView.Rows.Count < 8 Then
+            DigerGiderTurleriDataGridView.Width = 140
+            DigerGiderTurleriDataGridView.Height = 23 + 22 * DigerGiderTurleriDataGridView.Rows.Count
+        End If
+        If DigerGiderTurleriDataGridView.Rows.Count > 7 Then
+            DigerGiderTurleriDataGridView.Width = 157
+            DigerGiderTurleriDataGridView.Height = 187
+        End If
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Saves the contract text in the editor as a new template under the name given in Form59.
+    ''' The template code is built from the current date and time, and the new template is shown
+    ''' once the list is refilled.
+    ''' </summary>
+    Public Function Sozlesme_Kayit(ByVal MetinAdi As String)
+        Dim MetinKodu As String = Format(Now, "yyyyMMddHHmmss")
+        Dim Baglanti As System.Data.SqlServerCe.SqlCeConnection = Me.SozlesmelerTableAdapter.Connection
+        If Baglanti.State <> ConnectionState.Open Then Baglanti.Open()
+        Try
+            Dim Komut As New System.Data.SqlServerCe.SqlCeCommand("INSERT INTO Sozlesmeler (Metin_Kodu, Metin_Adi, Icerik) VALUES (@Metin_Kodu, @Metin_Adi, @Icerik)", Baglanti)
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Metin_Kodu", MetinKodu))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Metin_Adi", MetinAdi))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Icerik", Me.RichTextBox1.Rtf))
+            Komut.ExecuteNonQuery()
+        Finally
+            Baglanti.Close()
+        End Try
+        Me.SozlesmelerTableAdapter.Fill(Me.Database2DataSet.Sozlesmeler)
+        Me.SozlesmelerComboBox.SelectedValue = MetinKodu
+        MsgBox("          Sozlesme Metniniz Basariyla Kaydedildi.!", MsgBoxStyle.OkOnly, "Kayit Basarili")
+        Return 1
+    End Function
+
 End Class
