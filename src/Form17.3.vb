@@ -18,7 +18,7 @@ Partial Public Class Form17
         ' The start date must be set first because the end date is derived from its text. For
         ' example, a start of the 10th gives an end of the 17th.
         DateTimePicker1.Text = Today.Date
-        DateTimePicker2.Text = DateAdd(DateInterval.Day, 7, DateTimePicker1.Text)
+        DateTimePicker2.Text = DateAdd(DateInterval.Day, 7, DateTimePicker1.Value)
 
         CheckBox1.Checked = False
         CheckBox2.Checked = False

@@ -3,6 +3,9 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form27
     Inherits System.Windows.Forms.Form
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
     Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label35 As System.Windows.Forms.Label

@@ -6,6 +6,9 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form48
     Inherits System.Windows.Forms.Form
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
     Friend WithEvents Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column15 As System.Windows.Forms.DataGridViewTextBoxColumn

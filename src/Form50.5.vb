@@ -56,7 +56,7 @@ Partial Public Class Form50
         XlApp.Cells(N + 1, 1).Value = "LISTELENEN TAKSIT SAYISI : " + Trim(Label4.Text)
         XlApp.Cells(N + 2, 1).Value = "LISTELENEN TAKSITLER TOPLAMI : " + Trim(Label5.Text) + " ₺"
         XlApp.Range("A6:D" + Trim(N - 1)).Select()
-        XlApp.Selection.Borders.Color = vbBlack
+        XlApp.Selection.Borders.Color = RGB(0, 0, 0)
         XlApp.Range("D7:D" + Trim(N - 1)).Select()
         XlApp.selection.horizontalAlignment = 2
 

@@ -1,6 +1,9 @@
 Partial Public Class Form50
     Inherits System.Windows.Forms.Form
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
     Friend WithEvents DataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Nosu As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DersTrh As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -35,7 +35,7 @@ Partial Public Class Form69
         ' The carry-over cutoff is the day before the start date, and the Short date round trip
         ' drops any time part. A start date of the 15th therefore gives a carry-over up to and
         ' including the 14th. Unparsable picker text throws here.
-        DigerGelirlerTableAdapter.TarihineKadarPesinKart(Database3DataSet.DigerGelirler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "NAKIT")
+        DigerGelirlerTableAdapter.TarihineKadarPesinKart(Database3DataSet.DigerGelirler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "NAKIT")
         If DigerGelirlerDataGridView.Rows.Count > 0 Then
             For i = 0 To DigerGelirlerDataGridView.Rows.Count - 1
                 ' Each sum reads the grid straight after its table is filled, so it must stay
@@ -48,7 +48,7 @@ Partial Public Class Form69
         End If
 
 
-        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "NAKIT")
+        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "NAKIT")
         If TaksitOdemeleriDataGridView.Rows.Count > 0 Then
             For i = 0 To TaksitOdemeleriDataGridView.Rows.Count - 1
                 digerToplam = digerToplam + TaksitOdemeleriDataGridView.Rows(i).Cells(5).Value
@@ -56,7 +56,7 @@ Partial Public Class Form69
             chkSayisi = chkSayisi + TaksitOdemeleriDataGridView.Rows.Count
         End If
 
-        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "NAKIT")
+        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "NAKIT")
         If MuhOgrenciOdemeDataGridView.Rows.Count > 0 Then
             For i = 0 To MuhOgrenciOdemeDataGridView.Rows.Count - 1
                 digerToplam = digerToplam + MuhOgrenciOdemeDataGridView.Rows(i).Cells(2).Value
@@ -67,7 +67,7 @@ Partial Public Class Form69
         'TAKSİT PEŞİN KREDİKARTI
         Dim kkToplam As Decimal
         kkToplam = 0
-        DigerGelirlerTableAdapter.TarihineKadarPesinKart(Database3DataSet.DigerGelirler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "K.KARTI")
+        DigerGelirlerTableAdapter.TarihineKadarPesinKart(Database3DataSet.DigerGelirler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "K.KARTI")
         If DigerGelirlerDataGridView.Rows.Count > 0 Then
             For i = 0 To DigerGelirlerDataGridView.Rows.Count - 1
                 kkToplam = kkToplam + DigerGelirlerDataGridView.Rows(i).Cells(1).Value
@@ -75,7 +75,7 @@ Partial Public Class Form69
             chkSayisi = chkSayisi + DigerGelirlerDataGridView.Rows.Count
         End If
 
-        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "K.KARTI")
+        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "K.KARTI")
         If TaksitOdemeleriDataGridView.Rows.Count > 0 Then
             For i = 0 To TaksitOdemeleriDataGridView.Rows.Count - 1
                 kkToplam = kkToplam + TaksitOdemeleriDataGridView.Rows(i).Cells(5).Value
@@ -83,7 +83,7 @@ Partial Public Class Form69
             chkSayisi = chkSayisi + TaksitOdemeleriDataGridView.Rows.Count
         End If
 
-        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "K.KARTI")
+        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "K.KARTI")
         If MuhOgrenciOdemeDataGridView.Rows.Count > 0 Then
             For i = 0 To MuhOgrenciOdemeDataGridView.Rows.Count - 1
                 kkToplam = kkToplam + MuhOgrenciOdemeDataGridView.Rows(i).Cells(2).Value
@@ -96,7 +96,7 @@ Partial Public Class Form69
         efttoplam = 0
         ' Other income is not queried for EFT, so EFT carry-over comes only from installments and
         ' student payments. The range section does the same.
-        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "EFT")
+        TaksitOdemeleriTableAdapter.TarihineKadarPesKart(Database3DataSet.TaksitOdemeleri, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "EFT")
         If TaksitOdemeleriDataGridView.Rows.Count > 0 Then
             For i = 0 To TaksitOdemeleriDataGridView.Rows.Count - 1
                 efttoplam = efttoplam + TaksitOdemeleriDataGridView.Rows(i).Cells(5).Value
@@ -104,7 +104,7 @@ Partial Public Class Form69
             chkSayisi = chkSayisi + TaksitOdemeleriDataGridView.Rows.Count
         End If
 
-        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))), "EFT")
+        MuhOgrenciOdemeTableAdapter.TarihineKadarPesveKart(Database3DataSet.MuhOgrenciOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))), "EFT")
         If MuhOgrenciOdemeDataGridView.Rows.Count > 0 Then
             For i = 0 To MuhOgrenciOdemeDataGridView.Rows.Count - 1
                 efttoplam = efttoplam + MuhOgrenciOdemeDataGridView.Rows(i).Cells(2).Value
@@ -115,7 +115,7 @@ Partial Public Class Form69
         'ÖĞRT ÖDEME TOPLAM
         Dim odemeToplam As Decimal
         odemeToplam = 0
-        MuhOgretmenOdemeTableAdapter.TarihineKadarTumOdemeler(Database3DataSet.MuhOgretmenOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))))
+        MuhOgretmenOdemeTableAdapter.TarihineKadarTumOdemeler(Database3DataSet.MuhOgretmenOdeme, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))))
         If MuhOgretmenOdemeDataGridView.Rows.Count > 0 Then
             For i = 0 To MuhOgretmenOdemeDataGridView.Rows.Count - 1
                 odemeToplam = odemeToplam + MuhOgretmenOdemeDataGridView.Rows(i).Cells(2).Value
@@ -126,7 +126,7 @@ Partial Public Class Form69
         chkSayisi = chkSayisi + MuhOgretmenOdemeDataGridView.Rows.Count
 
         'DİĞER GİDERLER
-        DigerGiderlerTableAdapter.TarihineKadarTumGiderler(Database3DataSet.DigerGiderler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Text), "Short date"))))
+        DigerGiderlerTableAdapter.TarihineKadarTumGiderler(Database3DataSet.DigerGiderler, CDate((Format(DateAdd(DateInterval.Day, -1, DateTimePicker1.Value), "Short date"))))
         If DigerGiderlerDataGridView.Rows.Count > 0 Then
             For i = 0 To DigerGiderlerDataGridView.Rows.Count - 1
                 odemeToplam = odemeToplam + DigerGiderlerDataGridView.Rows(i).Cells(4).Value

@@ -3,6 +3,9 @@ Imports System.Data.SqlClient
 Partial Public Class Form88
     Inherits System.Windows.Forms.Form
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
     Friend WithEvents Label113 As System.Windows.Forms.Label
     Friend WithEvents Soru As System.Windows.Forms.PictureBox
     Friend WithEvents Basligimiz As System.Windows.Forms.Label
