@@ -154,4 +154,233 @@ Partial Public Class Form47
         End If
     End Sub
 
+    Public OgrenciNomuz As String
+
+    Private Sub Form47_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
+        Me.Icon = My.Resources.MLogo
+        BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        OdemelerTablosuDoldur()
+        AnaTabloBoyama()
+        DerslerTablosunuDoldur()
+        ' The table first shows every lesson, from the earliest to the latest, as Label64 does.
+        If TUMDERSLER.Rows.Count > 0 Then
+            DateTimePicker2.Text = CDate(TUMDERSLER.Rows(0).Cells(0).Value)
+            DateTimePicker1.Text = CDate(TUMDERSLER.Rows(TUMDERSLER.Rows.Count - 1).Cells(0).Value)
+            DerslerTablosunuDoldur()
+        End If
+        Label46.Text = Trim(Label28.Text)
+        Label45.Text = Format(CDec(Label47.Text) - CDec(Label46.Text), "#,##0.00")
+    End Sub
+
+    ''' <summary>
+    ''' Fills the payment list of the student and shows their count (Label27) and total (Label28).
+    ''' </summary>
+    Public Function OdemelerTablosuDoldur()
+        MuhOgrenciOdemeTableAdapter.FillBy(Me.Database3DataSet.MuhOgrenciOdeme, Trim(OgrenciNomuz))
+        Dim Toplam As Decimal = 0
+        Dim i As Integer
+        For i = 0 To MuhOgrenciOdemeDataGridView.Rows.Count - 1
+            Toplam = Toplam + CDec(MuhOgrenciOdemeDataGridView.Rows(i).Cells(1).Value)
+        Next
+        Label27.Text = MuhOgrenciOdemeDataGridView.Rows.Count
+        Label28.Text = Format(Toplam, "#,##0.00")
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Gives the lesson and payment tables their alternating grey rows.
+    ''' </summary>
+    Public Function AnaTabloBoyama()
+        DataGridView1.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+        MuhOgrenciOdemeDataGridView.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        MuhOgrenciOdemeDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Gathers the student's 1-1 and group lessons in TUMDERSLER, latest first, and spreads the
+    ''' payments (Label28) over them from the earliest lesson on. DataGridView1 shows the lessons
+    ''' between DateTimePicker1 and DateTimePicker2 with their fee, the part paid and the rest;
+    ''' Label7, Label8, Label9 and Label24 total that table and Label47 holds the fee of every
+    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count.
+    ''' </summary>
+    Public Function DerslerTablosunuDoldur()
+        If RadioButton4.Checked = True Then
+            MuhDersOgrenciTableAdapter.GeldiGecmisGelecek(Me.Database3DataSet.MuhDersOgrenci, Trim(OgrenciNomuz), "GELDI")
+        Else
+            MuhDersOgrenciTableAdapter.FillBy(Me.Database3DataSet.MuhDersOgrenci, Trim(OgrenciNomuz))
+        End If
+        GrupDersOgrenciTableAdapter.OgrenciBul(Me.Database3DataSet.GrupDersOgrenci, Trim(OgrenciNomuz))
+
+        TUMDERSLER.Rows.Clear()
+        Dim k As Integer
+        For k = 0 To MuhDersOgrenciDataGridView2.Rows.Count - 1
+            With MuhDersOgrenciDataGridView2.Rows(k)
+                TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value, .Cells(6).Value, "1-1")
+            End With
+        Next
+        For k = 0 To GrupDersOgrenciDataGridView.Rows.Count - 1
+            With GrupDersOgrenciDataGridView.Rows(k)
+                TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(4).Value, .Cells(5).Value, .Cells(1).Value, .Cells(3).Value, .Cells(6).Value, .Cells(2).Value, "Grup")
+            End With
+        Next
+        TUMDERSLER.Sort(TUMDERSLER.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+
+        Dim Kalan As Decimal = CDec(Label28.Text)
+        Dim Borc, Odenen, GenelBorc, TabloBorc, TabloOdenen As Decimal
+        Dim Baslangic As Date = DateTimePicker1.Value.Date
+        Dim Bitis As Date = DateTimePicker2.Value.Date
+        DataGridView1.Rows.Clear()
+        For k = TUMDERSLER.Rows.Count - 1 To 0 Step -1
+            With TUMDERSLER.Rows(k)
+                Borc = 0
+                If Trim(.Cells(6).Value) <> "" Then Borc = CDec(.Cells(6).Value)
+                ' Payments cover the lessons from the earliest on; a lesson the payments no
+                ' longer reach gets only the remainder.
+                If Kalan >= Borc Then
+                    Odenen = Borc
+                Else
+                    Odenen = Kalan
+                End If
+                Kalan = Kalan - Odenen
+                GenelBorc = GenelBorc + Borc
+                If CDate(.Cells(0).Value).Date >= Baslangic And CDate(.Cells(0).Value).Date <= Bitis Then
+                    DataGridView1.Rows.Insert(0, Format(CDate(.Cells(0).Value), "Short date"), .Cells(7).Value, Trim(.Cells(1).Value) & " " & Trim(.Cells(2).Value), .Cells(3).Value, .Cells(4).Value, Format(Borc, "#,##0.00"), Format(Odenen, "#,##0.00"), Format(Borc - Odenen, "#,##0.00"))
+                    TabloBorc = TabloBorc + Borc
+                    TabloOdenen = TabloOdenen + Odenen
+                End If
+            End With
+        Next
+        Label7.Text = DataGridView1.Rows.Count
+        Label8.Text = Format(TabloBorc, "#,##0.00")
+        Label9.Text = Format(TabloOdenen, "#,##0.00")
+        Label24.Text = Format(TabloBorc - TabloOdenen, "#,##0.00")
+        Label47.Text = Format(GenelBorc, "#,##0.00")
+        Return 1
+    End Function
+
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
+    Function Giydir()
+        Baslik_Sol.Left = 2
+        Baslik_Sol.Top = 2
+
+        Baslik_Orta.Left = 42
+        Baslik_Orta.Top = 2
+        Baslik_Orta.Width = Me.Width - 145
+
+        ' Baslik_Sag starts exactly where Baslik_Orta ends (its Left of 42 plus its width), so
+        ' these two must stay in step.
+        Baslik_Sag.Left = Baslik_Orta.Width + 42
+        Baslik_Sag.Top = 2
+
+        Kapat.Top = 6
+        Kapat.Left = Me.Width - 40
+
+        Soru.Top = 6
+        Soru.Left = Me.Width - 57
+
+        ' After reparenting, Top and Left are measured inside Alt_Sol rather than the form, so
+        ' Parent has to be set before the position.
+        Zaman.Parent = Alt_Sol
+        Zaman.Top = 4
+        Zaman.Left = 1
+        Zaman.Text = Today.Date.ToLongDateString
+
+        ' Same as Zaman: the title text is placed relative to Baslik_Orta once it becomes the
+        ' parent.
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3
+        Basligimiz.Top = 3
+        ' Keeps the footer 25 pixels above the form's bottom edge.
+        Alt_Sol.Top = Me.Height - 25
+        Alt_Sol.Left = 2
+        Return 1
+    End Function
+    ''' <summary>
+    ''' Hover shows the active image and MouseLeave puts back the passive one; each Enter image
+    ''' needs its matching Leave image.
+    ''' </summary>
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseEnter
+        Soru.Image = My.Resources.PencereButonSoruAktif2
+    End Sub
+    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseLeave
+        Soru.Image = My.Resources.PencereButonSoruPasif
+    End Sub
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        ' Dispose closes the window and frees it, so this instance cannot be shown again.
+        Me.Dispose()
+    End Sub
+
+    Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click
+        Dim adres As String
+        adres = "https://videos.example/yardim-videolari/odeme-alma-ders-ucretli"
+
+        ' Process.Start opens the address in the default browser. Any failure to launch it is
+        ' ignored and no message is shown.
+        Try
+            System.Diagnostics.Process.Start(adres)
+        Catch ex As Exception
+        End Try
+    End Sub
+    '*********************SAYFAYI TAŞIMA**************************************************************************************
+
+    Private Sub Baslik_Sol_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
+        ' Stores the cursor's offset from the window's top-left corner in screen coordinates.
+        ' Example: window at (100,50) and a click at (130,60) store (30,10).
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sol_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove
+        ' Only a left-button drag moves the window. Subtracting the stored offset keeps the
+        ' grabbed point under the cursor: with the cursor at (200,90) and offset (30,10), the
+        ' window moves to (170,80).
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
+        ' All three title pieces write the same X and Y, so the drag behaves the same whichever
+        ' piece is grabbed.
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Sag_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseDown
+        X = MousePosition.X - Me.Location.X
+        Y = MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sag_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            NewPoint = MousePosition
+            NewPoint.X -= X
+            NewPoint.Y -= Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
 End Class

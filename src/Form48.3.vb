@@ -138,4 +138,111 @@ Partial Public Class Form48
         DateTimePicker1.Text = CDate(TUMDERSLER.Rows.Item(Ksayi - 1).Cells(0).Value)
         DerslerTablosunuDoldur()
     End Sub
+    Public OgretmenNomuz As String
+
+    Private Sub Form48_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
+        Me.Icon = My.Resources.MLogo
+        BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        OdemelerTablosuDoldur()
+        AnaTabloBoyama()
+        DerslerTablosunuDoldur()
+        ' The table first shows every lesson, from the earliest to the latest, as Label64 does.
+        If TUMDERSLER.Rows.Count > 0 Then
+            DateTimePicker2.Text = CDate(TUMDERSLER.Rows(0).Cells(0).Value)
+            DateTimePicker1.Text = CDate(TUMDERSLER.Rows(TUMDERSLER.Rows.Count - 1).Cells(0).Value)
+            DerslerTablosunuDoldur()
+        End If
+        Label46.Text = Trim(Label28.Text)
+        Label45.Text = Format(CDec(Label47.Text) - CDec(Label46.Text), "#,##0.00")
+    End Sub
+
+    ''' <summary>
+    ''' Fills the payment list of the teacher and shows their count (Label27) and total (Label28).
+    ''' </summary>
+    Public Function OdemelerTablosuDoldur()
+        MuhOgretmenOdemeTableAdapter.FillBy(Me.Database3DataSet.MuhOgretmenOdeme, Trim(OgretmenNomuz))
+        Dim Toplam As Decimal = 0
+        Dim i As Integer
+        For i = 0 To MuhOgretmenOdemeDataGridView.Rows.Count - 1
+            Toplam = Toplam + CDec(MuhOgretmenOdemeDataGridView.Rows(i).Cells(1).Value)
+        Next
+        Label27.Text = MuhOgretmenOdemeDataGridView.Rows.Count
+        Label28.Text = Format(Toplam, "#,##0.00")
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Gives the lesson and payment tables their alternating grey rows.
+    ''' </summary>
+    Public Function AnaTabloBoyama()
+        DataGridView1.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+        MuhOgretmenOdemeDataGridView.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232)
+        MuhOgretmenOdemeDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Gathers the teacher's 1-1 and group lessons in TUMDERSLER, latest first, and spreads the
+    ''' payments (Label28) over them from the earliest lesson on. DataGridView1 shows the lessons
+    ''' between DateTimePicker1 and DateTimePicker2 with their fee, the part paid and the rest;
+    ''' Label7, Label8, Label9 and Label24 total that table and Label47 holds the fee of every
+    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count.
+    ''' </summary>
+    Public Function DerslerTablosunuDoldur()
+        If RadioButton4.Checked = True Then
+            MuhDersOgretmenTableAdapter.GeldiGecmisGelecek(Me.Database3DataSet.MuhDersOgretmen, Trim(OgretmenNomuz), "GELDI")
+        Else
+            MuhDersOgretmenTableAdapter.FillBy(Me.Database3DataSet.MuhDersOgretmen, Trim(OgretmenNomuz))
+        End If
+        GrupDersOgretmenTableAdapter.OgretmenBul(Me.Database3DataSet.GrupDersOgretmen, Trim(OgretmenNomuz))
+
+        TUMDERSLER.Rows.Clear()
+        Dim k As Integer
+        For k = 0 To MuhDersOgretmenDataGridView.Rows.Count - 1
+            With MuhDersOgretmenDataGridView.Rows(k)
+                TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value, .Cells(6).Value, "1-1")
+            End With
+        Next
+        For k = 0 To GrupDersOgretmenDataGridView.Rows.Count - 1
+            With GrupDersOgretmenDataGridView.Rows(k)
+                TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, "", "", .Cells(2).Value, "", .Cells(3).Value, "Grup")
+            End With
+        Next
+        TUMDERSLER.Sort(TUMDERSLER.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+
+        Dim Kalan As Decimal = CDec(Label28.Text)
+        Dim Borc, Odenen, GenelBorc, TabloBorc, TabloOdenen As Decimal
+        Dim Baslangic As Date = DateTimePicker1.Value.Date
+        Dim Bitis As Date = DateTimePicker2.Value.Date
+        DataGridView1.Rows.Clear()
+        For k = TUMDERSLER.Rows.Count - 1 To 0 Step -1
+            With TUMDERSLER.Rows(k)
+                Borc = 0
+                If Trim(.Cells(6).Value) <> "" Then Borc = CDec(.Cells(6).Value)
+                ' Payments cover the lessons from the earliest on; a lesson the payments no
+                ' longer reach gets only the remainder.
+                If Kalan >= Borc Then
+                    Odenen = Borc
+                Else
+                    Odenen = Kalan
+                End If
+                Kalan = Kalan - Odenen
+                GenelBorc = GenelBorc + Borc
+                If CDate(.Cells(0).Value).Date >= Baslangic And CDate(.Cells(0).Value).Date <= Bitis Then
+                    DataGridView1.Rows.Insert(0, Format(CDate(.Cells(0).Value), "Short date"), .Cells(7).Value, Trim(.Cells(1).Value) & " " & Trim(.Cells(2).Value), .Cells(3).Value, .Cells(4).Value, Format(Borc, "#,##0.00"), Format(Odenen, "#,##0.00"), Format(Borc - Odenen, "#,##0.00"))
+                    TabloBorc = TabloBorc + Borc
+                    TabloOdenen = TabloOdenen + Odenen
+                End If
+            End With
+        Next
+        Label7.Text = DataGridView1.Rows.Count
+        Label8.Text = Format(TabloBorc, "#,##0.00")
+        Label9.Text = Format(TabloOdenen, "#,##0.00")
+        Label24.Text = Format(TabloBorc - TabloOdenen, "#,##0.00")
+        Label47.Text = Format(GenelBorc, "#,##0.00")
+        Return 1
+    End Function
+
 End Class
