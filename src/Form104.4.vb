@@ -25,4 +25,53 @@ Partial Public Class Form104
         MonthCalendar1.SelectionEnd = CDate(Z)
         Ogretmen_Grup_Cakisma_Bak()
     End Sub
+    Private Sub Form104_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Icon = My.Resources.MLogo
+        ' Form102 proposes the following week as the target, so the shift starts at 7 days.
+        Eklenen = 7
+        Ogretmen_Grup_Cakisma_Bak()
+    End Sub
+
+    Private Sub Form104_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
+    ''' <summary>
+    ''' Marks each lesson of DGV1 that cannot be copied to its date shifted by Eklenen days: the
+    ''' group already has a lesson in that slot (GrupDolu), the teacher has a 1-1 lesson there
+    ''' (BireBirVar) or another group lesson (GrupVar). A marked lesson is unticked.
+    ''' </summary>
+    Public Function Ogretmen_Grup_Cakisma_Bak()
+        Dim i, j, c, SaatNo As Integer
+        Dim Hedef As Date
+        Dim Renk As Color
+        Dim OgretmenKodu As String
+        For i = 0 To DGV1.Rows.Count - 1
+            Hedef = DateAdd(DateInterval.Day, Eklenen, CDate(Trim(DGV1.Rows(i).Cells(2).Value)))
+            SaatNo = DGV1.Rows(i).Cells(7).Value
+            OgretmenKodu = Trim(DGV1.Rows(i).Cells(10).Value)
+            Renk = Color.Empty
+
+            GrupDersOgretmenTableAdapter.IkiTarihArasiGrupDersleri(Me.Database3DataSet.GrupDersOgretmen, Hedef, Hedef, Trim(Form102.Label218.Text))
+            For j = 0 To Me.Database3DataSet.GrupDersOgretmen.Rows.Count - 1
+                If Me.Database3DataSet.GrupDersOgretmen.Rows(j)("DersNo") = SaatNo Then Renk = GrupDolu
+            Next
+            If Renk = Color.Empty Then
+                DerslerTableAdapter.DersCakismakontrolOgrtmn(Me.Database3DataSet.Dersler, Hedef, SaatNo, OgretmenKodu)
+                If Me.Database3DataSet.Dersler.Rows.Count > 0 Then Renk = BireBirVar
+            End If
+            If Renk = Color.Empty Then
+                GrupDersOgretmenTableAdapter.DersCakismaOgretmen(Me.Database3DataSet.GrupDersOgretmen, Hedef, OgretmenKodu, SaatNo)
+                If Me.Database3DataSet.GrupDersOgretmen.Rows.Count > 0 Then Renk = GrupVar
+            End If
+
+            For c = 0 To DGV1.Columns.Count - 1
+                DGV1.Rows(i).Cells(c).Style.BackColor = Renk
+            Next
+            If Renk <> Color.Empty Then DGV1.Rows(i).Cells(0).Value = False
+        Next
+        Return 1
+    End Function
+
 End Class

@@ -181,4 +181,21 @@ Partial Public Class Form3
 
     End Sub
 
+    ''' <summary>
+    ''' Sizes the student grid to its rows, as Form38's DgvBoyut does: 23 for the header plus 22
+    ''' per row; from seven rows the grid keeps its designer height and widens by 17 for the
+    ''' scroll bar. With zero rows the size stays as it was.
+    ''' </summary>
+    Public Function DgvBoyut()
+        If Dgv.Rows.Count > 0 And Dgv.Rows.Count < 7 Then
+            Dgv.Width = 295
+            Dgv.Height = 23 + 22 * Dgv.Rows.Count
+        End If
+        If Dgv.Rows.Count > 6 Then
+            Dgv.Width = 295 + 17
+            Dgv.Height = 159
+        End If
+        Return 1
+    End Function
+
 End Class
