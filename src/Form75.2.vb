@@ -404,4 +404,122 @@ Partial Public Class Form75
 
     End Function
 
+    ''' <summary>
+    ''' Lays out the custom title bar and bottom bar from the form's current Width and Height.
+    ''' </summary>
+    Public Function Giydir()
+        Baslik_Sol.Left = 2
+        Baslik_Sol.Top = 2
+        Baslik_Orta.Left = 42
+        Baslik_Orta.Top = 2
+        Baslik_Orta.Width = Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42
+        Baslik_Sag.Top = 2
+
+        Kapat.Top = 6
+        Kapat.Left = Width - 40
+        Soru.Top = 6
+        Soru.Left = Width - 57
+        Zaman.Parent = Alt_Sol
+        Zaman.Top = 4
+        Zaman.Left = 1
+        Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3
+        Basligimiz.Top = 3
+        Alt_Sol.Top = Height - 25
+        Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Removes from the list of chosen students (DataGridView1) the student just unticked in
+    ''' DataGridView2, matched by student number. Only the first match is removed.
+    ''' </summary>
+    Function DGVSIL()
+        Dim i As Integer
+        Dim satirSayisi As Integer
+        Dim arananDeger As String
+
+        satirSayisi = DataGridView1.Rows.Count
+        Dim varmi As Boolean
+        arananDeger = Trim(DataGridView2.CurrentRow.Cells(1).Value)
+        varmi = False
+        For i = 0 To satirSayisi - 1
+            If varmi = False Then
+                If Trim(DataGridView1.Rows(i).Cells(0).Value) = arananDeger Then
+                    DataGridView1.Rows.RemoveAt(i)
+                    varmi = True
+                End If
+            End If
+        Next
+        Return 1
+    End Function
+
+    'Girilen Dizi Kontrolü Yapiliyor. Mesaj Karakter Sayisina Gore Kac Kontor Olacagina Karar Verililyor.
+    Public Function KontorBul(ByVal Gelensms As String) As Integer
+        Dim x As Integer
+        x = Len(Gelensms)
+
+        ' 1 to 160 characters cost 1 credit, and each later band adds 153 characters, up to 918
+        ' for 6. Length 0 or over 918 returns 0.
+        If x > 0 And x < 161 Then
+            KontorBul = 1
+        End If
+        If x > 160 And x < 307 Then
+            KontorBul = 2
+        End If
+        If x > 306 And x < 460 Then
+            KontorBul = 3
+        End If
+        If x > 459 And x < 613 Then
+            KontorBul = 4
+        End If
+        If x > 612 And x < 766 Then
+            KontorBul = 5
+        End If
+        If x > 765 And x < 919 Then
+            KontorBul = 6
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Builds the message for the student in the given row of DataGridView1 from that student's
+    ''' lessons on the chosen day (DataGridView6): a reminder of the lessons (RadioButton1 to the
+    ''' student, RadioButton2 to the parent) or their attendance (RadioButton3 to the student,
+    ''' RadioButton4 to the parent).
+    ''' </summary>
+    Function MesajOlustur(ByVal GelenSatirNo As Integer) As String
+        Dim SonucMesaj, ID, Adi, Dersler, Tarih As String
+        Dim i As Integer
+        ID = Trim(DataGridView1.Rows(GelenSatirNo).Cells(0).Value)
+        Adi = Trim(DataGridView1.Rows(GelenSatirNo).Cells(1).Value)
+        Tarih = Format(DateTimePicker1.Value, "Short date")
+        Dersler = ""
+        For i = 0 To DataGridView6.Rows.Count - 1
+            If Not DataGridView6.Rows(i).IsNewRow AndAlso Trim(DataGridView6.Rows(i).Cells(1).Value) = ID Then
+                If Dersler <> "" Then Dersler = Dersler & ", "
+                Dersler = Dersler & Trim(DataGridView6.Rows(i).Cells(9).Value) & " " & Trim(DataGridView6.Rows(i).Cells(13).Value)
+                If RadioButton3.Checked Or RadioButton4.Checked Then
+                    Dersler = Dersler & " (" & Trim(DataGridView6.Rows(i).Cells(12).Value) & ")"
+                End If
+            End If
+        Next
+
+        SonucMesaj = ""
+        If RadioButton1.Checked Then
+            SonucMesaj = "Degerli Ogrencimiz; " & Tarih & " tarihinde saat " & Dersler & " dersiniz vardir."
+        End If
+        If RadioButton2.Checked Then
+            SonucMesaj = "Degerli Velimiz; ogrenciniz " & IyelikEki(Adi) & " " & Tarih & " tarihinde saat " & Dersler & " dersi vardir."
+        End If
+        If RadioButton3.Checked Then
+            SonucMesaj = "Degerli Ogrencimiz; " & Tarih & " tarihli derslerinize katilim durumunuz: " & Dersler & "."
+        End If
+        If RadioButton4.Checked Then
+            SonucMesaj = "Degerli Velimiz; ogrenciniz " & IyelikEki(Adi) & " " & Tarih & " tarihli derslere katilim durumu: " & Dersler & "."
+        End If
+        Return SonucMesaj
+    End Function
+
 End Class
