@@ -240,4 +240,42 @@ Partial Public Class Form35
         Form36.ShowDialog()
     End Sub
 
+    Dim BulunanAd, BulunanSoyad As String
+
+    ''' <summary>
+    ''' Splits a full name from a single Excel column: the last word is the surname
+    ''' (BulunanSoyad) and the words before it the first name (BulunanAd). A single word is taken
+    ''' as the first name with an empty surname.
+    ''' </summary>
+    Public Function AdSoyadBul(ByVal AdSoyad As String)
+        Dim Kelimeler() As String = Split(Trim(AdSoyad & ""), " ")
+        Dim i As Integer
+        BulunanAd = ""
+        BulunanSoyad = ""
+        For i = 0 To Kelimeler.Length - 1
+            If Kelimeler(i) <> "" Then
+                If BulunanSoyad <> "" Then BulunanAd = Trim(BulunanAd & " " & BulunanSoyad)
+                BulunanSoyad = Kelimeler(i)
+            End If
+        Next
+        If BulunanAd = "" Then
+            BulunanAd = BulunanSoyad
+            BulunanSoyad = ""
+        End If
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Keeps only the digits of a phone number read from Excel, so "0 (555) 123-45-67" becomes
+    ''' "05551234567".
+    ''' </summary>
+    Public Function CepTemizle(ByVal Cep As String) As String
+        Dim Sonuc As String = ""
+        Dim Karakter As Char
+        For Each Karakter In (Cep & "")
+            If Char.IsDigit(Karakter) Then Sonuc = Sonuc & Karakter
+        Next
+        Return Sonuc
+    End Function
+
 End Class
