@@ -761,12 +761,12 @@ Partial Public Class Form102
         If Baglanti.State <> ConnectionState.Open Then Baglanti.Open()
         Try
             Dim Komut As New System.Data.SqlServerCe.SqlCeCommand("DELETE FROM GrupDers WHERE DersKodu = @DersKodu AND OgrenciNo = @OgrenciNo", Baglanti)
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@DersKodu", Trim(DersKodu)))
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@OgrenciNo", Trim(OgrenciNo)))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@DersKodu", .Value = Trim(DersKodu)})
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@OgrenciNo", .Value = Trim(OgrenciNo)})
             Silinen = Komut.ExecuteNonQuery()
             Komut = New System.Data.SqlServerCe.SqlCeCommand("DELETE FROM GrupDersOgrenci WHERE DersKodu = @DersKodu AND OgrenciNo = @OgrenciNo", Baglanti)
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@DersKodu", Trim(DersKodu)))
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@OgrenciNo", Trim(OgrenciNo)))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@DersKodu", .Value = Trim(DersKodu)})
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@OgrenciNo", .Value = Trim(OgrenciNo)})
             Komut.ExecuteNonQuery()
         Finally
             Baglanti.Close()

@@ -784,9 +784,9 @@ Partial Public Class Form7
         If Baglanti.State <> ConnectionState.Open Then Baglanti.Open()
         Try
             Dim Komut As New System.Data.SqlServerCe.SqlCeCommand("INSERT INTO Sozlesmeler (Metin_Kodu, Metin_Adi, Icerik) VALUES (@Metin_Kodu, @Metin_Adi, @Icerik)", Baglanti)
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Metin_Kodu", MetinKodu))
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Metin_Adi", MetinAdi))
-            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter("@Icerik", Me.RichTextBox1.Rtf))
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@Metin_Kodu", .Value = MetinKodu})
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@Metin_Adi", .Value = MetinAdi})
+            Komut.Parameters.Add(New System.Data.SqlServerCe.SqlCeParameter() With {.ParameterName = "@Icerik", .Value = Me.RichTextBox1.Rtf})
             Komut.ExecuteNonQuery()
         Finally
             Baglanti.Close()
