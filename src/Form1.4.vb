@@ -467,7 +467,7 @@ Partial Public Class Form1
         Label145.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
-    Private Sub DataGridView_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub DataGridView_MouseMove(sender As Object, e As MouseEventArgs) Handles DataGridView.MouseMove
         ' PointToScreen(Location) is the screen point of the grid's client origin plus Location.
         ' Adding Left and Top back cancels that offset, leaving the mouse in client coordinates.
         ' With Left 10 and p.X 210, a mouse at 250 gives x = 50.

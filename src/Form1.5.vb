@@ -26,7 +26,7 @@ Partial Public Class Form1
     Dim GecerliKurumaGelen, GecerliOgretmeneVer As String
     Dim ODersinBransi As String
 
-    Private Sub DataGridView1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub DataGridView1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseMove
         ' PointToScreen treats Location as a client point, so subtracting it and adding Left/Top
         ' again gives the mouse position in client coordinates. For example, with Left = 10 and
         ' that point at screen x 210, a mouse at 250 gives 250 - 210 + 10 = 50.
@@ -107,7 +107,7 @@ Partial Public Class Form1
     ''' Leaving either grid clears the shared highlight and deselects the cell in both grids. The
     ''' handler for DataGridView1 does the same work.
     ''' </summary>
-    Private Sub DataGridView_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView.MouseLeave
         If OncekiSut < 5 Then
             HiciLabel(OncekiSat).BackColor = Color.White
             HiciLabel(OncekiSat).ForeColor = Color.Black
@@ -142,7 +142,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DataGridView1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.MouseLeave
         If OncekiSut < 5 Then
             HiciLabel(OncekiSat).BackColor = Color.White
             HiciLabel(OncekiSat).ForeColor = Color.Black
@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' Clicks on the teacher grid lead to refusal, the group lesson dialog or Form3. ToolTipText
     ''' holds "Bos" for free, "Dolu" for busy, and any other text for an existing lesson.
     ''' </summary>
-    Private Sub DataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView.CellClick
         ' The checks below read SeciliSaat, SeciliTarih and SeciliSaatNo, so this call comes
         ' first.
         SeciliHucreTarihSaatBul()

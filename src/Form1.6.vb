@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' Runs first because the checks below read SeciliSaat, SeciliTarih and SeciliSaatNo for
         ' the clicked cell.
         Call SeciliHucreTarihSaatBulOgr()

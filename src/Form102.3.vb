@@ -1,7 +1,7 @@
 Partial Public Class Form102
     Inherits System.Windows.Forms.Form
 
-    Private Sub DataGridView1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         ' The current time becomes zero-padded "HH:mm" for the history records, so 9:05 becomes
         ' "09:05".

@@ -186,7 +186,7 @@ Partial Public Class Form102
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If Acilismi = False Then TabloDoldur()
     End Sub
 End Class

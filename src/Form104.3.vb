@@ -5,7 +5,7 @@ Partial Public Class Form104
     ''' Column 0 holds the tick and its back colour marks a clash; columns 2 and 3 hold date and
     ''' time, and columns 4 and 5 the teacher's names.
     ''' </summary>
-    Private Sub DGV1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGV1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV1.CellClick
         ' The clash colours are checked in this order, so a teacher's one-to-one lesson takes
         ' precedence if two colours are equal.
         If DGV1.CurrentRow.Cells(0).Style.BackColor = BireBirVar Then
@@ -28,7 +28,7 @@ Partial Public Class Form104
             End If
         End If
     End Sub
-    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs) Handles Label11.Click
         If DGV1.Rows.Count = 0 Then Exit Sub
         For i = 0 To DGV1.Rows.Count - 1
             ' Rows coloured as a clash are left unticked by the empty case.
@@ -40,13 +40,13 @@ Partial Public Class Form104
             End If
         Next
     End Sub
-    Private Sub Label12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label12_Click(sender As System.Object, e As System.EventArgs) Handles Label12.Click
         If DGV1.Rows.Count = 0 Then Exit Sub
         For i = 0 To DGV1.Rows.Count - 1
             DGV1.Rows(i).Cells(0).Value = False
         Next
     End Sub
-    Private Sub DGV1_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub DGV1_SelectionChanged(sender As Object, e As System.EventArgs) Handles DGV1.SelectionChanged
         ' Only the selection is cleared, so CurrentRow stays set for the click handler.
         DGV1.ClearSelection()
     End Sub

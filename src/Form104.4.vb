@@ -1,7 +1,7 @@
 Partial Public Class Form104
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label13_Click(sender As Object, e As EventArgs)
+    Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
         If Eklenen = 7 Then Exit Sub
         Eklenen -= 7
         Dim A As Date = DateAdd(DateInterval.Day, Eklenen, Kaynak_Bas)
@@ -14,7 +14,7 @@ Partial Public Class Form104
         Ogretmen_Grup_Cakisma_Bak()
     End Sub
 
-    Private Sub Label14_Click(sender As Object, e As EventArgs)
+    Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
         Eklenen += 7
         ' CDate parses Form102's label text using the current culture, so those labels must hold
         ' dates in that format.

@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form19
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         ' Both pickers are parsed with CDate; a start date later than the end date stops the
         ' export before Excel is started.
         If CDate(Me.DateTimePicker1.Text) > CDate(Me.DateTimePicker2.Text) Then

@@ -1,7 +1,7 @@
 Partial Public Class Form21
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click
         If DataGridView1.Rows.Count = 0 Then
             MsgBox("Listede Excele Aktarilacak Hicbir Ders Yoktur.!", MsgBoxStyle.OkOnly, "Ders Bulunamadi!")
             Exit Sub

@@ -6,7 +6,7 @@ Partial Public Class Form23
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click
         Dim y As Integer
         Dim i As Integer
         Dim x As Integer

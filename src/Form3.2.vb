@@ -1,7 +1,7 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label26.Click
 
 
         ' "Yonetici" skips the permission lookup. Other users need at least one row back for
@@ -159,7 +159,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label27.Click
 
         ' Fee editing uses permission 3 under the same rule.
         If Trim(Form5.Kullanici) <> "Yonetici" Then

@@ -7,7 +7,7 @@ Partial Public Class Form39
     ''' a row to Form102's list, and "5" copies billing details into Form66. Any other value does
     ''' nothing except close the form.
     ''' </summary>
-    Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
 
         Dim ZamaniCek As Date
         Dim saatimiz As Integer

@@ -80,12 +80,12 @@ Partial Public Class Form39
         Return 1
     End Function
 
-    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
         Kapat.Image = My.Resources.PencereButonKapatAktif2 : End Sub
-    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
         Kapat.Image = My.Resources.PencereButonKapatPasif : End Sub
 
-    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' A disposed form cannot be shown again. A new instance is needed.
         Dispose() : End Sub
 
@@ -152,7 +152,7 @@ Partial Public Class Form39
         If OgrencilerDataGridView.Rows.Count > 10 Then : OgrencilerDataGridView.Width = 420 : OgrencilerDataGridView.Height = 243 : End If
         Return 1
     End Function
-    Private Sub Form39_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form39_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Must run before ListeBoyutlandir, which sizes the grid from the filled row count.
         Me.OgrencilerTableAdapter.Fill(Me.Database3DataSet.Ogrenciler)
         Giydir()
@@ -163,15 +163,15 @@ Partial Public Class Form39
         OgrencilerDataGridView.RowsDefaultCellStyle.BackColor = Color.FromArgb(232, 232, 232) : OgrencilerDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
-    Private Sub Form39_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Form39_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Two nested gray rectangles draw a 2 px border. Width - 1 is used because DrawRectangle
         ' also covers the right and bottom edge pixel. Title pieces start at 2 to sit inside it.
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1) : e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
 
-    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
         ' Label3 and Label14 are visible only while the search box has focus.
         TextBox1.BackColor = Color.PaleGoldenrod : Label3.Visible = True : Label14.Visible = True : End Sub
-    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         TextBox1.BackColor = Color.White : Label3.Visible = False : Label14.Visible = False : End Sub
 End Class

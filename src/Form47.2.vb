@@ -30,7 +30,7 @@ Partial Public Class Form47
     Friend WithEvents TUMDERSLER As System.Windows.Forms.DataGridView
     Friend WithEvents IslemGecmisiOgrenciYeniTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.IslemGecmisiOgrenciYeniTableAdapter
 
-    Private Sub Label61_Click(sender As Object, e As EventArgs)
+    Private Sub Label61_Click(sender As Object, e As EventArgs) Handles Label61.Click
 
         Dim tutar As Decimal
         tutar = 0
@@ -60,7 +60,7 @@ Partial Public Class Form47
         Form57.ShowDialog()
     End Sub
 
-    Private Sub Label62_Click(sender As Object, e As EventArgs)
+    Private Sub Label62_Click(sender As Object, e As EventArgs) Handles Label62.Click
         If Trim(Form5.Kullanici) <> "Yonetici" Then
             Form5.YetkiBul(26)
             If Form5.YetkilerDataGridView.Rows.Count = 0 Then
@@ -102,7 +102,7 @@ Partial Public Class Form47
         Form52.ShowDialog()
     End Sub
 
-    Private Sub Label63_Click(sender As Object, e As EventArgs)
+    Private Sub Label63_Click(sender As Object, e As EventArgs) Handles Label63.Click
         ' Odeme iptali yap.
         Dim tutar As Decimal
         Dim saat, dak As Integer
@@ -139,7 +139,7 @@ Partial Public Class Form47
         MsgBox("          Odeme iptal islemi basariyla tamamlanmistir.")
     End Sub
 
-    Private Sub Label64_Click(sender As Object, e As EventArgs)
+    Private Sub Label64_Click(sender As Object, e As EventArgs) Handles Label64.Click
         ' Tum dersleri belirtilen tarihler arasinda filtrele.
         Dim adet As Integer
         adet = TUMDERSLER.Rows.Count

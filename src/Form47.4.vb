@@ -1,12 +1,12 @@
 Partial Public Class Form47
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label66_Click(sender As Object, e As EventArgs)
+    Private Sub Label66_Click(sender As Object, e As EventArgs) Handles Label66.Click
         Form55.OGRNO = Trim(Label16.Text)
         Form55.ShowDialog()
     End Sub
 
-    Private Sub Label67_Click(sender As Object, e As EventArgs)
+    Private Sub Label67_Click(sender As Object, e As EventArgs) Handles Label67.Click
         ' On a single-line If, every colon-separated statement belongs to it, so "Yonetici" skips
         ' YetkiBul and the check; other users stop here when YetkilerDataGridView ends up empty.
         If Trim(Form5.Kullanici) <> "Yonetici" Then Form5.YetkiBul(26) : If Form5.YetkilerDataGridView.Rows.Count = 0 Then MsgBox("          Dokumleri/Tablolari Yazdirma ve Excel'e Aktarma Yetkiniz Yoktur.", MsgBoxStyle.OkOnly, "Yetki Kisitlamasi") : Exit Sub

@@ -2,7 +2,7 @@ Partial Public Class Form47
     Inherits System.Windows.Forms.Form
 
     'Muhtelif Ögrenci Ödemeleri Listesini Excel'e aktarma
-    Private Sub Label60_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Label60_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label60.Click
         ' Yonetici skips the check; for other users, an empty rights grid after YetkiBul(26) means
         ' no print/export right.
         If Trim(Form5.Kullanici) <> "Yonetici" Then

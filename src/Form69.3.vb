@@ -56,7 +56,7 @@ Partial Public Class Form69
     ''' Ends by clearing the result area, so the report stays empty until a calculation is asked
     ''' for.
     ''' </summary>
-    Private Sub Form69_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form69_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Giydir()
         Me.Icon = My.Resources.MLogo
@@ -140,7 +140,7 @@ Partial Public Class Form69
 
     End Sub
 
-    Private Sub Form69_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Form69_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' DrawRectangle covers width+1 pixels, so Width-1 puts the right edge on the last pixel
         ' column. On an 800-wide form the outer frame spans x 0 to 799 and the inner one x 1 to
         ' 798.

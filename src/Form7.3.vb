@@ -34,7 +34,7 @@ Partial Public Class Form7
     ''' Saves weekday and weekend lesson hours as two rows, together with a shared count of used
     ''' slots.
     ''' </summary>
-    Private Sub Label171_Click(sender As Object, e As EventArgs)
+    Private Sub Label171_Click(sender As Object, e As EventArgs) Handles Label171.Click
         Dim Oge1Say As Integer = 0
         Dim Oge2Say As Integer = 0
         Dim BabaDeg As Integer = 0
@@ -73,7 +73,7 @@ Partial Public Class Form7
     End Sub
 
 
-    Private Sub Label172_Click(sender As Object, e As EventArgs)
+    Private Sub Label172_Click(sender As Object, e As EventArgs) Handles Label172.Click
         ' CurrentCell is read below, so an empty grid has to exit here first.
         If Me.KonularDataGridView.Rows.Count = 0 Then Exit Sub
 
@@ -89,7 +89,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label173_Click(sender As Object, e As EventArgs)
+    Private Sub Label173_Click(sender As Object, e As EventArgs) Handles Label173.Click
         If Trim(Me.TextBox4.Text) = "" Then MsgBox("     Lutfen 'Yeni Konu Adi' Kutusuna Eklemek Istediginiz Konuyu Yazdiktan Sonra 'Ekle' Butonuna Basiniz", MsgBoxStyle.OkOnly, "Konuyu Yazmadiniz.!") : Exit Sub
 
         ' Only a count of exactly 1 stops the insert. The check uses the trimmed input, while the
@@ -115,7 +115,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label174_Click(sender As Object, e As EventArgs)
+    Private Sub Label174_Click(sender As Object, e As EventArgs) Handles Label174.Click
         ' At least one income item must always remain. The count of 1 is tested first, so a single
         ' row shows the warning instead of being deleted.
         If Me.DigerGelirTurleriDataGridView.Rows.Count = 1 Then MsgBox("          Gelir Kalemleri Tablosununda En Az Bir Kalem Bulunmalidir. Son Kalemi Silemezsiniz.", MsgBoxStyle.OkOnly, "Son Kalem Silinemez") : Exit Sub
@@ -131,7 +131,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label175_Click(sender As Object, e As EventArgs)
+    Private Sub Label175_Click(sender As Object, e As EventArgs) Handles Label175.Click
         If Trim(Me.TextBox5.Text) = "" Then MsgBox("     Lutfen 'Yeni Gelir Kalemi' Kutusuna Eklemek Istediginiz Gelir Kaleminin Adini Yazdiktan Sonra 'Ekle' Butonuna Basiniz", MsgBoxStyle.OkOnly, "Gelir Kalemi Adi Yazilmamis!") : Me.TextBox5.Select() : Exit Sub
 
         ' As with subjects, only a count of exactly 1 is treated as a duplicate.
@@ -150,7 +150,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label176_Click(sender As Object, e As EventArgs)
+    Private Sub Label176_Click(sender As Object, e As EventArgs) Handles Label176.Click
         ' At least one expense item must always remain, checked the same way as for income items.
         If Me.DigerGiderTurleriDataGridView.Rows.Count = 1 Then MsgBox("          Gider Kalemleri Tablosununda En Az Bir Kalem Bulunmalidir. Son Kalemi Silemezsiniz.", MsgBoxStyle.OkOnly, "Son Kalem Silinemez") : Exit Sub
         If Me.DigerGiderTurleriDataGridView.Rows.Count = 0 Then Exit Sub
@@ -165,7 +165,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label177_Click(sender As Object, e As EventArgs)
+    Private Sub Label177_Click(sender As Object, e As EventArgs) Handles Label177.Click
         If Trim(Me.TextBox6.Text) = "" Then MsgBox("     Lutfen 'Yeni Gider Kalemi' Kutusuna Eklemek Istediginiz Gider Kaleminin Adini Yazdiktan Sonra 'Ekle' Butonuna Basiniz", MsgBoxStyle.OkOnly, "Gider Kalemi Adi Yazilmamis!") : Me.TextBox6.Select() : Exit Sub
 
         ' Only a count of exactly 1 is treated as a duplicate.
@@ -184,7 +184,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label179_Click(sender As Object, e As EventArgs)
+    Private Sub Label179_Click(sender As Object, e As EventArgs) Handles Label179.Click
         ' The emptiness check uses the plain text, so a template holding only formatting or
         ' whitespace is rejected.
         If Len(Trim(Me.RichTextBox1.Text)) = 0 Then MsgBox("          Sozlesme Metniniz Bos. Lutfen Kaydetmeden Once Sozlesme Sartlarinizi Yaziniz.", MsgBoxStyle.OkOnly, "Metin Girilmemis") : Exit Sub
@@ -197,13 +197,13 @@ Partial Public Class Form7
         Form59.ShowDialog()
     End Sub
 
-    Private Sub Label181_Click(sender As Object, e As EventArgs)
+    Private Sub Label181_Click(sender As Object, e As EventArgs) Handles Label181.Click
         ' Setting Rtf discards any unsaved edits in the editor, and it throws if IcerikTextBox
         ' does not hold valid RTF.
         Me.RichTextBox1.Rtf = Me.IcerikTextBox.Text
     End Sub
 
-    Private Sub Label180_Click(sender As Object, e As EventArgs)
+    Private Sub Label180_Click(sender As Object, e As EventArgs) Handles Label180.Click
         ' The sample template is protected by an exact, case-sensitive match on its code; any
         ' other spelling passes through.
         If Trim(Me.Metin_KoduTextBox.Text) = "ornekmetin" Then MsgBox("          Ornek Sozlesme Metni, Program Ile Birlikte Gelen Bir Sozlesme Metnidir ve Guncellenemez.", MsgBoxStyle.OkOnly, "Uyari") : Exit Sub
@@ -218,7 +218,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Label182_Click(sender As Object, e As EventArgs)
+    Private Sub Label182_Click(sender As Object, e As EventArgs) Handles Label182.Click
         ' The same code check blocks deleting the sample template, and it runs before the
         ' confirmation prompt.
         If Trim(Me.Metin_KoduTextBox.Text) = "ornekmetin" Then MsgBox("          Ornek Sozlesme Metni, Program Ile Birlikte Gelen Bir Sozlesme Metnidir ve Silinemez.", MsgBoxStyle.OkOnly, "Uyari") : Exit Sub
@@ -237,13 +237,13 @@ Partial Public Class Form7
     End Sub
 
 
-    Private Sub Label183_Click(sender As Object, e As EventArgs)
+    Private Sub Label183_Click(sender As Object, e As EventArgs) Handles Label183.Click
         Me.RichTextBox1.Text = ""
         Me.RichTextBox1.Rtf = ""
 
     End Sub
 
-    Private Sub Label184_Click(sender As Object, e As EventArgs)
+    Private Sub Label184_Click(sender As Object, e As EventArgs) Handles Label184.Click
         Dim ekleme = Me.RichTextBox1
         ' Collapsing the selection to its start means highlighted text is kept, and the
         ' placeholder goes in front of it instead of replacing it.
@@ -253,89 +253,89 @@ Partial Public Class Form7
         ekleme.SelectedText = "[OgrAd]"
     End Sub
 
-    Private Sub Label189_Click(sender As Object, e As EventArgs)
+    Private Sub Label189_Click(sender As Object, e As EventArgs) Handles Label189.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[SinifAd]"
 
     End Sub
 
-    Private Sub Label190_Click(sender As Object, e As EventArgs)
+    Private Sub Label190_Click(sender As Object, e As EventArgs) Handles Label190.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[OkulAd]"
     End Sub
 
-    Private Sub Label186_Click(sender As Object, e As EventArgs)
+    Private Sub Label186_Click(sender As Object, e As EventArgs) Handles Label186.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[AnneAd]"
     End Sub
 
-    Private Sub Label187_Click(sender As Object, e As EventArgs)
+    Private Sub Label187_Click(sender As Object, e As EventArgs) Handles Label187.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[BabaAd]"
 
     End Sub
 
-    Private Sub Label188_Click(sender As Object, e As EventArgs)
+    Private Sub Label188_Click(sender As Object, e As EventArgs) Handles Label188.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[VeliAd]"
 
     End Sub
 
-    Private Sub Label193_Click(sender As Object, e As EventArgs)
+    Private Sub Label193_Click(sender As Object, e As EventArgs) Handles Label193.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[OgrTC]"
 
     End Sub
 
-    Private Sub Label192_Click(sender As Object, e As EventArgs)
+    Private Sub Label192_Click(sender As Object, e As EventArgs) Handles Label192.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[AnneTC]"
 
     End Sub
 
-    Private Sub Label191_Click(sender As Object, e As EventArgs)
+    Private Sub Label191_Click(sender As Object, e As EventArgs) Handles Label191.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[BabaTC]"
 
     End Sub
 
-    Private Sub Label196_Click(sender As Object, e As EventArgs)
+    Private Sub Label196_Click(sender As Object, e As EventArgs) Handles Label196.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[VeliTC]"
 
     End Sub
 
-    Private Sub Label198_Click(sender As Object, e As EventArgs)
+    Private Sub Label198_Click(sender As Object, e As EventArgs) Handles Label198.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[OgrCep]"
 
     End Sub
 
-    Private Sub Label197_Click(sender As Object, e As EventArgs)
+    Private Sub Label197_Click(sender As Object, e As EventArgs) Handles Label197.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[VeliCep]"
 
     End Sub
 
-    Private Sub Label194_Click(sender As Object, e As EventArgs)
+    Private Sub Label194_Click(sender As Object, e As EventArgs) Handles Label194.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[KurumAdiniz]"
 
     End Sub
 
-    Private Sub Label195_Click(sender As Object, e As EventArgs)
+    Private Sub Label195_Click(sender As Object, e As EventArgs) Handles Label195.Click
         Dim ekleme = Me.RichTextBox1
         ekleme.Select(Me.RichTextBox1.SelectionStart, 0)
         ekleme.SelectedText = "[Yakinlik]"

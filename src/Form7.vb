@@ -168,210 +168,210 @@ Partial Public Class Form7
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
-    Private Sub Label161_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label161_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label161.MouseEnter
         ' This is the hover colour, and MouseLeave puts back the 242 grey. Every label pair below
         ' uses the same two colours, so change them together.
         Label161.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label161_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label161_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label161.MouseLeave
         Label161.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label162_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label162_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label162.MouseEnter
         Label162.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label162_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label162_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label162.MouseLeave
         Label162.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label164_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label164_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label164.MouseEnter
         Label164.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label164_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label164_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label164.MouseLeave
         Label164.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label165_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label165_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label165.MouseEnter
         Label165.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label165_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label165_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label165.MouseLeave
         Label165.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label167_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label167_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label167.MouseEnter
         Label167.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label167_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label167_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label167.MouseLeave
         Label167.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label168_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label168_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label168.MouseEnter
         Label168.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label168_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label168_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label168.MouseLeave
         Label168.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label169_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label169_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label169.MouseEnter
         Label169.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label169_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label169_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label169.MouseLeave
         Label169.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label170_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label170_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label170.MouseEnter
         Label170.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label170_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label170_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label170.MouseLeave
         Label170.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label171_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label171_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label171.MouseEnter
         Label171.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label171_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label171_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label171.MouseLeave
         Label171.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label172_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label172_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label172.MouseEnter
         Label172.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label172_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label172_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label172.MouseLeave
         Label172.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label173_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label173_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label173.MouseEnter
         Label173.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label173_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label173_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label173.MouseLeave
         Label173.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label174_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label174_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label174.MouseEnter
         Label174.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label174_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label174_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label174.MouseLeave
         Label174.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label175_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label175_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label175.MouseEnter
         Label175.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label175_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label175_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label175.MouseLeave
         Label175.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label176_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label176_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label176.MouseEnter
         Label176.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label176_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label176_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label176.MouseLeave
         Label176.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label177_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label177_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label177.MouseEnter
         Label177.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label177_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label177_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label177.MouseLeave
         Label177.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label179_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label179_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label179.MouseEnter
         Label179.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label179_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label179_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label179.MouseLeave
         Label179.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label180_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label180_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label180.MouseEnter
         Label180.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label180_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label180_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label180.MouseLeave
         Label180.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label181_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label181_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label181.MouseEnter
         Label181.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label181_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label181_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label181.MouseLeave
         Label181.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label182_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label182_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label182.MouseEnter
         Label182.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label182_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label182_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label182.MouseLeave
         Label182.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label183_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label183_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label183.MouseEnter
         Label183.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label183_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label183_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label183.MouseLeave
         Label183.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label184_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label184_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label184.MouseEnter
         Label184.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label184_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label184_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label184.MouseLeave
         Label184.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label186_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label186_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label186.MouseEnter
         Label186.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label186_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label186_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label186.MouseLeave
         Label186.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label187_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label187_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label187.MouseEnter
         Label187.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label187_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label187_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label187.MouseLeave
         Label187.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label188_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label188_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label188.MouseEnter
         Label188.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label188_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label188_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label188.MouseLeave
         Label188.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label189_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label189_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label189.MouseEnter
         Label189.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label189_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label189_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label189.MouseLeave
         Label189.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label190_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label190_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label190.MouseEnter
         Label190.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label190_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label190_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label190.MouseLeave
         Label190.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label191_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label191_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label191.MouseEnter
         Label191.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label191_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label191_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label191.MouseLeave
         Label191.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label192_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label192_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label192.MouseEnter
         Label192.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label192_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label192_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label192.MouseLeave
         Label192.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label193_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label193_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label193.MouseEnter
         Label193.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label193_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label193_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label193.MouseLeave
         Label193.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label194_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label194_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label194.MouseEnter
         Label194.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label194_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label194_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label194.MouseLeave
         Label194.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label195_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label195_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label195.MouseEnter
         Label195.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label195_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label195_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label195.MouseLeave
         Label195.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label196_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label196_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label196.MouseEnter
         Label196.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label196_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label196_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label196.MouseLeave
         Label196.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label197_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label197_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label197.MouseEnter
         Label197.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label197_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label197_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label197.MouseLeave
         Label197.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
-    Private Sub Label198_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label198_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label198.MouseEnter
         Label198.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
-    Private Sub Label198_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label198_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label198.MouseLeave
         Label198.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
     Private Sub MaskedTextBox_GotFocus(sender As Object, e As EventArgs)
@@ -387,24 +387,24 @@ Partial Public Class Form7
     ''' <summary>
     ''' MaskedTextBox41 is not in the hour arrays, so it gets its own select-all on click.
     ''' </summary>
-    Private Sub MaskedTextBox41_Click(sender As Object, e As System.EventArgs)
+    Private Sub MaskedTextBox41_Click(sender As Object, e As System.EventArgs) Handles MaskedTextBox41.Click
         Me.MaskedTextBox41.SelectAll()
     End Sub
-    Private Sub TabPage2_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage2_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.HandleCreated
         ' Loads the table when this tab page's handle is created rather than in Form7_Load. The
         ' resize call in Load ran before this table was filled, so it is repeated after the Fill.
         BranslarTableAdapter.Fill(Me.Database2DataSet.Branslar)
         BransDgvBoyutlandir()
     End Sub
-    Private Sub TabPage1_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage1_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.HandleCreated
         DersliklerTableAdapter.Fill(Me.Database2DataSet.Derslikler)
         DerslikDgvBoyutlandir()
     End Sub
-    Private Sub TabPage3_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage3_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.HandleCreated
         OgrenciSiniflariTableAdapter.Fill(Me.Database2DataSet.OgrenciSiniflari)
         SinifDgvBoyutlandir()
     End Sub
-    Private Sub TabPage4_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage4_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage4.HandleCreated
         ' Saatler comes from the second dataset, unlike the other tabs.
         Me.SaatlerTableAdapter1.Fill(Me.Database3DataSet.Saatler)
         ' The slot count comes from the first cell of the second row and drives both rows. So the
@@ -430,7 +430,7 @@ Partial Public Class Form7
         Label155.Left = 0
         Label155.Top = 0
     End Sub
-    Private Sub TabPage5_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage5_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage5.HandleCreated
         KonularTableAdapter.Fill(Database2DataSet.Konular)
         KonuDgvBoyutlandir()
         ' The abbreviation starts empty until TextBox4 changes, and focus goes straight to the
@@ -438,7 +438,7 @@ Partial Public Class Form7
         Button13.Text = ""
         TextBox4.Select()
     End Sub
-    Private Sub TabPage6_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage6_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage6.HandleCreated
         DigerGiderTurleriTableAdapter.Fill(Me.Database2DataSet.DigerGiderTurleri)
         ' Both types tables are filled before the shared resize, which covers both grids.
         DigerGelirTurleriTableAdapter.Fill(Me.Database2DataSet.DigerGelirTurleri)
@@ -454,7 +454,7 @@ Partial Public Class Form7
         Label166.Top = 0
 
     End Sub
-    Private Sub TextBox4_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox4_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox4.TextChanged
         ' Names of up to 30 characters after trimming are shown whole; longer ones go through
         ' Kisaltmaca.
         If Len(Trim(TextBox4.Text)) <= 30 Then
@@ -463,7 +463,7 @@ Partial Public Class Form7
             Kisaltmaca()
         End If
     End Sub
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ' A blank abbreviation opens nothing.
         If Trim(Button13.Text) = "" Then
             Exit Sub
@@ -472,7 +472,7 @@ Partial Public Class Form7
         Kisaltma.TextBox1.Text = Trim(Button13.Text)
         Kisaltma.ShowDialog()
     End Sub
-    Private Sub TextBox1_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox1_GotFocus(sender As Object, e As EventArgs) Handles TextBox1.GotFocus
         ' Focus highlight: the field turns PaleGoldenrod and its two side labels show. The
         ' matching LostFocus restores White and hides the same two labels, so each pair must stay
         ' in step.
@@ -480,191 +480,191 @@ Partial Public Class Form7
         Label57.Visible = True
         Label58.Visible = True
     End Sub
-    Private Sub TextBox1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox1_LostFocus(sender As Object, e As EventArgs) Handles TextBox1.LostFocus
         TextBox1.BackColor = Color.White
         Label57.Visible = False
         Label58.Visible = False
     End Sub
-    Private Sub TextBox2_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox2_GotFocus(sender As Object, e As EventArgs) Handles TextBox2.GotFocus
         TextBox2.BackColor = Color.PaleGoldenrod
         Label59.Visible = True
         Label60.Visible = True
     End Sub
-    Private Sub TextBox2_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox2_LostFocus(sender As Object, e As EventArgs) Handles TextBox2.LostFocus
         TextBox2.BackColor = Color.White
         Label59.Visible = False
         Label60.Visible = False
     End Sub
-    Private Sub TextBox3_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox3_GotFocus(sender As Object, e As EventArgs) Handles TextBox3.GotFocus
         TextBox3.BackColor = Color.PaleGoldenrod
         Label61.Visible = True
         Label62.Visible = True
     End Sub
-    Private Sub TextBox3_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox3_LostFocus(sender As Object, e As EventArgs) Handles TextBox3.LostFocus
         TextBox3.BackColor = Color.White
         Label61.Visible = False
         Label62.Visible = False
     End Sub
-    Private Sub TextBox4_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox4_GotFocus(sender As Object, e As EventArgs) Handles TextBox4.GotFocus
         TextBox4.BackColor = Color.PaleGoldenrod
         Label151.Visible = True
         Label152.Visible = True
     End Sub
-    Private Sub TextBox4_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox4_LostFocus(sender As Object, e As EventArgs) Handles TextBox4.LostFocus
         TextBox4.BackColor = Color.White
         Label151.Visible = False
         Label152.Visible = False
     End Sub
-    Private Sub TextBox5_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox5_GotFocus(sender As Object, e As EventArgs) Handles TextBox5.GotFocus
         TextBox5.BackColor = Color.PaleGoldenrod
         Label64.Visible = True
         Label156.Visible = True
     End Sub
-    Private Sub TextBox5_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox5_LostFocus(sender As Object, e As EventArgs) Handles TextBox5.LostFocus
         TextBox5.BackColor = Color.White
         Label64.Visible = False
         Label156.Visible = False
     End Sub
-    Private Sub TextBox6_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox6_GotFocus(sender As Object, e As EventArgs) Handles TextBox6.GotFocus
         TextBox6.BackColor = Color.PaleGoldenrod
         Label158.Visible = True
         Label159.Visible = True
     End Sub
-    Private Sub TextBox6_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox6_LostFocus(sender As Object, e As EventArgs) Handles TextBox6.LostFocus
         TextBox6.BackColor = Color.White
         Label158.Visible = False
         Label159.Visible = False
     End Sub
-    Private Sub Button13_GotFocus(sender As Object, e As EventArgs)
+    Private Sub Button13_GotFocus(sender As Object, e As EventArgs) Handles Button13.GotFocus
         Button13.BackColor = Color.PaleGoldenrod
         Label153.Visible = True
         Label154.Visible = True
     End Sub
-    Private Sub Button13_LostFocus(sender As Object, e As EventArgs)
+    Private Sub Button13_LostFocus(sender As Object, e As EventArgs) Handles Button13.LostFocus
         ' Button13 is reset to White on leaving, the same as the text fields, not to a button's
         ' own default colour.
         Button13.BackColor = Color.White
         Label153.Visible = False
         Label154.Visible = False
     End Sub
-    Private Sub NumericUpDown1_GotFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown1_GotFocus(sender As Object, e As EventArgs) Handles NumericUpDown1.GotFocus
         NumericUpDown1.BackColor = Color.PaleGoldenrod
         Label67.Visible = True
         Label68.Visible = True
     End Sub
-    Private Sub NumericUpDown1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown1_LostFocus(sender As Object, e As EventArgs) Handles NumericUpDown1.LostFocus
         NumericUpDown1.BackColor = Color.White
         Label67.Visible = False
         Label68.Visible = False
     End Sub
-    Private Sub NumericUpDown2_GotFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown2_GotFocus(sender As Object, e As EventArgs) Handles NumericUpDown2.GotFocus
         NumericUpDown2.BackColor = Color.PaleGoldenrod
         Label69.Visible = True
         Label70.Visible = True
     End Sub
-    Private Sub NumericUpDown2_LostFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown2_LostFocus(sender As Object, e As EventArgs) Handles NumericUpDown2.LostFocus
         NumericUpDown2.BackColor = Color.White
         Label69.Visible = False
         Label70.Visible = False
     End Sub
-    Private Sub NumericUpDown3_GotFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown3_GotFocus(sender As Object, e As EventArgs) Handles NumericUpDown3.GotFocus
         NumericUpDown3.BackColor = Color.PaleGoldenrod
         Label65.Visible = True
         Label66.Visible = True
     End Sub
-    Private Sub NumericUpDown3_LostFocus(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown3_LostFocus(sender As Object, e As EventArgs) Handles NumericUpDown3.LostFocus
         NumericUpDown3.BackColor = Color.White
         Label65.Visible = False
         Label66.Visible = False
     End Sub
-    Private Sub MaskedTextBox1_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox1_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox1.GotFocus
         ' MaskedTextBox1 to 9 also get the shared select-all handlers from Form7_Load. This one
         ' only changes the colour and the labels.
         MaskedTextBox1.BackColor = Color.PaleGoldenrod
         Label71.Visible = True
         Label72.Visible = True
     End Sub
-    Private Sub MaskedTextBox1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox1_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox1.LostFocus
         MaskedTextBox1.BackColor = Color.White
         Label71.Visible = False
         Label72.Visible = False
     End Sub
-    Private Sub MaskedTextBox2_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox2_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox2.GotFocus
         MaskedTextBox2.BackColor = Color.PaleGoldenrod
         Label73.Visible = True
         Label74.Visible = True
     End Sub
-    Private Sub MaskedTextBox2_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox2_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox2.LostFocus
         MaskedTextBox2.BackColor = Color.White
         Label73.Visible = False
         Label74.Visible = False
     End Sub
-    Private Sub MaskedTextBox3_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox3_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox3.GotFocus
         MaskedTextBox3.BackColor = Color.PaleGoldenrod
         Label75.Visible = True
         Label76.Visible = True
     End Sub
-    Private Sub MaskedTextBox3_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox3_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox3.LostFocus
         MaskedTextBox3.BackColor = Color.White
         Label75.Visible = False
         Label76.Visible = False
     End Sub
-    Private Sub MaskedTextBox4_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox4_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox4.GotFocus
         MaskedTextBox4.BackColor = Color.PaleGoldenrod
         Label77.Visible = True
         Label78.Visible = True
     End Sub
-    Private Sub MaskedTextBox4_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox4_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox4.LostFocus
         MaskedTextBox4.BackColor = Color.White
         Label77.Visible = False
         Label78.Visible = False
     End Sub
-    Private Sub MaskedTextBox5_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox5_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox5.GotFocus
         MaskedTextBox5.BackColor = Color.PaleGoldenrod
         Label79.Visible = True
         Label80.Visible = True
     End Sub
-    Private Sub MaskedTextBox5_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox5_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox5.LostFocus
         MaskedTextBox5.BackColor = Color.White
         Label79.Visible = False
         Label80.Visible = False
     End Sub
-    Private Sub MaskedTextBox6_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox6_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox6.GotFocus
         MaskedTextBox6.BackColor = Color.PaleGoldenrod
         Label81.Visible = True
         Label82.Visible = True
     End Sub
-    Private Sub MaskedTextBox6_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox6_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox6.LostFocus
         MaskedTextBox6.BackColor = Color.White
         Label81.Visible = False
         Label82.Visible = False
     End Sub
-    Private Sub MaskedTextBox7_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox7_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox7.GotFocus
         MaskedTextBox7.BackColor = Color.PaleGoldenrod
         Label83.Visible = True
         Label84.Visible = True
     End Sub
-    Private Sub MaskedTextBox7_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox7_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox7.LostFocus
         MaskedTextBox7.BackColor = Color.White
         Label83.Visible = False
         Label84.Visible = False
     End Sub
-    Private Sub MaskedTextBox8_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox8_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox8.GotFocus
         MaskedTextBox8.BackColor = Color.PaleGoldenrod
         Label85.Visible = True
         Label86.Visible = True
     End Sub
-    Private Sub MaskedTextBox8_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox8_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox8.LostFocus
         MaskedTextBox8.BackColor = Color.White
         Label85.Visible = False
         Label86.Visible = False
     End Sub
-    Private Sub MaskedTextBox9_GotFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox9_GotFocus(sender As Object, e As EventArgs) Handles MaskedTextBox9.GotFocus
         MaskedTextBox9.BackColor = Color.PaleGoldenrod
         Label87.Visible = True
         Label88.Visible = True
     End Sub
-    Private Sub MaskedTextBox9_LostFocus(sender As Object, e As EventArgs)
+    Private Sub MaskedTextBox9_LostFocus(sender As Object, e As EventArgs) Handles MaskedTextBox9.LostFocus
         MaskedTextBox9.BackColor = Color.White
         Label87.Visible = False
         Label88.Visible = False

@@ -10,27 +10,27 @@ Partial Public Class Form75
     Dim X As Integer
     Dim Y As Integer
 
-    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
         Kapat.Image = My.Resources.PencereButonKapatAktif2
     End Sub
 
-    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseEnter
         Soru.Image = My.Resources.PencereButonSoruAktif2
     End Sub
 
-    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseLeave
         Soru.Image = My.Resources.PencereButonSoruPasif
     End Sub
 
-    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
 
-    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         Me.Dispose()
     End Sub
 
-    Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
         Dim UrlAdresi As String = "https://help-videos.example/yardim-videolari/sms"
         ' If no handler can open the link, the error is ignored.
         Try

@@ -221,7 +221,7 @@ Partial Public Class Form91
         Form55.ShowDialog()
     End Sub
 
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         ' Changing the instalment period clears the lists so the table is rebuilt for the new
         ' choice. The count box is hidden while RadioButton6 is selected.
         listeleriTemizle()
@@ -235,7 +235,7 @@ Partial Public Class Form91
         
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
         ' A new count also clears the lists, so a total from an earlier table is never shown.
         listeleriTemizle()
     End Sub
