@@ -189,4 +189,127 @@ Partial Public Class Form102
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If Acilismi = False Then TabloDoldur()
     End Sub
+    Dim X, Y As Integer
+
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Sag_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sag_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sol_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+
+    Private Sub Label134_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label134.MouseEnter
+        Label134.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label134_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label134.MouseLeave
+        Label134.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label135_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label135.MouseEnter
+        Label135.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label135_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label135.MouseLeave
+        Label135.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label138_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label138.MouseEnter
+        Label138.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label138_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label138.MouseLeave
+        Label138.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label18_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label18.MouseEnter
+        Label18.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label18_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label18.MouseLeave
+        Label18.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label19_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label19.MouseEnter
+        Label19.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label19_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label19.MouseLeave
+        Label19.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label21_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label21.MouseEnter
+        Label21.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label21_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label21.MouseLeave
+        Label21.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label8.MouseLeave
+        Label8.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Soru_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.Click
+        Try
+            System.Diagnostics.Process.Start("https://help.example/yardim-videolari/grup-ders-olusturma")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseEnter
+        Soru.Image = My.Resources.PencereButonSoruAktif2
+    End Sub
+
+    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseLeave
+        Soru.Image = My.Resources.PencereButonSoruPasif
+    End Sub
+
 End Class

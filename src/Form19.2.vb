@@ -172,4 +172,62 @@ Partial Public Class Form19
         GC.Collect()
 
     End Sub
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub DataGridView1_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles DataGridView1.SortCompare
+        ' Numbers and dates sort by value; other text keeps the grid's own order.
+        If IsNumeric(e.CellValue1) And IsNumeric(e.CellValue2) Then
+            e.SortResult = Decimal.Compare(CDec(e.CellValue1), CDec(e.CellValue2))
+            e.Handled = True
+        ElseIf IsDate(e.CellValue1) And IsDate(e.CellValue2) Then
+            e.SortResult = Date.Compare(CDate(e.CellValue1), CDate(e.CellValue2))
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub DateTimePicker1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.GotFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.LostFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub DateTimePicker2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.GotFocus
+        DateTimePicker2.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.LostFocus
+        DateTimePicker2.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+
+    Private Sub Form19_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
 End Class

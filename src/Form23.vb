@@ -237,4 +237,28 @@ Partial Public Class Form23
 
         GC.Collect()
     End Sub
+    Private Sub DateTimePicker1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.GotFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.LostFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub DateTimePicker2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.GotFocus
+        DateTimePicker2.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.LostFocus
+        DateTimePicker2.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
+        TextBox1.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
+        TextBox1.BackColor = Color.White
+    End Sub
+
 End Class

@@ -198,4 +198,30 @@ Partial Public Class Form3
         Return 1
     End Function
 
+    Private Sub Form3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.MLogo
+        ' Form1 has found the students booked for the chosen lesson before it opened this form.
+        Dgv.Rows.Clear()
+        Dim i As Integer
+        For i = 0 To Form1.Database3DataSet.Dersler.Rows.Count - 1
+            With Form1.Database3DataSet.Dersler.Rows(i)
+                Dgv.Rows.Add(Trim(.Item("OgrenciAdi").ToString), Trim(.Item("OgrenciSoyadi").ToString), Trim(.Item("OgrenciNo").ToString), Trim(.Item("OgrencininSinifi").ToString))
+            End With
+        Next
+        ' Button1 shows the lesson's topic; Form41 reads it as the topic to change.
+        If Form1.Database3DataSet.Dersler.Rows.Count > 0 Then
+            Button1.Text = Trim(Form1.Database3DataSet.Dersler.Rows(0).Item("Konu").ToString)
+        End If
+        DgvBoyut()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form41.ShowDialog()
+    End Sub
+
 End Class

@@ -162,6 +162,9 @@ Partial Public Class Form47
         BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
         OdemelerTablosuDoldur()
         AnaTabloBoyama()
+        ' Both lesson kinds count until the user leaves one out.
+        CheckBox1.Checked = True
+        CheckBox2.Checked = True
         DerslerTablosunuDoldur()
         ' The table first shows every lesson, from the earliest to the latest, as Label64 does.
         If TUMDERSLER.Rows.Count > 0 Then
@@ -204,7 +207,8 @@ Partial Public Class Form47
     ''' payments (Label28) over them from the earliest lesson on. DataGridView1 shows the lessons
     ''' between DateTimePicker1 and DateTimePicker2 with their fee, the part paid and the rest;
     ''' Label7, Label8, Label9 and Label24 total that table and Label47 holds the fee of every
-    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count.
+    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count; CheckBox1 and
+    ''' CheckBox2 leave out the 1-1 or the group lessons.
     ''' </summary>
     Public Function DerslerTablosunuDoldur()
         If RadioButton4.Checked = True Then
@@ -217,11 +221,13 @@ Partial Public Class Form47
         TUMDERSLER.Rows.Clear()
         Dim k As Integer
         For k = 0 To MuhDersOgrenciDataGridView2.Rows.Count - 1
+            If CheckBox1.Checked = False Then Exit For
             With MuhDersOgrenciDataGridView2.Rows(k)
                 TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value, .Cells(6).Value, "1-1")
             End With
         Next
         For k = 0 To GrupDersOgrenciDataGridView.Rows.Count - 1
+            If CheckBox2.Checked = False Then Exit For
             With GrupDersOgrenciDataGridView.Rows(k)
                 TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(4).Value, .Cells(5).Value, .Cells(1).Value, .Cells(3).Value, .Cells(6).Value, .Cells(2).Value, "Grup")
             End With

@@ -111,4 +111,68 @@ Partial Public Class Form48
         GC.Collect()
     End Sub
 
+    Private Sub Label58_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label58.MouseEnter
+        Label58.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label58_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label58.MouseLeave
+        Label58.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label60_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label60.MouseEnter
+        Label60.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label60_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label60.MouseLeave
+        Label60.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label61_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label61.MouseEnter
+        Label61.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label61_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label61.MouseLeave
+        Label61.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label62_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label62.MouseEnter
+        Label62.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label62_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label62.MouseLeave
+        Label62.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label63_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label63.MouseEnter
+        Label63.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label63_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label63.MouseLeave
+        Label63.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label64_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label64.MouseEnter
+        Label64.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label64_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label64.MouseLeave
+        Label64.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label65_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label65.MouseEnter
+        Label65.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label65_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label65.MouseLeave
+        Label65.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        DerslerTablosunuDoldur()
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        DerslerTablosunuDoldur()
+    End Sub
+
 End Class

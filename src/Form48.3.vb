@@ -146,6 +146,9 @@ Partial Public Class Form48
         BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
         OdemelerTablosuDoldur()
         AnaTabloBoyama()
+        ' Both lesson kinds count until the user leaves one out.
+        CheckBox1.Checked = True
+        CheckBox2.Checked = True
         DerslerTablosunuDoldur()
         ' The table first shows every lesson, from the earliest to the latest, as Label64 does.
         If TUMDERSLER.Rows.Count > 0 Then
@@ -188,7 +191,8 @@ Partial Public Class Form48
     ''' payments (Label28) over them from the earliest lesson on. DataGridView1 shows the lessons
     ''' between DateTimePicker1 and DateTimePicker2 with their fee, the part paid and the rest;
     ''' Label7, Label8, Label9 and Label24 total that table and Label47 holds the fee of every
-    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count.
+    ''' lesson. With RadioButton4 checked only 1-1 lessons marked "GELDI" count; CheckBox1 and
+    ''' CheckBox2 leave out the 1-1 or the group lessons.
     ''' </summary>
     Public Function DerslerTablosunuDoldur()
         If RadioButton4.Checked = True Then
@@ -201,11 +205,13 @@ Partial Public Class Form48
         TUMDERSLER.Rows.Clear()
         Dim k As Integer
         For k = 0 To MuhDersOgretmenDataGridView.Rows.Count - 1
+            If CheckBox1.Checked = False Then Exit For
             With MuhDersOgretmenDataGridView.Rows(k)
                 TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value, .Cells(6).Value, "1-1")
             End With
         Next
         For k = 0 To GrupDersOgretmenDataGridView.Rows.Count - 1
+            If CheckBox2.Checked = False Then Exit For
             With GrupDersOgretmenDataGridView.Rows(k)
                 TUMDERSLER.Rows.Add(CDate(.Cells(0).Value), .Cells(1).Value, "", "", .Cells(2).Value, "", .Cells(3).Value, "Grup")
             End With

@@ -308,4 +308,289 @@ Partial Public Class Form6
         Panel16.Visible = True
     End Sub
 
+    Private Sub ComboBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.GotFocus
+        ComboBox1.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub ComboBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.LostFocus
+        ComboBox1.BackColor = Color.White
+    End Sub
+
+    Private Sub ComboBox3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.GotFocus
+        ComboBox3.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub ComboBox3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.LostFocus
+        ComboBox3.BackColor = Color.White
+    End Sub
+
+    Private Sub ComboBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.GotFocus
+        ComboBox4.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub ComboBox4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.LostFocus
+        ComboBox4.BackColor = Color.White
+    End Sub
+
+    Private Sub ComboBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox5.GotFocus
+        ComboBox5.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub ComboBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox5.LostFocus
+        ComboBox5.BackColor = Color.White
+    End Sub
+
+    Private Sub ComboBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.GotFocus
+        ComboBox6.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub ComboBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.LostFocus
+        ComboBox6.BackColor = Color.White
+    End Sub
+
+    Private Sub DateTimePicker1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.GotFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.LostFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub Form6_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
+    Private Sub NumericUpDown2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown2.GotFocus
+        NumericUpDown2.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub NumericUpDown2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown2.LostFocus
+        NumericUpDown2.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
+        TextBox1.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
+        TextBox1.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox16_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox16.GotFocus
+        TextBox16.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox16_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox16.LostFocus
+        TextBox16.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox19_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox19.GotFocus
+        TextBox19.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox19_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox19.LostFocus
+        TextBox19.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.GotFocus
+        TextBox2.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.LostFocus
+        TextBox2.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox20_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox20.GotFocus
+        TextBox20.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox20_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox20.LostFocus
+        TextBox20.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox25_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox25.GotFocus
+        TextBox25.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox25_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox25.LostFocus
+        TextBox25.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox26_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.GotFocus
+        TextBox26.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox26_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.LostFocus
+        TextBox26.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox27_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox27.GotFocus
+        TextBox27.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox27_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox27.LostFocus
+        TextBox27.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox28_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox28.GotFocus
+        TextBox28.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox28_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox28.LostFocus
+        TextBox28.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.GotFocus
+        TextBox3.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.LostFocus
+        TextBox3.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox32_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox32.GotFocus
+        TextBox32.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox32_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox32.LostFocus
+        TextBox32.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox33_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox33.GotFocus
+        TextBox33.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox33_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox33.LostFocus
+        TextBox33.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox34_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox34.GotFocus
+        TextBox34.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox34_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox34.LostFocus
+        TextBox34.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox35_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox35.GotFocus
+        TextBox35.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox35_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox35.LostFocus
+        TextBox35.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox36_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox36.GotFocus
+        TextBox36.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox36_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox36.LostFocus
+        TextBox36.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox37_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox37.GotFocus
+        TextBox37.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox37_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox37.LostFocus
+        TextBox37.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox38_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox38.GotFocus
+        TextBox38.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox38_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox38.LostFocus
+        TextBox38.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox39_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox39.GotFocus
+        TextBox39.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox39_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox39.LostFocus
+        TextBox39.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.GotFocus
+        TextBox4.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.LostFocus
+        TextBox4.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox40_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox40.GotFocus
+        TextBox40.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox40_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox40.LostFocus
+        TextBox40.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox41_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox41.GotFocus
+        TextBox41.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox41_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox41.LostFocus
+        TextBox41.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox42_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox42.GotFocus
+        TextBox42.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox42_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox42.LostFocus
+        TextBox42.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox43_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox43.GotFocus
+        TextBox43.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox43_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox43.LostFocus
+        TextBox43.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.GotFocus
+        TextBox5.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.LostFocus
+        TextBox5.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.GotFocus
+        TextBox6.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.LostFocus
+        TextBox6.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox7_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.GotFocus
+        TextBox7.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.LostFocus
+        TextBox7.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox8_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox8.GotFocus
+        TextBox8.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox8.LostFocus
+        TextBox8.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox9_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox9.GotFocus
+        TextBox9.BackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub TextBox9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox9.LostFocus
+        TextBox9.BackColor = Color.White
+    End Sub
+
 End Class

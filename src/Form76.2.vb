@@ -127,4 +127,56 @@ Partial Public Class Form76
             Me.Location = NewPoint
         End If
     End Sub
+    Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
+        DataGridView1.ClearSelection()
+    End Sub
+
+    Private Sub DataGridView2_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.SelectionChanged
+        DataGridView2.ClearSelection()
+    End Sub
+
+    Private Sub DataGridView3_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView3.SelectionChanged
+        DataGridView3.ClearSelection()
+    End Sub
+
+    Private Sub DataGridView3_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles DataGridView3.SortCompare
+        ' Numbers and dates sort by value; other text keeps the grid's own order.
+        If IsNumeric(e.CellValue1) And IsNumeric(e.CellValue2) Then
+            e.SortResult = Decimal.Compare(CDec(e.CellValue1), CDec(e.CellValue2))
+            e.Handled = True
+        ElseIf IsDate(e.CellValue1) And IsDate(e.CellValue2) Then
+            e.SortResult = Date.Compare(CDate(e.CellValue1), CDate(e.CellValue2))
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub DateTimePicker1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.GotFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.PaleGoldenrod
+    End Sub
+
+    Private Sub DateTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.LostFocus
+        DateTimePicker1.CalendarTitleBackColor = Color.White
+    End Sub
+
+    Private Sub Label11_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label11.MouseEnter
+        Label11.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label11_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label11.MouseLeave
+        Label11.BackColor = Color.Empty
+    End Sub
+
+    Private Sub Label25_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label25.MouseEnter
+        Label25.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label25_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label25.MouseLeave
+        Label25.BackColor = Color.Empty
+    End Sub
+
+    Private Sub Form76_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
 End Class

@@ -320,4 +320,43 @@ Partial Public Class Form88
             End If
         End If
     End Sub
+    Private Sub MuhOgrenciDetayDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MuhOgrenciDetayDataGridView.SelectionChanged
+        MuhOgrenciDetayDataGridView.ClearSelection()
+    End Sub
+
+    ''' <summary>
+    ''' Ticks or unticks the clicked student for the message, colouring the row, and keeps the
+    ''' count (Label13) and the select-all box (CheckBox7) in step, as Form113 does for groups.
+    ''' </summary>
+    Private Sub MuhOgrenciDetayDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MuhOgrenciDetayDataGridView.CellContentClick
+        Dim AnaRenk As Color = Color.FromArgb(28, 113, 170)
+        Dim AltRenk As Color = Color.FromArgb(140, 198, 236)
+        Dim c As Integer
+        With MuhOgrenciDetayDataGridView.CurrentRow
+            If .Cells(0).Value = True Then
+                .Cells(0).Value = False
+                For c = 0 To 7
+                    .Cells(c).Style.BackColor = Color.Empty
+                Next
+                SecilenMiktar = SecilenMiktar - 1
+            Else
+                .Cells(0).Value = True
+                .Cells(0).Style.BackColor = AnaRenk
+                For c = 1 To 7
+                    .Cells(c).Style.BackColor = AltRenk
+                Next
+                SecilenMiktar = SecilenMiktar + 1
+            End If
+        End With
+        MuhOgrenciDetayDataGridView.CurrentCell.Selected = False
+        Label13.Text = SecilenMiktar
+        IslemYap = False
+        CheckBox7.Checked = (MuhOgrenciDetayDataGridView.Rows.Count = SecilenMiktar)
+        IslemYap = True
+    End Sub
+
+    Private Sub Label33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label33.Click
+        Form113.ShowDialog()
+    End Sub
+
 End Class

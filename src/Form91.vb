@@ -158,4 +158,84 @@ Partial Public Class Form91
 
     End Sub
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
+    Private Sub Baslik_Orta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Orta_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Orta.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Sag_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sag_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sag.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Baslik_Sol_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Control.MousePosition
+            NewPoint.X = NewPoint.X - X
+            NewPoint.Y = NewPoint.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub Kapat_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseEnter
+        Kapat.Image = My.Resources.PencereButonKapatAktif2
+    End Sub
+
+    Private Sub Kapat_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.MouseLeave
+        Kapat.Image = My.Resources.PencereButonKapatPasif
+    End Sub
+
+    Private Sub Label4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseEnter
+        Label4.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseLeave
+        Label4.BackColor = Color.Empty
+    End Sub
+
+    Private Sub Soru_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.Click
+        Try
+            System.Diagnostics.Process.Start("https://help.example/yardim-videolari/senet-olusturma")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Soru_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseEnter
+        Soru.Image = My.Resources.PencereButonSoruAktif2
+    End Sub
+
+    Private Sub Soru_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.MouseLeave
+        Soru.Image = My.Resources.PencereButonSoruPasif
+    End Sub
+
 End Class
