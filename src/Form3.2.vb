@@ -1,7 +1,7 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label26.Click
 
 
         ' "Yonetici" skips the permission lookup. Other users need at least one row back for
@@ -159,7 +159,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label27.Click
 
         ' Fee editing uses permission 3 under the same rule.
         If Trim(Form5.Kullanici) <> "Yonetici" Then
@@ -179,6 +179,49 @@ Partial Public Class Form3
             Form63.ShowDialog()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Sizes the student grid to its rows, as Form38's DgvBoyut does: 23 for the header plus 22
+    ''' per row; from seven rows the grid keeps its designer height and widens by 17 for the
+    ''' scroll bar. With zero rows the size stays as it was.
+    ''' </summary>
+    Public Function DgvBoyut()
+        If Dgv.Rows.Count > 0 And Dgv.Rows.Count < 7 Then
+            Dgv.Width = 295
+            Dgv.Height = 23 + 22 * Dgv.Rows.Count
+        End If
+        If Dgv.Rows.Count > 6 Then
+            Dgv.Width = 295 + 17
+            Dgv.Height = 159
+        End If
+        Return 1
+    End Function
+
+    Private Sub Form3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
+        e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
+    End Sub
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.MLogo
+        ' Form1 has found the students booked for the chosen lesson before it opened this form.
+        Dgv.Rows.Clear()
+        Dim i As Integer
+        For i = 0 To Form1.Database3DataSet.Dersler.Rows.Count - 1
+            With Form1.Database3DataSet.Dersler.Rows(i)
+                Dgv.Rows.Add(Trim(.Item("OgrenciAdi").ToString), Trim(.Item("OgrenciSoyadi").ToString), Trim(.Item("OgrenciNo").ToString), Trim(.Item("OgrencininSinifi").ToString))
+            End With
+        Next
+        ' Button1 shows the lesson's topic; Form41 reads it as the topic to change.
+        If Form1.Database3DataSet.Dersler.Rows.Count > 0 Then
+            Button1.Text = Trim(Form1.Database3DataSet.Dersler.Rows(0).Item("Konu").ToString)
+        End If
+        DgvBoyut()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form41.ShowDialog()
     End Sub
 
 End Class
