@@ -1,8 +1,18 @@
 ''' <summary>
 ''' Gives a test a fresh install's data: copies the VeriTabanlari/*.sdf files that the build made into a new
-''' folder, and points |DataDirectory| and the working directory (Arsiv/, Logo/, Fotograflar/) at it.
+''' folder, and points |DataDirectory| and the working directory (Arsiv/, Logo/, Fotograflar/) at it. The
+''' program's GetSetting/SaveSetting values live in a home folder of the test run's own, emptied for each test.
 ''' </summary>
 Public Module TestDb
+    Private ReadOnly Home As String = OwnHome()
+
+    Private Function OwnHome() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "wa1-home-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.SetEnvironmentVariable("HOME", dir)
+        Return dir
+    End Function
+
     Public Function Fresh() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "wa1-" & Guid.NewGuid().ToString("N"))
         Dim target As String = Path.Combine(dir, "VeriTabanlari")
@@ -16,6 +26,10 @@ Public Module TestDb
         For Each d As String In {"Arsiv", "Fotograflar", "Logo"}
             Directory.CreateDirectory(Path.Combine(dir, d))
         Next
+        Try
+            DeleteSetting("Printer")
+        Catch ex As ArgumentException
+        End Try
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         Environment.CurrentDirectory = dir
         Return dir
