@@ -3,6 +3,9 @@ Imports System.Data.SqlClient
 Partial Public Class Form88
     Inherits System.Windows.Forms.Form
 
+    Dim NewPoint As New Point
+    Dim X, Y As Integer
+
     Friend WithEvents Label113 As System.Windows.Forms.Label
     Friend WithEvents Soru As System.Windows.Forms.PictureBox
     Friend WithEvents Basligimiz As System.Windows.Forms.Label
@@ -329,7 +332,7 @@ Partial Public Class Form88
         ' The third argument False makes the request synchronous, so send below blocks until the
         ' service answers and ResponseText is ready to read.
         Dim objMesaj = CreateObject("MSXML2.ServerXMLHTTP")
-        objMesaj.Open("POST", "https://api.vatansms.net/api/v1/NtoN", False)
+        objMesaj.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
         objMesaj.setRequestHeader("Content-Type", "application/json")
         Dim Kod As String
         Dim Durum, Deger As String
