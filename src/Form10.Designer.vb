@@ -100,7 +100,7 @@ Partial Class Form10
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 405)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 275)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -110,7 +110,7 @@ Partial Class Form10
         Me.Zaman.BackColor = System.Drawing.Color.Transparent
         Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Zaman.Location = New System.Drawing.Point(3, 406)
+        Me.Zaman.Location = New System.Drawing.Point(3, 276)
         Me.Zaman.Size = New System.Drawing.Size(198, 19)
         Me.Zaman.Text = "Label1"
         Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -291,7 +291,7 @@ Partial Class Form10
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(760, 430)
+        Me.ClientSize = New System.Drawing.Size(760, 300)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Controls.Add(Me.Label12)
