@@ -5,12 +5,12 @@ Partial Public Class Form7
     ''' <summary>
     ''' Each weekday box's index is its slot position in the saved row.
     ''' </summary>
-    Dim HaftaIciSaatler As MaskedTextBox()
+    Dim HaftaIciSaatler(19) As MaskedTextBox
 
     ''' <summary>
     ''' Each weekend box's index is its slot position in the saved row.
     ''' </summary>
-    Dim HaftaSonuSaatler As MaskedTextBox()
+    Dim HaftaSonuSaatler(19) As MaskedTextBox
 
     Friend WithEvents SaatlerTableAdapter1 As WindowsApplication1.Database3DataSetTableAdapters.SaatlerTableAdapter
     Friend WithEvents Database2DataSet As WindowsApplication1.Database2DataSet
