@@ -261,4 +261,34 @@ Partial Public Class Form23
         TextBox1.BackColor = Color.White
     End Sub
 
+    ''' <summary>
+    ''' Lists the students whose surname starts with the typed text, as the other student finders
+    ''' do.
+    ''' </summary>
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        Me.OgrencilerTableAdapter1.SoyadaGoreBul(Me.Database3DataSet.Ogrenciler, StrConv(LCase(Trim(TextBox1.Text)), VbStrConv.ProperCase))
+    End Sub
+
+    ''' <summary>
+    ''' Adds the double-clicked student to the list the hand list is printed for, once.
+    ''' </summary>
+    Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
+        If OgrencilerBindingSource.Current Is Nothing Then Exit Sub
+        Dim Ogrenci As DataRowView = OgrencilerBindingSource.Current
+        Dim No As String = Trim(Ogrenci("OgrenciNo").ToString)
+        Dim i As Integer
+        For i = 0 To DataGridView1.Rows.Count - 1
+            If Trim(DataGridView1.Rows(i).Cells(0).Value) = No Then Exit Sub
+        Next
+        DataGridView1.Rows.Add(No, Trim(Ogrenci("Adi").ToString) & " " & Trim(Ogrenci("Soyadi").ToString), Trim(Ogrenci("Sinifi").ToString))
+    End Sub
+
+    ''' <summary>
+    ''' Takes the double-clicked student off the list.
+    ''' </summary>
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Or e.RowIndex >= DataGridView1.Rows.Count Then Exit Sub
+        DataGridView1.Rows.RemoveAt(e.RowIndex)
+    End Sub
+
 End Class

@@ -407,4 +407,61 @@ Partial Public Class Form27
         Exit Sub
     End Sub
 
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
+        'ANA SAYFAYA GERI DONME
+        Panel6.Top = 22 : Panel6.Left = 902
+        Panel9.Top = 40 : Panel9.Left = 60
+        Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' Restores the backup in the folder chosen in TextBox3: the backup is first copied to Gecici
+    ''' (TamponBolgeyeAl), the data in use is kept in Gecici2, and the backup then replaces the
+    ''' live folders. If that fails, Kurtarma puts the kept data back.
+    ''' </summary>
+    Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label42.Click
+        If Trim(TextBox3.Text) = "" Then
+            MsgBox("     Lutfen once geri yuklemek istediginiz yedegin bulundugu klasoru seciniz.", MsgBoxStyle.OkOnly, "Yedek Secilmemis.!")
+            Exit Sub
+        End If
+        If MsgBox("     Secili klasordeki yedek geri yuklenecek ve su anki bilgilerinizin yerini alacaktir. Geri yukleme islemini onayliyor musunuz?", MsgBoxStyle.YesNo, "Onay Alma.!") = MsgBoxResult.No Then Exit Sub
+
+        If TamponBolgeyeAl() = False Then
+            MsgBox("     Secilen klasorde gecerli bir yedek bulunamadi. Lutfen yedeginizin bulundugu klasoru seciniz.", MsgBoxStyle.OkOnly, "Yedek Bulunamadi.!")
+            Exit Sub
+        End If
+
+        Dim AnaDizin As String = My.Computer.FileSystem.CurrentDirectory & "\"
+        Try
+            My.Computer.FileSystem.DeleteDirectory(AnaDizin & "Gecici2", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Catch ex As Exception
+        End Try
+        Try
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "VeriTabanlari", AnaDizin & "Gecici2\VeriTabanlari", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Arsiv", AnaDizin & "Gecici2\Arsiv", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Fotograflar", AnaDizin & "Gecici2\Fotograflar", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Logo", AnaDizin & "Gecici2\Logo", True)
+        Catch ex As Exception
+            MsgBox("     Su anki bilgilerinizin gecici kopyasi alinamadigindan geri yukleme yapilmadi.", MsgBoxStyle.OkOnly, "Geri Yukleme Yapilamadi.!")
+            Exit Sub
+        End Try
+        Try
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Gecici\VeriTabanlari", AnaDizin & "VeriTabanlari", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Gecici\Arsiv", AnaDizin & "Arsiv", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Gecici\Fotograflar", AnaDizin & "Fotograflar", True)
+            My.Computer.FileSystem.CopyDirectory(AnaDizin & "Gecici\Logo", AnaDizin & "Logo", True)
+        Catch ex As Exception
+            Kurtarma()
+            MsgBox("     Yedek geri yuklenemedi; bilgileriniz eski haline getirildi.", MsgBoxStyle.OkOnly, "Geri Yukleme Yapilamadi.!")
+            Exit Sub
+        End Try
+        Try
+            My.Computer.FileSystem.DeleteDirectory(AnaDizin & "Gecici", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteDirectory(AnaDizin & "Gecici2", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Catch ex As Exception
+        End Try
+        MsgBox("     Yedeginiz basariyla geri yuklendi.", , "Geri Yukleme Basarili.!")
+        Me.Dispose()
+    End Sub
+
 End Class
