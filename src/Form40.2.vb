@@ -210,4 +210,42 @@ Partial Class Form40
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
 
+    ''' <summary>
+    ''' Lists the 1-1 lessons of the student chosen in Form1 for the week shown there, all ticked
+    ''' for copying, with each lesson's fees; the teacher and room details go to the hidden
+    ''' DataGridView3 and an empty note to DataGridView2, row for row.
+    ''' </summary>
+    Private Sub Form40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.MLogo
+        BeklePanel.Visible = False
+        CezaBaslangici = Form1.OgrCezaBaslangic.Value.Date
+        CezaBitisi = Form1.OgrCezaBitis.Value.Date
+
+        DataGridView1.Rows.Clear()
+        DataGridView2.Rows.Clear()
+        DataGridView3.Rows.Clear()
+        Dim OgrNo As String = Trim(Form1.OgrNumara.Text)
+        DerslerTableAdapter.IkiTarihArasiOgrenciDersleri(Database3DataSet.Dersler, OgrNo, CDate(Form1.Label69.Text), CDate(Form1.Label77.Text))
+        MuhDersOgrenciTableAdapter.FillBy(Database3DataSet.MuhDersOgrenci, OgrNo)
+
+        Dim Ders, Muh As DataRow
+        Dim Borcu, Alacagi As Decimal
+        For Each Ders In Database3DataSet.Dersler.Rows
+            Borcu = 0
+            Alacagi = 0
+            For Each Muh In Database3DataSet.MuhDersOgrenci.Rows
+                If CDate(Muh("DersTarihi")).Date = CDate(Ders("DersTarihi")).Date And CInt(Muh("DersNo")) = CInt(Ders("DersNo")) And Trim(Muh("OgretmenNo").ToString) = Trim(Ders("OgretmenNo").ToString) Then
+                    If Trim(Muh("Borcu").ToString) <> "" Then Borcu = CDec(Muh("Borcu"))
+                End If
+            Next
+            MuhDersOgretmenTableAdapter.OgretmeninDersleriniBul(Database3DataSet.MuhDersOgretmen, Trim(Ders("OgretmenNo").ToString), Format(CDate(Ders("DersTarihi")), "Short date"), CInt(Ders("DersNo")))
+            For Each Muh In Database3DataSet.MuhDersOgretmen.Rows
+                If Trim(Muh("OgrenciNo").ToString) = OgrNo And Trim(Muh("Alacagi").ToString) <> "" Then Alacagi = CDec(Muh("Alacagi"))
+            Next
+            DataGridView1.Rows.Add(True, Format(CDate(Ders("DersTarihi")), "Short date"), Trim(Ders("DersinAdi").ToString), Trim(Ders("OgretmenAdi").ToString) & " " & Trim(Ders("OgretmenSoyadi").ToString), CInt(Ders("DersNo")), Borcu, Alacagi)
+            DataGridView3.Rows.Add(Trim(Ders("OgretmenNo").ToString), Trim(Ders("Konu").ToString), Trim(Ders("DersSaati").ToString), Trim(Ders("DersinSinifi").ToString), "", Trim(Ders("OgretmenAdi").ToString), Trim(Ders("OgretmenSoyadi").ToString))
+            DataGridView2.Rows.Add("")
+        Next
+    End Sub
+
 End Class
