@@ -55,6 +55,8 @@ Partial Class Form114
         Me.TaksitKalanBorclarTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.TaksitKalanBorclarTableAdapter()
         Me.TableAdapterManager = New WindowsApplication1.Database3DataSetTableAdapters.TableAdapterManager()
         Me.TaksitKalanBorclarDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TaksitKalanBorclarBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.TaksitKalanBorclarBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -77,6 +79,8 @@ Partial Class Form114
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TaksitKalanBorclarBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TaksitKalanBorclarDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TaksitKalanBorclarBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TaksitKalanBorclarBindingNavigator.SuspendLayout()
         Me.SuspendLayout()
         '
         'Basligimiz
@@ -398,6 +402,30 @@ Partial Class Form114
         Me.TableAdapterManager.TaksitPlanlariTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = WindowsApplication1.Database3DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
+        'TaksitKalanBorclarBindingNavigator
+        '
+        Me.TaksitKalanBorclarBindingNavigator.AddNewItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.BindingSource = Me.TaksitKalanBorclarBindingSource
+        Me.TaksitKalanBorclarBindingNavigator.CountItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.DeleteItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
+        Me.TaksitKalanBorclarBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TaksitKalanBorclarBindingNavigatorSaveItem})
+        Me.TaksitKalanBorclarBindingNavigator.Location = New System.Drawing.Point(907, 319)
+        Me.TaksitKalanBorclarBindingNavigator.MoveFirstItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.MoveLastItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.MoveNextItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.MovePreviousItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.Name = "TaksitKalanBorclarBindingNavigator"
+        Me.TaksitKalanBorclarBindingNavigator.PositionItem = Nothing
+        Me.TaksitKalanBorclarBindingNavigator.Size = New System.Drawing.Size(44, 25)
+        Me.TaksitKalanBorclarBindingNavigator.TabIndex = 305
+        '
+        'TaksitKalanBorclarBindingNavigatorSaveItem
+        '
+        Me.TaksitKalanBorclarBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TaksitKalanBorclarBindingNavigatorSaveItem.Name = "TaksitKalanBorclarBindingNavigatorSaveItem"
+        Me.TaksitKalanBorclarBindingNavigatorSaveItem.Text = "Kaydet"
+        '
         'TaksitKalanBorclarDataGridView
         '
         Me.TaksitKalanBorclarDataGridView.AllowUserToAddRows = False
@@ -436,6 +464,7 @@ Partial Class Form114
         Me.ClientSize = New System.Drawing.Size(701, 591)
         Me.Controls.Add(Me.BeklePanel)
         Me.Controls.Add(Me.TaksitKalanBorclarDataGridView)
+        Me.Controls.Add(Me.TaksitKalanBorclarBindingNavigator)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Zaman)
@@ -472,10 +501,15 @@ Partial Class Form114
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaksitKalanBorclarBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaksitKalanBorclarDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TaksitKalanBorclarBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TaksitKalanBorclarBindingNavigator.ResumeLayout(False)
+        Me.TaksitKalanBorclarBindingNavigator.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents TaksitKalanBorclarBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents TaksitKalanBorclarBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents Basligimiz As System.Windows.Forms.Label
     Friend WithEvents Kapat As System.Windows.Forms.PictureBox
     Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox

@@ -107,7 +107,7 @@ Public Class Form114
         e.Graphics.DrawRectangle(Pens.Gray, 0, 0, Me.Width - 1, Me.Height - 1)
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
-    Private Sub TaksitKalanBorclarBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+    Private Sub TaksitKalanBorclarBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TaksitKalanBorclarBindingNavigatorSaveItem.Click
         Me.Validate()
         Me.TaksitKalanBorclarBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Database3DataSet)

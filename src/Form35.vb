@@ -5,7 +5,7 @@ Partial Public Class Form35
     ''' Reads the chosen row range from the Excel file into the Form36 grid and opens it for review.
     ''' Blank and overlong cells are handled per field below.
     ''' </summary>
-    Private Sub Label36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label36.Click
         ' An end row equal to the start row is rejected too, so the range must span at least two
         ' rows.
         If NumericUpDown2.Value <= NumericUpDown1.Value Then
