@@ -130,4 +130,57 @@ Public Class PartELHTests
             f.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LessonReminderListsTheDaysTeachersAndPreparesTheChosenOnesMessages()
+        TestDb.Fresh()
+        Dim ders As New DerslerTableAdapter()
+        ders.Insert(Today, "301", "T1", "Ali", "Veli", "Ayse", "Kaya", "Turev", 3, "10:00", "11-B", "D1", "", "Matematik")
+        ders.Insert(Today.AddDays(1), "302", "T3", "Can", "Er", "Okan", "Tas", "Kuvvet", 4, "12:00", "11-B", "D2", "", "Fizik")
+        Dim grup As New GrupDersOgretmenTableAdapter()
+        grup.Insert("G1", Today, "11:00", 2, "Kimya", "GrupA", "GA", "100", "T2", "Deniz", "Ak", "Mol")
+        Dim tel As New OgretmenTelTableAdapter()
+        tel.Insert("T1", "5551112233", "Ayse Kaya")
+        Dim f As New Form76()
+        Try
+            f.Show()
+            Assert.False(f.IsDisposed)
+            Dim kodlar = f.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Trim(CStr(r.Cells(3).Value))).ToList()
+            Assert.Equal({"T1", "T2"}, kodlar.OrderBy(Function(k) k).ToArray())
+
+            Dim satir = f.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(CStr(r.Cells(3).Value)) = "T1")
+            f.DataGridView2.CurrentCell = satir.Cells(0)
+            f.DataGridView2.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView2, {New DataGridViewCellEventArgs(0, satir.Index)})
+            Assert.Equal(1, f.DataGridView1.Rows.Count)
+
+            Olay(f.Label25, "OnClick")
+            Assert.Equal(1, f.DataGridView3.Rows.Count)
+            Assert.Equal("5551112233", CStr(f.DataGridView3.Rows(0).Cells(2).Value))
+            Assert.Contains("10:00 Matematik (Ali Veli)", CStr(f.DataGridView3.Rows(0).Cells(3).Value))
+            Assert.Equal("1", f.Label20.Text)
+
+            f.CheckBox7.Checked = True
+            Assert.Equal(2, f.DataGridView1.Rows.Count)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InstalmentTurnoverSaveButtonWritesTheTable()
+        TestDb.Fresh()
+        Dim f As New Form114()
+        Try
+            f.Show()
+            Assert.False(f.IsDisposed)
+            f.Database3DataSet.TaksitKalanBorclar.Rows.Add("777", "Ece", "Sari", "9-A", "300", "100", "200", "Yaz Plani")
+            f.TaksitKalanBorclarBindingNavigatorSaveItem.PerformClick()
+            Dim ds As New Database3DataSet()
+            Dim t As New TaksitKalanBorclarTableAdapter()
+            t.Fill(ds.TaksitKalanBorclar)
+            Assert.Contains("777", ds.TaksitKalanBorclar.Rows.Cast(Of DataRow)().Select(Function(r) Trim(CStr(r(0)))))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
 End Class
