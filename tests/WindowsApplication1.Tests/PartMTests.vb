@@ -1,179 +1,266 @@
+Imports System.Data.SqlServerCe
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Runtime.InteropServices
+Imports WindowsApplication1
 
 ''' <summary>
-''' Excel, Word, MSXML2.ServerXMLHTTP and the SMS provider, driven as the forms drive them: CreateObject by ProgId and
-''' late-bound calls written as the forms write them.
+''' The Excel, Word, HTTP and SMS jobs run through the forms' own handlers, against the stand-ins.
 ''' </summary>
 Public Class PartMTests
 
+    Private Shared Sub Tikla(ByVal f As Form, ByVal name As String)
+        f.GetType().GetMethod(name & "_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Calistir(ByVal baglanti As String, ByVal sql As String)
+        Using con As New SqlCeConnection(baglanti)
+            con.Open()
+            Using cmd As New SqlCeCommand(sql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Deger(ByVal baglanti As String, ByVal sql As String) As Object
+        Using con As New SqlCeConnection(baglanti)
+            con.Open()
+            Using cmd As New SqlCeCommand(sql, con)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared ReadOnly Db1 As String = WindowsApplication1.My.MySettings.Default.Database1ConnectionString
+    Private Shared ReadOnly Db2 As String = WindowsApplication1.My.MySettings.Default.Database2ConnectionString
+    Private Shared ReadOnly Db3 As String = WindowsApplication1.My.MySettings.Default.Database3ConnectionString
+
+    ''' <summary>Answers every message box the code shows (Yes where it asks) and keeps its text and title.</summary>
+    Private Shared Function Yanitlayici(ByVal mesajlar As List(Of String)) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If Not f.GetType().Name.Contains("MessageBox") Then Continue For
+                                   Dim metin = String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                                       Where(Function(a) a.FieldType Is GetType(String)).Select(Function(a) CStr(a.GetValue(f))))
+                                   mesajlar.Add(f.Text & " " & metin)
+                                   Dim evet = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "").Equals("Yes", StringComparison.OrdinalIgnoreCase))
+                                   If evet IsNot Nothing Then evet.PerformClick() Else f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     <Fact>
-    Public Sub ExcelExportIsSavedWhenShownAndOpensAgain()
-        TestDb.Fresh()
-        ' As Form12's teacher list: a new book, its first sheet, values from grid cells (DBNull among them).
+    Public Sub Form12TeacherListExportLeavesAWorkbookWithTheGridRows()
+        Dim dir = TestDb.Fresh()
+        Calistir(Db3, "INSERT INTO Ogretmenler (OgretmenKodu, Adi, Soyadi, Bransi, VerdigiDers) VALUES ('T1', 'Ayse', 'Kaya', 'Matematik', 0)")
+        Dim f As New Form12()
+        f.Show()
+        Tikla(f, "Label10")
+        Tikla(f, "Label8")
+        f.Dispose()
+
         Dim exapp As Object = CreateObject("Excel.Application")
-        Dim exbook As Object = exapp.Workbooks.Add
-        Dim exsheet As Object = exbook.Worksheets(1)
-        exapp.Columns("A").ColumnWidth = 5
-        exapp.Cells(1, 1).Value = "OGRETMEN LISTESI"
-        exapp.Range(exapp.Cells(1, 1), exapp.Cells(1, 4)).Merge()
-        exapp.Cells(3, 1).Value = 1
-        exapp.Cells(3, 2).Value = "Ayşe"
-        exapp.Cells(3, 3).Value = DBNull.Value
-        exapp.Range("A3:D" & Trim(3)).Select()
-        exapp.Selection.Borders.Color = 0L
-        exapp.Selection.interior.color = RGB(220, 220, 220)
-        exapp.selection.horizontalAlignment = 2
-        exapp.Cells(3, 4).Font.Color = Color.Red
-        exapp.Visible = True
-
-        Dim saved As String = exbook.FullName
-        Assert.True(File.Exists(saved))
-        Assert.Equal("Kitap1.xlsx", Path.GetFileName(saved))
-
-        ' As Form35's student import: a blank book, then the file opened; Cells reads the opened book.
-        Dim APP As Object = CreateObject("Excel.Application")
-        APP.Visible = False
-        Dim KITAPLIK As Object = APP.Workbooks.Add
-        APP.Workbooks.Open(saved)
-        Assert.Equal("OGRETMEN LISTESI", Trim(APP.Cells(1, 1).Value))
-        Assert.Equal("Ayşe", Trim(APP.Cells(3, 2).Value))
-        Assert.Equal(1, CInt(APP.Cells(3, 1).Value))
-        Assert.Equal("", Trim(APP.Cells(3, 3).Value))
-        APP.Workbooks.Close()
-        APP.Quit()
+        exapp.Workbooks.Open(Path.Combine(dir, "Kitap1.xlsx"))
+        Assert.Equal("SIRA NO", exapp.Cells(5, 1).Value)
+        Assert.Equal(1, CInt(exapp.Cells(6, 1).Value))
+        Assert.Equal("Ayse Kaya", exapp.Cells(6, 2).Value)
+        Assert.Equal("Matematik", exapp.Cells(6, 3).Value)
+        Assert.Equal("0", CStr(exapp.Cells(6, 4).Value))
+        exapp.Quit()
     End Sub
 
     <Fact>
-    Public Sub ExcelCellsGoToTheSelectedSheetAndPasteAtTheSelection()
-        TestDb.Fresh()
-        ' As Form119: one named sheet per group, added after the last once the default sheets are used up.
-        Dim excel As Object = CreateObject("Excel.Application")
-        Dim book As Object = excel.Workbooks.Add()
-        For n = 1 To 4
-            If n > book.Worksheets.Count Then book.Worksheets.Add(After:=book.Worksheets(book.Worksheets.Count))
-            Dim sheet As Object = book.Worksheets(n)
-            sheet.Name = "Grup " & n
-            sheet.PageSetup.Orientation = 2
-            book.Worksheets(n).Select()
-            excel.Cells(1, 1).Value = "Yoklama " & n
-        Next
-        Assert.Throws(Of COMException)(Sub() book.Worksheets(2).Name = "Grup 1")
-        ' As Form115: a template block copied into place at the selection, then cleared.
-        excel.Cells(1, 10).Value = "SAAT"
-        excel.Range(excel.cells(1, 10), excel.Cells(2, 18)).Copy()
-        excel.Range(excel.Cells(5, 1), excel.Cells(6, 9)).Select()
-        book.Worksheets(4).Paste()
-        excel.Range(excel.cells(1, 10), excel.Cells(2, 18)).Clear()
-        Assert.Equal("SAAT", excel.Cells(5, 1).Value)
-        Assert.Null(excel.Cells(1, 10).Value)
-        excel.Visible = True
-
-        Dim again As Object = CreateObject("Excel.Application")
-        Dim opened As Object = again.Workbooks.Open(book.FullName)
-        Assert.Equal(4, CInt(opened.Worksheets.Count))
-        opened.Worksheets(4).Select()
-        Assert.Equal("Grup 4", opened.Worksheets(4).Name)
-        Assert.Equal("Yoklama 4", again.Cells(1, 1).Value)
-        Assert.Equal("SAAT", again.Cells(5, 1).Value)
-        opened.Worksheets(2).Select()
-        Assert.Equal("Yoklama 2", again.Cells(1, 1).Value)
+    Public Sub Form35ImportsStudentsFromAWorkbookIntoForm36()
+        Dim dir = TestDb.Fresh()
+        Dim dosya = Path.Combine(dir, "ogrenciler.xlsx")
+        Using p As New OfficeOpenXml.ExcelPackage(New FileInfo(dosya))
+            Dim ws = p.Workbook.Worksheets.Add("Liste")
+            ws.Cells(1, 1).Value = "No" : ws.Cells(1, 2).Value = "Ad Soyad" : ws.Cells(1, 3).Value = "Veli Cep"
+            ws.Cells(2, 1).Value = 901 : ws.Cells(2, 2).Value = "Ayse Nur Kaya" : ws.Cells(2, 3).Value = "0555 111 22 33"
+            ws.Cells(4, 1).Value = "902" : ws.Cells(4, 2).Value = "Ali Can"
+            p.Save()
+        End Using
+        Dim f As New Form35()
+        f.Show()
+        f.TextBox1.Text = dosya
+        f.NumericUpDown1.Value = 2 : f.NumericUpDown2.Value = 4
+        f.ComboBox1.SelectedIndex = 0 : f.ComboBox2.SelectedIndex = 1 : f.ComboBox3.SelectedIndex = 1
+        f.ComboBox15.SelectedIndex = 3
+        Dim Form36 As Form36 = WindowsApplication1.My.MyProject.Forms.Form36
+        Dim goren As New List(Of String)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               If Form36.Visible Then
+                                   t.Stop()
+                                   For Each r As DataGridViewRow In Form36.DataGridView1.Rows
+                                       If Not r.IsNewRow Then goren.Add(r.Cells(0).Value & "/" & r.Cells(1).Value & "/" & r.Cells(2).Value & "/" & r.Cells(3).Value & "/" & r.Cells(17).Value)
+                                   Next
+                                   Form36.Close()
+                               End If
+                           End Sub
+        t.Start()
+        Tikla(f, "Label36")
+        t.Dispose()
+        f.Dispose()
+        Assert.Equal({"2/901/Ayse Nur/Kaya/05551112233", "4/902/Ali/Can/"}, goren.ToArray())
     End Sub
 
     <Fact>
-    Public Sub WordDocumentIsSavedWithItsTextWhenShown()
-        TestDb.Fresh()
-        ' As Form17.4's lesson list and Form55.3's card: typed heading, a table per teacher, merged cells.
-        Dim wApp As Object = CreateObject("Word.Application")
-        Dim wDoc As Object = wApp.Documents.Add()
-        wApp.Selection.Font.Bold = True
-        wApp.Selection.Paragraphs.Alignment = 1
-        wApp.Selection.TypeText("Ogretmen Dersleri El Listesi" & vbCr & vbCr)
-        wApp.Selection.EndKey(6)
-        wApp.Selection.TypeText("Ogretmen" & vbTab & ": Ali Veli" & vbCr)
-        Dim wrange As Object = wApp.Selection.Range()
-        wDoc.Tables.Add(wrange, 2, 7, 1, 1)
-        Dim wTable As Object = wDoc.Tables(1)
-        wTable.Cell(1, 1).range.Text = "Tarih"
-        wTable.Cell(1, 1).range.Shading.BackgroundPatternColorIndex = 16
-        wTable.Cell(2, 1).Merge(MergeTo:=wTable.Cell(2, 5))
-        wTable.Cell(2, 2).Range.Text = "Matematik"
-        Assert.Throws(Of COMException)(Function() wTable.Cell(2, 4))
-        wApp.Selection.InsertBreak(7)
-        wApp.Selection.TypeText("VELİ İMZA")
-        wApp.Visible = True
+    Public Sub Form17LessonListIsSavedAsAWordDocumentWithItsText()
+        Dim dir = TestDb.Fresh()
+        Calistir(Db3, "INSERT INTO Ogretmenler (OgretmenKodu, Adi, Soyadi, Bransi, VerdigiDers) VALUES ('T1', 'Ayse', 'Kaya', 'Matematik', 1)")
+        Calistir(Db3, "INSERT INTO Dersler (DersTarihi, OgrenciNo, OgretmenNo, OgrenciAdi, OgrenciSoyadi, OgretmenAdi, OgretmenSoyadi, Konu, DersNo, DersSaati, OgrencininSinifi, DersinSinifi, Yoklama, DersinAdi) " &
+                 "VALUES ('" & Today.ToString("yyyy-MM-dd") & " 00:00:00', '901', 'T1', 'Ali', 'Can', 'Ayse', 'Kaya', 'Turev', 1, '09:00', '11-B', 'Salon 2', '', 'Matematik')")
+        ' Mono's DateTimePicker reads an assigned Text in the picker's own (long) date pattern, where Windows
+        ' parses any date; Form17_Load assigns short dates, so the long pattern is made the short one here.
+        Dim kultur = CType(Globalization.CultureInfo.CurrentCulture.Clone(), Globalization.CultureInfo)
+        kultur.DateTimeFormat.LongDatePattern = kultur.DateTimeFormat.ShortDatePattern
+        Dim onceki = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = kultur
+        Dim f As New Form17()
+        Try
+            f.Show()
+            f.CheckBox3.Checked = True
+            Tikla(f, "Label10")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = onceki
+        End Try
+        f.Dispose()
 
-        Dim saved As String = wDoc.FullName
-        Assert.Equal("Belge1.rtf", Path.GetFileName(saved))
         Using box As New RichTextBox()
-            box.Rtf = File.ReadAllText(saved)
-            Assert.Contains("Ogretmen Dersleri El Listesi", box.Text)
-            Assert.Contains("Ali Veli", box.Text)
-            Assert.Contains("Tarih", box.Text)
-            Assert.Contains("Matematik", box.Text)
+            box.Rtf = File.ReadAllText(Path.Combine(dir, "Belge1.rtf"))
+            Assert.Contains("Tarihleri Arasi Ogretmen Dersleri El Listesi", box.Text)
+            Assert.Contains("Ayse Kaya", box.Text)
+            Assert.Contains("DERS TARİHİ", box.Text)
+            Assert.Contains("Ali Can", box.Text)
+            Assert.Contains("Turev", box.Text)
+            Assert.Contains("Salon 2", box.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Form55StudentCardIsSavedAsAWordDocumentWithItsText()
+        Dim dir = TestDb.Fresh()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fotograflar", "FotoYok.jpg"), Path.Combine(dir, "Fotograflar", "FotoYok.jpg"))
+        Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('901', 'Ayse', 'Kaya', '9-A')")
+        Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, VeliAdi, VeliCep) VALUES ('901', 'Ayse', 'Kaya', '9-A', 'Fatma Kaya', '5551112233')")
+        Dim f As New Form55()
+        f.OGRNO = "901"
+        f.Show()
+        Tikla(f, "Label23")
+        f.Dispose()
+
+        Using box As New RichTextBox()
+            box.Rtf = File.ReadAllText(Path.Combine(dir, "Belge1.rtf"))
+                Assert.Contains("Öğrenci Kayıt Kartı", box.Text)
+            Assert.Contains("Ayse Kaya", box.Text)
+            Assert.Contains("Fatma Kaya", box.Text)
+            Assert.Contains("9-A", box.Text)
             Assert.Contains("VELİ İMZA", box.Text)
         End Using
     End Sub
 
     <Fact>
-    Public Sub SmsReachesTheProviderAndLowersTheCredit()
-        Dim port = FreePort()
-        Dim server As New SmsProvider.Server("http://localhost:" & port & "/") With {.LogFile = ""}
+    Public Sub Form117ExportFillsTheShippedTemplate()
+        Dim dir = TestDb.Fresh()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Arsiv", "eozel.xlsx"), Path.Combine(dir, "Arsiv", "eozel.xlsx"))
+        Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi, KayitTarihi) VALUES ('901', 'Ayse', 'Kaya', '9-A', '2024-09-02 00:00:00')")
+        Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, DogumTarihi, OgrenciTC) VALUES ('901', 'Ayse', 'Kaya', '9-A', '2010-05-04 00:00:00', '12345678901')")
+        Calistir(Db3, "INSERT INTO EOzel (ogrno, dogumyeri, okulno) VALUES ('901', 'Izmir', '77')")
+        Dim f As New Form117()
+        f.Show()
+        f.CheckBox26.Checked = True
+        Dim mesajlar As New List(Of String)
+        Using t = Yanitlayici(mesajlar)
+            Tikla(f, "Label3")
+        End Using
+        f.Dispose()
+        Assert.Empty(mesajlar)
+
+        Dim exapp As Object = CreateObject("Excel.Application")
+        exapp.Workbooks.Open(Path.Combine(dir, "eozel.xlsx"))
+        Assert.Equal("9-A", exapp.Cells(6, 1).Value)
+        Assert.Equal("901", exapp.Cells(7, 1).Value)
+        Assert.Equal("Izmir", exapp.Cells(7, 4).Value)
+        Assert.Equal("Ayse", exapp.Cells(7, 5).Value)
+        exapp.Quit()
+    End Sub
+
+    Private Shared Function Saglayici() As SmsProvider.Server
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim adres = "http://localhost:" & CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim server As New SmsProvider.Server(adres & "/") With {.LogFile = ""}
         server.AddAccount("kurum", "gizli", 10, "KURSUM")
         server.Start()
+        WindowsApplication1.My.MySettings.Default.SmsSaglayiciAdresi = adres
+        WindowsApplication1.My.MySettings.Default.SmsGonderenAdiSaglayiciAdresi = adres
+        Return server
+    End Function
+
+    <Fact>
+    Public Sub Form74SavesTheProviderSendersAndForm73ReadsTheCredit()
+        TestDb.Fresh()
+        Dim server = Saglayici()
+        Dim mesajlar As New List(Of String)
         Try
-            WindowsApplication1.My.MySettings.Default.SmsSaglayiciAdresi = "http://localhost:" & port
-            WindowsApplication1.My.MySettings.Default.SmsGonderenAdiSaglayiciAdresi = "http://localhost:" & port
+            Using t = Yanitlayici(mesajlar)
+                Dim f74 As New Form74()
+                f74.Show()
+                f74.TextBox1.Text = "kurum" : f74.TextBox2.Text = "gizli"
+                Tikla(f74, "Label2")
+                Assert.Equal("KURSUM", f74.DataGridView1.Rows(0).Cells(0).Value)
+                f74.TextBox3.Text = f74.DataGridView1.Rows(0).Cells(0).Value
+                Tikla(f74, "Label3")
+                f74.Dispose()
+                Assert.Equal("kurum", Deger(Db2, "SELECT Bilgi FROM Bilgiler WHERE BilgiKodu = 9"))
+                Assert.Equal("KURSUM", Deger(Db1, "SELECT gonderen_adi FROM Sms_Gonderen_Adlari"))
 
-            ' Form74's settings check: the sender names of the account.
-            Dim WinHTTPReq As Object = CreateObject("MSXML2.ServerXMLHTTP")
-            WinHTTPReq.Open("POST", WindowsApplication1.My.MySettings.Default.SmsGonderenAdiSaglayiciAdresi & "/json/syncreply/GetSenders", False)
-            WinHTTPReq.setRequestHeader("Content-Type", "application/json")
-            WinHTTPReq.send("{""Credential"":{""Username"":""kurum"",""Password"":""gizli"",""ResellerID"":2}}")
-            Dim aaa As String = WinHTTPReq.ResponseText
-            Assert.Equal("200", aaa.Substring(aaa.IndexOf("Code") + 6, 3))
-            Dim i = aaa.IndexOf("SenderName", 0) + 13
-            Assert.Equal("KURSUM", aaa.Substring(i, aaa.IndexOf(Chr(34), i) - i))
-
-            ' Form75.2's Mesaj_Gonder: one request for many numbers; the id comes back before the status.
-            Dim webRequest As Object = CreateObject("MSXML2.ServerXMLHTTP")
-            webRequest.Open("POST", WindowsApplication1.My.MySettings.Default.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
-            webRequest.setRequestHeader("Content-Type", "application/json")
-            webRequest.send("{""api_id"":""kurum"",""api_key"":""gizli"",""sender"":""KURSUM"",""message_type"":""normal"",""message_content_type"":""bilgi"",""phones"": [ {""phone"":""5551112233"",""message"":""Yarin ders yok""}, {""phone"":""5554445566"",""message"":""Yarin ders yok""} ] }")
-            Dim DonenMesaj As String = webRequest.ResponseText
-            Dim Durum_Bas As Integer = DonenMesaj.IndexOf("status", 0) + 9
-            Assert.Equal("succe", DonenMesaj.Substring(Durum_Bas, 5))
-            Dim ID_Bas As Integer = DonenMesaj.IndexOf("id", 0) + 4
-            Dim Mesaj_ID = DonenMesaj.Substring(ID_Bas, (Durum_Bas - 11) - ID_Bas)
-            Assert.Equal({"5551112233", "5554445566"}, server.Sent.Select(Function(m) m.Phone).ToArray())
-            Assert.All(server.Sent, Sub(m) Assert.Equal(Mesaj_ID, CStr(m.Id)))
-
-            ' Form73's credit query: read from the end of the answer, two credits fewer.
-            Dim MyHTTP As Object = CreateObject("MSXML2.ServerXMLHTTP")
-            MyHTTP.Open("POST", WindowsApplication1.My.MySettings.Default.SmsSaglayiciAdresi & "/api/v1/user/information", False)
-            MyHTTP.setRequestHeader("Content-Type", "application/json")
-            MyHTTP.send("{""api_id"":""kurum"",""api_key"":""gizli""}")
-            Dim gelencevab As String = MyHTTP.ResponseText
-            Dim index = gelencevab.IndexOf("credit") + 8
-            Assert.Equal("8", gelencevab.Substring(index, gelencevab.Length - index - 2))
-
-            ' A wrong password is refused and sends nothing.
-            webRequest.Open("POST", WindowsApplication1.My.MySettings.Default.SmsSaglayiciAdresi & "/api/v1/NtoN", False)
-            webRequest.send("{""api_id"":""kurum"",""api_key"":""yanlis"",""sender"":""KURSUM"",""phones"": [ {""phone"":""5550000000"",""message"":""x""} ] }")
-            DonenMesaj = webRequest.ResponseText
-            Assert.NotEqual("succe", DonenMesaj.Substring(DonenMesaj.IndexOf("status", 0) + 9, 5))
-            Assert.Equal(2, server.Sent.Count)
+                Dim f73 As New Form73()
+                f73.Show()
+                mesajlar.Clear()
+                Tikla(f73, "Label10")
+                f73.Dispose()
+            End Using
+            Assert.Contains(mesajlar, Function(m) m.Contains("KALAN KONTORUNUZ : 10"))
         Finally
             server.Stop()
         End Try
     End Sub
 
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim p = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return p
-    End Function
+    <Fact>
+    Public Sub Form25SmsReachesTheProviderAndIsLogged()
+        TestDb.Fresh()
+        Calistir(Db2, "UPDATE Bilgiler SET Bilgi = 'kurum' WHERE BilgiKodu = 9")
+        Calistir(Db2, "UPDATE Bilgiler SET Bilgi = 'gizli' WHERE BilgiKodu = 10")
+        Calistir(Db1, "INSERT INTO Sms_Gonderen_Adlari (gonderen_adi) VALUES ('KURSUM')")
+        Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, VeliCep) VALUES ('901', 'Ayşe', 'Kaya', '9-A', '5551112233')")
+        Calistir(Db3, "INSERT INTO TaksitPlanlari (OgrenciNo, Adi, Soyadi, Sinifi, VadeTarihi, VadeTutari) VALUES ('901', 'Ayşe', 'Kaya', '9-A', '2020-01-15 00:00:00', '1500')")
+        Dim server = Saglayici()
+        Dim mesajlar As New List(Of String)
+        Try
+            Dim f As New Form25()
+            f.Show()
+            f.DataGridView1.Rows.Add("901", "Ayşe", "Kaya", "9-A")
+            Tikla(f, "Label25")
+            Dim ekranda As String = f.DataGridView3.Rows(0).Cells(3).Value
+            Assert.Contains("taksitinizin son odeme tarihi gecmistir", ekranda)
+            Using t = Yanitlayici(mesajlar)
+                Tikla(f, "Label21")
+            End Using
+            f.Dispose()
+            Dim giden = Assert.Single(server.Sent)
+            Assert.Equal("5551112233", giden.Phone)
+            Assert.Equal("KURSUM", giden.Sender)
+            Assert.Equal(f.OzelKarakterTemizle(f.TRKarakterTemizle(ekranda)), giden.Message)
+            Assert.Equal(CStr(giden.Id), Deger(Db1, "SELECT Mesaj_ID FROM Sms_Gecmisi"))
+            Assert.Equal(1, CInt(Deger(Db1, "SELECT Mesaj_Adet FROM Sms_Gecmisi")))
+            Assert.Contains(mesajlar, Function(m) m.Contains("BASARIYLA GONDERILDI"))
+        Finally
+            server.Stop()
+        End Try
+    End Sub
 End Class
