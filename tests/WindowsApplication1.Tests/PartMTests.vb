@@ -188,6 +188,36 @@ Public Class PartMTests
         exapp.Quit()
     End Sub
 
+    <Fact>
+    Public Sub ExcelCellsFollowTheSelectedSheetAndPasteAtTheSelection()
+        ' Form119 writes each group through App.Cells after selecting its sheet; Form115/116 paste a copied
+        ' block at the selection and clear the original.
+        Dim dir = TestDb.Fresh()
+        Dim excel As Object = CreateObject("Excel.Application")
+        Dim book As Object = excel.Workbooks.Add()
+        For n = 1 To 4
+            If n > book.Worksheets.Count Then book.Worksheets.Add(After:=book.Worksheets(book.Worksheets.Count))
+            book.Worksheets(n).Name = "Grup " & n
+            book.Worksheets(n).Select()
+            excel.Cells(1, 1).Value = "Yoklama " & n
+        Next
+        excel.Cells(1, 10).Value = "SAAT"
+        excel.Range(excel.cells(1, 10), excel.Cells(2, 18)).Copy()
+        excel.Range(excel.Cells(5, 1), excel.Cells(6, 9)).Select()
+        book.Worksheets(4).Paste()
+        excel.Range(excel.cells(1, 10), excel.Cells(2, 18)).Clear()
+        excel.Visible = True
+
+        Dim again As Object = CreateObject("Excel.Application")
+        Dim opened As Object = again.Workbooks.Open(book.FullName)
+        Assert.Equal("Grup 4", opened.Worksheets(4).Name)
+        opened.Worksheets(4).Select()
+        Assert.Equal("SAAT", again.Cells(5, 1).Value)
+        Assert.Null(again.Cells(1, 10).Value)
+        opened.Worksheets(2).Select()
+        Assert.Equal("Yoklama 2", again.Cells(1, 1).Value)
+    End Sub
+
     Private Shared Function Saglayici() As SmsProvider.Server
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start()
