@@ -141,6 +141,9 @@ Partial Class Form91
         Me.RadioButton8 = New System.Windows.Forms.RadioButton()
         Me.BeklePanel = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
         Me.Database3DataSet = New WindowsApplication1.Database3DataSet()
         CType(Me.TaksitPlanlariBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TaksitPlanlariDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -217,6 +220,7 @@ Partial Class Form91
         Me.TaksitPlanlariDataGridView.DataSource = Me.TaksitPlanlariBindingSource
         Me.TaksitPlanlariDataGridView.Location = New System.Drawing.Point(10, 40)
         Me.TaksitPlanlariDataGridView.Name = "TaksitPlanlariDataGridView"
+        Me.TaksitPlanlariDataGridView.Visible = False
         Me.TaksitPlanlariDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.TaksitPlanlariDataGridView.TabIndex = 0
         '
@@ -251,6 +255,7 @@ Partial Class Form91
         '
         Me.Label40.Location = New System.Drawing.Point(436, 40)
         Me.Label40.Name = "Label40"
+        Me.Label40.Visible = False
         Me.Label40.Size = New System.Drawing.Size(100, 20)
         Me.Label40.Text = "Label40"
         Me.Label40.TabIndex = 1
@@ -259,6 +264,7 @@ Partial Class Form91
         '
         Me.Label41.Location = New System.Drawing.Point(542, 40)
         Me.Label41.Name = "Label41"
+        Me.Label41.Visible = False
         Me.Label41.Size = New System.Drawing.Size(100, 20)
         Me.Label41.Text = "Label41"
         Me.Label41.TabIndex = 2
@@ -279,6 +285,7 @@ Partial Class Form91
         Me.MuhMakbuzTakipDataGridView.DataSource = Me.MuhMakbuzTakipBindingSource
         Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(10, 196)
         Me.MuhMakbuzTakipDataGridView.Name = "MuhMakbuzTakipDataGridView"
+        Me.MuhMakbuzTakipDataGridView.Visible = False
         Me.MuhMakbuzTakipDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhMakbuzTakipDataGridView.TabIndex = 3
         '
@@ -290,88 +297,105 @@ Partial Class Form91
         '
         'OgretmenTextBox
         '
+        Me.OgretmenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogretmen", True))
         Me.OgretmenTextBox.Location = New System.Drawing.Point(436, 196)
         Me.OgretmenTextBox.Name = "OgretmenTextBox"
+        Me.OgretmenTextBox.Visible = False
         Me.OgretmenTextBox.Size = New System.Drawing.Size(120, 20)
         Me.OgretmenTextBox.TabIndex = 4
         '
         'OgrenciTextBox
         '
+        Me.OgrenciTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogrenci", True))
         Me.OgrenciTextBox.Location = New System.Drawing.Point(562, 196)
         Me.OgrenciTextBox.Name = "OgrenciTextBox"
+        Me.OgrenciTextBox.Visible = False
         Me.OgrenciTextBox.Size = New System.Drawing.Size(120, 20)
         Me.OgrenciTextBox.TabIndex = 5
         '
         'Column1
         '
+        Me.Column1.HeaderText = "Vade Tarihi"
+        Me.Column1.Name = "Column1"
+        Me.Column1.Width = 130
         '
         'Column2
         '
+        Me.Column2.HeaderText = "Tutar (₺)"
+        Me.Column2.Name = "Column2"
+        Me.Column2.Width = 130
         '
         'Column3
         '
+        Me.Column3.HeaderText = "Aciklama"
+        Me.Column3.Name = "Column3"
+        Me.Column3.Width = 210
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(688, 196)
+        Me.GroupBox1.Controls.Add(Me.RadioButton8)
+        Me.GroupBox1.Controls.Add(Me.RadioButton5)
+        Me.GroupBox1.Controls.Add(Me.RadioButton4)
+        Me.GroupBox1.Location = New System.Drawing.Point(20, 280)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(200, 100)
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(430, 50)
+        Me.GroupBox1.Text = "Odeme Sekli"
         Me.GroupBox1.TabIndex = 6
         '
         'RadioButton5
         '
-        Me.RadioButton5.Location = New System.Drawing.Point(10, 352)
+        Me.RadioButton5.Location = New System.Drawing.Point(120, 20)
         Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Size = New System.Drawing.Size(100, 20)
+        Me.RadioButton5.Text = "K.KARTI"
         Me.RadioButton5.TabIndex = 7
         '
         'RadioButton4
         '
-        Me.RadioButton4.Location = New System.Drawing.Point(126, 352)
+        Me.RadioButton4.Location = New System.Drawing.Point(10, 20)
         Me.RadioButton4.Name = "RadioButton4"
-        Me.RadioButton4.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton4.Text = "RadioButton4"
+        Me.RadioButton4.Checked = True
+        Me.RadioButton4.Size = New System.Drawing.Size(100, 20)
+        Me.RadioButton4.Text = "NAKIT"
         Me.RadioButton4.TabIndex = 8
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(242, 352)
+        Me.Label42.Location = New System.Drawing.Point(20, 160)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(100, 20)
-        Me.Label42.Text = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(200, 20)
+        Me.Label42.Text = "Pesinat Tarihi :"
         Me.Label42.TabIndex = 9
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.Location = New System.Drawing.Point(348, 352)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(220, 160)
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(150, 20)
         Me.DateTimePicker2.TabIndex = 10
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(484, 352)
+        Me.Label43.Location = New System.Drawing.Point(20, 190)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(100, 20)
-        Me.Label43.Text = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(200, 20)
+        Me.Label43.Text = "Odemeyi Yapan :"
         Me.Label43.TabIndex = 11
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(590, 352)
+        Me.Label44.Location = New System.Drawing.Point(20, 220)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(100, 20)
-        Me.Label44.Text = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(200, 20)
+        Me.Label44.Text = "Odemeyi Alan :"
         Me.Label44.TabIndex = 12
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(696, 352)
+        Me.Label45.Location = New System.Drawing.Point(20, 250)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(100, 20)
-        Me.Label45.Text = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(200, 20)
+        Me.Label45.Text = "Aciklama :"
         Me.Label45.TabIndex = 13
         '
         'Database2DataSet
@@ -400,6 +424,7 @@ Partial Class Form91
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
         Me.BilgilerDataGridView.Location = New System.Drawing.Point(10, 378)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
+        Me.BilgilerDataGridView.Visible = False
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BilgilerDataGridView.TabIndex = 14
         '
@@ -431,7 +456,7 @@ Partial Class Form91
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Ogrenci Taksit Plani Olusturma"
         Me.Basligimiz.TabIndex = 15
         '
         'Soru
@@ -492,6 +517,7 @@ Partial Class Form91
         '
         Me.PictureBox13.Location = New System.Drawing.Point(436, 378)
         Me.PictureBox13.Name = "PictureBox13"
+        Me.PictureBox13.Visible = False
         Me.PictureBox13.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox13.TabIndex = 23
         '
@@ -499,6 +525,7 @@ Partial Class Form91
         '
         Me.PictureBox14.Location = New System.Drawing.Point(466, 378)
         Me.PictureBox14.Name = "PictureBox14"
+        Me.PictureBox14.Visible = False
         Me.PictureBox14.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox14.TabIndex = 24
         '
@@ -506,6 +533,7 @@ Partial Class Form91
         '
         Me.PictureBox15.Location = New System.Drawing.Point(496, 378)
         Me.PictureBox15.Name = "PictureBox15"
+        Me.PictureBox15.Visible = False
         Me.PictureBox15.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox15.TabIndex = 25
         '
@@ -513,21 +541,23 @@ Partial Class Form91
         '
         Me.PictureBox16.Location = New System.Drawing.Point(526, 378)
         Me.PictureBox16.Name = "PictureBox16"
+        Me.PictureBox16.Visible = False
         Me.PictureBox16.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox16.TabIndex = 26
         '
         'Label59
         '
-        Me.Label59.Location = New System.Drawing.Point(556, 378)
+        Me.Label59.Location = New System.Drawing.Point(20, 410)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(100, 20)
-        Me.Label59.Text = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(200, 20)
+        Me.Label59.Text = "Ilk Vade / Taksit Sayisi :"
         Me.Label59.TabIndex = 27
         '
         'PictureBox17
         '
         Me.PictureBox17.Location = New System.Drawing.Point(662, 378)
         Me.PictureBox17.Name = "PictureBox17"
+        Me.PictureBox17.Visible = False
         Me.PictureBox17.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox17.TabIndex = 28
         '
@@ -535,6 +565,7 @@ Partial Class Form91
         '
         Me.PictureBox18.Location = New System.Drawing.Point(692, 378)
         Me.PictureBox18.Name = "PictureBox18"
+        Me.PictureBox18.Visible = False
         Me.PictureBox18.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox18.TabIndex = 29
         '
@@ -542,6 +573,7 @@ Partial Class Form91
         '
         Me.PictureBox19.Location = New System.Drawing.Point(722, 378)
         Me.PictureBox19.Name = "PictureBox19"
+        Me.PictureBox19.Visible = False
         Me.PictureBox19.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox19.TabIndex = 30
         '
@@ -549,21 +581,23 @@ Partial Class Form91
         '
         Me.Panel5.Location = New System.Drawing.Point(752, 378)
         Me.Panel5.Name = "Panel5"
+        Me.Panel5.Visible = False
         Me.Panel5.Size = New System.Drawing.Size(200, 100)
         Me.Panel5.TabIndex = 31
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(10, 534)
+        Me.Label46.Location = New System.Drawing.Point(20, 100)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(100, 20)
-        Me.Label46.Text = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(200, 20)
+        Me.Label46.Text = "Taksitlendirilecek Toplam Borc :"
         Me.Label46.TabIndex = 32
         '
         'PictureBox1
         '
         Me.PictureBox1.Location = New System.Drawing.Point(116, 534)
         Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Visible = False
         Me.PictureBox1.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox1.TabIndex = 33
         '
@@ -571,6 +605,7 @@ Partial Class Form91
         '
         Me.PictureBox2.Location = New System.Drawing.Point(146, 534)
         Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Visible = False
         Me.PictureBox2.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox2.TabIndex = 34
         '
@@ -578,6 +613,7 @@ Partial Class Form91
         '
         Me.PictureBox3.Location = New System.Drawing.Point(176, 534)
         Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Visible = False
         Me.PictureBox3.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox3.TabIndex = 35
         '
@@ -585,21 +621,23 @@ Partial Class Form91
         '
         Me.PictureBox4.Location = New System.Drawing.Point(206, 534)
         Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Visible = False
         Me.PictureBox4.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox4.TabIndex = 36
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(236, 534)
+        Me.Label1.Location = New System.Drawing.Point(20, 130)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
-        Me.Label1.Text = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(200, 20)
+        Me.Label1.Text = "Pesinat Tutari :"
         Me.Label1.TabIndex = 37
         '
         'PictureBox5
         '
         Me.PictureBox5.Location = New System.Drawing.Point(342, 534)
         Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Visible = False
         Me.PictureBox5.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox5.TabIndex = 38
         '
@@ -607,6 +645,7 @@ Partial Class Form91
         '
         Me.PictureBox6.Location = New System.Drawing.Point(372, 534)
         Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Visible = False
         Me.PictureBox6.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox6.TabIndex = 39
         '
@@ -614,6 +653,7 @@ Partial Class Form91
         '
         Me.PictureBox20.Location = New System.Drawing.Point(402, 534)
         Me.PictureBox20.Name = "PictureBox20"
+        Me.PictureBox20.Visible = False
         Me.PictureBox20.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox20.TabIndex = 40
         '
@@ -621,6 +661,7 @@ Partial Class Form91
         '
         Me.Panel1.Location = New System.Drawing.Point(432, 534)
         Me.Panel1.Name = "Panel1"
+        Me.Panel1.Visible = False
         Me.Panel1.Size = New System.Drawing.Size(200, 100)
         Me.Panel1.TabIndex = 41
         '
@@ -628,6 +669,7 @@ Partial Class Form91
         '
         Me.PictureBox7.Location = New System.Drawing.Point(638, 534)
         Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Visible = False
         Me.PictureBox7.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox7.TabIndex = 42
         '
@@ -635,6 +677,7 @@ Partial Class Form91
         '
         Me.PictureBox8.Location = New System.Drawing.Point(668, 534)
         Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Visible = False
         Me.PictureBox8.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox8.TabIndex = 43
         '
@@ -642,6 +685,7 @@ Partial Class Form91
         '
         Me.PictureBox9.Location = New System.Drawing.Point(698, 534)
         Me.PictureBox9.Name = "PictureBox9"
+        Me.PictureBox9.Visible = False
         Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox9.TabIndex = 44
         '
@@ -649,6 +693,7 @@ Partial Class Form91
         '
         Me.PictureBox24.Location = New System.Drawing.Point(728, 534)
         Me.PictureBox24.Name = "PictureBox24"
+        Me.PictureBox24.Visible = False
         Me.PictureBox24.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox24.TabIndex = 45
         '
@@ -656,6 +701,7 @@ Partial Class Form91
         '
         Me.Panel2.Location = New System.Drawing.Point(758, 534)
         Me.Panel2.Name = "Panel2"
+        Me.Panel2.Visible = False
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
         Me.Panel2.TabIndex = 46
         '
@@ -663,6 +709,7 @@ Partial Class Form91
         '
         Me.PictureBox21.Location = New System.Drawing.Point(964, 534)
         Me.PictureBox21.Name = "PictureBox21"
+        Me.PictureBox21.Visible = False
         Me.PictureBox21.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox21.TabIndex = 47
         '
@@ -670,6 +717,7 @@ Partial Class Form91
         '
         Me.PictureBox22.Location = New System.Drawing.Point(10, 640)
         Me.PictureBox22.Name = "PictureBox22"
+        Me.PictureBox22.Visible = False
         Me.PictureBox22.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox22.TabIndex = 48
         '
@@ -677,6 +725,7 @@ Partial Class Form91
         '
         Me.PictureBox23.Location = New System.Drawing.Point(40, 640)
         Me.PictureBox23.Name = "PictureBox23"
+        Me.PictureBox23.Visible = False
         Me.PictureBox23.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox23.TabIndex = 49
         '
@@ -684,21 +733,23 @@ Partial Class Form91
         '
         Me.PictureBox25.Location = New System.Drawing.Point(70, 640)
         Me.PictureBox25.Name = "PictureBox25"
+        Me.PictureBox25.Visible = False
         Me.PictureBox25.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox25.TabIndex = 50
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(100, 640)
+        Me.Label3.Location = New System.Drawing.Point(20, 380)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(100, 20)
-        Me.Label3.Text = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(430, 20)
+        Me.Label3.Text = "Taksitlendirme Bilgileri"
         Me.Label3.TabIndex = 51
         '
         'PictureBox26
         '
         Me.PictureBox26.Location = New System.Drawing.Point(206, 640)
         Me.PictureBox26.Name = "PictureBox26"
+        Me.PictureBox26.Visible = False
         Me.PictureBox26.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox26.TabIndex = 52
         '
@@ -706,6 +757,7 @@ Partial Class Form91
         '
         Me.PictureBox27.Location = New System.Drawing.Point(236, 640)
         Me.PictureBox27.Name = "PictureBox27"
+        Me.PictureBox27.Visible = False
         Me.PictureBox27.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox27.TabIndex = 53
         '
@@ -713,6 +765,7 @@ Partial Class Form91
         '
         Me.PictureBox28.Location = New System.Drawing.Point(266, 640)
         Me.PictureBox28.Name = "PictureBox28"
+        Me.PictureBox28.Visible = False
         Me.PictureBox28.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox28.TabIndex = 54
         '
@@ -720,183 +773,198 @@ Partial Class Form91
         '
         Me.Panel3.Location = New System.Drawing.Point(296, 640)
         Me.Panel3.Name = "Panel3"
+        Me.Panel3.Visible = False
         Me.Panel3.Size = New System.Drawing.Size(200, 100)
         Me.Panel3.TabIndex = 55
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(502, 640)
+        Me.Label4.Location = New System.Drawing.Point(220, 505)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(100, 20)
-        Me.Label4.Text = "Label4"
+        Me.Label4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label4.Size = New System.Drawing.Size(230, 25)
+        Me.Label4.Text = "Taksit Planini Olustur >>"
         Me.Label4.TabIndex = 56
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(608, 640)
+        Me.ComboBox1.Location = New System.Drawing.Point(325, 100)
+        Me.ComboBox1.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox1.TabIndex = 57
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(734, 640)
+        Me.TextBox1.Location = New System.Drawing.Point(220, 100)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
         Me.TextBox1.TabIndex = 58
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(860, 640)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(220, 410)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 59
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(10, 746)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(360, 410)
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {120, 0, 0, 0})
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
         Me.NumericUpDown1.TabIndex = 60
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(96, 746)
+        Me.ComboBox3.Location = New System.Drawing.Point(325, 130)
+        Me.ComboBox3.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox3.Name = "ComboBox3"
-        Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox3.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox3.TabIndex = 61
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(222, 746)
+        Me.TextBox7.Location = New System.Drawing.Point(220, 130)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox7.Size = New System.Drawing.Size(100, 20)
         Me.TextBox7.TabIndex = 62
         '
         'RadioButton3
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(348, 746)
+        Me.RadioButton3.Location = New System.Drawing.Point(210, 440)
         Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Size = New System.Drawing.Size(90, 20)
+        Me.RadioButton3.Text = "3 Aylik"
         Me.RadioButton3.TabIndex = 63
         '
         'RadioButton2
         '
-        Me.RadioButton2.Location = New System.Drawing.Point(464, 746)
+        Me.RadioButton2.Location = New System.Drawing.Point(115, 440)
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Size = New System.Drawing.Size(90, 20)
+        Me.RadioButton2.Text = "2 Aylik"
         Me.RadioButton2.TabIndex = 64
         '
         'RadioButton1
         '
-        Me.RadioButton1.Location = New System.Drawing.Point(580, 746)
+        Me.RadioButton1.Location = New System.Drawing.Point(20, 440)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Checked = True
+        Me.RadioButton1.Size = New System.Drawing.Size(90, 20)
+        Me.RadioButton1.Text = "Aylik"
         Me.RadioButton1.TabIndex = 65
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(696, 746)
+        Me.TextBox4.Location = New System.Drawing.Point(220, 250)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox4.Size = New System.Drawing.Size(230, 20)
         Me.TextBox4.TabIndex = 66
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(822, 746)
+        Me.TextBox3.Location = New System.Drawing.Point(220, 220)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox3.Size = New System.Drawing.Size(230, 20)
         Me.TextBox3.TabIndex = 67
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(10, 773)
+        Me.TextBox2.Location = New System.Drawing.Point(220, 190)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(230, 20)
         Me.TextBox2.TabIndex = 68
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(136, 773)
+        Me.CheckBox1.Location = New System.Drawing.Point(20, 340)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(200, 20)
+        Me.CheckBox1.Text = "Tahsilat Makbuzu Yazdir"
         Me.CheckBox1.TabIndex = 69
         '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
-        Me.DataGridView1.Location = New System.Drawing.Point(252, 773)
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3})
+        Me.DataGridView1.Location = New System.Drawing.Point(480, 50)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.Size = New System.Drawing.Size(500, 380)
         Me.DataGridView1.TabIndex = 70
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(678, 773)
+        Me.Label20.Location = New System.Drawing.Point(820, 440)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(100, 20)
+        Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.Text = "Label20"
         Me.Label20.TabIndex = 71
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(784, 773)
+        Me.Label19.Location = New System.Drawing.Point(650, 440)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(100, 20)
+        Me.Label19.Size = New System.Drawing.Size(160, 20)
         Me.Label19.Text = "Label19"
         Me.Label19.TabIndex = 72
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(890, 773)
+        Me.Label18.Location = New System.Drawing.Point(480, 440)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(100, 20)
+        Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.Text = "Label18"
         Me.Label18.TabIndex = 73
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(10, 929)
+        Me.Label17.Location = New System.Drawing.Point(330, 50)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(100, 20)
+        Me.Label17.Size = New System.Drawing.Size(140, 20)
         Me.Label17.Text = "Label17"
         Me.Label17.TabIndex = 74
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(116, 929)
+        Me.Label16.Location = New System.Drawing.Point(20, 50)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 20)
+        Me.Label16.Size = New System.Drawing.Size(300, 20)
         Me.Label16.Text = "Label16"
         Me.Label16.TabIndex = 75
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(222, 929)
+        Me.Label15.Location = New System.Drawing.Point(20, 72)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(100, 20)
+        Me.Label15.Size = New System.Drawing.Size(120, 20)
         Me.Label15.Text = "Label15"
         Me.Label15.TabIndex = 76
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(328, 929)
+        Me.Label36.Location = New System.Drawing.Point(820, 470)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Size = New System.Drawing.Size(160, 20)
         Me.Label36.Text = "Label36"
         Me.Label36.TabIndex = 77
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(434, 929)
+        Me.TextBox5.Location = New System.Drawing.Point(480, 505)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(250, 20)
         Me.TextBox5.TabIndex = 78
         '
         'TaksitKalanBorclarTableAdapter
@@ -913,46 +981,49 @@ Partial Class Form91
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(560, 929)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(220, 470)
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
+        Me.NumericUpDown2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown2.Size = New System.Drawing.Size(60, 20)
         Me.NumericUpDown2.TabIndex = 79
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(646, 929)
+        Me.Label51.Location = New System.Drawing.Point(20, 470)
         Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(100, 20)
-        Me.Label51.Text = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(200, 20)
+        Me.Label51.Text = "Ayin Odeme Gunu :"
         Me.Label51.TabIndex = 80
         '
         'RadioButton6
         '
-        Me.RadioButton6.Location = New System.Drawing.Point(752, 929)
+        Me.RadioButton6.Location = New System.Drawing.Point(305, 440)
         Me.RadioButton6.Name = "RadioButton6"
-        Me.RadioButton6.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton6.Text = "RadioButton6"
+        Me.RadioButton6.Size = New System.Drawing.Size(90, 20)
+        Me.RadioButton6.Text = "Haftalik"
         Me.RadioButton6.TabIndex = 81
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(868, 929)
+        Me.CheckBox2.Location = New System.Drawing.Point(230, 340)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(200, 20)
+        Me.CheckBox2.Text = "Fatura Yazdir"
         Me.CheckBox2.TabIndex = 82
         '
         'RadioButton8
         '
-        Me.RadioButton8.Location = New System.Drawing.Point(10, 955)
+        Me.RadioButton8.Location = New System.Drawing.Point(230, 20)
         Me.RadioButton8.Name = "RadioButton8"
-        Me.RadioButton8.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton8.Text = "RadioButton8"
+        Me.RadioButton8.Size = New System.Drawing.Size(100, 20)
+        Me.RadioButton8.Text = "EFT"
         Me.RadioButton8.TabIndex = 83
         '
         'BeklePanel
         '
-        Me.BeklePanel.Location = New System.Drawing.Point(126, 955)
+        Me.BeklePanel.Location = New System.Drawing.Point(400, 300)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(200, 100)
         Me.BeklePanel.Visible = False
@@ -960,11 +1031,47 @@ Partial Class Form91
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(332, 955)
+        Me.Label33.Location = New System.Drawing.Point(480, 575)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(100, 20)
-        Me.Label33.Text = "Label33"
+        Me.Label33.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label33.Size = New System.Drawing.Size(240, 25)
+        Me.Label33.Text = "Excel'e Aktar"
         Me.Label33.TabIndex = 85
+        '
+        'Label47
+        '
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(240, 25)
+        Me.Label47.Location = New System.Drawing.Point(740, 540)
+        Me.Label47.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label47.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label47.Text = "Senet Olustur"
+        Me.Label47.TabIndex = 86
+        '
+        'Label48
+        '
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(240, 25)
+        Me.Label48.Location = New System.Drawing.Point(480, 540)
+        Me.Label48.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label48.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label48.Text = "Taksit Planini Kaydet"
+        Me.Label48.TabIndex = 87
+        '
+        'Label49
+        '
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(240, 25)
+        Me.Label49.Location = New System.Drawing.Point(740, 575)
+        Me.Label49.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label49.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label49.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label49.Text = "Ogrenciye Ait Tum Borc Planlari"
+        Me.Label49.TabIndex = 88
         '
         'Database3DataSet
         '
@@ -1058,10 +1165,12 @@ Partial Class Form91
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.ClientSize = New System.Drawing.Size(1000, 640)
+        Me.Controls.Add(Me.Label49)
+        Me.Controls.Add(Me.Label48)
+        Me.Controls.Add(Me.Label47)
         Me.Controls.Add(Me.Label33)
         Me.Controls.Add(Me.BeklePanel)
-        Me.Controls.Add(Me.RadioButton8)
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.RadioButton6)
         Me.Controls.Add(Me.Label51)
@@ -1136,8 +1245,6 @@ Partial Class Form91
         Me.Controls.Add(Me.Label43)
         Me.Controls.Add(Me.DateTimePicker2)
         Me.Controls.Add(Me.Label42)
-        Me.Controls.Add(Me.RadioButton4)
-        Me.Controls.Add(Me.RadioButton5)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.OgrenciTextBox)
         Me.Controls.Add(Me.OgretmenTextBox)
@@ -1212,6 +1319,9 @@ Partial Class Form91
 
     Friend WithEvents BeklePanel As System.Windows.Forms.Panel
     Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents Database3DataSet As WindowsApplication1.Database3DataSet
 
 End Class

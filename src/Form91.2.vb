@@ -32,7 +32,7 @@ Partial Public Class Form91
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
 
-    Private Sub Label47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'Senet Olustur
+    Private Sub Label47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label47.Click 'Senet Olustur
         ' Only the "Yonetici" user skips the check. Everyone else needs permission 25, which
         ' counts as granted when YetkiBul leaves at least one row in YetkilerDataGridView.
         If Trim(Form5.Kullanici) <> "Yonetici" Then
@@ -94,7 +94,7 @@ Partial Public Class Form91
         End If
     End Sub
 
-    Private Sub Label48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'Taksit Planini Kaydet
+    Private Sub Label48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label48.Click 'Taksit Planini Kaydet
         If Trim(TextBox5.Text) = "" Then
             MsgBox("          Olusturmak istediginiz taksit planina ait bir 'Plan Adi' belirlememissiniz. Lutfen ogrenciye tanimlayacaginiz bu taksit planina bir isim verin", MsgBoxStyle.OkOnly, "Taksit Plan Adi Tanimlanmamis")
             TextBox5.Select()
@@ -216,7 +216,7 @@ Partial Public Class Form91
     End Sub
 
 
-    Private Sub Label49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'Ogrenciye Ait Tum Borc Planlari
+    Private Sub Label49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label49.Click 'Ogrenciye Ait Tum Borc Planlari
         Form55.OGRNO = Trim(Label15.Text)
         Form55.ShowDialog()
     End Sub
