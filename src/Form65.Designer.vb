@@ -604,6 +604,7 @@ Partial Class Form65
         '
         Me.DateTimePicker2.Location = New System.Drawing.Point(540, 690)
         Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker2.TabIndex = 22
         '
@@ -611,6 +612,7 @@ Partial Class Form65
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(676, 690)
         Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 23
         '

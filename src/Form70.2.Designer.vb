@@ -304,6 +304,7 @@ Partial Class Form70
         '
         Me.DateTimePicker2.Location = New System.Drawing.Point(436, 196)
         Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker2.TabIndex = 3
         '
@@ -311,6 +312,7 @@ Partial Class Form70
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(572, 196)
         Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 4
         '

@@ -89,6 +89,8 @@ Partial Class Form75
         Me.OgrSinifi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.AdSoyad = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Telno = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MesajMetni = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Kontor = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Label12 = New System.Windows.Forms.Label()
@@ -554,7 +556,8 @@ Partial Class Form75
         'DataGridView3
         '
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrSinifi, Me.AdSoyad, Me.Telno})
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrSinifi, Me.AdSoyad, Me.Telno, Me.MesajMetni, Me.Kontor})
         Me.DataGridView3.Location = New System.Drawing.Point(116, 302)
         Me.DataGridView3.Name = "DataGridView3"
         Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
@@ -572,6 +575,7 @@ Partial Class Form75
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3, Me.DataGridView2Column4, Me.DataGridView2Column5})
         Me.DataGridView2.Location = New System.Drawing.Point(542, 302)
         Me.DataGridView2.Name = "DataGridView2"
@@ -581,6 +585,7 @@ Partial Class Form75
         'DataGridView1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8})
         Me.DataGridView1.Location = New System.Drawing.Point(10, 458)
         Me.DataGridView1.Name = "DataGridView1"
@@ -639,6 +644,7 @@ Partial Class Form75
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(10, 614)
         Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 27
         '
@@ -768,6 +774,7 @@ Partial Class Form75
         '
         'VeliCepTextBox
         '
+        Me.VeliCepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhOgrenciDetayBindingSource, "VeliCep", True))
         Me.VeliCepTextBox.Location = New System.Drawing.Point(642, 952)
         Me.VeliCepTextBox.Name = "VeliCepTextBox"
         Me.VeliCepTextBox.Size = New System.Drawing.Size(120, 20)
@@ -775,6 +782,7 @@ Partial Class Form75
         '
         'OgrenciCepTextBox
         '
+        Me.OgrenciCepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhOgrenciDetayBindingSource, "OgrenciCep", True))
         Me.OgrenciCepTextBox.Location = New System.Drawing.Point(768, 952)
         Me.OgrenciCepTextBox.Name = "OgrenciCepTextBox"
         Me.OgrenciCepTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1058,6 +1066,16 @@ Partial Class Form75
         '
         Me.Telno.HeaderText = "Telno"
         Me.Telno.Name = "Telno"
+        '
+        'MesajMetni
+        '
+        Me.MesajMetni.HeaderText = "Mesaj Metni"
+        Me.MesajMetni.Name = "MesajMetni"
+        '
+        'Kontor
+        '
+        Me.Kontor.HeaderText = "Kontor"
+        Me.Kontor.Name = "Kontor"
         '
         'DataGridView2Column1
         '
@@ -1424,5 +1442,7 @@ Partial Class Form75
     Friend WithEvents DataGridView4Column12 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView4Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView4Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MesajMetni As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Kontor As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

@@ -850,6 +850,7 @@ Partial Class Form76
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(760, 720)
         Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 59
         '

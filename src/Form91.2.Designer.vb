@@ -371,6 +371,7 @@ Partial Class Form91
         '
         Me.DateTimePicker2.Location = New System.Drawing.Point(220, 160)
         Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Size = New System.Drawing.Size(150, 20)
         Me.DateTimePicker2.TabIndex = 10
         '
@@ -808,6 +809,7 @@ Partial Class Form91
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(220, 410)
         Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 59
         '

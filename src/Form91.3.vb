@@ -50,7 +50,7 @@ Partial Public Class Form91
     ''' three months on the chosen day of the month (the month's last day when it is shorter).
     ''' </summary>
     Function VadeTarihi(ByVal i As Integer) As Date
-        Dim Ilk As Date = CDate(DateTimePicker1.Text).Date
+        Dim Ilk As Date = DateTimePicker1.Value.Date
         If RadioButton6.Checked = True Then Return Ilk.AddDays(7 * i)
         Dim Aralik As Integer = 1
         If RadioButton2.Checked = True Then Aralik = 2
