@@ -150,4 +150,32 @@ Public Class PartFGTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Form1ShowsTheChosenTeachersAndStudentsWeekWithTheirLessons()
+        TestDb.Fresh()
+        For Each a As Object In {New DersKapatmaTableAdapter(), New DersKapatmaOgrTableAdapter()}
+            Dim acik(140) As Object
+            acik(0) = If(TypeOf a Is DersKapatmaTableAdapter, "T1", "101")
+            For k As Integer = 1 To 140 : acik(k) = "a" : Next
+            a.GetType().GetMethod("Insert").Invoke(a, acik)
+        Next
+        Dim carsamba As Date = Today.Date.AddDays(2 - ((Today.DayOfWeek + 6) Mod 7))
+        Call New DerslerTableAdapter().Insert(carsamba, "101", "T1", "Ali", "KAYA", "Veli", "Yilmaz", "Kesirler", 2, "10:00", "5.Sinif", "A", "", "Matematik")
+        Dim f As New Form1()
+        f.Show()
+        Try
+            ' Wednesday is the third day column; hour 2 is the second row.
+            f.OgrtKodu.Text = "T1"
+            f.SecilenOgretmeniTabloyaDoldur()
+            Assert.Equal("Ali KAYA(1 kişi)", Trim(CStr(f.DataGridView.Rows(1).Cells(2).Value)))
+            Assert.Equal("", CStr(f.DataGridView.Rows(0).Cells(2).Value))
+            f.OgrNumara.Text = "101"
+            f.SecilenOgrenciyiTabloyaDoldur()
+            Assert.Equal("Matematik", Trim(CStr(f.DataGridView1.Rows(1).Cells(2).Value)))
+            Assert.Equal("", CStr(f.DataGridView1.Rows(1).Cells(3).Value))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
 End Class
