@@ -183,6 +183,7 @@ Partial Class Form6
         Me.TextBox25 = New System.Windows.Forms.TextBox()
         Me.DersKapatmaSinifBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DersKapatmaSinifTableAdapter = New WindowsApplication1.Database2DataSetTableAdapters.DersKapatmaSinifTableAdapter()
+        Me.DersKapatmaOgrTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter()
         Me.Label278 = New System.Windows.Forms.Label()
         Me.DataGridView6 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn845 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -2049,6 +2050,10 @@ Partial Class Form6
         '
         Me.DersKapatmaSinifTableAdapter.ClearBeforeFill = True
         '
+        'DersKapatmaOgrTableAdapter
+        '
+        Me.DersKapatmaOgrTableAdapter.ClearBeforeFill = True
+        '
         'Label278
         '
         Me.Label278.Location = New System.Drawing.Point(774, 788)
@@ -3192,7 +3197,7 @@ Partial Class Form6
         Me.Label247.Location = New System.Drawing.Point(388, 33)
         Me.Label247.Name = "Label247"
         Me.Label247.Size = New System.Drawing.Size(100, 20)
-        Me.Label247.Text = "Label247"
+        Me.Label247.Text = "Ogrenciyi Kaydet"
         Me.Label247.TabIndex = 146
         '
         'CheckBox1
@@ -5994,4 +5999,5 @@ Partial Class Form6
     Dim OncekiSat, OncekiSut As Integer
     Dim OncekiSatOgr, OncekiSutOgr As Integer
 
+    Friend WithEvents DersKapatmaOgrTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter
 End Class

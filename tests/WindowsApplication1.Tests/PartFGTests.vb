@@ -178,4 +178,40 @@ Public Class PartFGTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Form6SavesANewTeacherAndStudentWithTheListsFromDatabase2AndRefusesAnEmptyName()
+        TestDb.Fresh()
+        Call New Database2DataSetTableAdapters.OgrenciSiniflariTableAdapter().Insert("5.Sinif")
+        Call New Database2DataSetTableAdapters.BranslarTableAdapter().Insert("Matematik")
+        WindowsApplication1.My.MyProject.Forms.Form5.Kullanici = "Yonetici"
+        Dim mesajlar As New List(Of String)
+        Dim f As New Form6()
+        f.Show()
+        Dim t As Timer = MesajCevapla(mesajlar)
+        Try
+            Assert.Equal("5.Sinif", f.ComboBox1.Text)
+            Assert.Equal("Matematik", CStr(f.DataGridView3.Rows(0).Cells(1).Value))
+
+            f.TextBox4.Text = "T1" : f.TextBox5.Text = "" : f.TextBox6.Text = "yilmaz"
+            Tikla(f, "Label227")
+            Assert.True(mesajlar.Any(Function(m) m.Contains("Ogretmen Adi")), String.Join(" # ", mesajlar))
+            Assert.Equal(0L, CLng(Deger(3, "SELECT COUNT(*) FROM Ogretmenler")))
+
+            f.TextBox5.Text = "veli"
+            f.DataGridView3.Rows(0).Cells(0).Value = True
+            Tikla(f, "Label227")
+            Assert.Equal("Veli|Matematik", CStr(Deger(3, "SELECT Adi || '|' || Bransi FROM Ogretmenler WHERE OgretmenKodu = 'T1'")))
+            Assert.Equal(1L, CLng(Deger(3, "SELECT COUNT(*) FROM DersKapatma")))
+
+            f.TextBox1.Text = "101" : f.TextBox2.Text = "ali" : f.TextBox3.Text = "kaya" : f.TextBox20.Text = "05351234567"
+            Tikla(f, "Label247")
+            Assert.Equal("Ali|KAYA|5.Sinif", CStr(Deger(3, "SELECT Adi || '|' || Soyadi || '|' || Sinifi FROM Ogrenciler WHERE OgrenciNo = '101'")))
+            Assert.Equal("05351234567", CStr(Deger(3, "SELECT VeliCep FROM MuhOgrenciDetay WHERE OgrenciNo = '101'")))
+            Assert.Equal(1L, CLng(Deger(3, "SELECT COUNT(*) FROM DersKapatmaOgr WHERE OgrNomuz = '101'")))
+        Finally
+            t.Stop()
+            f.Dispose()
+        End Try
+    End Sub
+
 End Class
