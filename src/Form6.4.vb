@@ -14,11 +14,6 @@ Partial Public Class Form6
         DataGridView1.Rows.Clear()
         DataGridView1.Rows.Add(CInt(SaatlerDataGridView.Rows(0).Cells(0).Value))
         Label230_Click(Label230, EventArgs.Empty)
-        Dim iji As Integer
-        For iji = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value
-            HficiLabelOgr(iji - 1).Text = SaatlerDataGridView.Rows(0).Cells(iji).Value
-            HfsonuLabelOgr(iji - 1).Text = SaatlerDataGridView.Rows(1).Cells(iji).Value
-        Next
         TextBox7.Text = "0" : TextBox8.Text = "0" : TextBox27.Text = "0" : TextBox28.Text = "0"
         ComboBox3.SelectedIndex = 0 : ComboBox4.SelectedIndex = 0 : ComboBox5.SelectedIndex = 0 : ComboBox6.SelectedIndex = 0
         DateTimePicker1.Value = Today.Date

@@ -932,52 +932,52 @@ Partial Class Form6
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(10, 6)
+        Me.TextBox3.Location = New System.Drawing.Point(165, 66)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox3.Size = New System.Drawing.Size(150, 20)
         Me.TextBox3.TabIndex = 3
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(136, 6)
+        Me.TextBox2.Location = New System.Drawing.Point(165, 38)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(150, 20)
         Me.TextBox2.TabIndex = 4
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(262, 6)
+        Me.TextBox1.Location = New System.Drawing.Point(165, 10)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(150, 20)
         Me.TextBox1.TabIndex = 5
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(388, 6)
+        Me.ComboBox1.Location = New System.Drawing.Point(165, 94)
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.Size = New System.Drawing.Size(150, 20)
         Me.ComboBox1.TabIndex = 6
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(514, 6)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(165, 122)
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown1.Size = New System.Drawing.Size(70, 20)
         Me.NumericUpDown1.TabIndex = 7
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(600, 6)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(165, 150)
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
+        Me.NumericUpDown2.Size = New System.Drawing.Size(70, 20)
         Me.NumericUpDown2.TabIndex = 8
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(686, 6)
+        Me.Label1.Location = New System.Drawing.Point(10, 13)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
-        Me.Label1.Text = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(150, 18)
+        Me.Label1.Text = "Ogrenci No :"
         Me.Label1.TabIndex = 9
         '
         'OgretmenlerBindingSource
@@ -992,9 +992,9 @@ Partial Class Form6
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
-        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 6)
+        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(940, 370)
         Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
-        Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.OgretmenlerDataGridView.TabIndex = 10
         '
         'DataGridViewTextBoxColumn11
@@ -1014,31 +1014,31 @@ Partial Class Form6
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(436, 6)
+        Me.Label2.Location = New System.Drawing.Point(10, 13)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 20)
-        Me.Label2.Text = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(200, 18)
+        Me.Label2.Text = "Ogretmen Kodu :"
         Me.Label2.TabIndex = 11
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(542, 6)
+        Me.TextBox6.Location = New System.Drawing.Point(215, 66)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox6.Size = New System.Drawing.Size(150, 20)
         Me.TextBox6.TabIndex = 12
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(668, 6)
+        Me.TextBox5.Location = New System.Drawing.Point(215, 38)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(150, 20)
         Me.TextBox5.TabIndex = 13
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(794, 6)
+        Me.TextBox4.Location = New System.Drawing.Point(215, 10)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox4.Size = New System.Drawing.Size(150, 20)
         Me.TextBox4.TabIndex = 14
         '
         'DataGridView1
@@ -1046,9 +1046,13 @@ Partial Class Form6
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Pazartesi, Me.Sali, Me.Carsamba, Me.Persembe, Me.Cuma, Me.Cumartesi, Me.Pazar})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 162)
+        Me.DataGridView1.Location = New System.Drawing.Point(540, 34)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.RowTemplate.Height = 18
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.ColumnHeadersVisible = False
+        Me.DataGridView1.Size = New System.Drawing.Size(388, 363)
         Me.DataGridView1.TabIndex = 15
         '
         'Pazartesi
@@ -1074,338 +1078,338 @@ Partial Class Form6
         '
         'Label56
         '
-        Me.Label56.Location = New System.Drawing.Point(436, 162)
+        Me.Label56.Location = New System.Drawing.Point(10, 153)
         Me.Label56.Name = "Label56"
-        Me.Label56.Size = New System.Drawing.Size(100, 20)
-        Me.Label56.Text = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(200, 18)
+        Me.Label56.Text = "Ogretmene Verilecek (Ders Basi) :"
         Me.Label56.TabIndex = 16
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(542, 162)
+        Me.Label35.Location = New System.Drawing.Point(440, 376)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(100, 20)
-        Me.Label35.Text = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(48, 18)
+        Me.Label35.Text = ""
         Me.Label35.TabIndex = 17
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(648, 162)
+        Me.Label34.Location = New System.Drawing.Point(440, 358)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(100, 20)
-        Me.Label34.Text = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(48, 18)
+        Me.Label34.Text = ""
         Me.Label34.TabIndex = 18
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(754, 162)
+        Me.Label33.Location = New System.Drawing.Point(440, 340)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(100, 20)
-        Me.Label33.Text = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(48, 18)
+        Me.Label33.Text = ""
         Me.Label33.TabIndex = 19
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(860, 162)
+        Me.Label32.Location = New System.Drawing.Point(440, 322)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(100, 20)
-        Me.Label32.Text = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(48, 18)
+        Me.Label32.Text = ""
         Me.Label32.TabIndex = 20
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(10, 318)
+        Me.Label31.Location = New System.Drawing.Point(440, 304)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(100, 20)
-        Me.Label31.Text = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(48, 18)
+        Me.Label31.Text = ""
         Me.Label31.TabIndex = 21
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(116, 318)
+        Me.Label30.Location = New System.Drawing.Point(440, 286)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(100, 20)
-        Me.Label30.Text = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(48, 18)
+        Me.Label30.Text = ""
         Me.Label30.TabIndex = 22
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(222, 318)
+        Me.Label29.Location = New System.Drawing.Point(440, 268)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(100, 20)
-        Me.Label29.Text = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(48, 18)
+        Me.Label29.Text = ""
         Me.Label29.TabIndex = 23
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(328, 318)
+        Me.Label28.Location = New System.Drawing.Point(440, 250)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(100, 20)
-        Me.Label28.Text = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(48, 18)
+        Me.Label28.Text = ""
         Me.Label28.TabIndex = 24
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(434, 318)
+        Me.Label27.Location = New System.Drawing.Point(440, 232)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(100, 20)
-        Me.Label27.Text = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(48, 18)
+        Me.Label27.Text = ""
         Me.Label27.TabIndex = 25
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(540, 318)
+        Me.Label26.Location = New System.Drawing.Point(440, 214)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(100, 20)
-        Me.Label26.Text = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(48, 18)
+        Me.Label26.Text = ""
         Me.Label26.TabIndex = 26
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(646, 318)
+        Me.Label25.Location = New System.Drawing.Point(440, 196)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(100, 20)
-        Me.Label25.Text = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(48, 18)
+        Me.Label25.Text = ""
         Me.Label25.TabIndex = 27
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(752, 318)
+        Me.Label24.Location = New System.Drawing.Point(440, 178)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(100, 20)
-        Me.Label24.Text = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(48, 18)
+        Me.Label24.Text = ""
         Me.Label24.TabIndex = 28
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(858, 318)
+        Me.Label23.Location = New System.Drawing.Point(440, 160)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(100, 20)
-        Me.Label23.Text = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(48, 18)
+        Me.Label23.Text = ""
         Me.Label23.TabIndex = 29
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(10, 344)
+        Me.Label22.Location = New System.Drawing.Point(440, 142)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(100, 20)
-        Me.Label22.Text = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(48, 18)
+        Me.Label22.Text = ""
         Me.Label22.TabIndex = 30
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(116, 344)
+        Me.Label21.Location = New System.Drawing.Point(440, 124)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(100, 20)
-        Me.Label21.Text = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(48, 18)
+        Me.Label21.Text = ""
         Me.Label21.TabIndex = 31
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(222, 344)
+        Me.Label20.Location = New System.Drawing.Point(440, 106)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(100, 20)
-        Me.Label20.Text = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(48, 18)
+        Me.Label20.Text = ""
         Me.Label20.TabIndex = 32
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(328, 344)
+        Me.Label19.Location = New System.Drawing.Point(440, 88)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(100, 20)
-        Me.Label19.Text = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(48, 18)
+        Me.Label19.Text = ""
         Me.Label19.TabIndex = 33
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(434, 344)
+        Me.Label18.Location = New System.Drawing.Point(440, 70)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(100, 20)
-        Me.Label18.Text = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(48, 18)
+        Me.Label18.Text = ""
         Me.Label18.TabIndex = 34
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(540, 344)
+        Me.Label17.Location = New System.Drawing.Point(440, 52)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(100, 20)
-        Me.Label17.Text = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(48, 18)
+        Me.Label17.Text = ""
         Me.Label17.TabIndex = 35
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(646, 344)
+        Me.Label16.Location = New System.Drawing.Point(440, 34)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 20)
-        Me.Label16.Text = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(48, 18)
+        Me.Label16.Text = ""
         Me.Label16.TabIndex = 36
         '
         'Label57
         '
-        Me.Label57.Location = New System.Drawing.Point(752, 344)
+        Me.Label57.Location = New System.Drawing.Point(10, 181)
         Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(100, 20)
-        Me.Label57.Text = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(200, 18)
+        Me.Label57.Text = "Grup Ders Kuruma Gelen :"
         Me.Label57.TabIndex = 37
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(858, 344)
+        Me.Label36.Location = New System.Drawing.Point(490, 376)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(100, 20)
-        Me.Label36.Text = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(48, 18)
+        Me.Label36.Text = ""
         Me.Label36.TabIndex = 38
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(10, 370)
+        Me.Label37.Location = New System.Drawing.Point(490, 358)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(100, 20)
-        Me.Label37.Text = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(48, 18)
+        Me.Label37.Text = ""
         Me.Label37.TabIndex = 39
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(116, 370)
+        Me.Label38.Location = New System.Drawing.Point(490, 340)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(100, 20)
-        Me.Label38.Text = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(48, 18)
+        Me.Label38.Text = ""
         Me.Label38.TabIndex = 40
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(222, 370)
+        Me.Label39.Location = New System.Drawing.Point(490, 322)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(100, 20)
-        Me.Label39.Text = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(48, 18)
+        Me.Label39.Text = ""
         Me.Label39.TabIndex = 41
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(328, 370)
+        Me.Label40.Location = New System.Drawing.Point(490, 304)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(100, 20)
-        Me.Label40.Text = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(48, 18)
+        Me.Label40.Text = ""
         Me.Label40.TabIndex = 42
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(434, 370)
+        Me.Label41.Location = New System.Drawing.Point(490, 286)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(100, 20)
-        Me.Label41.Text = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(48, 18)
+        Me.Label41.Text = ""
         Me.Label41.TabIndex = 43
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(540, 370)
+        Me.Label42.Location = New System.Drawing.Point(490, 268)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(100, 20)
-        Me.Label42.Text = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(48, 18)
+        Me.Label42.Text = ""
         Me.Label42.TabIndex = 44
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(646, 370)
+        Me.Label43.Location = New System.Drawing.Point(490, 250)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(100, 20)
-        Me.Label43.Text = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(48, 18)
+        Me.Label43.Text = ""
         Me.Label43.TabIndex = 45
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(752, 370)
+        Me.Label44.Location = New System.Drawing.Point(490, 232)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(100, 20)
-        Me.Label44.Text = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(48, 18)
+        Me.Label44.Text = ""
         Me.Label44.TabIndex = 46
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(858, 370)
+        Me.Label45.Location = New System.Drawing.Point(490, 214)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(100, 20)
-        Me.Label45.Text = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(48, 18)
+        Me.Label45.Text = ""
         Me.Label45.TabIndex = 47
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(10, 396)
+        Me.Label46.Location = New System.Drawing.Point(490, 196)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(100, 20)
-        Me.Label46.Text = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(48, 18)
+        Me.Label46.Text = ""
         Me.Label46.TabIndex = 48
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(116, 396)
+        Me.Label47.Location = New System.Drawing.Point(490, 178)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(100, 20)
-        Me.Label47.Text = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(48, 18)
+        Me.Label47.Text = ""
         Me.Label47.TabIndex = 49
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(222, 396)
+        Me.Label48.Location = New System.Drawing.Point(490, 160)
         Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(100, 20)
-        Me.Label48.Text = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(48, 18)
+        Me.Label48.Text = ""
         Me.Label48.TabIndex = 50
         '
         'Label49
         '
-        Me.Label49.Location = New System.Drawing.Point(328, 396)
+        Me.Label49.Location = New System.Drawing.Point(490, 142)
         Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(100, 20)
-        Me.Label49.Text = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(48, 18)
+        Me.Label49.Text = ""
         Me.Label49.TabIndex = 51
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(434, 396)
+        Me.Label50.Location = New System.Drawing.Point(490, 124)
         Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(100, 20)
-        Me.Label50.Text = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(48, 18)
+        Me.Label50.Text = ""
         Me.Label50.TabIndex = 52
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(540, 396)
+        Me.Label51.Location = New System.Drawing.Point(490, 106)
         Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(100, 20)
-        Me.Label51.Text = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(48, 18)
+        Me.Label51.Text = ""
         Me.Label51.TabIndex = 53
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(646, 396)
+        Me.Label52.Location = New System.Drawing.Point(490, 88)
         Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(100, 20)
-        Me.Label52.Text = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(48, 18)
+        Me.Label52.Text = ""
         Me.Label52.TabIndex = 54
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(752, 396)
+        Me.Label53.Location = New System.Drawing.Point(490, 70)
         Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(100, 20)
-        Me.Label53.Text = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(48, 18)
+        Me.Label53.Text = ""
         Me.Label53.TabIndex = 55
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(858, 396)
+        Me.Label54.Location = New System.Drawing.Point(490, 52)
         Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(100, 20)
-        Me.Label54.Text = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(48, 18)
+        Me.Label54.Text = ""
         Me.Label54.TabIndex = 56
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(10, 422)
+        Me.Label55.Location = New System.Drawing.Point(490, 34)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(100, 20)
-        Me.Label55.Text = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(48, 18)
+        Me.Label55.Text = ""
         Me.Label55.TabIndex = 57
         '
         'SaatlerBindingSource
@@ -1418,9 +1422,9 @@ Partial Class Form6
         Me.SaatlerDataGridView.AllowUserToAddRows = False
         Me.SaatlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SaatlerDataGridView.DataSource = Me.SaatlerBindingSource
-        Me.SaatlerDataGridView.Location = New System.Drawing.Point(10, 476)
+        Me.SaatlerDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.SaatlerDataGridView.Name = "SaatlerDataGridView"
-        Me.SaatlerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.SaatlerDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.SaatlerDataGridView.TabIndex = 58
         '
         'DataGridViewTextBoxColumn17
@@ -1498,9 +1502,9 @@ Partial Class Form6
         Me.OgrenciSiniflariDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgrenciSiniflariDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10})
         Me.OgrenciSiniflariDataGridView.DataSource = Me.OgrenciSiniflariBindingSource
-        Me.OgrenciSiniflariDataGridView.Location = New System.Drawing.Point(436, 476)
+        Me.OgrenciSiniflariDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.OgrenciSiniflariDataGridView.Name = "OgrenciSiniflariDataGridView"
-        Me.OgrenciSiniflariDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.OgrenciSiniflariDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.OgrenciSiniflariDataGridView.TabIndex = 59
         '
         'DataGridViewTextBoxColumn10
@@ -1517,9 +1521,9 @@ Partial Class Form6
         Me.BranslarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BranslarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16})
         Me.BranslarDataGridView.DataSource = Me.BranslarBindingSource
-        Me.BranslarDataGridView.Location = New System.Drawing.Point(10, 632)
+        Me.BranslarDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.BranslarDataGridView.Name = "BranslarDataGridView"
-        Me.BranslarDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.BranslarDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.BranslarDataGridView.TabIndex = 60
         '
         'DataGridViewTextBoxColumn16
@@ -1529,72 +1533,74 @@ Partial Class Form6
         '
         Me.Label61.Location = New System.Drawing.Point(116, 422)
         Me.Label61.Name = "Label61"
+        Me.Label61.Visible = False
         Me.Label61.Size = New System.Drawing.Size(100, 20)
         Me.Label61.Text = "Label61"
         Me.Label61.TabIndex = 61
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(222, 422)
+        Me.Label60.Location = New System.Drawing.Point(220, 238)
         Me.Label60.Name = "Label60"
-        Me.Label60.Size = New System.Drawing.Size(100, 20)
-        Me.Label60.Text = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(200, 18)
+        Me.Label60.Text = "Yan Branslar :"
         Me.Label60.TabIndex = 62
         '
         'Label59
         '
-        Me.Label59.Location = New System.Drawing.Point(328, 422)
+        Me.Label59.Location = New System.Drawing.Point(10, 238)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(100, 20)
-        Me.Label59.Text = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(200, 18)
+        Me.Label59.Text = "Ana Brans :"
         Me.Label59.TabIndex = 63
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(434, 422)
+        Me.Label58.Location = New System.Drawing.Point(10, 209)
         Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(100, 20)
-        Me.Label58.Text = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(200, 18)
+        Me.Label58.Text = "Grup Ders Ogretmene Verilecek :"
         Me.Label58.TabIndex = 64
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(540, 422)
+        Me.Label8.Location = New System.Drawing.Point(10, 125)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(100, 20)
-        Me.Label8.Text = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(200, 18)
+        Me.Label8.Text = "Kuruma Gelen (Ders Basi) :"
         Me.Label8.TabIndex = 65
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(646, 422)
+        Me.Label7.Location = New System.Drawing.Point(10, 97)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(100, 20)
-        Me.Label7.Text = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(200, 18)
+        Me.Label7.Text = "Cep Telefonu :"
         Me.Label7.TabIndex = 66
         '
         'Label62
         '
         Me.Label62.Location = New System.Drawing.Point(752, 422)
         Me.Label62.Name = "Label62"
+        Me.Label62.Visible = False
         Me.Label62.Size = New System.Drawing.Size(100, 20)
         Me.Label62.Text = "Label62"
         Me.Label62.TabIndex = 67
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(858, 422)
+        Me.Label4.Location = New System.Drawing.Point(10, 69)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(100, 20)
-        Me.Label4.Text = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(200, 18)
+        Me.Label4.Text = "Soyadi :"
         Me.Label4.TabIndex = 68
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(10, 448)
+        Me.Label3.Location = New System.Drawing.Point(10, 41)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(100, 20)
-        Me.Label3.Text = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(200, 18)
+        Me.Label3.Text = "Adi :"
         Me.Label3.TabIndex = 69
         '
         'Database3DataSet
@@ -1652,9 +1658,9 @@ Partial Class Form6
         Me.MuhOgrenciDetayDataGridView.AllowUserToAddRows = False
         Me.MuhOgrenciDetayDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciDetayDataGridView.DataSource = Me.MuhOgrenciDetayBindingSource
-        Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(436, 632)
+        Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.MuhOgrenciDetayDataGridView.Name = "MuhOgrenciDetayDataGridView"
-        Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.MuhOgrenciDetayDataGridView.TabIndex = 70
         '
         'MuhOgretmenUcretleriBindingSource
@@ -1671,9 +1677,9 @@ Partial Class Form6
         Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
-        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 788)
+        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
-        Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.MuhOgretmenUcretleriDataGridView.TabIndex = 71
         '
         'DataGridViewTextBoxColumn351
@@ -1687,22 +1693,23 @@ Partial Class Form6
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(116, 448)
+        Me.TextBox8.Location = New System.Drawing.Point(215, 122)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox8.Size = New System.Drawing.Size(70, 20)
         Me.TextBox8.TabIndex = 72
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(242, 448)
+        Me.TextBox7.Location = New System.Drawing.Point(215, 150)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox7.Size = New System.Drawing.Size(70, 20)
         Me.TextBox7.TabIndex = 73
         '
         'Label65
         '
         Me.Label65.Location = New System.Drawing.Point(368, 448)
         Me.Label65.Name = "Label65"
+        Me.Label65.Visible = False
         Me.Label65.Size = New System.Drawing.Size(100, 20)
         Me.Label65.Text = "Label65"
         Me.Label65.TabIndex = 74
@@ -1711,6 +1718,7 @@ Partial Class Form6
         '
         Me.Label72.Location = New System.Drawing.Point(474, 448)
         Me.Label72.Name = "Label72"
+        Me.Label72.Visible = False
         Me.Label72.Size = New System.Drawing.Size(100, 20)
         Me.Label72.Text = "Label72"
         Me.Label72.TabIndex = 75
@@ -1719,6 +1727,7 @@ Partial Class Form6
         '
         Me.Label73.Location = New System.Drawing.Point(580, 448)
         Me.Label73.Name = "Label73"
+        Me.Label73.Visible = False
         Me.Label73.Size = New System.Drawing.Size(100, 20)
         Me.Label73.Text = "Label73"
         Me.Label73.TabIndex = 76
@@ -1727,6 +1736,7 @@ Partial Class Form6
         '
         Me.Label70.Location = New System.Drawing.Point(686, 448)
         Me.Label70.Name = "Label70"
+        Me.Label70.Visible = False
         Me.Label70.Size = New System.Drawing.Size(100, 20)
         Me.Label70.Text = "Label70"
         Me.Label70.TabIndex = 77
@@ -1735,6 +1745,7 @@ Partial Class Form6
         '
         Me.Label71.Location = New System.Drawing.Point(792, 448)
         Me.Label71.Name = "Label71"
+        Me.Label71.Visible = False
         Me.Label71.Size = New System.Drawing.Size(100, 20)
         Me.Label71.Text = "Label71"
         Me.Label71.TabIndex = 78
@@ -1743,6 +1754,7 @@ Partial Class Form6
         '
         Me.Label68.Location = New System.Drawing.Point(10, 474)
         Me.Label68.Name = "Label68"
+        Me.Label68.Visible = False
         Me.Label68.Size = New System.Drawing.Size(100, 20)
         Me.Label68.Text = "Label68"
         Me.Label68.TabIndex = 79
@@ -1751,6 +1763,7 @@ Partial Class Form6
         '
         Me.Label69.Location = New System.Drawing.Point(116, 474)
         Me.Label69.Name = "Label69"
+        Me.Label69.Visible = False
         Me.Label69.Size = New System.Drawing.Size(100, 20)
         Me.Label69.Text = "Label69"
         Me.Label69.TabIndex = 80
@@ -1759,6 +1772,7 @@ Partial Class Form6
         '
         Me.Label78.Location = New System.Drawing.Point(222, 474)
         Me.Label78.Name = "Label78"
+        Me.Label78.Visible = False
         Me.Label78.Size = New System.Drawing.Size(100, 20)
         Me.Label78.Text = "Label78"
         Me.Label78.TabIndex = 81
@@ -1767,6 +1781,7 @@ Partial Class Form6
         '
         Me.Label79.Location = New System.Drawing.Point(328, 474)
         Me.Label79.Name = "Label79"
+        Me.Label79.Visible = False
         Me.Label79.Size = New System.Drawing.Size(100, 20)
         Me.Label79.Text = "Label79"
         Me.Label79.TabIndex = 82
@@ -1775,6 +1790,7 @@ Partial Class Form6
         '
         Me.Label76.Location = New System.Drawing.Point(434, 474)
         Me.Label76.Name = "Label76"
+        Me.Label76.Visible = False
         Me.Label76.Size = New System.Drawing.Size(100, 20)
         Me.Label76.Text = "Label76"
         Me.Label76.TabIndex = 83
@@ -1783,6 +1799,7 @@ Partial Class Form6
         '
         Me.Label77.Location = New System.Drawing.Point(540, 474)
         Me.Label77.Name = "Label77"
+        Me.Label77.Visible = False
         Me.Label77.Size = New System.Drawing.Size(100, 20)
         Me.Label77.Text = "Label77"
         Me.Label77.TabIndex = 84
@@ -1791,6 +1808,7 @@ Partial Class Form6
         '
         Me.Label74.Location = New System.Drawing.Point(646, 474)
         Me.Label74.Name = "Label74"
+        Me.Label74.Visible = False
         Me.Label74.Size = New System.Drawing.Size(100, 20)
         Me.Label74.Text = "Label74"
         Me.Label74.TabIndex = 85
@@ -1799,6 +1817,7 @@ Partial Class Form6
         '
         Me.Label75.Location = New System.Drawing.Point(752, 474)
         Me.Label75.Name = "Label75"
+        Me.Label75.Visible = False
         Me.Label75.Size = New System.Drawing.Size(100, 20)
         Me.Label75.Text = "Label75"
         Me.Label75.TabIndex = 86
@@ -1807,6 +1826,7 @@ Partial Class Form6
         '
         Me.Label88.Location = New System.Drawing.Point(858, 474)
         Me.Label88.Name = "Label88"
+        Me.Label88.Visible = False
         Me.Label88.Size = New System.Drawing.Size(100, 20)
         Me.Label88.Text = "Label88"
         Me.Label88.TabIndex = 87
@@ -1815,6 +1835,7 @@ Partial Class Form6
         '
         Me.Label89.Location = New System.Drawing.Point(10, 500)
         Me.Label89.Name = "Label89"
+        Me.Label89.Visible = False
         Me.Label89.Size = New System.Drawing.Size(100, 20)
         Me.Label89.Text = "Label89"
         Me.Label89.TabIndex = 88
@@ -1823,6 +1844,7 @@ Partial Class Form6
         '
         Me.Label84.Location = New System.Drawing.Point(116, 500)
         Me.Label84.Name = "Label84"
+        Me.Label84.Visible = False
         Me.Label84.Size = New System.Drawing.Size(100, 20)
         Me.Label84.Text = "Label84"
         Me.Label84.TabIndex = 89
@@ -1831,6 +1853,7 @@ Partial Class Form6
         '
         Me.Label85.Location = New System.Drawing.Point(222, 500)
         Me.Label85.Name = "Label85"
+        Me.Label85.Visible = False
         Me.Label85.Size = New System.Drawing.Size(100, 20)
         Me.Label85.Text = "Label85"
         Me.Label85.TabIndex = 90
@@ -1839,6 +1862,7 @@ Partial Class Form6
         '
         Me.Label67.Location = New System.Drawing.Point(328, 500)
         Me.Label67.Name = "Label67"
+        Me.Label67.Visible = False
         Me.Label67.Size = New System.Drawing.Size(100, 20)
         Me.Label67.Text = "Label67"
         Me.Label67.TabIndex = 91
@@ -1847,32 +1871,34 @@ Partial Class Form6
         '
         Me.Label93.Location = New System.Drawing.Point(434, 500)
         Me.Label93.Name = "Label93"
+        Me.Label93.Visible = False
         Me.Label93.Size = New System.Drawing.Size(100, 20)
         Me.Label93.Text = "Label93"
         Me.Label93.TabIndex = 92
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(540, 500)
+        Me.ComboBox3.Location = New System.Drawing.Point(290, 150)
         Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox3.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox3.Name = "ComboBox3"
-        Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox3.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox3.TabIndex = 93
         '
         'ComboBox4
         '
-        Me.ComboBox4.Location = New System.Drawing.Point(666, 500)
+        Me.ComboBox4.Location = New System.Drawing.Point(290, 122)
         Me.ComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox4.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox4.Name = "ComboBox4"
-        Me.ComboBox4.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox4.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox4.TabIndex = 94
         '
         'Label96
         '
         Me.Label96.Location = New System.Drawing.Point(792, 500)
         Me.Label96.Name = "Label96"
+        Me.Label96.Visible = False
         Me.Label96.Size = New System.Drawing.Size(100, 20)
         Me.Label96.Text = "Label96"
         Me.Label96.TabIndex = 95
@@ -1881,6 +1907,7 @@ Partial Class Form6
         '
         Me.Label94.Location = New System.Drawing.Point(10, 527)
         Me.Label94.Name = "Label94"
+        Me.Label94.Visible = False
         Me.Label94.Size = New System.Drawing.Size(100, 20)
         Me.Label94.Text = "Label94"
         Me.Label94.TabIndex = 96
@@ -1889,6 +1916,7 @@ Partial Class Form6
         '
         Me.Label95.Location = New System.Drawing.Point(116, 527)
         Me.Label95.Name = "Label95"
+        Me.Label95.Visible = False
         Me.Label95.Size = New System.Drawing.Size(100, 20)
         Me.Label95.Text = "Label95"
         Me.Label95.TabIndex = 97
@@ -1897,6 +1925,7 @@ Partial Class Form6
         '
         Me.Label64.Location = New System.Drawing.Point(222, 527)
         Me.Label64.Name = "Label64"
+        Me.Label64.Visible = False
         Me.Label64.Size = New System.Drawing.Size(100, 20)
         Me.Label64.Text = "Label64"
         Me.Label64.TabIndex = 98
@@ -1905,6 +1934,7 @@ Partial Class Form6
         '
         Me.Label97.Location = New System.Drawing.Point(328, 527)
         Me.Label97.Name = "Label97"
+        Me.Label97.Visible = False
         Me.Label97.Size = New System.Drawing.Size(100, 20)
         Me.Label97.Text = "Label97"
         Me.Label97.TabIndex = 99
@@ -1913,15 +1943,16 @@ Partial Class Form6
         '
         Me.Label98.Location = New System.Drawing.Point(434, 527)
         Me.Label98.Name = "Label98"
+        Me.Label98.Visible = False
         Me.Label98.Size = New System.Drawing.Size(100, 20)
         Me.Label98.Text = "Label98"
         Me.Label98.TabIndex = 100
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(540, 527)
+        Me.TextBox9.Location = New System.Drawing.Point(215, 94)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox9.Size = New System.Drawing.Size(150, 20)
         Me.TextBox9.TabIndex = 101
         '
         'OgretmenTelBindingSource
@@ -1935,16 +1966,17 @@ Partial Class Form6
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(792, 6)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(165, 178)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(150, 20)
         Me.DateTimePicker1.TabIndex = 102
         '
         'Label105
         '
         Me.Label105.Location = New System.Drawing.Point(666, 527)
         Me.Label105.Name = "Label105"
+        Me.Label105.Visible = False
         Me.Label105.Size = New System.Drawing.Size(100, 20)
         Me.Label105.Text = "Label105"
         Me.Label105.TabIndex = 103
@@ -1953,6 +1985,7 @@ Partial Class Form6
         '
         Me.Label99.Location = New System.Drawing.Point(772, 527)
         Me.Label99.Name = "Label99"
+        Me.Label99.Visible = False
         Me.Label99.Size = New System.Drawing.Size(100, 20)
         Me.Label99.Text = "Label99"
         Me.Label99.TabIndex = 104
@@ -1961,6 +1994,7 @@ Partial Class Form6
         '
         Me.Label100.Location = New System.Drawing.Point(10, 553)
         Me.Label100.Name = "Label100"
+        Me.Label100.Visible = False
         Me.Label100.Size = New System.Drawing.Size(100, 20)
         Me.Label100.Text = "Label100"
         Me.Label100.TabIndex = 105
@@ -1969,6 +2003,7 @@ Partial Class Form6
         '
         Me.Label101.Location = New System.Drawing.Point(116, 553)
         Me.Label101.Name = "Label101"
+        Me.Label101.Visible = False
         Me.Label101.Size = New System.Drawing.Size(100, 20)
         Me.Label101.Text = "Label101"
         Me.Label101.TabIndex = 106
@@ -1977,6 +2012,7 @@ Partial Class Form6
         '
         Me.Label102.Location = New System.Drawing.Point(222, 553)
         Me.Label102.Name = "Label102"
+        Me.Label102.Visible = False
         Me.Label102.Size = New System.Drawing.Size(100, 20)
         Me.Label102.Text = "Label102"
         Me.Label102.TabIndex = 107
@@ -1985,6 +2021,7 @@ Partial Class Form6
         '
         Me.Label103.Location = New System.Drawing.Point(328, 553)
         Me.Label103.Name = "Label103"
+        Me.Label103.Visible = False
         Me.Label103.Size = New System.Drawing.Size(100, 20)
         Me.Label103.Text = "Label103"
         Me.Label103.TabIndex = 108
@@ -1993,35 +2030,37 @@ Partial Class Form6
         '
         Me.Label104.Location = New System.Drawing.Point(434, 553)
         Me.Label104.Name = "Label104"
+        Me.Label104.Visible = False
         Me.Label104.Size = New System.Drawing.Size(100, 20)
         Me.Label104.Text = "Label104"
         Me.Label104.TabIndex = 109
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(10, 33)
+        Me.TextBox19.Location = New System.Drawing.Point(165, 234)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox19.Size = New System.Drawing.Size(150, 20)
         Me.TextBox19.TabIndex = 110
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(136, 33)
+        Me.TextBox20.Location = New System.Drawing.Point(165, 262)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox20.Size = New System.Drawing.Size(150, 20)
         Me.TextBox20.TabIndex = 111
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(262, 33)
+        Me.TextBox16.Location = New System.Drawing.Point(165, 290)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox16.Size = New System.Drawing.Size(150, 20)
         Me.TextBox16.TabIndex = 112
         '
         'Label275
         '
         Me.Label275.Location = New System.Drawing.Point(436, 788)
         Me.Label275.Name = "Label275"
+        Me.Label275.Visible = False
         Me.Label275.Size = New System.Drawing.Size(100, 20)
         Me.Label275.Text = "Label275"
         Me.Label275.TabIndex = 113
@@ -2030,6 +2069,7 @@ Partial Class Form6
         '
         Me.Label276.Location = New System.Drawing.Point(542, 788)
         Me.Label276.Name = "Label276"
+        Me.Label276.Visible = False
         Me.Label276.Size = New System.Drawing.Size(100, 20)
         Me.Label276.Text = "Label276"
         Me.Label276.TabIndex = 114
@@ -2038,6 +2078,7 @@ Partial Class Form6
         '
         Me.TextBox25.Location = New System.Drawing.Point(648, 788)
         Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Visible = False
         Me.TextBox25.Size = New System.Drawing.Size(120, 20)
         Me.TextBox25.TabIndex = 115
         '
@@ -2058,6 +2099,7 @@ Partial Class Form6
         '
         Me.Label278.Location = New System.Drawing.Point(774, 788)
         Me.Label278.Name = "Label278"
+        Me.Label278.Visible = False
         Me.Label278.Size = New System.Drawing.Size(100, 20)
         Me.Label278.Text = "Label278"
         Me.Label278.TabIndex = 116
@@ -2067,9 +2109,9 @@ Partial Class Form6
         Me.DataGridView6.AllowUserToAddRows = False
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn845, Me.DataGridViewTextBoxColumn846, Me.DataGridViewTextBoxColumn847, Me.DataGridViewTextBoxColumn848, Me.DataGridViewTextBoxColumn849, Me.DataGridViewTextBoxColumn850, Me.DataGridViewTextBoxColumn851, Me.DataGridViewTextBoxColumn852, Me.DataGridViewTextBoxColumn853, Me.DataGridViewTextBoxColumn854, Me.DataGridViewTextBoxColumn855, Me.DataGridViewTextBoxColumn856, Me.DataGridViewTextBoxColumn857, Me.DataGridViewTextBoxColumn858, Me.DataGridViewTextBoxColumn859, Me.DataGridViewTextBoxColumn860, Me.DataGridViewTextBoxColumn861, Me.DataGridViewTextBoxColumn862, Me.DataGridViewTextBoxColumn863, Me.DataGridViewTextBoxColumn864, Me.DataGridViewTextBoxColumn865, Me.DataGridViewTextBoxColumn866, Me.DataGridViewTextBoxColumn867, Me.DataGridViewTextBoxColumn868, Me.DataGridViewTextBoxColumn869, Me.DataGridViewTextBoxColumn870, Me.DataGridViewTextBoxColumn871, Me.DataGridViewTextBoxColumn872, Me.DataGridViewTextBoxColumn873, Me.DataGridViewTextBoxColumn874, Me.DataGridViewTextBoxColumn875, Me.DataGridViewTextBoxColumn876, Me.DataGridViewTextBoxColumn877, Me.DataGridViewTextBoxColumn878, Me.DataGridViewTextBoxColumn879, Me.DataGridViewTextBoxColumn880, Me.DataGridViewTextBoxColumn881, Me.DataGridViewTextBoxColumn882, Me.DataGridViewTextBoxColumn883, Me.DataGridViewTextBoxColumn884, Me.DataGridViewTextBoxColumn885, Me.DataGridViewTextBoxColumn886, Me.DataGridViewTextBoxColumn887, Me.DataGridViewTextBoxColumn888, Me.DataGridViewTextBoxColumn889, Me.DataGridViewTextBoxColumn890, Me.DataGridViewTextBoxColumn891, Me.DataGridViewTextBoxColumn892, Me.DataGridViewTextBoxColumn893, Me.DataGridViewTextBoxColumn894, Me.DataGridViewTextBoxColumn895, Me.DataGridViewTextBoxColumn896, Me.DataGridViewTextBoxColumn897, Me.DataGridViewTextBoxColumn898, Me.DataGridViewTextBoxColumn899, Me.DataGridViewTextBoxColumn900, Me.DataGridViewTextBoxColumn901, Me.DataGridViewTextBoxColumn902, Me.DataGridViewTextBoxColumn903, Me.DataGridViewTextBoxColumn904, Me.DataGridViewTextBoxColumn905, Me.DataGridViewTextBoxColumn906, Me.DataGridViewTextBoxColumn907, Me.DataGridViewTextBoxColumn908, Me.DataGridViewTextBoxColumn909, Me.DataGridViewTextBoxColumn910, Me.DataGridViewTextBoxColumn911, Me.DataGridViewTextBoxColumn912, Me.DataGridViewTextBoxColumn913, Me.DataGridViewTextBoxColumn914, Me.DataGridViewTextBoxColumn915, Me.DataGridViewTextBoxColumn916, Me.DataGridViewTextBoxColumn917, Me.DataGridViewTextBoxColumn918, Me.DataGridViewTextBoxColumn919, Me.DataGridViewTextBoxColumn920, Me.DataGridViewTextBoxColumn921, Me.DataGridViewTextBoxColumn922, Me.DataGridViewTextBoxColumn923, Me.DataGridViewTextBoxColumn924, Me.DataGridViewTextBoxColumn925, Me.DataGridViewTextBoxColumn926, Me.DataGridViewTextBoxColumn927, Me.DataGridViewTextBoxColumn928, Me.DataGridViewTextBoxColumn929, Me.DataGridViewTextBoxColumn930, Me.DataGridViewTextBoxColumn931, Me.DataGridViewTextBoxColumn932, Me.DataGridViewTextBoxColumn933, Me.DataGridViewTextBoxColumn934, Me.DataGridViewTextBoxColumn935, Me.DataGridViewTextBoxColumn936, Me.DataGridViewTextBoxColumn937, Me.DataGridViewTextBoxColumn938, Me.DataGridViewTextBoxColumn939, Me.DataGridViewTextBoxColumn940, Me.DataGridViewTextBoxColumn941, Me.DataGridViewTextBoxColumn942, Me.DataGridViewTextBoxColumn943, Me.DataGridViewTextBoxColumn944, Me.DataGridViewTextBoxColumn945, Me.DataGridViewTextBoxColumn946, Me.DataGridViewTextBoxColumn947, Me.DataGridViewTextBoxColumn948, Me.DataGridViewTextBoxColumn949, Me.DataGridViewTextBoxColumn950, Me.DataGridViewTextBoxColumn951, Me.DataGridViewTextBoxColumn952, Me.DataGridViewTextBoxColumn953, Me.DataGridViewTextBoxColumn954, Me.DataGridViewTextBoxColumn955, Me.DataGridViewTextBoxColumn956, Me.DataGridViewTextBoxColumn957, Me.DataGridViewTextBoxColumn958, Me.DataGridViewTextBoxColumn959, Me.DataGridViewTextBoxColumn960, Me.DataGridViewTextBoxColumn961, Me.DataGridViewTextBoxColumn962, Me.DataGridViewTextBoxColumn963, Me.DataGridViewTextBoxColumn964, Me.DataGridViewTextBoxColumn965, Me.DataGridViewTextBoxColumn966, Me.DataGridViewTextBoxColumn967, Me.DataGridViewTextBoxColumn968, Me.DataGridViewTextBoxColumn969, Me.DataGridViewTextBoxColumn970, Me.DataGridViewTextBoxColumn971, Me.DataGridViewTextBoxColumn972, Me.DataGridViewTextBoxColumn973, Me.DataGridViewTextBoxColumn974, Me.DataGridViewTextBoxColumn975, Me.DataGridViewTextBoxColumn976, Me.DataGridViewTextBoxColumn977, Me.DataGridViewTextBoxColumn978, Me.DataGridViewTextBoxColumn979, Me.DataGridViewTextBoxColumn980, Me.DataGridViewTextBoxColumn981, Me.DataGridViewTextBoxColumn982, Me.DataGridViewTextBoxColumn983, Me.DataGridViewTextBoxColumn984, Me.DataGridViewTextBoxColumn985})
-        Me.DataGridView6.Location = New System.Drawing.Point(10, 944)
+        Me.DataGridView6.Location = New System.Drawing.Point(970, 650)
         Me.DataGridView6.Name = "DataGridView6"
-        Me.DataGridView6.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView6.Size = New System.Drawing.Size(22, 23)
         Me.DataGridView6.TabIndex = 117
         '
         'DataGridViewTextBoxColumn845
@@ -2995,37 +3037,40 @@ Partial Class Form6
         '
         Me.Panel2.Location = New System.Drawing.Point(456, 1100)
         Me.Panel2.Name = "Panel2"
+        Me.Panel2.Visible = False
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
         Me.Panel2.TabIndex = 126
         '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(540, 553)
+        Me.TextBox27.Location = New System.Drawing.Point(215, 206)
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox27.Size = New System.Drawing.Size(70, 20)
         Me.TextBox27.TabIndex = 127
         '
         'Label80
         '
         Me.Label80.Location = New System.Drawing.Point(666, 553)
         Me.Label80.Name = "Label80"
+        Me.Label80.Visible = False
         Me.Label80.Size = New System.Drawing.Size(100, 20)
         Me.Label80.Text = "Label80"
         Me.Label80.TabIndex = 128
         '
         'ComboBox5
         '
-        Me.ComboBox5.Location = New System.Drawing.Point(772, 553)
+        Me.ComboBox5.Location = New System.Drawing.Point(290, 206)
         Me.ComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox5.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox5.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox5.TabIndex = 129
         '
         'Label81
         '
         Me.Label81.Location = New System.Drawing.Point(10, 580)
         Me.Label81.Name = "Label81"
+        Me.Label81.Visible = False
         Me.Label81.Size = New System.Drawing.Size(100, 20)
         Me.Label81.Text = "Label81"
         Me.Label81.TabIndex = 130
@@ -3034,6 +3079,7 @@ Partial Class Form6
         '
         Me.Label82.Location = New System.Drawing.Point(116, 580)
         Me.Label82.Name = "Label82"
+        Me.Label82.Visible = False
         Me.Label82.Size = New System.Drawing.Size(100, 20)
         Me.Label82.Text = "Label82"
         Me.Label82.TabIndex = 131
@@ -3042,29 +3088,31 @@ Partial Class Form6
         '
         Me.Panel13.Location = New System.Drawing.Point(662, 1100)
         Me.Panel13.Name = "Panel13"
+        Me.Panel13.Visible = False
         Me.Panel13.Size = New System.Drawing.Size(200, 100)
         Me.Panel13.TabIndex = 132
         '
         'ComboBox6
         '
-        Me.ComboBox6.Location = New System.Drawing.Point(222, 580)
+        Me.ComboBox6.Location = New System.Drawing.Point(290, 178)
         Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox6.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox6.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox6.TabIndex = 133
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(348, 580)
+        Me.TextBox28.Location = New System.Drawing.Point(215, 178)
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox28.Size = New System.Drawing.Size(70, 20)
         Me.TextBox28.TabIndex = 134
         '
         'Label83
         '
         Me.Label83.Location = New System.Drawing.Point(474, 580)
         Me.Label83.Name = "Label83"
+        Me.Label83.Visible = False
         Me.Label83.Size = New System.Drawing.Size(100, 20)
         Me.Label83.Text = "Label83"
         Me.Label83.TabIndex = 135
@@ -3073,6 +3121,7 @@ Partial Class Form6
         '
         Me.Label92.Location = New System.Drawing.Point(580, 580)
         Me.Label92.Name = "Label92"
+        Me.Label92.Visible = False
         Me.Label92.Size = New System.Drawing.Size(100, 20)
         Me.Label92.Text = "Label92"
         Me.Label92.TabIndex = 136
@@ -3081,6 +3130,7 @@ Partial Class Form6
         '
         Me.Label212.Location = New System.Drawing.Point(868, 1100)
         Me.Label212.Name = "Label212"
+        Me.Label212.Visible = False
         Me.Label212.Size = New System.Drawing.Size(100, 20)
         Me.Label212.Text = "Label212"
         Me.Label212.TabIndex = 137
@@ -3089,6 +3139,7 @@ Partial Class Form6
         '
         Me.Label213.Location = New System.Drawing.Point(10, 1354)
         Me.Label213.Name = "Label213"
+        Me.Label213.Visible = False
         Me.Label213.Size = New System.Drawing.Size(100, 20)
         Me.Label213.Text = "Label213"
         Me.Label213.TabIndex = 138
@@ -3097,6 +3148,7 @@ Partial Class Form6
         '
         Me.Label214.Location = New System.Drawing.Point(116, 1354)
         Me.Label214.Name = "Label214"
+        Me.Label214.Visible = False
         Me.Label214.Size = New System.Drawing.Size(100, 20)
         Me.Label214.Text = "Label214"
         Me.Label214.TabIndex = 139
@@ -3105,6 +3157,7 @@ Partial Class Form6
         '
         Me.Panel12.Location = New System.Drawing.Point(222, 1354)
         Me.Panel12.Name = "Panel12"
+        Me.Panel12.Visible = False
         Me.Panel12.Size = New System.Drawing.Size(200, 100)
         Me.Panel12.TabIndex = 140
         '
@@ -3112,6 +3165,7 @@ Partial Class Form6
         '
         Me.Panel11.Location = New System.Drawing.Point(428, 1354)
         Me.Panel11.Name = "Panel11"
+        Me.Panel11.Visible = False
         Me.Panel11.Size = New System.Drawing.Size(200, 100)
         Me.Panel11.TabIndex = 141
         '
@@ -3119,6 +3173,7 @@ Partial Class Form6
         '
         Me.Label211.Location = New System.Drawing.Point(634, 1354)
         Me.Label211.Name = "Label211"
+        Me.Label211.Visible = False
         Me.Label211.Size = New System.Drawing.Size(100, 20)
         Me.Label211.Text = "Label211"
         Me.Label211.TabIndex = 142
@@ -3127,6 +3182,7 @@ Partial Class Form6
         '
         Me.Label209.Location = New System.Drawing.Point(740, 1354)
         Me.Label209.Name = "Label209"
+        Me.Label209.Visible = False
         Me.Label209.Size = New System.Drawing.Size(100, 20)
         Me.Label209.Text = "Label209"
         Me.Label209.TabIndex = 143
@@ -3153,9 +3209,9 @@ Partial Class Form6
         Me.SilinenOgrencilerDataGridView.AllowUserToAddRows = False
         Me.SilinenOgrencilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SilinenOgrencilerDataGridView.DataSource = Me.SilinenOgrencilerBindingSource
-        Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(10, 1460)
+        Me.SilinenOgrencilerDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.SilinenOgrencilerDataGridView.Name = "SilinenOgrencilerDataGridView"
-        Me.SilinenOgrencilerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.SilinenOgrencilerDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.SilinenOgrencilerDataGridView.TabIndex = 144
         '
         'DataGridViewTextBoxColumn3
@@ -3187,31 +3243,35 @@ Partial Class Form6
         Me.SilinenOgretmenlerDataGridView.AllowUserToAddRows = False
         Me.SilinenOgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SilinenOgretmenlerDataGridView.DataSource = Me.SilinenOgretmenlerBindingSource
-        Me.SilinenOgretmenlerDataGridView.Location = New System.Drawing.Point(436, 1460)
+        Me.SilinenOgretmenlerDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.SilinenOgretmenlerDataGridView.Name = "SilinenOgretmenlerDataGridView"
-        Me.SilinenOgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.SilinenOgretmenlerDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.SilinenOgretmenlerDataGridView.TabIndex = 145
         '
         'Label247
         '
-        Me.Label247.Location = New System.Drawing.Point(388, 33)
+        Me.Label247.Location = New System.Drawing.Point(765, 340)
         Me.Label247.Name = "Label247"
-        Me.Label247.Size = New System.Drawing.Size(100, 20)
+        Me.Label247.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label247.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label247.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label247.Size = New System.Drawing.Size(190, 24)
         Me.Label247.Text = "Ogrenciyi Kaydet"
         Me.Label247.TabIndex = 146
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(494, 33)
+        Me.CheckBox1.Location = New System.Drawing.Point(165, 206)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(250, 20)
+        Me.CheckBox1.Text = "Taksitli Odeme (Taksit Plani Olacak)"
         Me.CheckBox1.TabIndex = 147
         '
         'PictureBox73
         '
         Me.PictureBox73.Location = New System.Drawing.Point(862, 1460)
         Me.PictureBox73.Name = "PictureBox73"
+        Me.PictureBox73.Visible = False
         Me.PictureBox73.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox73.TabIndex = 148
         '
@@ -3219,6 +3279,7 @@ Partial Class Form6
         '
         Me.PictureBox74.Location = New System.Drawing.Point(892, 1460)
         Me.PictureBox74.Name = "PictureBox74"
+        Me.PictureBox74.Visible = False
         Me.PictureBox74.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox74.TabIndex = 149
         '
@@ -3226,6 +3287,7 @@ Partial Class Form6
         '
         Me.PictureBox75.Location = New System.Drawing.Point(922, 1460)
         Me.PictureBox75.Name = "PictureBox75"
+        Me.PictureBox75.Visible = False
         Me.PictureBox75.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox75.TabIndex = 150
         '
@@ -3233,6 +3295,7 @@ Partial Class Form6
         '
         Me.PictureBox76.Location = New System.Drawing.Point(952, 1460)
         Me.PictureBox76.Name = "PictureBox76"
+        Me.PictureBox76.Visible = False
         Me.PictureBox76.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox76.TabIndex = 151
         '
@@ -3240,6 +3303,7 @@ Partial Class Form6
         '
         Me.Label210.Location = New System.Drawing.Point(10, 1616)
         Me.Label210.Name = "Label210"
+        Me.Label210.Visible = False
         Me.Label210.Size = New System.Drawing.Size(100, 20)
         Me.Label210.Text = "Label210"
         Me.Label210.TabIndex = 152
@@ -3248,6 +3312,7 @@ Partial Class Form6
         '
         Me.PictureBox77.Location = New System.Drawing.Point(116, 1616)
         Me.PictureBox77.Name = "PictureBox77"
+        Me.PictureBox77.Visible = False
         Me.PictureBox77.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox77.TabIndex = 153
         '
@@ -3255,6 +3320,7 @@ Partial Class Form6
         '
         Me.PictureBox78.Location = New System.Drawing.Point(146, 1616)
         Me.PictureBox78.Name = "PictureBox78"
+        Me.PictureBox78.Visible = False
         Me.PictureBox78.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox78.TabIndex = 154
         '
@@ -3262,6 +3328,7 @@ Partial Class Form6
         '
         Me.PictureBox79.Location = New System.Drawing.Point(176, 1616)
         Me.PictureBox79.Name = "PictureBox79"
+        Me.PictureBox79.Visible = False
         Me.PictureBox79.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox79.TabIndex = 155
         '
@@ -3269,273 +3336,276 @@ Partial Class Form6
         '
         Me.Panel22.Location = New System.Drawing.Point(206, 1616)
         Me.Panel22.Name = "Panel22"
+        Me.Panel22.Visible = False
         Me.Panel22.Size = New System.Drawing.Size(200, 100)
         Me.Panel22.TabIndex = 156
         '
         'Label248
         '
-        Me.Label248.Location = New System.Drawing.Point(610, 33)
+        Me.Label248.Location = New System.Drawing.Point(10, 41)
         Me.Label248.Name = "Label248"
-        Me.Label248.Size = New System.Drawing.Size(100, 20)
-        Me.Label248.Text = "Label248"
+        Me.Label248.Size = New System.Drawing.Size(150, 18)
+        Me.Label248.Text = "Adi :"
         Me.Label248.TabIndex = 157
         '
         'Label267
         '
-        Me.Label267.Location = New System.Drawing.Point(716, 33)
+        Me.Label267.Location = New System.Drawing.Point(10, 69)
         Me.Label267.Name = "Label267"
-        Me.Label267.Size = New System.Drawing.Size(100, 20)
-        Me.Label267.Text = "Label267"
+        Me.Label267.Size = New System.Drawing.Size(150, 18)
+        Me.Label267.Text = "Soyadi :"
         Me.Label267.TabIndex = 158
         '
         'Label268
         '
         Me.Label268.Location = New System.Drawing.Point(412, 1616)
         Me.Label268.Name = "Label268"
+        Me.Label268.Visible = False
         Me.Label268.Size = New System.Drawing.Size(100, 20)
         Me.Label268.Text = "Label268"
         Me.Label268.TabIndex = 159
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(822, 33)
+        Me.TextBox41.Location = New System.Drawing.Point(765, 94)
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox41.Size = New System.Drawing.Size(190, 20)
         Me.TextBox41.TabIndex = 160
         '
         'Label274
         '
-        Me.Label274.Location = New System.Drawing.Point(10, 59)
+        Me.Label274.Location = New System.Drawing.Point(10, 97)
         Me.Label274.Name = "Label274"
-        Me.Label274.Size = New System.Drawing.Size(100, 20)
-        Me.Label274.Text = "Label274"
+        Me.Label274.Size = New System.Drawing.Size(150, 18)
+        Me.Label274.Text = "Sinifi :"
         Me.Label274.TabIndex = 161
         '
         'Label280
         '
-        Me.Label280.Location = New System.Drawing.Point(116, 59)
+        Me.Label280.Location = New System.Drawing.Point(10, 125)
         Me.Label280.Name = "Label280"
-        Me.Label280.Size = New System.Drawing.Size(100, 20)
-        Me.Label280.Text = "Label280"
+        Me.Label280.Size = New System.Drawing.Size(150, 18)
+        Me.Label280.Text = "Ders Hakki :"
         Me.Label280.TabIndex = 162
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(222, 59)
+        Me.TextBox42.Location = New System.Drawing.Point(765, 122)
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox42.Size = New System.Drawing.Size(190, 20)
         Me.TextBox42.TabIndex = 163
         '
         'TextBox43
         '
-        Me.TextBox43.Location = New System.Drawing.Point(348, 59)
+        Me.TextBox43.Location = New System.Drawing.Point(765, 150)
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox43.Size = New System.Drawing.Size(190, 20)
         Me.TextBox43.TabIndex = 164
         '
         'Label281
         '
-        Me.Label281.Location = New System.Drawing.Point(474, 59)
+        Me.Label281.Location = New System.Drawing.Point(10, 153)
         Me.Label281.Name = "Label281"
-        Me.Label281.Size = New System.Drawing.Size(100, 20)
-        Me.Label281.Text = "Label281"
+        Me.Label281.Size = New System.Drawing.Size(150, 18)
+        Me.Label281.Text = "Ileri Tarih Ders Siniri :"
         Me.Label281.TabIndex = 165
         '
         'Label282
         '
-        Me.Label282.Location = New System.Drawing.Point(580, 59)
+        Me.Label282.Location = New System.Drawing.Point(10, 181)
         Me.Label282.Name = "Label282"
-        Me.Label282.Size = New System.Drawing.Size(100, 20)
-        Me.Label282.Text = "Label282"
+        Me.Label282.Size = New System.Drawing.Size(150, 18)
+        Me.Label282.Text = "Dogum Tarihi :"
         Me.Label282.TabIndex = 166
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(686, 59)
+        Me.TextBox32.Location = New System.Drawing.Point(465, 10)
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox32.Size = New System.Drawing.Size(170, 20)
         Me.TextBox32.TabIndex = 167
         '
         'Label249
         '
-        Me.Label249.Location = New System.Drawing.Point(812, 59)
+        Me.Label249.Location = New System.Drawing.Point(10, 237)
         Me.Label249.Name = "Label249"
-        Me.Label249.Size = New System.Drawing.Size(100, 20)
-        Me.Label249.Text = "Label249"
+        Me.Label249.Size = New System.Drawing.Size(150, 18)
+        Me.Label249.Text = "Ogrenci Cep :"
         Me.Label249.TabIndex = 168
         '
         'Label250
         '
-        Me.Label250.Location = New System.Drawing.Point(10, 85)
+        Me.Label250.Location = New System.Drawing.Point(10, 265)
         Me.Label250.Name = "Label250"
-        Me.Label250.Size = New System.Drawing.Size(100, 20)
-        Me.Label250.Text = "Label250"
+        Me.Label250.Size = New System.Drawing.Size(150, 18)
+        Me.Label250.Text = "Veli Cep :"
         Me.Label250.TabIndex = 169
         '
         'Label251
         '
-        Me.Label251.Location = New System.Drawing.Point(116, 85)
+        Me.Label251.Location = New System.Drawing.Point(10, 293)
         Me.Label251.Name = "Label251"
-        Me.Label251.Size = New System.Drawing.Size(100, 20)
-        Me.Label251.Text = "Label251"
+        Me.Label251.Size = New System.Drawing.Size(150, 18)
+        Me.Label251.Text = "Ev Telefonu :"
         Me.Label251.TabIndex = 170
         '
         'Label252
         '
-        Me.Label252.Location = New System.Drawing.Point(222, 85)
+        Me.Label252.Location = New System.Drawing.Point(330, 13)
         Me.Label252.Name = "Label252"
-        Me.Label252.Size = New System.Drawing.Size(100, 20)
-        Me.Label252.Text = "Label252"
+        Me.Label252.Size = New System.Drawing.Size(130, 18)
+        Me.Label252.Text = "Anne Adi :"
         Me.Label252.TabIndex = 171
         '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(328, 85)
+        Me.TextBox33.Location = New System.Drawing.Point(465, 38)
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox33.Size = New System.Drawing.Size(170, 20)
         Me.TextBox33.TabIndex = 172
         '
         'TextBox34
         '
-        Me.TextBox34.Location = New System.Drawing.Point(454, 85)
+        Me.TextBox34.Location = New System.Drawing.Point(465, 66)
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox34.Size = New System.Drawing.Size(170, 20)
         Me.TextBox34.TabIndex = 173
         '
         'Label253
         '
-        Me.Label253.Location = New System.Drawing.Point(580, 85)
+        Me.Label253.Location = New System.Drawing.Point(330, 41)
         Me.Label253.Name = "Label253"
-        Me.Label253.Size = New System.Drawing.Size(100, 20)
-        Me.Label253.Text = "Label253"
+        Me.Label253.Size = New System.Drawing.Size(130, 18)
+        Me.Label253.Text = "Baba Adi :"
         Me.Label253.TabIndex = 174
         '
         'Label254
         '
-        Me.Label254.Location = New System.Drawing.Point(686, 85)
+        Me.Label254.Location = New System.Drawing.Point(330, 69)
         Me.Label254.Name = "Label254"
-        Me.Label254.Size = New System.Drawing.Size(100, 20)
-        Me.Label254.Text = "Label254"
+        Me.Label254.Size = New System.Drawing.Size(130, 18)
+        Me.Label254.Text = "Anne Meslek :"
         Me.Label254.TabIndex = 175
         '
         'Label255
         '
-        Me.Label255.Location = New System.Drawing.Point(792, 85)
+        Me.Label255.Location = New System.Drawing.Point(330, 97)
         Me.Label255.Name = "Label255"
-        Me.Label255.Size = New System.Drawing.Size(100, 20)
-        Me.Label255.Text = "Label255"
+        Me.Label255.Size = New System.Drawing.Size(130, 18)
+        Me.Label255.Text = "Baba Meslek :"
         Me.Label255.TabIndex = 176
         '
         'Label256
         '
-        Me.Label256.Location = New System.Drawing.Point(10, 111)
+        Me.Label256.Location = New System.Drawing.Point(330, 125)
         Me.Label256.Name = "Label256"
-        Me.Label256.Size = New System.Drawing.Size(100, 20)
-        Me.Label256.Text = "Label256"
+        Me.Label256.Size = New System.Drawing.Size(130, 18)
+        Me.Label256.Text = "Veli Adi :"
         Me.Label256.TabIndex = 177
         '
         'Label257
         '
-        Me.Label257.Location = New System.Drawing.Point(116, 111)
+        Me.Label257.Location = New System.Drawing.Point(330, 153)
         Me.Label257.Name = "Label257"
-        Me.Label257.Size = New System.Drawing.Size(100, 20)
-        Me.Label257.Text = "Label257"
+        Me.Label257.Size = New System.Drawing.Size(130, 18)
+        Me.Label257.Text = "Yakinlik :"
         Me.Label257.TabIndex = 178
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(222, 111)
+        Me.TextBox35.Location = New System.Drawing.Point(465, 94)
         Me.TextBox35.Name = "TextBox35"
-        Me.TextBox35.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox35.Size = New System.Drawing.Size(170, 20)
         Me.TextBox35.TabIndex = 179
         '
         'Label258
         '
-        Me.Label258.Location = New System.Drawing.Point(348, 111)
+        Me.Label258.Location = New System.Drawing.Point(650, 13)
         Me.Label258.Name = "Label258"
-        Me.Label258.Size = New System.Drawing.Size(100, 20)
-        Me.Label258.Text = "Label258"
+        Me.Label258.Size = New System.Drawing.Size(110, 18)
+        Me.Label258.Text = "Ogrenci TC :"
         Me.Label258.TabIndex = 180
         '
         'TextBox36
         '
-        Me.TextBox36.Location = New System.Drawing.Point(454, 111)
+        Me.TextBox36.Location = New System.Drawing.Point(465, 122)
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox36.Size = New System.Drawing.Size(170, 20)
         Me.TextBox36.TabIndex = 181
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(580, 111)
+        Me.TextBox37.Location = New System.Drawing.Point(465, 150)
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox37.Size = New System.Drawing.Size(170, 20)
         Me.TextBox37.TabIndex = 182
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(706, 111)
+        Me.TextBox38.Location = New System.Drawing.Point(765, 10)
         Me.TextBox38.Name = "TextBox38"
-        Me.TextBox38.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox38.Size = New System.Drawing.Size(190, 20)
         Me.TextBox38.TabIndex = 183
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(832, 111)
+        Me.TextBox39.Location = New System.Drawing.Point(765, 38)
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox39.Size = New System.Drawing.Size(190, 20)
         Me.TextBox39.TabIndex = 184
         '
         'Label259
         '
-        Me.Label259.Location = New System.Drawing.Point(10, 137)
+        Me.Label259.Location = New System.Drawing.Point(650, 41)
         Me.Label259.Name = "Label259"
-        Me.Label259.Size = New System.Drawing.Size(100, 20)
-        Me.Label259.Text = "Label259"
+        Me.Label259.Size = New System.Drawing.Size(110, 18)
+        Me.Label259.Text = "Anne TC :"
         Me.Label259.TabIndex = 185
         '
         'TextBox40
         '
-        Me.TextBox40.Location = New System.Drawing.Point(116, 137)
+        Me.TextBox40.Location = New System.Drawing.Point(765, 66)
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox40.Size = New System.Drawing.Size(190, 20)
         Me.TextBox40.TabIndex = 186
         '
         'Label260
         '
-        Me.Label260.Location = New System.Drawing.Point(242, 137)
+        Me.Label260.Location = New System.Drawing.Point(650, 69)
         Me.Label260.Name = "Label260"
-        Me.Label260.Size = New System.Drawing.Size(100, 20)
-        Me.Label260.Text = "Label260"
+        Me.Label260.Size = New System.Drawing.Size(110, 18)
+        Me.Label260.Text = "Baba TC :"
         Me.Label260.TabIndex = 187
         '
         'Label261
         '
-        Me.Label261.Location = New System.Drawing.Point(348, 137)
+        Me.Label261.Location = New System.Drawing.Point(650, 97)
         Me.Label261.Name = "Label261"
-        Me.Label261.Size = New System.Drawing.Size(100, 20)
-        Me.Label261.Text = "Label261"
+        Me.Label261.Size = New System.Drawing.Size(110, 18)
+        Me.Label261.Text = "Veli TC :"
         Me.Label261.TabIndex = 188
         '
         'Label262
         '
-        Me.Label262.Location = New System.Drawing.Point(454, 137)
+        Me.Label262.Location = New System.Drawing.Point(650, 125)
         Me.Label262.Name = "Label262"
-        Me.Label262.Size = New System.Drawing.Size(100, 20)
-        Me.Label262.Text = "Label262"
+        Me.Label262.Size = New System.Drawing.Size(110, 18)
+        Me.Label262.Text = "E-Posta :"
         Me.Label262.TabIndex = 189
         '
         'Label263
         '
-        Me.Label263.Location = New System.Drawing.Point(560, 137)
+        Me.Label263.Location = New System.Drawing.Point(650, 153)
         Me.Label263.Name = "Label263"
-        Me.Label263.Size = New System.Drawing.Size(100, 20)
-        Me.Label263.Text = "Label263"
+        Me.Label263.Size = New System.Drawing.Size(110, 18)
+        Me.Label263.Text = "Adres :"
         Me.Label263.TabIndex = 190
         '
         'Label264
         '
         Me.Label264.Location = New System.Drawing.Point(666, 137)
         Me.Label264.Name = "Label264"
+        Me.Label264.Visible = False
         Me.Label264.Size = New System.Drawing.Size(100, 20)
         Me.Label264.Text = "Label264"
         Me.Label264.TabIndex = 191
@@ -3544,6 +3614,7 @@ Partial Class Form6
         '
         Me.Label265.Location = New System.Drawing.Point(772, 137)
         Me.Label265.Name = "Label265"
+        Me.Label265.Visible = False
         Me.Label265.Size = New System.Drawing.Size(100, 20)
         Me.Label265.Text = "Label265"
         Me.Label265.TabIndex = 192
@@ -3552,6 +3623,7 @@ Partial Class Form6
         '
         Me.Label266.Location = New System.Drawing.Point(10, 163)
         Me.Label266.Name = "Label266"
+        Me.Label266.Visible = False
         Me.Label266.Size = New System.Drawing.Size(100, 20)
         Me.Label266.Text = "Label266"
         Me.Label266.TabIndex = 193
@@ -3578,7 +3650,7 @@ Partial Class Form6
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Yeni Kayit"
         Me.Basligimiz.TabIndex = 195
         '
         'Baslik_Orta
@@ -3608,9 +3680,10 @@ Partial Class Form6
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView3Column1, Me.DataGridView3Column2})
-        Me.DataGridView3.Location = New System.Drawing.Point(10, 607)
+        Me.DataGridView3.Location = New System.Drawing.Point(10, 258)
         Me.DataGridView3.Name = "DataGridView3"
-        Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView3.RowHeadersVisible = False
+        Me.DataGridView3.Size = New System.Drawing.Size(200, 108)
         Me.DataGridView3.TabIndex = 199
         '
         'DataGridView4
@@ -3618,9 +3691,10 @@ Partial Class Form6
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView4Column1, Me.DataGridView4Column2})
-        Me.DataGridView4.Location = New System.Drawing.Point(436, 607)
+        Me.DataGridView4.Location = New System.Drawing.Point(220, 258)
         Me.DataGridView4.Name = "DataGridView4"
-        Me.DataGridView4.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView4.RowHeadersVisible = False
+        Me.DataGridView4.Size = New System.Drawing.Size(200, 108)
         Me.DataGridView4.TabIndex = 200
         '
         'IslemGecmisiOgretmenYeniTableAdapter
@@ -3637,64 +3711,72 @@ Partial Class Form6
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(862, 607)
+        Me.Label9.Location = New System.Drawing.Point(540, 14)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(100, 20)
-        Me.Label9.Text = "Label9"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label9.Size = New System.Drawing.Size(55, 18)
+        Me.Label9.Text = "Pazartesi"
         Me.Label9.TabIndex = 202
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(10, 763)
+        Me.Label10.Location = New System.Drawing.Point(595, 14)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 20)
-        Me.Label10.Text = "Label10"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label10.Size = New System.Drawing.Size(55, 18)
+        Me.Label10.Text = "Sali"
         Me.Label10.TabIndex = 203
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(116, 763)
+        Me.Label11.Location = New System.Drawing.Point(650, 14)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label11.Size = New System.Drawing.Size(55, 18)
+        Me.Label11.Text = "Carsamba"
         Me.Label11.TabIndex = 204
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(222, 763)
+        Me.Label12.Location = New System.Drawing.Point(705, 14)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(100, 20)
-        Me.Label12.Text = "Label12"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label12.Size = New System.Drawing.Size(55, 18)
+        Me.Label12.Text = "Persembe"
         Me.Label12.TabIndex = 205
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(328, 763)
+        Me.Label13.Location = New System.Drawing.Point(760, 14)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(100, 20)
-        Me.Label13.Text = "Label13"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label13.Size = New System.Drawing.Size(55, 18)
+        Me.Label13.Text = "Cuma"
         Me.Label13.TabIndex = 206
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(434, 763)
+        Me.Label14.Location = New System.Drawing.Point(815, 14)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(100, 20)
-        Me.Label14.Text = "Label14"
+        Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label14.Size = New System.Drawing.Size(55, 18)
+        Me.Label14.Text = "Cumartesi"
         Me.Label14.TabIndex = 207
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(540, 763)
+        Me.Label15.Location = New System.Drawing.Point(870, 14)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(100, 20)
-        Me.Label15.Text = "Label15"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label15.Size = New System.Drawing.Size(55, 18)
+        Me.Label15.Text = "Pazar"
         Me.Label15.TabIndex = 208
         '
         'Label155
         '
         Me.Label155.Location = New System.Drawing.Point(116, 163)
         Me.Label155.Name = "Label155"
+        Me.Label155.Visible = False
         Me.Label155.Size = New System.Drawing.Size(100, 20)
         Me.Label155.Text = "Label155"
         Me.Label155.TabIndex = 209
@@ -3703,6 +3785,7 @@ Partial Class Form6
         '
         Me.Label156.Location = New System.Drawing.Point(222, 163)
         Me.Label156.Name = "Label156"
+        Me.Label156.Visible = False
         Me.Label156.Size = New System.Drawing.Size(100, 20)
         Me.Label156.Text = "Label156"
         Me.Label156.TabIndex = 210
@@ -3711,6 +3794,7 @@ Partial Class Form6
         '
         Me.Label157.Location = New System.Drawing.Point(328, 163)
         Me.Label157.Name = "Label157"
+        Me.Label157.Visible = False
         Me.Label157.Size = New System.Drawing.Size(100, 20)
         Me.Label157.Text = "Label157"
         Me.Label157.TabIndex = 211
@@ -3719,6 +3803,7 @@ Partial Class Form6
         '
         Me.Label158.Location = New System.Drawing.Point(434, 163)
         Me.Label158.Name = "Label158"
+        Me.Label158.Visible = False
         Me.Label158.Size = New System.Drawing.Size(100, 20)
         Me.Label158.Text = "Label158"
         Me.Label158.TabIndex = 212
@@ -3727,6 +3812,7 @@ Partial Class Form6
         '
         Me.Label159.Location = New System.Drawing.Point(540, 163)
         Me.Label159.Name = "Label159"
+        Me.Label159.Visible = False
         Me.Label159.Size = New System.Drawing.Size(100, 20)
         Me.Label159.Text = "Label159"
         Me.Label159.TabIndex = 213
@@ -3735,6 +3821,7 @@ Partial Class Form6
         '
         Me.Label160.Location = New System.Drawing.Point(646, 163)
         Me.Label160.Name = "Label160"
+        Me.Label160.Visible = False
         Me.Label160.Size = New System.Drawing.Size(100, 20)
         Me.Label160.Text = "Label160"
         Me.Label160.TabIndex = 214
@@ -3743,6 +3830,7 @@ Partial Class Form6
         '
         Me.Label161.Location = New System.Drawing.Point(752, 163)
         Me.Label161.Name = "Label161"
+        Me.Label161.Visible = False
         Me.Label161.Size = New System.Drawing.Size(100, 20)
         Me.Label161.Text = "Label161"
         Me.Label161.TabIndex = 215
@@ -3751,6 +3839,7 @@ Partial Class Form6
         '
         Me.Label163.Location = New System.Drawing.Point(858, 163)
         Me.Label163.Name = "Label163"
+        Me.Label163.Visible = False
         Me.Label163.Size = New System.Drawing.Size(100, 20)
         Me.Label163.Text = "Label163"
         Me.Label163.TabIndex = 216
@@ -3759,6 +3848,7 @@ Partial Class Form6
         '
         Me.Label164.Location = New System.Drawing.Point(10, 189)
         Me.Label164.Name = "Label164"
+        Me.Label164.Visible = False
         Me.Label164.Size = New System.Drawing.Size(100, 20)
         Me.Label164.Text = "Label164"
         Me.Label164.TabIndex = 217
@@ -3767,6 +3857,7 @@ Partial Class Form6
         '
         Me.Label165.Location = New System.Drawing.Point(116, 189)
         Me.Label165.Name = "Label165"
+        Me.Label165.Visible = False
         Me.Label165.Size = New System.Drawing.Size(100, 20)
         Me.Label165.Text = "Label165"
         Me.Label165.TabIndex = 218
@@ -3775,6 +3866,7 @@ Partial Class Form6
         '
         Me.Label166.Location = New System.Drawing.Point(222, 189)
         Me.Label166.Name = "Label166"
+        Me.Label166.Visible = False
         Me.Label166.Size = New System.Drawing.Size(100, 20)
         Me.Label166.Text = "Label166"
         Me.Label166.TabIndex = 219
@@ -3783,6 +3875,7 @@ Partial Class Form6
         '
         Me.Label167.Location = New System.Drawing.Point(328, 189)
         Me.Label167.Name = "Label167"
+        Me.Label167.Visible = False
         Me.Label167.Size = New System.Drawing.Size(100, 20)
         Me.Label167.Text = "Label167"
         Me.Label167.TabIndex = 220
@@ -3791,6 +3884,7 @@ Partial Class Form6
         '
         Me.Label168.Location = New System.Drawing.Point(434, 189)
         Me.Label168.Name = "Label168"
+        Me.Label168.Visible = False
         Me.Label168.Size = New System.Drawing.Size(100, 20)
         Me.Label168.Text = "Label168"
         Me.Label168.TabIndex = 221
@@ -3799,6 +3893,7 @@ Partial Class Form6
         '
         Me.Label169.Location = New System.Drawing.Point(540, 189)
         Me.Label169.Name = "Label169"
+        Me.Label169.Visible = False
         Me.Label169.Size = New System.Drawing.Size(100, 20)
         Me.Label169.Text = "Label169"
         Me.Label169.TabIndex = 222
@@ -3807,6 +3902,7 @@ Partial Class Form6
         '
         Me.Label170.Location = New System.Drawing.Point(646, 189)
         Me.Label170.Name = "Label170"
+        Me.Label170.Visible = False
         Me.Label170.Size = New System.Drawing.Size(100, 20)
         Me.Label170.Text = "Label170"
         Me.Label170.TabIndex = 223
@@ -3815,6 +3911,7 @@ Partial Class Form6
         '
         Me.Label171.Location = New System.Drawing.Point(752, 189)
         Me.Label171.Name = "Label171"
+        Me.Label171.Visible = False
         Me.Label171.Size = New System.Drawing.Size(100, 20)
         Me.Label171.Text = "Label171"
         Me.Label171.TabIndex = 224
@@ -3823,6 +3920,7 @@ Partial Class Form6
         '
         Me.Label172.Location = New System.Drawing.Point(858, 189)
         Me.Label172.Name = "Label172"
+        Me.Label172.Visible = False
         Me.Label172.Size = New System.Drawing.Size(100, 20)
         Me.Label172.Text = "Label172"
         Me.Label172.TabIndex = 225
@@ -3831,6 +3929,7 @@ Partial Class Form6
         '
         Me.Label173.Location = New System.Drawing.Point(10, 215)
         Me.Label173.Name = "Label173"
+        Me.Label173.Visible = False
         Me.Label173.Size = New System.Drawing.Size(100, 20)
         Me.Label173.Text = "Label173"
         Me.Label173.TabIndex = 226
@@ -3839,6 +3938,7 @@ Partial Class Form6
         '
         Me.Label174.Location = New System.Drawing.Point(116, 215)
         Me.Label174.Name = "Label174"
+        Me.Label174.Visible = False
         Me.Label174.Size = New System.Drawing.Size(100, 20)
         Me.Label174.Text = "Label174"
         Me.Label174.TabIndex = 227
@@ -3847,6 +3947,7 @@ Partial Class Form6
         '
         Me.Label175.Location = New System.Drawing.Point(222, 215)
         Me.Label175.Name = "Label175"
+        Me.Label175.Visible = False
         Me.Label175.Size = New System.Drawing.Size(100, 20)
         Me.Label175.Text = "Label175"
         Me.Label175.TabIndex = 228
@@ -3855,6 +3956,7 @@ Partial Class Form6
         '
         Me.Label176.Location = New System.Drawing.Point(328, 215)
         Me.Label176.Name = "Label176"
+        Me.Label176.Visible = False
         Me.Label176.Size = New System.Drawing.Size(100, 20)
         Me.Label176.Text = "Label176"
         Me.Label176.TabIndex = 229
@@ -3863,6 +3965,7 @@ Partial Class Form6
         '
         Me.Label177.Location = New System.Drawing.Point(434, 215)
         Me.Label177.Name = "Label177"
+        Me.Label177.Visible = False
         Me.Label177.Size = New System.Drawing.Size(100, 20)
         Me.Label177.Text = "Label177"
         Me.Label177.TabIndex = 230
@@ -3871,6 +3974,7 @@ Partial Class Form6
         '
         Me.Label178.Location = New System.Drawing.Point(540, 215)
         Me.Label178.Name = "Label178"
+        Me.Label178.Visible = False
         Me.Label178.Size = New System.Drawing.Size(100, 20)
         Me.Label178.Text = "Label178"
         Me.Label178.TabIndex = 231
@@ -3879,6 +3983,7 @@ Partial Class Form6
         '
         Me.Label179.Location = New System.Drawing.Point(646, 215)
         Me.Label179.Name = "Label179"
+        Me.Label179.Visible = False
         Me.Label179.Size = New System.Drawing.Size(100, 20)
         Me.Label179.Text = "Label179"
         Me.Label179.TabIndex = 232
@@ -3887,6 +3992,7 @@ Partial Class Form6
         '
         Me.Label180.Location = New System.Drawing.Point(752, 215)
         Me.Label180.Name = "Label180"
+        Me.Label180.Visible = False
         Me.Label180.Size = New System.Drawing.Size(100, 20)
         Me.Label180.Text = "Label180"
         Me.Label180.TabIndex = 233
@@ -3895,6 +4001,7 @@ Partial Class Form6
         '
         Me.Label181.Location = New System.Drawing.Point(858, 215)
         Me.Label181.Name = "Label181"
+        Me.Label181.Visible = False
         Me.Label181.Size = New System.Drawing.Size(100, 20)
         Me.Label181.Text = "Label181"
         Me.Label181.TabIndex = 234
@@ -3903,6 +4010,7 @@ Partial Class Form6
         '
         Me.Label182.Location = New System.Drawing.Point(10, 241)
         Me.Label182.Name = "Label182"
+        Me.Label182.Visible = False
         Me.Label182.Size = New System.Drawing.Size(100, 20)
         Me.Label182.Text = "Label182"
         Me.Label182.TabIndex = 235
@@ -3911,6 +4019,7 @@ Partial Class Form6
         '
         Me.Label184.Location = New System.Drawing.Point(116, 241)
         Me.Label184.Name = "Label184"
+        Me.Label184.Visible = False
         Me.Label184.Size = New System.Drawing.Size(100, 20)
         Me.Label184.Text = "Label184"
         Me.Label184.TabIndex = 236
@@ -3919,6 +4028,7 @@ Partial Class Form6
         '
         Me.Label185.Location = New System.Drawing.Point(222, 241)
         Me.Label185.Name = "Label185"
+        Me.Label185.Visible = False
         Me.Label185.Size = New System.Drawing.Size(100, 20)
         Me.Label185.Text = "Label185"
         Me.Label185.TabIndex = 237
@@ -3927,6 +4037,7 @@ Partial Class Form6
         '
         Me.Label186.Location = New System.Drawing.Point(328, 241)
         Me.Label186.Name = "Label186"
+        Me.Label186.Visible = False
         Me.Label186.Size = New System.Drawing.Size(100, 20)
         Me.Label186.Text = "Label186"
         Me.Label186.TabIndex = 238
@@ -3935,6 +4046,7 @@ Partial Class Form6
         '
         Me.Label187.Location = New System.Drawing.Point(434, 241)
         Me.Label187.Name = "Label187"
+        Me.Label187.Visible = False
         Me.Label187.Size = New System.Drawing.Size(100, 20)
         Me.Label187.Text = "Label187"
         Me.Label187.TabIndex = 239
@@ -3943,6 +4055,7 @@ Partial Class Form6
         '
         Me.Label188.Location = New System.Drawing.Point(540, 241)
         Me.Label188.Name = "Label188"
+        Me.Label188.Visible = False
         Me.Label188.Size = New System.Drawing.Size(100, 20)
         Me.Label188.Text = "Label188"
         Me.Label188.TabIndex = 240
@@ -3951,6 +4064,7 @@ Partial Class Form6
         '
         Me.Label189.Location = New System.Drawing.Point(646, 241)
         Me.Label189.Name = "Label189"
+        Me.Label189.Visible = False
         Me.Label189.Size = New System.Drawing.Size(100, 20)
         Me.Label189.Text = "Label189"
         Me.Label189.TabIndex = 241
@@ -3959,6 +4073,7 @@ Partial Class Form6
         '
         Me.Label190.Location = New System.Drawing.Point(752, 241)
         Me.Label190.Name = "Label190"
+        Me.Label190.Visible = False
         Me.Label190.Size = New System.Drawing.Size(100, 20)
         Me.Label190.Text = "Label190"
         Me.Label190.TabIndex = 242
@@ -3967,6 +4082,7 @@ Partial Class Form6
         '
         Me.Label191.Location = New System.Drawing.Point(858, 241)
         Me.Label191.Name = "Label191"
+        Me.Label191.Visible = False
         Me.Label191.Size = New System.Drawing.Size(100, 20)
         Me.Label191.Text = "Label191"
         Me.Label191.TabIndex = 243
@@ -3975,6 +4091,7 @@ Partial Class Form6
         '
         Me.Label192.Location = New System.Drawing.Point(10, 267)
         Me.Label192.Name = "Label192"
+        Me.Label192.Visible = False
         Me.Label192.Size = New System.Drawing.Size(100, 20)
         Me.Label192.Text = "Label192"
         Me.Label192.TabIndex = 244
@@ -3983,6 +4100,7 @@ Partial Class Form6
         '
         Me.Label193.Location = New System.Drawing.Point(116, 267)
         Me.Label193.Name = "Label193"
+        Me.Label193.Visible = False
         Me.Label193.Size = New System.Drawing.Size(100, 20)
         Me.Label193.Text = "Label193"
         Me.Label193.TabIndex = 245
@@ -3991,6 +4109,7 @@ Partial Class Form6
         '
         Me.Label194.Location = New System.Drawing.Point(222, 267)
         Me.Label194.Name = "Label194"
+        Me.Label194.Visible = False
         Me.Label194.Size = New System.Drawing.Size(100, 20)
         Me.Label194.Text = "Label194"
         Me.Label194.TabIndex = 246
@@ -3999,6 +4118,7 @@ Partial Class Form6
         '
         Me.Label195.Location = New System.Drawing.Point(328, 267)
         Me.Label195.Name = "Label195"
+        Me.Label195.Visible = False
         Me.Label195.Size = New System.Drawing.Size(100, 20)
         Me.Label195.Text = "Label195"
         Me.Label195.TabIndex = 247
@@ -4007,6 +4127,7 @@ Partial Class Form6
         '
         Me.Label196.Location = New System.Drawing.Point(434, 267)
         Me.Label196.Name = "Label196"
+        Me.Label196.Visible = False
         Me.Label196.Size = New System.Drawing.Size(100, 20)
         Me.Label196.Text = "Label196"
         Me.Label196.TabIndex = 248
@@ -4015,6 +4136,7 @@ Partial Class Form6
         '
         Me.Label197.Location = New System.Drawing.Point(540, 267)
         Me.Label197.Name = "Label197"
+        Me.Label197.Visible = False
         Me.Label197.Size = New System.Drawing.Size(100, 20)
         Me.Label197.Text = "Label197"
         Me.Label197.TabIndex = 249
@@ -4023,6 +4145,7 @@ Partial Class Form6
         '
         Me.Label198.Location = New System.Drawing.Point(646, 267)
         Me.Label198.Name = "Label198"
+        Me.Label198.Visible = False
         Me.Label198.Size = New System.Drawing.Size(100, 20)
         Me.Label198.Text = "Label198"
         Me.Label198.TabIndex = 250
@@ -4031,6 +4154,7 @@ Partial Class Form6
         '
         Me.Label199.Location = New System.Drawing.Point(752, 267)
         Me.Label199.Name = "Label199"
+        Me.Label199.Visible = False
         Me.Label199.Size = New System.Drawing.Size(100, 20)
         Me.Label199.Text = "Label199"
         Me.Label199.TabIndex = 251
@@ -4039,6 +4163,7 @@ Partial Class Form6
         '
         Me.Label200.Location = New System.Drawing.Point(858, 267)
         Me.Label200.Name = "Label200"
+        Me.Label200.Visible = False
         Me.Label200.Size = New System.Drawing.Size(100, 20)
         Me.Label200.Text = "Label200"
         Me.Label200.TabIndex = 252
@@ -4047,6 +4172,7 @@ Partial Class Form6
         '
         Me.Label201.Location = New System.Drawing.Point(10, 293)
         Me.Label201.Name = "Label201"
+        Me.Label201.Visible = False
         Me.Label201.Size = New System.Drawing.Size(100, 20)
         Me.Label201.Text = "Label201"
         Me.Label201.TabIndex = 253
@@ -4055,6 +4181,7 @@ Partial Class Form6
         '
         Me.Label202.Location = New System.Drawing.Point(116, 293)
         Me.Label202.Name = "Label202"
+        Me.Label202.Visible = False
         Me.Label202.Size = New System.Drawing.Size(100, 20)
         Me.Label202.Text = "Label202"
         Me.Label202.TabIndex = 254
@@ -4063,56 +4190,75 @@ Partial Class Form6
         '
         Me.Label203.Location = New System.Drawing.Point(222, 293)
         Me.Label203.Name = "Label203"
+        Me.Label203.Visible = False
         Me.Label203.Size = New System.Drawing.Size(100, 20)
         Me.Label203.Text = "Label203"
         Me.Label203.TabIndex = 255
         '
         'Label227
         '
-        Me.Label227.Location = New System.Drawing.Point(646, 763)
+        Me.Label227.Location = New System.Drawing.Point(10, 374)
         Me.Label227.Name = "Label227"
-        Me.Label227.Size = New System.Drawing.Size(100, 20)
-        Me.Label227.Text = "Label227"
+        Me.Label227.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label227.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label227.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label227.Size = New System.Drawing.Size(200, 24)
+        Me.Label227.Text = "Ogretmeni Kaydet"
         Me.Label227.TabIndex = 256
         '
         'Label228
         '
-        Me.Label228.Location = New System.Drawing.Point(752, 763)
+        Me.Label228.Location = New System.Drawing.Point(220, 374)
         Me.Label228.Name = "Label228"
-        Me.Label228.Size = New System.Drawing.Size(100, 20)
-        Me.Label228.Text = "Label228"
+        Me.Label228.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label228.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label228.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label228.Size = New System.Drawing.Size(200, 24)
+        Me.Label228.Text = "Temizle"
         Me.Label228.TabIndex = 257
         '
         'Label229
         '
-        Me.Label229.Location = New System.Drawing.Point(858, 763)
+        Me.Label229.Location = New System.Drawing.Point(540, 374)
         Me.Label229.Name = "Label229"
-        Me.Label229.Size = New System.Drawing.Size(100, 20)
-        Me.Label229.Text = "Label229"
+        Me.Label229.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label229.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label229.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label229.Size = New System.Drawing.Size(120, 24)
+        Me.Label229.Text = "Tumu Dolu"
         Me.Label229.TabIndex = 258
         '
         'Label230
         '
-        Me.Label230.Location = New System.Drawing.Point(10, 789)
+        Me.Label230.Location = New System.Drawing.Point(670, 374)
         Me.Label230.Name = "Label230"
-        Me.Label230.Size = New System.Drawing.Size(100, 20)
-        Me.Label230.Text = "Label230"
+        Me.Label230.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label230.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label230.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label230.Size = New System.Drawing.Size(120, 24)
+        Me.Label230.Text = "Tumu Bos"
         Me.Label230.TabIndex = 259
         '
         'Label231
         '
-        Me.Label231.Location = New System.Drawing.Point(518, 1616)
+        Me.Label231.Location = New System.Drawing.Point(540, 480)
         Me.Label231.Name = "Label231"
-        Me.Label231.Size = New System.Drawing.Size(100, 20)
-        Me.Label231.Text = "Label231"
+        Me.Label231.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label231.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label231.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label231.Size = New System.Drawing.Size(190, 24)
+        Me.Label231.Text = "Haftalik Plani Kaydet"
         Me.Label231.TabIndex = 260
         '
         'Label232
         '
-        Me.Label232.Location = New System.Drawing.Point(624, 1616)
+        Me.Label232.Location = New System.Drawing.Point(740, 480)
         Me.Label232.Name = "Label232"
-        Me.Label232.Size = New System.Drawing.Size(100, 20)
-        Me.Label232.Text = "Label232"
+        Me.Label232.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label232.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label232.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label232.Size = New System.Drawing.Size(190, 24)
+        Me.Label232.Text = "Kayitli Haftalik Planlar"
         Me.Label232.TabIndex = 261
         '
         'Soru
@@ -4181,36 +4327,43 @@ Partial Class Form6
         '
         Me.Pazartesi.HeaderText = "Pazartesi"
         Me.Pazartesi.Name = "Pazartesi"
+        Me.Pazartesi.Width = 55
         '
         'Sali
         '
         Me.Sali.HeaderText = "Sali"
         Me.Sali.Name = "Sali"
+        Me.Sali.Width = 55
         '
         'Carsamba
         '
         Me.Carsamba.HeaderText = "Carsamba"
         Me.Carsamba.Name = "Carsamba"
+        Me.Carsamba.Width = 55
         '
         'Persembe
         '
         Me.Persembe.HeaderText = "Persembe"
         Me.Persembe.Name = "Persembe"
+        Me.Persembe.Width = 55
         '
         'Cuma
         '
         Me.Cuma.HeaderText = "Cuma"
         Me.Cuma.Name = "Cuma"
+        Me.Cuma.Width = 55
         '
         'Cumartesi
         '
         Me.Cumartesi.HeaderText = "Cumartesi"
         Me.Cumartesi.Name = "Cumartesi"
+        Me.Cumartesi.Width = 55
         '
         'Pazar
         '
         Me.Pazar.HeaderText = "Pazar"
         Me.Pazar.Name = "Pazar"
+        Me.Pazar.Width = 55
         '
         'DataGridViewTextBoxColumn10
         '
@@ -5777,29 +5930,33 @@ Partial Class Form6
         '
         'DataGridView3Column1
         '
-        Me.DataGridView3Column1.HeaderText = "DataGridView3Column1"
+        Me.DataGridView3Column1.HeaderText = ""
         Me.DataGridView3Column1.Name = "DataGridView3Column1"
+        Me.DataGridView3Column1.Width = 30
         '
         'DataGridView3Column2
         '
-        Me.DataGridView3Column2.HeaderText = "DataGridView3Column2"
+        Me.DataGridView3Column2.HeaderText = "Brans"
         Me.DataGridView3Column2.Name = "DataGridView3Column2"
+        Me.DataGridView3Column2.Width = 140
         '
         'DataGridView4Column1
         '
-        Me.DataGridView4Column1.HeaderText = "DataGridView4Column1"
+        Me.DataGridView4Column1.HeaderText = ""
         Me.DataGridView4Column1.Name = "DataGridView4Column1"
+        Me.DataGridView4Column1.Width = 30
         '
         'DataGridView4Column2
         '
-        Me.DataGridView4Column2.HeaderText = "DataGridView4Column2"
+        Me.DataGridView4Column2.HeaderText = "Brans"
         Me.DataGridView4Column2.Name = "DataGridView4Column2"
+        Me.DataGridView4Column2.Width = 140
         '
         'Form6
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoScroll = True
+        Me.AutoScroll = False
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
         Me.Controls.Add(Me.Zaman)

@@ -218,10 +218,9 @@ Partial Class Form91
         Me.TaksitPlanlariDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TaksitPlanlariDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28})
         Me.TaksitPlanlariDataGridView.DataSource = Me.TaksitPlanlariBindingSource
-        Me.TaksitPlanlariDataGridView.Location = New System.Drawing.Point(10, 40)
+        Me.TaksitPlanlariDataGridView.Location = New System.Drawing.Point(970, 610)
         Me.TaksitPlanlariDataGridView.Name = "TaksitPlanlariDataGridView"
-        Me.TaksitPlanlariDataGridView.Visible = False
-        Me.TaksitPlanlariDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.TaksitPlanlariDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.TaksitPlanlariDataGridView.TabIndex = 0
         '
         'DataGridViewTextBoxColumn20
@@ -283,10 +282,9 @@ Partial Class Form91
         Me.MuhMakbuzTakipDataGridView.AllowUserToAddRows = False
         Me.MuhMakbuzTakipDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhMakbuzTakipDataGridView.DataSource = Me.MuhMakbuzTakipBindingSource
-        Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(10, 196)
+        Me.MuhMakbuzTakipDataGridView.Location = New System.Drawing.Point(970, 610)
         Me.MuhMakbuzTakipDataGridView.Name = "MuhMakbuzTakipDataGridView"
-        Me.MuhMakbuzTakipDataGridView.Visible = False
-        Me.MuhMakbuzTakipDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhMakbuzTakipDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.MuhMakbuzTakipDataGridView.TabIndex = 3
         '
         'DataGridViewTextBoxColumn29
@@ -298,19 +296,17 @@ Partial Class Form91
         'OgretmenTextBox
         '
         Me.OgretmenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogretmen", True))
-        Me.OgretmenTextBox.Location = New System.Drawing.Point(436, 196)
+        Me.OgretmenTextBox.Location = New System.Drawing.Point(970, 610)
         Me.OgretmenTextBox.Name = "OgretmenTextBox"
-        Me.OgretmenTextBox.Visible = False
-        Me.OgretmenTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.OgretmenTextBox.Size = New System.Drawing.Size(22, 23)
         Me.OgretmenTextBox.TabIndex = 4
         '
         'OgrenciTextBox
         '
         Me.OgrenciTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MuhMakbuzTakipBindingSource, "Ogrenci", True))
-        Me.OgrenciTextBox.Location = New System.Drawing.Point(562, 196)
+        Me.OgrenciTextBox.Location = New System.Drawing.Point(970, 610)
         Me.OgrenciTextBox.Name = "OgrenciTextBox"
-        Me.OgrenciTextBox.Visible = False
-        Me.OgrenciTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.OgrenciTextBox.Size = New System.Drawing.Size(22, 23)
         Me.OgrenciTextBox.TabIndex = 5
         '
         'Column1
@@ -423,10 +419,9 @@ Partial Class Form91
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
-        Me.BilgilerDataGridView.Location = New System.Drawing.Point(10, 378)
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(970, 610)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
-        Me.BilgilerDataGridView.Visible = False
-        Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.BilgilerDataGridView.Size = New System.Drawing.Size(22, 23)
         Me.BilgilerDataGridView.TabIndex = 14
         '
         'DataGridViewTextBoxColumn31
@@ -1165,7 +1160,7 @@ Partial Class Form91
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoScroll = True
+        Me.AutoScroll = False
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 640)
         Me.Controls.Add(Me.Label49)
