@@ -1313,7 +1313,6 @@ Partial Class Form1
         '
         'DataGridView
         '
-        Me.DataGridView.AllowUserToAddRows = False
         Me.DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
         Me.DataGridView.Location = New System.Drawing.Point(10, 1118)
@@ -1396,7 +1395,6 @@ Partial Class Form1
         '
         'DerslerDataGridView
         '
-        Me.DerslerDataGridView.AllowUserToAddRows = False
         Me.DerslerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DerslerDataGridView.DataSource = Me.DerslerBindingSource
         Me.DerslerDataGridView.Location = New System.Drawing.Point(10, 1430)
@@ -1452,7 +1450,6 @@ Partial Class Form1
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14})
         Me.DataGridView1.Location = New System.Drawing.Point(222, 1586)

@@ -77,9 +77,9 @@ Public Class Form81
 
         Dim MyHTTP As Object
         MyHTTP = CreateObject("MSXML2.ServerXMLHTTP")
-        MyHTTP.Open("POST", "https://api.vatansms.net/api/v1/report/single", False)
+        MyHTTP.Open("POST", My.Settings.SmsSaglayiciAdresi & "/api/v1/report/detail", False)
         MyHTTP.setRequestHeader("Content-Type", "application/json")
-        MyHTTP.send("{""api_id"":""" & kadi & """,""api_key"":""" & sifre & """,""report_id"":" & Trim(TextBox1.Text) & "}")
+        MyHTTP.send("{""api_id"":""" & kadi & """,""api_key"":""" & sifre & """,""id"":" & Trim(TextBox1.Text) & "}")
         Dim gelencevab As String = MyHTTP.ResponseText
 
         ListBox1.Items.Clear()
@@ -98,7 +98,7 @@ Public Class Form81
         Label12.ForeColor = Color.Green
         ' Each numbered record of the report comes as one {...} group; each is listed on its own line.
         For Each Parca As String In gelencevab.Split(New String() {"},{", "[{", "}]"}, StringSplitOptions.RemoveEmptyEntries)
-            If Parca.IndexOf("phone") >= 0 Then
+            If Parca.IndexOf("""phone"":") >= 0 Then
                 ListBox1.Items.Add(Replace(Replace(Parca, """", ""), ",", "   "))
             End If
         Next
