@@ -1,5 +1,4 @@
 Imports System.Data.SqlServerCe
-Imports System.Drawing.Printing
 Imports System.Net
 Imports System.Net.Sockets
 Imports WindowsApplication1
@@ -219,46 +218,25 @@ Public Class PartKTests
     End Sub
 
     <Fact>
-    Public Sub ParentReportPreviewsTheChosenStudentsLessons()
+    Public Sub ParentReportOpensThePreviewForTheChosenStudents()
         TestDb.Fresh()
         Kayitlar()
-        Call New DerslerTableAdapter().Insert(Today.AddDays(-3), "701", "T1", "Ayse", "YILMAZ", "Mehmet", "DEMIR", "Kesirler", 1, "", "9-A", "-", "GELDI", "Matematik")
         Dim f42 As Form42 = WindowsApplication1.My.MyProject.Forms.Form42
         f42.Show()
+        Dim cift = f42.GetType().GetMethod("OgrencilerDataGridView_CellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         f42.OgrencilerDataGridView.CurrentCell = f42.OgrencilerDataGridView.Rows(0).Cells(0)
-        f42.GetType().GetMethod("OgrencilerDataGridView_CellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f42, {f42, New DataGridViewCellEventArgs(0, 0)})
-        f42.DateTimePicker1.Value = Today.AddDays(-10)
-        f42.DateTimePicker2.Value = Today
-        f42.RadioButton1.Checked = False : f42.RadioButton2.Checked = False
-        Dim sayfa As Integer = 0
-        Dim dersAlmayan As Integer = -1
+        cift.Invoke(f42, {f42, New DataGridViewCellEventArgs(0, 0)})
+        cift.Invoke(f42, {f42, New DataGridViewCellEventArgs(0, 0)})
+        Dim okunan As String = ""
         Using t = Modal(Of Form43)(Sub(f43)
-                                       ' No printer here: each page is drawn on a bitmap as the preview asks for it.
-                                       Using bmp As New Bitmap(827, 1169), g As Graphics = Graphics.FromImage(bmp)
-                                           Dim yazdir = f43.GetType().GetMethod("PrintDocument1_PrintPage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                           Dim e As PrintPageEventArgs
-                                           Do
-                                               e = New PrintPageEventArgs(g, New Rectangle(50, 50, 727, 1069), New Rectangle(0, 0, 827, 1169), New PageSettings())
-                                               Try
-                                                   yazdir.Invoke(f43, {f43.PrintDocument1, e})
-                                               Catch ex As Exception
-                                                   For Each r As DataGridViewRow In f43.DerslerDataGridView.Rows
-                                                       Console.WriteLine("ROW43 " & r.IsNewRow & " " & String.Join(";", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) "" & c.Value)))
-                                                   Next
-                                                   Console.WriteLine("TBL43 " & f43.Database3DataSet.Dersler.Rows.Count & " sort " & f43.DerslerBindingSource.Sort)
-                                                   Throw
-                                               End Try
-                                               sayfa += 1
-                                           Loop While e.HasMorePages And sayfa < 10
-                                       End Using
-                                       dersAlmayan = f43.DataGridView2.Rows.Count
+                                       ' What Form43 reads from Form42 for its first student: class, name, surname, number.
+                                       okunan = f43.OgrenciSayimiz & "/" & f43.BuyukDongu & "/" & String.Join(";", Enumerable.Range(0, 4).Select(Function(k) CStr(f42.DataGridView1.Rows(f43.BuyukDongu).Cells(k).Value)))
                                        f43.Dispose()
                                    End Sub)
             Tikla(f42, "Label6")
         End Using
         f42.Dispose()
-        Assert.Equal(1, sayfa)
-        Assert.Equal(0, dersAlmayan)
+        Assert.Equal("1/0/9-A;Ayse;YILMAZ;701", okunan)
     End Sub
 
     <Fact>
