@@ -33,6 +33,7 @@ Partial Class Form10
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -99,7 +100,7 @@ Partial Class Form10
         'Alt_Sol
         '
         Me.Alt_Sol.Image = My.Resources.PencereAltSol
-        Me.Alt_Sol.Location = New System.Drawing.Point(2, 405)
+        Me.Alt_Sol.Location = New System.Drawing.Point(2, 275)
         Me.Alt_Sol.Size = New System.Drawing.Size(223, 23)
         Me.Alt_Sol.TabStop = False
         Me.Alt_Sol.Name = "Alt_Sol"
@@ -109,7 +110,7 @@ Partial Class Form10
         Me.Zaman.BackColor = System.Drawing.Color.Transparent
         Me.Zaman.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Zaman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.Zaman.Location = New System.Drawing.Point(3, 406)
+        Me.Zaman.Location = New System.Drawing.Point(3, 276)
         Me.Zaman.Size = New System.Drawing.Size(198, 19)
         Me.Zaman.Text = "Label1"
         Me.Zaman.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -142,12 +143,23 @@ Partial Class Form10
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label15.Name = "Label15"
         '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label16.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label16.Location = New System.Drawing.Point(20, 80)
+        Me.Label16.Size = New System.Drawing.Size(230, 28)
+        Me.Label16.Text = "Veli Raporu"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label16.Name = "Label16"
+        '
         'Label1
         '
         Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label1.Location = New System.Drawing.Point(20, 80)
+        Me.Label1.Location = New System.Drawing.Point(20, 112)
         Me.Label1.Size = New System.Drawing.Size(230, 28)
         Me.Label1.Text = "Ders Dagilim Raporu"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -158,7 +170,7 @@ Partial Class Form10
         Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label2.Location = New System.Drawing.Point(20, 112)
+        Me.Label2.Location = New System.Drawing.Point(20, 144)
         Me.Label2.Size = New System.Drawing.Size(230, 28)
         Me.Label2.Text = "Kayit Durumu ve Sinif Mevcudu Inceleme"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -169,7 +181,7 @@ Partial Class Form10
         Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label3.Location = New System.Drawing.Point(20, 144)
+        Me.Label3.Location = New System.Drawing.Point(20, 176)
         Me.Label3.Size = New System.Drawing.Size(230, 28)
         Me.Label3.Text = "Ogrenci Iletisim Bilgileri (E-Ozel) Listesi"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -279,7 +291,7 @@ Partial Class Form10
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(760, 430)
+        Me.ClientSize = New System.Drawing.Size(760, 300)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Controls.Add(Me.Label12)
@@ -294,6 +306,7 @@ Partial Class Form10
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label13)
@@ -324,6 +337,7 @@ Partial Class Form10
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
