@@ -509,10 +509,15 @@ Partial Class Form75
         '
         'Gonderen_adiComboBox
         '
+        Me.Gonderen_adiComboBox.DataSource = Me.Sms_Gonderen_AdlariBindingSource
+        Me.Gonderen_adiComboBox.DisplayMember = "gonderen_adi"
+        Me.Gonderen_adiComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Gonderen_adiComboBox.FormattingEnabled = True
         Me.Gonderen_adiComboBox.Location = New System.Drawing.Point(322, 196)
         Me.Gonderen_adiComboBox.Name = "Gonderen_adiComboBox"
         Me.Gonderen_adiComboBox.Size = New System.Drawing.Size(120, 21)
         Me.Gonderen_adiComboBox.TabIndex = 12
+        Me.Gonderen_adiComboBox.ValueMember = "gonderen_adi"
         '
         'CheckBox2
         '

@@ -383,10 +383,15 @@ Partial Class Form76
         '
         'Sms_Gonderen_AdlariComboBox
         '
+        Me.Sms_Gonderen_AdlariComboBox.DataSource = Me.Sms_Gonderen_AdlariBindingSource
+        Me.Sms_Gonderen_AdlariComboBox.DisplayMember = "gonderen_adi"
+        Me.Sms_Gonderen_AdlariComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Sms_Gonderen_AdlariComboBox.FormattingEnabled = True
         Me.Sms_Gonderen_AdlariComboBox.Location = New System.Drawing.Point(638, 40)
         Me.Sms_Gonderen_AdlariComboBox.Name = "Sms_Gonderen_AdlariComboBox"
         Me.Sms_Gonderen_AdlariComboBox.Size = New System.Drawing.Size(120, 21)
         Me.Sms_Gonderen_AdlariComboBox.TabIndex = 10
+        Me.Sms_Gonderen_AdlariComboBox.ValueMember = "gonderen_adi"
         '
         'Panel32
         '
@@ -1073,6 +1078,7 @@ Partial Class Form76
         '
         'TelnoTextBox
         '
+        Me.TelnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OgretmenTelBindingSource, "Telno", True))
         Me.TelnoTextBox.Location = New System.Drawing.Point(436, 1294)
         Me.TelnoTextBox.Name = "TelnoTextBox"
         Me.TelnoTextBox.Size = New System.Drawing.Size(120, 20)

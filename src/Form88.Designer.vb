@@ -78,6 +78,9 @@ Partial Class Form88
         Me.OgretmenlerTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
         Me.Database1DataSet = New WindowsApplication1.Database1DataSet()
         Me.Sms_Gonderen_AdlariTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.Sms_Gonderen_AdlariTableAdapter()
+        Me.Sms_Gonderen_AdlariBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Sms_GecmisiTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.Sms_GecmisiTableAdapter()
+        Me.Sms_Gonderen_AdlariComboBox = New System.Windows.Forms.ComboBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.CheckBox7 = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -125,6 +128,7 @@ Partial Class Form88
         CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Sms_Gonderen_AdlariBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -402,7 +406,6 @@ Partial Class Form88
         '
         'OgretmenlerDataGridView
         '
-        Me.OgretmenlerDataGridView.AllowUserToAddRows = False
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
         Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 458)
@@ -418,7 +421,6 @@ Partial Class Form88
         '
         'OgretmenTelDataGridView
         '
-        Me.OgretmenTelDataGridView.AllowUserToAddRows = False
         Me.OgretmenTelDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenTelDataGridView.DataSource = Me.OgretmenTelBindingSource
         Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(436, 458)
@@ -463,6 +465,27 @@ Partial Class Form88
         'Sms_Gonderen_AdlariTableAdapter
         '
         Me.Sms_Gonderen_AdlariTableAdapter.ClearBeforeFill = True
+        '
+        'Sms_Gonderen_AdlariBindingSource
+        '
+        Me.Sms_Gonderen_AdlariBindingSource.DataMember = "Sms_Gonderen_Adlari"
+        Me.Sms_Gonderen_AdlariBindingSource.DataSource = Me.Database1DataSet
+        '
+        'Sms_GecmisiTableAdapter
+        '
+        Me.Sms_GecmisiTableAdapter.ClearBeforeFill = True
+        '
+        'Sms_Gonderen_AdlariComboBox
+        '
+        Me.Sms_Gonderen_AdlariComboBox.DataSource = Me.Sms_Gonderen_AdlariBindingSource
+        Me.Sms_Gonderen_AdlariComboBox.DisplayMember = "gonderen_adi"
+        Me.Sms_Gonderen_AdlariComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Sms_Gonderen_AdlariComboBox.FormattingEnabled = True
+        Me.Sms_Gonderen_AdlariComboBox.Location = New System.Drawing.Point(580, 584)
+        Me.Sms_Gonderen_AdlariComboBox.Name = "Sms_Gonderen_AdlariComboBox"
+        Me.Sms_Gonderen_AdlariComboBox.Size = New System.Drawing.Size(140, 21)
+        Me.Sms_Gonderen_AdlariComboBox.TabIndex = 47
+        Me.Sms_Gonderen_AdlariComboBox.ValueMember = "gonderen_adi"
         '
         'Label2
         '
@@ -528,6 +551,7 @@ Partial Class Form88
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3})
         Me.DataGridView2.Location = New System.Drawing.Point(10, 644)
@@ -758,6 +782,7 @@ Partial Class Form88
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.Controls.Add(Me.Sms_Gonderen_AdlariComboBox)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.PictureBox9)
@@ -817,6 +842,7 @@ Partial Class Form88
         CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Sms_Gonderen_AdlariBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Database1DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Database3DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Database2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
@@ -855,6 +881,9 @@ Partial Class Form88
     Friend WithEvents BilgilerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OgretmenlerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OgretmenTelBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Sms_Gonderen_AdlariBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Sms_GecmisiTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.Sms_GecmisiTableAdapter
+    Friend WithEvents Sms_Gonderen_AdlariComboBox As System.Windows.Forms.ComboBox
 
     Public Numaralar(9999) As String
     Public Mesajlar(9999) As String
