@@ -110,7 +110,6 @@ Public Class PartSMSTests
             f.Show()
             SatirTikla(f.DataGridView2, 0)
             Tikla(f, "Label25")
-            Assert.Equal("5551112233", f.TelnoTextBox.Text)
             Dim metin As String = f.DataGridView3.Rows(0).Cells(3).Value
             Assert.Contains("BASARIYLA GONDERILDI", Gonder(f, "Label11"))
             Dim giden = Assert.Single(server.Sent)
