@@ -565,6 +565,7 @@ Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 '
 'DateTimePicker2
 '
+Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
 Me.DateTimePicker2.Location = New System.Drawing.Point(13, 87)
 Me.DateTimePicker2.Name = "DateTimePicker2"
 Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
@@ -572,6 +573,7 @@ Me.DateTimePicker2.TabIndex = 133
 '
 'DateTimePicker1
 '
+Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
 Me.DateTimePicker1.Location = New System.Drawing.Point(13, 33)
 Me.DateTimePicker1.Name = "DateTimePicker1"
 Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
