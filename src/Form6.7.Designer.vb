@@ -2553,7 +2553,7 @@ Partial Class Form6
         Me.Label269.Location = New System.Drawing.Point(10, 6)
         Me.Label269.Name = "Label269"
         Me.Label269.Size = New System.Drawing.Size(100, 20)
-        Me.Label269.Text = "Label269"
+        Me.Label269.Text = "Kaydet"
         Me.Label269.TabIndex = 119
         '
         'Label270
@@ -2561,7 +2561,7 @@ Partial Class Form6
         Me.Label270.Location = New System.Drawing.Point(10, 32)
         Me.Label270.Name = "Label270"
         Me.Label270.Size = New System.Drawing.Size(100, 20)
-        Me.Label270.Text = "Label270"
+        Me.Label270.Text = "Vazgec"
         Me.Label270.TabIndex = 120
         '
         'TextBox26
@@ -2587,7 +2587,7 @@ Partial Class Form6
         Me.Label272.Location = New System.Drawing.Point(10, 6)
         Me.Label272.Name = "Label272"
         Me.Label272.Size = New System.Drawing.Size(100, 20)
-        Me.Label272.Text = "Label272"
+        Me.Label272.Text = "Plani Uygula"
         Me.Label272.TabIndex = 123
         '
         'Label273
@@ -2595,7 +2595,7 @@ Partial Class Form6
         Me.Label273.Location = New System.Drawing.Point(10, 32)
         Me.Label273.Name = "Label273"
         Me.Label273.Size = New System.Drawing.Size(100, 20)
-        Me.Label273.Text = "Label273"
+        Me.Label273.Text = "Kapat"
         Me.Label273.TabIndex = 124
         '
         'DataGridView5
