@@ -176,6 +176,22 @@ Partial Class Form48
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Panel32 = New System.Windows.Forms.Panel()
         Me.Label58 = New System.Windows.Forms.Label()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.DateTimePicker3 = New System.Windows.Forms.DateTimePicker()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Label66 = New System.Windows.Forms.Label()
         Me.Label63 = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.Label61 = New System.Windows.Forms.Label()
@@ -227,6 +243,7 @@ Partial Class Form48
         CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
         Me.Panel32.SuspendLayout()
+        Me.Panel4.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1575,6 +1592,7 @@ Partial Class Form48
         '
         Me.Panel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer))
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Panel4)
         Me.Panel3.Controls.Add(Me.Panel32)
         Me.Panel3.Controls.Add(Me.Label63)
         Me.Panel3.Controls.Add(Me.Label13)
@@ -1626,6 +1644,175 @@ Partial Class Form48
         Me.Label58.TabIndex = 311
         Me.Label58.Text = "YENI ODEME YAP"
         Me.Label58.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(213, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(234, Byte), Integer))
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label69)
+        Me.Panel4.Controls.Add(Me.DateTimePicker3)
+        Me.Panel4.Controls.Add(Me.Label70)
+        Me.Panel4.Controls.Add(Me.TextBox1)
+        Me.Panel4.Controls.Add(Me.ComboBox1)
+        Me.Panel4.Controls.Add(Me.Label71)
+        Me.Panel4.Controls.Add(Me.TextBox2)
+        Me.Panel4.Controls.Add(Me.Label72)
+        Me.Panel4.Controls.Add(Me.TextBox3)
+        Me.Panel4.Controls.Add(Me.Label73)
+        Me.Panel4.Controls.Add(Me.TextBox4)
+        Me.Panel4.Controls.Add(Me.CheckBox3)
+        Me.Panel4.Controls.Add(Me.Label67)
+        Me.Panel4.Controls.Add(Me.Label68)
+        Me.Panel4.Location = New System.Drawing.Point(24, 130)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(321, 290)
+        Me.Panel4.TabIndex = 331
+        Me.Panel4.Visible = False
+        '
+        'Label69
+        '
+        Me.Label69.AutoSize = True
+        Me.Label69.Location = New System.Drawing.Point(10, 14)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(100, 13)
+        Me.Label69.TabIndex = 332
+        Me.Label69.Text = "Odeme Tarihi"
+        '
+        'DateTimePicker3
+        '
+        Me.DateTimePicker3.Location = New System.Drawing.Point(120, 10)
+        Me.DateTimePicker3.Name = "DateTimePicker3"
+        Me.DateTimePicker3.Size = New System.Drawing.Size(185, 20)
+        Me.DateTimePicker3.TabIndex = 333
+        '
+        'Label70
+        '
+        Me.Label70.AutoSize = True
+        Me.Label70.Location = New System.Drawing.Point(10, 44)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(100, 13)
+        Me.Label70.TabIndex = 334
+        Me.Label70.Text = "Odeme Tutari (₺)"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(120, 40)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox1.TabIndex = 335
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
+        Me.ComboBox1.Location = New System.Drawing.Point(250, 40)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(55, 21)
+        Me.ComboBox1.TabIndex = 336
+        '
+        'Label71
+        '
+        Me.Label71.AutoSize = True
+        Me.Label71.Location = New System.Drawing.Point(10, 74)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(100, 13)
+        Me.Label71.TabIndex = 337
+        Me.Label71.Text = "Odemeyi Yapan"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(120, 70)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(185, 20)
+        Me.TextBox2.TabIndex = 338
+        '
+        'Label72
+        '
+        Me.Label72.AutoSize = True
+        Me.Label72.Location = New System.Drawing.Point(10, 104)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(100, 13)
+        Me.Label72.TabIndex = 339
+        Me.Label72.Text = "Odemeyi Alan"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(120, 100)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(185, 20)
+        Me.TextBox3.TabIndex = 340
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Location = New System.Drawing.Point(10, 134)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(100, 13)
+        Me.Label73.TabIndex = 341
+        Me.Label73.Text = "Aciklama"
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Location = New System.Drawing.Point(120, 130)
+        Me.TextBox4.Multiline = True
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(185, 60)
+        Me.TextBox4.TabIndex = 342
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Location = New System.Drawing.Point(120, 198)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(95, 17)
+        Me.CheckBox3.TabIndex = 343
+        Me.CheckBox3.Text = "Makbuz Yazdir"
+        Me.CheckBox3.UseVisualStyleBackColor = True
+        '
+        'Label67
+        '
+        Me.Label67.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label67.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label67.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label67.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label67.ForeColor = System.Drawing.Color.Black
+        Me.Label67.Location = New System.Drawing.Point(10, 230)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(145, 40)
+        Me.Label67.TabIndex = 344
+        Me.Label67.Text = "ODEMEYI KAYDET"
+        Me.Label67.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label68
+        '
+        Me.Label68.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label68.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label68.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label68.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label68.ForeColor = System.Drawing.Color.Black
+        Me.Label68.Location = New System.Drawing.Point(160, 230)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(145, 40)
+        Me.Label68.TabIndex = 345
+        Me.Label68.Text = "VAZGEC"
+        Me.Label68.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label66
+        '
+        Me.Label66.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label66.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label66.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label66.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label66.ForeColor = System.Drawing.Color.Black
+        Me.Label66.Image = My.Resources.Resources.ikn_yazdir32
+        Me.Label66.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label66.Location = New System.Drawing.Point(23, 350)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(225, 46)
+        Me.Label66.TabIndex = 346
+        Me.Label66.Text = "          Tabloyu Yazdir"
+        Me.Label66.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label63
         '
@@ -1770,6 +1957,7 @@ Partial Class Form48
         '
         Me.Panel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer))
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label66)
         Me.Panel5.Controls.Add(Me.Label65)
         Me.Panel5.Controls.Add(Me.Label64)
         Me.Panel5.Controls.Add(Me.CheckBox2)
@@ -1939,6 +2127,8 @@ Partial Class Form48
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
         Me.Panel32.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
