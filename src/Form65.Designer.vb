@@ -314,7 +314,7 @@ Partial Class Form65
         Me.DigerGiderKalemTop.AllowUserToAddRows = False
         Me.DigerGiderKalemTop.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGiderKalemTop.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40})
-        Me.DigerGiderKalemTop.Location = New System.Drawing.Point(10, 40)
+        Me.DigerGiderKalemTop.Location = New System.Drawing.Point(10, 1500)
         Me.DigerGiderKalemTop.Name = "DigerGiderKalemTop"
         Me.DigerGiderKalemTop.Size = New System.Drawing.Size(420, 150)
         Me.DigerGiderKalemTop.TabIndex = 0
@@ -330,7 +330,7 @@ Partial Class Form65
         Me.DigerGelirKalemTop.AllowUserToAddRows = False
         Me.DigerGelirKalemTop.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGelirKalemTop.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.KalemAdi, Me.Tutari, Me.DataGridViewTextBoxColumn23})
-        Me.DigerGelirKalemTop.Location = New System.Drawing.Point(436, 40)
+        Me.DigerGelirKalemTop.Location = New System.Drawing.Point(436, 1500)
         Me.DigerGelirKalemTop.Name = "DigerGelirKalemTop"
         Me.DigerGelirKalemTop.Size = New System.Drawing.Size(420, 150)
         Me.DigerGelirKalemTop.TabIndex = 1
@@ -346,7 +346,7 @@ Partial Class Form65
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(862, 40)
+        Me.Label10.Location = New System.Drawing.Point(550, 396)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(100, 20)
         Me.Label10.Text = "Label10"
@@ -354,50 +354,50 @@ Partial Class Form65
         '
         'CheckBox6
         '
-        Me.CheckBox6.Location = New System.Drawing.Point(10, 196)
+        Me.CheckBox6.Location = New System.Drawing.Point(670, 230)
         Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox6.Text = "Kalem Toplamlari"
         Me.CheckBox6.TabIndex = 3
         '
         'CheckBox5
         '
-        Me.CheckBox5.Location = New System.Drawing.Point(126, 196)
+        Me.CheckBox5.Location = New System.Drawing.Point(670, 202)
         Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox5.Text = "Diger Giderler"
         Me.CheckBox5.TabIndex = 4
         '
         'CheckBox4
         '
-        Me.CheckBox4.Location = New System.Drawing.Point(242, 196)
+        Me.CheckBox4.Location = New System.Drawing.Point(670, 174)
         Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox4.Text = "Ogretmen Odemeleri"
         Me.CheckBox4.TabIndex = 5
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(358, 196)
+        Me.CheckBox2.Location = New System.Drawing.Point(670, 118)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox2.Text = "Taksit Tahsilatlari"
         Me.CheckBox2.TabIndex = 6
         '
         'CheckBox3
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(474, 196)
+        Me.CheckBox3.Location = New System.Drawing.Point(670, 146)
         Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox3.Text = "Diger Gelirler"
         Me.CheckBox3.TabIndex = 7
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(590, 196)
+        Me.CheckBox1.Location = New System.Drawing.Point(670, 90)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(300, 20)
+        Me.CheckBox1.Text = "Ders Ucreti Tahsilatlari"
         Me.CheckBox1.TabIndex = 8
         '
         'DigerGelirTut
@@ -405,7 +405,7 @@ Partial Class Form65
         Me.DigerGelirTut.AllowUserToAddRows = False
         Me.DigerGelirTut.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGelirTut.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.DataGridViewTextBoxColumn26, Me.GelirTuru, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25})
-        Me.DigerGelirTut.Location = New System.Drawing.Point(10, 222)
+        Me.DigerGelirTut.Location = New System.Drawing.Point(10, 1660)
         Me.DigerGelirTut.Name = "DigerGelirTut"
         Me.DigerGelirTut.Size = New System.Drawing.Size(420, 150)
         Me.DigerGelirTut.TabIndex = 9
@@ -436,7 +436,7 @@ Partial Class Form65
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(436, 222)
+        Me.Label8.Location = New System.Drawing.Point(436, 1660)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(100, 20)
         Me.Label8.Text = "Label8"
@@ -456,7 +456,7 @@ Partial Class Form65
         Me.DigerGiderTut.AllowUserToAddRows = False
         Me.DigerGiderTut.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGiderTut.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.KayitKodu, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn30})
-        Me.DigerGiderTut.Location = New System.Drawing.Point(542, 222)
+        Me.DigerGiderTut.Location = New System.Drawing.Point(542, 1660)
         Me.DigerGiderTut.Name = "DigerGiderTut"
         Me.DigerGiderTut.Size = New System.Drawing.Size(420, 150)
         Me.DigerGiderTut.TabIndex = 11
@@ -495,10 +495,11 @@ Partial Class Form65
         '
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2})
-        Me.DataGridView2.Location = New System.Drawing.Point(10, 378)
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn33})
+        Me.DataGridView2.ReadOnly = True
+        Me.DataGridView2.Location = New System.Drawing.Point(340, 90)
         Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView2.Size = New System.Drawing.Size(300, 300)
         Me.DataGridView2.TabIndex = 12
         '
         'DigerGiderlerDataGridView
@@ -507,7 +508,7 @@ Partial Class Form65
         Me.DigerGiderlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGiderlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38})
         Me.DigerGiderlerDataGridView.DataSource = Me.DigerGiderlerBindingSource
-        Me.DigerGiderlerDataGridView.Location = New System.Drawing.Point(436, 378)
+        Me.DigerGiderlerDataGridView.Location = New System.Drawing.Point(436, 1820)
         Me.DigerGiderlerDataGridView.Name = "DigerGiderlerDataGridView"
         Me.DigerGiderlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.DigerGiderlerDataGridView.TabIndex = 13
@@ -531,7 +532,7 @@ Partial Class Form65
         '
         Me.DigerGelirlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGelirlerDataGridView.DataSource = Me.DigerGelirlerBindingSource
-        Me.DigerGelirlerDataGridView.Location = New System.Drawing.Point(10, 534)
+        Me.DigerGelirlerDataGridView.Location = New System.Drawing.Point(10, 1980)
         Me.DigerGelirlerDataGridView.Name = "DigerGelirlerDataGridView"
         Me.DigerGelirlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.DigerGelirlerDataGridView.TabIndex = 14
@@ -544,7 +545,7 @@ Partial Class Form65
         Me.MuhOgrenciOdemeDataGridView.AllowUserToAddRows = False
         Me.MuhOgrenciOdemeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgrenciOdemeDataGridView.DataSource = Me.MuhOgrenciOdemeBindingSource
-        Me.MuhOgrenciOdemeDataGridView.Location = New System.Drawing.Point(436, 534)
+        Me.MuhOgrenciOdemeDataGridView.Location = New System.Drawing.Point(436, 1980)
         Me.MuhOgrenciOdemeDataGridView.Name = "MuhOgrenciOdemeDataGridView"
         Me.MuhOgrenciOdemeDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhOgrenciOdemeDataGridView.TabIndex = 15
@@ -554,7 +555,7 @@ Partial Class Form65
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(862, 534)
+        Me.Label5.Location = New System.Drawing.Point(862, 1980)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(100, 20)
         Me.Label5.Text = "Label5"
@@ -562,7 +563,7 @@ Partial Class Form65
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(10, 690)
+        Me.Label2.Location = New System.Drawing.Point(10, 2140)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Label2"
@@ -570,7 +571,7 @@ Partial Class Form65
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(116, 690)
+        Me.Label3.Location = New System.Drawing.Point(116, 2140)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(100, 20)
         Me.Label3.Text = "Label3"
@@ -578,7 +579,7 @@ Partial Class Form65
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(222, 690)
+        Me.Label14.Location = New System.Drawing.Point(222, 2140)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
@@ -586,7 +587,7 @@ Partial Class Form65
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(328, 690)
+        Me.Label4.Location = New System.Drawing.Point(328, 2140)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(100, 20)
         Me.Label4.Text = "Label4"
@@ -594,7 +595,7 @@ Partial Class Form65
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(434, 690)
+        Me.Label13.Location = New System.Drawing.Point(434, 2140)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Text = "Label13"
@@ -602,7 +603,7 @@ Partial Class Form65
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.Location = New System.Drawing.Point(540, 690)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(340, 50)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
@@ -610,7 +611,7 @@ Partial Class Form65
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(676, 690)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(20, 50)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
@@ -621,7 +622,7 @@ Partial Class Form65
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(812, 690)
+        Me.Label9.Location = New System.Drawing.Point(230, 396)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
         Me.Label9.Text = "Label9"
@@ -629,7 +630,7 @@ Partial Class Form65
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(10, 716)
+        Me.Label6.Location = New System.Drawing.Point(10, 2170)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(100, 20)
         Me.Label6.Text = "Label6"
@@ -639,10 +640,11 @@ Partial Class Form65
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn8})
-        Me.DataGridView1.Location = New System.Drawing.Point(116, 716)
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2})
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.Location = New System.Drawing.Point(20, 90)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.Size = New System.Drawing.Size(300, 300)
         Me.DataGridView1.TabIndex = 26
         '
         'DataGridViewTextBoxColumn13
@@ -668,7 +670,7 @@ Partial Class Form65
         Me.MuhOgretmenOdemeDataGridView.AllowUserToAddRows = False
         Me.MuhOgretmenOdemeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenOdemeDataGridView.DataSource = Me.MuhOgretmenOdemeBindingSource
-        Me.MuhOgretmenOdemeDataGridView.Location = New System.Drawing.Point(542, 716)
+        Me.MuhOgretmenOdemeDataGridView.Location = New System.Drawing.Point(542, 2170)
         Me.MuhOgretmenOdemeDataGridView.Name = "MuhOgretmenOdemeDataGridView"
         Me.MuhOgretmenOdemeDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhOgretmenOdemeDataGridView.TabIndex = 27
@@ -970,18 +972,18 @@ Partial Class Form65
         '
         'CheckBox7
         '
-        Me.CheckBox7.Location = New System.Drawing.Point(768, 1184)
+        Me.CheckBox7.Location = New System.Drawing.Point(20, 396)
         Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Size = New System.Drawing.Size(200, 20)
+        Me.CheckBox7.Text = "Tum Gelir Kalemleri"
         Me.CheckBox7.TabIndex = 61
         '
         'CheckBox8
         '
-        Me.CheckBox8.Location = New System.Drawing.Point(10, 1290)
+        Me.CheckBox8.Location = New System.Drawing.Point(340, 396)
         Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox8.Text = "CheckBox8"
+        Me.CheckBox8.Size = New System.Drawing.Size(200, 20)
+        Me.CheckBox8.Text = "Tum Gider Kalemleri"
         Me.CheckBox8.TabIndex = 62
         '
         'DataGridViewCheckBoxColumn1
@@ -1062,16 +1064,19 @@ Partial Class Form65
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(648, 1290)
+        Me.Label11.Location = New System.Drawing.Point(670, 270)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(225, 46)
+        Me.Label11.Text = "Tabloyu Excel'e Aktar"
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label11.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label11.TabIndex = 72
         '
         'BeklePanel
         '
         Me.BeklePanel.Controls.Add(Me.BekleResmi)
-        Me.BeklePanel.Location = New System.Drawing.Point(10, 1396)
+        Me.BeklePanel.Location = New System.Drawing.Point(350, 250)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
         Me.BeklePanel.Visible = False
