@@ -410,7 +410,7 @@ Partial Class Form114
         Me.TaksitKalanBorclarBindingNavigator.DeleteItem = Nothing
         Me.TaksitKalanBorclarBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
         Me.TaksitKalanBorclarBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TaksitKalanBorclarBindingNavigatorSaveItem})
-        Me.TaksitKalanBorclarBindingNavigator.Location = New System.Drawing.Point(907, 319)
+        Me.TaksitKalanBorclarBindingNavigator.Location = New System.Drawing.Point(609, 524)
         Me.TaksitKalanBorclarBindingNavigator.MoveFirstItem = Nothing
         Me.TaksitKalanBorclarBindingNavigator.MoveLastItem = Nothing
         Me.TaksitKalanBorclarBindingNavigator.MoveNextItem = Nothing

@@ -58,4 +58,11 @@ Partial Public Class Form6
         Panel16.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Opens the import of students from an Excel file (Form35, which fills and opens Form36).
+    ''' </summary>
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+        Form35.ShowDialog()
+    End Sub
+
 End Class

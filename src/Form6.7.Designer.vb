@@ -974,10 +974,13 @@ Partial Class Form6
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(10, 13)
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label1.Location = New System.Drawing.Point(765, 305)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(150, 18)
-        Me.Label1.Text = "Ogrenci No :"
+        Me.Label1.Size = New System.Drawing.Size(190, 24)
+        Me.Label1.Text = "Excel'den Ogrenci Aktar"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label1.TabIndex = 9
         '
         'OgretmenlerBindingSource
