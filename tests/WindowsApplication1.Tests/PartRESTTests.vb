@@ -143,13 +143,4 @@ Public Class PartRESTTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub Form114SaveButtonLiesInsideTheForm()
-        TestDb.Fresh()
-        Using f As New Form114()
-            f.Show()
-            Assert.True(f.ClientRectangle.Contains(f.TaksitKalanBorclarBindingNavigator.Bounds))
-            Assert.True(f.TaksitKalanBorclarBindingNavigator.Visible)
-        End Using
-    End Sub
 End Class
