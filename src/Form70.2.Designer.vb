@@ -302,7 +302,7 @@ Partial Class Form70
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.Location = New System.Drawing.Point(436, 196)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(572, 196)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
@@ -310,7 +310,7 @@ Partial Class Form70
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(572, 196)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(436, 196)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
@@ -581,10 +581,10 @@ Partial Class Form70
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(518, 664)
+        Me.Label1.Location = New System.Drawing.Point(708, 196)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
-        Me.Label1.Text = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(140, 20)
+        Me.Label1.Text = "Tabloyu Excel'e Aktar"
         Me.Label1.TabIndex = 26
         '
         'Label13
@@ -607,7 +607,7 @@ Partial Class Form70
         '
         Me.BeklePanel.Controls.Add(Me.y1)
         Me.BeklePanel.Controls.Add(Me.BekleResmi)
-        Me.BeklePanel.Location = New System.Drawing.Point(10, 770)
+        Me.BeklePanel.Location = New System.Drawing.Point(436, 222)
         Me.BeklePanel.Name = "BeklePanel"
         Me.BeklePanel.Size = New System.Drawing.Size(440, 60)
         Me.BeklePanel.Visible = False
