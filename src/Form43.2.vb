@@ -168,6 +168,9 @@ Partial Public Class Form43
 
     Private Sub Form43_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.MLogo
+        ' Under Mono the hidden grids in SplitContainer1 took its binding context before their columns were named, and
+        ' they name their columns only on binding anew: handing them the form's context binds them to their columns.
+        DerslerDataGridView.BindingContext = BindingContext : GrupDersDataGridView.BindingContext = BindingContext : GrupBirebirGeciciDersDataGridView.BindingContext = BindingContext
         DerslerTableAdapter.TarihindenOncekiTumDersler(Database3DataSet.Dersler, Today.Date)
         GrupDersTableAdapter.TarihindenOncekiTumDersler(Database3DataSet.GrupDers, Format(Today.Date, "Short date"))
         ' The counts are the grid row counts after the two queries above run with today's date.
