@@ -143,7 +143,6 @@ Public Class PartMTests
     <Fact>
     Public Sub Form55StudentCardIsSavedAsAWordDocumentWithItsText()
         Dim dir = TestDb.Fresh()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fotograflar", "FotoYok.jpg"), Path.Combine(dir, "Fotograflar", "FotoYok.jpg"))
         Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('901', 'Ayse', 'Kaya', '9-A')")
         Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, VeliAdi, VeliCep) VALUES ('901', 'Ayse', 'Kaya', '9-A', 'Fatma Kaya', '5551112233')")
         Dim f As New Form55()
@@ -165,7 +164,6 @@ Public Class PartMTests
     <Fact>
     Public Sub Form117ExportFillsTheShippedTemplate()
         Dim dir = TestDb.Fresh()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Arsiv", "eozel.xlsx"), Path.Combine(dir, "Arsiv", "eozel.xlsx"))
         Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi, KayitTarihi) VALUES ('901', 'Ayse', 'Kaya', '9-A', '2024-09-02 00:00:00')")
         Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, DogumTarihi, OgrenciTC) VALUES ('901', 'Ayse', 'Kaya', '9-A', '2010-05-04 00:00:00', '12345678901')")
         Calistir(Db3, "INSERT INTO EOzel (ogrno, dogumyeri, okulno) VALUES ('901', 'Izmir', '77')")

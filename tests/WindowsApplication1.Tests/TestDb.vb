@@ -1,6 +1,6 @@
 ''' <summary>
-''' Gives a test a fresh install's data: copies the VeriTabanlari/*.sdf files that the build made into a new
-''' folder, and points |DataDirectory| and the working directory (Arsiv/, Logo/, Fotograflar/) at it. The
+''' Gives a test a fresh install's data: copies the folders the build made (VeriTabanlari, Arsiv, Fotograflar,
+''' Logo) into a new folder, and points |DataDirectory| and the working directory (Arsiv/, Logo/, Fotograflar/) at it. The
 ''' program's GetSetting/SaveSetting values live in a home folder of the test run's own, emptied for each test.
 ''' </summary>
 Public Module TestDb
@@ -15,16 +15,16 @@ Public Module TestDb
 
     Public Function Fresh() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "wa1-" & Guid.NewGuid().ToString("N"))
-        Dim target As String = Path.Combine(dir, "VeriTabanlari")
-        Directory.CreateDirectory(target)
-        Dim source As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VeriTabanlari")
-        If Directory.Exists(source) Then
-            For Each f As String In Directory.GetFiles(source, "*.sdf")
-                File.Copy(f, Path.Combine(target, Path.GetFileName(f)))
-            Next
-        End If
-        For Each d As String In {"Arsiv", "Fotograflar", "Logo"}
+        For Each d As String In {"VeriTabanlari", "Arsiv", "Fotograflar", "Logo"}
+            Dim source As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, d)
             Directory.CreateDirectory(Path.Combine(dir, d))
+            If Directory.Exists(source) Then
+                For Each f As String In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
+                    Dim copy As String = Path.Combine(dir, d, f.Substring(source.Length + 1))
+                    Directory.CreateDirectory(Path.GetDirectoryName(copy))
+                    File.Copy(f, copy)
+                Next
+            End If
         Next
         Try
             DeleteSetting("Printer")
