@@ -1,0 +1,66 @@
+Partial Public Class Form21
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.MLogo
+        BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        BeklePanel.Visible = False
+        GenelListeDoldur()
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+        GenelListeDoldur()
+    End Sub
+
+    Private Sub DateTimePicker2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
+        GenelListeDoldur()
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked Then GenelListeDoldur()
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If RadioButton2.Checked Then GenelListeDoldur()
+    End Sub
+
+    ''' <summary>
+    ''' Lists every 1-1 and group lesson between the two dates, student (or group) by student, in
+    ''' the columns Label8_Click exports. RadioButton1 puts each student's 1-1 lessons before the
+    ''' group lessons; otherwise both kinds run in date and hour order. A start date after the end
+    ''' date leaves the list empty.
+    ''' </summary>
+    Private Function GenelListeDoldur()
+        DataGridView1.Rows.Clear()
+        Dim Bas As Date = DateTimePicker1.Value.Date
+        Dim Bit As Date = DateTimePicker2.Value.Date
+        If Bas > Bit Then Return 1
+
+        Dim Satirlar As New List(Of Object())
+        Dim r As DataRow
+        DerslerTableAdapter1.IkiTarihArasiTumDersler(Me.Database3DataSet.Dersler, Bas, Bit)
+        For Each r In Me.Database3DataSet.Dersler.Rows
+            Satirlar.Add(New Object() {CDate(r("DersTarihi")).Date, Trim(r("OgrenciAdi").ToString) & " " & Trim(r("OgrenciSoyadi").ToString), Trim(r("OgrencininSinifi").ToString), Trim(r("DersSaati").ToString), Trim(r("OgretmenAdi").ToString) & " " & Trim(r("OgretmenSoyadi").ToString), Trim(r("DersinAdi").ToString), Trim(r("Konu").ToString), Trim(r("DersinSinifi").ToString), 1, CInt(r("DersNo"))})
+        Next
+        GrupDersOgretmenTableAdapter.Fill(Me.Database3DataSet.GrupDersOgretmen)
+        For Each r In Me.Database3DataSet.GrupDersOgretmen.Rows
+            If CDate(r("Tarih")).Date >= Bas And CDate(r("Tarih")).Date <= Bit Then
+                Satirlar.Add(New Object() {CDate(r("Tarih")).Date, Trim(r("GrupAdi").ToString), "-", Trim(r("Saat").ToString), Trim(r("OgretmenAd").ToString) & " " & Trim(r("OgretmenSoyad").ToString), Trim(r("DersAdi").ToString), Trim(r("Konu").ToString), "-", 2, CInt(r("DersNo"))})
+            End If
+        Next
+
+        Dim TureGore As Boolean = RadioButton1.Checked
+        Satirlar.Sort(Function(a, b)
+                          Dim s As Integer = String.Compare(a(1), b(1))
+                          If s = 0 And TureGore Then s = CInt(a(8)).CompareTo(CInt(b(8)))
+                          If s = 0 Then s = CDate(a(0)).CompareTo(CDate(b(0)))
+                          If s = 0 Then s = CInt(a(9)).CompareTo(CInt(b(9)))
+                          Return s
+                      End Function)
+        For Each s As Object() In Satirlar
+            DataGridView1.Rows.Add(Format(s(0), "Short date"), s(1), s(2), s(3), s(4), s(5), s(6), s(7))
+        Next
+        Return 1
+    End Function
+
+End Class
