@@ -291,4 +291,8 @@ Partial Public Class Form23
         DataGridView1.Rows.RemoveAt(e.RowIndex)
     End Sub
 
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
 End Class

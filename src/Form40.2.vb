@@ -248,4 +248,8 @@ Partial Class Form40
         Next
     End Sub
 
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
 End Class

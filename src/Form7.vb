@@ -797,4 +797,8 @@ Partial Public Class Form7
         Return 1
     End Function
 
+    Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Me.Dispose()
+    End Sub
+
 End Class

@@ -11,7 +11,7 @@ Public Class PartE2Tests
 
     ''' <summary>
     ''' Opens each form as its opener does, on a fresh database holding one row the test wrote, and
-    ''' checks that the form's grid shows that row.
+    ''' checks that the form's grid shows that row and that its close button closes it.
     ''' </summary>
     <Theory>
     <InlineData("Form7", "Derslik 9")>
@@ -93,6 +93,8 @@ Public Class PartE2Tests
             Assert.False(f.IsDisposed)
             Dim hucreler = grid.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) Trim(CStr(c.Value & "")))
             Assert.Contains(beklenen, hucreler)
+            Tikla(CType(f.GetType().GetProperty("Kapat", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Control))
+            Assert.True(f.IsDisposed)
         Finally
             RemoveHandler Application.ThreadException, h
             If f IsNot Nothing Then f.Dispose()
