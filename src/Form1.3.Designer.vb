@@ -888,7 +888,7 @@ Partial Class Form1
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "1-1 Ders Duzenleme"
         Me.Basligimiz.TabIndex = 17
         '
         'Soru
@@ -1014,7 +1014,7 @@ Partial Class Form1
         Me.Label142.Location = New System.Drawing.Point(246, 694)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(100, 20)
-        Me.Label142.Text = "Label142"
+        Me.Label142.Text = "Ogrenci Toplu Ders Sil"
         Me.Label142.TabIndex = 34
         '
         'Label141
@@ -1022,7 +1022,7 @@ Partial Class Form1
         Me.Label141.Location = New System.Drawing.Point(352, 694)
         Me.Label141.Name = "Label141"
         Me.Label141.Size = New System.Drawing.Size(100, 20)
-        Me.Label141.Text = "Label141"
+        Me.Label141.Text = "Ogrenci El Listesi"
         Me.Label141.TabIndex = 35
         '
         'Label137
@@ -1030,7 +1030,7 @@ Partial Class Form1
         Me.Label137.Location = New System.Drawing.Point(458, 694)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(100, 20)
-        Me.Label137.Text = "Label137"
+        Me.Label137.Text = "Ogrenci Ders Kopyala"
         Me.Label137.TabIndex = 36
         '
         'Label136
@@ -1038,7 +1038,7 @@ Partial Class Form1
         Me.Label136.Location = New System.Drawing.Point(564, 694)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(100, 20)
-        Me.Label136.Text = "Label136"
+        Me.Label136.Text = "Ogrenci Bul"
         Me.Label136.TabIndex = 37
         '
         'PictureBox4
@@ -1110,7 +1110,7 @@ Partial Class Form1
         Me.Label143.Location = New System.Drawing.Point(216, 800)
         Me.Label143.Name = "Label143"
         Me.Label143.Size = New System.Drawing.Size(100, 20)
-        Me.Label143.Text = "Label143"
+        Me.Label143.Text = "Ogretmen Bul"
         Me.Label143.TabIndex = 47
         '
         'PictureBox1
@@ -1246,7 +1246,7 @@ Partial Class Form1
         Me.Label138.Location = New System.Drawing.Point(412, 906)
         Me.Label138.Name = "Label138"
         Me.Label138.Size = New System.Drawing.Size(100, 20)
-        Me.Label138.Text = "Label138"
+        Me.Label138.Text = "Sonraki Hafta"
         Me.Label138.TabIndex = 66
         '
         'Label135
@@ -1254,7 +1254,7 @@ Partial Class Form1
         Me.Label135.Location = New System.Drawing.Point(518, 906)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(100, 20)
-        Me.Label135.Text = "Label135"
+        Me.Label135.Text = "Bu Hafta"
         Me.Label135.TabIndex = 67
         '
         'Label134
@@ -1262,7 +1262,7 @@ Partial Class Form1
         Me.Label134.Location = New System.Drawing.Point(624, 906)
         Me.Label134.Name = "Label134"
         Me.Label134.Size = New System.Drawing.Size(100, 20)
-        Me.Label134.Text = "Label134"
+        Me.Label134.Text = "Onceki Hafta"
         Me.Label134.TabIndex = 68
         '
         'Label139
@@ -1270,7 +1270,7 @@ Partial Class Form1
         Me.Label139.Location = New System.Drawing.Point(730, 906)
         Me.Label139.Name = "Label139"
         Me.Label139.Size = New System.Drawing.Size(100, 20)
-        Me.Label139.Text = "Label139"
+        Me.Label139.Text = "Ogretmen Ders Kopyala"
         Me.Label139.TabIndex = 69
         '
         'Label140
@@ -1278,7 +1278,7 @@ Partial Class Form1
         Me.Label140.Location = New System.Drawing.Point(836, 906)
         Me.Label140.Name = "Label140"
         Me.Label140.Size = New System.Drawing.Size(100, 20)
-        Me.Label140.Text = "Label140"
+        Me.Label140.Text = "Ogretmen El Listesi"
         Me.Label140.TabIndex = 70
         '
         'Label144
@@ -1286,7 +1286,7 @@ Partial Class Form1
         Me.Label144.Location = New System.Drawing.Point(10, 1012)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(100, 20)
-        Me.Label144.Text = "Label144"
+        Me.Label144.Text = "Ogretmen Toplu Ders Sil"
         Me.Label144.TabIndex = 71
         '
         'Panel2
@@ -1308,7 +1308,7 @@ Partial Class Form1
         Me.Label145.Location = New System.Drawing.Point(528, 1012)
         Me.Label145.Name = "Label145"
         Me.Label145.Size = New System.Drawing.Size(100, 20)
-        Me.Label145.Text = "Label145"
+        Me.Label145.Text = "Ogrenci Kayit Bilgileri"
         Me.Label145.TabIndex = 74
         '
         'DataGridView
@@ -1532,7 +1532,7 @@ Partial Class Form1
         Me.Label15.Location = New System.Drawing.Point(136, 1848)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
-        Me.Label15.Text = "Label15"
+        Me.Label15.Text = "Pazar"
         Me.Label15.TabIndex = 100
         '
         'Label12
@@ -1540,7 +1540,7 @@ Partial Class Form1
         Me.Label12.Location = New System.Drawing.Point(242, 1848)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(100, 20)
-        Me.Label12.Text = "Label12"
+        Me.Label12.Text = "Perşembe"
         Me.Label12.TabIndex = 101
         '
         'Label11
@@ -1548,7 +1548,7 @@ Partial Class Form1
         Me.Label11.Location = New System.Drawing.Point(348, 1848)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = "Çarşamba"
         Me.Label11.TabIndex = 102
         '
         'Label69
@@ -1600,7 +1600,7 @@ Partial Class Form1
         Me.Label9.Location = New System.Drawing.Point(542, 2004)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
-        Me.Label9.Text = "Label9"
+        Me.Label9.Text = "Pazartesi"
         Me.Label9.TabIndex = 107
         '
         'Label10
@@ -1608,7 +1608,7 @@ Partial Class Form1
         Me.Label10.Location = New System.Drawing.Point(648, 2004)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(100, 20)
-        Me.Label10.Text = "Label10"
+        Me.Label10.Text = "Salı"
         Me.Label10.TabIndex = 108
         '
         'Label13
@@ -1616,7 +1616,7 @@ Partial Class Form1
         Me.Label13.Location = New System.Drawing.Point(754, 2004)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
-        Me.Label13.Text = "Label13"
+        Me.Label13.Text = "Cuma"
         Me.Label13.TabIndex = 109
         '
         'Label14
@@ -1624,7 +1624,7 @@ Partial Class Form1
         Me.Label14.Location = New System.Drawing.Point(860, 2004)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
-        Me.Label14.Text = "Label14"
+        Me.Label14.Text = "Cumartesi"
         Me.Label14.TabIndex = 110
         '
         'Label16
@@ -2008,7 +2008,7 @@ Partial Class Form1
         Me.Label78.Location = New System.Drawing.Point(222, 2290)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(100, 20)
-        Me.Label78.Text = "Label78"
+        Me.Label78.Text = "Pazartesi"
         Me.Label78.TabIndex = 158
         '
         'Label79
@@ -2016,7 +2016,7 @@ Partial Class Form1
         Me.Label79.Location = New System.Drawing.Point(328, 2290)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(100, 20)
-        Me.Label79.Text = "Label79"
+        Me.Label79.Text = "Salı"
         Me.Label79.TabIndex = 159
         '
         'Label80
@@ -2032,7 +2032,7 @@ Partial Class Form1
         Me.Label81.Location = New System.Drawing.Point(540, 2290)
         Me.Label81.Name = "Label81"
         Me.Label81.Size = New System.Drawing.Size(100, 20)
-        Me.Label81.Text = "Label81"
+        Me.Label81.Text = "Çarşamba"
         Me.Label81.TabIndex = 161
         '
         'Label82
@@ -2048,7 +2048,7 @@ Partial Class Form1
         Me.Label83.Location = New System.Drawing.Point(752, 2290)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(100, 20)
-        Me.Label83.Text = "Label83"
+        Me.Label83.Text = "Perşembe"
         Me.Label83.TabIndex = 163
         '
         'Label84
@@ -2064,7 +2064,7 @@ Partial Class Form1
         Me.Label85.Location = New System.Drawing.Point(10, 2316)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(100, 20)
-        Me.Label85.Text = "Label85"
+        Me.Label85.Text = "Cuma"
         Me.Label85.TabIndex = 165
         '
         'Label86
@@ -2080,7 +2080,7 @@ Partial Class Form1
         Me.Label87.Location = New System.Drawing.Point(222, 2316)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(100, 20)
-        Me.Label87.Text = "Label87"
+        Me.Label87.Text = "Cumartesi"
         Me.Label87.TabIndex = 167
         '
         'Label88
@@ -2096,7 +2096,7 @@ Partial Class Form1
         Me.Label89.Location = New System.Drawing.Point(434, 2316)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(100, 20)
-        Me.Label89.Text = "Label89"
+        Me.Label89.Text = "Pazar"
         Me.Label89.TabIndex = 169
         '
         'Label90

@@ -299,7 +299,7 @@ Partial Class Form35
         Me.Label36.Location = New System.Drawing.Point(434, 200)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(100, 20)
-        Me.Label36.Text = "Label36"
+        Me.Label36.Text = "Excel'den Ogrenci Aktar"
         Me.Label36.TabIndex = 25
         '
         'Form35

@@ -793,7 +793,7 @@ Partial Class Form65
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Tahsil - Tediye Tablosu"
         Me.Basligimiz.TabIndex = 36
         '
         'Kapat

@@ -458,7 +458,7 @@ Partial Class Form70
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Ders Dagilim Raporu"
         Me.Basligimiz.TabIndex = 9
         '
         'Kapat

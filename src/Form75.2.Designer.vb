@@ -547,7 +547,7 @@ Partial Class Form75
         Me.Label11.Location = New System.Drawing.Point(886, 196)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = "Sms'leri GONDER!"
         Me.Label11.TabIndex = 16
         '
         'Label25
@@ -555,7 +555,7 @@ Partial Class Form75
         Me.Label25.Location = New System.Drawing.Point(10, 302)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
-        Me.Label25.Text = "Label25"
+        Me.Label25.Text = "Sms'leri Olustur"
         Me.Label25.TabIndex = 17
         '
         'DataGridView3
@@ -634,7 +634,7 @@ Partial Class Form75
         Me.CheckBox7.Location = New System.Drawing.Point(648, 458)
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = "Tumunu Sec"
         Me.CheckBox7.TabIndex = 25
         '
         'Label1
@@ -666,7 +666,7 @@ Partial Class Form75
         Me.RadioButton2.Location = New System.Drawing.Point(252, 614)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Veli Cep - Ders Hatirlatma"
         Me.RadioButton2.TabIndex = 29
         '
         'RadioButton3
@@ -674,7 +674,7 @@ Partial Class Form75
         Me.RadioButton3.Location = New System.Drawing.Point(368, 614)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "Ogrenci Cep - Ders Katilim"
         Me.RadioButton3.TabIndex = 30
         '
         'RadioButton1
@@ -682,7 +682,7 @@ Partial Class Form75
         Me.RadioButton1.Location = New System.Drawing.Point(484, 614)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Ogrenci Cep - Ders Hatirlatma"
         Me.RadioButton1.TabIndex = 31
         '
         'DataGridView5
@@ -715,7 +715,7 @@ Partial Class Form75
         Me.Label18.Location = New System.Drawing.Point(572, 640)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = "GONDEREN ADI"
         Me.Label18.TabIndex = 35
         '
         'PictureBox35
@@ -798,7 +798,7 @@ Partial Class Form75
         Me.RadioButton4.Location = New System.Drawing.Point(10, 1108)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton4.Text = "RadioButton4"
+        Me.RadioButton4.Text = "Veli Cep - Ders Katilim"
         Me.RadioButton4.TabIndex = 45
         '
         'BeklePanel
@@ -853,7 +853,7 @@ Partial Class Form75
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Ders Hatirlatma ve Katilim Bilgisi"
         Me.Basligimiz.TabIndex = 52
         '
         'Zaman

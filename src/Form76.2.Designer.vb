@@ -405,7 +405,7 @@ Partial Class Form76
         Me.Label11.Location = New System.Drawing.Point(10, 146)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = "Sms'leri GONDER!"
         Me.Label11.TabIndex = 12
         '
         'Label25
@@ -413,7 +413,7 @@ Partial Class Form76
         Me.Label25.Location = New System.Drawing.Point(116, 146)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
-        Me.Label25.Text = "Label25"
+        Me.Label25.Text = "Sms'leri Olustur"
         Me.Label25.TabIndex = 13
         '
         'Label20
@@ -670,7 +670,7 @@ Partial Class Form76
         Me.CheckBox7.Location = New System.Drawing.Point(774, 458)
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = "Tumunu Sec"
         Me.CheckBox7.TabIndex = 39
         '
         'Label18
@@ -880,7 +880,7 @@ Partial Class Form76
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Ders Hatirlatma"
         Me.Basligimiz.TabIndex = 62
         '
         'Soru

@@ -235,7 +235,7 @@ Partial Class Form86
         Me.Label3.Location = New System.Drawing.Point(10, 40)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(100, 20)
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = "Tutari"
         Me.Label3.TabIndex = 0
         '
         'DateTimePicker1
@@ -251,7 +251,7 @@ Partial Class Form86
         Me.RadioButton5.Location = New System.Drawing.Point(252, 40)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Text = "K.KARTI"
         Me.RadioButton5.TabIndex = 2
         '
         'Label10
@@ -315,7 +315,7 @@ Partial Class Form86
         Me.Label15.Location = New System.Drawing.Point(454, 196)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
-        Me.Label15.Text = "Label15"
+        Me.Label15.Text = "Diger Gelir ve Gider Kalemleri"
         Me.Label15.TabIndex = 9
         '
         'Label2
@@ -323,7 +323,7 @@ Partial Class Form86
         Me.Label2.Location = New System.Drawing.Point(560, 196)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = "Tarihi"
         Me.Label2.TabIndex = 10
         '
         'ComboBox2
@@ -338,7 +338,7 @@ Partial Class Form86
         Me.RadioButton4.Location = New System.Drawing.Point(792, 196)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton4.Text = "RadioButton4"
+        Me.RadioButton4.Text = "NAKIT"
         Me.RadioButton4.TabIndex = 12
         '
         'GroupBox1
@@ -346,7 +346,7 @@ Partial Class Form86
         Me.GroupBox1.Location = New System.Drawing.Point(10, 223)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(200, 100)
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Odeme Turu"
         Me.GroupBox1.Visible = False
         Me.GroupBox1.TabIndex = 13
         '
@@ -447,7 +447,7 @@ Partial Class Form86
         Me.Label6.Location = New System.Drawing.Point(216, 535)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(100, 20)
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = "Kalemi"
         Me.Label6.TabIndex = 22
         '
         'Label5
@@ -455,7 +455,7 @@ Partial Class Form86
         Me.Label5.Location = New System.Drawing.Point(322, 535)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(100, 20)
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ","
         Me.Label5.TabIndex = 23
         '
         'Label7
@@ -463,7 +463,7 @@ Partial Class Form86
         Me.Label7.Location = New System.Drawing.Point(428, 535)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(100, 20)
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = "Aciklama"
         Me.Label7.TabIndex = 24
         '
         'Label8
@@ -543,7 +543,7 @@ Partial Class Form86
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Diger GELIR Islemleri"
         Me.Basligimiz.TabIndex = 34
         '
         'Kapat
@@ -725,7 +725,7 @@ Partial Class Form86
         Me.Label16.Location = New System.Drawing.Point(216, 903)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(100, 20)
-        Me.Label16.Text = "Label16"
+        Me.Label16.Text = "Secili Geliri Guncelle"
         Me.Label16.TabIndex = 59
         '
         'Label17
@@ -733,7 +733,7 @@ Partial Class Form86
         Me.Label17.Location = New System.Drawing.Point(322, 903)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
-        Me.Label17.Text = "Label17"
+        Me.Label17.Text = "Secili Geliri Sil"
         Me.Label17.TabIndex = 60
         '
         'Label18
@@ -741,7 +741,7 @@ Partial Class Form86
         Me.Label18.Location = New System.Drawing.Point(428, 903)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = "Excel'e Aktar"
         Me.Label18.TabIndex = 61
         '
         'Label4
@@ -749,7 +749,7 @@ Partial Class Form86
         Me.Label4.Location = New System.Drawing.Point(534, 903)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(100, 20)
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = "Geliri Kaydet"
         Me.Label4.TabIndex = 62
         '
         'BeklePanel
@@ -867,7 +867,7 @@ Partial Class Form86
         Me.Label62.Location = New System.Drawing.Point(658, 1115)
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(100, 20)
-        Me.Label62.Text = "Label62"
+        Me.Label62.Text = "Secili Gelirin Makbuzunu Yazdir"
         Me.Label62.TabIndex = 72
         '
         'DataGridView1Column1

@@ -162,7 +162,7 @@ Partial Class Form88
         Me.Basligimiz.Location = New System.Drawing.Point(3, 3)
         Me.Basligimiz.Name = "Basligimiz"
         Me.Basligimiz.Size = New System.Drawing.Size(300, 20)
-        Me.Basligimiz.Text = "Basligimiz"
+        Me.Basligimiz.Text = "Serbest Sms Gonderme"
         Me.Basligimiz.TabIndex = 2
         '
         'PictureBox20
@@ -285,7 +285,7 @@ Partial Class Form88
         Me.RadioButton1.Location = New System.Drawing.Point(754, 146)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Ogrencinin Cebine"
         Me.RadioButton1.TabIndex = 14
         '
         'Label18
@@ -301,7 +301,7 @@ Partial Class Form88
         Me.RadioButton2.Location = New System.Drawing.Point(10, 302)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(110, 20)
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Velinin Cebine"
         Me.RadioButton2.TabIndex = 16
         '
         'Label19
@@ -501,7 +501,7 @@ Partial Class Form88
         Me.CheckBox7.Location = New System.Drawing.Point(10, 614)
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = "Tumunu Sec"
         Me.CheckBox7.TabIndex = 30
         '
         'Label3
@@ -532,7 +532,7 @@ Partial Class Form88
         Me.Label36.Location = New System.Drawing.Point(368, 614)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(100, 20)
-        Me.Label36.Text = "Label36"
+        Me.Label36.Text = "Sms'leri GONDER!"
         Me.Label36.TabIndex = 34
         '
         'Label35
@@ -540,7 +540,7 @@ Partial Class Form88
         Me.Label35.Location = New System.Drawing.Point(474, 614)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(100, 20)
-        Me.Label35.Text = "Label35"
+        Me.Label35.Text = "Sms'leri Olustur"
         Me.Label35.TabIndex = 35
         '
         'TextBox1
@@ -588,7 +588,7 @@ Partial Class Form88
         Me.Label33.Location = New System.Drawing.Point(854, 644)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(100, 20)
-        Me.Label33.Text = "Label33"
+        Me.Label33.Text = "Grup Secimi"
         Me.Label33.TabIndex = 41
         '
         'Label14
