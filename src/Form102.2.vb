@@ -640,12 +640,14 @@ Partial Public Class Form102
 
     ''' <summary>
     ''' Row 0, cell 0 of Saatler holds the period count; cells 1 to that count hold the start
-    ''' times (row 0) and end times (row 1) shown beside the week grid.
+    ''' times (row 0) and end times (row 1) shown beside the week grid. The grid gets one real row
+    ''' per period: its new-row line would not keep the lesson text written into it.
     ''' </summary>
     Public Function SaatleriDoldur()
         Dim Sat As Integer
         Sat = SaatlerDataGridView.Rows(0).Cells(0).Value
-        DataGridView1.Rows.Add(Sat - 1)
+        DataGridView1.AllowUserToAddRows = False
+        DataGridView1.Rows.Add(Sat)
 
         Dim i As Integer
         For i = 1 To Sat

@@ -316,7 +316,7 @@ DevamEt:
         ArkadasSaat = Microsoft.VisualBasic.Left(Me.Label214.Text, 24)
         ' The teacher row is written once per lesson, not once per student. The amount is stored
         ' as formatted text.
-        Me.GrupDersOgretmenTableAdapter.Insert(Trim(YaziIlk), Format(GunMuz, "Short date"), Trim(TamSaat), TamSecilmisSaat, Trim(Me.ComboBox2.Text), Trim(Me.Label214.Text), Trim(Me.Label218.Text), Format(OgretmeneVerilecekTutar, "#,##0.00"), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(1).Value), Trim(Me.Label2.Text), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(2).Value), Trim(KonuAdi))
+        Me.GrupDersOgretmenTableAdapter.Insert(Trim(YaziIlk), Format(GunMuz, "Short date"), Trim(TamSaat), TamSecilmisSaat, Trim(Me.ComboBox2.Text), Trim(Me.Label214.Text), Trim(Me.Label218.Text), Format(OgretmeneVerilecekTutar, "#,##0.00"), Trim(Me.Label2.Text), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(1).Value), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(2).Value), Trim(KonuAdi))
         Me.IslemGecmisiOgretmenYeniTableAdapter.Insert(Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(0).Value), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(1).Value), Trim(Me.OgretmenlerDataGridView.CurrentRow.Cells(2).Value), "Ders Olusturma", Format(Today.Date, "Short Date"), Trim(StSa), "GRUP DERS YAZILDI. (Grup: " & Trim(Me.Label214.Text) & ", Tarih: " & Format(GunMuz, "Short date") & ", Saat: " & Trim(TamSaat) & ")", Trim(Form5.Kullanici))
 
         TabloDoldur()
