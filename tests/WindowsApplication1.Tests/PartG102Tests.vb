@@ -109,10 +109,10 @@ Public Class PartG102Tests
             f.Show()
             Dim g = f.DataGridView1
             Dim kod = CType(f.GetType().GetField("GrupDersKod", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), String(,))
-            For Each hafta In {0, 1, 0}
-                If hafta = 1 Then Olay(f.Label138, "OnClick", EventArgs.Empty)
-                If hafta = 0 AndAlso f.Label69.Text <> CStr(pazartesi) Then Olay(f.Label134, "OnClick", EventArgs.Empty)
-                If hafta = 0 Then
+            ' This week, next week (Label138), then back again (Label134).
+            For Each adim As Label In {Nothing, f.Label138, f.Label134}
+                If adim IsNot Nothing Then Olay(adim, "OnClick", EventArgs.Empty)
+                If adim IsNot f.Label138 Then
                     Assert.Equal("Ogretmenin Baska Grup Dersi Var", g.Rows(0).Cells(0).ToolTipText)
                     Assert.Equal("Fizik", g.Rows(2).Cells(4).Value)
                     Assert.Equal(RenkNot, g.Rows(2).Cells(4).Style.BackColor)
