@@ -102,6 +102,7 @@ Public Class Form14
         PrintDialog1.AllowSomePages = True
         Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then
+            Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
             Me.PrintDocument1.Print()
         End If
     End Sub

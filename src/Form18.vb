@@ -479,6 +479,7 @@ Public Class Form18
         Dim printdilg As DialogResult = PrintDialog1.ShowDialog
 
         If (printdilg = DialogResult.OK) Then
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
@@ -486,6 +487,7 @@ Public Class Form18
     Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
         SiraTut = 0 : SayfaNo = 1 : YazilacakSatirNo = 1
         ' Prints with the current document settings and shows no dialog.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
         PrintDocument1.Print()
     End Sub
 

@@ -441,6 +441,7 @@ Partial Public Class Form43
         diresultt = PrintDialog1.ShowDialog
         If diresultt = Windows.Forms.DialogResult.OK Then
             DataGridView2.Rows.Clear()
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
             PrintDocument1.Print()
         End If
 
@@ -457,6 +458,7 @@ Partial Public Class Form43
         DataGridView2.Rows.Clear()
         ' Prints straight to the default settings without a dialog, starting from the first
         ' student.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
         PrintDocument1.Print()
     End Sub
 

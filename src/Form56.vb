@@ -202,6 +202,7 @@ Public Class Form56
         Me.PrintDialog1.ShowHelp = True
         Dialog = Me.PrintDialog1.ShowDialog()
         If Dialog = Windows.Forms.DialogResult.OK Then
+            Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
             Me.PrintDocument1.Print()
         End If
     End Sub

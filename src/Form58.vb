@@ -272,6 +272,7 @@ Public Class Form58
 
         sonuc = PrintDialog1.ShowDialog()
 
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
         If sonuc = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
     End Sub
 

@@ -336,6 +336,7 @@ Public Class Form60
         PrintDialog1.ShowHelp = True
         sonuc = PrintDialog1.ShowDialog()
         If sonuc = System.Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController() ' the preview leaves its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
