@@ -64,7 +64,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click

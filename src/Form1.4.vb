@@ -345,7 +345,7 @@ Partial Public Class Form1
         Try
             ' The path is taken from the current directory. A missing picture is silently ignored
             ' and the box is left as it is.
-            PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\FotoYok.jpg")
+            PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
         Catch ex As Exception
         End Try
 

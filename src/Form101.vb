@@ -32,7 +32,7 @@ Public Class Form101
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 #Region "Form Kontrolleri"
     Dim NewPoint As New Point
@@ -117,7 +117,7 @@ Public Class Form101
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         Form1.ShowDialog()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
@@ -134,6 +134,6 @@ Public Class Form101
         If GruplarDataGridView.Rows.Count > 0 And OgretmenlerDataGridView.Rows.Count > 0 Then
             Form102.ShowDialog()
         End If
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -47,7 +47,7 @@ Public Class Form105
 
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes and releases the form.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Soru.Click

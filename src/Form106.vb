@@ -123,9 +123,9 @@ Public Class Form106
             MsgBox("          Grup Adiniz Basariyla Degistirilmistir.", , "Grup Adi Degisikligi Basarili")
         End If
         ' Closes the form without setting a DialogResult.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class Form107
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(sender As Object, e As MouseEventArgs) Handles Baslik_Sol.MouseDown
         ' This is the cursor's offset from the form's top-left, kept during the drag. With the
@@ -80,6 +80,6 @@ Public Class Form107
         ' P counts 120 ms ticks, so the next window opens after about 1.8 s (15 × 120). The timer
         ' keeps ticking while ShowDialog blocks, so P passes 15 and the test never fires again.
         ' Dispose runs only after Form32 closes.
-        If P = 15 And HataVarmi = False Then Form32.ShowDialog() : Me.Dispose()
+        If P = 15 And HataVarmi = False Then Form32.ShowDialog() : Close() : Me.Dispose()
     End Sub
 End Class

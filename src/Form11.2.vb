@@ -54,7 +54,7 @@ Partial Public Class Form11
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' A disposed form cannot be shown again; a new instance is needed.
-        Dispose()
+        Close() : Dispose()
     End Sub
 
 

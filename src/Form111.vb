@@ -43,7 +43,7 @@ Public Class Form111
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(sender As System.Object, e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         X = MousePosition.X - Me.Location.X
@@ -154,7 +154,7 @@ Public Class Form111
                         KullanicilarTableAdapter.Insert(Trim(TextBox26.Text), Trim(TextBox1.Text))
                         Form110.KullaniciDoldur()
                         MsgBox(Space(10) & "'" & Trim(TextBox26.Text) & "' Adli Kullanici Basariyla Olusturulmustur. 'Kayitli Kullanicilar' Listesinden Kullanicinizi Secip, Yetkilendirme Islemlerine Baslayabilirsiniz.", MsgBoxStyle.OkOnly, "Kullanici Olusturma Basarili")
-                        Me.Dispose()
+                        Close() : Me.Dispose()
                     End If
                 End If
             End If

@@ -34,7 +34,7 @@ Public Class Form113
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Dim X As Integer
@@ -329,7 +329,7 @@ Public Class Form113
 
         BeklePanel.Visible = False
 
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
 

@@ -32,7 +32,7 @@ Public Class Form114
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Dim X, Y As Integer
     Private Sub Baslik_Sol_MouseDown(sender As Object, e As MouseEventArgs) Handles Baslik_Sol.MouseDown

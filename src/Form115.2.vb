@@ -57,7 +57,7 @@ Partial Public Class Form115
     End Sub
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
         ' Disposing closes the form and releases its controls.
-        Dispose()
+        Close() : Dispose()
 
     End Sub
     Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click

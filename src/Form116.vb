@@ -107,7 +107,7 @@ Partial Public Class Form116
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes and frees the form directly.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
         Dim GidilecekYer As String = "https://help.example/yardim-videolari/raporlar-genel-tanitim"

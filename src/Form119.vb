@@ -23,7 +23,7 @@ Public Class Form119
     End Sub
 
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Baslik_Sol_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown

@@ -66,7 +66,7 @@ Public Class Form13
     End Sub
 
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click

@@ -107,7 +107,7 @@ Public Class Form15
         End If
     End Sub
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseEnter, Label17.MouseEnter, Label21.MouseEnter, Label22.MouseEnter
         CType(sender, Label).BackColor = Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(227, Byte), Integer))

@@ -45,7 +45,7 @@ Partial Public Class Form17
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         Label4.Text = ""
         ' Label4 is cleared first, then the form is disposed, which also closes it.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         ' Keeps the cursor's offset from the form's top left corner in screen coordinates, so

@@ -494,7 +494,7 @@ Public Class Form18
 
     Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
         ' The form has no title-bar buttons because ControlBox is False, so this label closes it.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     ''' <summary>
     ''' Hover highlight. MouseLeave restores the 242 grey set in the designer. Labels 12 through 16

@@ -292,7 +292,7 @@ Partial Public Class Form23
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

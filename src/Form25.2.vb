@@ -60,7 +60,7 @@ Partial Public Class Form25
     ''' afterwards.
     ''' </summary>
     Private Sub Kapat_Click(sender As Object, e As EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click
         Dim yardimsite As String = "https://help.example/yardim-videolari/sms"

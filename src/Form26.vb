@@ -32,7 +32,7 @@ Public Class Form26
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     ''' <summary>
     ''' Lists the teacher's 1-1 lessons of the week shown in Form1 (Label2 to Label8 hold its seven days).
@@ -126,6 +126,6 @@ Public Class Form26
             MsgBox("          " & Kopyalanan & " Ders Kopyalanmistir. Asagidaki Dersler Uygun Olmadigi Icin Kopyalanmamistir:" & Atlanan, , "Kopyalanmayan Dersler Var")
         End If
         Form1.SecilenOgretmeniTabloyaDoldur()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -180,7 +180,7 @@ Partial Public Class Form27
         Form5.Label2.Text = Secilecek & " Egitim Ogretim Yili"
         MsgBox("     Bilgilerinizin yedegi basarili bir sekilde alinarak " & Secilecek & " egitim ogretim yilina gecildi.", , "Gecis Islemi Basarili.!")
         ' Closes the form after a successful switch so the grids are not reused with the old year.
-        Me.Dispose()
+        Close() : Me.Dispose()
         Exit Sub
     End Sub
 
@@ -213,7 +213,7 @@ Partial Public Class Form27
         ' and listed.
         Me.ArsivTableAdapter1.YiliSil(Trim(Secilecek))
         MsgBox(Secilecek & " egitim ogretim yilina ait tum veriler basariyla bilgisayarinizdan silindi.", , "Silme Islemi Basarili.!")
-        Me.Dispose()
+        Close() : Me.Dispose()
         Exit Sub
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class Form27
         Me.BilgilerTableAdapter1.BilgiGuncelleme(Yeni, 6)
         Form5.Label2.Text = Yeni & " Egitim Ogretim Yili"
         MsgBox("     Bilgilerinizin yedegi basarili bir sekilde alinarak " & Yeni & " egitim ogretim yilina gecildi.", , "Gecis Islemi Basarili.!")
-        Me.Dispose()
+        Close() : Me.Dispose()
         Exit Sub
     End Sub
 
@@ -461,7 +461,7 @@ Partial Public Class Form27
         Catch ex As Exception
         End Try
         MsgBox("     Yedeginiz basariyla geri yuklendi.", , "Geri Yukleme Basarili.!")
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

@@ -88,7 +88,7 @@ Partial Public Class Form27
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose closes the window as well as releasing it, so this form cannot be shown again
         ' afterwards.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Soru.Click
@@ -216,7 +216,7 @@ Partial Public Class Form27
             My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.CurrentDirectory + "/VeriTabanlari/Database1.sdf", My.Computer.FileSystem.CurrentDirectory + "/Arsiv/Database1.sdf", True)
         Catch ex As Exception
             MsgBox("          Veritabani uzerinde islem yapabilmek icin, oncelikle veritabaninin kullanimda olmamasi gerekir. Bunun icin once tum programi kapatip tekrardan calistirin. Baska hicbir islem yapmadan 'Yedekleme ve Arsiv' bolumunu yani bu sayfayi acin.", MsgBoxStyle.OkOnly, "Veritabani Kullanimda.!")
-            Me.Dispose()
+            Close() : Me.Dispose()
         End Try
         Try
             ' The probe copies are removed straight away so they do not stay in the Arsiv folder;

@@ -132,7 +132,7 @@ Public Class Form28
         Form5.Label3.Text = Trim(ComboBox1.Text)
         Form5.Kullanici = Trim(ComboBox1.Text)
         Form5.Show()
-        Me.Dispose()
+        Close() : Me.Dispose()
         Return (1)
 
     End Function
@@ -217,7 +217,7 @@ Public Class Form28
             MsgBox("          Bu Bolumunden Sadece Yonetici Sifresi Degistirilebilir. Eger Yonetici iseniz, Lutfen Once Kullanicilar Listesinden 'Yonetici' yi Seciniz ve Ardindan 'Sifre Islemleri' Butonuna Tekrar Basiniz. Diger Kullanicilar Icin Sifre Degisiklikleri Sadece Yonetici Tarafindan, Ana Sayfadaki 'Kullanici Islemleri' Bolumunden Yapilabilmektedir.", , "Yonetici Adli Kullaniciyi Seciniz.!")
             Exit Sub
         End If
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

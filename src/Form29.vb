@@ -196,7 +196,7 @@ Public Class Form29
 
         MsgBox("          Yeni Yonetici Sifreniz Basari Ile Guncellenmistir. Program Acilisinda Artik Yeni Yonetici Sifreniz Ile Giris Yapabilirsiniz.", , "Guncelleme Basarili.!")
         Form28.Show()
-        Dispose()
+        Close() : Dispose()
     End Sub
 
 End Class

@@ -83,6 +83,6 @@ Public Class Form30
         Else
             Form28.Show()
         End If
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -151,6 +151,6 @@ Public Class Form31
                " Egitim - Ögretim Yili Veritabani Ile Calismaya Hazirdir.", , "Kurulum Basariyla Tamamlandi.!")
         ' The next form is shown before this one is disposed.
         Form72.Show()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -32,7 +32,7 @@ Public Class Form36
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Form36_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Giydir()
@@ -110,6 +110,6 @@ Public Class Form36
             Me.DersKapatmaOgrTableAdapter.Insert(c(1), Acik(0), Acik(1), Acik(2), Acik(3), Acik(4), Acik(5), Acik(6), Acik(7), Acik(8), Acik(9), Acik(10), Acik(11), Acik(12), Acik(13), Acik(14), Acik(15), Acik(16), Acik(17), Acik(18), Acik(19), Acik(20), Acik(21), Acik(22), Acik(23), Acik(24), Acik(25), Acik(26), Acik(27), Acik(28), Acik(29), Acik(30), Acik(31), Acik(32), Acik(33), Acik(34), Acik(35), Acik(36), Acik(37), Acik(38), Acik(39), Acik(40), Acik(41), Acik(42), Acik(43), Acik(44), Acik(45), Acik(46), Acik(47), Acik(48), Acik(49), Acik(50), Acik(51), Acik(52), Acik(53), Acik(54), Acik(55), Acik(56), Acik(57), Acik(58), Acik(59), Acik(60), Acik(61), Acik(62), Acik(63), Acik(64), Acik(65), Acik(66), Acik(67), Acik(68), Acik(69), Acik(70), Acik(71), Acik(72), Acik(73), Acik(74), Acik(75), Acik(76), Acik(77), Acik(78), Acik(79), Acik(80), Acik(81), Acik(82), Acik(83), Acik(84), Acik(85), Acik(86), Acik(87), Acik(88), Acik(89), Acik(90), Acik(91), Acik(92), Acik(93), Acik(94), Acik(95), Acik(96), Acik(97), Acik(98), Acik(99), Acik(100), Acik(101), Acik(102), Acik(103), Acik(104), Acik(105), Acik(106), Acik(107), Acik(108), Acik(109), Acik(110), Acik(111), Acik(112), Acik(113), Acik(114), Acik(115), Acik(116), Acik(117), Acik(118), Acik(119), Acik(120), Acik(121), Acik(122), Acik(123), Acik(124), Acik(125), Acik(126), Acik(127), Acik(128), Acik(129), Acik(130), Acik(131), Acik(132), Acik(133), Acik(134), Acik(135), Acik(136), Acik(137), Acik(138), Acik(139))
         Next
         MsgBox("          " & DataGridView1.Rows.Count & " Ogrenci Basariyla Kaydedilmistir.", , "Kayit Basarili")
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -108,6 +108,6 @@ Public Class Form37
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         ' Closes the opening form together with this one.
         Form36.Dispose()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -140,6 +140,6 @@ Public Class Form38
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         Form36.Dispose()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -358,7 +358,7 @@ Partial Public Class Form39
 
             ' This runs after every completed Enter, whatever Label2 holds. Each Exit Sub above
             ' leaves the form open so another student can be picked.
-            Me.Dispose()
+            Close() : Me.Dispose()
 
         End If
 

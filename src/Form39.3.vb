@@ -314,7 +314,7 @@ Partial Public Class Form39
 
         ' Reached after any mode completes. The early Exit Sub paths skip this line and leave the
         ' form open so another student can be picked.
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
 

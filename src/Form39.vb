@@ -87,7 +87,7 @@ Partial Public Class Form39
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' A disposed form cannot be shown again. A new instance is needed.
-        Dispose() : End Sub
+        Close() : Dispose() : End Sub
 
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' Stores the cursor's offset from the form's top-left at the press. The same X and Y are
@@ -126,12 +126,12 @@ Partial Public Class Form39
         ' Loads the placeholder first so the previous student's photo never stays on screen.
         ' Chr(92) is the backslash separator. Errors are swallowed, so if this file is missing,
         ' the image is left as it was.
-        Try : Form1.PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & Chr(92) & "Fotograflar" & Chr(92) & "FotoYok.jpg") : Catch ex As Exception : End Try
+        Try : Form1.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg")) : Catch ex As Exception : End Try
         ' Runs after the placeholder load above, so a missing photo, an unreadable file or fewer
         ' than six rows in Form5's grid (Rows(5) is the sixth row) leaves the placeholder shown.
         ' The path is the current directory, then Fotograflar, then the trimmed cell value, the
         ' student number and ".bmp".
-        Try : Form1.PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & Chr(92) & "Fotograflar" & Chr(92) & Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OgrenciNoTextBox.Text) & ".bmp") : Catch ex As Exception : End Try
+        Try : Form1.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OgrenciNoTextBox.Text) & ".bmp")) : Catch ex As Exception : End Try
 
         Return 1
     End Function

@@ -49,7 +49,7 @@ Public Class Form41
 
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Closes without writing anything.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Dim NewPoint As New System.Drawing.Point
@@ -267,12 +267,12 @@ Public Class Form41
 
         Form3.Button1.Text = GuncelleyecegimizStr
         Form1.SecilenOgretmeniTabloyaDoldur()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
         'DATA GİRİŞİ YAPMADAN FORMU KAPATVER
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

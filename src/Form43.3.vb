@@ -77,10 +77,10 @@ Partial Public Class Form43
                     LogoW = Val(Trim(Form42.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
                     LogoH = Val(Trim(Form42.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
                     If Form5.GeciciMi = False Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\Logo\logo.bmp"), MargeLeftt, MargeTopp, LogoW, LogoH)
+                        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")), MargeLeftt, MargeTopp, LogoW, LogoH)
                     End If
                     If Form5.GeciciMi = True Then
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\Logo\Gecici.bmp"), MargeLeftt, MargeTopp, LogoW, LogoH)
+                        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")), MargeLeftt, MargeTopp, LogoW, LogoH)
                     End If
                     e.Graphics.DrawString(Trim(Form42.BilgilerDataGridView.Rows(0).Cells(1).Value) + " " + Trim(Form42.BilgilerDataGridView.Rows(1).Cells(1).Value), _
                               fontTitle, brushBlack, _
@@ -97,10 +97,10 @@ Partial Public Class Form43
                         ' The photo is placed 49 units above the current line so it sits beside
                         ' the title. It moves right when the Yoklama column widens the table. The
                         ' frame is drawn one unit outside the 74 by 90 image.
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) + Trim(ogrenciadsoyadi) + ".bmp"), MargeLeftt + 678, MargeTopp - 49, 74, 90)
+                        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) + Trim(ogrenciadsoyadi) + ".bmp")), MargeLeftt + 678, MargeTopp - 49, 74, 90)
                         e.Graphics.DrawRectangle(System.Drawing.Pens.Black, MargeLeftt + 677, MargeTopp - 50, 76, 92)
                     Else
-                        e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) + Trim(ogrenciadsoyadi) + ".bmp"), MargeLeftt + 583, MargeTopp - 49, 74, 90)
+                        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) + Trim(ogrenciadsoyadi) + ".bmp")), MargeLeftt + 583, MargeTopp - 49, 74, 90)
                         e.Graphics.DrawRectangle(System.Drawing.Pens.Black, MargeLeftt + 582, MargeTopp - 50, 76, 92)
                     End If
 
@@ -463,7 +463,7 @@ Partial Public Class Form43
     End Sub
 
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)

@@ -50,7 +50,7 @@ Public Class Form44
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' A disposed form cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     '    'Tasima butonlari'

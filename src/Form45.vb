@@ -56,7 +56,7 @@ Public Class Form45
     ''' Dispose releases the window and its controls instead of only hiding it.
     ''' </summary>
     Private Sub Kapat_Click(sender As Object, e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
 
     Private Sub Soru_Click(sender As Object, e As System.EventArgs) Handles Soru.Click

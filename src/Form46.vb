@@ -49,7 +49,7 @@ Public Class Form46
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Closing disposes the form, so a new instance is needed to show it again.
-        Dispose()
+        Close() : Dispose()
     End Sub
 
     Dim NewPoint As New Point
@@ -237,20 +237,20 @@ Public Class Form46
                     ' The placeholder photo is loaded first so it stays shown when the student's
                     ' own .bmp is missing or fails to load. Both failures are silently ignored, so
                     ' keep this order.
-                    Form47.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\FotoYok.jpg")
+                    Form47.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
                 Catch ex As Exception
                 End Try
                 Try
                     ' The file name is the value in Form5's grid row 5, cell 1, followed by the
                     ' student number. This throws, and is caught, if Form5's grid has fewer than 6
                     ' rows.
-                    Form47.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp")
+                    Form47.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp"))
                 Catch ex As Exception
                 End Try
                 ' Form47 is shown as a modal dialog, and this form is closed only after it
                 ' returns.
                 Form47.ShowDialog()
-                Dispose()
+                Close() : Dispose()
             Else
                 ' The selected student's number comes from OgrenciNoTextBox. That box and the
                 ' other bound boxes sit beyond the 900-pixel client width, so they are not seen,
@@ -278,15 +278,15 @@ Public Class Form46
                     Form93.OgrenciSoyad.Text = Trim(UCase(Me.SoyadiTextBox.Text))
                     Form93.Label42.Text = Format(Me.KayitTarihiDateTimePicker.Text, "Short date")
                     Try
-                        Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\FotoYok.jpg")
+                        Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
                     Catch ex As Exception
                     End Try
                     Try
-                        Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(OgrenciNoTextBox.Text) + ".bmp")
+                        Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(OgrenciNoTextBox.Text) + ".bmp"))
                     Catch ex As Exception
                     End Try
                     Form93.ShowDialog()
-                    Dispose()
+                    Close() : Dispose()
                 End If
                 If Me.TaksitKalanBorclarDataGridView.Rows.Count > 2 Then
                     Me.DataGridView1.Rows.Clear()
@@ -328,15 +328,15 @@ Public Class Form46
             Form47.OGRSOYAD.Text = Trim(UCase(Me.SoyadiTextBox.Text))
             Form47.Label58.Text = Format(Me.KayitTarihiDateTimePicker.Text, "Short date")
             Try
-                Form47.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\FotoYok.jpg")
+                Form47.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
             Catch ex As Exception
             End Try
             Try
-                Form47.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp")
+                Form47.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp"))
             Catch ex As Exception
             End Try
             Form47.ShowDialog()
-            Dispose()
+            Close() : Dispose()
         Else
             Me.TaksitKalanBorclarTableAdapter.OgrNoyaGoreBul(Me.Database3DataSet.TaksitKalanBorclar, Trim(OgrenciNoTextBox.Text))
             If Me.TaksitKalanBorclarDataGridView.Rows.Count = 1 Then
@@ -355,15 +355,15 @@ Public Class Form46
                 Form93.OgrenciSoyad.Text = Trim(UCase(Me.SoyadiTextBox.Text))
                 Form93.Label42.Text = Format(Me.KayitTarihiDateTimePicker.Text, "Short date")
                 Try
-                    Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\FotoYok.jpg")
+                    Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
                 Catch ex As Exception
                 End Try
                 Try
-                    Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(OgrenciNoTextBox.Text) + ".bmp")
+                    Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(OgrenciNoTextBox.Text) + ".bmp"))
                 Catch ex As Exception
                 End Try
                 Form93.ShowDialog()
-                Dispose()
+                Close() : Dispose()
             End If
             If Me.TaksitKalanBorclarDataGridView.Rows.Count > 2 Then
                 Me.DataGridView1.Rows.Clear()
@@ -389,15 +389,15 @@ Public Class Form46
         Form93.OgrenciSoyad.Text = Trim(UCase(Me.SoyadiTextBox.Text))
         Form93.Label42.Text = Format(Me.KayitTarihiDateTimePicker.Text, "Short date")
         Try
-            Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\FotoYok.jpg")
+            Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg"))
         Catch ex As Exception
         End Try
         Try
-            Form93.PictureBox22.Image = Image.FromFile((My.Computer.FileSystem.CurrentDirectory) + "\Fotograflar\" + Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp")
+            Form93.PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows.Item(5).Cells.Item(1).Value) + Trim(Me.OgrenciNoTextBox.Text) + ".bmp"))
         Catch ex As Exception
         End Try
         Form93.ShowDialog()
-        Dispose()
+        Close() : Dispose()
 
     End Sub
     Private Sub DataGridView1_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles DataGridView1.SortCompare

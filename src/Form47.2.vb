@@ -324,7 +324,7 @@ Partial Public Class Form47
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose closes the window and frees it, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(sender As Object, e As EventArgs) Handles Soru.Click

@@ -47,7 +47,7 @@ Public Class Form49
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
     '****************************Kapatma Butonu Veri Yapısı***************************************
@@ -206,7 +206,7 @@ Public Class Form49
         ' ShowDialog blocks, so this list is disposed only after Form48 has closed.
         Form48.ShowDialog()
         ' Disposing also closes this window, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
     '********************Öğretmenler DataGridView'de Seçilen Öğretmenin Degisken Değerlerine Aktarılması********************

@@ -43,7 +43,7 @@ Public Class Form5
         If MsgBox("          '" & Trim(Kullanici) & "' Oturumunu Kapatmak Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Oturumu Kapat") = MsgBoxResult.No Then Exit Sub
         Form28.Show()
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
@@ -70,7 +70,7 @@ Public Class Form5
         Try
             Me.BilgilerTableAdapter1.Fill(Me.Database2DataSet.Bilgiler)
             My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp", My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp", True)
-            PictureBox1.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp")
+            PictureBox1.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp"))
             PictureBox1.Width = Val(Trim(BilgilerDataGridView.Rows(3).Cells(1).Value))
             PictureBox1.Height = Val(Trim(BilgilerDataGridView.Rows(4).Cells(1).Value))
         Catch ex As Exception

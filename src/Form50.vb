@@ -130,7 +130,7 @@ Partial Public Class Form50
     ''' again.
     ''' </summary>
     Private Sub Kapat_Click(sender As Object, e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(sender As Object, e As System.EventArgs) Handles Soru.Click

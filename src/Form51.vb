@@ -44,7 +44,7 @@ Public Class Form51
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing the form closes it; this image stands in for the missing system close button.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     ''' <summary>

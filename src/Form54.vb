@@ -117,7 +117,7 @@ Partial Public Class Form54
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes the form and frees its controls, so this instance cannot be shown
         ' again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
         Dim Yol As String = "https://yardim.example/yardim-videolari/birebir-ders-olusturma"

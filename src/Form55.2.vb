@@ -34,7 +34,7 @@ Partial Public Class Form55
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose closes the form and releases it, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         ' This stores the cursor's offset from the form's top-left corner in screen coordinates.
@@ -79,11 +79,11 @@ Partial Public Class Form55
     Function FotoBul()
         ' The placeholder photo loads first and the student photo then replaces it. If the student
         ' file is missing or any lookup fails, the error is swallowed and the placeholder stays.
-        Try : PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & "FotoYok.jpg") : Catch ex As Exception : End Try
+        Try : PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", "FotoYok.jpg")) : Catch ex As Exception : End Try
         ' The file name is the trimmed value in Form5's grid (row 5, column 1) followed by the
         ' trimmed OGRNO and ".bmp". This needs Form5's grid to have at least six rows; otherwise
         ' the exception leaves the placeholder showing.
-        Try : PictureBox22.Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Fotograflar\" & Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OGRNO) & ".bmp") : Catch ex As Exception : End Try
+        Try : PictureBox22.Image = Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Fotograflar", Trim(Form5.BilgilerDataGridView.Rows(5).Cells(1).Value) & Trim(OGRNO) & ".bmp")) : Catch ex As Exception : End Try
         Return (1)
     End Function
     Private Sub Form55_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -207,6 +207,6 @@ Public Class Form56
         End If
     End Sub
     Private Sub Label21_Click(sender As System.Object, e As System.EventArgs) Handles Label21.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -120,8 +120,8 @@ Public Class Form57
             Dim Genislik As Integer = Val(Trim(Form47.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
             Dim Yukseklik1 As Integer = Val(Trim(Form47.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
             ' Image.FromFile throws if the logo file is missing from the current directory.
-            If Form5.GeciciMi = False Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), Sol, Ust, Genislik, Yukseklik1)
-            If Form5.GeciciMi = True Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), Sol, Ust, Genislik, Yukseklik1)
+            If Form5.GeciciMi = False Then e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")), Sol, Ust, Genislik, Yukseklik1)
+            If Form5.GeciciMi = True Then e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")), Sol, Ust, Genislik, Yukseklik1)
 
             e.Graphics.DrawString(Trim(Form47.BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(Form47.BilgilerDataGridView.Rows(1).Cells(1).Value), fnt4, fırçax, Sol + Genislik + 1, Ust)
             ' A fixed step that does not depend on Yukseklik1.
@@ -268,7 +268,7 @@ Public Class Form57
 
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
         ' ControlBox is False, so this label is the only way to close the form.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

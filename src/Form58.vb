@@ -126,8 +126,8 @@ Public Class Form58
             ' and 200 give 100 x 50. An empty cell gives Val 0 and a zero-size image.
             Dim ResimGenislik As Integer = Val(Trim(Form48.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
             Dim ResimYukseklik As Integer = Val(Trim(Form48.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
-            If Form5.GeciciMi = False Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), LnGenislik, LnYukari, ResimGenislik, ResimYukseklik)
-            If Form5.GeciciMi = True Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), LnGenislik, LnYukari, ResimGenislik, ResimYukseklik)
+            If Form5.GeciciMi = False Then e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")), LnGenislik, LnYukari, ResimGenislik, ResimYukseklik)
+            If Form5.GeciciMi = True Then e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")), LnGenislik, LnYukari, ResimGenislik, ResimYukseklik)
             ' The school name starts 1 unit right of the logo, so it moves when the logo size
             ' changes.
             e.Graphics.DrawString(Trim(Form48.BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(Form48.BilgilerDataGridView.Rows(1).Cells(1).Value), BaslikFont, ArkaPlanFircasi, LnGenislik + ResimGenislik + 1, LnYukari)
@@ -277,6 +277,6 @@ Public Class Form58
     End Sub
 
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
 End Class

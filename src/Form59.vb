@@ -37,7 +37,7 @@ Public Class Form59
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         X = MousePosition.X - Me.Location.X
@@ -112,7 +112,7 @@ Public Class Form59
         End If
 
         Form7.Sozlesme_Kayit(Trim$(TextBox26.Text))
-        Me.Dispose()
+        Close() : Me.Dispose()
 
 
     End Sub

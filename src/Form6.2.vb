@@ -108,7 +108,7 @@ Partial Public Class Form6
 
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose destroys this instance. To show the window again, create a new Form6.
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
 

@@ -144,10 +144,10 @@ Public Class Form60
             FirmaAdiGenisligi = Val(Trim(Form48.BilgilerDataGridView.Rows(3).Cells(1).Value)) / 4
             FirmaAdiYuksekligi = Val(Trim(Form48.BilgilerDataGridView.Rows(4).Cells(1).Value)) / 4
             If Form5.GeciciMi = False Then
-                e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\logo.bmp"), solsinir, ustsinir, FirmaAdiGenisligi, FirmaAdiYuksekligi)
+                e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")), solsinir, ustsinir, FirmaAdiGenisligi, FirmaAdiYuksekligi)
             End If
             If Form5.GeciciMi = True Then
-                e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\Logo\Gecici.bmp"), solsinir, ustsinir, FirmaAdiGenisligi, FirmaAdiYuksekligi)
+                e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")), solsinir, ustsinir, FirmaAdiGenisligi, FirmaAdiYuksekligi)
             End If
             e.Graphics.DrawString(Trim(Form48.BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(Form48.BilgilerDataGridView.Rows(1).Cells(1).Value), BaslikFont,
                                    Renk, solsinir + FirmaAdiGenisligi + 1, ustsinir)
@@ -343,7 +343,7 @@ Public Class Form60
 
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
         ' The form has no control box, so this label is the way to close it.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

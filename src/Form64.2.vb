@@ -25,7 +25,7 @@ Partial Public Class Form64
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing the form closes the window.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         ' Stores the cursor's offset from the form's top-left corner. For example, a form at

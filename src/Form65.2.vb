@@ -50,7 +50,7 @@ Partial Public Class Form65
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes the window and releases it, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     ''' <summary>

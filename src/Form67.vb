@@ -47,7 +47,7 @@ Public Class Form67
     ''' Dispose closes the form. It cannot be shown again after this.
     ''' </summary>
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
 
     End Sub
 

@@ -84,7 +84,7 @@ Partial Public Class Form69
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose removes the window, and this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown

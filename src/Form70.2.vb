@@ -45,7 +45,7 @@ Partial Public Class Form70
     Private Sub Kapat_Click(sender As Object, e As System.EventArgs) Handles Kapat.Click
         ' Disposing the form closes it, and this image is the only close control laid out on the
         ' title bar.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Baslik_Sol_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown

@@ -179,7 +179,7 @@ Public Class Form72
         Me.BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
         MsgBox("          Seceneginiz Basariyla Kaydedildi.", MsgBoxStyle.OkOnly, "Kayit Basarili")
         Form28.Show()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click

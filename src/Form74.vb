@@ -52,7 +52,7 @@ Public Class Form74
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click

@@ -64,7 +64,7 @@ Partial Public Class Form76
     End Sub
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose closes the form and frees it, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Soru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soru.Click
         Dim link As String

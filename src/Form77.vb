@@ -21,7 +21,7 @@ Public Class Form77
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown, Baslik_Orta.MouseDown, Baslik_Sag.MouseDown
         X = MousePosition.X - Location.X

@@ -43,7 +43,7 @@ Public Class Form78
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes the form for good, so this instance cannot be shown again.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Dim NewPoint As New Point
     ''' <summary>

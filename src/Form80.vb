@@ -34,7 +34,7 @@ Public Class Form80
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Disposing closes the window and releases its handle, so this instance can't be shown
         ' again.
-        Dispose()
+        Close() : Dispose()
     End Sub
     ''' <summary>
     ''' The same X and Y offsets are shared by all three title pieces. Each MouseDown resets them,

@@ -56,7 +56,7 @@ Public Class Form82
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
 
         ' Disposing the form closes it, because there is no system close button.
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
 

@@ -32,7 +32,7 @@ Public Class Form85
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Form85_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.OgretmenlerTableAdapter.Fill(Me.Database3DataSet.Ogretmenler)
@@ -82,7 +82,7 @@ Public Class Form85
             Form1.Panel8.Visible = True
             Form1iDoldur()
         End If
-        Me.Dispose()
+        Close() : Me.Dispose()
         Return 1
     End Function
     Public Function Form1iDoldur()

@@ -64,7 +64,7 @@ Partial Public Class Form86
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Dispose closes the window and releases it, so the form must be created again to reopen
         ' it.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
         X = MousePosition.X - Me.Location.X : Y = MousePosition.Y - Me.Location.Y

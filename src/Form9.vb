@@ -21,7 +21,7 @@ Public Class Form9
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Baslik_Sol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown, Baslik_Orta.MouseDown, Baslik_Sag.MouseDown
         X = MousePosition.X - Location.X
@@ -92,7 +92,7 @@ Public Class Form9
         Form5.Label1.Text = Trim(TextBox1.Text) & " " & Trim(TextBox2.Text)
         Form5.Text = Trim(TextBox1.Text) & " " & Trim(TextBox2.Text) & " " & "- Ders Takip Programi"
         MsgBox("          Kurum Bilgileriniz Basariyla Kaydedilmistir.", , "Kayit Basarili")
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.MouseEnter, Label6.MouseEnter
         CType(sender, Label).BackColor = Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(227, Byte), Integer))

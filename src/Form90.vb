@@ -42,7 +42,7 @@ Public Class Form90
     End Sub
 
     Private Sub Kapat_Click(sender As System.Object, e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Baslik_Sol_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Baslik_Sol.MouseDown
@@ -254,7 +254,7 @@ Public Class Form90
             ' The labels must be set before the dialog opens. This picker is disposed only after
             ' the new plan form closes.
             Form91.ShowDialog()
-            Me.Dispose()
+            Close() : Me.Dispose()
 
         End If
     End Sub
@@ -289,7 +289,7 @@ Public Class Form90
         Form91.Label41.Text = Trim(UCase(SoyadiTextBox.Text))
 
         Form91.ShowDialog()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
 End Class

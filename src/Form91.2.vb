@@ -211,7 +211,7 @@ Partial Public Class Form91
 
             ' Release the form after a confirmed save so the same plan cannot be saved again from
             ' this screen.
-            Me.Dispose()
+            Close() : Me.Dispose()
         End If
     End Sub
 

@@ -36,7 +36,7 @@ Public Class Form96
         Kapat.Image = My.Resources.PencereButonKapatPasif
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -203,7 +203,7 @@ Public Class Form96
         Form93.TablolariDoldur()
 
         MsgBox("          Sectiginiz Odeme Basariyla Silinmistir.", vbOKOnly, "Silme Basarili")
-        Me.Dispose()
+        Close() : Me.Dispose()
 
     End Sub
 

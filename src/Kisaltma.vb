@@ -39,7 +39,7 @@ Public Class Kisaltma
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
         ' Closing discards the typed text, like Iptal.
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
     'Sol Başlık Sürükleme ve Bırakma
     Private NewPoint As New Point
@@ -142,10 +142,10 @@ Public Class Kisaltma
             Exit Sub
         End If
         Form7.Button13.Text = Trim(TextBox1.Text)
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -36,7 +36,7 @@ Public Class YeniDersYazForm
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
     Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub YeniDersYazForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KonularTableAdapter.Fill(Me.Database2DataSet.Konular)
@@ -137,6 +137,6 @@ Public Class YeniDersYazForm
 
         Form1.SecilenOgretmeniTabloyaDoldur()
         Form1.SecilenOgrenciyiTabloyaDoldur()
-        Me.Dispose()
+        Close() : Me.Dispose()
     End Sub
 End Class
