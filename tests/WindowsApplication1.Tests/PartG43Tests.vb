@@ -39,7 +39,7 @@ Public Class PartG43Tests
                                For Each r As DataGridViewRow In f43.GrupBirebirGeciciDersDataGridView.Rows
                                    satirlar.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Skip(1).Select(Function(c) CStr(c.Value))))
                                Next
-                               f43.Dispose()
+                               f43.Close() : f43.Dispose()
                            End Sub
         t.Start()
         Try

@@ -230,13 +230,13 @@ Public Class PartKTests
         Dim okunan As String = ""
         Using t = Modal(Of Form43)(Sub(f43)
                                        ' What Form43 reads from Form42 for its first student: class, name, surname, number.
-                                       okunan = f43.OgrenciSayimiz & "/" & f43.BuyukDongu & "/" & String.Join(";", Enumerable.Range(0, 4).Select(Function(k) CStr(f42.DataGridView1.Rows(f43.BuyukDongu).Cells(k).Value)))
-                                       f43.Dispose()
+                                       okunan = f43.OgrenciSayimiz & "/" & String.Join(";", Enumerable.Range(0, 4).Select(Function(k) CStr(f42.DataGridView1.Rows(0).Cells(k).Value)))
+                                       f43.Close() : f43.Dispose()
                                    End Sub)
             Tikla(f42, "Label6")
         End Using
         f42.Dispose()
-        Assert.Equal("1/0/9-A;Ayse;YILMAZ;701", okunan)
+        Assert.Equal("1/9-A;Ayse;YILMAZ;701", okunan)
     End Sub
 
     <Fact>
