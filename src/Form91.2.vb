@@ -188,7 +188,7 @@ Partial Public Class Form91
                     Form52.TeslimAlan = Trim(TextBox3.Text)
                     Form52.TeslimEden = Trim(TextBox2.Text)
                     Form52.Notumuz = Trim(TextBox4.Text)
-                    Form52.MakbuzNo = Trim(OgrenciTextBox.Text)
+                    Form52.MakbuzNo = Val(Trim(OgrenciTextBox.Text)) + 1
                     Form52.OgrenciNo = Trim(Label15.Text)
                     Form52.AdiSoyadi = Trim(Label16.Text)
                     Form52.Sinifi = Trim(Label17.Text)
