@@ -174,6 +174,7 @@ Partial Public Class Form47
         End If
         Label46.Text = Trim(Label28.Text)
         Label45.Text = Format(CDec(Label47.Text) - CDec(Label46.Text), "#,##0.00")
+        BeklePanel.Visible = False
     End Sub
 
     ''' <summary>
