@@ -60,6 +60,7 @@ Partial Class Form4
         Me.MuhDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter()
         Me.MuhDersOgretmenTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter()
         Me.GrupDersOgrenciTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgrenciTableAdapter()
+        Me.GrupDersTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.GrupDersTableAdapter()
         CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -363,6 +364,10 @@ Partial Class Form4
         '
         Me.GrupDersOgrenciTableAdapter.ClearBeforeFill = True
         '
+        'GrupDersTableAdapter
+        '
+        Me.GrupDersTableAdapter.ClearBeforeFill = True
+        '
         'Form4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -442,4 +447,5 @@ Partial Class Form4
     Friend WithEvents MuhDersOgrenciTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgrenciTableAdapter
     Friend WithEvents MuhDersOgretmenTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhDersOgretmenTableAdapter
     Friend WithEvents GrupDersOgrenciTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupDersOgrenciTableAdapter
+    Friend WithEvents GrupDersTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.GrupDersTableAdapter
 End Class

@@ -77,7 +77,7 @@ Public Class Form4
     ''' <summary>
     ''' Writes GELDI or GELMEDI for the selected rows: for a 1-1 lesson into Dersler, MuhDersOgrenci
     ''' (what the student is charged for) and MuhDersOgretmen (what the teacher is paid for), for a
-    ''' group lesson into the student's GrupDersOgrenci row.
+    ''' group lesson into the student's GrupDersOgrenci row and GrupDers row (which the absence list reads).
     ''' </summary>
     Public Function YoklamaYaz(ByVal Yoklama As String)
         If DataGridView1.SelectedRows.Count = 0 Then MsgBox("          Yoklamasini Gireceginiz Dersleri Listeden Seciniz.", , "Ders Secilmemis") : Return 0
@@ -92,6 +92,7 @@ Public Class Form4
                 MuhDersOgretmenTableAdapter.YoklamaGuncelle(Yoklama, Tarih, OgrenciNo, OgretmenNo, DersNo)
             Else
                 GrupDersOgrenciTableAdapter.YoklamaGuncelle(Yoklama, Trim(CStr(Satir.Cells(9).Value)), Trim(CStr(Satir.Cells(3).Value)))
+                GrupDersTableAdapter.YoklamaGuncelle(Yoklama, Trim(CStr(Satir.Cells(9).Value)), Trim(CStr(Satir.Cells(3).Value)))
             End If
             Satir.Cells(7).Value = Yoklama
         Next
