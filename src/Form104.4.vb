@@ -74,4 +74,47 @@ Partial Public Class Form104
         Return 1
     End Function
 
+    ''' <summary>
+    ''' Copies each ticked lesson of DGV1 to its date shifted by Eklenen days, writing it as Form102 writes a new
+    ''' group lesson: a new lesson code, a GrupDers and a GrupDersOgrenci row (with the same fee) for each student of
+    ''' the source lesson, one group credit less for each of them, and the teacher's GrupDersOgretmen row. A lesson
+    ''' Ogretmen_Grup_Cakisma_Bak marks as a clash is not copied.
+    ''' </summary>
+    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
+        Dim i, Kopyalanan As Integer
+        Dim Hedef As Date
+        Dim KaynakKod, YeniKod As String
+        Dim Dizi(5) As String
+        Dizi(0) = Today.Date.Year
+        Dizi(1) = Today.Date.Month
+        Dizi(2) = Today.Date.Day
+        Dizi(3) = Date.Now.Hour
+        Dizi(4) = Date.Now.Minute
+        Dizi(5) = Date.Now.Second
+        For i = 0 To DGV1.Rows.Count - 1
+            If DGV1.Rows(i).Cells(0).Value = True And DGV1.Rows(i).Cells(0).Style.BackColor = Color.Empty Then
+                With DGV1.Rows(i)
+                    Hedef = DateAdd(DateInterval.Day, Eklenen, CDate(Trim(.Cells(2).Value)))
+                    KaynakKod = Trim(.Cells(6).Value)
+                    ' Lessons copied in the same second share the time part of the code; the row number keeps them apart.
+                    YeniKod = Join(Dizi, "") & "-" & (i + 1)
+                    GrupDersOgrenciTableAdapter.IkiTarihArasiGrupOgrencileri(Me.Database3DataSet.GrupDersOgrenci, CDate(Trim(.Cells(2).Value)), CDate(Trim(.Cells(2).Value)))
+                    For Each Ogrenci As Database3DataSet.GrupDersOgrenciRow In Me.Database3DataSet.GrupDersOgrenci.Rows
+                        If Trim(Ogrenci.DersKodu) = KaynakKod Then
+                            GrupDersTableAdapter.Insert(YeniKod, Format(Hedef, "Short date"), Trim(.Cells(3).Value), .Cells(7).Value, Trim(.Cells(1).Value), Trim(Ogrenci.OgrenciNo), Trim(Ogrenci.Adi), Trim(Ogrenci.Soyadi), Trim(.Cells(10).Value), Trim(.Cells(4).Value), Trim(.Cells(5).Value), Trim(Label1.Text), Trim(Form102.Label218.Text), Trim(.Cells(8).Value), "GELDI")
+                            GrupDersOgrenciTableAdapter.Insert(YeniKod, Format(Hedef, "Short date"), Trim(.Cells(3).Value), .Cells(7).Value, Trim(.Cells(1).Value), Trim(Label1.Text), Trim(Form102.Label218.Text), Trim(Ogrenci.Borcu), Trim(Ogrenci.OgrenciNo), Trim(Ogrenci.Adi), Trim(Ogrenci.Soyadi), Trim(.Cells(8).Value), Trim(.Cells(4).Value), Trim(.Cells(10).Value), Trim(.Cells(5).Value), "GELDI")
+                            OgrencilerTableAdapter.GrupDersVersSil(-1, Trim(Ogrenci.OgrenciNo))
+                        End If
+                    Next
+                    GrupDersOgretmenTableAdapter.Insert(YeniKod, Format(Hedef, "Short date"), Trim(.Cells(3).Value), .Cells(7).Value, Trim(.Cells(1).Value), Trim(Label1.Text), Trim(Form102.Label218.Text), Trim(.Cells(9).Value), Trim(.Cells(10).Value), Trim(.Cells(4).Value), Trim(.Cells(5).Value), Trim(.Cells(8).Value))
+                End With
+                Kopyalanan = Kopyalanan + 1
+            End If
+        Next
+        ' The copied lessons now fill their target hours, so the colours are drawn again.
+        Ogretmen_Grup_Cakisma_Bak()
+        Form102.TabloDoldur()
+        MsgBox("          " & Kopyalanan & " Grup Dersi Hedef Haftaya Kopyalandi.", MsgBoxStyle.OkOnly, "Kopyalama Tamamlandi")
+    End Sub
+
 End Class
