@@ -58,6 +58,7 @@ Public Class Form26
     ''' student, the teacher or (with CheckBox1) the classroom is busy is left out and listed.
     ''' </summary>
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
+        YazilanSayiyiAl(NumericUpDown1)
         Dim OgrtNo As String = Trim(Form1.OgrtKodu.Text)
         Dim Kopyalanan As Integer = 0
         Dim Atlanan As String = ""

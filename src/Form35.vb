@@ -6,6 +6,7 @@ Partial Public Class Form35
     ''' Blank and overlong cells are handled per field below.
     ''' </summary>
     Private Sub Label36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label36.Click
+        YazilanSayiyiAl(NumericUpDown1, NumericUpDown2)
         ' An end row equal to the start row is rejected too, so the range must span at least two
         ' rows.
         If NumericUpDown2.Value <= NumericUpDown1.Value Then

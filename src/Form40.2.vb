@@ -23,6 +23,7 @@ Partial Class Form40
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
 
     Private Sub Label37_Click(sender As Object, e As EventArgs) Handles Label37.Click
+        YazilanSayiyiAl(NumericUpDown1)
 
 
         ' A first row already coloured red or green means the check has run, so a repeat click

@@ -27,6 +27,7 @@ Partial Public Class Form6
     ''' all-open weekly slot row.
     ''' </summary>
     Private Sub Label247_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label247.Click
+        YazilanSayiyiAl(NumericUpDown1, NumericUpDown2)
         If (Trim(TextBox1.Text) = "") Then
             MsgBox("   'Ogrenci Numarasi' Bilgisi Bos Birakilamaz. Lutfen Bir Ogrenci Numarasi Giriniz.", , "Ogrenci Numarasi Girilmemis.!")
             TextBox1.Select()

@@ -79,6 +79,7 @@ Public Class Form66
     ''' the total.
     ''' </summary>
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
+        YazilanSayiyiAl(NumericUpDown1)
         Dim Toplam As Decimal = Math.Round(Val(Trim(TextBox1.Text)) + Val(ComboBox1.Text) / 100, 2)
         If Toplam <= 0 Then MsgBox("          Senetlere Bolunecek Toplam Tutari Girmemissiniz.", , "Tutar Girilmemis") : TextBox1.Select() : Exit Sub
         Dim Adet As Integer = NumericUpDown1.Value

@@ -127,6 +127,7 @@ Public Class Form8
     ''' permission 39.
     ''' </summary>
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
+        YazilanSayiyiAl(NumericUpDown1, NumericUpDown2)
         If Trim(Form5.Kullanici) <> "Yonetici" Then
             Form5.YetkiBul(5)
             If Form5.YetkilerDataGridView.Rows.Count = 0 Then MsgBox("          Ogrenci ve Ogretmen Bilgilerini Guncelleme Yetkiniz Yoktur.", , "Yetki Kisitlamasi") : Exit Sub

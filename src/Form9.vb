@@ -73,6 +73,7 @@ Public Class Form9
     ''' the new name and logo at once.
     ''' </summary>
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+        YazilanSayiyiAl(NumericUpDown1, NumericUpDown2)
         If Trim(TextBox1.Text) = "" Then MsgBox("          Kurumunuzun Adini Girmemissiniz.", , "Kurum Adi Girilmemis") : TextBox1.Select() : Exit Sub
         BilgilerTableAdapter.BilgiGuncelleme(Trim(TextBox1.Text), 1)
         BilgilerTableAdapter.BilgiGuncelleme(Trim(TextBox2.Text), 2)

@@ -95,6 +95,7 @@ Partial Public Class Form91
     End Sub
 
     Private Sub Label48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label48.Click 'Taksit Planini Kaydet
+        YazilanSayiyiAl(NumericUpDown1)
         If Trim(TextBox5.Text) = "" Then
             MsgBox("          Olusturmak istediginiz taksit planina ait bir 'Plan Adi' belirlememissiniz. Lutfen ogrenciye tanimlayacaginiz bu taksit planina bir isim verin", MsgBoxStyle.OkOnly, "Taksit Plan Adi Tanimlanmamis")
             TextBox5.Select()

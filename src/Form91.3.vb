@@ -74,6 +74,7 @@ Partial Public Class Form91
     End Function
 
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click 'Taksit Planini Olustur >>
+        YazilanSayiyiAl(NumericUpDown1, NumericUpDown2)
         Dim ToplamBorc As Decimal = Val(Trim(TextBox1.Text)) + Val(ComboBox1.Text) / 100
         If ToplamBorc <= 0 Then
             MsgBox("          Taksitlendirilecek Toplam Borcu Girmemissiniz. Lutfen Ogrencinin Toplam Borc Tutarini Girin.", MsgBoxStyle.OkOnly, "Tutar Girilmemis")
