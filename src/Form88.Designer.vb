@@ -806,10 +806,11 @@ Partial Class Form88
         Me.Controls.Add(Me.OgretmenTelDataGridView)
         Me.Controls.Add(Me.OgretmenlerDataGridView)
         Me.Controls.Add(Me.BilgilerDataGridView)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Soru)
         Me.Controls.Add(Me.Baslik_Sol)
         Me.Controls.Add(Me.Baslik_Sag)
         Me.Controls.Add(Me.Baslik_Orta)
-        Me.Controls.Add(Me.Kapat)
         Me.Controls.Add(Me.Alt_Sol)
         Me.Controls.Add(Me.Zaman)
         Me.Controls.Add(Me.Label13)
@@ -830,7 +831,6 @@ Partial Class Form88
         Me.Controls.Add(Me.PictureBox21)
         Me.Controls.Add(Me.PictureBox20)
         Me.Controls.Add(Me.Basligimiz)
-        Me.Controls.Add(Me.Soru)
         Me.Controls.Add(Me.Label113)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form88"
