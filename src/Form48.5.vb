@@ -54,7 +54,7 @@ Partial Public Class Form48
         Dim MakbuzNo As Integer = CInt(Database3DataSet.MuhMakbuzTakip.Rows(0).Item("Ogretmen")) + 1
         MuhMakbuzTakipTableAdapter.MakbuzNoGuncelle(MakbuzNo, CInt(Database3DataSet.MuhMakbuzTakip.Rows(0).Item("Ogrenci")))
         MuhOgretmenOdemeTableAdapter.Insert(Trim(Label16.Text), DateTimePicker3.Value.Date, Format(Tutar, "#,##0.00"), MakbuzNo, Trim(TextBox2.Text), Trim(TextBox3.Text), Trim(TextBox4.Text))
-        IslemGecmisiOgretmenYeniTableAdapter.Insert(Trim(Label16.Text), Trim(OGRETMENAD.Text), Trim(OGRETMENSOYAD.Text), "Odeme", CDate(Format(Today.Date, "Short Date")), Format(Now, "HH:mm"), "Ogretmene " & Format(Tutar, "#,##0.00") & " ₺ Tutarinda Ders Ucreti Odemesi Yapildi. (MAKBUZ NO: " & MakbuzNo & ")", Trim(Form5.Kullanici))
+        IslemGecmisiOgretmenYeniTableAdapter.Insert(Trim(Label16.Text), Trim(OGRETMENAD.Text), Trim(OGRETMENSOYAD.Text), "Ders Ucreti Odeme", CDate(Format(Today.Date, "Short Date")), Format(Now, "HH:mm"), "Ogretmene " & Format(Tutar, "#,##0.00") & " ₺ Tutarinda Ders Ucreti Odemesi Yapildi. (MAKBUZ NO: " & MakbuzNo & ")", Trim(Form5.Kullanici))
         MuhMakbuzTakipTableAdapter.Fill(Database3DataSet.MuhMakbuzTakip)
         OdemelerTablosuDoldur()
         AnaTabloBoyama()
