@@ -37,6 +37,10 @@ Partial Public Class Form104
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
 
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Close() : Me.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Marks each lesson of DGV1 that cannot be copied to its date shifted by Eklenen days: the
     ''' group already has a lesson in that slot (GrupDolu), the teacher has a 1-1 lesson there
