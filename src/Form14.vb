@@ -6,6 +6,9 @@ Public Class Form14
     Public SayfaNo As Integer
     Public SiraTut As Integer
     Public Toplam As Integer
+    ' Set by another list's form (Form19, Form21, Form23) before ShowDialog to draw its own pages here,
+    ' counting them with SayfaNo and SiraTut; Nothing draws Form11's list. Cleared when the preview closes.
+    Public Sayfalar As System.Drawing.Printing.PrintPageEventHandler
 
     Private Sub Form14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.MLogo
@@ -17,6 +20,11 @@ Public Class Form14
     ''' total after the last row. Column widths follow the visible columns of the list on screen.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        If Sayfalar IsNot Nothing Then
+            Sayfalar(sender, e)
+            If e.HasMorePages Then SayfaNo = SayfaNo + 1 Else Me.PrintPreviewControl1.Rows = SayfaNo
+            Exit Sub
+        End If
         Dim Yukseklik As Single = e.MarginBounds.Bottom
         Dim Sol As Single = e.MarginBounds.Left
         Dim Ust As Single = e.MarginBounds.Top
@@ -70,6 +78,91 @@ Public Class Form14
             Me.PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+    End Sub
+    ' The shade of the rows of one date in TabloCiz; it flips when the date changes.
+    Private GriBant As Boolean
+    ''' <summary>
+    ''' For the lists that draw their own pages: the page number, and on the first page the logo at the top right
+    ''' (sized from rows 3 and 4 of Bilgiler and halved as the Excel exports halve it) when Logo is set, the
+    ''' institution's name (rows 0 and 1), the school year (Form5.Label2) when EgitimYili is set, and the title.
+    ''' Returns the height the table starts at.
+    ''' </summary>
+    Public Function BaslikCiz(ByVal e As PrintPageEventArgs, ByVal Bilgiler As DataTable, ByVal Logo As Boolean, ByVal EgitimYili As Boolean, ByVal Baslik As String) As Single
+        Dim Sol As Single = e.MarginBounds.Left
+        Dim Ust As Single = e.MarginBounds.Top
+        e.Graphics.DrawString("Sayfa : " & SayfaNo, New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, 0), Brushes.Black, Sol, 10)
+        If SayfaNo > 1 Then Return Ust
+        ' A logo file that can't be read is left out, as in the Excel exports.
+        Try
+            If Logo = True Then
+                Dim Genislik As Integer = Val(Trim(Bilgiler.Rows(3).Item(1)))
+                Dim Yukseklik As Integer = Val(Trim(Bilgiler.Rows(4).Item(1)))
+                If Genislik > 65 Then Genislik = Genislik / 2
+                If Genislik > 65 Then Genislik = Genislik / 2
+                If Yukseklik > 40.5 Then Yukseklik = Yukseklik / 2
+                If Yukseklik > 40.5 Then Yukseklik = Yukseklik / 2
+                Dim Dosya As String = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "logo.bmp")
+                If Form5.GeciciMi = True Then Dosya = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "Logo", "Gecici.bmp")
+                Using Resim As Image = Image.FromFile(Dosya)
+                    e.Graphics.DrawImage(Resim, e.MarginBounds.Right - Genislik, Ust, Genislik, Yukseklik)
+                End Using
+            End If
+        Catch ex As Exception
+        End Try
+        e.Graphics.DrawString(Trim(Bilgiler.Rows(0).Item(1)) & " " & Trim(Bilgiler.Rows(1).Item(1)), New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Point, 0), Brushes.Black, Sol, Ust)
+        Ust = Ust + 28
+        If EgitimYili = True Then
+            e.Graphics.DrawString(Form5.Label2.Text, New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0), Brushes.Black, Sol, Ust)
+            Ust = Ust + 20
+        End If
+        e.Graphics.DrawString(Baslik, New Font("Arial", 11, FontStyle.Underline, GraphicsUnit.Point, 0), Brushes.Black, Sol, Ust)
+        Return Ust + 30
+    End Function
+    ''' <summary>
+    ''' For the lists that draw their own pages: the column captions at Ust, then the rows of Liste from SiraTut on
+    ''' while they fit on the page and, when Grup is a column number, while they hold that column's value of the
+    ''' first one (a group's rows). Each column takes the page width in the ratio of Oranlar. Rows of one date
+    ''' (column 0) share a shade, white then silver, starting again with each group; YaziciDostu leaves out the
+    ''' fills and frames. Returns the height below the last row.
+    ''' </summary>
+    Public Function TabloCiz(ByVal e As PrintPageEventArgs, ByVal Liste As DataGridView, ByVal Sutunlar() As Integer, ByVal Basliklar() As String, ByVal Oranlar() As Single, ByVal YaziciDostu As Boolean, ByVal Ust As Single, ByVal Grup As Integer) As Single
+        Dim fnt1 As New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
+        Dim fnt2 As New Font("Arial", 8, FontStyle.Bold, GraphicsUnit.Point, 0)
+        Dim Genislikler(Sutunlar.Length - 1) As Single
+        Dim k As Integer
+        Dim x As Single = e.MarginBounds.Left
+        For k = 0 To Sutunlar.Length - 1
+            Genislikler(k) = e.MarginBounds.Width * Oranlar(k) / Oranlar.Sum()
+            If YaziciDostu = False Then e.Graphics.FillRectangle(Brushes.Black, x, Ust, Genislikler(k), 18)
+            e.Graphics.DrawString(Basliklar(k), fnt2, If(YaziciDostu, Brushes.Black, Brushes.White), New RectangleF(x + 2, Ust + 3, Genislikler(k) - 2, 15))
+            x = x + Genislikler(k)
+        Next
+        Ust = Ust + 18
+        Dim Ilk As Integer = SiraTut
+        While SiraTut <= Liste.Rows.Count - 1 And Ust + 18 <= e.MarginBounds.Bottom
+            Dim Satir As DataGridViewRow = Liste.Rows(SiraTut)
+            If Grup >= 0 AndAlso Trim(Satir.Cells(Grup).Value) <> Trim(Liste.Rows(Ilk).Cells(Grup).Value) Then Exit While
+            If SiraTut = 0 OrElse (Grup >= 0 AndAlso Trim(Satir.Cells(Grup).Value) <> Trim(Liste.Rows(SiraTut - 1).Cells(Grup).Value)) Then
+                GriBant = False
+            ElseIf Trim(Satir.Cells(0).Value) <> Trim(Liste.Rows(SiraTut - 1).Cells(0).Value) Then
+                GriBant = Not GriBant
+            End If
+            x = e.MarginBounds.Left
+            For k = 0 To Sutunlar.Length - 1
+                If YaziciDostu = False Then
+                    e.Graphics.FillRectangle(If(GriBant, Brushes.Silver, Brushes.White), x, Ust, Genislikler(k), 18)
+                    e.Graphics.DrawRectangle(Pens.Black, x, Ust, Genislikler(k), 18)
+                End If
+                e.Graphics.DrawString(Trim(CStr(Satir.Cells(Sutunlar(k)).Value)), fnt1, Brushes.Black, New RectangleF(x + 2, Ust + 3, Genislikler(k) - 2, 15))
+                x = x + Genislikler(k)
+            Next
+            SiraTut = SiraTut + 1
+            Ust = Ust + 18
+        End While
+        Return Ust
+    End Function
+    Private Sub Form14_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Sayfalar = Nothing
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.

@@ -1,7 +1,23 @@
 Partial Public Class Form21
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Lays out the drawn title bar, the close button and the footer from the form's size, as the sibling
+    ''' forms do.
+    ''' </summary>
+    Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2 : Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40
+        Zaman.Parent = Alt_Sol : Zaman.Top = 4 : Zaman.Left = 1 : Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3 : Basligimiz.Top = 3
+        Alt_Sol.Top = Me.Height - 25 : Alt_Sol.Left = 2
+        Return 1
+    End Function
+
     Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
         Me.Icon = My.Resources.MLogo
         BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
         BeklePanel.Visible = False
@@ -22,6 +38,31 @@ Partial Public Class Form21
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked Then GenelListeDoldur()
+    End Sub
+
+    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
+        GenelListeDoldur()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the list in the print preview (Form14) page by page, in the Excel export's columns, with the
+    ''' logo (CheckBox1), the school year (CheckBox2) and without fills and frames (CheckBox3) as chosen.
+    ''' </summary>
+    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
+        If DataGridView1.Rows.Count = 0 Then
+            MsgBox("Listede Yazdirilacak Hicbir Ders Yoktur.!", MsgBoxStyle.OkOnly, "Ders Bulunamadi!")
+            Exit Sub
+        End If
+        Form14.SayfaNo = 1
+        Form14.SiraTut = 0
+        Form14.Sayfalar = AddressOf ListeSayfasi
+        Form14.ShowDialog()
+    End Sub
+
+    Private Sub ListeSayfasi(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim Ust As Single = Form14.BaslikCiz(e, Me.Database2DataSet.Bilgiler, CheckBox1.Checked, CheckBox2.Checked, DateTimePicker1.Value.ToShortDateString & " - " & DateTimePicker2.Value.ToShortDateString & " TARIHLERI ARASI GENEL DERS LISTESI (OGRENCI BAZLI)")
+        Form14.TabloCiz(e, DataGridView1, {0, 1, 2, 4, 3, 5, 6, 7}, {"Ders Tarihi", "Ogrenci/Grup Adi", "Sinifi", "Ogretmen", "Ders Saati", "Dersin Adi", "Konu", "Derslik"}, {10, 21, 9, 21, 11, 12, 14, 9}, CheckBox3.Checked, Ust, -1)
+        e.HasMorePages = Form14.SiraTut <= DataGridView1.Rows.Count - 1
     End Sub
 
     ''' <summary>
