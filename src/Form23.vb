@@ -274,13 +274,35 @@ Partial Public Class Form23
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
         If OgrencilerBindingSource.Current Is Nothing Then Exit Sub
-        Dim Ogrenci As DataRowView = OgrencilerBindingSource.Current
+        ListeyeEkle(OgrencilerBindingSource.Current)
+    End Sub
+
+    ''' <summary>
+    ''' Adds every student the search lists to the hand list, each once.
+    ''' </summary>
+    Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
+        For Each Ogrenci As DataRowView In OgrencilerBindingSource
+            ListeyeEkle(Ogrenci)
+        Next
+    End Sub
+
+    Private Function ListeyeEkle(ByVal Ogrenci As DataRowView)
         Dim No As String = Trim(Ogrenci("OgrenciNo").ToString)
         Dim i As Integer
         For i = 0 To DataGridView1.Rows.Count - 1
-            If Trim(DataGridView1.Rows(i).Cells(0).Value) = No Then Exit Sub
+            If Trim(DataGridView1.Rows(i).Cells(0).Value) = No Then Return 1
         Next
         DataGridView1.Rows.Add(No, Trim(Ogrenci("Adi").ToString) & " " & Trim(Ogrenci("Soyadi").ToString), Trim(Ogrenci("Sinifi").ToString))
+        Return 1
+    End Function
+
+    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
+        DataGridView1.Rows.Clear()
+        Label10.Text = "0"
+    End Sub
+
+    Private Sub DataGridView1_RowsChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.RowsRemoved
+        Label10.Text = DataGridView1.Rows.Count
     End Sub
 
     ''' <summary>
@@ -289,6 +311,124 @@ Partial Public Class Form23
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         If e.RowIndex < 0 Or e.RowIndex >= DataGridView1.Rows.Count Then Exit Sub
         DataGridView1.Rows.RemoveAt(e.RowIndex)
+    End Sub
+
+    ''' <summary>
+    ''' Lays out the drawn title bar, the close button and the footer (with today's date) from the form's size,
+    ''' as the sibling forms do.
+    ''' </summary>
+    Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2 : Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40
+        Zaman.Parent = Alt_Sol : Zaman.Top = 4 : Zaman.Left = 1 : Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3 : Basligimiz.Top = 3
+        Alt_Sol.Top = Me.Height - 25 : Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Opens on the week from today, as Form17 (the teachers' hand list) does.
+    ''' </summary>
+    Private Sub Form23_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
+        Me.Icon = My.Resources.MLogo
+        Me.BilgilerTableAdapter.Fill(Me.Database2DataSet.Bilgiler)
+        DateTimePicker1.Value = Today.Date
+        DateTimePicker2.Value = DateAdd(DateInterval.Day, 7, Today.Date)
+        BeklePanel.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the hand lists of the listed students in the print preview (Form14), page by page: each
+    ''' student's lessons between the two dates, in the Excel export's columns and options.
+    ''' </summary>
+    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
+        If DataGridView1.Rows.Count = 0 Then
+            MsgBox("          Lutfen Once Sol Taraftaki Listeden Bir Ogrenci Secin.!", MsgBoxStyle.OkOnly, "Ogrenci Secilmemis")
+            Exit Sub
+        End If
+        If DateTimePicker1.Value.Date > DateTimePicker2.Value.Date Then
+            MsgBox("          Baslangic tarihini, bitis tarihinden daha ileri bir tarih olarak secmissiniz. Lutfen Duzeltiniz.", MsgBoxStyle.OkOnly, "Lutfen Tarih Bilgilerini Duzeltiniz.!")
+            Exit Sub
+        End If
+        ElListesiDoldur()
+        If DataGridView2.Rows.Count = 0 Then
+            MsgBox("         Sectiginiz Ogrencilerin, Sectiginiz Tarih Araliginda Hicbir Dersi Yoktur.!", MsgBoxStyle.OkOnly, "Ders Bulunamadi.!")
+            Exit Sub
+        End If
+        Form14.SayfaNo = 1
+        Form14.SiraTut = 0
+        Form14.Sayfalar = AddressOf ElListesiSayfasi
+        Form14.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Fills DataGridView2 with the 1-1 and group lessons between the two dates of each listed student, in date
+    ''' and hour order: date, lesson (with "(1-1)" or the group's name), teacher, student number, hour, student,
+    ''' class, topic, room and the student's lesson count.
+    ''' </summary>
+    Private Function ElListesiDoldur()
+        DataGridView2.Rows.Clear()
+        Dim Bas As Date = DateTimePicker1.Value.Date
+        Dim Bit As Date = DateTimePicker2.Value.Date
+        Dim r As DataRow
+        For x As Integer = 0 To DataGridView1.Rows.Count - 1
+            Dim No As String = Trim(DataGridView1.Rows(x).Cells(0).Value)
+            Dim Satirlar As New List(Of Object())
+            DerslerTableAdapter1.IkiTarihArasiOgrenciDersleri(Database3DataSet.Dersler, No, Bas, Bit)
+            For Each r In Database3DataSet.Dersler.Rows
+                Satirlar.Add(New Object() {CDate(r("DersTarihi")).Date, CInt(r("DersNo")), Trim(r("DersinAdi").ToString) & " (1-1)", Trim(r("OgretmenAdi").ToString) & " " & Trim(r("OgretmenSoyadi").ToString), Trim(r("DersSaati").ToString), Trim(r("Konu").ToString), Trim(r("DersinSinifi").ToString)})
+            Next
+            GrupDersTableAdapter.IkiTarihArasiOgrenciDersleri(Database3DataSet.GrupDers, Bas, Bit, No)
+            For Each r In Database3DataSet.GrupDers.Rows
+                Satirlar.Add(New Object() {CDate(r("Tarih")).Date, CInt(r("DersNo")), Trim(r("DersAdi").ToString) & " (" & Microsoft.VisualBasic.Left(Trim(r("GrupAdi").ToString), 19) & ")", Trim(r("OgretmenAdi").ToString) & " " & Trim(r("OgretmenSoyadi").ToString), Trim(r("Saat").ToString), Trim(r("Konu").ToString), "-"})
+            Next
+            Satirlar.Sort(Function(a, b) If(CDate(a(0)) = CDate(b(0)), CInt(a(1)).CompareTo(CInt(b(1))), CDate(a(0)).CompareTo(CDate(b(0)))))
+            For Each s As Object() In Satirlar
+                DataGridView2.Rows.Add(Format(s(0), "Short date"), s(2), s(3), No, s(4), Trim(DataGridView1.Rows(x).Cells(1).Value), Trim(DataGridView1.Rows(x).Cells(2).Value), s(5), s(6), Satirlar.Count)
+            Next
+        Next
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Draws one page of the hand lists from row Form14.SiraTut of DataGridView2 on: each student's name, number
+    ''' and class, the lessons (without the teacher with CheckBox1, without fills and frames with CheckBox3) and a
+    ''' note of the dates. A student cut by the page's end goes on on the next; with RadioButton1 each student
+    ''' starts a page of their own.
+    ''' </summary>
+    Private Sub ElListesiSayfasi(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim Tarihler As String = DateTimePicker1.Value.ToShortDateString & " - " & DateTimePicker2.Value.ToShortDateString
+        Dim Ust As Single = Form14.BaslikCiz(e, Me.Database2DataSet.Bilgiler, False, False, Tarihler & " TARIHLERI ARASI OGRENCI EL LISTESI")
+        Dim fnt As New Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, 0)
+        Dim Sutunlar() As Integer = {0, 4, 1, 7, 2, 8}
+        Dim Basliklar() As String = {"Ders Tarihi", "Saat", "Dersin Adi", "Konu", "Ogretmen", "Derslik"}
+        Dim Oranlar() As Single = {10, 6, 28, 14, 17, 8}
+        If CheckBox1.Checked = True Then
+            Sutunlar = {0, 4, 1, 7, 8}
+            Basliklar = {"Ders Tarihi", "Saat", "Dersin Adi", "Konu", "Derslik"}
+            Oranlar = {10, 6, 28, 14, 8}
+        End If
+        Dim Yazildi As Boolean = False
+        While Form14.SiraTut <= DataGridView2.Rows.Count - 1 And Ust + 100 <= e.MarginBounds.Bottom
+            Dim Satir As DataGridViewRow = DataGridView2.Rows(Form14.SiraTut)
+            If Form14.SiraTut = 0 OrElse Satir.Cells(3).Value <> DataGridView2.Rows(Form14.SiraTut - 1).Cells(3).Value Then
+                If Yazildi = True And RadioButton1.Checked = True Then Exit While
+                e.Graphics.DrawString("Adi Soyadi : " & UCase(Satir.Cells(5).Value), fnt, Brushes.Black, e.MarginBounds.Left, Ust)
+                e.Graphics.DrawString("Numarasi   : " & Satir.Cells(3).Value, fnt, Brushes.Black, e.MarginBounds.Left, Ust + 16)
+                e.Graphics.DrawString("Sinifi     : " & UCase(Satir.Cells(6).Value), fnt, Brushes.Black, e.MarginBounds.Left, Ust + 32)
+                Ust = Ust + 52
+            End If
+            Ust = Form14.TabloCiz(e, DataGridView2, Sutunlar, Basliklar, Oranlar, CheckBox3.Checked, Ust, 3)
+            Yazildi = True
+            If Form14.SiraTut > DataGridView2.Rows.Count - 1 OrElse DataGridView2.Rows(Form14.SiraTut).Cells(3).Value <> Satir.Cells(3).Value Then
+                e.Graphics.DrawString("* Bu liste " & Tarihler & " tarihleri arasindaki dersleri gostermektedir.", New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point, 0), Brushes.Black, e.MarginBounds.Left, Ust + 2)
+                Ust = Ust + 40
+            End If
+        End While
+        e.HasMorePages = Form14.SiraTut <= DataGridView2.Rows.Count - 1
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click

@@ -1,4 +1,5 @@
 Imports System.Data.SqlServerCe
+Imports System.Drawing.Printing
 Imports WindowsApplication1
 
 Public Class PartV2Tests
@@ -64,5 +65,40 @@ Public Class PartV2Tests
         Assert.Equal("501", exapp.Cells(7, 1).Value)
         Assert.Equal("Ayse", exapp.Cells(7, 5).Value)
         exapp.Quit()
+    End Sub
+
+    ''' <summary>
+    ''' Form23's hand list, with each student on a page of their own, previews one page a student.
+    ''' </summary>
+    <Fact>
+    Public Sub Form23PrintsEachStudentsHandListOnItsOwnPage()
+        TestDb.Fresh()
+        For Each no As String In {"601", "602"}
+            Calistir("INSERT INTO Dersler (DersTarihi, OgrenciNo, OgretmenNo, OgrenciAdi, OgrenciSoyadi, OgretmenAdi, OgretmenSoyadi, Konu, DersNo, DersSaati, OgrencininSinifi, DersinSinifi, Yoklama, DersinAdi) " &
+                     "VALUES ('" & Today.AddDays(1).ToString("yyyy-MM-dd") & " 00:00:00', '" & no & "', 'T1', 'Ali', 'Kaya', 'Mehmet', 'Demir', 'Kesirler', 1, '09:00', '9-A', 'A1', '', 'Matematik')")
+        Next
+        Dim f23 = WindowsApplication1.My.MyProject.Forms.Form23
+        f23.DataGridView1.Rows.Add("601", "Ali Kaya", "9-A")
+        f23.DataGridView1.Rows.Add("602", "Veli Kaya", "9-A")
+        f23.Show()
+        f23.RadioButton1.Checked = True
+        Dim sayfalar As Integer = -1
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim f14 = Application.OpenForms.OfType(Of Form14)().FirstOrDefault()
+                               If f14 Is Nothing OrElse Not f14.Visible OrElse sayfalar >= 0 Then Exit Sub
+                               Dim onizleme As New PreviewPrintController()
+                               f14.SayfaNo = 1 : f14.SiraTut = 0
+                               f14.PrintPreviewControl1.Document.PrintController = onizleme
+                               f14.PrintPreviewControl1.Document.Print()
+                               sayfalar = onizleme.GetPreviewPageInfo().Length
+                               f14.Close()
+                           End Sub
+        t.Start()
+        Tikla(f23, "Label15")
+        t.Stop()
+        WindowsApplication1.My.MyProject.Forms.Form14.Dispose()
+        f23.Dispose()
+        Assert.Equal(2, sayfalar)
     End Sub
 End Class
