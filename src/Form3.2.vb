@@ -203,7 +203,23 @@ Partial Public Class Form3
         e.Graphics.DrawRectangle(Pens.Gray, 1, 1, Me.Width - 3, Me.Height - 3)
     End Sub
 
+    Public Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2 : Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40 : Soru.Top = 6 : Soru.Left = Me.Width - 57
+        Zaman.Parent = Alt_Sol : Zaman.Top = 4 : Zaman.Left = 1 : Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3 : Basligimiz.Top = 3
+        Alt_Sol.Top = Me.Height - 25 : Alt_Sol.Left = 2
+        Return 1
+    End Function
+
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Close() : Dispose()
+    End Sub
+
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
         Me.Icon = My.Resources.MLogo
         ' Form1 has found the students booked for the chosen lesson before it opened this form.
         Dgv.Rows.Clear()
@@ -213,11 +229,65 @@ Partial Public Class Form3
                 Dgv.Rows.Add(Trim(.Item("OgrenciAdi").ToString), Trim(.Item("OgrenciSoyadi").ToString), Trim(.Item("OgrenciNo").ToString), Trim(.Item("OgrencininSinifi").ToString))
             End With
         Next
+        ' The classrooms as YeniDersYazForm offers them ("-" for none), the lesson's own chosen.
+        DersliklerTableAdapter1.Fill(Database2DataSet.Derslikler)
+        ComboBox1.Items.Clear()
+        ComboBox1.Items.Add("-")
+        For Each Satir As DataRow In Database2DataSet.Derslikler.Rows
+            ComboBox1.Items.Add(Trim(Satir(0)))
+        Next
+        ComboBox1.SelectedIndex = 0
         ' Button1 shows the lesson's topic; Form41 reads it as the topic to change.
         If Form1.Database3DataSet.Dersler.Rows.Count > 0 Then
             Button1.Text = Trim(Form1.Database3DataSet.Dersler.Rows(0).Item("Konu").ToString)
+            ComboBox1.SelectedItem = Trim(Form1.Database3DataSet.Dersler.Rows(0).Item("DersinSinifi").ToString)
         End If
+        ' The student fee Form1 found for the lesson, in lira and kurus.
+        If IsNumeric(Trim(OgrencidenAlincak.Text)) Then
+            Dim Ucret As Decimal = CDec(Trim(OgrencidenAlincak.Text))
+            TextBox4.Text = Int(Ucret)
+            ComboBox4.SelectedIndex = Convert.ToInt32((Ucret - Int(Ucret)) * 100)
+        End If
+        ' A student busy at this hour ("Ogretmen2") can't be added: Label19 over the student's details tells why.
+        Label19.Visible = (NerdenGeldinki2 = "Ogretmen2")
+        Label25.Visible = Not Label19.Visible
         DgvBoyut()
+    End Sub
+
+    ''' <summary>
+    ''' Adds the shown student (Form1's) to this lesson at its date and hour, with the lesson's topic, room and
+    ''' teacher fee and the student fee in TextBox4/ComboBox4, through YeniDersYazForm's lesson writing.
+    ''' </summary>
+    Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
+        Dim OgrNo As String = Trim(aNumarasi.Text)
+        Dim Tarih As Date = CDate(Format(Form1.SeciliTarih, "Short date"))
+
+        ' The refusals Form1 makes before it writes a 1-1 lesson for the student.
+        If Tarih >= DateTimePicker1.Value.Date And Tarih <= DateTimePicker2.Value.Date Then
+            MsgBox("          " & OgrNo & " Nolu Ogrenci " & Trim(UCase(aAdi.Text)) & " " & Trim(UCase(aSoyadi.Text)) & ", '" & DateTimePicker1.Text & "' ile '" & DateTimePicker2.Text & "' tarihleri arasinda cezalidir. Bu sebeple ogrenciye belirtilen tarihler arasinda ders yazilamaz.", , "Ogrenci Cezali!")
+            Exit Sub
+        End If
+        If Val(aDersHakki.Text) <= 0 Then
+            If MsgBox("          " & OgrNo & " Nolu Ogrenci " & Trim(UCase(aAdi.Text)) & " " & Trim(UCase(aSoyadi.Text)) & ", ders hakkini doldurmustur. Yine de bu ogrenciyi derse eklemek istiyor musunuz?", MsgBoxStyle.YesNo, "Ogrencinin Ders Hakki Dolmus.!") = MsgBoxResult.No Then Exit Sub
+        End If
+        If Not IsNumeric(Trim(TextBox4.Text)) Or Not IsNumeric(Trim(OgretmeneVerilcek.Text)) Then
+            MsgBox("          Ders Ucretlerini Rakam Olarak Giriniz.", , "Ucret Hatali.!")
+            TextBox4.Select()
+            Exit Sub
+        End If
+        Form1.OgrenciCakismaBul(Tarih, OgrNo, Form1.SeciliSaatNo)
+        Form1.OgrenciCakismaBulGrup(Tarih, OgrNo, Form1.SeciliSaatNo)
+        If Form1.Database3DataSet.Dersler.Rows.Count > 0 Or Form1.Database3DataSet.GrupDers.Rows.Count > 0 Then
+            MsgBox("          Ogrencinin Sectiginiz Saatte Baska Bir Dersi Oldugundan Ogrenci Derse Eklenemez.", , "Ogrencinin Dersi Var")
+            Exit Sub
+        End If
+
+        ' In Muh2 the teacher's fee stands on the lesson's first student only, as Label26 leaves it.
+        Dim OgretmenUcreti As Decimal = CDec(Trim(OgretmeneVerilcek.Text))
+        If Trim(Form1.BilgilerDataGridView.Rows(7).Cells(1).Value) = "Muh2" Then OgretmenUcreti = 0
+
+        YeniDersYazForm.DersiYaz(Trim(bKodu.Text), Trim(bAdi.Text), Trim(bSoyadi.Text), Trim(Button1.Text), Trim(bBransi.Text), Trim(ComboBox1.Text), CDec(Trim(TextBox4.Text)) + Val(ComboBox4.Text) / 100, OgretmenUcreti)
+        Close() : Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -117,26 +117,36 @@ Public Class YeniDersYazForm
             End If
         End If
 
-        Dim Konu As String = StrConv(LCase(Trim(ComboBox1.Text)), VbStrConv.ProperCase)
-        Dim DersinAdi As String = Trim(Form1.ComboBox1.Text)
-        Dim OgrencidenAlinacak As String = Format(CDec(Trim(TextBox1.Text)), "#,##0.00")
-        Dim OgretmeneVerilecek As String = Format(CDec(Trim(TextBox2.Text)), "#,##0.00")
+        DersiYaz(OgrtNo, Trim(Form1.OgrtAdi.Text), Trim(Form1.OgrtSoyadi.Text), StrConv(LCase(Trim(ComboBox1.Text)), VbStrConv.ProperCase), Trim(Form1.ComboBox1.Text), Trim(ComboBox2.Text), CDec(Trim(TextBox1.Text)), CDec(Trim(TextBox2.Text)))
+        Close() : Me.Dispose()
+    End Sub
+    ''' <summary>
+    ''' Writes a 1-1 lesson of Form1's student with the given teacher at Form1's chosen date and hour: the lesson, its
+    ''' two fee records, the lesson counters and both history records; then refreshes Form1's grids. Form3 adds a
+    ''' student to a teacher's lesson through it.
+    ''' </summary>
+    Public Function DersiYaz(ByVal OgrtNo As String, ByVal OgrtAdi As String, ByVal OgrtSoyadi As String, ByVal Konu As String, ByVal DersinAdi As String, ByVal Derslik As String, ByVal OgrenciUcreti As Decimal, ByVal OgretmenUcreti As Decimal)
+        Dim OgrNo As String = Trim(Form1.OgrNumara.Text)
+        Dim Tarih As Date = CDate(Format(Form1.SeciliTarih, "Short date"))
+        Dim SaatNo As Integer = Form1.SeciliSaatNo
+        Dim OgrencidenAlinacak As String = Format(OgrenciUcreti, "#,##0.00")
+        Dim OgretmeneVerilecek As String = Format(OgretmenUcreti, "#,##0.00")
 
-        Me.DerslerTableAdapter.Insert(Tarih, OgrNo, OgrtNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), Trim(Form1.OgrtAdi.Text), Trim(Form1.OgrtSoyadi.Text), Konu, SaatNo, Trim(Form1.SeciliSaat), Trim(Form1.OgrSinifi.Text), Trim(ComboBox2.Text), "GELDI", DersinAdi)
-        Me.MuhDersOgrenciTableAdapter.Insert(OgrNo, OgrtNo, Trim(Form1.OgrtAdi.Text), Trim(Form1.OgrtSoyadi.Text), Tarih, SaatNo, Konu, OgrencidenAlinacak, "GELDI", DersinAdi, Trim(Form1.OdemeTurumuz.Text))
+        Me.DerslerTableAdapter.Insert(Tarih, OgrNo, OgrtNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), OgrtAdi, OgrtSoyadi, Konu, SaatNo, Trim(Form1.SeciliSaat), Trim(Form1.OgrSinifi.Text), Derslik, "GELDI", DersinAdi)
+        Me.MuhDersOgrenciTableAdapter.Insert(OgrNo, OgrtNo, OgrtAdi, OgrtSoyadi, Tarih, SaatNo, Konu, OgrencidenAlinacak, "GELDI", DersinAdi, Trim(Form1.OdemeTurumuz.Text))
         Me.MuhDersOgretmenTableAdapter.Insert(OgrNo, OgrtNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), Tarih, SaatNo, Konu, OgretmeneVerilecek, "GELDI", Trim(Form1.OgrSinifi.Text))
         Me.OgrencilerTableAdapter.QueryOgrenciyeDersEkle(OgrNo)
         Me.OgretmenlerTableAdapter.QueryOgretmeneDersEkle(OgrtNo)
 
         Dim dakka1 As String = Format(Now, "HH:mm")
-        Form1.IslemGecmisiOgrenciYeniTableAdapter.Insert(OgrNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), "Ders Olusturma", Format(Today.Date, "Short Date"), dakka1, "1-1 DERS YAZILDI (OGRETMEN: " & Trim(Form1.OgrtAdi.Text) & " " & Trim(Form1.OgrtSoyadi.Text) & ". DERS TARIHI: " & Format(Tarih, "Short Date") & ". DERS SAATI: " & Trim(Form1.SeciliSaat) & ". DERS: " & DersinAdi & ")", Trim(Form5.Kullanici))
-        Form1.IslemGecmisiOgretmenYeniTableAdapter.Insert(OgrtNo, Trim(Form1.OgrtAdi.Text), Trim(Form1.OgrtSoyadi.Text), "Ders Olusturma", Format(Today.Date, "Short Date"), dakka1, "1-1 DERS YAZILDI (OGRENCI: " & Trim(Form1.OgrAdi.Text) & " " & Trim(Form1.OgrSoyadi.Text) & ". DERS TARIHI: " & Format(Tarih, "Short Date") & ". DERS SAATI: " & Trim(Form1.SeciliSaat) & ")", Trim(Form5.Kullanici))
+        Form1.IslemGecmisiOgrenciYeniTableAdapter.Insert(OgrNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), "Ders Olusturma", Format(Today.Date, "Short Date"), dakka1, "1-1 DERS YAZILDI (OGRETMEN: " & OgrtAdi & " " & OgrtSoyadi & ". DERS TARIHI: " & Format(Tarih, "Short Date") & ". DERS SAATI: " & Trim(Form1.SeciliSaat) & ". DERS: " & DersinAdi & ")", Trim(Form5.Kullanici))
+        Form1.IslemGecmisiOgretmenYeniTableAdapter.Insert(OgrtNo, OgrtAdi, OgrtSoyadi, "Ders Olusturma", Format(Today.Date, "Short Date"), dakka1, "1-1 DERS YAZILDI (OGRENCI: " & Trim(Form1.OgrAdi.Text) & " " & Trim(Form1.OgrSoyadi.Text) & ". DERS TARIHI: " & Format(Tarih, "Short Date") & ". DERS SAATI: " & Trim(Form1.SeciliSaat) & ")", Trim(Form5.Kullanici))
 
         ' The lesson uses one of the student's remaining lessons, as Form3 gives one back on deleting.
         Form1.OgrKalanDersHakki.Text = Val(Form1.OgrKalanDersHakki.Text) - 1
 
         Form1.SecilenOgretmeniTabloyaDoldur()
         Form1.SecilenOgrenciyiTabloyaDoldur()
-        Close() : Me.Dispose()
-    End Sub
+        Return 1
+    End Function
 End Class
