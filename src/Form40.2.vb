@@ -215,7 +215,19 @@ Partial Class Form40
     ''' for copying, with each lesson's fees; the teacher and room details go to the hidden
     ''' DataGridView3 and an empty note to DataGridView2, row for row.
     ''' </summary>
+    Public Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2 : Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Baslik_Orta.Width + 42 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40 : Soru.Top = 6 : Soru.Left = Me.Width - 57
+        Zaman.Parent = Alt_Sol : Zaman.Top = 4 : Zaman.Left = 1 : Zaman.Text = Today.Date.ToLongDateString
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3 : Basligimiz.Top = 3
+        Alt_Sol.Top = Me.Height - 25 : Alt_Sol.Left = 2
+        Return 1
+    End Function
+
     Private Sub Form40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
         Me.Icon = My.Resources.MLogo
         BeklePanel.Visible = False
         CezaBaslangici = Form1.OgrCezaBaslangic.Value.Date
@@ -246,6 +258,66 @@ Partial Class Form40
             DataGridView3.Rows.Add(Trim(Ders("OgretmenNo").ToString), Trim(Ders("Konu").ToString), Trim(Ders("DersSaati").ToString), Trim(Ders("DersinSinifi").ToString), "", Trim(Ders("OgretmenAdi").ToString), Trim(Ders("OgretmenSoyadi").ToString))
             DataGridView2.Rows.Add("")
         Next
+        ' The counts beside the list: lessons listed, ticked (all at first) and to be written over the chosen
+        ' weeks; the student's remaining lessons and future-date limit.
+        Label14.Text = DataGridView1.Rows.Count
+        Label15.Text = DataGridView1.Rows.Count
+        Label16.Text = DataGridView1.Rows.Count * System.Convert.ToInt32(NumericUpDown1.Value)
+        Label20.Text = Trim(Form1.OgrKalanDersHakki.Text)
+        Label19.Text = Trim(Form1.OgrIleriTarihDersSiniri.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Copies each ticked lesson to the same day and hour of the next NumericUpDown1 weeks, with its fees, as
+    ''' Form26 copies a teacher's week. KONTROL ET colours the rows first: a red lesson is left out and counted.
+    ''' </summary>
+    Private Sub Label36_Click(sender As Object, e As EventArgs) Handles Label36.Click
+        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows(0).Cells(1).Style.BackColor <> Yesil And DataGridView1.Rows(0).Cells(1).Style.BackColor <> Kirmizi Then
+            MsgBox("          Lutfen Once 'Kontrol Et' Butonuna Basarak Derslerin Kopyalamaya Uygun Olup Olmadigini Kontrol Ediniz.", , "Dersler Kontrol Edilmemis")
+            Exit Sub
+        End If
+        Dim OgrNo As String = Trim(Form1.OgrNumara.Text)
+        Dim Kopyalanan As Integer = 0
+        Dim Atlanan As Integer = 0
+
+        For i As Integer = 0 To DataGridView1.Rows.Count - 1
+            If DataGridView1.Rows(i).Cells(0).Value = True And DataGridView1.Rows(i).Cells(1).Style.BackColor = Kirmizi Then
+                Atlanan = Atlanan + 1
+            ElseIf DataGridView1.Rows(i).Cells(0).Value = True Then
+                Dim IlkTarih As Date = CDate(DataGridView1.Rows(i).Cells(1).Value)
+                Dim SaatNo As Integer = DataGridView1.Rows(i).Cells(4).Value
+                Dim DersinAdi As String = Trim(DataGridView1.Rows(i).Cells(2).Value)
+                Dim Borcu As String = Format(CDec(DataGridView1.Rows(i).Cells(5).Value), "#,##0.00")
+                Dim Alacagi As String = Format(CDec(DataGridView1.Rows(i).Cells(6).Value), "#,##0.00")
+                Dim OgrtNo As String = Trim(DataGridView3.Rows(i).Cells(0).Value)
+                Dim Konu As String = Trim(DataGridView3.Rows(i).Cells(1).Value)
+                Dim DersSaati As String = Trim(DataGridView3.Rows(i).Cells(2).Value)
+                Dim Derslik As String = Trim(DataGridView3.Rows(i).Cells(3).Value)
+                Dim OgrtAdi As String = Trim(DataGridView3.Rows(i).Cells(5).Value)
+                Dim OgrtSoyadi As String = Trim(DataGridView3.Rows(i).Cells(6).Value)
+
+                For j As Integer = 1 To System.Convert.ToInt32(NumericUpDown1.Value)
+                    Dim Tarih As Date = CDate(Format(DateAdd(DateInterval.Day, 7 * j, IlkTarih), "Short date"))
+                    DerslerTableAdapter.Insert(Tarih, OgrNo, OgrtNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), OgrtAdi, OgrtSoyadi, Konu, SaatNo, DersSaati, Trim(Form1.OgrSinifi.Text), Derslik, "GELDI", DersinAdi)
+                    MuhDersOgrenciTableAdapter.Insert(OgrNo, OgrtNo, OgrtAdi, OgrtSoyadi, Tarih, SaatNo, Konu, Borcu, "GELDI", DersinAdi, Trim(Form1.OdemeTurumuz.Text))
+                    MuhDersOgretmenTableAdapter.Insert(OgrNo, OgrtNo, Trim(Form1.OgrAdi.Text), Trim(Form1.OgrSoyadi.Text), Tarih, SaatNo, Konu, Alacagi, "GELDI", Trim(Form1.OgrSinifi.Text))
+                    OgrencilerTableAdapter.QueryOgrenciyeDersEkle(OgrNo)
+                    Form1.OgretmenlerTableAdapter1.QueryOgretmeneDersEkle(OgrtNo)
+                    Kopyalanan = Kopyalanan + 1
+                Next
+            End If
+        Next
+
+        Form1.OgrKalanDersHakki.Text = Val(Form1.OgrKalanDersHakki.Text) - Kopyalanan
+        If Atlanan = 0 Then
+            MsgBox("          " & Kopyalanan & " Ders Basariyla Kopyalanmistir.", , "Kopyalama Tamamlandi")
+        Else
+            MsgBox("          " & Kopyalanan & " Ders Kopyalanmistir. Kopyalamaya Uygun Olmayan " & Atlanan & " Kirmizi Renkli Ders Kopyalanmamistir.", , "Kopyalanmayan Dersler Var")
+        End If
+        Form1.SecilenOgretmeniTabloyaDoldur()
+        Form1.SecilenOgrenciyiTabloyaDoldur()
+        Close() : Me.Dispose()
     End Sub
 
     Private Sub Kapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kapat.Click
