@@ -84,6 +84,7 @@ Partial Public Class Form100
             For Each Ogretmen As Database3DataSet.GrupDersOgretmenRow In Me.Database3DataSet.GrupDersOgretmen.Rows
                 If Trim(Ogretmen.DersKodu) = Kod Then IlkUcret = CDec(Trim(Ogretmen.Alacagi))
             Next
+            TextBox1.Text = Format(IlkUcret, "#,##0.00")
 
             Dim Sira As Integer
             For Sira = 0 To GrupDersBindingSource.Count - 1
@@ -100,6 +101,43 @@ Partial Public Class Form100
         End If
         Label221.Text = "Derse Kayitli Ogrenci Sayisi : " & DataGridView3.Rows.Count
         Label22.Text = "Ogrencilerin Odeyecegi Toplam Ucret : " & Format(Toplam, "#,##0.00") & Chr(32) & "₺"
+    End Sub
+
+    ''' <summary>
+    ''' Opens Form39 in its mode "3", which adds the chosen student to this lesson from the labels above and
+    ''' DataGridView3, as Form1 opens it for its own mode; SAT and SUT give it the lesson's hour row and day column
+    ''' (from Monday), where it reads the student's closed hours.
+    ''' </summary>
+    Private Sub Label25_Click(sender As Object, e As EventArgs) Handles Label25.Click
+        Form39.SAT.Text = Val(Label19.Text) - 1
+        Form39.SUT.Text = Weekday(CDate(Label16.Text), FirstDayOfWeek.Monday) - 1
+        Form39.Label2.Text = "3"
+        Form39.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Saves a topic (TextBox25) or teacher fee (TextBox1) that differs from the one loaded: the topic to the
+    ''' lesson's student, student fee and teacher rows, the fee to its teacher row.
+    ''' </summary>
+    Private Sub Label26_Click(sender As Object, e As EventArgs) Handles Label26.Click
+        If Not IsNumeric(Trim(TextBox1.Text)) Then
+            MsgBox("          Ogretmen Ucretini Rakam Olarak Giriniz.", , "Ucret Hatali.!")
+            TextBox1.Select()
+            Exit Sub
+        End If
+        Dim Kod As String = Trim(DersKodumuz)
+        Dim Konu As String = Trim(TextBox25.Text)
+        Dim Ucret As Decimal = CDec(Trim(TextBox1.Text))
+        If Konu = IlkKonu And Ucret = IlkUcret Then Exit Sub
+
+        If Konu <> IlkKonu Then
+            Me.GrupDersTableAdapter.KonuGuncelle(Konu, Kod)
+            Me.GrupDersOgrenciTableAdapter.KonuGuncelle(Konu, Kod)
+        End If
+        Me.GrupDersOgretmenTableAdapter.KonuAlacakGuncelle(Konu, Format(Ucret, "#,##0.00"), Kod)
+        IlkKonu = Konu
+        IlkUcret = Ucret
+        MsgBox("          Dersin Konusu ve Ogretmen Ucreti Kaydedildi.", , "Kayit Basarili")
     End Sub
 
 End Class

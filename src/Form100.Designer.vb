@@ -586,18 +586,22 @@ Partial Class Form100
         '
         'Label25
         '
+        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label25.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label25.Location = New System.Drawing.Point(436, 508)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
-        Me.Label25.Text = "Label25"
+        Me.Label25.Text = "Ogrenci Ekle"
         Me.Label25.TabIndex = 9
         '
         'Label26
         '
+        Me.Label26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label26.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label26.Location = New System.Drawing.Point(542, 508)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(100, 20)
-        Me.Label26.Text = "Label26"
+        Me.Label26.Text = "Kaydet"
         Me.Label26.TabIndex = 10
         '
         'Label17
@@ -668,7 +672,7 @@ Partial Class Form100
         Me.Label13.Location = New System.Drawing.Point(560, 664)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
-        Me.Label13.Text = "Label13"
+        Me.Label13.Text = "Ogretmen Ucreti"
         Me.Label13.TabIndex = 19
         '
         'TextBox1
