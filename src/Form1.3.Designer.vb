@@ -483,10 +483,10 @@ Partial Class Form1
         Me.MuhOgretmenUcretleriDataGridView.AllowUserToAddRows = False
         Me.MuhOgretmenUcretleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhOgretmenUcretleriDataGridView.DataSource = Me.MuhOgretmenUcretleriBindingSource
-        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 40)
+        Me.MuhOgretmenUcretleriDataGridView.Location = New System.Drawing.Point(10, 2560)
         Me.MuhOgretmenUcretleriDataGridView.Name = "MuhOgretmenUcretleriDataGridView"
         Me.MuhOgretmenUcretleriDataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.MuhOgretmenUcretleriDataGridView.TabIndex = 0
+        Me.MuhOgretmenUcretleriDataGridView.TabIndex = 75
         '
         'DataGridViewTextBoxColumn459
         '
@@ -503,7 +503,7 @@ Partial Class Form1
         Me.MuhDersOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhDersOgretmenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn462, Me.DataGridViewTextBoxColumn463, Me.DataGridViewTextBoxColumn464, Me.DataGridViewTextBoxColumn465, Me.DataGridViewTextBoxColumn466, Me.DataGridViewTextBoxColumn467, Me.DataGridViewTextBoxColumn468, Me.DataGridViewTextBoxColumn469, Me.DataGridViewTextBoxColumn470, Me.DataGridViewTextBoxColumn471})
         Me.MuhDersOgretmenDataGridView.DataSource = Me.MuhDersOgretmenBindingSource
-        Me.MuhDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 40)
+        Me.MuhDersOgretmenDataGridView.Location = New System.Drawing.Point(436, 2560)
         Me.MuhDersOgretmenDataGridView.Name = "MuhDersOgretmenDataGridView"
         Me.MuhDersOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhDersOgretmenDataGridView.TabIndex = 1
@@ -542,7 +542,7 @@ Partial Class Form1
         '
         Me.MuhDersOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MuhDersOgrenciDataGridView.DataSource = Me.MuhDersOgrenciBindingSource
-        Me.MuhDersOgrenciDataGridView.Location = New System.Drawing.Point(10, 196)
+        Me.MuhDersOgrenciDataGridView.Location = New System.Drawing.Point(10, 2716)
         Me.MuhDersOgrenciDataGridView.Name = "MuhDersOgrenciDataGridView"
         Me.MuhDersOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.MuhDersOgrenciDataGridView.TabIndex = 2
@@ -635,7 +635,7 @@ Partial Class Form1
         Me.NotlarDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.NotlarDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn482, Me.DataGridViewTextBoxColumn483, Me.DataGridViewTextBoxColumn484})
         Me.NotlarDataGridView.DataSource = Me.NotlarBindingSource
-        Me.NotlarDataGridView.Location = New System.Drawing.Point(436, 196)
+        Me.NotlarDataGridView.Location = New System.Drawing.Point(436, 2716)
         Me.NotlarDataGridView.Name = "NotlarDataGridView"
         Me.NotlarDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.NotlarDataGridView.TabIndex = 3
@@ -660,7 +660,7 @@ Partial Class Form1
         '
         'OdemeTurumuz
         '
-        Me.OdemeTurumuz.Location = New System.Drawing.Point(862, 196)
+        Me.OdemeTurumuz.Location = New System.Drawing.Point(862, 2716)
         Me.OdemeTurumuz.Name = "OdemeTurumuz"
         Me.OdemeTurumuz.Size = New System.Drawing.Size(120, 20)
         Me.OdemeTurumuz.TabIndex = 4
@@ -670,7 +670,7 @@ Partial Class Form1
         Me.IslemGecmisiOgrenciDataGridView.AllowUserToAddRows = False
         Me.IslemGecmisiOgrenciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.IslemGecmisiOgrenciDataGridView.DataSource = Me.IslemGecmisiOgrenciBindingSource
-        Me.IslemGecmisiOgrenciDataGridView.Location = New System.Drawing.Point(10, 352)
+        Me.IslemGecmisiOgrenciDataGridView.Location = New System.Drawing.Point(10, 2872)
         Me.IslemGecmisiOgrenciDataGridView.Name = "IslemGecmisiOgrenciDataGridView"
         Me.IslemGecmisiOgrenciDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.IslemGecmisiOgrenciDataGridView.TabIndex = 5
@@ -680,7 +680,7 @@ Partial Class Form1
         Me.IslemGecmisiOgretmenDataGridView.AllowUserToAddRows = False
         Me.IslemGecmisiOgretmenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.IslemGecmisiOgretmenDataGridView.DataSource = Me.IslemGecmisiOgretmenBindingSource
-        Me.IslemGecmisiOgretmenDataGridView.Location = New System.Drawing.Point(436, 352)
+        Me.IslemGecmisiOgretmenDataGridView.Location = New System.Drawing.Point(436, 2872)
         Me.IslemGecmisiOgretmenDataGridView.Name = "IslemGecmisiOgretmenDataGridView"
         Me.IslemGecmisiOgretmenDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.IslemGecmisiOgretmenDataGridView.TabIndex = 6
@@ -878,9 +878,9 @@ Partial Class Form1
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(570, 664)
+        Me.ComboBox1.Location = New System.Drawing.Point(332, 64)
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.Size = New System.Drawing.Size(128, 21)
         Me.ComboBox1.TabIndex = 16
         '
         'Basligimiz
@@ -1011,7 +1011,7 @@ Partial Class Form1
         '
         'Label142
         '
-        Me.Label142.Location = New System.Drawing.Point(246, 694)
+        Me.Label142.Location = New System.Drawing.Point(845, 40)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(100, 20)
         Me.Label142.Text = "Ogrenci Toplu Ders Sil"
@@ -1019,7 +1019,7 @@ Partial Class Form1
         '
         'Label141
         '
-        Me.Label141.Location = New System.Drawing.Point(352, 694)
+        Me.Label141.Location = New System.Drawing.Point(739, 40)
         Me.Label141.Name = "Label141"
         Me.Label141.Size = New System.Drawing.Size(100, 20)
         Me.Label141.Text = "Ogrenci El Listesi"
@@ -1027,7 +1027,7 @@ Partial Class Form1
         '
         'Label137
         '
-        Me.Label137.Location = New System.Drawing.Point(458, 694)
+        Me.Label137.Location = New System.Drawing.Point(633, 40)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(100, 20)
         Me.Label137.Text = "Ogrenci Ders Kopyala"
@@ -1035,7 +1035,7 @@ Partial Class Form1
         '
         'Label136
         '
-        Me.Label136.Location = New System.Drawing.Point(564, 694)
+        Me.Label136.Location = New System.Drawing.Point(527, 40)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(100, 20)
         Me.Label136.Text = "Ogrenci Bul"
@@ -1107,7 +1107,7 @@ Partial Class Form1
         '
         'Label143
         '
-        Me.Label143.Location = New System.Drawing.Point(216, 800)
+        Me.Label143.Location = New System.Drawing.Point(40, 40)
         Me.Label143.Name = "Label143"
         Me.Label143.Size = New System.Drawing.Size(100, 20)
         Me.Label143.Text = "Ogretmen Bul"
@@ -1243,7 +1243,7 @@ Partial Class Form1
         '
         'Label138
         '
-        Me.Label138.Location = New System.Drawing.Point(412, 906)
+        Me.Label138.Location = New System.Drawing.Point(739, 88)
         Me.Label138.Name = "Label138"
         Me.Label138.Size = New System.Drawing.Size(100, 20)
         Me.Label138.Text = "Sonraki Hafta"
@@ -1251,7 +1251,7 @@ Partial Class Form1
         '
         'Label135
         '
-        Me.Label135.Location = New System.Drawing.Point(518, 906)
+        Me.Label135.Location = New System.Drawing.Point(633, 88)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(100, 20)
         Me.Label135.Text = "Bu Hafta"
@@ -1259,7 +1259,7 @@ Partial Class Form1
         '
         'Label134
         '
-        Me.Label134.Location = New System.Drawing.Point(624, 906)
+        Me.Label134.Location = New System.Drawing.Point(527, 88)
         Me.Label134.Name = "Label134"
         Me.Label134.Size = New System.Drawing.Size(100, 20)
         Me.Label134.Text = "Onceki Hafta"
@@ -1267,7 +1267,7 @@ Partial Class Form1
         '
         'Label139
         '
-        Me.Label139.Location = New System.Drawing.Point(730, 906)
+        Me.Label139.Location = New System.Drawing.Point(146, 40)
         Me.Label139.Name = "Label139"
         Me.Label139.Size = New System.Drawing.Size(100, 20)
         Me.Label139.Text = "Ogretmen Ders Kopyala"
@@ -1275,7 +1275,7 @@ Partial Class Form1
         '
         'Label140
         '
-        Me.Label140.Location = New System.Drawing.Point(836, 906)
+        Me.Label140.Location = New System.Drawing.Point(252, 40)
         Me.Label140.Name = "Label140"
         Me.Label140.Size = New System.Drawing.Size(100, 20)
         Me.Label140.Text = "Ogretmen El Listesi"
@@ -1283,7 +1283,7 @@ Partial Class Form1
         '
         'Label144
         '
-        Me.Label144.Location = New System.Drawing.Point(10, 1012)
+        Me.Label144.Location = New System.Drawing.Point(358, 40)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(100, 20)
         Me.Label144.Text = "Ogretmen Toplu Ders Sil"
@@ -1305,7 +1305,7 @@ Partial Class Form1
         '
         'Label145
         '
-        Me.Label145.Location = New System.Drawing.Point(528, 1012)
+        Me.Label145.Location = New System.Drawing.Point(845, 88)
         Me.Label145.Name = "Label145"
         Me.Label145.Size = New System.Drawing.Size(100, 20)
         Me.Label145.Text = "Ogrenci Kayit Bilgileri"
@@ -1315,64 +1315,70 @@ Partial Class Form1
         '
         Me.DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
-        Me.DataGridView.Location = New System.Drawing.Point(10, 1118)
+        Me.DataGridView.Location = New System.Drawing.Point(40, 142)
         Me.DataGridView.Name = "DataGridView"
-        Me.DataGridView.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView.TabIndex = 75
+        Me.DataGridView.Size = New System.Drawing.Size(415, 283)
+        Me.DataGridView.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.5!)
+        Me.DataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.DataGridView.AllowUserToResizeRows = False
+        Me.DataGridView.ColumnHeadersVisible = False
+        Me.DataGridView.RowHeadersVisible = False
+        Me.DataGridView.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.DataGridView.TabIndex = 0
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(436, 1118)
+        Me.Label2.Location = New System.Drawing.Point(41, 108)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 20)
+        Me.Label2.Size = New System.Drawing.Size(59, 16)
         Me.Label2.Text = "Label2"
         Me.Label2.TabIndex = 76
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(542, 1118)
+        Me.Label8.Location = New System.Drawing.Point(395, 108)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(100, 20)
+        Me.Label8.Size = New System.Drawing.Size(59, 16)
         Me.Label8.Text = "Label8"
         Me.Label8.TabIndex = 77
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(648, 1118)
+        Me.Label7.Location = New System.Drawing.Point(336, 108)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(100, 20)
+        Me.Label7.Size = New System.Drawing.Size(59, 16)
         Me.Label7.Text = "Label7"
         Me.Label7.TabIndex = 78
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(754, 1118)
+        Me.Label6.Location = New System.Drawing.Point(277, 108)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(100, 20)
+        Me.Label6.Size = New System.Drawing.Size(59, 16)
         Me.Label6.Text = "Label6"
         Me.Label6.TabIndex = 79
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(860, 1118)
+        Me.Label5.Location = New System.Drawing.Point(218, 108)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(100, 20)
+        Me.Label5.Size = New System.Drawing.Size(59, 16)
         Me.Label5.Text = "Label5"
         Me.Label5.TabIndex = 80
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(10, 1274)
+        Me.Label4.Location = New System.Drawing.Point(159, 108)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(100, 20)
+        Me.Label4.Size = New System.Drawing.Size(59, 16)
         Me.Label4.Text = "Label4"
         Me.Label4.TabIndex = 81
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(116, 1274)
+        Me.Label3.Location = New System.Drawing.Point(100, 108)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(100, 20)
+        Me.Label3.Size = New System.Drawing.Size(59, 16)
         Me.Label3.Text = "Label3"
         Me.Label3.TabIndex = 82
         '
@@ -1427,24 +1433,26 @@ Partial Class Form1
         '
         'OgrtKodu
         '
-        Me.OgrtKodu.Location = New System.Drawing.Point(862, 1430)
+        Me.OgrtKodu.Location = New System.Drawing.Point(40, 64)
         Me.OgrtKodu.Name = "OgrtKodu"
-        Me.OgrtKodu.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtKodu.Size = New System.Drawing.Size(60, 20)
         Me.OgrtKodu.TabIndex = 86
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(10, 1586)
+        Me.Label20.Location = New System.Drawing.Point(2, 199)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(100, 20)
+        Me.Label20.Size = New System.Drawing.Size(36, 14)
+        Me.Label20.Visible = False
         Me.Label20.Text = "Label20"
         Me.Label20.TabIndex = 87
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(116, 1586)
+        Me.Label19.Location = New System.Drawing.Point(2, 185)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(100, 20)
+        Me.Label19.Size = New System.Drawing.Size(36, 14)
+        Me.Label19.Visible = False
         Me.Label19.Text = "Label19"
         Me.Label19.TabIndex = 88
         '
@@ -1452,51 +1460,57 @@ Partial Class Form1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14})
-        Me.DataGridView1.Location = New System.Drawing.Point(222, 1586)
+        Me.DataGridView1.Location = New System.Drawing.Point(527, 142)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.Size = New System.Drawing.Size(415, 283)
+        Me.DataGridView1.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.5!)
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.ColumnHeadersVisible = False
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.DataGridView1.TabIndex = 89
         '
         'OgrNumara
         '
-        Me.OgrNumara.Location = New System.Drawing.Point(648, 1586)
+        Me.OgrNumara.Location = New System.Drawing.Point(527, 64)
         Me.OgrNumara.Name = "OgrNumara"
-        Me.OgrNumara.Size = New System.Drawing.Size(120, 20)
+        Me.OgrNumara.Size = New System.Drawing.Size(60, 20)
         Me.OgrNumara.TabIndex = 90
         '
         'OgrSinifi
         '
-        Me.OgrSinifi.Location = New System.Drawing.Point(774, 1586)
+        Me.OgrSinifi.Location = New System.Drawing.Point(819, 64)
         Me.OgrSinifi.Name = "OgrSinifi"
-        Me.OgrSinifi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrSinifi.Size = New System.Drawing.Size(60, 20)
         Me.OgrSinifi.TabIndex = 91
         '
         'OgrSoyadi
         '
-        Me.OgrSoyadi.Location = New System.Drawing.Point(10, 1742)
+        Me.OgrSoyadi.Location = New System.Drawing.Point(705, 64)
         Me.OgrSoyadi.Name = "OgrSoyadi"
-        Me.OgrSoyadi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrSoyadi.Size = New System.Drawing.Size(110, 20)
         Me.OgrSoyadi.TabIndex = 92
         '
         'OgrAdi
         '
-        Me.OgrAdi.Location = New System.Drawing.Point(136, 1742)
+        Me.OgrAdi.Location = New System.Drawing.Point(591, 64)
         Me.OgrAdi.Name = "OgrAdi"
-        Me.OgrAdi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrAdi.Size = New System.Drawing.Size(110, 20)
         Me.OgrAdi.TabIndex = 93
         '
         'OgrtSoyadi
         '
-        Me.OgrtSoyadi.Location = New System.Drawing.Point(262, 1742)
+        Me.OgrtSoyadi.Location = New System.Drawing.Point(218, 64)
         Me.OgrtSoyadi.Name = "OgrtSoyadi"
-        Me.OgrtSoyadi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtSoyadi.Size = New System.Drawing.Size(110, 20)
         Me.OgrtSoyadi.TabIndex = 94
         '
         'OgrtAdi
         '
-        Me.OgrtAdi.Location = New System.Drawing.Point(388, 1742)
+        Me.OgrtAdi.Location = New System.Drawing.Point(104, 64)
         Me.OgrtAdi.Name = "OgrtAdi"
-        Me.OgrtAdi.Size = New System.Drawing.Size(120, 20)
+        Me.OgrtAdi.Size = New System.Drawing.Size(110, 20)
         Me.OgrtAdi.TabIndex = 95
         '
         'OgrCezaBaslangic
@@ -1522,40 +1536,40 @@ Partial Class Form1
         '
         'OgrKalanDersHakki
         '
-        Me.OgrKalanDersHakki.Location = New System.Drawing.Point(10, 1848)
+        Me.OgrKalanDersHakki.Location = New System.Drawing.Point(883, 64)
         Me.OgrKalanDersHakki.Name = "OgrKalanDersHakki"
-        Me.OgrKalanDersHakki.Size = New System.Drawing.Size(120, 20)
+        Me.OgrKalanDersHakki.Size = New System.Drawing.Size(60, 20)
         Me.OgrKalanDersHakki.TabIndex = 99
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(136, 1848)
+        Me.Label15.Location = New System.Drawing.Point(395, 124)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(100, 20)
+        Me.Label15.Size = New System.Drawing.Size(59, 16)
         Me.Label15.Text = "Pazar"
         Me.Label15.TabIndex = 100
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(242, 1848)
+        Me.Label12.Location = New System.Drawing.Point(218, 124)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(100, 20)
+        Me.Label12.Size = New System.Drawing.Size(59, 16)
         Me.Label12.Text = "Perşembe"
         Me.Label12.TabIndex = 101
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(348, 1848)
+        Me.Label11.Location = New System.Drawing.Point(159, 124)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(100, 20)
+        Me.Label11.Size = New System.Drawing.Size(59, 16)
         Me.Label11.Text = "Çarşamba"
         Me.Label11.TabIndex = 102
         '
         'Label69
         '
-        Me.Label69.Location = New System.Drawing.Point(454, 1848)
+        Me.Label69.Location = New System.Drawing.Point(528, 108)
         Me.Label69.Name = "Label69"
-        Me.Label69.Size = New System.Drawing.Size(100, 20)
+        Me.Label69.Size = New System.Drawing.Size(59, 16)
         Me.Label69.Text = "Label69"
         Me.Label69.TabIndex = 103
         '
@@ -1589,777 +1603,857 @@ Partial Class Form1
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(436, 2004)
+        Me.Label1.Location = New System.Drawing.Point(41, 90)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
-        Me.Label1.Text = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(30, 16)
+        Me.Label1.AutoSize = True
+        Me.Label1.Text = "Bugun"
         Me.Label1.TabIndex = 106
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(542, 2004)
+        Me.Label9.Location = New System.Drawing.Point(41, 124)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(100, 20)
+        Me.Label9.Size = New System.Drawing.Size(59, 16)
         Me.Label9.Text = "Pazartesi"
         Me.Label9.TabIndex = 107
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(648, 2004)
+        Me.Label10.Location = New System.Drawing.Point(100, 124)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 20)
+        Me.Label10.Size = New System.Drawing.Size(59, 16)
         Me.Label10.Text = "Salı"
         Me.Label10.TabIndex = 108
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(754, 2004)
+        Me.Label13.Location = New System.Drawing.Point(277, 124)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(100, 20)
+        Me.Label13.Size = New System.Drawing.Size(59, 16)
         Me.Label13.Text = "Cuma"
         Me.Label13.TabIndex = 109
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(860, 2004)
+        Me.Label14.Location = New System.Drawing.Point(336, 124)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(100, 20)
+        Me.Label14.Size = New System.Drawing.Size(59, 16)
         Me.Label14.Text = "Cumartesi"
         Me.Label14.TabIndex = 110
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(10, 2160)
+        Me.Label16.Location = New System.Drawing.Point(2, 143)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 20)
+        Me.Label16.Size = New System.Drawing.Size(36, 14)
+        Me.Label16.Visible = False
         Me.Label16.Text = "Label16"
         Me.Label16.TabIndex = 111
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(116, 2160)
+        Me.Label17.Location = New System.Drawing.Point(2, 157)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(100, 20)
+        Me.Label17.Size = New System.Drawing.Size(36, 14)
+        Me.Label17.Visible = False
         Me.Label17.Text = "Label17"
         Me.Label17.TabIndex = 112
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(222, 2160)
+        Me.Label18.Location = New System.Drawing.Point(2, 171)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(100, 20)
+        Me.Label18.Size = New System.Drawing.Size(36, 14)
+        Me.Label18.Visible = False
         Me.Label18.Text = "Label18"
         Me.Label18.TabIndex = 113
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(328, 2160)
+        Me.Label21.Location = New System.Drawing.Point(2, 213)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(100, 20)
+        Me.Label21.Size = New System.Drawing.Size(36, 14)
+        Me.Label21.Visible = False
         Me.Label21.Text = "Label21"
         Me.Label21.TabIndex = 114
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(434, 2160)
+        Me.Label22.Location = New System.Drawing.Point(2, 227)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(100, 20)
+        Me.Label22.Size = New System.Drawing.Size(36, 14)
+        Me.Label22.Visible = False
         Me.Label22.Text = "Label22"
         Me.Label22.TabIndex = 115
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(540, 2160)
+        Me.Label23.Location = New System.Drawing.Point(2, 241)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(100, 20)
+        Me.Label23.Size = New System.Drawing.Size(36, 14)
+        Me.Label23.Visible = False
         Me.Label23.Text = "Label23"
         Me.Label23.TabIndex = 116
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(646, 2160)
+        Me.Label24.Location = New System.Drawing.Point(2, 255)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(100, 20)
+        Me.Label24.Size = New System.Drawing.Size(36, 14)
+        Me.Label24.Visible = False
         Me.Label24.Text = "Label24"
         Me.Label24.TabIndex = 117
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(752, 2160)
+        Me.Label25.Location = New System.Drawing.Point(2, 269)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(100, 20)
+        Me.Label25.Size = New System.Drawing.Size(36, 14)
+        Me.Label25.Visible = False
         Me.Label25.Text = "Label25"
         Me.Label25.TabIndex = 118
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(858, 2160)
+        Me.Label26.Location = New System.Drawing.Point(2, 283)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(100, 20)
+        Me.Label26.Size = New System.Drawing.Size(36, 14)
+        Me.Label26.Visible = False
         Me.Label26.Text = "Label26"
         Me.Label26.TabIndex = 119
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(10, 2186)
+        Me.Label27.Location = New System.Drawing.Point(2, 297)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(100, 20)
+        Me.Label27.Size = New System.Drawing.Size(36, 14)
+        Me.Label27.Visible = False
         Me.Label27.Text = "Label27"
         Me.Label27.TabIndex = 120
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(116, 2186)
+        Me.Label28.Location = New System.Drawing.Point(2, 311)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(100, 20)
+        Me.Label28.Size = New System.Drawing.Size(36, 14)
+        Me.Label28.Visible = False
         Me.Label28.Text = "Label28"
         Me.Label28.TabIndex = 121
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(222, 2186)
+        Me.Label29.Location = New System.Drawing.Point(2, 325)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(100, 20)
+        Me.Label29.Size = New System.Drawing.Size(36, 14)
+        Me.Label29.Visible = False
         Me.Label29.Text = "Label29"
         Me.Label29.TabIndex = 122
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(328, 2186)
+        Me.Label30.Location = New System.Drawing.Point(2, 339)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(100, 20)
+        Me.Label30.Size = New System.Drawing.Size(36, 14)
+        Me.Label30.Visible = False
         Me.Label30.Text = "Label30"
         Me.Label30.TabIndex = 123
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(434, 2186)
+        Me.Label31.Location = New System.Drawing.Point(2, 353)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(100, 20)
+        Me.Label31.Size = New System.Drawing.Size(36, 14)
+        Me.Label31.Visible = False
         Me.Label31.Text = "Label31"
         Me.Label31.TabIndex = 124
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(540, 2186)
+        Me.Label32.Location = New System.Drawing.Point(2, 367)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(100, 20)
+        Me.Label32.Size = New System.Drawing.Size(36, 14)
+        Me.Label32.Visible = False
         Me.Label32.Text = "Label32"
         Me.Label32.TabIndex = 125
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(646, 2186)
+        Me.Label33.Location = New System.Drawing.Point(2, 381)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(100, 20)
+        Me.Label33.Size = New System.Drawing.Size(36, 14)
+        Me.Label33.Visible = False
         Me.Label33.Text = "Label33"
         Me.Label33.TabIndex = 126
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(752, 2186)
+        Me.Label34.Location = New System.Drawing.Point(2, 395)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(100, 20)
+        Me.Label34.Size = New System.Drawing.Size(36, 14)
+        Me.Label34.Visible = False
         Me.Label34.Text = "Label34"
         Me.Label34.TabIndex = 127
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(858, 2186)
+        Me.Label35.Location = New System.Drawing.Point(2, 409)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(100, 20)
+        Me.Label35.Size = New System.Drawing.Size(36, 14)
+        Me.Label35.Visible = False
         Me.Label35.Text = "Label35"
         Me.Label35.TabIndex = 128
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(10, 2212)
+        Me.Label36.Location = New System.Drawing.Point(457, 409)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Size = New System.Drawing.Size(33, 14)
+        Me.Label36.Visible = False
         Me.Label36.Text = "Label36"
         Me.Label36.TabIndex = 129
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(116, 2212)
+        Me.Label37.Location = New System.Drawing.Point(457, 395)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(100, 20)
+        Me.Label37.Size = New System.Drawing.Size(33, 14)
+        Me.Label37.Visible = False
         Me.Label37.Text = "Label37"
         Me.Label37.TabIndex = 130
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(222, 2212)
+        Me.Label38.Location = New System.Drawing.Point(457, 381)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(100, 20)
+        Me.Label38.Size = New System.Drawing.Size(33, 14)
+        Me.Label38.Visible = False
         Me.Label38.Text = "Label38"
         Me.Label38.TabIndex = 131
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(328, 2212)
+        Me.Label39.Location = New System.Drawing.Point(457, 367)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(100, 20)
+        Me.Label39.Size = New System.Drawing.Size(33, 14)
+        Me.Label39.Visible = False
         Me.Label39.Text = "Label39"
         Me.Label39.TabIndex = 132
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(434, 2212)
+        Me.Label40.Location = New System.Drawing.Point(457, 353)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(100, 20)
+        Me.Label40.Size = New System.Drawing.Size(33, 14)
+        Me.Label40.Visible = False
         Me.Label40.Text = "Label40"
         Me.Label40.TabIndex = 133
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(540, 2212)
+        Me.Label41.Location = New System.Drawing.Point(457, 339)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(100, 20)
+        Me.Label41.Size = New System.Drawing.Size(33, 14)
+        Me.Label41.Visible = False
         Me.Label41.Text = "Label41"
         Me.Label41.TabIndex = 134
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(646, 2212)
+        Me.Label42.Location = New System.Drawing.Point(457, 325)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(100, 20)
+        Me.Label42.Size = New System.Drawing.Size(33, 14)
+        Me.Label42.Visible = False
         Me.Label42.Text = "Label42"
         Me.Label42.TabIndex = 135
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(752, 2212)
+        Me.Label43.Location = New System.Drawing.Point(457, 311)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(100, 20)
+        Me.Label43.Size = New System.Drawing.Size(33, 14)
+        Me.Label43.Visible = False
         Me.Label43.Text = "Label43"
         Me.Label43.TabIndex = 136
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(858, 2212)
+        Me.Label44.Location = New System.Drawing.Point(457, 297)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(100, 20)
+        Me.Label44.Size = New System.Drawing.Size(33, 14)
+        Me.Label44.Visible = False
         Me.Label44.Text = "Label44"
         Me.Label44.TabIndex = 137
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(10, 2238)
+        Me.Label45.Location = New System.Drawing.Point(457, 283)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(100, 20)
+        Me.Label45.Size = New System.Drawing.Size(33, 14)
+        Me.Label45.Visible = False
         Me.Label45.Text = "Label45"
         Me.Label45.TabIndex = 138
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(116, 2238)
+        Me.Label46.Location = New System.Drawing.Point(457, 269)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(100, 20)
+        Me.Label46.Size = New System.Drawing.Size(33, 14)
+        Me.Label46.Visible = False
         Me.Label46.Text = "Label46"
         Me.Label46.TabIndex = 139
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(222, 2238)
+        Me.Label47.Location = New System.Drawing.Point(457, 255)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(100, 20)
+        Me.Label47.Size = New System.Drawing.Size(33, 14)
+        Me.Label47.Visible = False
         Me.Label47.Text = "Label47"
         Me.Label47.TabIndex = 140
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(328, 2238)
+        Me.Label48.Location = New System.Drawing.Point(457, 241)
         Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(100, 20)
+        Me.Label48.Size = New System.Drawing.Size(33, 14)
+        Me.Label48.Visible = False
         Me.Label48.Text = "Label48"
         Me.Label48.TabIndex = 141
         '
         'Label49
         '
-        Me.Label49.Location = New System.Drawing.Point(434, 2238)
+        Me.Label49.Location = New System.Drawing.Point(457, 227)
         Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(100, 20)
+        Me.Label49.Size = New System.Drawing.Size(33, 14)
+        Me.Label49.Visible = False
         Me.Label49.Text = "Label49"
         Me.Label49.TabIndex = 142
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(540, 2238)
+        Me.Label50.Location = New System.Drawing.Point(457, 213)
         Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(100, 20)
+        Me.Label50.Size = New System.Drawing.Size(33, 14)
+        Me.Label50.Visible = False
         Me.Label50.Text = "Label50"
         Me.Label50.TabIndex = 143
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(646, 2238)
+        Me.Label51.Location = New System.Drawing.Point(457, 199)
         Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(100, 20)
+        Me.Label51.Size = New System.Drawing.Size(33, 14)
+        Me.Label51.Visible = False
         Me.Label51.Text = "Label51"
         Me.Label51.TabIndex = 144
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(752, 2238)
+        Me.Label52.Location = New System.Drawing.Point(457, 185)
         Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(100, 20)
+        Me.Label52.Size = New System.Drawing.Size(33, 14)
+        Me.Label52.Visible = False
         Me.Label52.Text = "Label52"
         Me.Label52.TabIndex = 145
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(858, 2238)
+        Me.Label53.Location = New System.Drawing.Point(457, 171)
         Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(100, 20)
+        Me.Label53.Size = New System.Drawing.Size(33, 14)
+        Me.Label53.Visible = False
         Me.Label53.Text = "Label53"
         Me.Label53.TabIndex = 146
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(10, 2264)
+        Me.Label54.Location = New System.Drawing.Point(457, 157)
         Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(100, 20)
+        Me.Label54.Size = New System.Drawing.Size(33, 14)
+        Me.Label54.Visible = False
         Me.Label54.Text = "Label54"
         Me.Label54.TabIndex = 147
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(116, 2264)
+        Me.Label55.Location = New System.Drawing.Point(457, 143)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(100, 20)
+        Me.Label55.Size = New System.Drawing.Size(33, 14)
+        Me.Label55.Visible = False
         Me.Label55.Text = "Label55"
         Me.Label55.TabIndex = 148
         '
         'Label67
         '
-        Me.Label67.Location = New System.Drawing.Point(222, 2264)
+        Me.Label67.Location = New System.Drawing.Point(41, 90)
         Me.Label67.Name = "Label67"
-        Me.Label67.Size = New System.Drawing.Size(100, 20)
-        Me.Label67.Text = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(30, 16)
+        Me.Label67.AutoSize = True
+        Me.Label67.Text = "Bugun"
         Me.Label67.TabIndex = 149
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(328, 2264)
+        Me.Label70.Location = New System.Drawing.Point(587, 108)
         Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(100, 20)
+        Me.Label70.Size = New System.Drawing.Size(59, 16)
         Me.Label70.Text = "Label70"
         Me.Label70.TabIndex = 150
         '
         'Label71
         '
-        Me.Label71.Location = New System.Drawing.Point(434, 2264)
+        Me.Label71.Location = New System.Drawing.Point(944, 409)
         Me.Label71.Name = "Label71"
-        Me.Label71.Size = New System.Drawing.Size(100, 20)
+        Me.Label71.Size = New System.Drawing.Size(33, 14)
+        Me.Label71.Visible = False
         Me.Label71.Text = "Label71"
         Me.Label71.TabIndex = 151
         '
         'Label72
         '
-        Me.Label72.Location = New System.Drawing.Point(540, 2264)
+        Me.Label72.Location = New System.Drawing.Point(646, 108)
         Me.Label72.Name = "Label72"
-        Me.Label72.Size = New System.Drawing.Size(100, 20)
+        Me.Label72.Size = New System.Drawing.Size(59, 16)
         Me.Label72.Text = "Label72"
         Me.Label72.TabIndex = 152
         '
         'Label73
         '
-        Me.Label73.Location = New System.Drawing.Point(646, 2264)
+        Me.Label73.Location = New System.Drawing.Point(944, 395)
         Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(100, 20)
+        Me.Label73.Size = New System.Drawing.Size(33, 14)
+        Me.Label73.Visible = False
         Me.Label73.Text = "Label73"
         Me.Label73.TabIndex = 153
         '
         'Label74
         '
-        Me.Label74.Location = New System.Drawing.Point(752, 2264)
+        Me.Label74.Location = New System.Drawing.Point(705, 108)
         Me.Label74.Name = "Label74"
-        Me.Label74.Size = New System.Drawing.Size(100, 20)
+        Me.Label74.Size = New System.Drawing.Size(59, 16)
         Me.Label74.Text = "Label74"
         Me.Label74.TabIndex = 154
         '
         'Label75
         '
-        Me.Label75.Location = New System.Drawing.Point(858, 2264)
+        Me.Label75.Location = New System.Drawing.Point(764, 108)
         Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(100, 20)
+        Me.Label75.Size = New System.Drawing.Size(59, 16)
         Me.Label75.Text = "Label75"
         Me.Label75.TabIndex = 155
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(10, 2290)
+        Me.Label76.Location = New System.Drawing.Point(823, 108)
         Me.Label76.Name = "Label76"
-        Me.Label76.Size = New System.Drawing.Size(100, 20)
+        Me.Label76.Size = New System.Drawing.Size(59, 16)
         Me.Label76.Text = "Label76"
         Me.Label76.TabIndex = 156
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(116, 2290)
+        Me.Label77.Location = New System.Drawing.Point(882, 108)
         Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(100, 20)
+        Me.Label77.Size = New System.Drawing.Size(59, 16)
         Me.Label77.Text = "Label77"
         Me.Label77.TabIndex = 157
         '
         'Label78
         '
-        Me.Label78.Location = New System.Drawing.Point(222, 2290)
+        Me.Label78.Location = New System.Drawing.Point(528, 124)
         Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(100, 20)
+        Me.Label78.Size = New System.Drawing.Size(59, 16)
         Me.Label78.Text = "Pazartesi"
         Me.Label78.TabIndex = 158
         '
         'Label79
         '
-        Me.Label79.Location = New System.Drawing.Point(328, 2290)
+        Me.Label79.Location = New System.Drawing.Point(587, 124)
         Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(100, 20)
+        Me.Label79.Size = New System.Drawing.Size(59, 16)
         Me.Label79.Text = "Salı"
         Me.Label79.TabIndex = 159
         '
         'Label80
         '
-        Me.Label80.Location = New System.Drawing.Point(434, 2290)
+        Me.Label80.Location = New System.Drawing.Point(944, 381)
         Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(100, 20)
+        Me.Label80.Size = New System.Drawing.Size(33, 14)
+        Me.Label80.Visible = False
         Me.Label80.Text = "Label80"
         Me.Label80.TabIndex = 160
         '
         'Label81
         '
-        Me.Label81.Location = New System.Drawing.Point(540, 2290)
+        Me.Label81.Location = New System.Drawing.Point(646, 124)
         Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(100, 20)
+        Me.Label81.Size = New System.Drawing.Size(59, 16)
         Me.Label81.Text = "Çarşamba"
         Me.Label81.TabIndex = 161
         '
         'Label82
         '
-        Me.Label82.Location = New System.Drawing.Point(646, 2290)
+        Me.Label82.Location = New System.Drawing.Point(944, 367)
         Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(100, 20)
+        Me.Label82.Size = New System.Drawing.Size(33, 14)
+        Me.Label82.Visible = False
         Me.Label82.Text = "Label82"
         Me.Label82.TabIndex = 162
         '
         'Label83
         '
-        Me.Label83.Location = New System.Drawing.Point(752, 2290)
+        Me.Label83.Location = New System.Drawing.Point(705, 124)
         Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(100, 20)
+        Me.Label83.Size = New System.Drawing.Size(59, 16)
         Me.Label83.Text = "Perşembe"
         Me.Label83.TabIndex = 163
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(858, 2290)
+        Me.Label84.Location = New System.Drawing.Point(944, 353)
         Me.Label84.Name = "Label84"
-        Me.Label84.Size = New System.Drawing.Size(100, 20)
+        Me.Label84.Size = New System.Drawing.Size(33, 14)
+        Me.Label84.Visible = False
         Me.Label84.Text = "Label84"
         Me.Label84.TabIndex = 164
         '
         'Label85
         '
-        Me.Label85.Location = New System.Drawing.Point(10, 2316)
+        Me.Label85.Location = New System.Drawing.Point(764, 124)
         Me.Label85.Name = "Label85"
-        Me.Label85.Size = New System.Drawing.Size(100, 20)
+        Me.Label85.Size = New System.Drawing.Size(59, 16)
         Me.Label85.Text = "Cuma"
         Me.Label85.TabIndex = 165
         '
         'Label86
         '
-        Me.Label86.Location = New System.Drawing.Point(116, 2316)
+        Me.Label86.Location = New System.Drawing.Point(944, 339)
         Me.Label86.Name = "Label86"
-        Me.Label86.Size = New System.Drawing.Size(100, 20)
+        Me.Label86.Size = New System.Drawing.Size(33, 14)
+        Me.Label86.Visible = False
         Me.Label86.Text = "Label86"
         Me.Label86.TabIndex = 166
         '
         'Label87
         '
-        Me.Label87.Location = New System.Drawing.Point(222, 2316)
+        Me.Label87.Location = New System.Drawing.Point(823, 124)
         Me.Label87.Name = "Label87"
-        Me.Label87.Size = New System.Drawing.Size(100, 20)
+        Me.Label87.Size = New System.Drawing.Size(59, 16)
         Me.Label87.Text = "Cumartesi"
         Me.Label87.TabIndex = 167
         '
         'Label88
         '
-        Me.Label88.Location = New System.Drawing.Point(328, 2316)
+        Me.Label88.Location = New System.Drawing.Point(944, 325)
         Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(100, 20)
+        Me.Label88.Size = New System.Drawing.Size(33, 14)
+        Me.Label88.Visible = False
         Me.Label88.Text = "Label88"
         Me.Label88.TabIndex = 168
         '
         'Label89
         '
-        Me.Label89.Location = New System.Drawing.Point(434, 2316)
+        Me.Label89.Location = New System.Drawing.Point(882, 124)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(100, 20)
+        Me.Label89.Size = New System.Drawing.Size(59, 16)
         Me.Label89.Text = "Pazar"
         Me.Label89.TabIndex = 169
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(540, 2316)
+        Me.Label90.Location = New System.Drawing.Point(944, 311)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(100, 20)
+        Me.Label90.Size = New System.Drawing.Size(33, 14)
+        Me.Label90.Visible = False
         Me.Label90.Text = "Label90"
         Me.Label90.TabIndex = 170
         '
         'Label91
         '
-        Me.Label91.Location = New System.Drawing.Point(646, 2316)
+        Me.Label91.Location = New System.Drawing.Point(492, 143)
         Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(100, 20)
+        Me.Label91.Size = New System.Drawing.Size(33, 14)
+        Me.Label91.Visible = False
         Me.Label91.Text = "Label91"
         Me.Label91.TabIndex = 171
         '
         'Label92
         '
-        Me.Label92.Location = New System.Drawing.Point(752, 2316)
+        Me.Label92.Location = New System.Drawing.Point(944, 297)
         Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(100, 20)
+        Me.Label92.Size = New System.Drawing.Size(33, 14)
+        Me.Label92.Visible = False
         Me.Label92.Text = "Label92"
         Me.Label92.TabIndex = 172
         '
         'Label93
         '
-        Me.Label93.Location = New System.Drawing.Point(858, 2316)
+        Me.Label93.Location = New System.Drawing.Point(492, 157)
         Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(100, 20)
+        Me.Label93.Size = New System.Drawing.Size(33, 14)
+        Me.Label93.Visible = False
         Me.Label93.Text = "Label93"
         Me.Label93.TabIndex = 173
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(10, 2342)
+        Me.Label94.Location = New System.Drawing.Point(944, 283)
         Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(100, 20)
+        Me.Label94.Size = New System.Drawing.Size(33, 14)
+        Me.Label94.Visible = False
         Me.Label94.Text = "Label94"
         Me.Label94.TabIndex = 174
         '
         'Label95
         '
-        Me.Label95.Location = New System.Drawing.Point(116, 2342)
+        Me.Label95.Location = New System.Drawing.Point(492, 171)
         Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(100, 20)
+        Me.Label95.Size = New System.Drawing.Size(33, 14)
+        Me.Label95.Visible = False
         Me.Label95.Text = "Label95"
         Me.Label95.TabIndex = 175
         '
         'Label96
         '
-        Me.Label96.Location = New System.Drawing.Point(222, 2342)
+        Me.Label96.Location = New System.Drawing.Point(944, 269)
         Me.Label96.Name = "Label96"
-        Me.Label96.Size = New System.Drawing.Size(100, 20)
+        Me.Label96.Size = New System.Drawing.Size(33, 14)
+        Me.Label96.Visible = False
         Me.Label96.Text = "Label96"
         Me.Label96.TabIndex = 176
         '
         'Label97
         '
-        Me.Label97.Location = New System.Drawing.Point(328, 2342)
+        Me.Label97.Location = New System.Drawing.Point(492, 185)
         Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(100, 20)
+        Me.Label97.Size = New System.Drawing.Size(33, 14)
+        Me.Label97.Visible = False
         Me.Label97.Text = "Label97"
         Me.Label97.TabIndex = 177
         '
         'Label98
         '
-        Me.Label98.Location = New System.Drawing.Point(434, 2342)
+        Me.Label98.Location = New System.Drawing.Point(944, 255)
         Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(100, 20)
+        Me.Label98.Size = New System.Drawing.Size(33, 14)
+        Me.Label98.Visible = False
         Me.Label98.Text = "Label98"
         Me.Label98.TabIndex = 178
         '
         'Label99
         '
-        Me.Label99.Location = New System.Drawing.Point(540, 2342)
+        Me.Label99.Location = New System.Drawing.Point(492, 199)
         Me.Label99.Name = "Label99"
-        Me.Label99.Size = New System.Drawing.Size(100, 20)
+        Me.Label99.Size = New System.Drawing.Size(33, 14)
+        Me.Label99.Visible = False
         Me.Label99.Text = "Label99"
         Me.Label99.TabIndex = 179
         '
         'Label100
         '
-        Me.Label100.Location = New System.Drawing.Point(646, 2342)
+        Me.Label100.Location = New System.Drawing.Point(944, 241)
         Me.Label100.Name = "Label100"
-        Me.Label100.Size = New System.Drawing.Size(100, 20)
+        Me.Label100.Size = New System.Drawing.Size(33, 14)
+        Me.Label100.Visible = False
         Me.Label100.Text = "Label100"
         Me.Label100.TabIndex = 180
         '
         'Label101
         '
-        Me.Label101.Location = New System.Drawing.Point(752, 2342)
+        Me.Label101.Location = New System.Drawing.Point(492, 213)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(100, 20)
+        Me.Label101.Size = New System.Drawing.Size(33, 14)
+        Me.Label101.Visible = False
         Me.Label101.Text = "Label101"
         Me.Label101.TabIndex = 181
         '
         'Label102
         '
-        Me.Label102.Location = New System.Drawing.Point(858, 2342)
+        Me.Label102.Location = New System.Drawing.Point(944, 227)
         Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(100, 20)
+        Me.Label102.Size = New System.Drawing.Size(33, 14)
+        Me.Label102.Visible = False
         Me.Label102.Text = "Label102"
         Me.Label102.TabIndex = 182
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(10, 2368)
+        Me.Label103.Location = New System.Drawing.Point(492, 227)
         Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(100, 20)
+        Me.Label103.Size = New System.Drawing.Size(33, 14)
+        Me.Label103.Visible = False
         Me.Label103.Text = "Label103"
         Me.Label103.TabIndex = 183
         '
         'Label104
         '
-        Me.Label104.Location = New System.Drawing.Point(116, 2368)
+        Me.Label104.Location = New System.Drawing.Point(944, 213)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(100, 20)
+        Me.Label104.Size = New System.Drawing.Size(33, 14)
+        Me.Label104.Visible = False
         Me.Label104.Text = "Label104"
         Me.Label104.TabIndex = 184
         '
         'Label105
         '
-        Me.Label105.Location = New System.Drawing.Point(222, 2368)
+        Me.Label105.Location = New System.Drawing.Point(492, 241)
         Me.Label105.Name = "Label105"
-        Me.Label105.Size = New System.Drawing.Size(100, 20)
+        Me.Label105.Size = New System.Drawing.Size(33, 14)
+        Me.Label105.Visible = False
         Me.Label105.Text = "Label105"
         Me.Label105.TabIndex = 185
         '
         'Label106
         '
-        Me.Label106.Location = New System.Drawing.Point(328, 2368)
+        Me.Label106.Location = New System.Drawing.Point(944, 199)
         Me.Label106.Name = "Label106"
-        Me.Label106.Size = New System.Drawing.Size(100, 20)
+        Me.Label106.Size = New System.Drawing.Size(33, 14)
+        Me.Label106.Visible = False
         Me.Label106.Text = "Label106"
         Me.Label106.TabIndex = 186
         '
         'Label107
         '
-        Me.Label107.Location = New System.Drawing.Point(434, 2368)
+        Me.Label107.Location = New System.Drawing.Point(492, 255)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(100, 20)
+        Me.Label107.Size = New System.Drawing.Size(33, 14)
+        Me.Label107.Visible = False
         Me.Label107.Text = "Label107"
         Me.Label107.TabIndex = 187
         '
         'Label108
         '
-        Me.Label108.Location = New System.Drawing.Point(540, 2368)
+        Me.Label108.Location = New System.Drawing.Point(944, 185)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(100, 20)
+        Me.Label108.Size = New System.Drawing.Size(33, 14)
+        Me.Label108.Visible = False
         Me.Label108.Text = "Label108"
         Me.Label108.TabIndex = 188
         '
         'Label109
         '
-        Me.Label109.Location = New System.Drawing.Point(646, 2368)
+        Me.Label109.Location = New System.Drawing.Point(492, 269)
         Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(100, 20)
+        Me.Label109.Size = New System.Drawing.Size(33, 14)
+        Me.Label109.Visible = False
         Me.Label109.Text = "Label109"
         Me.Label109.TabIndex = 189
         '
         'Label110
         '
-        Me.Label110.Location = New System.Drawing.Point(752, 2368)
+        Me.Label110.Location = New System.Drawing.Point(944, 171)
         Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(100, 20)
+        Me.Label110.Size = New System.Drawing.Size(33, 14)
+        Me.Label110.Visible = False
         Me.Label110.Text = "Label110"
         Me.Label110.TabIndex = 190
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(858, 2368)
+        Me.Label111.Location = New System.Drawing.Point(492, 283)
         Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(100, 20)
+        Me.Label111.Size = New System.Drawing.Size(33, 14)
+        Me.Label111.Visible = False
         Me.Label111.Text = "Label111"
         Me.Label111.TabIndex = 191
         '
         'Label112
         '
-        Me.Label112.Location = New System.Drawing.Point(10, 2394)
+        Me.Label112.Location = New System.Drawing.Point(944, 157)
         Me.Label112.Name = "Label112"
-        Me.Label112.Size = New System.Drawing.Size(100, 20)
+        Me.Label112.Size = New System.Drawing.Size(33, 14)
+        Me.Label112.Visible = False
         Me.Label112.Text = "Label112"
         Me.Label112.TabIndex = 192
         '
         'Label113
         '
-        Me.Label113.Location = New System.Drawing.Point(116, 2394)
+        Me.Label113.Location = New System.Drawing.Point(492, 297)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(100, 20)
+        Me.Label113.Size = New System.Drawing.Size(33, 14)
+        Me.Label113.Visible = False
         Me.Label113.Text = "Label113"
         Me.Label113.TabIndex = 193
         '
         'Label114
         '
-        Me.Label114.Location = New System.Drawing.Point(222, 2394)
+        Me.Label114.Location = New System.Drawing.Point(944, 143)
         Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(100, 20)
+        Me.Label114.Size = New System.Drawing.Size(33, 14)
+        Me.Label114.Visible = False
         Me.Label114.Text = "Label114"
         Me.Label114.TabIndex = 194
         '
         'Label115
         '
-        Me.Label115.Location = New System.Drawing.Point(328, 2394)
+        Me.Label115.Location = New System.Drawing.Point(492, 311)
         Me.Label115.Name = "Label115"
-        Me.Label115.Size = New System.Drawing.Size(100, 20)
+        Me.Label115.Size = New System.Drawing.Size(33, 14)
+        Me.Label115.Visible = False
         Me.Label115.Text = "Label115"
         Me.Label115.TabIndex = 195
         '
         'Label116
         '
-        Me.Label116.Location = New System.Drawing.Point(434, 2394)
+        Me.Label116.Location = New System.Drawing.Point(492, 409)
         Me.Label116.Name = "Label116"
-        Me.Label116.Size = New System.Drawing.Size(100, 20)
+        Me.Label116.Size = New System.Drawing.Size(33, 14)
+        Me.Label116.Visible = False
         Me.Label116.Text = "Label116"
         Me.Label116.TabIndex = 196
         '
         'Label117
         '
-        Me.Label117.Location = New System.Drawing.Point(540, 2394)
+        Me.Label117.Location = New System.Drawing.Point(492, 325)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(100, 20)
+        Me.Label117.Size = New System.Drawing.Size(33, 14)
+        Me.Label117.Visible = False
         Me.Label117.Text = "Label117"
         Me.Label117.TabIndex = 197
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(646, 2394)
+        Me.Label118.Location = New System.Drawing.Point(492, 395)
         Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(100, 20)
+        Me.Label118.Size = New System.Drawing.Size(33, 14)
+        Me.Label118.Visible = False
         Me.Label118.Text = "Label118"
         Me.Label118.TabIndex = 198
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(752, 2394)
+        Me.Label119.Location = New System.Drawing.Point(492, 339)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(100, 20)
+        Me.Label119.Size = New System.Drawing.Size(33, 14)
+        Me.Label119.Visible = False
         Me.Label119.Text = "Label119"
         Me.Label119.TabIndex = 199
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(858, 2394)
+        Me.Label120.Location = New System.Drawing.Point(492, 381)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(100, 20)
+        Me.Label120.Size = New System.Drawing.Size(33, 14)
+        Me.Label120.Visible = False
         Me.Label120.Text = "Label120"
         Me.Label120.TabIndex = 200
         '
         'Label121
         '
-        Me.Label121.Location = New System.Drawing.Point(10, 2420)
+        Me.Label121.Location = New System.Drawing.Point(492, 353)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(100, 20)
+        Me.Label121.Size = New System.Drawing.Size(33, 14)
+        Me.Label121.Visible = False
         Me.Label121.Text = "Label121"
         Me.Label121.TabIndex = 201
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(116, 2420)
+        Me.Label122.Location = New System.Drawing.Point(492, 367)
         Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(100, 20)
+        Me.Label122.Size = New System.Drawing.Size(33, 14)
+        Me.Label122.Visible = False
         Me.Label122.Text = "Label122"
         Me.Label122.TabIndex = 202
         '
@@ -2575,36 +2669,43 @@ Partial Class Form1
         '
         Me.Column1.HeaderText = "Column1"
         Me.Column1.Name = "Column1"
+        Me.Column1.Width = 59
         '
         'Column2
         '
         Me.Column2.HeaderText = "Column2"
         Me.Column2.Name = "Column2"
+        Me.Column2.Width = 59
         '
         'Column3
         '
         Me.Column3.HeaderText = "Column3"
         Me.Column3.Name = "Column3"
+        Me.Column3.Width = 59
         '
         'Column4
         '
         Me.Column4.HeaderText = "Column4"
         Me.Column4.Name = "Column4"
+        Me.Column4.Width = 59
         '
         'Column5
         '
         Me.Column5.HeaderText = "Column5"
         Me.Column5.Name = "Column5"
+        Me.Column5.Width = 59
         '
         'Column6
         '
         Me.Column6.HeaderText = "Column6"
         Me.Column6.Name = "Column6"
+        Me.Column6.Width = 59
         '
         'Column7
         '
         Me.Column7.HeaderText = "Column7"
         Me.Column7.Name = "Column7"
+        Me.Column7.Width = 59
         '
         'DataGridViewTextBoxColumn438
         '
@@ -2736,36 +2837,43 @@ Partial Class Form1
         '
         Me.Column8.HeaderText = "Column8"
         Me.Column8.Name = "Column8"
+        Me.Column8.Width = 59
         '
         'Column9
         '
         Me.Column9.HeaderText = "Column9"
         Me.Column9.Name = "Column9"
+        Me.Column9.Width = 59
         '
         'Column10
         '
         Me.Column10.HeaderText = "Column10"
         Me.Column10.Name = "Column10"
+        Me.Column10.Width = 59
         '
         'Column11
         '
         Me.Column11.HeaderText = "Column11"
         Me.Column11.Name = "Column11"
+        Me.Column11.Width = 59
         '
         'Column12
         '
         Me.Column12.HeaderText = "Column12"
         Me.Column12.Name = "Column12"
+        Me.Column12.Width = 59
         '
         'Column13
         '
         Me.Column13.HeaderText = "Column13"
         Me.Column13.Name = "Column13"
+        Me.Column13.Width = 59
         '
         'Column14
         '
         Me.Column14.HeaderText = "Column14"
         Me.Column14.Name = "Column14"
+        Me.Column14.Width = 59
         '
         'Form1
         '
