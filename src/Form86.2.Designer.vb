@@ -232,7 +232,7 @@ Partial Class Form86
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(10, 40)
+        Me.Label3.Location = New System.Drawing.Point(10, 66)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(100, 20)
         Me.Label3.Text = "Tutari"
@@ -248,7 +248,7 @@ Partial Class Form86
         '
         'RadioButton5
         '
-        Me.RadioButton5.Location = New System.Drawing.Point(252, 40)
+        Me.RadioButton5.Location = New System.Drawing.Point(232, 144)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton5.Text = "K.KARTI"
@@ -269,7 +269,7 @@ Partial Class Form86
         Me.DigerGelirTurleriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGelirTurleriDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6})
         Me.DigerGelirTurleriDataGridView.DataSource = Me.DigerGelirTurleriBindingSource
-        Me.DigerGelirTurleriDataGridView.Location = New System.Drawing.Point(474, 40)
+        Me.DigerGelirTurleriDataGridView.Location = New System.Drawing.Point(10, 1271)
         Me.DigerGelirTurleriDataGridView.Name = "DigerGelirTurleriDataGridView"
         Me.DigerGelirTurleriDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.DigerGelirTurleriDataGridView.TabIndex = 4
@@ -279,7 +279,7 @@ Partial Class Form86
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(10, 196)
+        Me.Label12.Location = New System.Drawing.Point(862, 1271)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(100, 20)
         Me.Label12.Text = "Label12"
@@ -287,7 +287,7 @@ Partial Class Form86
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(116, 196)
+        Me.Label34.Location = New System.Drawing.Point(862, 1297)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(100, 20)
         Me.Label34.Text = "Label34"
@@ -295,7 +295,7 @@ Partial Class Form86
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(222, 196)
+        Me.Label11.Location = New System.Drawing.Point(862, 1323)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
         Me.Label11.Text = "Label11"
@@ -303,24 +303,24 @@ Partial Class Form86
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(328, 196)
+        Me.ComboBox1.Location = New System.Drawing.Point(254, 66)
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99"})
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
+        Me.ComboBox1.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox1.TabIndex = 8
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(454, 196)
+        Me.Label15.Location = New System.Drawing.Point(242, 92)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(100, 20)
+        Me.Label15.Size = New System.Drawing.Size(180, 20)
         Me.Label15.Text = "Diger Gelir ve Gider Kalemleri"
         Me.Label15.TabIndex = 9
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(560, 196)
+        Me.Label2.Location = New System.Drawing.Point(10, 40)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Tarihi"
@@ -328,14 +328,14 @@ Partial Class Form86
         '
         'ComboBox2
         '
-        Me.ComboBox2.Location = New System.Drawing.Point(666, 196)
+        Me.ComboBox2.Location = New System.Drawing.Point(116, 92)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox2.TabIndex = 11
         '
         'RadioButton4
         '
-        Me.RadioButton4.Location = New System.Drawing.Point(792, 196)
+        Me.RadioButton4.Location = New System.Drawing.Point(116, 144)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(110, 20)
         Me.RadioButton4.Text = "NAKIT"
@@ -357,7 +357,7 @@ Partial Class Form86
         Me.DigerGelirlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DigerGelirlerDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.PesinKart, Me.GelirTuru, Me.KayitKodu})
         Me.DigerGelirlerDataGridView.DataSource = Me.DigerGelirlerBindingSource
-        Me.DigerGelirlerDataGridView.Location = New System.Drawing.Point(216, 223)
+        Me.DigerGelirlerDataGridView.Location = New System.Drawing.Point(436, 1271)
         Me.DigerGelirlerDataGridView.Name = "DigerGelirlerDataGridView"
         Me.DigerGelirlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.DigerGelirlerDataGridView.TabIndex = 14
@@ -444,7 +444,7 @@ Partial Class Form86
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(216, 535)
+        Me.Label6.Location = New System.Drawing.Point(10, 92)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(100, 20)
         Me.Label6.Text = "Kalemi"
@@ -452,15 +452,15 @@ Partial Class Form86
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(322, 535)
+        Me.Label5.Location = New System.Drawing.Point(240, 66)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(100, 20)
+        Me.Label5.Size = New System.Drawing.Size(10, 20)
         Me.Label5.Text = ","
         Me.Label5.TabIndex = 23
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(428, 535)
+        Me.Label7.Location = New System.Drawing.Point(10, 118)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(100, 20)
         Me.Label7.Text = "Aciklama"
@@ -476,7 +476,7 @@ Partial Class Form86
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(640, 535)
+        Me.Label9.Location = New System.Drawing.Point(436, 200)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)
         Me.Label9.Text = "Label9"
@@ -484,7 +484,7 @@ Partial Class Form86
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(746, 535)
+        Me.Label13.Location = New System.Drawing.Point(436, 226)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Text = "Label13"
@@ -495,7 +495,7 @@ Partial Class Form86
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8, Me.DataGridView1Column9, Me.DataGridView1Column10})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 641)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 200)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
         Me.DataGridView1.TabIndex = 28
@@ -526,14 +526,14 @@ Partial Class Form86
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(754, 641)
+        Me.TextBox2.Location = New System.Drawing.Point(116, 118)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(340, 20)
         Me.TextBox2.TabIndex = 32
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(10, 797)
+        Me.TextBox1.Location = New System.Drawing.Point(116, 66)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
         Me.TextBox1.TabIndex = 33
@@ -722,15 +722,15 @@ Partial Class Form86
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(216, 903)
+        Me.Label16.Location = New System.Drawing.Point(222, 170)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(100, 20)
+        Me.Label16.Size = New System.Drawing.Size(130, 20)
         Me.Label16.Text = "Secili Geliri Guncelle"
         Me.Label16.TabIndex = 59
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(322, 903)
+        Me.Label17.Location = New System.Drawing.Point(358, 170)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Text = "Secili Geliri Sil"
@@ -738,7 +738,7 @@ Partial Class Form86
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(428, 903)
+        Me.Label18.Location = New System.Drawing.Point(464, 170)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(100, 20)
         Me.Label18.Text = "Excel'e Aktar"
@@ -746,7 +746,7 @@ Partial Class Form86
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(534, 903)
+        Me.Label4.Location = New System.Drawing.Point(116, 170)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(100, 20)
         Me.Label4.Text = "Geliri Kaydet"
@@ -802,7 +802,7 @@ Partial Class Form86
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(10, 1115)
+        Me.CheckBox2.Location = New System.Drawing.Point(862, 170)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox2.Text = "CheckBox2"
@@ -810,7 +810,7 @@ Partial Class Form86
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(126, 1115)
+        Me.Label19.Location = New System.Drawing.Point(570, 170)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
         Me.Label19.Text = "Label19"
@@ -864,9 +864,9 @@ Partial Class Form86
         '
         'Label62
         '
-        Me.Label62.Location = New System.Drawing.Point(658, 1115)
+        Me.Label62.Location = New System.Drawing.Point(676, 170)
         Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(100, 20)
+        Me.Label62.Size = New System.Drawing.Size(180, 20)
         Me.Label62.Text = "Secili Gelirin Makbuzunu Yazdir"
         Me.Label62.TabIndex = 72
         '
@@ -1085,7 +1085,7 @@ Partial Class Form86
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form86"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Form86"
+        Me.Text = "Diger GELIR Islemleri"
         CType(Me.MuhMakbuzTakipDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MuhMakbuzTakipBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BekleResmi, System.ComponentModel.ISupportInitialize).EndInit()
