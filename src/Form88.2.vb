@@ -355,6 +355,36 @@ Partial Public Class Form88
         IslemYap = True
     End Sub
 
+    ''' <summary>
+    ''' The same for the clicked teacher: the count in Label14 and the select-all box CheckBox1.
+    ''' </summary>
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        Dim AnaRenk As Color = Color.FromArgb(28, 113, 170)
+        Dim AltRenk As Color = Color.FromArgb(140, 198, 236)
+        Dim c As Integer
+        With DataGridView1.CurrentRow
+            If .Cells(0).Value = True Then
+                .Cells(0).Value = False
+                For c = 0 To 5
+                    .Cells(c).Style.BackColor = Color.Empty
+                Next
+                SecilenMiktar2 = SecilenMiktar2 - 1
+            Else
+                .Cells(0).Value = True
+                .Cells(0).Style.BackColor = AnaRenk
+                For c = 1 To 5
+                    .Cells(c).Style.BackColor = AltRenk
+                Next
+                SecilenMiktar2 = SecilenMiktar2 + 1
+            End If
+        End With
+        DataGridView1.CurrentCell.Selected = False
+        Label14.Text = SecilenMiktar2
+        IslemYap2 = False
+        CheckBox1.Checked = (DataGridView1.Rows.Count = SecilenMiktar2)
+        IslemYap2 = True
+    End Sub
+
     Private Sub Label33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label33.Click
         Form113.ShowDialog()
     End Sub

@@ -102,7 +102,7 @@ Partial Class Form88
         Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridView1Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView1Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.DataGridView1Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView1Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView1Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -226,7 +226,11 @@ Partial Class Form88
         Me.MuhOgrenciDetayDataGridView.DataSource = Me.MuhOgrenciDetayBindingSource
         Me.MuhOgrenciDetayDataGridView.Location = New System.Drawing.Point(10, 146)
         Me.MuhOgrenciDetayDataGridView.Name = "MuhOgrenciDetayDataGridView"
-        Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(420, 150)
+        Me.MuhOgrenciDetayDataGridView.Size = New System.Drawing.Size(593, 135)
+        Me.MuhOgrenciDetayDataGridView.AllowUserToResizeRows = False
+        Me.MuhOgrenciDetayDataGridView.ColumnHeadersVisible = False
+        Me.MuhOgrenciDetayDataGridView.ReadOnly = True
+        Me.MuhOgrenciDetayDataGridView.RowHeadersVisible = False
         Me.MuhOgrenciDetayDataGridView.TabIndex = 10
         '
         'Column1
@@ -258,7 +262,7 @@ Partial Class Form88
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(436, 146)
+        Me.Label20.Location = New System.Drawing.Point(436, 1000)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(100, 20)
         Me.Label20.Text = "Label20"
@@ -266,7 +270,7 @@ Partial Class Form88
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(542, 146)
+        Me.Label16.Location = New System.Drawing.Point(542, 1000)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(100, 20)
         Me.Label16.Text = "Label16"
@@ -379,7 +383,7 @@ Partial Class Form88
         Me.BilgilerDataGridView.AllowUserToAddRows = False
         Me.BilgilerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BilgilerDataGridView.DataSource = Me.BilgilerBindingSource
-        Me.BilgilerDataGridView.Location = New System.Drawing.Point(444, 302)
+        Me.BilgilerDataGridView.Location = New System.Drawing.Point(10, 1000)
         Me.BilgilerDataGridView.Name = "BilgilerDataGridView"
         Me.BilgilerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.BilgilerDataGridView.TabIndex = 26
@@ -409,7 +413,7 @@ Partial Class Form88
         '
         Me.OgretmenlerDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenlerDataGridView.DataSource = Me.OgretmenlerBindingSource
-        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 458)
+        Me.OgretmenlerDataGridView.Location = New System.Drawing.Point(10, 1156)
         Me.OgretmenlerDataGridView.Name = "OgretmenlerDataGridView"
         Me.OgretmenlerDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.OgretmenlerDataGridView.TabIndex = 27
@@ -424,7 +428,7 @@ Partial Class Form88
         '
         Me.OgretmenTelDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgretmenTelDataGridView.DataSource = Me.OgretmenTelBindingSource
-        Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(436, 458)
+        Me.OgretmenTelDataGridView.Location = New System.Drawing.Point(436, 1156)
         Me.OgretmenTelDataGridView.Name = "OgretmenTelDataGridView"
         Me.OgretmenTelDataGridView.Size = New System.Drawing.Size(420, 150)
         Me.OgretmenTelDataGridView.TabIndex = 28
@@ -557,7 +561,10 @@ Partial Class Form88
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3})
         Me.DataGridView2.Location = New System.Drawing.Point(10, 644)
         Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView2.Size = New System.Drawing.Size(383, 135)
+        Me.DataGridView2.AllowUserToResizeRows = False
+        Me.DataGridView2.ColumnHeadersVisible = False
+        Me.DataGridView2.RowHeadersVisible = False
         Me.DataGridView2.TabIndex = 37
         '
         'Label10
@@ -593,7 +600,7 @@ Partial Class Form88
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(10, 800)
+        Me.Label14.Location = New System.Drawing.Point(338, 330)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Text = "Label14"
@@ -609,14 +616,14 @@ Partial Class Form88
         '
         'PictureBox9
         '
-        Me.PictureBox9.Location = New System.Drawing.Point(222, 800)
+        Me.PictureBox9.Location = New System.Drawing.Point(10, 330)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox9.TabIndex = 44
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(252, 800)
+        Me.CheckBox1.Location = New System.Drawing.Point(40, 330)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox1.Text = "CheckBox1"
@@ -627,9 +634,13 @@ Partial Class Form88
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6})
-        Me.DataGridView1.Location = New System.Drawing.Point(368, 800)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 356)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.Size = New System.Drawing.Size(593, 135)
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.ColumnHeadersVisible = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.TabIndex = 46
         '
         'DataGridView2Column1
@@ -683,99 +694,117 @@ Partial Class Form88
         '
         Me.Column1.HeaderText = "Column1"
         Me.Column1.Name = "Column1"
+        Me.Column1.Width = 25
         '
         'DataGridViewTextBoxColumn1
         '
         Me.DataGridViewTextBoxColumn1.DataPropertyName = "OgrenciNo"
         Me.DataGridViewTextBoxColumn1.HeaderText = "OgrenciNo"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Width = 55
         '
         'DataGridViewTextBoxColumn2
         '
         Me.DataGridViewTextBoxColumn2.DataPropertyName = "Adi"
         Me.DataGridViewTextBoxColumn2.HeaderText = "Adi"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Width = 75
         '
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.DataPropertyName = "Soyadi"
         Me.DataGridViewTextBoxColumn3.HeaderText = "Soyadi"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.Width = 80
         '
         'DataGridViewTextBoxColumn4
         '
         Me.DataGridViewTextBoxColumn4.DataPropertyName = "Sinifi"
         Me.DataGridViewTextBoxColumn4.HeaderText = "Sinifi"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Width = 45
         '
         'DataGridViewTextBoxColumn5
         '
         Me.DataGridViewTextBoxColumn5.DataPropertyName = "EvTelefonu"
         Me.DataGridViewTextBoxColumn5.HeaderText = "EvTelefonu"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.Width = 75
         '
         'DataGridViewTextBoxColumn9
         '
         Me.DataGridViewTextBoxColumn9.DataPropertyName = "OgrenciCep"
         Me.DataGridViewTextBoxColumn9.HeaderText = "OgrenciCep"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.Width = 80
         '
         'DataGridViewTextBoxColumn10
         '
         Me.DataGridViewTextBoxColumn10.DataPropertyName = "VeliCep"
         Me.DataGridViewTextBoxColumn10.HeaderText = "VeliCep"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.Width = 80
         '
         'VeliAdi
         '
         Me.VeliAdi.DataPropertyName = "VeliAdi"
         Me.VeliAdi.HeaderText = "VeliAdi"
         Me.VeliAdi.Name = "VeliAdi"
+        Me.VeliAdi.Width = 75
         '
         'DataGridView2Column1
         '
         Me.DataGridView2Column1.HeaderText = "DataGridView2Column1"
         Me.DataGridView2Column1.Name = "DataGridView2Column1"
+        Me.DataGridView2Column1.Width = 130
         '
         'DataGridView2Column2
         '
         Me.DataGridView2Column2.HeaderText = "DataGridView2Column2"
         Me.DataGridView2Column2.Name = "DataGridView2Column2"
+        Me.DataGridView2Column2.Width = 90
         '
         'DataGridView2Column3
         '
         Me.DataGridView2Column3.HeaderText = "DataGridView2Column3"
         Me.DataGridView2Column3.Name = "DataGridView2Column3"
+        Me.DataGridView2Column3.Width = 160
         '
         'DataGridView1Column1
         '
         Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
         Me.DataGridView1Column1.Name = "DataGridView1Column1"
+        Me.DataGridView1Column1.Width = 25
         '
         'DataGridView1Column2
         '
         Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
         Me.DataGridView1Column2.Name = "DataGridView1Column2"
+        Me.DataGridView1Column2.Width = 60
         '
         'DataGridView1Column3
         '
         Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
         Me.DataGridView1Column3.Name = "DataGridView1Column3"
+        Me.DataGridView1Column3.Width = 110
         '
         'DataGridView1Column4
         '
         Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
         Me.DataGridView1Column4.Name = "DataGridView1Column4"
+        Me.DataGridView1Column4.Width = 110
         '
         'DataGridView1Column5
         '
         Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
         Me.DataGridView1Column5.Name = "DataGridView1Column5"
+        Me.DataGridView1Column5.Width = 130
         '
         'DataGridView1Column6
         '
         Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
         Me.DataGridView1Column6.Name = "DataGridView1Column6"
+        Me.DataGridView1Column6.Width = 155
         '
         'Form88
         '
@@ -873,7 +902,7 @@ Partial Class Form88
     Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridView1Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents DataGridView1Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView1Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView1Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
