@@ -126,7 +126,7 @@ Partial Class Form75
         Me.Alt_Sol = New System.Windows.Forms.PictureBox()
         Me.Basligimiz = New System.Windows.Forms.Label()
         Me.Zaman = New System.Windows.Forms.Label()
-        Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridView2Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.DataGridView2Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridView2Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -380,10 +380,10 @@ Partial Class Form75
         '
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66, Me.DataGridViewTextBoxColumn67, Me.DataGridViewTextBoxColumn68, Me.DataGridViewTextBoxColumn69, Me.DataGridViewTextBoxColumn70, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73})
-        Me.DataGridView6.Location = New System.Drawing.Point(10, 40)
+        Me.DataGridView6.Location = New System.Drawing.Point(10, 1270)
         Me.DataGridView6.Name = "DataGridView6"
         Me.DataGridView6.Size = New System.Drawing.Size(420, 150)
-        Me.DataGridView6.TabIndex = 0
+        Me.DataGridView6.TabIndex = 27
         '
         'DataGridViewTextBoxColumn60
         '
@@ -429,14 +429,14 @@ Partial Class Form75
         '
         'PictureBox7
         '
-        Me.PictureBox7.Location = New System.Drawing.Point(436, 40)
+        Me.PictureBox7.Location = New System.Drawing.Point(10, 1426)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox7.TabIndex = 1
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(466, 40)
+        Me.Label5.Location = New System.Drawing.Point(40, 1426)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(100, 20)
         Me.Label5.Text = "Label5"
@@ -444,28 +444,28 @@ Partial Class Form75
         '
         'PictureBox8
         '
-        Me.PictureBox8.Location = New System.Drawing.Point(572, 40)
+        Me.PictureBox8.Location = New System.Drawing.Point(146, 1426)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox8.TabIndex = 3
         '
         'PictureBox9
         '
-        Me.PictureBox9.Location = New System.Drawing.Point(602, 40)
+        Me.PictureBox9.Location = New System.Drawing.Point(176, 1426)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox9.TabIndex = 4
         '
         'PictureBox10
         '
-        Me.PictureBox10.Location = New System.Drawing.Point(632, 40)
+        Me.PictureBox10.Location = New System.Drawing.Point(206, 1426)
         Me.PictureBox10.Name = "PictureBox10"
         Me.PictureBox10.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox10.TabIndex = 5
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(662, 40)
+        Me.Label2.Location = New System.Drawing.Point(236, 1426)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 20)
         Me.Label2.Text = "Label2"
@@ -473,35 +473,35 @@ Partial Class Form75
         '
         'PictureBox11
         '
-        Me.PictureBox11.Location = New System.Drawing.Point(768, 40)
+        Me.PictureBox11.Location = New System.Drawing.Point(342, 1426)
         Me.PictureBox11.Name = "PictureBox11"
         Me.PictureBox11.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox11.TabIndex = 7
         '
         'PictureBox12
         '
-        Me.PictureBox12.Location = New System.Drawing.Point(798, 40)
+        Me.PictureBox12.Location = New System.Drawing.Point(372, 1426)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox12.TabIndex = 8
         '
         'PictureBox23
         '
-        Me.PictureBox23.Location = New System.Drawing.Point(828, 40)
+        Me.PictureBox23.Location = New System.Drawing.Point(402, 1426)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox23.TabIndex = 9
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(10, 196)
+        Me.Panel2.Location = New System.Drawing.Point(436, 1270)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(200, 100)
         Me.Panel2.TabIndex = 10
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(216, 196)
+        Me.Label17.Location = New System.Drawing.Point(432, 1426)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Text = "Label17"
@@ -513,7 +513,7 @@ Partial Class Form75
         Me.Gonderen_adiComboBox.DisplayMember = "gonderen_adi"
         Me.Gonderen_adiComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Gonderen_adiComboBox.FormattingEnabled = True
-        Me.Gonderen_adiComboBox.Location = New System.Drawing.Point(322, 196)
+        Me.Gonderen_adiComboBox.Location = New System.Drawing.Point(150, 66)
         Me.Gonderen_adiComboBox.Name = "Gonderen_adiComboBox"
         Me.Gonderen_adiComboBox.Size = New System.Drawing.Size(120, 21)
         Me.Gonderen_adiComboBox.TabIndex = 12
@@ -521,7 +521,7 @@ Partial Class Form75
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(448, 196)
+        Me.CheckBox2.Location = New System.Drawing.Point(10, 66)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox2.Text = "CheckBox2"
@@ -529,7 +529,7 @@ Partial Class Form75
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(564, 196)
+        Me.CheckBox1.Location = New System.Drawing.Point(538, 1426)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox1.Text = "CheckBox1"
@@ -537,14 +537,14 @@ Partial Class Form75
         '
         'Panel32
         '
-        Me.Panel32.Location = New System.Drawing.Point(680, 196)
+        Me.Panel32.Location = New System.Drawing.Point(642, 1270)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.Size = New System.Drawing.Size(200, 100)
         Me.Panel32.TabIndex = 15
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(886, 196)
+        Me.Label11.Location = New System.Drawing.Point(406, 66)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(100, 20)
         Me.Label11.Text = "Sms'leri GONDER!"
@@ -552,7 +552,7 @@ Partial Class Form75
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(10, 302)
+        Me.Label25.Location = New System.Drawing.Point(300, 66)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
         Me.Label25.Text = "Sms'leri Olustur"
@@ -563,9 +563,9 @@ Partial Class Form75
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OgrSinifi, Me.AdSoyad, Me.Telno, Me.MesajMetni, Me.Kontor})
-        Me.DataGridView3.Location = New System.Drawing.Point(116, 302)
+        Me.DataGridView3.Location = New System.Drawing.Point(2, 300)
         Me.DataGridView3.Name = "DataGridView3"
-        Me.DataGridView3.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView3.Size = New System.Drawing.Size(979, 157)
         Me.DataGridView3.TabIndex = 18
         '
         'OgrSinifi
@@ -582,9 +582,13 @@ Partial Class Form75
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView2Column1, Me.DataGridView2Column2, Me.DataGridView2Column3, Me.DataGridView2Column4, Me.DataGridView2Column5})
-        Me.DataGridView2.Location = New System.Drawing.Point(542, 302)
+        Me.DataGridView2.Location = New System.Drawing.Point(10, 118)
         Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView2.Size = New System.Drawing.Size(481, 157)
+        Me.DataGridView2.AllowUserToResizeRows = False
+        Me.DataGridView2.ColumnHeadersVisible = False
+        Me.DataGridView2.ReadOnly = True
+        Me.DataGridView2.RowHeadersVisible = False
         Me.DataGridView2.TabIndex = 19
         '
         'DataGridView1
@@ -592,16 +596,20 @@ Partial Class Form75
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridView1Column1, Me.DataGridView1Column2, Me.DataGridView1Column3, Me.DataGridView1Column4, Me.DataGridView1Column5, Me.DataGridView1Column6, Me.DataGridView1Column7, Me.DataGridView1Column8})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 458)
+        Me.DataGridView1.Location = New System.Drawing.Point(520, 118)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 150)
+        Me.DataGridView1.Size = New System.Drawing.Size(433, 157)
+        Me.DataGridView1.AllowUserToResizeRows = False
+        Me.DataGridView1.ColumnHeadersVisible = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.TabIndex = 20
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(436, 458)
+        Me.Label12.Location = New System.Drawing.Point(520, 278)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(100, 20)
+        Me.Label12.Size = New System.Drawing.Size(200, 20)
         Me.Label12.Text = "Label12"
         Me.Label12.TabIndex = 21
         '
@@ -623,7 +631,7 @@ Partial Class Form75
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(542, 458)
+        Me.Label20.Location = New System.Drawing.Point(512, 66)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(100, 20)
         Me.Label20.Text = "Label20"
@@ -631,7 +639,7 @@ Partial Class Form75
         '
         'CheckBox7
         '
-        Me.CheckBox7.Location = New System.Drawing.Point(648, 458)
+        Me.CheckBox7.Location = New System.Drawing.Point(10, 92)
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(110, 20)
         Me.CheckBox7.Text = "Tumunu Sec"
@@ -647,11 +655,11 @@ Partial Class Form75
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(10, 614)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(10, 40)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
-        Me.DateTimePicker1.TabIndex = 27
+        Me.DateTimePicker1.TabIndex = 0
         '
         'Label6
         '
@@ -663,25 +671,25 @@ Partial Class Form75
         '
         'RadioButton2
         '
-        Me.RadioButton2.Location = New System.Drawing.Point(252, 614)
+        Me.RadioButton2.Location = New System.Drawing.Point(150, 40)
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(110, 20)
+        Me.RadioButton2.Size = New System.Drawing.Size(170, 20)
         Me.RadioButton2.Text = "Veli Cep - Ders Hatirlatma"
         Me.RadioButton2.TabIndex = 29
         '
         'RadioButton3
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(368, 614)
+        Me.RadioButton3.Location = New System.Drawing.Point(326, 40)
         Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.Size = New System.Drawing.Size(110, 20)
+        Me.RadioButton3.Size = New System.Drawing.Size(170, 20)
         Me.RadioButton3.Text = "Ogrenci Cep - Ders Katilim"
         Me.RadioButton3.TabIndex = 30
         '
         'RadioButton1
         '
-        Me.RadioButton1.Location = New System.Drawing.Point(484, 614)
+        Me.RadioButton1.Location = New System.Drawing.Point(502, 40)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(110, 20)
+        Me.RadioButton1.Size = New System.Drawing.Size(170, 20)
         Me.RadioButton1.Text = "Ogrenci Cep - Ders Hatirlatma"
         Me.RadioButton1.TabIndex = 31
         '
@@ -795,9 +803,9 @@ Partial Class Form75
         '
         'RadioButton4
         '
-        Me.RadioButton4.Location = New System.Drawing.Point(10, 1108)
+        Me.RadioButton4.Location = New System.Drawing.Point(678, 40)
         Me.RadioButton4.Name = "RadioButton4"
-        Me.RadioButton4.Size = New System.Drawing.Size(110, 20)
+        Me.RadioButton4.Size = New System.Drawing.Size(170, 20)
         Me.RadioButton4.Text = "Veli Cep - Ders Katilim"
         Me.RadioButton4.TabIndex = 45
         '
@@ -1086,66 +1094,79 @@ Partial Class Form75
         '
         Me.DataGridView2Column1.HeaderText = "DataGridView2Column1"
         Me.DataGridView2Column1.Name = "DataGridView2Column1"
+        Me.DataGridView2Column1.Width = 25
         '
         'DataGridView2Column2
         '
         Me.DataGridView2Column2.HeaderText = "DataGridView2Column2"
         Me.DataGridView2Column2.Name = "DataGridView2Column2"
+        Me.DataGridView2Column2.Width = 70
         '
         'DataGridView2Column3
         '
         Me.DataGridView2Column3.HeaderText = "DataGridView2Column3"
         Me.DataGridView2Column3.Name = "DataGridView2Column3"
+        Me.DataGridView2Column3.Width = 150
         '
         'DataGridView2Column4
         '
         Me.DataGridView2Column4.HeaderText = "DataGridView2Column4"
         Me.DataGridView2Column4.Name = "DataGridView2Column4"
+        Me.DataGridView2Column4.Width = 150
         '
         'DataGridView2Column5
         '
         Me.DataGridView2Column5.HeaderText = "DataGridView2Column5"
         Me.DataGridView2Column5.Name = "DataGridView2Column5"
+        Me.DataGridView2Column5.Width = 83
         '
         'DataGridView1Column1
         '
         Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
         Me.DataGridView1Column1.Name = "DataGridView1Column1"
+        Me.DataGridView1Column1.Width = 70
         '
         'DataGridView1Column2
         '
         Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
         Me.DataGridView1Column2.Name = "DataGridView1Column2"
+        Me.DataGridView1Column2.Width = 140
         '
         'DataGridView1Column3
         '
         Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
         Me.DataGridView1Column3.Name = "DataGridView1Column3"
+        Me.DataGridView1Column3.Width = 140
         '
         'DataGridView1Column4
         '
         Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
         Me.DataGridView1Column4.Name = "DataGridView1Column4"
+        Me.DataGridView1Column4.Width = 80
         '
         'DataGridView1Column5
         '
         Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
         Me.DataGridView1Column5.Name = "DataGridView1Column5"
+        Me.DataGridView1Column5.Visible = False
         '
         'DataGridView1Column6
         '
         Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
         Me.DataGridView1Column6.Name = "DataGridView1Column6"
+        Me.DataGridView1Column6.Visible = False
         '
         'DataGridView1Column7
         '
         Me.DataGridView1Column7.HeaderText = "DataGridView1Column7"
         Me.DataGridView1Column7.Name = "DataGridView1Column7"
+        Me.DataGridView1Column7.Visible = False
         '
         'DataGridView1Column8
         '
         Me.DataGridView1Column8.HeaderText = "DataGridView1Column8"
         Me.DataGridView1Column8.Name = "DataGridView1Column8"
+        Me.DataGridView1Column8.Visible = False
         '
         'DataGridView5Column1
         '
@@ -1406,7 +1427,7 @@ Partial Class Form75
     Friend WithEvents Alt_Sol As System.Windows.Forms.PictureBox
     Friend WithEvents Basligimiz As System.Windows.Forms.Label
     Friend WithEvents Zaman As System.Windows.Forms.Label
-    Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents DataGridView2Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridView2Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
