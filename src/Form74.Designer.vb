@@ -160,7 +160,7 @@ Partial Class Form74
         Me.Label2.ForeColor = System.Drawing.Color.Black
         Me.Label2.Image = My.Resources.Resources.ikn_hazirla24
         Me.Label2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label2.Location = New System.Drawing.Point(764, 100)
+        Me.Label2.Location = New System.Drawing.Point(252, 234)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(200, 33)
         Me.Label2.TabIndex = 216
@@ -224,12 +224,12 @@ Partial Class Form74
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
         Me.DataGridView1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.DataGridView1.Location = New System.Drawing.Point(775, 150)
+        Me.DataGridView1.Location = New System.Drawing.Point(252, 273)
         Me.DataGridView1.MultiSelect = False
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.Size = New System.Drawing.Size(200, 150)
+        Me.DataGridView1.Size = New System.Drawing.Size(200, 90)
         Me.DataGridView1.TabIndex = 151
         '
         'Column1
