@@ -48,6 +48,30 @@ Partial Class Form35
         Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BeklePanel.SuspendLayout()
@@ -63,7 +87,7 @@ Partial Class Form35
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(216, 40)
+        Me.ComboBox1.Location = New System.Drawing.Point(126, 40)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox1.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -73,7 +97,7 @@ Partial Class Form35
         '
         'ComboBox2
         '
-        Me.ComboBox2.Location = New System.Drawing.Point(342, 40)
+        Me.ComboBox2.Location = New System.Drawing.Point(126, 66)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox2.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -83,7 +107,7 @@ Partial Class Form35
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(468, 40)
+        Me.ComboBox3.Location = New System.Drawing.Point(126, 92)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox3.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -93,7 +117,7 @@ Partial Class Form35
         '
         'ComboBox4
         '
-        Me.ComboBox4.Location = New System.Drawing.Point(594, 40)
+        Me.ComboBox4.Location = New System.Drawing.Point(126, 118)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox4.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -103,7 +127,7 @@ Partial Class Form35
         '
         'ComboBox5
         '
-        Me.ComboBox5.Location = New System.Drawing.Point(720, 40)
+        Me.ComboBox5.Location = New System.Drawing.Point(126, 144)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox5.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -113,7 +137,7 @@ Partial Class Form35
         '
         'ComboBox6
         '
-        Me.ComboBox6.Location = New System.Drawing.Point(846, 40)
+        Me.ComboBox6.Location = New System.Drawing.Point(456, 40)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox6.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -123,7 +147,7 @@ Partial Class Form35
         '
         'ComboBox7
         '
-        Me.ComboBox7.Location = New System.Drawing.Point(10, 146)
+        Me.ComboBox7.Location = New System.Drawing.Point(126, 196)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox7.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -133,7 +157,7 @@ Partial Class Form35
         '
         'ComboBox8
         '
-        Me.ComboBox8.Location = New System.Drawing.Point(136, 146)
+        Me.ComboBox8.Location = New System.Drawing.Point(456, 222)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox8.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -143,7 +167,7 @@ Partial Class Form35
         '
         'ComboBox9
         '
-        Me.ComboBox9.Location = New System.Drawing.Point(262, 146)
+        Me.ComboBox9.Location = New System.Drawing.Point(456, 196)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox9.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -153,7 +177,7 @@ Partial Class Form35
         '
         'ComboBox10
         '
-        Me.ComboBox10.Location = New System.Drawing.Point(388, 146)
+        Me.ComboBox10.Location = New System.Drawing.Point(456, 118)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox10.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -163,7 +187,7 @@ Partial Class Form35
         '
         'ComboBox11
         '
-        Me.ComboBox11.Location = New System.Drawing.Point(514, 146)
+        Me.ComboBox11.Location = New System.Drawing.Point(456, 92)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox11.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -173,7 +197,7 @@ Partial Class Form35
         '
         'ComboBox12
         '
-        Me.ComboBox12.Location = New System.Drawing.Point(640, 146)
+        Me.ComboBox12.Location = New System.Drawing.Point(456, 66)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox12.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -183,7 +207,7 @@ Partial Class Form35
         '
         'ComboBox13
         '
-        Me.ComboBox13.Location = New System.Drawing.Point(766, 146)
+        Me.ComboBox13.Location = New System.Drawing.Point(786, 66)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox13.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -193,7 +217,7 @@ Partial Class Form35
         '
         'ComboBox14
         '
-        Me.ComboBox14.Location = New System.Drawing.Point(10, 173)
+        Me.ComboBox14.Location = New System.Drawing.Point(786, 40)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox14.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -203,7 +227,7 @@ Partial Class Form35
         '
         'ComboBox15
         '
-        Me.ComboBox15.Location = New System.Drawing.Point(136, 173)
+        Me.ComboBox15.Location = New System.Drawing.Point(126, 222)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox15.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -213,7 +237,7 @@ Partial Class Form35
         '
         'ComboBox16
         '
-        Me.ComboBox16.Location = New System.Drawing.Point(262, 173)
+        Me.ComboBox16.Location = New System.Drawing.Point(456, 170)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox16.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -223,7 +247,7 @@ Partial Class Form35
         '
         'ComboBox17
         '
-        Me.ComboBox17.Location = New System.Drawing.Point(388, 173)
+        Me.ComboBox17.Location = New System.Drawing.Point(456, 144)
         Me.ComboBox17.Name = "ComboBox17"
         Me.ComboBox17.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox17.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -233,7 +257,7 @@ Partial Class Form35
         '
         'ComboBox18
         '
-        Me.ComboBox18.Location = New System.Drawing.Point(514, 173)
+        Me.ComboBox18.Location = New System.Drawing.Point(126, 170)
         Me.ComboBox18.Name = "ComboBox18"
         Me.ComboBox18.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox18.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -243,7 +267,7 @@ Partial Class Form35
         '
         'ComboBox22
         '
-        Me.ComboBox22.Location = New System.Drawing.Point(640, 173)
+        Me.ComboBox22.Location = New System.Drawing.Point(786, 144)
         Me.ComboBox22.Name = "ComboBox22"
         Me.ComboBox22.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox22.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -253,7 +277,7 @@ Partial Class Form35
         '
         'ComboBox23
         '
-        Me.ComboBox23.Location = New System.Drawing.Point(766, 173)
+        Me.ComboBox23.Location = New System.Drawing.Point(786, 118)
         Me.ComboBox23.Name = "ComboBox23"
         Me.ComboBox23.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox23.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -263,7 +287,7 @@ Partial Class Form35
         '
         'ComboBox24
         '
-        Me.ComboBox24.Location = New System.Drawing.Point(10, 200)
+        Me.ComboBox24.Location = New System.Drawing.Point(786, 92)
         Me.ComboBox24.Name = "ComboBox24"
         Me.ComboBox24.Size = New System.Drawing.Size(120, 21)
         Me.ComboBox24.Items.AddRange(New Object() {"Yok", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
@@ -273,7 +297,7 @@ Partial Class Form35
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(136, 200)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(216, 258)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
@@ -281,7 +305,7 @@ Partial Class Form35
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(222, 200)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(546, 258)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
@@ -289,18 +313,210 @@ Partial Class Form35
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(308, 200)
+        Me.TextBox1.Location = New System.Drawing.Point(216, 284)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(450, 20)
         Me.TextBox1.TabIndex = 24
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(434, 200)
+        Me.Label36.Location = New System.Drawing.Point(216, 316)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Size = New System.Drawing.Size(200, 20)
         Me.Label36.Text = "Excel'den Ogrenci Aktar"
         Me.Label36.TabIndex = 25
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(10, 43)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(110, 20)
+        Me.Label1.Text = "Ogrenci No"
+        Me.Label1.TabIndex = 26
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(10, 69)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(110, 20)
+        Me.Label2.Text = "Ogrenci Adi"
+        Me.Label2.TabIndex = 27
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(10, 95)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(110, 20)
+        Me.Label3.Text = "Ogrenci Soyadi"
+        Me.Label3.TabIndex = 28
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(10, 121)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(110, 20)
+        Me.Label4.Text = "Sinifi"
+        Me.Label4.TabIndex = 29
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(10, 147)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(110, 20)
+        Me.Label5.Text = "Not"
+        Me.Label5.TabIndex = 30
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(10, 173)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(110, 20)
+        Me.Label6.Text = "Ogrenci TC No"
+        Me.Label6.TabIndex = 31
+        '
+        'Label7
+        '
+        Me.Label7.Location = New System.Drawing.Point(10, 199)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(110, 20)
+        Me.Label7.Text = "Ev Telefonu"
+        Me.Label7.TabIndex = 32
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(10, 225)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(110, 20)
+        Me.Label8.Text = "Ogrenci Cep"
+        Me.Label8.TabIndex = 33
+        '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(340, 43)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(110, 20)
+        Me.Label9.Text = "Anne Adi"
+        Me.Label9.TabIndex = 34
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(340, 69)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(110, 20)
+        Me.Label10.Text = "Baba Adi"
+        Me.Label10.TabIndex = 35
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(340, 95)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(110, 20)
+        Me.Label11.Text = "Anne Meslegi"
+        Me.Label11.TabIndex = 36
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(340, 121)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(110, 20)
+        Me.Label12.Text = "Baba Meslegi"
+        Me.Label12.TabIndex = 37
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(340, 147)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(110, 20)
+        Me.Label13.Text = "Anne TC No"
+        Me.Label13.TabIndex = 38
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(340, 173)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(110, 20)
+        Me.Label14.Text = "Baba TC No"
+        Me.Label14.TabIndex = 39
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(340, 199)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(110, 20)
+        Me.Label15.Text = "Veli Adi"
+        Me.Label15.TabIndex = 40
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(340, 225)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(110, 20)
+        Me.Label16.Text = "Veli Yakinligi"
+        Me.Label16.TabIndex = 41
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(670, 43)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(110, 20)
+        Me.Label17.Text = "Veli Cep"
+        Me.Label17.TabIndex = 42
+        '
+        'Label18
+        '
+        Me.Label18.Location = New System.Drawing.Point(670, 69)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(110, 20)
+        Me.Label18.Text = "Veli Cep 2"
+        Me.Label18.TabIndex = 43
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(670, 95)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(110, 20)
+        Me.Label19.Text = "E-posta"
+        Me.Label19.TabIndex = 44
+        '
+        'Label20
+        '
+        Me.Label20.Location = New System.Drawing.Point(670, 121)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(110, 20)
+        Me.Label20.Text = "E-posta 2"
+        Me.Label20.TabIndex = 45
+        '
+        'Label21
+        '
+        Me.Label21.Location = New System.Drawing.Point(670, 147)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(110, 20)
+        Me.Label21.Text = "Adres"
+        Me.Label21.TabIndex = 46
+        '
+        'Label22
+        '
+        Me.Label22.Location = New System.Drawing.Point(10, 261)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(200, 20)
+        Me.Label22.Text = "Verilerin Baslangic Satir Numarasi"
+        Me.Label22.TabIndex = 47
+        '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(340, 261)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(200, 20)
+        Me.Label23.Text = "Verilerin Bitis Satir Numarasi"
+        Me.Label23.TabIndex = 48
+        '
+        'Label24
+        '
+        Me.Label24.Location = New System.Drawing.Point(10, 287)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(200, 20)
+        Me.Label24.Text = "Excel Dosyasi"
+        Me.Label24.TabIndex = 49
         '
         'Form35
         '
@@ -335,6 +551,30 @@ Partial Class Form35
         Me.Controls.Add(Me.ComboBox2)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.BeklePanel)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.Label21)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.Label23)
+        Me.Controls.Add(Me.Label24)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form35"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -374,5 +614,29 @@ Partial Class Form35
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
 
 End Class
