@@ -164,9 +164,12 @@ Public Class Form93
             If Form5.YetkilerDataGridView.Rows.Count = 0 Then MsgBox("          Ogrenci Odemesini Silme Yetkiniz Yoktur.", , "Yetki Kisitlamasi") : Exit Sub
         End If
         If Trim(MakbuzNoTextBox.Text) = "" Then MsgBox("          Silinecek Odemeyi Listeden Seciniz.", , "Odeme Secilmemis") : Exit Sub
-        ' Form96 reads the amount from its Label9 and the receipt number from its Label10.
+        ' Form96 reads the amount from its Label9 and the receipt number from its Label10; Label8
+        ' shows the payment date and Label7 tells where the amount goes back in the plan.
+        Form96.Label8.Text = Format(OdemeTarihiDateTimePicker.Text, "Short date")
         Form96.Label9.Text = Format(CDec(Trim(OdemeTutariTextBox.Text)), "#,##0.00")
         Form96.Label10.Text = Trim(MakbuzNoTextBox.Text)
+        Form96.Label7.Text = "          Silinen Odemenin Tutari, Ogrencinin Taksit Planina Asagida Sectiginiz Tarihte Geri Eklenecektir. Bu Tarihte Bir Taksit Varsa Tutar O Taksitin Ustune Eklenir, Yoksa Bu Tarihli Yeni Bir Taksit Olusturulur."
         Form96.ShowDialog()
     End Sub
     Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
