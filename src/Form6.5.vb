@@ -65,4 +65,115 @@ Partial Public Class Form6
         Form35.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' A click on one hour of the teacher's week turns it between open (Bos) and closed (Dolu), with
+    ''' the image and ToolTipText that "Tumu Dolu" and "Tumu Bos" give the whole week.
+    ''' </summary>
+    Private Sub DataGridView1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        Dim Hucre As DataGridViewCell = DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        If (Hucre.ToolTipText = "Bos") Then
+            Hucre.Value = My.Resources.Dolu20
+            Hucre.ToolTipText = "Dolu"
+        Else
+            Hucre.Value = My.Resources.Bos20
+            Hucre.ToolTipText = "Bos"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' As on Form1's week grids: the hour (weekday hours for columns 0 to 4, weekend hours for 5 and
+    ''' 6) and the day of the cell under the mouse are marked, and the cell is selected.
+    ''' </summary>
+    Private Sub DataGridView1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseMove
+        Dim HTInfo As DataGridView.HitTestInfo = DataGridView1.HitTest(e.X, e.Y)
+        Dim Sat As Integer = HTInfo.RowIndex
+        Dim Sut As Integer = HTInfo.ColumnIndex
+        If Sat < 0 Or Sut < 0 Then Exit Sub
+
+        DataGridView1_MouseLeave(DataGridView1, EventArgs.Empty)
+        If Sut < 5 Then
+            HficiLabel(Sat).BackColor = Color.Maroon
+            HficiLabel(Sat).ForeColor = Color.White
+        Else
+            HfsonuLabel(Sat).BackColor = Color.Maroon
+            HfsonuLabel(Sat).ForeColor = Color.White
+        End If
+        Gunlabel(Sut).BackColor = Color.Maroon
+        Gunlabel(Sut).ForeColor = Color.White
+        DataGridView1.Rows(Sat).Cells(Sut).Selected = True
+        OncekiSat = Sat
+        OncekiSut = Sut
+    End Sub
+
+    ''' <summary>
+    ''' Leaving the grid clears the marks of the last cell (back to the labels' own colours) and its
+    ''' selection.
+    ''' </summary>
+    Private Sub DataGridView1_MouseLeave(sender As Object, e As EventArgs) Handles DataGridView1.MouseLeave
+        If OncekiSut < 5 Then
+            HficiLabel(OncekiSat).BackColor = Color.Empty
+            HficiLabel(OncekiSat).ForeColor = Color.Empty
+        Else
+            HfsonuLabel(OncekiSat).BackColor = Color.Empty
+            HfsonuLabel(OncekiSat).ForeColor = Color.Empty
+        End If
+        Gunlabel(OncekiSut).BackColor = Color.Empty
+        Gunlabel(OncekiSut).ForeColor = Color.Empty
+        DataGridView1.Rows(OncekiSat).Cells(OncekiSut).Selected = False
+        DataGridView1.InvalidateCell(DataGridView1.Rows(OncekiSat).Cells(OncekiSut))
+    End Sub
+
+    ''' <summary>
+    ''' Entering a tab from its header puts the cursor in its first box, as the saves and Temizle do; a
+    ''' click straight into one of its boxes keeps that box. The box is selected once the tab has
+    ''' taken the focus, which would otherwise stay on the tab.
+    ''' </summary>
+    Private Sub TabPage1_Enter(sender As Object, e As EventArgs) Handles TabPage1.Enter
+        If ActiveControl Is TabControl1 Then BeginInvoke(New MethodInvoker(AddressOf TextBox1.Select))
+    End Sub
+
+    Private Sub TabPage2_Enter(sender As Object, e As EventArgs) Handles TabPage2.Enter
+        If ActiveControl Is TabControl1 Then BeginInvoke(New MethodInvoker(AddressOf TextBox4.Select))
+    End Sub
+
+    ' The fee boxes take the whole part of an amount and the phone box a number: only the digits and
+    ' backspace get through, as in Form86's amount box. A click on a fee box selects its amount, so
+    ' typing replaces the 0 it starts with.
+    Private Sub TextBox7_Click(sender As Object, e As EventArgs) Handles TextBox7.Click
+        TextBox7.SelectAll()
+    End Sub
+
+    Private Sub TextBox7_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) = 8) Then e.Handled = False Else e.Handled = True
+    End Sub
+
+    Private Sub TextBox8_Click(sender As Object, e As EventArgs) Handles TextBox8.Click
+        TextBox8.SelectAll()
+    End Sub
+
+    Private Sub TextBox8_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) = 8) Then e.Handled = False Else e.Handled = True
+    End Sub
+
+    Private Sub TextBox9_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox9.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) = 8) Then e.Handled = False Else e.Handled = True
+    End Sub
+
+    Private Sub TextBox27_Click(sender As Object, e As EventArgs) Handles TextBox27.Click
+        TextBox27.SelectAll()
+    End Sub
+
+    Private Sub TextBox27_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) = 8) Then e.Handled = False Else e.Handled = True
+    End Sub
+
+    Private Sub TextBox28_Click(sender As Object, e As EventArgs) Handles TextBox28.Click
+        TextBox28.SelectAll()
+    End Sub
+
+    Private Sub TextBox28_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox28.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) = 8) Then e.Handled = False Else e.Handled = True
+    End Sub
+
 End Class
