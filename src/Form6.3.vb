@@ -285,7 +285,8 @@ Partial Public Class Form6
         Panel15.Width = 1195
         Panel15.Height = 640
 
-
+        ' In front of the title strips, which would otherwise cover its buttons.
+        Panel15.BringToFront()
         Panel15.Visible = True
         TextBox26.Text = ""
         TextBox26.Select()
@@ -304,7 +305,7 @@ Partial Public Class Form6
         Panel16.Width = 1195
         Panel16.Height = 640
 
-
+        Panel16.BringToFront()
         Panel16.Visible = True
     End Sub
 

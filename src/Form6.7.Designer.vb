@@ -694,7 +694,7 @@ Partial Class Form6
         Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Location = New System.Drawing.Point(10, 40)
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.Size = New System.Drawing.Size(980, 430)
+        Me.TabControl1.Size = New System.Drawing.Size(980, 462)
         Me.TabControl1.TabIndex = 0
         '
         'TabPage1
@@ -796,7 +796,7 @@ Partial Class Form6
         Me.TabPage1.Controls.Add(Me.Label202)
         Me.TabPage1.Controls.Add(Me.Label203)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(972, 404)
+        Me.TabPage1.Size = New System.Drawing.Size(972, 436)
         Me.TabPage1.Text = "Ogrenci"
         Me.TabPage1.AutoScroll = True
         Me.TabPage1.TabIndex = 1
@@ -920,7 +920,7 @@ Partial Class Form6
         Me.TabPage2.Controls.Add(Me.Label229)
         Me.TabPage2.Controls.Add(Me.Label230)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(972, 404)
+        Me.TabPage2.Size = New System.Drawing.Size(972, 436)
         Me.TabPage2.Text = "Ogretmen"
         Me.TabPage2.AutoScroll = True
         Me.TabPage2.TabIndex = 2
@@ -4222,7 +4222,7 @@ Partial Class Form6
         '
         'Label229
         '
-        Me.Label229.Location = New System.Drawing.Point(540, 374)
+        Me.Label229.Location = New System.Drawing.Point(540, 404)
         Me.Label229.Name = "Label229"
         Me.Label229.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label229.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4233,7 +4233,7 @@ Partial Class Form6
         '
         'Label230
         '
-        Me.Label230.Location = New System.Drawing.Point(670, 374)
+        Me.Label230.Location = New System.Drawing.Point(670, 404)
         Me.Label230.Name = "Label230"
         Me.Label230.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label230.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4244,7 +4244,7 @@ Partial Class Form6
         '
         'Label231
         '
-        Me.Label231.Location = New System.Drawing.Point(540, 480)
+        Me.Label231.Location = New System.Drawing.Point(540, 512)
         Me.Label231.Name = "Label231"
         Me.Label231.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label231.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4255,7 +4255,7 @@ Partial Class Form6
         '
         'Label232
         '
-        Me.Label232.Location = New System.Drawing.Point(740, 480)
+        Me.Label232.Location = New System.Drawing.Point(740, 512)
         Me.Label232.Name = "Label232"
         Me.Label232.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label232.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
