@@ -40,6 +40,9 @@ Partial Public Class Form6
         Dim br As String
         Dim iii As Integer
         br = ""
+        ' A tick still being edited reaches the cells only when the edit ends.
+        DataGridView3.EndEdit()
+        DataGridView4.EndEdit()
 
         If (DataGridView3.Rows.Count > 0) Then
             For iii = 0 To DataGridView3.Rows.Count - 1
