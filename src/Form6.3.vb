@@ -40,6 +40,9 @@ Partial Public Class Form6
         Dim br As String
         Dim iii As Integer
         br = ""
+        ' A tick still being edited reaches the cells only when the edit ends.
+        DataGridView3.EndEdit()
+        DataGridView4.EndEdit()
 
         If (DataGridView3.Rows.Count > 0) Then
             For iii = 0 To DataGridView3.Rows.Count - 1
@@ -285,7 +288,8 @@ Partial Public Class Form6
         Panel15.Width = 1195
         Panel15.Height = 640
 
-
+        ' In front of the title strips, which would otherwise cover its buttons.
+        Panel15.BringToFront()
         Panel15.Visible = True
         TextBox26.Text = ""
         TextBox26.Select()
@@ -304,7 +308,7 @@ Partial Public Class Form6
         Panel16.Width = 1195
         Panel16.Height = 640
 
-
+        Panel16.BringToFront()
         Panel16.Visible = True
     End Sub
 
