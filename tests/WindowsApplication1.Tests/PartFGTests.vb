@@ -44,7 +44,7 @@ Public Class PartFGTests
         Dim ogrenci As New GrupDersOgrenciTableAdapter()
         For Each o In {({"101", "Ali", "Kaya", "GELDI"}), ({"102", "Ayse", "Demir", "GELMEDI"})}
             ders.Insert("K1", gun, "09:00", 2, "Matematik", o(0), o(1), o(2), "T1", "Veli", "Yilmaz", "A Grubu", "G1", "Kesirler", o(3))
-            ogrenci.Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", Format(40D, "#,##0.00"), o(0), o(1), o(2), "Kesirler", "T1", "Veli", "Yilmaz", o(3))
+            ogrenci.Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", Format(40D, "#,##0.00"), o(0), o(1), o(2), "Kesirler", "Veli", "T1", "Yilmaz", o(3))
         Next
         ders.Insert("K2", gun, "10:00", 3, "Fizik", "103", "Can", "Ak", "T1", "Veli", "Yilmaz", "B Grubu", "G2", "Hiz", "GELDI")
         Call New GrupDersOgretmenTableAdapter().Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", Format(55D, "#,##0.00"), "T1", "Veli", "Yilmaz", "Kesirler")

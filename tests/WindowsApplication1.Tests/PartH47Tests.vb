@@ -25,7 +25,7 @@ Public Class PartH47Tests
     Public Sub Form47ShowsAStudentsLessonsWithThePaymentsSpreadFromTheEarliest()
         TestDb.Fresh()
         Call New MuhDersOgrenciTableAdapter().Insert("S1", "T1", "Veli", "Yilmaz", Today.Date.AddDays(-40), 1, "Kesirler", Format(100D, "#,##0.00"), "GELDI", "Matematik", "D")
-        Call New GrupDersOgrenciTableAdapter().Insert("G1-1", Today.Date.AddDays(-2), "09:00", 2, "Fizik", "Grup A", "G1", Format(60D, "#,##0.00"), "S1", "Ali", "Can", "Kuvvet", "T2", "Ayse", "Kaya", "GELDI")
+        Call New GrupDersOgrenciTableAdapter().Insert("G1-1", Today.Date.AddDays(-2), "09:00", 2, "Fizik", "Grup A", "G1", Format(60D, "#,##0.00"), "S1", "Ali", "Can", "Kuvvet", "Ayse", "T2", "Kaya", "GELDI")
         Call New MuhOgrenciOdemeTableAdapter().Insert("S1", Today.Date, Format(120D, "#,##0.00"), 1, "Anne", "Kurum", "", "NAKIT", "Ali", "Can", "9-A")
         Dim f As New Form47()
         f.OgrenciNomuz = "S1"

@@ -185,7 +185,7 @@ Public Class PartV1Tests
         Kayitlar()
         Dim gun As Date = Today.Date
         Call New GrupDersTableAdapter().Insert("K1", gun, "09:00", 2, "Matematik", "701", "Ayse", "YILMAZ", "T1", "Mehmet", "DEMIR", "A Grubu", "G1", "Kesirler", "GELDI")
-        Call New GrupDersOgrenciTableAdapter().Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", "40.00", "701", "Ayse", "YILMAZ", "Kesirler", "T1", "Mehmet", "DEMIR", "GELDI")
+        Call New GrupDersOgrenciTableAdapter().Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", "40.00", "701", "Ayse", "YILMAZ", "Kesirler", "Mehmet", "T1", "DEMIR", "GELDI")
         Call New GrupDersOgretmenTableAdapter().Insert("K1", gun, "09:00", 2, "Matematik", "A Grubu", "G1", "55.00", "T1", "Mehmet", "DEMIR", "Kesirler")
         Dim f100 As Form100 = WindowsApplication1.My.MyProject.Forms.Form100
         f100.DersKodumuz = "K1"
