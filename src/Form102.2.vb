@@ -276,6 +276,8 @@ Partial Public Class Form102
 
         ' Runs only after the grid and GrupDersKod hold the whole week.
         Ogrenci_Dolu_Bos_Doldur()
+        ' Under Mono a cell's new colour is drawn only when the grid is drawn again.
+        DataGridView1.Invalidate()
 
         Return 1
 
@@ -467,6 +469,7 @@ Partial Public Class Form102
         GruplarDataGridView.Rows(0).Selected = True
         OgretmenlerDataGridView.Rows(0).Selected = True
 
+        OgretmenDersleriniDoldur()
         SeciliGrupBilgiDoldur(True)
 
         Acilismi = False

@@ -35,6 +35,33 @@ Partial Public Class Form102
         If ComboDegistimi = True Then SeciliGrupBilgiDoldur(False)
     End Sub
 
+    Private Sub GruplarDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GruplarDataGridView.CellClick
+        SeciliGrupBilgiDoldur(True)
+    End Sub
+
+    Private Sub OgretmenlerDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellClick
+        OgretmenDersleriniDoldur()
+        SeciliGrupBilgiDoldur(True)
+    End Sub
+
+    ''' <summary>
+    ''' Fills ComboBox2 with the current teacher's branch and side branches and selects the first,
+    ''' without reloading the group info for the change.
+    ''' </summary>
+    Public Function OgretmenDersleriniDoldur()
+        ComboDegistimi = False
+        ComboBox2.Items.Clear()
+        ComboBox2.Items.Add(Trim(OgretmenlerDataGridView.CurrentRow.Cells(3).Value))
+        YanBranslarTableAdapter.Fill(Me.Database1DataSet.YanBranslar)
+        Dim A As Integer
+        For A = 0 To YanBranslarDataGridView.Rows.Count - 1
+            If Trim(YanBranslarDataGridView.Rows(A).Cells(0).Value) = Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value) Then ComboBox2.Items.Add(Trim(YanBranslarDataGridView.Rows(A).Cells(1).Value))
+        Next
+        ComboBox2.SelectedIndex = 0
+        ComboDegistimi = True
+        Return 1
+    End Function
+
     Private Sub Label8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label8.Click
         ' Label2 is set before ShowDialog, so Form39 already has it when it opens. The student
         ' list is rebuilt after the dialog closes.
