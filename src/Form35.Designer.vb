@@ -72,6 +72,13 @@ Partial Class Form35
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.Basligimiz = New System.Windows.Forms.Label()
+        Me.Kapat = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Orta = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sag = New System.Windows.Forms.PictureBox()
+        Me.Baslik_Sol = New System.Windows.Forms.PictureBox()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BeklePanel.SuspendLayout()
@@ -518,6 +525,56 @@ Partial Class Form35
         Me.Label24.Text = "Excel Dosyasi"
         Me.Label24.TabIndex = 49
         '
+        'Label25
+        '
+        Me.Label25.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label25.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label25.Location = New System.Drawing.Point(672, 284)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(80, 20)
+        Me.Label25.Text = "Gozat"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label25.TabIndex = 50
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "Excel Dosyalari|*.xlsx"
+        '
+        'Basligimiz
+        '
+        Me.Basligimiz.AutoSize = True
+        Me.Basligimiz.BackColor = System.Drawing.Color.Transparent
+        Me.Basligimiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Basligimiz.ForeColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(55, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.Basligimiz.Name = "Basligimiz"
+        Me.Basligimiz.Text = "Excel Dosyasindan Ogrenci Aktarma"
+        '
+        'Kapat
+        '
+        Me.Kapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Kapat.Image = My.Resources.Resources.PencereButonKapatPasif
+        Me.Kapat.Size = New System.Drawing.Size(14, 14)
+        Me.Kapat.Name = "Kapat"
+        '
+        'Baslik_Orta
+        '
+        Me.Baslik_Orta.Image = My.Resources.Resources.PencereUstOrta
+        Me.Baslik_Orta.Size = New System.Drawing.Size(855, 31)
+        Me.Baslik_Orta.Name = "Baslik_Orta"
+        '
+        'Baslik_Sag
+        '
+        Me.Baslik_Sag.Image = My.Resources.Resources.PencereUstSag
+        Me.Baslik_Sag.Size = New System.Drawing.Size(101, 31)
+        Me.Baslik_Sag.Name = "Baslik_Sag"
+        '
+        'Baslik_Sol
+        '
+        Me.Baslik_Sol.Image = My.Resources.Resources.PencereUstSol
+        Me.Baslik_Sol.Size = New System.Drawing.Size(40, 44)
+        Me.Baslik_Sol.Name = "Baslik_Sol"
+        '
         'Form35
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -575,6 +632,12 @@ Partial Class Form35
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Label23)
         Me.Controls.Add(Me.Label24)
+        Me.Controls.Add(Me.Label25)
+        Me.Controls.Add(Me.Basligimiz)
+        Me.Controls.Add(Me.Kapat)
+        Me.Controls.Add(Me.Baslik_Orta)
+        Me.Controls.Add(Me.Baslik_Sag)
+        Me.Controls.Add(Me.Baslik_Sol)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form35"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -638,5 +701,12 @@ Partial Class Form35
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Basligimiz As System.Windows.Forms.Label
+    Friend WithEvents Kapat As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Orta As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sag As System.Windows.Forms.PictureBox
+    Friend WithEvents Baslik_Sol As System.Windows.Forms.PictureBox
 
 End Class

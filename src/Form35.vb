@@ -241,6 +241,25 @@ Partial Public Class Form35
         Form36.ShowDialog()
     End Sub
 
+    Public Function Giydir()
+        Baslik_Sol.Left = 2 : Baslik_Sol.Top = 2 : Baslik_Orta.Left = 42 : Baslik_Orta.Top = 2 : Baslik_Orta.Width = Me.Width - 145
+        Baslik_Sag.Left = Me.Width - Baslik_Sag.Width - 2 : Baslik_Sag.Top = 2
+        Kapat.Top = 6 : Kapat.Left = Me.Width - 40
+        Basligimiz.Parent = Baslik_Orta
+        Basligimiz.Left = 3 : Basligimiz.Top = 3
+        Return 1
+    End Function
+    Private Sub Form35_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Giydir()
+    End Sub
+    Private Sub Kapat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Kapat.Click
+        Close() : Dispose()
+    End Sub
+    Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        TextBox1.Text = OpenFileDialog1.FileName
+    End Sub
+
     Dim BulunanAd, BulunanSoyad As String
 
     ''' <summary>

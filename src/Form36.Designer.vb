@@ -27,6 +27,7 @@ Partial Class Form36
         Me.OgrencilerTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter()
         Me.MuhOgrenciDetayTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciDetayTableAdapter()
         Me.DersKapatmaOgrTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter()
+        Me.EOzelTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.EOzelTableAdapter()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -88,6 +89,10 @@ Partial Class Form36
         'DersKapatmaOgrTableAdapter
         '
         Me.DersKapatmaOgrTableAdapter.ClearBeforeFill = True
+        '
+        'EOzelTableAdapter
+        '
+        Me.EOzelTableAdapter.ClearBeforeFill = True
         '
         'DataGridView1
         '
@@ -380,6 +385,7 @@ Partial Class Form36
     Friend WithEvents OgrencilerTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.OgrencilerTableAdapter
     Friend WithEvents MuhOgrenciDetayTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciDetayTableAdapter
     Friend WithEvents DersKapatmaOgrTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.DersKapatmaOgrTableAdapter
+    Friend WithEvents EOzelTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.EOzelTableAdapter
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn

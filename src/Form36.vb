@@ -86,7 +86,7 @@ Public Class Form36
         End If
     End Sub
     ''' <summary>
-    ''' Saves the checked rows as new students, with the open lesson hours and the detail record a student needs.
+    ''' Saves the checked rows as new students, with the open lesson hours, the detail record (born today, as Form6's untouched date gives) and the E-Ozel row the E-Ozel export (Form117) reads.
     ''' </summary>
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         If Label8.Text <> "Kontrol Edildi - Uygun" Then
@@ -106,8 +106,9 @@ Public Class Form36
             Dim Adi As String = StrConv(LCase(c(2)), VbStrConv.ProperCase)
             Dim Soyadi As String = UCase(c(3))
             Me.OgrencilerTableAdapter.Insert(c(1), Adi, Soyadi, c(4), 0, Dun, Dun, 0, 0, "", c(5), Today.Date, 0)
-            Me.MuhOgrenciDetayTableAdapter.Insert(c(1), Adi, Soyadi, c(4), Nothing, c(7), c(8), c(13), c(17), c(18), c(22), c(6), c(14), c(15), c(16), c(20), c(19), c(21), c(9), c(10), c(11), c(12), "")
+            Me.MuhOgrenciDetayTableAdapter.Insert(c(1), Adi, Soyadi, c(4), Today.Date, c(7), c(8), c(13), c(17), c(18), c(22), c(6), c(14), c(15), c(16), c(20), c(19), c(21), c(9), c(10), c(11), c(12), "")
             Me.DersKapatmaOgrTableAdapter.Insert(c(1), Acik(0), Acik(1), Acik(2), Acik(3), Acik(4), Acik(5), Acik(6), Acik(7), Acik(8), Acik(9), Acik(10), Acik(11), Acik(12), Acik(13), Acik(14), Acik(15), Acik(16), Acik(17), Acik(18), Acik(19), Acik(20), Acik(21), Acik(22), Acik(23), Acik(24), Acik(25), Acik(26), Acik(27), Acik(28), Acik(29), Acik(30), Acik(31), Acik(32), Acik(33), Acik(34), Acik(35), Acik(36), Acik(37), Acik(38), Acik(39), Acik(40), Acik(41), Acik(42), Acik(43), Acik(44), Acik(45), Acik(46), Acik(47), Acik(48), Acik(49), Acik(50), Acik(51), Acik(52), Acik(53), Acik(54), Acik(55), Acik(56), Acik(57), Acik(58), Acik(59), Acik(60), Acik(61), Acik(62), Acik(63), Acik(64), Acik(65), Acik(66), Acik(67), Acik(68), Acik(69), Acik(70), Acik(71), Acik(72), Acik(73), Acik(74), Acik(75), Acik(76), Acik(77), Acik(78), Acik(79), Acik(80), Acik(81), Acik(82), Acik(83), Acik(84), Acik(85), Acik(86), Acik(87), Acik(88), Acik(89), Acik(90), Acik(91), Acik(92), Acik(93), Acik(94), Acik(95), Acik(96), Acik(97), Acik(98), Acik(99), Acik(100), Acik(101), Acik(102), Acik(103), Acik(104), Acik(105), Acik(106), Acik(107), Acik(108), Acik(109), Acik(110), Acik(111), Acik(112), Acik(113), Acik(114), Acik(115), Acik(116), Acik(117), Acik(118), Acik(119), Acik(120), Acik(121), Acik(122), Acik(123), Acik(124), Acik(125), Acik(126), Acik(127), Acik(128), Acik(129), Acik(130), Acik(131), Acik(132), Acik(133), Acik(134), Acik(135), Acik(136), Acik(137), Acik(138), Acik(139))
+            Me.EOzelTableAdapter.Insert(c(1), "", "", "", "", "", "", "", "", "", "", "", "")
         Next
         MsgBox("          " & DataGridView1.Rows.Count & " Ogrenci Basariyla Kaydedilmistir.", , "Kayit Basarili")
         Close() : Me.Dispose()

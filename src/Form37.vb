@@ -106,8 +106,9 @@ Public Class Form37
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        ' Closes the opening form together with this one.
-        Form36.Dispose()
+        ' Closes the opening form together with this one, once this one is closed: under Mono, Form36 closed
+        ' or disposed while this dialog is open never returns from its ShowDialog.
         Close() : Me.Dispose()
+        Form36.Close()
     End Sub
 End Class

@@ -139,7 +139,7 @@ Public Class Form38
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        Form36.Dispose()
         Close() : Me.Dispose()
+        Form36.Close()
     End Sub
 End Class
