@@ -322,6 +322,10 @@ Public Class Form74
         End If
     End Sub
 
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex >= 0 Then TextBox3.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value
+    End Sub
+
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
         If Trim(TextBox1.Text) = "" Then
@@ -368,6 +372,7 @@ Public Class Form74
                 DataGridView1.Rows.Add(aaa.Substring(IDxsi, IDxsi2 - IDxsi))
 
             Next
+            If DataGridView1.Rows.Count > 0 Then TextBox3.Text = DataGridView1.Rows(0).Cells(0).Value
 
             BeklePanel.Visible = False
 

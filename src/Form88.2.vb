@@ -385,6 +385,44 @@ Partial Public Class Form88
         IslemYap2 = True
     End Sub
 
+    Private Sub CheckBox7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
+        If IslemYap = True Then
+            SecilenMiktar = TumunuSec(MuhOgrenciDetayDataGridView, CheckBox7.Checked, 7)
+            Label13.Text = SecilenMiktar
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If IslemYap2 = True Then
+            SecilenMiktar2 = TumunuSec(DataGridView1, CheckBox1.Checked, 5)
+            Label14.Text = SecilenMiktar2
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ticks or unticks every row of the list in the colours of the row clicks above, and returns
+    ''' how many rows are ticked.
+    ''' </summary>
+    Private Function TumunuSec(ByVal Tablo As DataGridView, ByVal Sec As Boolean, ByVal SonSutun As Integer) As Integer
+        Dim Satir, c As Integer
+        For Satir = 0 To Tablo.Rows.Count - 1
+            Tablo.Rows(Satir).Cells(0).Value = Sec
+            For c = 0 To SonSutun
+                If Sec = False Then
+                    Tablo.Rows(Satir).Cells(c).Style.BackColor = Color.Empty
+                ElseIf c = 0 Then
+                    Tablo.Rows(Satir).Cells(c).Style.BackColor = Color.FromArgb(28, 113, 170)
+                Else
+                    Tablo.Rows(Satir).Cells(c).Style.BackColor = Color.FromArgb(140, 198, 236)
+                End If
+            Next
+        Next
+        ' Under Mono a changed cell colour is not drawn until the list is drawn again.
+        Tablo.Invalidate()
+        If Sec = True Then Return Tablo.Rows.Count
+        Return 0
+    End Function
+
     Private Sub Label33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label33.Click
         Form113.ShowDialog()
     End Sub

@@ -626,7 +626,7 @@ Partial Class Form88
         Me.CheckBox1.Location = New System.Drawing.Point(40, 330)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Tumunu Sec"
         Me.CheckBox1.TabIndex = 45
         '
         'DataGridView1
