@@ -67,6 +67,7 @@ Partial Class Form8
         Me.OgretmenlerTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter()
         Me.SilinenOgrencilerTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.SilinenOgrencilerTableAdapter()
         Me.SilinenOgretmenlerTableAdapter = New WindowsApplication1.Database1DataSetTableAdapters.SilinenOgretmenlerTableAdapter()
+        Me.MuhOgrenciDetayTableAdapter = New WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciDetayTableAdapter()
         CType(Me.Baslik_Sol, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Sag, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Baslik_Orta, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -413,6 +414,10 @@ Partial Class Form8
         '
         Me.SilinenOgretmenlerTableAdapter.ClearBeforeFill = True
         '
+        'MuhOgrenciDetayTableAdapter
+        '
+        Me.MuhOgrenciDetayTableAdapter.ClearBeforeFill = True
+        '
         'Form8
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -507,4 +512,5 @@ Partial Class Form8
     Friend WithEvents OgretmenlerTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.OgretmenlerTableAdapter
     Friend WithEvents SilinenOgrencilerTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.SilinenOgrencilerTableAdapter
     Friend WithEvents SilinenOgretmenlerTableAdapter As WindowsApplication1.Database1DataSetTableAdapters.SilinenOgretmenlerTableAdapter
+    Friend WithEvents MuhOgrenciDetayTableAdapter As WindowsApplication1.Database3DataSetTableAdapters.MuhOgrenciDetayTableAdapter
 End Class

@@ -146,6 +146,7 @@ Public Class Form8
             End If
             If DateTimePicker2.Value.Date < DateTimePicker1.Value.Date Then MsgBox("          Ceza Bitis Tarihi, Ceza Baslangic Tarihinden Once Olamaz.", , "Tarih Hatasi") : Exit Sub
             OgrencilerTableAdapter.OgrenciGuncelle(Adi, Soyadi, Trim(TextBox4.Text), CInt(NumericUpDown1.Value), CInt(NumericUpDown2.Value), DateTimePicker1.Value.Date, DateTimePicker2.Value.Date, CInt(NumericUpDown3.Value), Trim(Label3.Text))
+            MuhOgrenciDetayTableAdapter.OgrenciDetayGuncelle(Adi, Soyadi, Trim(TextBox4.Text), Trim(Label3.Text))
         Else
             OgretmenlerTableAdapter.OgretmenGuncelle(Adi, Soyadi, StrConv(LCase(Trim(TextBox4.Text)), VbStrConv.ProperCase), Trim(Label3.Text))
         End If
