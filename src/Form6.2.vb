@@ -269,6 +269,10 @@ Partial Public Class Form6
         Gunlabel(4) = Label13
         Gunlabel(5) = Label14
         Gunlabel(6) = Label15
+        ' Each day caption over its own grid column: the form's font scaling widens the captions, not the columns.
+        For i As Integer = 0 To 6
+            DataGridView1.Columns(i).Width = Gunlabel(i).Width
+        Next
         OncekiSat = 0
         OncekiSut = 0
         Return 1
