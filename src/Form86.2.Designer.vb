@@ -805,7 +805,7 @@ Partial Class Form86
         Me.CheckBox2.Location = New System.Drawing.Point(862, 170)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(110, 20)
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Fatura Yazdir"
         Me.CheckBox2.TabIndex = 69
         '
         'Label19
@@ -813,7 +813,7 @@ Partial Class Form86
         Me.Label19.Location = New System.Drawing.Point(570, 170)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(100, 20)
-        Me.Label19.Text = "Label19"
+        Me.Label19.Text = "Fatura Yazdir"
         Me.Label19.TabIndex = 70
         '
         'MuhMakbuzTakipBindingSource
@@ -956,52 +956,55 @@ Partial Class Form86
         '
         'DataGridView1Column1
         '
-        Me.DataGridView1Column1.HeaderText = "DataGridView1Column1"
+        Me.DataGridView1Column1.HeaderText = "Gelir Tarihi"
         Me.DataGridView1Column1.Name = "DataGridView1Column1"
         '
         'DataGridView1Column2
         '
-        Me.DataGridView1Column2.HeaderText = "DataGridView1Column2"
+        Me.DataGridView1Column2.HeaderText = "Gelir Kalemi"
         Me.DataGridView1Column2.Name = "DataGridView1Column2"
         '
         'DataGridView1Column3
         '
-        Me.DataGridView1Column3.HeaderText = "DataGridView1Column3"
+        Me.DataGridView1Column3.HeaderText = "Odeme Turu"
         Me.DataGridView1Column3.Name = "DataGridView1Column3"
         '
         'DataGridView1Column4
         '
-        Me.DataGridView1Column4.HeaderText = "DataGridView1Column4"
+        Me.DataGridView1Column4.HeaderText = "Aciklama"
         Me.DataGridView1Column4.Name = "DataGridView1Column4"
         '
         'DataGridView1Column5
         '
-        Me.DataGridView1Column5.HeaderText = "DataGridView1Column5"
+        Me.DataGridView1Column5.HeaderText = "Tutari"
         Me.DataGridView1Column5.Name = "DataGridView1Column5"
         '
         'DataGridView1Column6
         '
-        Me.DataGridView1Column6.HeaderText = "DataGridView1Column6"
+        Me.DataGridView1Column6.HeaderText = "KayitKodu"
         Me.DataGridView1Column6.Name = "DataGridView1Column6"
         '
         'DataGridView1Column7
         '
-        Me.DataGridView1Column7.HeaderText = "DataGridView1Column7"
+        Me.DataGridView1Column7.HeaderText = "Makbuz No"
         Me.DataGridView1Column7.Name = "DataGridView1Column7"
         '
         'DataGridView1Column8
         '
         Me.DataGridView1Column8.HeaderText = "DataGridView1Column8"
+        Me.DataGridView1Column8.Visible = False
         Me.DataGridView1Column8.Name = "DataGridView1Column8"
         '
         'DataGridView1Column9
         '
         Me.DataGridView1Column9.HeaderText = "DataGridView1Column9"
+        Me.DataGridView1Column9.Visible = False
         Me.DataGridView1Column9.Name = "DataGridView1Column9"
         '
         'DataGridView1Column10
         '
         Me.DataGridView1Column10.HeaderText = "DataGridView1Column10"
+        Me.DataGridView1Column10.Visible = False
         Me.DataGridView1Column10.Name = "DataGridView1Column10"
         '
         'Form86
