@@ -145,6 +145,7 @@ Partial Public Class Form65
         Label7.Top = 0
 
         BeklePanel.Visible = False
+        DateTimePicker1.Select()
     End Sub
 
     Private Sub Form65_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
