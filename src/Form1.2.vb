@@ -362,10 +362,12 @@ Partial Public Class Form1
     Public Function SaatleriDoldur()
         Dim Sat As Integer
         Sat = SaatlerDataGridView.Rows(0).Cells(0).Value 'Satıra göre saat numarasını ver
-        ' Rows.Add throws for a count below 1, so the period count must be at least 2. The loop
-        ' then indexes rows 0 to Sat-1, so each grid must already have one row before this call.
-        DataGridView.Rows.Add(Sat - 1)
-        DataGridView1.Rows.Add(Sat - 1)
+        ' One real row per period in each grid: a new-row line would not keep the lesson text
+        ' written into it.
+        DataGridView.AllowUserToAddRows = False
+        DataGridView1.AllowUserToAddRows = False
+        DataGridView.Rows.Add(Sat)
+        DataGridView1.Rows.Add(Sat)
 
         Dim i As Object
         For i = 1 To SaatlerDataGridView.Rows(0).Cells(0).Value

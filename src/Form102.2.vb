@@ -656,6 +656,9 @@ Partial Public Class Form102
         For i = 1 To Sat
             HficiLabelOgr(i - 1).Text = SaatlerDataGridView.Rows(0).Cells(i).Value
             HfsonuLabelOgr(i - 1).Text = SaatlerDataGridView.Rows(1).Cells(i).Value
+            ' At 8.25 pt the time is taller than its caption and Mono draws none of it.
+            HficiLabelOgr(i - 1).Font = New Font(HficiLabelOgr(i - 1).Font.FontFamily, 7)
+            HfsonuLabelOgr(i - 1).Font = HficiLabelOgr(i - 1).Font
             DataGridView1.Rows(i - 1).Height = 14
         Next
         Return 1

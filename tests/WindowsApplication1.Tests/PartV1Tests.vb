@@ -70,7 +70,7 @@ Public Class PartV1Tests
     ''' Two students (701 Ayse, 702 Ali; 10 lessons and 5 group lessons left) and a teacher (T1, Matematik, 1-1 fees
     ''' 100 / 60, group fee 40) as the registration screen leaves them, with no closed hours; accounting "Muh1".
     ''' </summary>
-    Private Shared Sub Kayitlar()
+    Friend Shared Sub Kayitlar()
         Dim n As New List(Of String), m As New List(Of String), a As New List(Of String)
         For i As Integer = 1 To 140
             n.Add("n" & i & "n") : m.Add("m" & i & "m") : a.Add("'a'")
@@ -94,7 +94,7 @@ Public Class PartV1Tests
     End Sub
 
     ''' <summary>Form1 shown, student 701 chosen through Form39 and the teacher through Form85.</summary>
-    Private Shared Function Form1Hazir() As Form1
+    Friend Shared Function Form1Hazir() As Form1
         Dim f1 As Form1 = WindowsApplication1.My.MyProject.Forms.Form1
         f1.Show()
         Dim f39 As Form39 = WindowsApplication1.My.MyProject.Forms.Form39
@@ -111,7 +111,7 @@ Public Class PartV1Tests
     End Function
 
     ''' <summary>Writes a 1-1 lesson at the clicked free cell of Form1's teacher grid through YeniDersYazForm.</summary>
-    Private Shared Sub DersYaz(ByVal f1 As Form1, ByVal satir As Integer, ByVal sutun As Integer)
+    Friend Shared Sub DersYaz(ByVal f1 As Form1, ByVal satir As Integer, ByVal sutun As Integer)
         Using t = Modal(Of YeniDersYazForm)(Sub(y)
                                                 y.ComboBox1.Text = "kesirler"
                                                 Tikla(y, "Label5")
