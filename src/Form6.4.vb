@@ -13,6 +13,10 @@ Partial Public Class Form6
         SaatlerTableAdapter1.Fill(Database3DataSet.Saatler)
         DataGridView1.Rows.Clear()
         DataGridView1.Rows.Add(CInt(SaatlerDataGridView.Rows(0).Cells(0).Value))
+        ' Each hour row reaches down to the next hour's caption: the form's font scaling moves the captions, not the rows.
+        For i As Integer = 1 To DataGridView1.Rows.Count - 1
+            DataGridView1.Rows(i - 1).Height = HficiLabel(i).Top - HficiLabel(i - 1).Top
+        Next
         Label230_Click(Label230, EventArgs.Empty)
         TextBox7.Text = "0" : TextBox8.Text = "0" : TextBox27.Text = "0" : TextBox28.Text = "0"
         ComboBox3.SelectedIndex = 0 : ComboBox4.SelectedIndex = 0 : ComboBox5.SelectedIndex = 0 : ComboBox6.SelectedIndex = 0

@@ -1504,7 +1504,8 @@ Partial Class Form6
         Me.OgrenciSiniflariDataGridView.AutoGenerateColumns = False
         Me.OgrenciSiniflariDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.OgrenciSiniflariDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10})
-        Me.OgrenciSiniflariDataGridView.DataSource = Me.OgrenciSiniflariBindingSource
+        Me.OgrenciSiniflariDataGridView.DataMember = "OgrenciSiniflari"
+        Me.OgrenciSiniflariDataGridView.DataSource = Me.Database2DataSet
         Me.OgrenciSiniflariDataGridView.Location = New System.Drawing.Point(970, 650)
         Me.OgrenciSiniflariDataGridView.Name = "OgrenciSiniflariDataGridView"
         Me.OgrenciSiniflariDataGridView.Size = New System.Drawing.Size(22, 23)
