@@ -380,6 +380,11 @@ Partial Public Class Form1
             HfsonulabelOgr(i - 1).Text = SaatlerDataGridView.Rows(1).Cells(i).Value
             DataGridView.Rows(i - 1).Height = 14
             DataGridView1.Rows(i - 1).Height = 14
+            ' Each hour caption stands beside its own 14 px row: the form's font scaling moves the captions, not the rows.
+            Hicilabel(i - 1).Top = Hicilabel(0).Top + (i - 1) * 14
+            Hsonulabel(i - 1).Top = Hsonulabel(0).Top + (i - 1) * 14
+            HficiLabelOgr(i - 1).Top = HficiLabelOgr(0).Top + (i - 1) * 14
+            HfsonulabelOgr(i - 1).Top = HfsonulabelOgr(0).Top + (i - 1) * 14
         Next
         ' Each period row is 14 px high. For Sat = 8, the grids are 115 px, Panel1 and Panel5 are
         ' 196, Panel8 and Panel9 are 172, Panel3.Top is 460, and the form is 552 high.

@@ -19,6 +19,7 @@ Public Class PartACTests
             Assert.Equal("Matematik", f1.DataGridView1.Rows(2).Cells(0).Value)
             Assert.Equal("Matematik", f1.DataGridView1.Rows(2).Cells(2).Value)
             Assert.Equal("A Grubu - Matematik", f1.DataGridView1.Rows(2).Cells(6).Value)
+            Assert.Equal(f1.Label16.Top + 28, f1.Label18.Top)
         Finally
             f1.Dispose()
         End Try
