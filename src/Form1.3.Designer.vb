@@ -1324,6 +1324,8 @@ Partial Class Form1
         Me.DataGridView.ColumnHeadersVisible = False
         Me.DataGridView.RowHeadersVisible = False
         Me.DataGridView.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.DataGridView.MultiSelect = False
+        Me.DataGridView.ReadOnly = True
         Me.DataGridView.TabIndex = 0
         '
         'Label2
@@ -1469,6 +1471,8 @@ Partial Class Form1
         Me.DataGridView1.ColumnHeadersVisible = False
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.TabIndex = 89
         '
         'OgrNumara

@@ -531,6 +531,8 @@ Partial Public Class Form1
 
         ' The same cell is selected in both grids, so DataGridView1 needs at least as many rows
         ' and columns as DataGridView.
+        DataGridView.ClearSelection()
+        DataGridView1.ClearSelection()
         DataGridView1.Rows(Satir).Cells(sutun).Selected = True
         DataGridView.Rows(Satir).Cells(sutun).Selected = True
         TarihLabel(sutun).BackColor = Color.Maroon

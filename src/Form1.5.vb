@@ -84,6 +84,8 @@ Partial Public Class Form1
             HfsonuLabelOgr(Sat).ForeColor = Color.White
         End If
 
+        DataGridView.ClearSelection()
+        DataGridView1.ClearSelection()
         DataGridView.Rows(Sat).Cells(Sut).Selected = True
         DataGridView1.Rows(Sat).Cells(Sut).Selected = True
 
