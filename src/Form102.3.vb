@@ -253,15 +253,15 @@ DevamEt:
             GoTo SonFork
         End If
 
-        ' The parts are joined without zero padding, so month 3, day 5 and time 9:07:04 contribute
-        ' "35974". Every row written for this lesson shares this key.
+        ' The parts after the year are zero-padded to two digits, so month 3, day 5 and time 9:07:04
+        ' contribute "0305090704". Every row written for this lesson shares this key.
         Dim Dizi(5) As String, YaziIlk As String
         Dizi(0) = Today.Date.Year
-        Dizi(1) = Today.Date.Month
-        Dizi(2) = Today.Date.Day
-        Dizi(3) = Date.Now.Hour
-        Dizi(4) = Date.Now.Minute
-        Dizi(5) = Date.Now.Second
+        Dizi(1) = Today.Date.Month.ToString("00")
+        Dizi(2) = Today.Date.Day.ToString("00")
+        Dizi(3) = Date.Now.Hour.ToString("00")
+        Dizi(4) = Date.Now.Minute.ToString("00")
+        Dizi(5) = Date.Now.Second.ToString("00")
         YaziIlk = Join(Dizi, "")
 
         'KONU KONTROLU
