@@ -6,6 +6,7 @@ Partial Public Class Form104
     ''' time, and columns 4 and 5 the teacher's names.
     ''' </summary>
     Private Sub DGV1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV1.CellClick
+        If e.RowIndex < 0 OrElse DGV1.CurrentRow Is Nothing Then Exit Sub
         ' The clash colours are checked in this order, so a teacher's one-to-one lesson takes
         ' precedence if two colours are equal.
         If DGV1.CurrentRow.Cells(0).Style.BackColor = BireBirVar Then
