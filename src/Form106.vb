@@ -106,9 +106,8 @@ Public Class Form106
         ' other text nothing is saved and the form just closes.
         If Trim(Label219.Text) = "Grubun Adini Yaziniz" Then
             Dim Kimlik As String
-            ' The parts are not zero-padded, so the length varies: month 3 adds one digit, month
-            ' 11 adds two.
-            Kimlik = CStr(Today.Date.Year) & CStr(Today.Date.Month) & CStr(Today.Date.Day) & CStr(DateTime.Now.Hour) & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second)
+            ' The parts are zero-padded, so the id always has the same length of 14 digits.
+            Kimlik = DateTime.Now.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
             Form105.GruplarTableAdapter.Insert(Trim(TextBox26.Text), Trim(Kimlik))
             MsgBox("          " & Trim(TextBox26.Text) & " Adli Grubunuz Basariyla Olusturulmustur. Simdi, Listeden Bu Olusturmus Oldugunuz Grubu Secerek, Gruba Ogrenciler Ekleyebilirsiniz", , "Grup Olusturma Basarili")
         End If
