@@ -117,7 +117,7 @@ Partial Public Class Form11
                 If genislik > 40.5 Then
                     genislik = genislik / 2
                 End If
-                If izdusum > 40.5 Then
+                If genislik > 40.5 Then
                     genislik = genislik / 2
                 End If
                 If (Form5.GeciciMi <> True) Then
