@@ -313,7 +313,7 @@ Public Class Form113
 
         Form88.Label13.Text = Form88.SecilenMiktar
 
-        Form88.MuhOgrenciDetayDataGridView.CurrentCell.Selected = False
+        If Form88.MuhOgrenciDetayDataGridView.CurrentCell IsNot Nothing Then Form88.MuhOgrenciDetayDataGridView.CurrentCell.Selected = False
 
         ' CheckBox7 ends checked only when every accounting row was marked. IslemYap stays False
         ' just while the box is set.
