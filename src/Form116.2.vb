@@ -71,6 +71,7 @@ Partial Public Class Form116
         Dim DayOfWeek As Integer
         Dim d As DateTime
         DayOfWeek = MonthCalendar1.SelectionStart.DayOfWeek
+        If DayOfWeek = 0 Then DayOfWeek = 7
         d = MonthCalendar1.SelectionStart
         'add the days to satisfy for starting the calendar's start of the week
         MonthCalendar1.SelectionStart = d.AddDays(1 - CInt(DayOfWeek))
