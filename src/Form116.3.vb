@@ -28,6 +28,7 @@ Partial Public Class Form116
         Dim excelapp As Object
         ' excelapp.Cells and excelapp.Range act on the active sheet. After Workbooks.Add, that is
         ' this new workbook's first sheet, the same sheet as excelsheet.
+        Try
         excelapp = CreateObject("Excel.Application")
         Dim excelkitapları As Object
         excelkitapları = excelapp.Workbooks.Add
@@ -249,16 +250,16 @@ Partial Public Class Form116
             Next
             excelapp.Range(excelapp.Cells(4, 10), excelapp.Cells(3 + enbuyuksaat, 10)).rowheight = satirheight
             If enbuyuksaat > 18 Then
-                excelapp.Range(excelapp.Cells(5, 11), excelapp.Cells(4 + enbuyuksaat, 17)).Font.Size = 7
+                excelapp.Range(excelapp.Cells(4, 11), excelapp.Cells(3 + enbuyuksaat, 17)).Font.Size = 7
             End If
             If enbuyuksaat > 15 And enbuyuksaat < 19 Then
-                excelapp.Range(excelapp.Cells(5, 11), excelapp.Cells(4 + enbuyuksaat, 17)).Font.Size = 8
+                excelapp.Range(excelapp.Cells(4, 11), excelapp.Cells(3 + enbuyuksaat, 17)).Font.Size = 8
             End If
             If enbuyuksaat = 15 Then
-                excelapp.Range(excelapp.Cells(5, 11), excelapp.Cells(4 + enbuyuksaat, 17)).Font.Size = 9
+                excelapp.Range(excelapp.Cells(4, 11), excelapp.Cells(3 + enbuyuksaat, 17)).Font.Size = 9
             End If
             If enbuyuksaat < 15 Then
-                excelapp.Range(excelapp.Cells(5, 11), excelapp.Cells(4 + enbuyuksaat, 17)).Font.Size = 10
+                excelapp.Range(excelapp.Cells(4, 11), excelapp.Cells(3 + enbuyuksaat, 17)).Font.Size = 10
             End If
             excelapp.Columns(1).columnwidth = 5
             For i = 2 To 18
@@ -377,6 +378,16 @@ Partial Public Class Form116
         excelapp.Visible = True
 
         GC.Collect()
+        Catch
+            If excelapp IsNot Nothing Then
+                excelapp.DisplayAlerts = False
+                excelapp.Quit()
+                excelapp = Nothing
+            End If
+            Throw
+        Finally
+            BeklePanel.Visible = False
+        End Try
     End Sub
 
 End Class

@@ -43,6 +43,8 @@ Namespace Excel
             End Set
         End Property
 
+        Public Property DisplayAlerts As Object = True
+
         Public ReadOnly Property Selection As Range
             Get
                 Return _selection
