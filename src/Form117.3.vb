@@ -46,6 +46,7 @@ Partial Public Class Form117
         Excelbook = Excel.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\eozel.xlsx")
         ExcelSheet = Excelbook.Worksheets(1)
 
+        Try
         ' The title needs at least two rows in BilgilerDataGridView.
         Excel.Cells(1, 1).Value = Trim(BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(BilgilerDataGridView.Rows(1).Cells(1).Value) & " Gelir Gider Tablosu"
 
@@ -127,6 +128,13 @@ Partial Public Class Form117
             ExcelRow = ExcelRow + 1
 
         Next
+        Catch ex As Exception
+            BeklePanel.Visible = False
+            Excelbook.Close(False)
+            Excel.Quit()
+            GC.Collect()
+            Throw
+        End Try
         BeklePanel.Visible = False
         ' The workbook is shown to the user unsaved and is left open.
         Excel.Visible = True

@@ -181,6 +181,16 @@ Namespace Excel
                 p.SaveAs(New FileInfo(_path))
             End Using
         End Sub
+
+        ''' <summary>Closes this workbook; it is not saved.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
+            App.Workbooks.Books.Remove(Me)
+            If App.ActiveWorkbook Is Me Then
+                App.ActiveWorkbook = Nothing
+                App.ActiveSheet = Nothing
+                App.SetSelection(Nothing)
+            End If
+        End Sub
     End Class
 
     Public Class Sheets
