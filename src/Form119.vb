@@ -207,8 +207,8 @@ Public Class Form119
 
         ' This reads the first two Bilgiler rows, so at least two rows must be loaded.
         Dim Kurum As String = Trim(BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(BilgilerDataGridView.Rows(1).Cells(1).Value)
-        ' Block bounds start at index 1, so index 0 is never used. At most 100 separate lesson
-        ' dates fit on one sheet.
+        ' Block bounds start at index 1, so index 0 is never used. The arrays are resized for
+        ' each group to hold one block per lesson row.
         Dim Satirlar(100), Yukseklikler(100) As Integer
         Dim SonSutun As Integer
         Dim i, satir As Integer
@@ -280,6 +280,7 @@ Public Class Form119
                 ' Column A holds the row number, column B the names, and each lesson gets its own
                 ' column from C onward. Example: 5 lessons fill columns C to G, so SonSutun = 7.
                 Sayim4 = 1 : Sayim3 = 0 : SonSutun = GrupDersOgretmenDataGridView.Rows.Count + 2
+                ReDim Satirlar(GrupDersOgretmenDataGridView.Rows.Count), Yukseklikler(GrupDersOgretmenDataGridView.Rows.Count)
 
 
                 excel.Columns("A").columnwidth = 3
