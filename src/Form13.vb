@@ -337,7 +337,7 @@ Public Class Form13
     ''' toggles the row, not only a click on the tick box.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         If DataGridView1.CurrentRow.Cells(0).Value = True Then
