@@ -159,7 +159,7 @@ Partial Public Class Form17
             ' Zero spacing is applied to every paragraph, then the cursor returns to the start.
             wApp.Selection.WholeStory()
             wApp.Selection.Paragraphs.SpaceAfter = 0
-            wApp.Selection.HomeKey()
+            wApp.Selection.HomeKey(6)
             BeklePanel.Visible = False
 
         End If
