@@ -95,6 +95,7 @@ Public Class Form18
         Font8Print = New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point, 0)
         Font8BoldPrint = New Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, 0)
         SiyahFirça = New SolidBrush(Color.Black)
+        Try
 
         el_ders_aksam = New Rectangle(10, 10, 100, 20)
 
@@ -332,14 +333,14 @@ Public Class Form18
                         Exit Sub
                     End If
                     ' Fit test for the next group as a cut-off block. It needs its Cells(9) rows
-                    ' at 22 each plus 83 for the header. Example: 5 rows need 5 * 22 + 83 = 193
+                    ' at 22 each plus 88 for the header. Example: 5 rows need 5 * 22 + 88 = 198
                     ' below the current row, or the group moves to a new page. Rows(SiraTut + 1)
                     ' exists here because the last-row case returned above.
-                    If (Form17.DataGridView1.Rows(SiraTut + 1).Cells(9).Value * 22) + 83 + YazmaAlaniUstKenari >= YazmakIcinBukulmesiSiniri Then
+                    If (Form17.DataGridView1.Rows(SiraTut + 1).Cells(9).Value * 22) + 88 + YazmaAlaniUstKenari >= YazmakIcinBukulmesiSiniri Then
                         e.HasMorePages = True : SayfaNo = SayfaNo + 1 : SiraTut = SiraTut + 1
                         Exit Sub
                     Else
-                        If (Form17.DataGridView1.Rows(SiraTut + 1).Cells(9).Value * 22) + 83 + YazmaAlaniUstKenari < YazmakIcinBukulmesiSiniri Then
+                        If (Form17.DataGridView1.Rows(SiraTut + 1).Cells(9).Value * 22) + 88 + YazmaAlaniUstKenari < YazmakIcinBukulmesiSiniri Then
 
                             ' The scissors line sits 21 below the current row. The block header
                             ' for the next group follows it: institution at +43, teacher at +44,
@@ -439,6 +440,13 @@ Public Class Form18
 
 
 
+        Finally
+            Font16Bold.Dispose()
+            Font12BoldAltıÇizgili.Dispose()
+            Font8Print.Dispose()
+            Font8BoldPrint.Dispose()
+            SiyahFirça.Dispose()
+        End Try
     End Sub
 
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
@@ -545,7 +553,7 @@ Public Class Form18
             ' The wheel delta is the high word of wParam. An arithmetic shift keeps its sign.
             ' Example: one notch toward the user is -120, which gives a negative value and pages
             ' down.
-            Dim wParam As Integer = m.WParam.ToInt32() >> 16
+            Dim wParam As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If (wParam < 0) Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_PAGEDOWN, IntPtr), IntPtr.Zero)
             Else
