@@ -96,10 +96,10 @@ Partial Public Class Form19
             ' When CheckBox3 is checked, no shading, borders or black header are applied.
             If CheckBox3.Checked = False Then
                 If SiraLayout = 1 Then
-                    oXL.Selection.interior.Color = Color.White
+                    oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.White)
                 End If
                 If SiraLayout = 2 Then
-                    oXL.Selection.interior.Color = Color.Silver
+                    oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.Silver)
                 End If
             End If
 
@@ -119,8 +119,8 @@ Partial Public Class Form19
             oXL.Selection.Borders.Color = 0L
 
             oXL.Range("A5:G5").Select
-            oXL.Selection.interior.Color = Color.Black
-            oXL.Selection.Font.Color = Color.White
+            oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.Black)
+            oXL.Selection.Font.Color = ColorTranslator.ToOle(Color.White)
         End If
 
         ' Any error while adding the picture is ignored, so the export still finishes without an
