@@ -83,7 +83,7 @@ Partial Public Class Form21
                     Excel.Selection.interior.Color = Color.White
                 End If
                 If Gun = 2 Then
-                    Excel.Selection.interior.Color = Color.White
+                    Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Silver)
                 End If
             End If
 
@@ -125,7 +125,7 @@ Partial Public Class Form21
                 If h > (40.5) Then
                     h = h / 2
                 End If
-                If w > 40.5 Then
+                If h > 40.5 Then
                     h = h / 2
                 End If
                 If Form5.GeciciMi = False Then
