@@ -222,7 +222,7 @@ Partial Public Class Form23
                     ' Moves the next student's block to the start of the next 50-row band, so each
                     ' block begins on row 50k+1. For example, ExcelSira 37 gives y = 1 and row 51,
                     ' and 120 gives y = 3 and row 151.
-                    y = Int((ExcelSira / 50)) + 1
+                    y = Int(((ExcelSira - 1) / 50)) + 1
                     ExcelSira = (y * 50) + 1
                 End If
             End If
