@@ -77,9 +77,10 @@ Partial Public Class Form25
     'Par. Gelen TRKarInput Alınan Degeri TR Karakterlerinden Temizler
     Function TRKarakterTemizle(GelenStr As String) As String
         Dim TRKarakterlerTemiz As String
-        ' Each Replace works on the previous result. The "İ" lines both stay as they are.
+        ' Each Replace works on the previous result. The "İ" line stays as it is.
         TRKarakterlerTemiz = Replace(GelenStr, "İ", "I")
-        TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "İ", "I")
+        TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "Ö", "O")
+        TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "ö", "o")
         TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "ı", "i")
         TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "Ğ", "G")
         TRKarakterlerTemiz = Replace(TRKarakterlerTemiz, "ğ", "g")
