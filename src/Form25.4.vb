@@ -87,7 +87,7 @@ Partial Public Class Form25
         ' Skips the six letters of "status" and the three characters of ":" so the next five
         ' characters are the value's start. A "success" status reads as "succe".
         index = result.IndexOf("status", 0) + 9
-        cevap = result.Substring(index, 5)
+        If index >= 9 AndAlso index + 5 <= result.Length Then cevap = result.Substring(index, 5) Else cevap = ""
         If cevap <> "succe" Then
             MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Dogru Kaydettikten Sonra Tekrar Deneyin. Hata Devam Ederse Sunucudan Kaynakli Gecici Bir Sorun Olabilir, Lutfen Bir Muddet Bekleyip Tekrar Deneyin. Sorun Halen Devam Ediyorsa Bilgi Almak Icin Lutfen 05550000000 Numarali Telefonu Arayin. Sunucudan Gelen Yanit:" & vbCr & vbCr & result, MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")
             Panel10.Visible = False
