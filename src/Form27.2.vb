@@ -22,8 +22,8 @@ Partial Public Class Form27
 
     ''' <summary>
     ''' Copies everything in Gecici2 back over the live folders with overwrite on, then removes both
-    ''' Gecici and Gecici2. Copy errors are ignored and the deletes still run, so a partial restore
-    ''' is not reported. The return value is always 1.
+    ''' Gecici and Gecici2. If a copy fails, both folders are kept and 0 is returned; otherwise
+    ''' they are deleted and 1 is returned.
     ''' </summary>
     Public Function Kurtarma()
         Dim AnaDizin As String = My.Computer.FileSystem.CurrentDirectory & "\"
@@ -34,9 +34,9 @@ Partial Public Class Form27
             My.Computer.FileSystem.CopyDirectory(AnaDizin & "Gecici2\Logo", AnaDizin & "Logo", True)
             Exit Try
         Catch ix As Exception
-
+            Return 0
         End Try
-        ' This runs whether or not the copies above succeeded.
+        ' This runs only when all the copies above succeeded.
         Try
             My.Computer.FileSystem.DeleteDirectory(AnaDizin & "Gecici", FileIO.DeleteDirectoryOption.DeleteAllContents)
             My.Computer.FileSystem.DeleteDirectory(AnaDizin & "Gecici2", FileIO.DeleteDirectoryOption.DeleteAllContents)
@@ -152,9 +152,8 @@ Partial Public Class Form27
             MessageBox.Show(ex.Message & " yedek alma")
             Exit Sub
         End Try
-        ' From here on the live databases are gone; if the copy below fails, the method exits with
-        ' VeriTabanlari empty, and the archived copy made above is the only copy of the current
-        ' year.
+        ' From here on the live databases are gone; if the copy below fails, the current year's
+        ' files are put back from the archived copy made above before the method exits.
         Try
             My.Computer.FileSystem.DeleteFile(AnaDizin & "/VeriTabanlari/Database1.sdf")
             My.Computer.FileSystem.DeleteFile(AnaDizin & "/VeriTabanlari/Database3.sdf")
@@ -167,6 +166,12 @@ Partial Public Class Form27
             My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/" & Secilecek & "/Database3.sdf", AnaDizin & "/VeriTabanlari/Database3.sdf")
         Catch ex As Exception
             MessageBox.Show(ex.Message & "arsivi simdikine kopyalama")
+            Try
+                My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/" & SuAnki & "/Database1.sdf", AnaDizin & "/VeriTabanlari/Database1.sdf", True)
+                My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/" & SuAnki & "/Database3.sdf", AnaDizin & "/VeriTabanlari/Database3.sdf", True)
+            Catch ex2 As Exception
+                MessageBox.Show(ex2.Message)
+            End Try
             Exit Sub
         End Try
         ' The archive row is added only after the files are switched, so an early exit leaves the
@@ -282,13 +287,19 @@ Partial Public Class Form27
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
-        ' If the template files are missing, this exits after the live databases were deleted,
-        ' leaving VeriTabanlari without them.
+        ' If the template files are missing, the current year's files are put back from the
+        ' archived copy made above before this exits.
         Try
             My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/Sablon/Database1.sdf", AnaDizin & "/VeriTabanlari/Database1.sdf")
             My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/Sablon/Database3.sdf", AnaDizin & "/VeriTabanlari/Database3.sdf")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Try
+                My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/" & SuAnki & "/Database1.sdf", AnaDizin & "/VeriTabanlari/Database1.sdf", True)
+                My.Computer.FileSystem.CopyFile(AnaDizin & "/Arsiv/" & SuAnki & "/Database3.sdf", AnaDizin & "/VeriTabanlari/Database3.sdf", True)
+            Catch ex2 As Exception
+                MessageBox.Show(ex2.Message)
+            End Try
             Exit Sub
         End Try
         If Eklenebilir = False Then
