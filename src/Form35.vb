@@ -28,6 +28,7 @@ Partial Public Class Form35
         Dim _01, _02, _03, _04, _06, _07, _08, _09, _10, _11, _12, _13, _14, _15, _16, _17, _18, _19, _20, _21, _22, _23 As String 'excel hucreleri
         Dim SUTUN_SAYISI, TOPLAM_SATIR As Integer
         APP = CreateObject("Excel.Application")
+        Try
         APP.Visible = False
         ' A blank workbook is added before the chosen file is opened. APP.Cells reads the active
         ' sheet, which is the opened file's sheet once Open has run.
@@ -228,9 +229,12 @@ Partial Public Class Form35
             End If
         Next
 
-        ' These calls run only if the loop finishes without an error.
-        APP.Workbooks.Close()
-        APP.Quit()
+        Finally
+            ' These calls run whether or not the loop ends with an error.
+            APP.Workbooks.Close()
+            APP.Quit()
+            BeklePanel.Visible = False
+        End Try
 
         ' The grid was just refilled, so its check status is reset.
         Form36.Label8.Text = "Kontrol Edilmedi"
