@@ -143,10 +143,12 @@ Partial Public Class Form39
 
             MuhOgretmenUcretleriTableAdapter.FillBy(Database3DataSet.MuhOgretmenUcretleri, Trim(Form100.Label4.Text))
 
-            ' Needs at least one fee row for the teacher in Form100.Label4. The teacher's default
+            ' Fee is 0 when the teacher in Form100.Label4 has no fee row. The teacher's default
             ' fee in column 3 is replaced by the student's remembered group fee in column 2 when
             ' one exists.
-            ogrucreti = MuhOgretmenUcretleriDataGridView.Rows(0).Cells(3).Value
+            If MuhOgretmenUcretleriDataGridView.Rows.Count > 0 Then
+                ogrucreti = MuhOgretmenUcretleriDataGridView.Rows(0).Cells(3).Value
+            End If
 
             UcretHatirlaGrupTableAdapter.UcretBul2(Database1DataSet.UcretHatirlaGrup, Trim(OgrenciNoTextBox.Text), Trim(Form100.Label4.Text), Trim(Form100.Label14.Text))
 
