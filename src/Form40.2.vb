@@ -113,9 +113,9 @@ Partial Class Form40
                 ' Formatting as a short date and converting back drops the time of day before
                 ' querying.
                 DerslerTableAdapter.OgrencininDersiniBul(Database3DataSet.Dersler, CDate(Format(Tarih, "Short date")), Trim(Form1.OgrNumara.Text), saati)
-                ' Only exactly two rows counts as a student conflict here, while the teacher check
-                ' below counts two or more.
-                If DerslerDataGridView.Rows.Count = 2 Then
+                ' Two or more rows count as a student conflict here, as in the teacher check
+                ' below.
+                If DerslerDataGridView.Rows.Count >= 2 Then
                     DataGridView2.Rows(i).Cells(0).Value = DataGridView2.Rows(i).Cells(0).Value & Chr(13) & "- Ogrencinizin, " & Format(Tarih, "Short date") & " Tarihinde, " & saati & ". Saatte, " & Trim(DerslerDataGridView.Rows(0).Cells(5).Value) & " " & Trim(DerslerDataGridView.Rows(0).Cells(6).Value) & " Adli Ogretmen Ile Daha Onceden Yazilmis Baska Bir Dersi Oldugu Icin,"
                     Kopyalama = True
                     X = 1
