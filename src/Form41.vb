@@ -3,7 +3,7 @@ Public Class Form41
     ''' <summary>
     ''' Set True just before TextBox1.Text is assigned from a picked row, so TextChanged skips the
     ''' requery for that one change and then resets it. If the picked text equals the current text,
-    ''' TextChanged does not fire and the flag stays True until the next edit.
+    ''' TextChanged does not fire, so the picking code resets the flag right after the assignment.
     ''' </summary>
     Public Secildimi As Boolean
 
@@ -209,6 +209,7 @@ Public Class Form41
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
+            Me.Secildimi = False
             TextBox1.Focus()
         End If
     End Sub
@@ -247,6 +248,7 @@ Public Class Form41
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+        Me.Secildimi = False
         TextBox1.Focus()
     End Sub
 
