@@ -22,6 +22,7 @@ Partial Public Class Form47
         ' otherwise.
         BeklePanel.Refresh()
         excel = CreateObject("Excel.Application")
+        Try
         kitap = excel.Workbooks.Add
         sheet = kitap.Worksheets(1)
         '----------------
@@ -37,7 +38,7 @@ Partial Public Class Form47
         excel.Selection.Font.Bold = True
 
         excel.Cells(1, 1).Font.Size = 14
-        ' BilgilerDataGridView needs at least two rows here. This line is outside the Try.
+        ' BilgilerDataGridView needs at least two rows here. This line is outside the logo Try.
         excel.Cells(i, 1).Value = Trim(BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(BilgilerDataGridView.Rows(1).Cells(1).Value)
         i = i + 2
 
@@ -135,6 +136,12 @@ Partial Public Class Form47
 
         ' Excel is shown only once filling is done. The workbook stays unsaved.
         excel.Visible = True
+        Catch
+            BeklePanel.Visible = False
+            excel.DisplayAlerts = False
+            excel.Quit()
+            Throw
+        End Try
         GC.Collect()
 
 
