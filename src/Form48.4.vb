@@ -27,10 +27,11 @@ Partial Public Class Form48
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
-        Dim xlApp As Object
+        Dim xlApp As Object = Nothing
         Dim xlDoc As Object
         Dim ExTabloSayfa As Object
 
+        Try
         xlApp = CreateObject("Excel.Application")
         xlDoc = xlApp.Workbooks.Add
         ExTabloSayfa = xlDoc.Worksheets(1)
@@ -158,6 +159,15 @@ Partial Public Class Form48
 
         ' Excel is shown only after filling and is left open for the user.
         xlApp.Visible = True
+
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If xlApp IsNot Nothing Then
+                xlApp.DisplayAlerts = False
+                xlApp.Quit()
+            End If
+            Throw
+        End Try
 
         GC.Collect()
 
