@@ -189,7 +189,7 @@ Public Class Form49
     Private Sub OgretmenlerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellDoubleClick
         ' AllowUserToAddRows is False, so the row count equals the teacher count. With zero rows
         ' there is no current record to pass on.
-        If Me.OgretmenlerDataGridView.Rows.Count = 0 Then
+        If Me.OgretmenlerDataGridView.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         ' The hidden text boxes sit outside the client area and are bound to the binding source's
