@@ -101,7 +101,7 @@ Partial Public Class Form50
             If height1 > 40.5 Then
                 height1 = height1 / 2
             End If
-            If width1 > 40.5 Then
+            If height1 > 40.5 Then
                 height1 = height1 / 2
             End If
             If Form5.GeciciMi = False Then
