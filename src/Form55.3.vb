@@ -74,8 +74,10 @@ Partial Public Class Form55
 
 
         NextPaste.Cell(1, 2).Range.Paragraphs.Alignment = 1
-        NextPaste.Cell(1, 2).Range.InlineShapes(1).Width = 74
-        NextPaste.Cell(1, 2).Range.InlineShapes(1).Height = 90
+        If NextPaste.Cell(1, 2).Range.InlineShapes.Count > 0 Then
+            NextPaste.Cell(1, 2).Range.InlineShapes(1).Width = 74
+            NextPaste.Cell(1, 2).Range.InlineShapes(1).Height = 90
+        End If
 
         ' EndKey(6) moves to the end of the whole document. The new paragraph gives the next table
         ' its own start point, away from the previous one.

@@ -261,6 +261,12 @@ Namespace Word
             End Get
         End Property
 
+        Public ReadOnly Property Count As Integer
+            Get
+                Return List.Count
+            End Get
+        End Property
+
         ''' <summary>Reads the picture file now, as Word does; its size starts as the picture's own, in points.</summary>
         Public Function AddPicture(FileName As Object, Optional LinkToFile As Object = Nothing, Optional SaveWithDocument As Object = Nothing,
                                    Optional Range As Object = Nothing) As InlineShape
