@@ -157,13 +157,18 @@ Public Class Form56
             PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        BaslikFont.Dispose()
+        AltBaslikFont.Dispose()
+        YaziFont.Dispose()
+        KalinYaziFont.Dispose()
+        Firca.Dispose()
     End Sub
     Protected Overrides Sub WndProc(ByRef m As Message)
         If m.Msg = WM_MOUSEWHEEL Then
             ' The wheel delta is the high word of WParam, and the arithmetic shift keeps its sign.
             ' A negative delta means the wheel turned toward the user, so each notch moves the
             ' preview one page down.
-            Dim delta As Integer = m.WParam.ToInt32() >> 16
+            Dim delta As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
             If delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else
