@@ -35,7 +35,7 @@ Partial Public Class Form64
             If Resim_Uzunlugu > 65 Then Resim_Uzunlugu = Resim_Uzunlugu / 2
 
             If Resim_Genisligi > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
-            If Resim_Uzunlugu > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
+            If Resim_Genisligi > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
 
             ' Left is 35 minus the width, so the picture's right edge sits 35 points from the
             ' sheet's left side.
