@@ -370,7 +370,7 @@ Public Class Form67
                     BorcToplm = BorcToplm + (ToplamDersDegeri1 - YapilanOdemeler)
                 End If
             End If
-            y1.Text = "%" & Int(((I + 1) * 100) / DGVOGRT.Rows.Count - 1)
+            y1.Text = "%" & Int(((I + 1) * 100) / DGVOGRT.Rows.Count)
             BeklePanel.Refresh()
         Next
         ' Column 5 holds formatted text. DataGridView1_SortCompare parses it so the largest amount
@@ -436,6 +436,9 @@ Public Class Form67
         XExcel.Cells(6, 4).Value = "Toplam Alacak (₺)" : XExcel.Cells(6, 5).Value = "Yapilan Odeme (₺)" : XExcel.Cells(6, 6).Value = "Kalan Alacak (₺)"
         XExcel.Range("A1:F6").Select()
         XExcel.Selection.Font.Bold = True
+        ' The amounts are already formatted strings. Text format is set before they are written
+        ' so Excel does not parse them again.
+        XExcel.Range("D7:F" & Trim(6 + DataGridView1.Rows.Count)).NumberFormat = "@"
 
         For i = 0 To DataGridView1.Rows.Count - 1
             XExcel.Cells(Satir, 1).Value = Trim(DataGridView1.Rows(i).Cells(0).Value)
@@ -460,8 +463,7 @@ Public Class Form67
         XExcel.Range("A7:A" & Trim(Satir - 1)).Select()
         XExcel.selection.horizontalAlignment = 3
         XExcel.Range("D7:F" & Trim(Satir - 1)).Select()
-        ' The amounts are already formatted strings. Text format keeps Excel from parsing them
-        ' again.
+        ' These cells already hold the amounts as text, written after the text format was set.
         XExcel.Selection.NumberFormat = "@"
         XExcel.selection.horizontalAlignment = 4
 
