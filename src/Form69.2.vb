@@ -345,10 +345,10 @@ Partial Public Class Form69
         ' 30 and 5 give 47.
         Label27.Text = toplamsay1 + toplamsay2 + toplamsay3
 
-        ' Column 0 holds the short-date text added above, so descending order compares those
-        ' strings rather than calendar dates.
-        DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Descending)
-        DataGridView2.Sort(DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        ' Column 0 holds the short-date text added above, so the rows are ordered by reading that
+        ' text back as a calendar date, newest first.
+        DataGridView1.Sort(New TarihAzalanKarsilastirici())
+        DataGridView2.Sort(New TarihAzalanKarsilastirici())
         BeklePanel.Visible = False
         ' The empty-list labels are shown after the wait panel is hidden, so they appear only for
         ' a grid that ended with no rows.
@@ -361,6 +361,14 @@ Partial Public Class Form69
         End If
         Return 1
     End Function
+
+    Private Class TarihAzalanKarsilastirici
+        Implements System.Collections.IComparer
+
+        Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+            Return Date.Compare(CDate(CType(y, System.Windows.Forms.DataGridViewRow).Cells(0).Value), CDate(CType(x, System.Windows.Forms.DataGridViewRow).Cells(0).Value))
+        End Function
+    End Class
 
 
 End Class
