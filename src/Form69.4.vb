@@ -238,7 +238,7 @@ Partial Public Class Form69
             If BoyutY > 65 Then BoyutY = BoyutY / 2
             If BoyutY > 65 Then BoyutY = BoyutY / 2
             If BoyutP > 40.5 Then BoyutP = BoyutP / 2
-            If BoyutY > 40.5 Then BoyutP = BoyutP / 2
+            If BoyutP > 40.5 Then BoyutP = BoyutP / 2
             ' The logo file is resolved against the current directory, not the executable's
             ' folder.
             If Form5.GeciciMi = False Then
