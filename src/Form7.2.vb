@@ -618,7 +618,7 @@ Partial Public Class Form7
         ' "(Grup)" is reserved. The message states the program uses this name to mark group
         ' lessons, so no class may be given it. The test is made on the trimmed text before
         ' proper-casing.
-        If Trim(TextBox3.Text) = "(Grup)" Then MsgBox("          (Grup) Adi Program Tarafindan Grup Derslerini Tanimlamak Amaciyla Kullanildigindan, Sinif Adina (Grup) Verilemez", MsgBoxStyle.OkOnly, "Farkli Isim Girin") : Exit Sub
+        If LCase(Trim(TextBox3.Text)) = "(grup)" Then MsgBox("          (Grup) Adi Program Tarafindan Grup Derslerini Tanimlamak Amaciyla Kullanildigindan, Sinif Adina (Grup) Verilemez", MsgBoxStyle.OkOnly, "Farkli Isim Girin") : Exit Sub
         Dim Varmi As Integer = OgrenciSiniflariTableAdapter.SinifKacTaneVar(Trim(TextBox3.Text))
         If Varmi = 1 Then MsgBox("     " & Trim(TextBox3.Text) & " Adli Sinifi Daha Once Kaydetmissiniz. Lutfen Farkli Bir Sinif Adi Girin", MsgBoxStyle.OkOnly, "Sinif Daha Once Kaydedilmis.!") : TextBox3.Text = "" : TextBox3.Select() : Exit Sub
         OgrenciSiniflariTableAdapter.Insert(StrConv(LCase(Trim(TextBox3.Text)), VbStrConv.ProperCase))
