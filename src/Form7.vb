@@ -91,9 +91,9 @@ Partial Public Class Form7
             ' Parentheses and ampersands count as words here, which lowers every share.
             d = Int(30 / c.Length)
         End If
-        ' Shares of 1 to 3 (8 to 30 words) are raised to 4, so each cut word keeps at least 3
+        ' Shares below 4 (8 or more words) are raised to 4, so each cut word keeps at least 3
         ' letters plus the period.
-        If d > 0 And d < 4 Then
+        If d < 4 Then
             d = 4
         End If
         Button13.Text = ""
