@@ -165,7 +165,7 @@ Partial Public Class Form70
 
         satsay = satsay + 2
         'OGRENCI DERS MIKTARLARI AL
-        sonc = sonc + 1
+        sonc = 0
         ' Row 10 is the first student row. The header is on row 6, totals on row 7, percentages on
         ' row 8 and column titles on row 9. So ssa-3 is the totals row and ssa-2 the percentages
         ' row, and any change to the rows above must change this constant.
