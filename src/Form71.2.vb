@@ -194,13 +194,14 @@ Partial Public Class Form71
             OgrencilerBindingSource.MoveNext()
             SendKeys.Send("{END}")
         End If
-        ' Enter copies the current student's fields into the labels but does not reload the
-        ' history. With an empty grid, the labels keep the previous selection.
+        ' Enter copies the current student's fields into the labels and empties the history, as
+        ' a grid click does. With an empty grid, the labels keep the previous selection.
         If (e.KeyCode = Keys.Enter) Then
             'Burada yapılan düzenleme ile entera basınca işlem gerçekleşiyor----------------------
             If OgrencilerDataGridView.Rows.Count = 0 Then
                 Exit Sub
             Else
+                Me.IslemGecmisiOgrenciYeniTableAdapter.OgrenciyeGoreFiltre(Me.Database1DataSet.IslemGecmisiOgrenciYeni, "BosListe")
                 'BURADA GÖSTERME İŞLEMLERİNİ YAPIYORUM--------------------------------------------------------------------------------------------------------------------------------------------------
                 Label10.Text = Trim(OgrenciNoTextBox.Text) : Label11.Text = StrConv(LCase(Trim(AdiTextBox.Text)), VbStrConv.ProperCase)
                 Label12.Text = Trim(UCase(SoyadiTextBox.Text)) : Label15.Text = StrConv(LCase(Trim(SinifiTextBox.Text)), VbStrConv.ProperCase)
