@@ -49,7 +49,7 @@ Partial Public Class Form71
             If w > 65 Then w /= 2
             If w > 65 Then w /= 2
             If h > 40.5 Then h /= 2
-            If w > 40.5 Then h /= 2
+            If h > 40.5 Then h /= 2
 
             ' The left edge is 35 - w, so the picture's right edge always sits at 35 points. The
             ' path uses the current directory, not the executable's folder.
