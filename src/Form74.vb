@@ -348,6 +348,8 @@ Public Class Form74
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
+        Try
+
         Dim WinHTTPReq As Object = CreateObject("MSXML2.ServerXMLHTTP")
 
         WinHTTPReq.Open("POST", My.Settings.SmsGonderenAdiSaglayiciAdresi & "/json/syncreply/GetSenders", False)
@@ -391,6 +393,11 @@ Public Class Form74
             End If
 
         End If
+
+        Catch ex As Exception
+            BeklePanel.Visible = False
+            MsgBox("Sistemden Kaynakli Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyiniz.")
+        End Try
 
     End Sub
 
