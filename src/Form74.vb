@@ -136,7 +136,7 @@ Public Class Form74
         URLEncode = TempAns
     End Function
 
-    Private Shared Function JsonMetni(ByVal Deger As String) As String
+    Friend Shared Function JsonMetni(ByVal Deger As String) As String
 
         Dim Sonuc As New System.Text.StringBuilder()
 

@@ -94,8 +94,7 @@ Partial Public Class Form75
 
     ''' <summary>
     ''' Numaralar and Mesajlar must each hold at least Mesaj_Adeti entries. Both are pasted into the
-    ''' JSON text unescaped, so a message must not contain a double quote; OzelKarakterTemizle turns
-    ''' it into an apostrophe. Returns "Basari" or "Hata".
+    ''' JSON text, each message escaped by Form74.JsonMetni. Returns "Basari" or "Hata".
     ''' </summary>
     Public Function Mesaj_Gonder()
         Dim webRequest As Object = CreateObject("MSXML2.ServerXMLHTTP")
@@ -108,9 +107,9 @@ Partial Public Class Form75
         ' array is sent empty.
         For i = 0 To Mesaj_Adeti - 1
             If POSTDataString = "" Then
-                POSTDataString = "{""phone"":""" & Numaralar(i) & """,""message"":""" & Mesajlar(i) & """}"
+                POSTDataString = "{""phone"":""" & Numaralar(i) & """,""message"":""" & Form74.JsonMetni(Mesajlar(i)) & """}"
             Else
-                POSTDataString = POSTDataString & ", {""phone"":""" & Numaralar(i) & """,""message"":""" & Mesajlar(i) & """}"
+                POSTDataString = POSTDataString & ", {""phone"":""" & Numaralar(i) & """,""message"":""" & Form74.JsonMetni(Mesajlar(i)) & """}"
             End If
         Next
         webRequest.send("{""api_id"":""" & Kullanici_Adi & """,""api_key"":""" & Sifresi & """,""sender"":""" & Gonderen_Adi & """,""message_type"":""normal"",""message_content_type"":""bilgi"",""phones"": [ " & POSTDataString & " ] }")
@@ -119,6 +118,10 @@ Partial Public Class Form75
         ' Adding 9 skips the key, its closing quote, the colon and the opening quote of the value.
         ' The status is judged only on its first five characters.
         Dim Durum_Bas As Integer = DonenMesaj.IndexOf("status", 0) + 9
+        If Durum_Bas < 9 OrElse Durum_Bas + 5 > DonenMesaj.Length Then
+            Mesaj_ID = DonenMesaj
+            Return "Hata"
+        End If
         Dim Durum As String = DonenMesaj.Substring(Durum_Bas, 5)
 
         ' Adding 4 skips the key, its quote and the colon, so the ID is read as an unquoted value.
@@ -147,11 +150,13 @@ Partial Public Class Form75
         Return Kod
     End Function
 
+
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim GidenStr As String
 
         GidenStr = Replace(GelenStr, "İ", "I")
-        GidenStr = Replace(GidenStr, "İ", "I")
+        GidenStr = Replace(GidenStr, "Ö", "O")
+        GidenStr = Replace(GidenStr, "ö", "o")
         GidenStr = Replace(GidenStr, "ı", "i")
         GidenStr = Replace(GidenStr, "Ğ", "G")
         GidenStr = Replace(GidenStr, "ğ", "g")
