@@ -93,7 +93,8 @@ Partial Public Class Form86
         Form34.ComboBox1.SelectedIndex = Int(NoktaliOlmayan)
         AranacakDegerItem = Trim(CStr(DataGridView1.CurrentRow.Cells(1).Value))
         Degeri_Bulundu = False
-        ' Items are appended to the other form's list without clearing it first.
+        ' The other form's list is cleared, then this form's items are copied into it.
+        Form34.ComboBox2.Items.Clear()
         For AranacakDegerIndexi = 0 To ComboBox2.Items.Count - 1
             Form34.ComboBox2.Items.Add(ComboBox2.Items(AranacakDegerIndexi))
         Next
