@@ -401,7 +401,7 @@ Public Class Form87
                     EIki = (EIki / 2)
                 End If
 
-                If EBiri > 40.5 Then
+                If EIki > 40.5 Then
                     EIki = (EIki / 2)
                 End If
 
