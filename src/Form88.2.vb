@@ -37,7 +37,8 @@ Partial Public Class Form88
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim SonucStr As String
         SonucStr = Replace(GelenStr, "İ", "I")
-        SonucStr = Replace(SonucStr, "İ", "I")
+        SonucStr = Replace(SonucStr, "Ö", "O")
+        SonucStr = Replace(SonucStr, "ö", "o")
         SonucStr = Replace(SonucStr, "ı", "i")
         SonucStr = Replace(SonucStr, "Ğ", "G")
         SonucStr = Replace(SonucStr, "ğ", "g")
@@ -225,6 +226,12 @@ Partial Public Class Form88
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Label9.Text = Len(TextBox1.Text)
+        If Label9.Text = 0 Then
+            Label10.Text = "0"
+        End If
+        If Label9.Text > 918 Then
+            Label10.Text = CStr(Math.Ceiling(Len(TextBox1.Text) / 153))
+        End If
         If Label9.Text > 0 And Label9.Text < 161 Then
             Label10.Text = "1"
         End If
