@@ -347,9 +347,9 @@ Partial Public Class Form88
             ' Only the first object goes in without a leading comma, so the result is a valid
             ' comma-separated list inside the array brackets.
             If Numaralar_Hazirla = "" Then
-                Numaralar_Hazirla = "{""phone"":""" & Numaralar(Sira) & """,""message"":""" & Mesajlar(Sira) & """}"
+                Numaralar_Hazirla = "{""phone"":""" & Numaralar(Sira) & """,""message"":""" & Form74.JsonMetni(Mesajlar(Sira)) & """}"
             Else
-                Numaralar_Hazirla = Numaralar_Hazirla & ", {""phone"":""" & Numaralar(Sira) & """,""message"":""" & Mesajlar(Sira) & """}"
+                Numaralar_Hazirla = Numaralar_Hazirla & ", {""phone"":""" & Numaralar(Sira) & """,""message"":""" & Form74.JsonMetni(Mesajlar(Sira)) & """}"
 
             End If
         Next
@@ -362,7 +362,11 @@ Partial Public Class Form88
         BastakiSay = Deger.IndexOf("status", 0) + 9
         ' Only 5 characters are compared, so "succe" matches "success". If "status" is absent,
         ' IndexOf gives -1 and the read starts at index 8.
-        Kod = Deger.Substring((BastakiSay), 5)
+        If BastakiSay + 5 <= Deger.Length Then
+            Kod = Deger.Substring((BastakiSay), 5)
+        Else
+            Kod = ""
+        End If
         ' "id" plus the quote and colon is 4 characters, so this is the start of an unquoted id
         ' value.
         Mesaj_ID_Hazirla2 = Deger.IndexOf("id", 0) + 4
@@ -385,6 +389,7 @@ Partial Public Class Form88
         End If
 
     End Function
+
 
     Function Kod_Bul(ByVal Yazi As String)
         Dim BastakiSay As Integer
