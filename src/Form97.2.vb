@@ -59,7 +59,7 @@ Partial Public Class Form97
             If yuk > 65 Then yuk = yuk / 2
 
             If gen > 40.5 Then gen = gen / 2
-            If yuk > 40.5 Then gen = gen / 2
+            If gen > 40.5 Then gen = gen / 2
 
             If Form5.GeciciMi = False Then
                 ' The picture's left edge is 35 minus its width, its top is 18, and its size is
