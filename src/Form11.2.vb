@@ -470,7 +470,7 @@ Partial Public Class Form11
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         'Üst datagrid de seçim yapmayı ve seçim renklerini Düzenliyoruz
 
-        If DataGridView3.Rows.Count = 0 Then
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

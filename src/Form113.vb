@@ -160,6 +160,7 @@ Public Class Form113
     ''' flips the current row here.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         If DataGridView1.Rows.Count = 0 Then
             Label6.Text = "0"

@@ -333,7 +333,7 @@ Partial Public Class Form117
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
 
 
         If DataGridView3.CurrentRow.Cells(0).Value = False Then

@@ -139,6 +139,7 @@ Public Class Form119
 
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         If DataGridView1.Rows.Count = 0 Then Label6.Text = "0" : Exit Sub
 

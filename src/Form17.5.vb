@@ -39,6 +39,7 @@ Partial Public Class Form17
     End Sub
 
     Private Sub OgretmenlerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If OgretmenlerDataGridView.CurrentRow.Cells(0).Value = True Then
 
             OgretmenlerDataGridView.CurrentRow.Cells(0).Value = False

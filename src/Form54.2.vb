@@ -200,7 +200,7 @@ Partial Public Class Form54
     ''' this count, and the delete button relies on it.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         If DataGridView1.CurrentRow.Cells(0).Value = True Then
             DataGridView1.CurrentRow.Cells(0).Value = False
             DataGridView1.CurrentRow.Cells(0).Style.BackColor = Color.Empty

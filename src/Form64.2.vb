@@ -165,6 +165,7 @@ Partial Public Class Form64
         Label18.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView3.Rows.Count = 0 Then Label11.Text = "0" : Temizle() : Exit Sub
         ' Label11 must always hold integer text, since it is parsed here. Load sets it to "0" and
         ' every handler writes back a number.

@@ -293,7 +293,7 @@ Partial Public Class Form65
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
-        If DataGridView2.Rows.Count = 0 Then
+        If DataGridView2.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

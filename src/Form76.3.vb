@@ -147,6 +147,7 @@ Partial Public Class Form76
     ''' teachers (DataGridView1), matched by teacher code.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         DataGridView3.Rows.Clear()
         Label20.Text = "0"
 
