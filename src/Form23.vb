@@ -273,7 +273,7 @@ Partial Public Class Form23
     ''' Adds the double-clicked student to the list the hand list is printed for, once.
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
-        If OgrencilerBindingSource.Current Is Nothing Then Exit Sub
+        If OgrencilerBindingSource.Current Is Nothing OrElse e.RowIndex < 0 Then Exit Sub
         ListeyeEkle(OgrencilerBindingSource.Current)
     End Sub
 

@@ -8,6 +8,7 @@ Partial Public Class Form39
     ''' nothing except close the form.
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim ZamaniCek As Date
         Dim saatimiz As Integer

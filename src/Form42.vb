@@ -58,7 +58,7 @@ Public Class Form42
         Return 1
     End Function
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
-        If OgrencilerDataGridView.CurrentRow Is Nothing Then Exit Sub
+        If OgrencilerDataGridView.CurrentRow Is Nothing OrElse e.RowIndex < 0 Then Exit Sub
         OgrenciEkle(OgrencilerDataGridView.CurrentRow)
     End Sub
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click

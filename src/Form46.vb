@@ -318,7 +318,7 @@ Public Class Form46
     End Sub
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
         ' With no matching student, the bound boxes hold no student to pay for.
-        If OgrencilerDataGridView.Rows.Count = 0 Then Exit Sub
+        If OgrencilerDataGridView.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         If Me.RadioButton1.Checked = True Then
             Form47.OgrenciNomuz = Trim(Me.OgrenciNoTextBox.Text)
             Form47.Label16.Text = Trim(Me.OgrenciNoTextBox.Text)
@@ -377,6 +377,7 @@ Public Class Form46
         End If
     End Sub
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Form93.Label8.Text = Trim(Me.OgrenciNoTextBox.Text)
         Form93.Label9.Text = StrConv(LCase(Trim(Me.AdiTextBox.Text)), VbStrConv.ProperCase) + " " + Trim(UCase(Me.SoyadiTextBox.Text))

@@ -257,7 +257,7 @@ Partial Public Class Form71
     End Sub
 
     Private Sub IslemGecmisiOgrenciYeniDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles IslemGecmisiOgrenciYeniDataGridView.CellDoubleClick
-        If IslemGecmisiOgrenciYeniDataGridView.Rows.Count = 0 Then
+        If IslemGecmisiOgrenciYeniDataGridView.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         Else
             ' Cells are read by position: 3 is the date, 4 the time, 5 the description. Reordering

@@ -60,6 +60,7 @@ Public Class Form85
         End If
     End Sub
     Private Sub OgretmenlerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         OgretmenSec()
     End Sub
     Private Sub Label6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label6.MouseEnter

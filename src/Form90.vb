@@ -267,7 +267,7 @@ Public Class Form90
     End Sub
 
     Private Sub OgrencilerDataGridView_CellDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
-        If OgrencilerDataGridView.Rows.Count = 0 Then
+        If OgrencilerDataGridView.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

@@ -252,7 +252,7 @@ Partial Public Class Form97
 
     Private Sub IslemGecmisiOgretmenYeniDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles IslemGecmisiOgretmenYeniDataGridView.CellDoubleClick
         ' Prevents reading CurrentRow on an empty grid.
-        If IslemGecmisiOgretmenYeniDataGridView.Rows.Count = 0 Then
+        If IslemGecmisiOgretmenYeniDataGridView.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         ' Cells 3, 4 and 5 are read by position, so reordering the grid's columns changes what
