@@ -185,10 +185,11 @@ Partial Public Class Form115
 
         Label2.Text = "Secilen Ogrenci Sayisi: " & DataGridView1.Rows.Count
 
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so 1 - secim steps back to Monday. A
-        ' Wednesday (3) gives -2 days to Monday and +4 days to Sunday. A Sunday (0) gives +1 and
-        ' +7, so it selects the following Monday-to-Sunday week.
+        ' DayOfWeek counts Sunday as 0 and Monday as 1; Sunday is counted as 7, so 1 - secim steps
+        ' back to the Monday of the picked day's week. A Wednesday (3) gives -2 days to Monday and
+        ' +4 days to Sunday.
         Dim secim As Integer = MonthCalendar1.SelectionStart.DayOfWeek
+        If secim = 0 Then secim = 7
         ' Keep the original date in date1. Both bounds must be computed from it, because
         ' SelectionStart has already moved to Monday by the time the end is set.
         Dim date1 As Date = MonthCalendar1.SelectionStart

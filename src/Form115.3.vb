@@ -174,6 +174,7 @@ Partial Public Class Form115
         ' DayOfWeek counts Sunday as 0 and Monday as 1. For a Wednesday (3), the start moves 1 - 3
         ' = -2 days back to Monday and the end moves 7 - 3 = +4 days on to Sunday.
         Dim gun As Integer = MonthCalendar1.SelectionStart.DayOfWeek
+        If gun = 0 Then gun = 7
         With MonthCalendar1.SelectionStart
             MonthCalendar1.SelectionStart = .AddDays(1 - gun)
             MonthCalendar1.SelectionEnd = .AddDays(7 - gun)

@@ -196,11 +196,11 @@ Partial Public Class Form116
 
         Label2.Text = "Secilen Ogretmen Sayisi: " & DataGridView1.Rows.Count
 
-        ' DayOfWeek runs from Sunday = 0 to Saturday = 6, so these two offsets select Monday to
-        ' Sunday. On a Wednesday (temp = 3) the start moves back 2 days and the end forward 4. On
-        ' a Sunday (temp = 0) they move forward 1 and 7, which selects the following Monday to
-        ' Sunday.
+        ' DayOfWeek runs from Sunday = 0 to Saturday = 6; Sunday is counted as 7, so these two
+        ' offsets select the Monday to Sunday week of the picked day. On a Wednesday (temp = 3)
+        ' the start moves back 2 days and the end forward 4.
         Dim temp As Integer = MonthCalendar1.SelectionStart.DayOfWeek
+        If temp = 0 Then temp = 7
         ' The With block reads SelectionStart once, before the assignment below. SelectionEnd is
         ' therefore computed from the original day, not from the new Monday.
         With MonthCalendar1.SelectionStart
