@@ -90,11 +90,11 @@ Partial Public Class Form104
         Dim KaynakKod, YeniKod As String
         Dim Dizi(5) As String
         Dizi(0) = Today.Date.Year
-        Dizi(1) = Today.Date.Month
-        Dizi(2) = Today.Date.Day
-        Dizi(3) = Date.Now.Hour
-        Dizi(4) = Date.Now.Minute
-        Dizi(5) = Date.Now.Second
+        Dizi(1) = Today.Date.Month.ToString("00")
+        Dizi(2) = Today.Date.Day.ToString("00")
+        Dizi(3) = Date.Now.Hour.ToString("00")
+        Dizi(4) = Date.Now.Minute.ToString("00")
+        Dizi(5) = Date.Now.Second.ToString("00")
         For i = 0 To DGV1.Rows.Count - 1
             If DGV1.Rows(i).Cells(0).Value = True And DGV1.Rows(i).Cells(0).Style.BackColor = Color.Empty Then
                 With DGV1.Rows(i)
