@@ -119,6 +119,7 @@ Public Class Form77
         Form34.TextBox1.Text = Int(GiderTutari)
         Form34.ComboBox1.SelectedIndex = CInt((GiderTutari * 100) - (Int(GiderTutari) * 100))
         Dim Kalem As String = Trim(CStr(DataGridView1.CurrentRow.Cells(1).Value))
+        Form34.ComboBox2.Items.Clear()
         For i As Integer = 0 To ComboBox2.Items.Count - 1
             Form34.ComboBox2.Items.Add(ComboBox2.Items(i))
         Next
