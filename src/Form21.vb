@@ -80,7 +80,7 @@ Partial Public Class Form21
             If CheckBox3.Checked = False Then
                 Excel.Range("A" & Sut & ":H" & Sut).Select() 'Renklerin Yazilmasi
                 If Gun = 1 Then
-                    Excel.Selection.interior.Color = Color.White
+                    Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.White)
                 End If
                 If Gun = 2 Then
                     Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Silver)
@@ -100,8 +100,8 @@ Partial Public Class Form21
             Excel.Range("A5:H" + Trim(Sut - 1)).Select() 'Tablo Cerceveleri ve Baslik renkleri veriliyor
             Excel.Selection.Borders.Color = 0L
             Excel.Range("A5:H5").Select()
-            Excel.Selection.interior.Color = Color.Black
-            Excel.Selection.Font.Color = Color.White
+            Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Black)
+            Excel.Selection.Font.Color = ColorTranslator.ToOle(Color.White)
         End If
 
 

@@ -177,11 +177,11 @@ Partial Public Class Form23
 
 
                         If Sayac = 1 Then
-                            objExcel.Selection.interior.Color = System.Drawing.Color.White
+                            objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                         End If
 
                         If Sayac = 2 Then
-                            objExcel.Selection.interior.Color = System.Drawing.Color.Silver
+                            objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Silver)
                         End If
                     End If
 
@@ -204,14 +204,14 @@ Partial Public Class Form23
                         objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(ExcelSira - 1)).Select()
                         objExcel.Selection.Borders.Color = 0L
                         objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(SayacTarih)).Select()
-                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
-                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                        objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Black)
+                        objExcel.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                     Else
                         objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(ExcelSira - 1)).Select()
                         objExcel.Selection.Borders.Color = 0L
                         objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(SayacTarih)).Select()
-                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
-                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                        objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Black)
+                        objExcel.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                     End If
 
                 End If

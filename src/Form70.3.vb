@@ -130,7 +130,7 @@ Partial Public Class Form70
         objApp.Selection.Font.Bold = True
 
         objApp.Range(objApp.Cells(satsay, 1), objApp.Cells(satsay + 1, OgretmenlerDataGridView.Rows.Count + 4)).Select()
-        objApp.Selection.interior.Color = renk
+        objApp.Selection.interior.Color = ColorTranslator.ToOle(renk)
 
         satsay = satsay + 2
         objApp.Rows(satsay).RowHeight = 75
