@@ -247,7 +247,7 @@ Partial Public Class Form55
         ' contract. HomeKey then returns the cursor to the top.
         WordApp.Selection.WholeStory()
         WordApp.Selection.Paragraphs.SpaceAfter = 0
-        WordApp.Selection.HomeKey()
+        WordApp.Selection.HomeKey(6)
         BeklePanel.Visible = False
 
 
