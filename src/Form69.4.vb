@@ -34,8 +34,8 @@ Partial Public Class Form69
         ' all expenses. When unchecked, the merged grid is sorted, so they interleave.
         If CheckBox1.Checked = True Then
             If RadioButton1.Checked = True Then
-                DataGridView1.Sort(DataGridView1.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
-                DataGridView2.Sort(DataGridView2.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
+                DataGridView1.Sort(New TarihAzalanKarsilastirici())
+                DataGridView2.Sort(New TarihAzalanKarsilastirici())
             End If
             If RadioButton2.Checked = True Then
                 DataGridView1.Sort(DataGridView1.Columns.Item(2), System.ComponentModel.ListSortDirection.Descending)
@@ -58,7 +58,7 @@ Partial Public Class Form69
         Next
         If CheckBox1.Checked = False Then
             If RadioButton1.Checked = True Then
-                DataGridView3.Sort(DataGridView3.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
+                DataGridView3.Sort(New TarihAzalanKarsilastirici())
             End If
             If RadioButton2.Checked = True Then
                 DataGridView3.Sort(DataGridView3.Columns.Item(2), System.ComponentModel.ListSortDirection.Descending)
