@@ -738,7 +738,7 @@ Partial Public Class Form102
         Else
             d = Int(30 / c.Length)
         End If
-        If d > 0 And d < 4 Then
+        If d < 4 Then
             d = 4
         End If
         Dim Kisa As String = ""
