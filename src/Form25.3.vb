@@ -37,9 +37,9 @@ Partial Public Class Form25
         Basi = Gelen.IndexOf("status", 0) + 9
         ' The status value starts nine characters past the start of "status", which skips the key,
         ' its closing quote, the colon and the opening quote. Only its first five characters are
-        ' kept, so a successful reply is recognised by "succe". If "status" is absent, IndexOf
-        ' gives -1 and reading starts at index 8.
-        Kod = Gelen.Substring(Basi, 5)
+        ' kept, so a successful reply is recognised by "succe". A reply with no "status" or too
+        ' short for it gives no code.
+        If Basi >= 9 AndAlso Basi + 5 <= Gelen.Length Then Kod = Gelen.Substring(Basi, 5) Else Kod = ""
 
         ' The id value starts four characters past the first "id", which skips the key, its quote
         ' and the colon. Any earlier key that contains "id" is found first.

@@ -68,9 +68,8 @@ Partial Public Class Form75
         ' The +9 skips the 6 letters of status plus the three characters ":" to reach the first
         ' letter of the value. For "status":"success" the next 5 characters are "succe".
         indexStart = partyResponse.IndexOf("status", 0) + 9
-        ' If the response has no "status", IndexOf gives -1, the start becomes 8, and Substring
-        ' throws on a reply shorter than 13 characters.
-        MesajDurumu = partyResponse.Substring(indexStart, 5)
+        ' A reply with no "status" or too short for it gives no status.
+        If indexStart >= 9 AndAlso indexStart + 5 <= partyResponse.Length Then MesajDurumu = partyResponse.Substring(indexStart, 5) Else MesajDurumu = ""
 
         If MesajDurumu <> "succe" Then
             MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Dogru Kaydettikten Sonra Tekrar Deneyin. Hata Devam Ederse Sunucudan Kaynakli Gecici Bir Sorun Olabilir, Lutfen Bir Muddet Bekleyip Tekrar Deneyin. Sorun Halen Devam Ediyorsa Bilgi Almak Icin Lutfen 05551234567 Numarali Telefonu Arayin. Sunucudan Gelen Yanit:" & vbCr & vbCr & partyResponse, 0 + vbOKOnly, "Hatali Uyelik Bilgisi")

@@ -283,7 +283,7 @@ Partial Public Class Form76
         xmlHttp.send("{""api_id"":""" + Kullanici_Adi + """,""api_key"":""" + Sifresi + """}")
         Dim partyResponse As String = xmlHttp.ResponseText
         Dim indexStart As Integer = partyResponse.IndexOf("status", 0) + 9
-        If partyResponse.Substring(indexStart, 5) <> "succe" Then
+        If indexStart < 9 OrElse indexStart + 5 > partyResponse.Length OrElse partyResponse.Substring(indexStart, 5) <> "succe" Then
             MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Dogru Kaydettikten Sonra Tekrar Deneyin. Sunucudan Gelen Yanit:" & vbCr & vbCr & partyResponse, 0 + vbOKOnly, "Hatali Uyelik Bilgisi")
             Panel5.Visible = False
             Exit Sub
@@ -326,11 +326,15 @@ Partial Public Class Form76
         Dim POSTDataString As String = ""
         For i = 0 To Mesaj_Adeti - 1
             If POSTDataString <> "" Then POSTDataString = POSTDataString & ", "
-            POSTDataString = POSTDataString & "{""phone"":""" & Numaralar(i) & """,""message"":""" & Mesajlar(i) & """}"
+            POSTDataString = POSTDataString & "{""phone"":""" & Numaralar(i) & """,""message"":""" & Form74.JsonMetni(Mesajlar(i)) & """}"
         Next
         webRequest.send("{""api_id"":""" & Kullanici_Adi & """,""api_key"":""" & Sifresi & """,""sender"":""" & Gonderen_Adi & """,""message_type"":""normal"",""message_content_type"":""bilgi"",""phones"": [ " & POSTDataString & " ] }")
         Dim DonenMesaj As String = webRequest.ResponseText
         Dim Durum_Bas As Integer = DonenMesaj.IndexOf("status", 0) + 9
+        If Durum_Bas < 9 OrElse Durum_Bas + 5 > DonenMesaj.Length Then
+            Mesaj_ID = DonenMesaj
+            Return "Hata"
+        End If
         Dim Durum As String = DonenMesaj.Substring(Durum_Bas, 5)
         Dim ID_Bas As Integer = DonenMesaj.IndexOf("id", 0) + 4
         Mesaj_ID = ""
@@ -347,6 +351,8 @@ Partial Public Class Form76
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim GidenStr As String
         GidenStr = Replace(GelenStr, "İ", "I")
+        GidenStr = Replace(GidenStr, "Ö", "O")
+        GidenStr = Replace(GidenStr, "ö", "o")
         GidenStr = Replace(GidenStr, "ı", "i")
         GidenStr = Replace(GidenStr, "Ğ", "G")
         GidenStr = Replace(GidenStr, "ğ", "g")

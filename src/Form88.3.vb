@@ -43,7 +43,7 @@ Partial Public Class Form88
         xmlHttp.send("{""api_id"":""" + Kullanici_Adi + """,""api_key"":""" + Sifresi + """}")
         Dim partyResponse As String = xmlHttp.ResponseText
         Dim indexStart As Integer = partyResponse.IndexOf("status", 0) + 9
-        If partyResponse.Substring(indexStart, 5) <> "succe" Then
+        If indexStart < 9 OrElse indexStart + 5 > partyResponse.Length OrElse partyResponse.Substring(indexStart, 5) <> "succe" Then
             MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Sms Servis Saglayici Ayarlari Bolumunden Bu Bilgileri Programa Dogru Kaydettikten Sonra Tekrar Deneyin. Sunucudan Gelen Yanit:" & vbCr & vbCr & partyResponse, 0 + vbOKOnly, "Hatali Uyelik Bilgisi")
             Panel5.Visible = False
             Exit Sub
