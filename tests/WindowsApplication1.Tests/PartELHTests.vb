@@ -71,6 +71,35 @@ Public Class PartELHTests
     End Sub
 
     <Fact>
+    Public Sub TopicOfManyWordsIsShortenedOnItsButton()
+        TestDb.Fresh()
+        Dim f As New Form7()
+        Try
+            f.Show()
+            f.TextBox4.Text = String.Join(" ", Enumerable.Repeat("Konular", 31))
+            Assert.StartsWith("Kon. Kon.", f.Button13.Text)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TimetableWeekOfASundayEndsThatSunday()
+        TestDb.Fresh()
+        Dim f As New Form116()
+        Try
+            f.Show()
+            Dim pazar As Date = #3/8/2026#
+            f.MonthCalendar1.SetDate(pazar)
+            f.GetType().GetMethod("MonthCalendar1_DateSelected", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.MonthCalendar1, New DateRangeEventArgs(pazar, pazar)})
+            Assert.Equal(pazar.AddDays(-6), f.MonthCalendar1.SelectionStart.Date)
+            Assert.Equal(pazar, f.MonthCalendar1.SelectionEnd.Date)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ContractTextIsSavedUnderTheNameGiven()
         TestDb.Fresh()
         Dim f As New Form7()

@@ -162,6 +162,21 @@ Public Class PartMTests
     End Sub
 
     <Fact>
+    Public Sub Form55StudentCardIsSavedWithoutAPhoto()
+        Dim dir = TestDb.Fresh()
+        Directory.Delete(Path.Combine(dir, "Fotograflar"), True)
+        Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi) VALUES ('901', 'Ayse', 'Kaya', '9-A')")
+        Calistir(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, VeliAdi, VeliCep) VALUES ('901', 'Ayse', 'Kaya', '9-A', 'Fatma Kaya', '5551112233')")
+        Dim f As New Form55()
+        f.OGRNO = "901"
+        f.Show()
+        Tikla(f, "Label23")
+        Assert.False(f.BeklePanel.Visible)
+        f.Dispose()
+        Assert.Contains("Ayse Kaya", File.ReadAllText(Path.Combine(dir, "Belge1.rtf")))
+    End Sub
+
+    <Fact>
     Public Sub Form117ExportFillsTheShippedTemplate()
         Dim dir = TestDb.Fresh()
         Calistir(Db3, "INSERT INTO Ogrenciler (OgrenciNo, Adi, Soyadi, Sinifi, KayitTarihi) VALUES ('901', 'Ayse', 'Kaya', '9-A', '2024-09-02 00:00:00')")

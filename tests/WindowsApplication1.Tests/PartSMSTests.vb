@@ -146,4 +146,22 @@ Public Class PartSMSTests
             server.Stop()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Form88FreeSmsKeepsABackslashAndLosesItsOLetters()
+        Dim server = Hazirla()
+        Sql(Db3, "INSERT INTO MuhOgrenciDetay (OgrenciNo, Adi, Soyadi, Sinifi, OgrenciCep, VeliCep, VeliAdi) VALUES ('901', 'Özge', 'Kaya', '9-A', '05001112233', '05351234567', 'Fatma Kaya')")
+        Dim f As New Form88()
+        Try
+            f.Show()
+            SatirTikla(f.MuhOgrenciDetayDataGridView, 0)
+            f.TextBox1.Text = "Sayın [AdSoyadOgr], ödev: C:\notlar"
+            Tikla(f, "Label35")
+            Assert.Contains("BASARIYLA GONDERILDI", Gonder(f, "Label36"))
+            Assert.Equal("Sayin Ozge Kaya, odev: C:\notlar", Assert.Single(server.Sent).Message)
+        Finally
+            f.Dispose()
+            server.Stop()
+        End Try
+    End Sub
 End Class
