@@ -469,10 +469,9 @@ Partial Public Class Form43
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_MOUSEWHEEL Then
             Dim WheelEtkin As Integer
-            WheelEtkin = m.WParam.ToInt32
+            WheelEtkin = CInt((m.WParam.ToInt64() << 32) >> 48)
             ' The high word of wParam is the signed wheel delta; a negative value means the wheel
             ' turned toward the user.
-            WheelEtkin = WheelEtkin >> 16
             If WheelEtkin < 0 Then
                 ' WM_VSCROLL code 3 pages the preview down and 2 pages it up.
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, 3, IntPtr.Zero)

@@ -216,7 +216,7 @@ Public Class Form57
 
             ' The high word of WParam is the signed wheel delta. A negative value means the wheel
             ' turned toward the user, so the preview pages down.
-            Dim delta As Int32 = m.WParam.ToInt32 >> 16
+            Dim delta As Int32 = CInt((m.WParam.ToInt64() << 32) >> 48)
 
             If delta < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)

@@ -227,7 +227,7 @@ Public Class Form58
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high word of WParam is the signed wheel delta. A negative value means the wheel
             ' turned toward the user, which pages down.
-            Dim delta As Integer = m.WParam.ToInt32() >> 16
+            Dim delta As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
 
             If delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)

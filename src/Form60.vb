@@ -281,7 +281,7 @@ Public Class Form60
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high word of WParam is the signed wheel delta. The arithmetic shift keeps its
             ' sign, and a negative value means the wheel was turned toward the user.
-            Dim amount As Integer = m.WParam.ToInt32() >> 16
+            Dim amount As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
 
             If amount < 0 Then
                 SendMessage(PrintPreviewControl1.Handle,
