@@ -82,6 +82,9 @@ Public Class Form118
         e.Graphics.DrawString("GENEL TOPLAM : " & Format(Tutar, "#,##0.00") & " ₺", fnt2, Brushes.Black, Sol + 424, Ust)
         Me.PrintPreviewControl1.Rows = SayfaNo
         e.HasMorePages = False
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.

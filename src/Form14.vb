@@ -78,6 +78,10 @@ Public Class Form14
             Me.PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fnt4.Dispose()
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     ' The shade of the rows of one date in TabloCiz; it flips when the date changes.
     Private GriBant As Boolean

@@ -70,6 +70,10 @@ Public Class Form15
             Me.PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fnt4.Dispose()
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.

@@ -27,6 +27,7 @@ Partial Public Class Form43
 
         Dim brushGray As SolidBrush = _
             New SolidBrush(Color.Gray)
+        Try
         'ogrenci bilgileri
         Dim ogrencisnfi, ogrenciadsoyadi, ogrenciid As String
         Dim prbnu As String
@@ -297,6 +298,13 @@ Partial Public Class Form43
             TumsayfaNo = TumsayfaNo + 1
             BilgiSiraNo = 0
         End If
+        Finally
+            fontTitle.Dispose()
+            fontMessage.Dispose()
+            fontMessageBold.Dispose()
+            brushBlack.Dispose()
+            brushGray.Dispose()
+        End Try
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
 

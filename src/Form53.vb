@@ -86,6 +86,9 @@ Public Class Form53
         e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left - 10, e.MarginBounds.Top - 10, e.MarginBounds.Width + 20, Ust + 40 - e.MarginBounds.Top)
         Me.PrintPreviewControl1.Rows = SayfaNo
         e.HasMorePages = False
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.

@@ -190,6 +190,11 @@ Public Class Form57
             Me.PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fnt4.Dispose()
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
+        fırçax.Dispose()
     End Sub
 
 

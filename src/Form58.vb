@@ -205,6 +205,11 @@ Public Class Form58
             'Onizlemede kullanılan toplamda sık sayfa gösterildiginde hangisinde isek onu gösteriyor.
             e.HasMorePages = False
         End If
+        BaslikFont.Dispose()
+        AdiFont.Dispose()
+        DersFont.Dispose()
+        DersFont2.Dispose()
+        ArkaPlanFircasi.Dispose()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

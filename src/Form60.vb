@@ -127,6 +127,7 @@ Public Class Form60
         KolonBasligiFont = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
 
         Renk = New SolidBrush(Color.Black)
+        Try
         'En başta olması gerekiyor, aksi taktirde döngü biter biter!
         Dim ColumnLength0, columnLength1, columnLength2, columnLength3, columnLength4, columnLength5 As Integer
         ColumnLength0 = Val(ComboBox1.Text)
@@ -256,6 +257,13 @@ Public Class Form60
             BilgiTasmasi = True
             Exit Sub
         End If
+        Finally
+            BaslikFont.Dispose()
+            MetniveBilgiFont.Dispose()
+            SatirSonuFont.Dispose()
+            KolonBasligiFont.Dispose()
+            Renk.Dispose()
+        End Try
     End Sub
 
     ''' <summary>

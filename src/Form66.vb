@@ -141,6 +141,9 @@ Public Class Form66
             SenetSira = SenetSira + 1
         Next
         e.HasMorePages = SenetSira <= DataGridView1.Rows.Count - 1
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     Private Sub Label_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseEnter, Label13.MouseEnter, Label14.MouseEnter
         CType(sender, Label).BackColor = Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(227, Byte), Integer))
