@@ -36,6 +36,7 @@ Public Class Form118
             e.Graphics.DrawString(Trim(Database2DataSet.Bilgiler.Rows(0).Item(1)) & " " & Trim(Database2DataSet.Bilgiler.Rows(1).Item(1)), fnt4, Brushes.Black, Sol + Genislik + 1, Ust)
         End If
         If Yukseklik1 < 60 Then Yukseklik1 = 60
+        fnt4.Dispose()
         Return Ust + Yukseklik1 + 10
     End Function
 

@@ -163,6 +163,8 @@ Public Class Form14
             SiraTut = SiraTut + 1
             Ust = Ust + 18
         End While
+        fnt1.Dispose()
+        fnt2.Dispose()
         Return Ust
     End Function
     Private Sub Form14_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
