@@ -69,6 +69,7 @@ Partial Public Class Form47
         excel.Cells(i, 7).Value = "Odenen (₺)"
         excel.Cells(i, 8).Value = "Kalan (₺)"
         i = i + 1
+        excel.Range("F8:H" & Trim(8 + DataGridView1.Rows.Count)).NumberFormat = "@"
 
         For s1 = 0 To DataGridView1.Rows.Count - 1
             excel.Cells(i, 1).Value = Trim(DataGridView1.Rows(s1).Cells(0).Value)

@@ -74,6 +74,7 @@ Partial Public Class Form48
         xlApp.Cells(i, 7).Value = "Odenen (₺)"
         xlApp.Cells(i, 8).Value = "Kalan (₺)"
         i = i + 1
+        xlApp.Range("F8:H" & Trim(8 + DataGridView1.Rows.Count)).NumberFormat = "@"
 
         For Row = 0 To DataGridView1.Rows.Count - 1
             xlApp.Cells(i, 1).Value = Trim(DataGridView1.Rows(Row).Cells(0).Value)
