@@ -31,7 +31,9 @@ Partial Public Class Form115
 
         ' Excel is late-bound here, so it must be installed, and its members are only checked at
         ' run time.
-        Dim xlapp = CreateObject("Excel.Application")
+        Dim xlapp As Object = Nothing
+        Try
+        xlapp = CreateObject("Excel.Application")
         Dim xlbook = xlapp.Workbooks.Add
         Dim xlsheet1 = xlbook.Worksheets(1)
         Dim bbb2 As Integer
@@ -416,6 +418,14 @@ Partial Public Class Form115
         ' Excel becomes visible only after every block is built. The workbook is left open and
         ' unsaved for the user.
         xlapp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If xlapp IsNot Nothing Then
+                xlapp.DisplayAlerts = False
+                xlapp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
 
     End Sub

@@ -264,6 +264,7 @@ Public Class Form12
         ' painting until they finish.
         BeklePanel.Visible = True : BeklePanel.Refresh()
 
+        Try
         exapp = CreateObject("Excel.Application")
         exbook = exapp.Workbooks.Add  'create a new file
         exsheet = exbook.Worksheets(1)   ' use sheet 1
@@ -356,6 +357,14 @@ Public Class Form12
 
         BeklePanel.Visible = False
         exapp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If exapp IsNot Nothing Then
+                exapp.DisplayAlerts = False
+                exapp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 

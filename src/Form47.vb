@@ -22,6 +22,7 @@ Partial Public Class Form47
         BeklePanel.Visible = True
         BeklePanel.Refresh()
         Dim oExcel, oBook, oSheet As Object
+        Try
         oExcel = CreateObject("Excel.Application")
         oBook = oExcel.Workbooks.Add
         oSheet = oBook.Worksheets(1)
@@ -65,8 +66,8 @@ Partial Public Class Form47
         For j = 0 To MuhOgrenciOdemeDataGridView.Rows.Count - 1
             oExcel.Cells(i, 1).Value = Trim(MuhOgrenciOdemeDataGridView.Rows(j).Cells(0).Value) 'Gerekli bilgiler atıldı.
             oExcel.Cells(i, 2).Value = MuhOgrenciOdemeDataGridView.Rows(j).Cells(1).Value
-            ' Every payment cell must convert to Decimal, or the export stops with Excel still
-            ' hidden.
+            ' Every payment cell must convert to Decimal, or the export stops and the hidden Excel
+            ' is closed.
             toplam = toplam + MuhOgrenciOdemeDataGridView.Rows(j).Cells(1).Value
             oExcel.Cells(i, 3).Value = Trim(MuhOgrenciOdemeDataGridView.Rows(j).Cells(2).Value)
             oExcel.Cells(i, 4).Value = Trim(MuhOgrenciOdemeDataGridView.Rows(j).Cells(3).Value)
@@ -122,6 +123,14 @@ Partial Public Class Form47
         End Try
         BeklePanel.Visible = False
         oExcel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If oExcel IsNot Nothing Then
+                oExcel.DisplayAlerts = False
+                oExcel.Quit()
+            End If
+            Throw
+        End Try
         System.GC.Collect()
     End Sub
 

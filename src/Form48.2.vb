@@ -25,6 +25,7 @@ Partial Public Class Form48
         BeklePanel.Visible = True
         ' Refresh paints the panel before the COM calls block the UI thread.
         BeklePanel.Refresh()
+        Try
         vx = CreateObject("Excel.Application")
         vy = vx.Workbooks.Add()
         vz = vy.Worksheets(1)
@@ -108,6 +109,14 @@ Partial Public Class Form48
         BeklePanel.Visible = False
         ' Excel is shown only once filled; the workbook is never saved here.
         vx.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If vx IsNot Nothing Then
+                vx.DisplayAlerts = False
+                vx.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 

@@ -20,6 +20,7 @@ Partial Public Class Form50
         y1.Visible = False
         ' Refresh draws the wait panel before the Excel calls block the UI thread.
         BeklePanel.Refresh()
+        Try
         XlApp = CreateObject("Excel.Application")
         Wb = XlApp.Workbooks.Add
         Ws = Wb.Worksheets(1)
@@ -92,6 +93,14 @@ Partial Public Class Form50
         BeklePanel.Visible = False
         ' Excel is shown only after the whole sheet is built.
         XlApp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If XlApp IsNot Nothing Then
+                XlApp.DisplayAlerts = False
+                XlApp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 

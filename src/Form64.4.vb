@@ -14,7 +14,9 @@ Partial Public Class Form64
         ' The export runs on the UI thread, so the label repaints only when refreshed explicitly.
         BeklePanel2.Refresh()
 
-        Dim xlapp As Object = CreateObject("Excel.Application")
+        Dim xlapp As Object = Nothing
+        Try
+        xlapp = CreateObject("Excel.Application")
         Dim wbook As Object = xlapp.Workbooks.Add
         Dim wsheet As Object = wbook.Worksheets(1)
 
@@ -98,6 +100,14 @@ Partial Public Class Form64
 
         xlapp.Visible = True
         BeklePanel2.Visible = False
+        Catch hata As Exception
+            BeklePanel2.Visible = False
+            If xlapp IsNot Nothing Then
+                xlapp.DisplayAlerts = False
+                xlapp.Quit()
+            End If
+            Throw
+        End Try
 
 
         GC.Collect()

@@ -154,6 +154,7 @@ Partial Public Class Form65
 
         Dim vx, vy As Object
         Dim say As Integer = 1
+        Try
         vx = CreateObject("Excel.Application")
         vy = vx.Workbooks.Add()
         vx.Columns("A").columnwidth = 12
@@ -199,6 +200,14 @@ Partial Public Class Form65
 
         BeklePanel.Visible = False
         vx.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If vx IsNot Nothing Then
+                vx.DisplayAlerts = False
+                vx.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 

@@ -233,6 +233,7 @@ Public Class Form83
         Dim j As Integer, real_wb As Object
         Dim excel, real_ws As Object
 
+        Try
         excel = CreateObject("Excel.Application")
 
         real_wb = excel.Workbooks.Add() ' create new workbook
@@ -346,6 +347,14 @@ Public Class Form83
 
         BeklePanel.Visible = False
         excel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If excel IsNot Nothing Then
+                excel.DisplayAlerts = False
+                excel.Quit()
+            End If
+            Throw
+        End Try
 
         real_ws.PageSetup.Orientation = 2 'landscape
         GC.Collect()

@@ -21,6 +21,7 @@ Partial Public Class Form86
         BeklePanel.Visible = True
         BeklePanel.Refresh()
         Dim XApp As Object, XWrk As Object, XSheet As Object
+        Try
         XApp = CreateObject("Excel.Application")
         XSheet = XApp.Workbooks.Add
         XWrk = XSheet.Worksheets(1)
@@ -97,6 +98,14 @@ Partial Public Class Form86
         ' Excel is shown only once everything is written.
         XApp.Visible = True
         BeklePanel.Visible = False
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If XApp IsNot Nothing Then
+                XApp.DisplayAlerts = False
+                XApp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

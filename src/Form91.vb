@@ -30,7 +30,9 @@ Partial Public Class Form91
 
         ' Late binding means Excel must be installed, and member names here are only resolved at
         ' run time.
-        Dim App As Object = CreateObject("Excel.Application")
+        Dim App As Object = Nothing
+        Try
+        App = CreateObject("Excel.Application")
         Dim Wbk As Object = App.Workbooks.Add
         Dim Wks As Object = Wbk.Worksheets(1)
 
@@ -154,6 +156,14 @@ Partial Public Class Form91
 
         ' The workbook is only shown, never saved.
         App.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If App IsNot Nothing Then
+                App.DisplayAlerts = False
+                App.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
 
     End Sub
