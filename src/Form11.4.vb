@@ -28,6 +28,7 @@ Partial Public Class Form11
         BeklePanel.Refresh()
         '---------------------------------------------------------------------------------------------------------
 
+        Try
         ExApp = CreateObject("Excel.Application")
         ExAppBook = ExApp.Workbooks.Add
         ExAppSheet = ExAppBook.Worksheets(1)
@@ -140,6 +141,14 @@ Partial Public Class Form11
         ' Excel is shown only after all writing is done. The workbook is not saved or closed and
         ' is left for the user.
         ExApp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If ExApp IsNot Nothing Then
+                ExApp.DisplayAlerts = False
+                ExApp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

@@ -222,7 +222,9 @@ Public Class Form119
         ' and the date blocks below depend on that.
         GrupDersOgretmenBindingSource.Sort = "Tarih, DersNo"
 
-        Dim excel As Object = CreateObject("Excel.Application")
+        Dim excel As Object = Nothing
+        Try
+        excel = CreateObject("Excel.Application")
         Dim book As Object = excel.Workbooks.Add()
         Dim sheet As Object
 
@@ -398,6 +400,14 @@ Public Class Form119
         ' Excel is left open and visible for the user. This form never closes it.
         excel.Visible = True
         BeklePanel.Visible = False
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If excel IsNot Nothing Then
+                excel.DisplayAlerts = False
+                excel.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

@@ -28,9 +28,12 @@ Partial Public Class Form19
         ' until the export ends.
         BeklePanel.Refresh()
 
-        Dim oXL = CreateObject("Excel.Application")
+        Dim oXL As Object = Nothing
+        Dim xlws As Object
+        Try
+        oXL = CreateObject("Excel.Application")
         Dim xlwb = oXL.Workbooks.Add
-        Dim xlws = xlwb.Worksheets(1)
+        xlws = xlwb.Worksheets(1)
 
         oXL.Columns("A").columnwidth = 10
         oXL.Columns("B").columnwidth = 21
@@ -166,6 +169,14 @@ Partial Public Class Form19
 
 
         oXL.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If oXL IsNot Nothing Then
+                oXL.DisplayAlerts = False
+                oXL.Quit()
+            End If
+            Throw
+        End Try
 
         ' 2 is Excel's landscape orientation.
         xlws.PageSetup.Orientation = 2

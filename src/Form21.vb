@@ -15,10 +15,12 @@ Partial Public Class Form21
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
+        Dim Sayfa As Object
+        Try
         Excel = CreateObject("Excel.Application") ' Excel Uygulamasi Olusturuluyor
         Dim ExcelSheet As Object = Excel.Workbooks.Add ' Excel Dosyasi Olusturuluyor
 
-        Dim Sayfa As Object = ExcelSheet.Worksheets(1) '1. Sayfa Baslatiliyor
+        Sayfa = ExcelSheet.Worksheets(1) '1. Sayfa Baslatiliyor
 
         Excel.Columns("A").columnwidth = 10 'Kolon Genislikleri Ayarlaniyor
         Excel.Columns("B").columnwidth = 21
@@ -143,6 +145,14 @@ Partial Public Class Form21
 
         BeklePanel.Visible = False
         Excel.Visible = True 'Rapor Onizlemesi Aciliyor
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If Excel IsNot Nothing Then
+                Excel.DisplayAlerts = False
+                Excel.Quit()
+            End If
+            Throw
+        End Try
         ' 2 is landscape.
         Sayfa.PageSetup.Orientation = 2
 

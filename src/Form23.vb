@@ -36,6 +36,7 @@ Partial Public Class Form23
         ' Refresh paints the wait panel before the long loop blocks the UI thread.
         BeklePanel.Refresh()
 
+        Try
         objExcel = CreateObject("Excel.Application")
         objWb = objExcel.Workbooks.Add
         objWs = objWb.Worksheets(1)
@@ -233,6 +234,14 @@ Partial Public Class Form23
 
         ' Excel is shown only after every student is written. The workbook is left unsaved.
         objExcel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If objExcel IsNot Nothing Then
+                objExcel.DisplayAlerts = False
+                objExcel.Quit()
+            End If
+            Throw
+        End Try
         objExcel.Range("A1:A1").Select
 
         GC.Collect()

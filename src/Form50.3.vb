@@ -27,6 +27,7 @@ Partial Public Class Form50
         y1.Visible = False
         ' Paints the wait panel before the Excel work starts.
         BeklePanel.Refresh()
+        Try
         eid = CreateObject("Excel.Application")
         wb = eid.Workbooks.Add
         xSheet = wb.Worksheets(1)
@@ -118,6 +119,14 @@ Partial Public Class Form50
 
         BeklePanel.Visible = False
         eid.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If eid IsNot Nothing Then
+                eid.DisplayAlerts = False
+                eid.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

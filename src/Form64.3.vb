@@ -14,6 +14,7 @@ Partial Public Class Form64
         Dim Satir, Sutun, Resim_Uzunlugu, Resim_Genisligi As Integer
 
         Dim ObjExcel, ObjWBook, ObjWSheet As Object
+        Try
         ObjExcel = CreateObject("Excel.Application")
         ObjWBook = ObjExcel.Workbooks.Add
         ObjWSheet = ObjWBook.Worksheets(1)
@@ -95,6 +96,14 @@ Partial Public Class Form64
         ObjExcel.Visible = True
 
         BeklePanel.Visible = False
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If ObjExcel IsNot Nothing Then
+                ObjExcel.DisplayAlerts = False
+                ObjExcel.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

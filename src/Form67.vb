@@ -415,6 +415,7 @@ Public Class Form67
         BeklePanel.Visible = True
         y1.Visible = False
         BeklePanel.Refresh()
+        Try
         XExcel = CreateObject("Excel.Application") : XKitap = XExcel.Workbooks.Add : XHücre = XKitap.Worksheets(1)
 
         XExcel.Columns("A").columnwidth = 11
@@ -474,5 +475,13 @@ Public Class Form67
         XExcel.Cells(Satir + 1, 1).Value = "   ogretmenlerin alacak bilgileri hesaplanarak olusturulmustur."
 
         BeklePanel.Visible = False : XExcel.Visible = True : GC.Collect()
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If XExcel IsNot Nothing Then
+                XExcel.DisplayAlerts = False
+                XExcel.Quit()
+            End If
+            Throw
+        End Try
     End Sub
 End Class

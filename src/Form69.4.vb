@@ -69,6 +69,7 @@ Partial Public Class Form69
                 DataGridView3.Sort(DataGridView3.Columns.Item(7), System.ComponentModel.ListSortDirection.Descending)
             End If
         End If
+        Try
         Excel = CreateObject("Excel.Application")
         Dosya = Excel.Workbooks.Add()
         Syf = Dosya.Worksheets(1)
@@ -251,6 +252,14 @@ Partial Public Class Form69
         End Try
         ' The workbook is left open and unsaved. Nothing here saves it or closes Excel.
         Excel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If Excel IsNot Nothing Then
+                Excel.DisplayAlerts = False
+                Excel.Quit()
+            End If
+            Throw
+        End Try
         Syf.PageSetup.Orientation = 2
         System.GC.Collect()
         BeklePanel.Visible = False

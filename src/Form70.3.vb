@@ -56,6 +56,7 @@ Partial Public Class Form70
         Dim objSheet As Object
 
 
+        Try
         objApp = CreateObject("Excel.Application")
         objBook = objApp.Workbooks.Add
         objSheet = objBook.Worksheets(1)
@@ -231,6 +232,14 @@ Partial Public Class Form70
         objApp.Range("A1:A1").Select()
         ' Excel stays hidden while the sheet is filled and is shown only when it is complete.
         objApp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If objApp IsNot Nothing Then
+                objApp.DisplayAlerts = False
+                objApp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
 
     End Sub

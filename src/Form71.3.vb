@@ -12,7 +12,9 @@ Partial Public Class Form71
 
         ' Late-bound COM: the calls below resolve at runtime against whatever Excel is registered,
         ' so no interop reference is needed.
-        Dim uyg As Object = CreateObject("Excel.Application")
+        Dim uyg As Object = Nothing
+        Try
+        uyg = CreateObject("Excel.Application")
         Dim baslik As Object = uyg.Workbooks.Add()
         Dim sheet1 As Object = baslik.Worksheets(1)
         sheet1.PageSetup.Orientation = 2
@@ -195,6 +197,14 @@ Partial Public Class Form71
         ' Excel becomes visible only after all writes, and the workbook is left unsaved for the
         ' user.
         uyg.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If uyg IsNot Nothing Then
+                uyg.DisplayAlerts = False
+                uyg.Quit()
+            End If
+            Throw
+        End Try
 
         GC.Collect()
 

@@ -305,6 +305,7 @@ Public Class Form87
         Dim EBiri As Integer
         Dim EIki As Integer
 
+        Try
         app = CreateObject("Excel.Application")
 
         wb = app.Workbooks.Add
@@ -425,6 +426,14 @@ Public Class Form87
 
         ' The workbook is handed to the user unsaved.
         app.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If app IsNot Nothing Then
+                app.DisplayAlerts = False
+                app.Quit()
+            End If
+            Throw
+        End Try
 
         ' 2 is landscape.
         ws.PageSetup.Orientation = 2

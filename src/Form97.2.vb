@@ -17,6 +17,7 @@ Partial Public Class Form97
         Dim oSheet As Object
         Dim oExcel As Object
 
+        Try
         oExcel = CreateObject("Excel.Application")
         oWB = oExcel.Workbooks.Add
         oSheet = oWB.Worksheets(1)
@@ -191,6 +192,14 @@ Partial Public Class Form97
         ' Excel is shown only after it is filled, and the workbook is left open and unsaved for
         ' the user.
         oExcel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If oExcel IsNot Nothing Then
+                oExcel.DisplayAlerts = False
+                oExcel.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
 
     End Sub
