@@ -160,6 +160,7 @@ Public Class Form113
     ''' flips the current row here.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         If DataGridView1.Rows.Count = 0 Then
             Label6.Text = "0"
@@ -313,7 +314,7 @@ Public Class Form113
 
         Form88.Label13.Text = Form88.SecilenMiktar
 
-        Form88.MuhOgrenciDetayDataGridView.CurrentCell.Selected = False
+        If Form88.MuhOgrenciDetayDataGridView.CurrentCell IsNot Nothing Then Form88.MuhOgrenciDetayDataGridView.CurrentCell.Selected = False
 
         ' CheckBox7 ends checked only when every accounting row was marked. IslemYap stays False
         ' just while the box is set.

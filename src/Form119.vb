@@ -139,6 +139,7 @@ Public Class Form119
 
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         If DataGridView1.Rows.Count = 0 Then Label6.Text = "0" : Exit Sub
 
@@ -207,8 +208,8 @@ Public Class Form119
 
         ' This reads the first two Bilgiler rows, so at least two rows must be loaded.
         Dim Kurum As String = Trim(BilgilerDataGridView.Rows(0).Cells(1).Value) & " " & Trim(BilgilerDataGridView.Rows(1).Cells(1).Value)
-        ' Block bounds start at index 1, so index 0 is never used. At most 100 separate lesson
-        ' dates fit on one sheet.
+        ' Block bounds start at index 1, so index 0 is never used. The arrays are resized for
+        ' each group to hold one block per lesson row.
         Dim Satirlar(100), Yukseklikler(100) As Integer
         Dim SonSutun As Integer
         Dim i, satir As Integer
@@ -221,7 +222,9 @@ Public Class Form119
         ' and the date blocks below depend on that.
         GrupDersOgretmenBindingSource.Sort = "Tarih, DersNo"
 
-        Dim excel As Object = CreateObject("Excel.Application")
+        Dim excel As Object = Nothing
+        Try
+        excel = CreateObject("Excel.Application")
         Dim book As Object = excel.Workbooks.Add()
         Dim sheet As Object
 
@@ -280,6 +283,7 @@ Public Class Form119
                 ' Column A holds the row number, column B the names, and each lesson gets its own
                 ' column from C onward. Example: 5 lessons fill columns C to G, so SonSutun = 7.
                 Sayim4 = 1 : Sayim3 = 0 : SonSutun = GrupDersOgretmenDataGridView.Rows.Count + 2
+                ReDim Satirlar(GrupDersOgretmenDataGridView.Rows.Count), Yukseklikler(GrupDersOgretmenDataGridView.Rows.Count)
 
 
                 excel.Columns("A").columnwidth = 3
@@ -396,6 +400,14 @@ Public Class Form119
         ' Excel is left open and visible for the user. This form never closes it.
         excel.Visible = True
         BeklePanel.Visible = False
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If excel IsNot Nothing Then
+                excel.DisplayAlerts = False
+                excel.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

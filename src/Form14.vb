@@ -78,6 +78,10 @@ Public Class Form14
             Me.PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+        fnt4.Dispose()
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     ' The shade of the rows of one date in TabloCiz; it flips when the date changes.
     Private GriBant As Boolean
@@ -159,6 +163,8 @@ Public Class Form14
             SiraTut = SiraTut + 1
             Ust = Ust + 18
         End While
+        fnt1.Dispose()
+        fnt2.Dispose()
         Return Ust
     End Function
     Private Sub Form14_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -28,9 +28,12 @@ Partial Public Class Form19
         ' until the export ends.
         BeklePanel.Refresh()
 
-        Dim oXL = CreateObject("Excel.Application")
+        Dim oXL As Object = Nothing
+        Dim xlws As Object
+        Try
+        oXL = CreateObject("Excel.Application")
         Dim xlwb = oXL.Workbooks.Add
-        Dim xlws = xlwb.Worksheets(1)
+        xlws = xlwb.Worksheets(1)
 
         oXL.Columns("A").columnwidth = 10
         oXL.Columns("B").columnwidth = 21
@@ -96,10 +99,10 @@ Partial Public Class Form19
             ' When CheckBox3 is checked, no shading, borders or black header are applied.
             If CheckBox3.Checked = False Then
                 If SiraLayout = 1 Then
-                    oXL.Selection.interior.Color = Color.White
+                    oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.White)
                 End If
                 If SiraLayout = 2 Then
-                    oXL.Selection.interior.Color = Color.Silver
+                    oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.Silver)
                 End If
             End If
 
@@ -119,8 +122,8 @@ Partial Public Class Form19
             oXL.Selection.Borders.Color = 0L
 
             oXL.Range("A5:G5").Select
-            oXL.Selection.interior.Color = Color.Black
-            oXL.Selection.Font.Color = Color.White
+            oXL.Selection.interior.Color = ColorTranslator.ToOle(Color.Black)
+            oXL.Selection.Font.Color = ColorTranslator.ToOle(Color.White)
         End If
 
         ' Any error while adding the picture is ignored, so the export still finishes without an
@@ -166,6 +169,14 @@ Partial Public Class Form19
 
 
         oXL.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If oXL IsNot Nothing Then
+                oXL.DisplayAlerts = False
+                oXL.Quit()
+            End If
+            Throw
+        End Try
 
         ' 2 is Excel's landscape orientation.
         xlws.PageSetup.Orientation = 2

@@ -15,10 +15,12 @@ Partial Public Class Form21
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
+        Dim Sayfa As Object
+        Try
         Excel = CreateObject("Excel.Application") ' Excel Uygulamasi Olusturuluyor
         Dim ExcelSheet As Object = Excel.Workbooks.Add ' Excel Dosyasi Olusturuluyor
 
-        Dim Sayfa As Object = ExcelSheet.Worksheets(1) '1. Sayfa Baslatiliyor
+        Sayfa = ExcelSheet.Worksheets(1) '1. Sayfa Baslatiliyor
 
         Excel.Columns("A").columnwidth = 10 'Kolon Genislikleri Ayarlaniyor
         Excel.Columns("B").columnwidth = 21
@@ -80,10 +82,10 @@ Partial Public Class Form21
             If CheckBox3.Checked = False Then
                 Excel.Range("A" & Sut & ":H" & Sut).Select() 'Renklerin Yazilmasi
                 If Gun = 1 Then
-                    Excel.Selection.interior.Color = Color.White
+                    Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.White)
                 End If
                 If Gun = 2 Then
-                    Excel.Selection.interior.Color = Color.White
+                    Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Silver)
                 End If
             End If
 
@@ -100,8 +102,8 @@ Partial Public Class Form21
             Excel.Range("A5:H" + Trim(Sut - 1)).Select() 'Tablo Cerceveleri ve Baslik renkleri veriliyor
             Excel.Selection.Borders.Color = 0L
             Excel.Range("A5:H5").Select()
-            Excel.Selection.interior.Color = Color.Black
-            Excel.Selection.Font.Color = Color.White
+            Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Black)
+            Excel.Selection.Font.Color = ColorTranslator.ToOle(Color.White)
         End If
 
 
@@ -125,7 +127,7 @@ Partial Public Class Form21
                 If h > (40.5) Then
                     h = h / 2
                 End If
-                If w > 40.5 Then
+                If h > 40.5 Then
                     h = h / 2
                 End If
                 If Form5.GeciciMi = False Then
@@ -143,6 +145,14 @@ Partial Public Class Form21
 
         BeklePanel.Visible = False
         Excel.Visible = True 'Rapor Onizlemesi Aciliyor
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If Excel IsNot Nothing Then
+                Excel.DisplayAlerts = False
+                Excel.Quit()
+            End If
+            Throw
+        End Try
         ' 2 is landscape.
         Sayfa.PageSetup.Orientation = 2
 

@@ -36,6 +36,7 @@ Partial Public Class Form23
         ' Refresh paints the wait panel before the long loop blocks the UI thread.
         BeklePanel.Refresh()
 
+        Try
         objExcel = CreateObject("Excel.Application")
         objWb = objExcel.Workbooks.Add
         objWs = objWb.Worksheets(1)
@@ -177,11 +178,11 @@ Partial Public Class Form23
 
 
                         If Sayac = 1 Then
-                            objExcel.Selection.interior.Color = System.Drawing.Color.White
+                            objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                         End If
 
                         If Sayac = 2 Then
-                            objExcel.Selection.interior.Color = System.Drawing.Color.Silver
+                            objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Silver)
                         End If
                     End If
 
@@ -204,14 +205,14 @@ Partial Public Class Form23
                         objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(ExcelSira - 1)).Select()
                         objExcel.Selection.Borders.Color = 0L
                         objExcel.Range("A" & Trim(SayacTarih) & ":F" & Trim(SayacTarih)).Select()
-                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
-                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                        objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Black)
+                        objExcel.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                     Else
                         objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(ExcelSira - 1)).Select()
                         objExcel.Selection.Borders.Color = 0L
                         objExcel.Range("A" & Trim(SayacTarih) & ":E" & Trim(SayacTarih)).Select()
-                        objExcel.Selection.interior.Color = System.Drawing.Color.Black
-                        objExcel.Selection.Font.Color = System.Drawing.Color.White
+                        objExcel.Selection.interior.Color = ColorTranslator.ToOle(System.Drawing.Color.Black)
+                        objExcel.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
                     End If
 
                 End If
@@ -222,7 +223,7 @@ Partial Public Class Form23
                     ' Moves the next student's block to the start of the next 50-row band, so each
                     ' block begins on row 50k+1. For example, ExcelSira 37 gives y = 1 and row 51,
                     ' and 120 gives y = 3 and row 151.
-                    y = Int((ExcelSira / 50)) + 1
+                    y = Int(((ExcelSira - 1) / 50)) + 1
                     ExcelSira = (y * 50) + 1
                 End If
             End If
@@ -233,6 +234,14 @@ Partial Public Class Form23
 
         ' Excel is shown only after every student is written. The workbook is left unsaved.
         objExcel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If objExcel IsNot Nothing Then
+                objExcel.DisplayAlerts = False
+                objExcel.Quit()
+            End If
+            Throw
+        End Try
         objExcel.Range("A1:A1").Select
 
         GC.Collect()
@@ -273,7 +282,7 @@ Partial Public Class Form23
     ''' Adds the double-clicked student to the list the hand list is printed for, once.
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellDoubleClick
-        If OgrencilerBindingSource.Current Is Nothing Then Exit Sub
+        If OgrencilerBindingSource.Current Is Nothing OrElse e.RowIndex < 0 Then Exit Sub
         ListeyeEkle(OgrencilerBindingSource.Current)
     End Sub
 

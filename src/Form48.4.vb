@@ -27,10 +27,11 @@ Partial Public Class Form48
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
-        Dim xlApp As Object
+        Dim xlApp As Object = Nothing
         Dim xlDoc As Object
         Dim ExTabloSayfa As Object
 
+        Try
         xlApp = CreateObject("Excel.Application")
         xlDoc = xlApp.Workbooks.Add
         ExTabloSayfa = xlDoc.Worksheets(1)
@@ -73,6 +74,7 @@ Partial Public Class Form48
         xlApp.Cells(i, 7).Value = "Odenen (₺)"
         xlApp.Cells(i, 8).Value = "Kalan (₺)"
         i = i + 1
+        xlApp.Range("F8:H" & Trim(8 + DataGridView1.Rows.Count)).NumberFormat = "@"
 
         For Row = 0 To DataGridView1.Rows.Count - 1
             xlApp.Cells(i, 1).Value = Trim(DataGridView1.Rows(Row).Cells(0).Value)
@@ -158,6 +160,15 @@ Partial Public Class Form48
 
         ' Excel is shown only after filling and is left open for the user.
         xlApp.Visible = True
+
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If xlApp IsNot Nothing Then
+                xlApp.DisplayAlerts = False
+                xlApp.Quit()
+            End If
+            Throw
+        End Try
 
         GC.Collect()
 

@@ -35,6 +35,7 @@ Public Class Form53
             e.Graphics.DrawString(Trim(Database2DataSet.Bilgiler.Rows(0).Item(1)) & " " & Trim(Database2DataSet.Bilgiler.Rows(1).Item(1)), fnt4, Brushes.Black, Sol + Genislik + 1, Ust)
         End If
         If Yukseklik1 < 60 Then Yukseklik1 = 60
+        fnt4.Dispose()
         Return Ust + Yukseklik1 + 10
     End Function
 
@@ -86,6 +87,9 @@ Public Class Form53
         e.Graphics.DrawRectangle(Pens.Black, e.MarginBounds.Left - 10, e.MarginBounds.Top - 10, e.MarginBounds.Width + 20, Ust + 40 - e.MarginBounds.Top)
         Me.PrintPreviewControl1.Rows = SayfaNo
         e.HasMorePages = False
+        fnt3.Dispose()
+        fnt1.Dispose()
+        fnt2.Dispose()
     End Sub
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The 25 to 500 slider maps to a zoom of 0.25 to 5.0.

@@ -205,6 +205,11 @@ Public Class Form58
             'Onizlemede kullanılan toplamda sık sayfa gösterildiginde hangisinde isek onu gösteriyor.
             e.HasMorePages = False
         End If
+        BaslikFont.Dispose()
+        AdiFont.Dispose()
+        DersFont.Dispose()
+        DersFont2.Dispose()
+        ArkaPlanFircasi.Dispose()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
@@ -227,7 +232,7 @@ Public Class Form58
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high word of WParam is the signed wheel delta. A negative value means the wheel
             ' turned toward the user, which pages down.
-            Dim delta As Integer = m.WParam.ToInt32() >> 16
+            Dim delta As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
 
             If delta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)

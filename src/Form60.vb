@@ -127,6 +127,7 @@ Public Class Form60
         KolonBasligiFont = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
 
         Renk = New SolidBrush(Color.Black)
+        Try
         'En başta olması gerekiyor, aksi taktirde döngü biter biter!
         Dim ColumnLength0, columnLength1, columnLength2, columnLength3, columnLength4, columnLength5 As Integer
         ColumnLength0 = Val(ComboBox1.Text)
@@ -256,6 +257,13 @@ Public Class Form60
             BilgiTasmasi = True
             Exit Sub
         End If
+        Finally
+            BaslikFont.Dispose()
+            MetniveBilgiFont.Dispose()
+            SatirSonuFont.Dispose()
+            KolonBasligiFont.Dispose()
+            Renk.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -281,7 +289,7 @@ Public Class Form60
         If m.Msg = WM_MOUSEWHEEL Then
             ' The high word of WParam is the signed wheel delta. The arithmetic shift keeps its
             ' sign, and a negative value means the wheel was turned toward the user.
-            Dim amount As Integer = m.WParam.ToInt32() >> 16
+            Dim amount As Integer = CInt((m.WParam.ToInt64() << 32) >> 48)
 
             If amount < 0 Then
                 SendMessage(PrintPreviewControl1.Handle,

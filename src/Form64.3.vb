@@ -14,6 +14,7 @@ Partial Public Class Form64
         Dim Satir, Sutun, Resim_Uzunlugu, Resim_Genisligi As Integer
 
         Dim ObjExcel, ObjWBook, ObjWSheet As Object
+        Try
         ObjExcel = CreateObject("Excel.Application")
         ObjWBook = ObjExcel.Workbooks.Add
         ObjWSheet = ObjWBook.Worksheets(1)
@@ -35,7 +36,7 @@ Partial Public Class Form64
             If Resim_Uzunlugu > 65 Then Resim_Uzunlugu = Resim_Uzunlugu / 2
 
             If Resim_Genisligi > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
-            If Resim_Uzunlugu > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
+            If Resim_Genisligi > 40.5 Then Resim_Genisligi = Resim_Genisligi / 2
 
             ' Left is 35 minus the width, so the picture's right edge sits 35 points from the
             ' sheet's left side.
@@ -95,6 +96,14 @@ Partial Public Class Form64
         ObjExcel.Visible = True
 
         BeklePanel.Visible = False
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If ObjExcel IsNot Nothing Then
+                ObjExcel.DisplayAlerts = False
+                ObjExcel.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

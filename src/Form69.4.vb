@@ -34,8 +34,8 @@ Partial Public Class Form69
         ' all expenses. When unchecked, the merged grid is sorted, so they interleave.
         If CheckBox1.Checked = True Then
             If RadioButton1.Checked = True Then
-                DataGridView1.Sort(DataGridView1.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
-                DataGridView2.Sort(DataGridView2.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
+                DataGridView1.Sort(New TarihAzalanKarsilastirici())
+                DataGridView2.Sort(New TarihAzalanKarsilastirici())
             End If
             If RadioButton2.Checked = True Then
                 DataGridView1.Sort(DataGridView1.Columns.Item(2), System.ComponentModel.ListSortDirection.Descending)
@@ -58,7 +58,7 @@ Partial Public Class Form69
         Next
         If CheckBox1.Checked = False Then
             If RadioButton1.Checked = True Then
-                DataGridView3.Sort(DataGridView3.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
+                DataGridView3.Sort(New TarihAzalanKarsilastirici())
             End If
             If RadioButton2.Checked = True Then
                 DataGridView3.Sort(DataGridView3.Columns.Item(2), System.ComponentModel.ListSortDirection.Descending)
@@ -69,6 +69,7 @@ Partial Public Class Form69
                 DataGridView3.Sort(DataGridView3.Columns.Item(7), System.ComponentModel.ListSortDirection.Descending)
             End If
         End If
+        Try
         Excel = CreateObject("Excel.Application")
         Dosya = Excel.Workbooks.Add()
         Syf = Dosya.Worksheets(1)
@@ -238,7 +239,7 @@ Partial Public Class Form69
             If BoyutY > 65 Then BoyutY = BoyutY / 2
             If BoyutY > 65 Then BoyutY = BoyutY / 2
             If BoyutP > 40.5 Then BoyutP = BoyutP / 2
-            If BoyutY > 40.5 Then BoyutP = BoyutP / 2
+            If BoyutP > 40.5 Then BoyutP = BoyutP / 2
             ' The logo file is resolved against the current directory, not the executable's
             ' folder.
             If Form5.GeciciMi = False Then
@@ -251,6 +252,14 @@ Partial Public Class Form69
         End Try
         ' The workbook is left open and unsaved. Nothing here saves it or closes Excel.
         Excel.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If Excel IsNot Nothing Then
+                Excel.DisplayAlerts = False
+                Excel.Quit()
+            End If
+            Throw
+        End Try
         Syf.PageSetup.Orientation = 2
         System.GC.Collect()
         BeklePanel.Visible = False

@@ -56,6 +56,7 @@ Partial Public Class Form70
         Dim objSheet As Object
 
 
+        Try
         objApp = CreateObject("Excel.Application")
         objBook = objApp.Workbooks.Add
         objSheet = objBook.Worksheets(1)
@@ -130,7 +131,7 @@ Partial Public Class Form70
         objApp.Selection.Font.Bold = True
 
         objApp.Range(objApp.Cells(satsay, 1), objApp.Cells(satsay + 1, OgretmenlerDataGridView.Rows.Count + 4)).Select()
-        objApp.Selection.interior.Color = renk
+        objApp.Selection.interior.Color = ColorTranslator.ToOle(renk)
 
         satsay = satsay + 2
         objApp.Rows(satsay).RowHeight = 75
@@ -165,7 +166,7 @@ Partial Public Class Form70
 
         satsay = satsay + 2
         'OGRENCI DERS MIKTARLARI AL
-        sonc = sonc + 1
+        sonc = 0
         ' Row 10 is the first student row. The header is on row 6, totals on row 7, percentages on
         ' row 8 and column titles on row 9. So ssa-3 is the totals row and ssa-2 the percentages
         ' row, and any change to the rows above must change this constant.
@@ -231,6 +232,14 @@ Partial Public Class Form70
         objApp.Range("A1:A1").Select()
         ' Excel stays hidden while the sheet is filled and is shown only when it is complete.
         objApp.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If objApp IsNot Nothing Then
+                objApp.DisplayAlerts = False
+                objApp.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
 
     End Sub

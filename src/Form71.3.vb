@@ -12,7 +12,9 @@ Partial Public Class Form71
 
         ' Late-bound COM: the calls below resolve at runtime against whatever Excel is registered,
         ' so no interop reference is needed.
-        Dim uyg As Object = CreateObject("Excel.Application")
+        Dim uyg As Object = Nothing
+        Try
+        uyg = CreateObject("Excel.Application")
         Dim baslik As Object = uyg.Workbooks.Add()
         Dim sheet1 As Object = baslik.Worksheets(1)
         sheet1.PageSetup.Orientation = 2
@@ -49,7 +51,7 @@ Partial Public Class Form71
             If w > 65 Then w /= 2
             If w > 65 Then w /= 2
             If h > 40.5 Then h /= 2
-            If w > 40.5 Then h /= 2
+            If h > 40.5 Then h /= 2
 
             ' The left edge is 35 - w, so the picture's right edge always sits at 35 points. The
             ' path uses the current directory, not the executable's folder.
@@ -195,6 +197,14 @@ Partial Public Class Form71
         ' Excel becomes visible only after all writes, and the workbook is left unsaved for the
         ' user.
         uyg.Visible = True
+        Catch hata As Exception
+            BeklePanel.Visible = False
+            If uyg IsNot Nothing Then
+                uyg.DisplayAlerts = False
+                uyg.Quit()
+            End If
+            Throw
+        End Try
 
         GC.Collect()
 

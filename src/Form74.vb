@@ -136,7 +136,7 @@ Public Class Form74
         URLEncode = TempAns
     End Function
 
-    Private Shared Function JsonMetni(ByVal Deger As String) As String
+    Friend Shared Function JsonMetni(ByVal Deger As String) As String
 
         Dim Sonuc As New System.Text.StringBuilder()
 
@@ -348,6 +348,8 @@ Public Class Form74
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
+        Try
+
         Dim WinHTTPReq As Object = CreateObject("MSXML2.ServerXMLHTTP")
 
         WinHTTPReq.Open("POST", My.Settings.SmsGonderenAdiSaglayiciAdresi & "/json/syncreply/GetSenders", False)
@@ -391,6 +393,11 @@ Public Class Form74
             End If
 
         End If
+
+        Catch ex As Exception
+            BeklePanel.Visible = False
+            MsgBox("Sistemden Kaynakli Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyiniz.")
+        End Try
 
     End Sub
 

@@ -43,6 +43,8 @@ Namespace Excel
             End Set
         End Property
 
+        Public Property DisplayAlerts As Object = True
+
         Public ReadOnly Property Selection As Range
             Get
                 Return _selection
@@ -178,6 +180,16 @@ Namespace Excel
                 Next
                 p.SaveAs(New FileInfo(_path))
             End Using
+        End Sub
+
+        ''' <summary>Closes this workbook; it is not saved.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
+            App.Workbooks.Books.Remove(Me)
+            If App.ActiveWorkbook Is Me Then
+                App.ActiveWorkbook = Nothing
+                App.ActiveSheet = Nothing
+                App.SetSelection(Nothing)
+            End If
         End Sub
     End Class
 
