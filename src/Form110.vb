@@ -435,7 +435,7 @@ Public Class Form110
                       "          Devam Edip, Bu Guncelleme Islemini Onayliyor musunuz?", MsgBoxStyle.YesNo, "Guncelleme Onayi") = _
                       MsgBoxResult.No Then Exit Sub
 
-            KullanicilarTableAdapter.Guncelle(Trim(TextBox1.Text), Trim(Label214.Text))
+            KullanicilarTableAdapter.Guncelle(Form28.SifreOzeti(Trim(TextBox1.Text)), Trim(Label214.Text))
         Else
             If MsgBox("          Kullanicinizin Yetkileri Belirlediginiz Sekilde Guncellenecektir." & vbCr & vbCr & _
                       "          Devam Edip, Bu Guncelleme Islemini Onayliyor musunuz?", MsgBoxStyle.YesNo, "Guncelleme Onayi") = _

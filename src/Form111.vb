@@ -151,7 +151,7 @@ Public Class Form111
                         MsgBox(Space(10) & "Girdiginiz Sifreler Birbirinden Farkli. Lutfen Her Iki Sifre Kutusuna da Ayni Sifreyi Yaziniz.", MsgBoxStyle.OkOnly, "Sifreler Uyusmuyor")
                         TextBox1.Select()
                     Else
-                        KullanicilarTableAdapter.Insert(Trim(TextBox26.Text), Trim(TextBox1.Text))
+                        KullanicilarTableAdapter.Insert(Trim(TextBox26.Text), Form28.SifreOzeti(Trim(TextBox1.Text)))
                         Form110.KullaniciDoldur()
                         MsgBox(Space(10) & "'" & Trim(TextBox26.Text) & "' Adli Kullanici Basariyla Olusturulmustur. 'Kayitli Kullanicilar' Listesinden Kullanicinizi Secip, Yetkilendirme Islemlerine Baslayabilirsiniz.", MsgBoxStyle.OkOnly, "Kullanici Olusturma Basarili")
                         Close() : Me.Dispose()

@@ -121,7 +121,7 @@ Public Class Form28
 
         KullanicilarTableAdapter.KullaniciBul(Database2DataSet.Kullanicilar, Trim(ComboBox1.Text))
 
-        If Trim(TextBox1.Text) <> Trim(KullanicilarDataGridView.Rows(0).Cells(1).Value) Then
+        If Not SifreDogru(Trim(TextBox1.Text), Trim(KullanicilarDataGridView.Rows(0).Cells(1).Value)) Then
             MsgBox("          Yanlis Sifre Girdiniz. Lutfen Sifrenizi Duzeltiniz. (Eger 'Yonetici' Sifrenizi Unuttuysaniz, Sag Alt Kosedeki 'Sifre Islemleri' Butonuna Basiniz. Diger Kullanicilar Icin Sifre Degisiklikleri Sadece Yonetici Tarafindan, Ana Sayfadaki 'Kullanici Yonetimi' Bolumunden Yapilabilmektedir.)", , "Kullanici Sifresi Hatali.!")
             TextBox1.Text = ""
             TextBox1.Select()
@@ -135,6 +135,33 @@ Public Class Form28
         Close() : Me.Dispose()
         Return (1)
 
+    End Function
+
+    ''' <summary>
+    ''' The form a password is kept in: "$", a random salt and the password's PBKDF2 digest, 29 characters, so
+    ''' that it fits the 30-character Sifresi column.
+    ''' </summary>
+    Friend Shared Function SifreOzeti(ByVal Sifre As String) As String
+        Dim Tuz(8) As Byte
+        Using Rastgele As New System.Security.Cryptography.RNGCryptoServiceProvider()
+            Rastgele.GetBytes(Tuz)
+        End Using
+        Return "$" & Convert.ToBase64String(Tuz) & Ozet(Sifre, Tuz)
+    End Function
+
+    ''' <summary>
+    ''' Whether a typed password fits the kept one. A password kept before digests were used (an older
+    ''' database or backup) is compared as it is.
+    ''' </summary>
+    Friend Shared Function SifreDogru(ByVal Sifre As String, ByVal Kayitli As String) As Boolean
+        If Len(Kayitli) <> 29 OrElse Mid(Kayitli, 1, 1) <> "$" Then Return Sifre = Kayitli
+        Return Ozet(Sifre, Convert.FromBase64String(Mid(Kayitli, 2, 12))) = Mid(Kayitli, 14)
+    End Function
+
+    Private Shared Function Ozet(ByVal Sifre As String, ByVal Tuz As Byte()) As String
+        Using Turetici As New System.Security.Cryptography.Rfc2898DeriveBytes(Sifre, Tuz, 100000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(Turetici.GetBytes(12))
+        End Using
     End Function
 
     Private Sub Form28_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -191,8 +191,8 @@ Public Class Form29
             Return
         End If
 
-        BilgilerTableAdapter1.BilgiGuncelleme(Trim(TextBox2.Text), 7)
-        KullanicilarTableAdapter.Guncelle(Trim(TextBox2.Text), "Yonetici")
+        BilgilerTableAdapter1.BilgiGuncelleme(Form28.SifreOzeti(Trim(TextBox2.Text)), 7)
+        KullanicilarTableAdapter.Guncelle(Form28.SifreOzeti(Trim(TextBox2.Text)), "Yonetici")
 
         MsgBox("          Yeni Yonetici Sifreniz Basari Ile Guncellenmistir. Program Acilisinda Artik Yeni Yonetici Sifreniz Ile Giris Yapabilirsiniz.", , "Guncelleme Basarili.!")
         Form28.Show()

@@ -69,9 +69,9 @@ Public Class Form30
             Return
         End If
 
-        ' Bilgiler row 6 (code 7) holds the Yonetici password; Form28 reads the marker there.
-        BilgilerTableAdapter.BilgiGuncelleme(Trim(TextBox1.Text), 7)
-        KullanicilarTableAdapter.Guncelle(Trim(TextBox1.Text), "Yonetici")
+        ' Bilgiler row 6 (code 7) holds the Yonetici password's digest; Form28 reads the marker there.
+        BilgilerTableAdapter.BilgiGuncelleme(Form28.SifreOzeti(Trim(TextBox1.Text)), 7)
+        KullanicilarTableAdapter.Guncelle(Form28.SifreOzeti(Trim(TextBox1.Text)), "Yonetici")
 
         MsgBox("          Yonetici Sifreniz Basari Ile Kaydedilmistir. Program Acilisinda Yonetici Olarak Bu Sifre Ile Giris Yapabilirsiniz.", , "Kayit Basarili.!")
         ' Form28's order of first-start steps: the education year (Form31), then the accounting mode (Form72).

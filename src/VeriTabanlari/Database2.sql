@@ -207,7 +207,7 @@ CREATE TABLE Sozlesmeler (
 --   3      not read
 --   4, 5   width and height of the logo on the main menu and on printouts (the main menu's logo box, 260 x 162)
 --   6      school year; "Girilmemistirilkyukleme" sends the first start to the school-year page (Form31)
---   7      administrator password; "Girilmemistirilkyukleme" sends the first start to the password page (Form30)
+--   7      administrator password's digest (Form28.SifreOzeti); "Girilmemistirilkyukleme" sends the first start to the password page (Form30)
 --   8      accounting mode Muh1/Muh2; "Girilmemistirilkyukleme" sends the first start to the accounting page (Form72)
 --   9, 10  SMS account user name and password; "kadiilkgiris"/"sifreilkgiris" mean none entered yet (Form74)
 INSERT INTO Bilgiler (BilgiKodu, Bilgi) VALUES (1, '');
@@ -228,7 +228,7 @@ INSERT INTO BilgiSon (BilgiKodu, Bilgi) VALUES (2, NULL);
 INSERT INTO BilgiSon (BilgiKodu, Bilgi) VALUES (3, 'H');
 
 -- The log-in lists Yonetici always; its password is kept here and in Bilgiler row 7, and the first start's
--- password page replaces both.
+-- password page replaces both with the password's digest.
 INSERT INTO Kullanicilar (KullaniciAdi, Sifresi) VALUES ('Yonetici', 'Girilmemistirilkyukleme');
 
 -- The sample contract text that comes with the program (code "ornekmetin", which can be neither changed nor

@@ -207,13 +207,51 @@ Public Class LessonAndStartTests
             f30.TextBox2.Text = "gizli1"
             Tikla(f30, "Label11")
         End Using
-        Assert.Equal("gizli1", Deger("SELECT Bilgi FROM Bilgiler WHERE BilgiKodu = 7", 2))
+        ' The password is kept as its digest in both places, never as typed.
+        Assert.NotEqual("gizli1", Deger("SELECT Bilgi FROM Bilgiler WHERE BilgiKodu = 7", 2))
+        Assert.NotEqual("gizli1", Deger("SELECT Sifresi FROM Kullanicilar WHERE KullaniciAdi = 'Yonetici'", 2))
         Dim f28 As Form28 = Application.OpenForms.OfType(Of Form28).Single(Function(x) x.Visible)
+        Using m = MesajKapatici(mesajlar)
+            f28.TextBox1.Text = "gizli2"
+            f28.OturumAc()
+        End Using
+        Assert.Contains(mesajlar, Function(x) x.Contains("Kullanici Sifresi Hatali"))
         f28.TextBox1.Text = "gizli1"
         f28.OturumAc()
         Dim f5 As Form5 = WindowsApplication1.My.MyProject.Forms.Form5
         Assert.True(f5.Visible)
         Assert.Equal("Yonetici", f5.Kullanici)
+        f5.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub UserCreatedAndGivenANewPasswordInUserManagementLogsInWithTheNewOne()
+        TestDb.Fresh()
+        Deger("UPDATE Bilgiler SET Bilgi = 'x' WHERE BilgiKodu IN (6, 7, 8)", 2)
+        Dim mesajlar As New List(Of String)
+        Using m = MesajKapatici(mesajlar)
+            Dim f111 As New Form111()
+            f111.Show()
+            f111.TextBox26.Text = "Ayse" : f111.TextBox1.Text = "abc1" : f111.TextBox2.Text = "abc1"
+            Tikla(f111, "Label7")
+            Assert.NotEqual("abc1", Deger("SELECT Sifresi FROM Kullanicilar WHERE KullaniciAdi = 'Ayse'", 2))
+            Dim f110 As Form110 = WindowsApplication1.My.MyProject.Forms.Form110
+            f110.IzinleriDoldur("Ayse")
+            f110.TextBox1.Text = "xyz2" : f110.TextBox2.Text = "xyz2"
+            Tikla(f110, "Label19")
+            f110.Dispose()
+            Assert.NotEqual("xyz2", Deger("SELECT Sifresi FROM Kullanicilar WHERE KullaniciAdi = 'Ayse'", 2))
+            Dim f28 As Form28 = WindowsApplication1.My.MyProject.Forms.Form28
+            f28.Show()
+            f28.ComboBox1.SelectedItem = "Ayse"
+            f28.TextBox1.Text = "abc1"
+            f28.OturumAc()
+            Assert.Contains(mesajlar, Function(x) x.Contains("Kullanici Sifresi Hatali"))
+            f28.TextBox1.Text = "xyz2"
+            f28.OturumAc()
+        End Using
+        Dim f5 As Form5 = WindowsApplication1.My.MyProject.Forms.Form5
+        Assert.Equal("Ayse", f5.Kullanici)
         f5.Dispose()
     End Sub
 
