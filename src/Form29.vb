@@ -161,7 +161,8 @@ Public Class Form29
             MsgBox("          Lutfen Yetki Kodunuzu Giriniz.", , "Yetki Kodu Girilmemis.!")
             TextBox1.Select()
         Else
-            If Trim(TextBox1.Text) <> "gbrbib" Then
+            ' The authorization code is kept only as its digest (Form28.SifreOzeti's form).
+            If Not Form28.SifreDogru(Trim(TextBox1.Text), "$ZW0/HcjycLtPMUJ5LQ4ioyxYZrjx") Then
                 MsgBox("          Yetki Kodunuzu Yanlis Girdiniz. Lutfen Duzeltiniz.", , "Yetki Kodu Hatali.!")
                 TextBox1.Select()
             Else
