@@ -225,6 +225,7 @@ Public Class Form46
         ' Enter acts like a double-click on the current student row. RadioButton1 is tuition
         ' payment and RadioButton2 is installment payment.
         If e.KeyCode = 13 Then
+            If OgrencilerDataGridView.Rows.Count = 0 Then Exit Sub
             If Me.RadioButton1.Checked = True Then
                 Form47.OgrenciNomuz = Trim(Me.OgrenciNoTextBox.Text)
                 Form47.Label16.Text = Trim(Me.OgrenciNoTextBox.Text)

@@ -86,6 +86,32 @@ Public Class StudentPaymentTests
     End Sub
 
     <Fact>
+    Public Sub Form46EnterOnASurnameThatFindsNoStudentOpensNoPayment()
+        TestDb.Fresh()
+        Call New OgrencilerTableAdapter().Insert("101", "Ali", "Ak", "9-A", 10, Today.Date, Today.Date, 0, 5, "", "", Today.Date, 0)
+        Dim acilan As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f47 As Form47 In Application.OpenForms.OfType(Of Form47).Where(Function(x) x.Visible).ToList()
+                                   acilan.Add(f47.Label16.Text)
+                                   f47.Close() : f47.Dispose()
+                               Next
+                           End Sub
+        Dim f As New Form46()
+        f.Show()
+        t.Start()
+        Try
+            f.RadioButton1.Checked = True
+            f.TextBox1.Text = "Zzz"
+            f.GetType().GetMethod("TextBox1_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.TextBox1, New KeyEventArgs(Keys.Enter)})
+            Assert.Empty(acilan)
+        Finally
+            t.Stop()
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Form47RefusesAPaymentWithNoAmount()
         TestDb.Fresh()
         Dim f As Form47 = Ogrenci()
