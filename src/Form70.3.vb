@@ -167,6 +167,8 @@ Partial Public Class Form70
         satsay = satsay + 2
         'OGRENCI DERS MIKTARLARI AL
         sonc = 0
+        ' Both count columns start again from "-", so a second report in this window does not add to the first.
+        OgrenciDersMikTemizle("T"c)
         ' Row 10 is the first student row. The header is on row 6, totals on row 7, percentages on
         ' row 8 and column titles on row 9. So ssa-3 is the totals row and ssa-2 the percentages
         ' row, and any change to the rows above must change this constant.

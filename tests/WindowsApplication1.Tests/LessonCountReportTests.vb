@@ -33,7 +33,10 @@ Public Class LessonCountReportTests
                                Try
                                    f.DateTimePicker1.Value = gun.AddDays(-7)
                                    f.DateTimePicker2.Value = gun
-                                   f.GetType().GetMethod("Label1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+                                   ' A second report in the same window counts the same lessons again from zero.
+                                   For k As Integer = 1 To 2
+                                       f.GetType().GetMethod("Label1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+                                   Next
                                Catch ex As Exception
                                    hata = ex
                                End Try
@@ -51,7 +54,7 @@ Public Class LessonCountReportTests
         If hata IsNot Nothing Then Throw hata
 
         Dim exapp As Object = CreateObject("Excel.Application")
-        exapp.Workbooks.Open(Directory.GetFiles(dir, "*.xlsx").Single())
+        exapp.Workbooks.Open(Path.Combine(dir, "Kitap2.xlsx"))
         Try
             Assert.Equal("Ayse Kaya", exapp.Cells(9, 5).Value)
             Assert.Equal("Can Uz", exapp.Cells(9, 6).Value)
